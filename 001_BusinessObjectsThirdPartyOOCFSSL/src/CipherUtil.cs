@@ -1,0 +1,58 @@
+using System;
+using System.Collections;
+using System.Runtime.InteropServices;
+
+using BusinessObjects.ThirdParty.OMG.CORBA;
+using BusinessObjects.ThirdParty.OOC.CORBA;
+using BusinessObjects.ThirdParty.OOC.FSSL;
+
+namespace BusinessObjects.ThirdParty.OOC.FSSL.rsa {
+/// <summary>
+/// Maps cipher ids to names and checks requested cipher lists against the anonymous (ADH) set.
+/// </summary>
+public class CipherUtil {
+  private static IDictionary s_anonCiphersMap;
+  private static IDictionary s_ciphersMap;
+  public static string cipherToString(int cipher) {
+    // An id with no map entry yields null, not an exception.
+    return s_ciphersMap[(System.Int32) cipher] as string;
+  }
+  [return: MarshalAs(UnmanagedType.U1)]
+  public static bool anonCiphers(int[] cipher) {
+    int[] ciphers;
+    bool r;
+    int j;
+    int m;
+    int i;
+    int n;
+    
+    ciphers = FSSL.ADH_ciphers;
+    r = false;
+    i = 0;
+    n = cipher.Length;
+    if(0 < n) {
+      m = ciphers.Length;
+      do {
+        j = 0;
+        if(0 >= m) {
+          return false;
+        }
+        int value;
+        
+        value = cipher[i];
+        do {
+          r = ((ciphers[j] == value)? true:r);
+          j += 1;
+        } while(j < m);
+        if(!r) {
+          return false;
+        }
+        // Reset so a match on one cipher cannot carry over to the next.
+        r = false;
+        i += 1;
+      } while(i < n);
+    }
+    return true;
+  }
+}
+}

@@ -1,0 +1,4 @@
+Partial Class checklist
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents AGENDASEMANALToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ªVIARECIBOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AGENDAPORPROFISSIONALToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents picatualiza As System.Windows.Forms.PictureBox
+    Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents btnatu2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnatu3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents INFORMAÇÕESSOBREAVERSÃOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtCaminho As System.Windows.Forms.Label
+    Friend WithEvents GIFTCARDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CONSULTAVENCIMENTOSCARTÃOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PROFISSIONAISATIVOSPORLOTEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents motivo As System.Windows.Forms.Label
+    Friend WithEvents mensagem As System.Windows.Forms.TextBox
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents smstext As System.Windows.Forms.Label
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+    Friend WithEvents GCMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoogleCLoudMessageToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PERGUNTASFREQUENTESToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents FORMasDepagamentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents FecharProgramaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaximizaBririTraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

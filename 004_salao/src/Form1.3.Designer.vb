@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents motivo2 As System.Windows.Forms.Label
+    Friend WithEvents SUPORTEREMOTOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SANGRIAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents seta As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents DIADANOIVAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents lbsms As System.Windows.Forms.Label
+    Friend WithEvents SEGURADORAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PACOTESDESERVIÇOSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CONSULTAABERTURAFECHAMENTODECAIXAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CONFIGURAÇÕESDEMAPAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BLOCODENOTASToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VEÌCULOSDEFROTAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CONDUTORESToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents CORREÇÃODEOSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ORÇAMENTOSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CANCELAMENTODEOSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ORÇAMENTOSToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VENDASPDVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DASHBOARDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CONVERSASToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FATURAMENTOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CONFIGURAÇÕESGERAISToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OPERADORASToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PCMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PRODUTOSEMESTOQUEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents rota As System.Windows.Forms.Panel
+    Friend WithEvents GERENCIARQRCODToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents destino As System.Windows.Forms.TextBox
+    Friend WithEvents origem As System.Windows.Forms.TextBox
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents WebBrowser3 As System.Windows.Forms.WebBrowser
+    Friend WithEvents popup As System.Windows.Forms.Panel
+    Friend WithEvents txtosfinal As System.Windows.Forms.Label
+    Friend WithEvents ostot As System.Windows.Forms.Label
+    Friend WithEvents perfinal As System.Windows.Forms.Label
+    Friend WithEvents perpendente As System.Windows.Forms.Label
+    Friend WithEvents txtpendente As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents percenteorca As System.Windows.Forms.Label
+    Friend WithEvents txtorca As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents tempochegada As System.Windows.Forms.Label
+    Friend WithEvents kilometragem As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+End Class

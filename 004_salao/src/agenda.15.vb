@@ -1,0 +1,446 @@
+Imports System.Text.RegularExpressions
+Imports System.IO
+Imports System.Xml
+Imports System.Net
+Imports System.Text
+
+Partial Public Class agenda
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Pairs a region id with its name. Both are fixed once constructed.
+    ''' </summary>
+    Public Structure meusdados
+        Private RegiaoNome As String
+        Private RegiaoId As Integer
+        Public Sub New(ByVal id As Integer, ByVal nome As String)
+            RegiaoNome = nome
+            RegiaoId = id
+        End Sub
+        Public ReadOnly Property getName() As String
+            Get
+                Return RegiaoNome
+            End Get
+        End Property
+        Public ReadOnly Property getId() As Integer
+            Get
+                Return RegiaoId
+            End Get
+        End Property
+    End Structure
+
+    ''------------CODIGO PARA MOVER PAINEL !!!---------------------------''
+    ''------------------------------------------------------------------''
+
+    ''------------CODIGO PARA MOVER PAINEL 2!!!--------------BARRA DE NAVEGAÇÃO-------------------''
+    ''------------------------------------------------------------------''
+
+    ''' <summary>
+    ''' Returns the idfuncionario of the active professional with the smallest distance value to
+    ''' endereco, and stores that professional's name in the nomeprofiproximidade field. It returns
+    ''' 1000000000 when no value comes back or when any step throws.
+    ''' </summary>
+    Private Function checar_proximidade(ByVal endereco)
+        Dim bairro, enderecovar
+        Dim enderecocompleto As String
+        Try
+
+            Dim query = "http://maps.googleapis.com/maps/api/distancematrix/xml?origins="
+            ' Rows are read by position below. The n-th row must line up with the n-th distance
+            ' value, so the column order and row order here must stay as they are.
+            Dim consultalocalizacao = "select idfuncionario,nome,latitude,longitude from profissional where latitude <> "" and longitude <> "" and ativo='True'"
+            Dim dtlocalizacao = banco.Consulta(consultalocalizacao)
+            For i = 0 To dtlocalizacao.Rows.Count - 1
+                Dim idprofiproximidade = dtlocalizacao.Rows(i).Item(0)
+                Dim nomeprofiproximidade = dtlocalizacao.Rows(i).Item(1)
+                Dim localizacaoprofi2 = dtlocalizacao.Rows(i).Item(2)
+                Dim localizacaoprofi3 = dtlocalizacao.Rows(i).Item(3)
+
+
+                If Not IsDBNull(localizacaoprofi2) And Not IsDBNull(localizacaoprofi3) Then
+                    ' Each row adds "lat,lng|" to the origins list. For example, two rows
+                    ' (-23.5,-46.6) and (-22.9,-43.2) give "-23.5,-46.6|-22.9,-43.2|". If no row
+                    ' has coordinates, the origins part is empty.
+                    bairro = bairro + localizacaoprofi2 & "," & localizacaoprofi3 & "|"
+                    enderecovar = bairro
+
+                End If
+
+            Next
+
+            enderecocompleto = query & enderecovar & "&destinations=" & endereco & "&mode=CAR&language=PT&sensor=false"
+            Dim xml As String
+            Dim client As New WebClient
+            client.Encoding = System.Text.Encoding.UTF8
+            xml = client.DownloadString(enderecocompleto)
+            ' Given a URL, XmlTextReader fetches and parses the response on its own.
+            Dim reader As New XmlTextReader(enderecocompleto)
+
+            Dim counter As Integer = 0
+            Dim dt As New System.Data.DataTable
+
+            Dim distances As New Stack
+            Dim durations As New Stack
+            dt.Columns.Add("id", GetType(Integer))
+            dt.Columns.Add("nome", GetType(String))
+            dt.Columns.Add("latitude", GetType(String))
+            dt.Columns.Add("longitude", GetType(Date))
+            dt.Columns.Add("duracao", GetType(String))
+            dt.Columns.Add("distancia", GetType(Date))
+            While reader.Read()
+                If reader.NodeType = XmlNodeType.Element AndAlso reader.Name = "value" Then
+                    ' The value elements are split alternately, even ones to distances and odd
+                    ' ones to durations. The response must therefore carry exactly two values per
+                    ' origin, in that order.
+                    If counter Mod 2 = 0 Then
+                        distances.Push(reader.ReadElementString())
+                    Else
+                        durations.Push(reader.ReadElementString())
+                    End If
+                    counter = counter + 1
+                Else
+                    reader.Read()
+                End If
+            End While
+
+            ' Stack.ToArray returns items in pop order. Pushing 10, 20, 30 gives 30, 20, 10, and
+            ' the Reverse calls restore document order 10, 20, 30.
+            Dim distArray As Array = distances.ToArray()
+            Dim durArray As Array = durations.ToArray()
+
+            Array.Reverse(distArray)
+            Array.Reverse(durArray)
+
+
+            'load them up into a datatable
+            Dim dt1 As New System.Data.DataTable
+            dt1.Columns.Add("id", GetType(Integer))
+            dt1.Columns.Add("nome", GetType(String))
+            dt1.Columns.Add("latitude", GetType(String))
+            dt1.Columns.Add("longitude", GetType(String))
+            dt1.Columns.Add("distancia", GetType(Integer))
+            dt1.Columns.Add("duracao", GetType(Integer))
+            ' This is the starting upper bound. If every distance is above 9000000, the Select
+            ' finds no row, rowsArry(0) throws, and the Catch returns 1000000000.
+            Dim menor As Integer = 9000000
+
+            If distArray.Length > 0 Then
+                Dim duracao As Integer
+                For i = 0 To dtlocalizacao.Rows.Count - 1 ' Add data to DataTable dt1.
+
+                    ' The value is converted to Integer. A non-numeric value throws and ends in
+                    ' the Catch.
+                    duracao = distArray(i)
+                    If duracao < menor Then
+                        menor = duracao
+                    End If
+                    dt1.Rows.Add(dtlocalizacao.Rows(i).Item(0), dtlocalizacao.Rows(i).Item(1), dtlocalizacao.Rows(i).Item(2), dtlocalizacao.Rows(i).Item(3), distArray(i), durArray(i))
+                Next
+                Dim dtbuscaproximidade = dt1
+
+                ' Ties go to the first matching row in table order.
+                Dim rowsArry() As DataRow = dtbuscaproximidade.Select("distancia=" & menor & "")
+                nomeprofiproximidade = rowsArry(0).Item(1)
+                Return rowsArry(0).Item(0)
+
+            Else
+                Return 1000000000
+            End If
+        Catch
+            Return 1000000000
+        End Try
+    End Function
+    ''' <summary>
+    ''' myCoolPoint is the grab point inside the panel. Moving by the cursor offset minus that point
+    ''' keeps it under the cursor. For example, a grab at (10,5) with the cursor now at (14,8) moves
+    ''' the panel by (4,3).
+    ''' </summary>
+    Private Sub panelpersonalizado_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panelpersonalizado.MouseMove
+
+        If allowCoolMove = True Then
+            panelpersonalizado.Location = New Point(panelpersonalizado.Location.X + e.X - Me.myCoolPoint.X, _
+                    (panelpersonalizado.Location.Y + e.Y) - Me.myCoolPoint.Y)
+        End If
+    End Sub
+
+    Private Sub panelpersonalizado_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panelpersonalizado.MouseUp
+        allowCoolMove = False
+        Me.Cursor = Cursors.Default
+    End Sub
+
+
+
+    Private Sub panelnavigate_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panelnavigate.MouseMove
+
+        If allowCoolMove2 = True Then
+            panelnavigate.Location = New Point(panelnavigate.Location.X + e.X - Me.myCoolPoint.X, _
+                    (panelnavigate.Location.Y + e.Y) - Me.myCoolPoint.Y)
+        End If
+    End Sub
+
+    Private Sub panelnavigate_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panelnavigate.MouseUp
+        allowCoolMove2 = False
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' The update runs before agenda_Load so that the reload already sees checasenha='S'.
+    ''' </summary>
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        ' Single quotes are doubled so that a quote in the value stays inside the SQL literal.
+        Dim consulta = "update agenda set checasenha='S' where idagenda ='" & Replace(Convert.ToString(idagenda), "'", "''") & "' "
+        banco.EXECUTAR_COMANDO(consulta)
+        pnsenha.Text = ""
+        pnos.Text = ""
+        Panel4.Visible = False
+        Call agenda_Load(sender, e)
+        voice2.pause()
+
+    End Sub
+
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        pnsenha.Text = ""
+        pnos.Text = ""
+        Panel4.Visible = False
+
+    End Sub
+
+    ''' <summary>
+    ''' Each column is made non-sortable as soon as it is added, including columns that data binding
+    ''' adds later. Rows then keep the order they were loaded in.
+    ''' </summary>
+    Private Sub gradealemao_ColumnAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles gradealemao.ColumnAdded
+        gradealemao.Columns.Item(e.Column.Index).SortMode = DataGridViewColumnSortMode.NotSortable
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Panel5.Visible = False
+        TextBox2.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Saves a history note stamped with Now for the current order and barra, then reloads every
+    ''' note for that pair.
+    ''' </summary>
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Dim data As Date = Now
+        If TextBox2.Text = "" Then
+            MessageBox.Show("Preencha a informação")
+            TextBox2.Focus()
+        Else
+            Dim quebrardata As Regex = New Regex("(/)")
+            Dim datasdividida() As [String] = quebrardata.Split("erva-de-santa-maria")
+
+            ' The Date is turned into text in the current culture's format.
+            Dim consultainsertpanel As String = "insert into historico( data            , obs           , numos           , barra           , idagenda           , usuario           ) values          ('" & data & "' ,'" & Replace(TextBox2.Text, "'", "''") & "','" & Replace(txtnumos.Text, "'", "''") & "','" & Replace(txtnumbarra.Text, "'", "''") & "','" & Replace(txtidagenda.Text, "'", "''") & "','" & Replace(Form1.nomemanipulador, "'", "''") & "')"
+            banco.EXECUTAR_COMANDO(consultainsertpanel)
+            ' Unbinding comes first because rows of a data-bound grid cannot be cleared or added
+            ' by hand.
+            dthistorico.DataSource = Nothing
+            dthistorico.Rows.Clear()
+            Dim dthistorico2 = banco.Consulta("select data,obs, usuario from historico where numos='" & Replace(txtnumos.Text, "'", "''") & "' and barra='" & Replace(txtnumbarra.Text, "'", "''") & "'")
+
+            If dthistorico2.Rows.Count > 0 Then
+                For Module1.i = 0 To dthistorico2.Rows.Count - 1
+                    dthistorico.Rows.Add(dthistorico2.Rows(Module1.i).Item(0), dthistorico2.Rows(Module1.i).Item(1), dthistorico2.Rows(Module1.i).Item(2))
+                Next
+            End If
+
+            TextBox2.Text = ""
+        End If
+
+    End Sub
+
+    Private Sub txtnumos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtnumos.TextChanged
+
+    End Sub
+
+    Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label18.Click
+        panelnavigate.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Shows the full note text from column 1. Double-clicking campotexto hides it again.
+    ''' </summary>
+    Private Sub dthistorico_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dthistorico.CellContentDoubleClick
+        campotexto.Text = dthistorico.Rows(e.RowIndex).Cells(1).Value.ToString
+        campotexto.Visible = True
+    End Sub
+
+    Private Sub campotexto_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles campotexto.MouseDoubleClick
+        campotexto.Text = ""
+        campotexto.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Double-clicking column 2 recolours that note. The colour is stored as its ARGB integer, so
+    ''' opaque red is saved as -65536.
+    ''' </summary>
+    Private Sub dthistorico_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dthistorico.CellDoubleClick
+        If e.ColumnIndex = 2 Then
+            If ColorDialog2.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Dim Selected As Color = ColorDialog2.Color
+                Dim brilho As Integer = Selected.ToArgb()
+                ' Cells(4) holds idhistorico, the fifth column of the select below.
+                Dim id = dthistorico.CurrentRow.Cells(4).Value
+                Dim atualizarcor As Object = " update historico set corpersonalizada        = '" & brilho & "' " & " where idhistorico   = '" & Replace(Convert.ToString(dthistorico.CurrentRow.Cells(4).Value), "'", "''") & "'"
+                banco.EXECUTAR_COMANDO(atualizarcor)
+                Dim quebrarinformacao As Regex = New Regex("(/)")
+                Dim informacao() As [String] = quebrarinformacao.Split(gradealemao.Rows(e.RowIndex).Cells(14).Value.ToString)
+                dthistorico.Rows.Clear()
+                dthistorico.DataSource = Nothing
+                ' Only the edited note is reloaded, so the grid then shows that single row.
+                Dim consultahistorico = banco.Consulta("select data,obs, usuario,corpersonalizada,idhistorico from historico where idhistorico='" & Replace(Convert.ToString(id), "'", "''") & "' order by idhistorico desc")
+                If consultahistorico.Rows.Count >= 0 Then
+                    For Module1.i = 0 To consultahistorico.Rows.Count - 1
+                        dthistorico.Rows.Add(consultahistorico.Rows(Module1.i).Item(0), consultahistorico.Rows(Module1.i).Item(1), consultahistorico.Rows(Module1.i).Item(2), consultahistorico.Rows(Module1.i).Item(3), consultahistorico.Rows(Module1.i).Item(4))
+                    Next
+                End If
+                colorirhistorico()
+            End If
+        End If
+    End Sub
+
+    Private Sub dthistorico_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dthistorico.CellContentClick
+
+    End Sub
+
+    ''' <summary>
+    ''' Setting Url to Nothing navigates to about:blank, so the page does not stay loaded behind the
+    ''' hidden panel.
+    ''' </summary>
+    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Panel6.Visible = False
+        WebBrowser2.Url = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Posts a chat message as form data to the salao server. Failures are swallowed, and the text
+    ''' box is cleared either way.
+    ''' </summary>
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Dim resultado2 As String
+        Try
+
+
+            Dim message As String
+            ' Only the message is escaped, so "a b&c" is sent as "a%20b%26c". idagendachat and
+            ' nomemanipulador go as they are and must not contain & or =.
+            message = "idagenda=" & idagendachat.Text & "&pseudo=" & Form1.nomemanipulador & "&message=" & Uri.EscapeDataString(TextBox7.Text)
+            ' Create the web request  
+            Dim request As WebRequest = WebRequest.Create("http://" & banco.servidor & "/minichat/inserirminichat.php")
+
+            ' Set type to POST  
+            request.Method = "POST"
+            ' Create a byte array of the data we want to send  
+            Dim byteData As Byte() = UTF8Encoding.UTF8.GetBytes(message)
+
+            ' Set the content type of the data being posted  
+            request.ContentType = "application/x-www-form-urlencoded"
+            ' Set the content length of the string being posted  
+            request.ContentLength = CLng(byteData.Length)
+            ' ContentLength above counts bytes, not characters. "ç" is two UTF-8 bytes.
+            Dim postStream As Stream = request.GetRequestStream()
+
+            ' Add the post data to the web request  
+            postStream.Write(byteData, 0, byteData.Length)
+            ' The request stream is closed before GetResponse so that the body is complete when
+            ' the request is sent.
+            postStream.Close()
+            Dim response As WebResponse = request.GetResponse()
+
+            resultado2 = (DirectCast(response, HttpWebResponse)).StatusDescription
+            postStream = response.GetResponseStream()
+            Dim reader As New StreamReader(postStream)
+            Dim responseFromServer As String = reader.ReadToEnd()
+
+
+            ' Clean up the streams  
+            reader.Close()
+            postStream.Close()
+            response.Close()
+
+
+        Catch
+        End Try
+        If resultado2 = "OK" Then
+        End If
+        TextBox7.Text = ""
+    End Sub
+
+    Private Sub Panel6_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel6.MouseMove
+
+        If allowCoolMove = True Then
+            Panel6.Location = New Point(Panel6.Location.X + e.X - Me.myCoolPoint.X, _
+                    (Panel6.Location.Y + e.Y) - Me.myCoolPoint.Y)
+        End If
+    End Sub
+
+    Private Sub Panel6_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel6.MouseUp
+        allowCoolMove = False
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub Panel5_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel5.MouseMove
+
+        If allowCoolMove = True Then
+            Panel5.Location = New Point(Panel5.Location.X + e.X - Me.myCoolPoint.X, _
+                    (Panel5.Location.Y + e.Y) - Me.myCoolPoint.Y)
+        End If
+    End Sub
+
+    Private Sub Panel5_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel5.MouseUp
+        allowCoolMove = False
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub Panel3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel3.Paint
+
+    End Sub
+
+    Private Sub Panel5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel5.Paint
+
+    End Sub
+
+    ''' <summary>
+    ''' Marks the booking present and adds rowToDelete to Form1.gradecor. With rbalarme1 unchecked,
+    ''' it also saves txtalarme as info and then resets the note box and the radio choice.
+    ''' </summary>
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+
+        If rbalarme1.Checked = True Then
+
+            Form1.gradecor.Add(rowToDelete)
+            Dim configpresente = "update agenda set presente='True' where idagenda ='" & Replace(Convert.ToString(id), "'", "''") & "' "
+            banco.EXECUTAR_COMANDO(configpresente)
+            Panel7.Visible = False
+        Else
+            Form1.gradecor.Add(rowToDelete)
+            Dim configpresente = "update agenda set presente='True', info='" & Replace(txtalarme.Text, "'", "''") & "' where idagenda ='" & Replace(Convert.ToString(id), "'", "''") & "' "
+            banco.EXECUTAR_COMANDO(configpresente)
+            txtalarme.Text = ""
+            Panel7.Visible = False
+            rbalarme1.Checked = True
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Checking either radio unchecks the other, so this handler alone covers both. The note box is
+    ''' enabled only when rbalarme1 is off.
+    ''' </summary>
+    Private Sub rbalarme2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbalarme2.CheckedChanged
+        If rbalarme1.Checked = True Then
+            txtalarme.Enabled = False
+        Else
+            txtalarme.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+
+    End Sub
+
+    Private Delegate Sub FillDelegate()
+End Class

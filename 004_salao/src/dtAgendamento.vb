@@ -1,0 +1,2 @@
+Partial Class dtagendamento
+End Class

@@ -1,0 +1,7 @@
+Partial Class dtagendafinalizado
+
+    Partial Class AgendaDataTable
+
+    End Class
+
+End Class

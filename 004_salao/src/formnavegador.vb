@@ -1,0 +1,6 @@
+''' <summary>
+''' All setup lives in the designer part, including the page the browser opens.
+''' </summary>
+Public Class formnavegador
+
+End Class

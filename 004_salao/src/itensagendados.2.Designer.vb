@@ -1,0 +1,55 @@
+Partial Class itensagendados
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Total As System.Windows.Forms.Label
+    Friend WithEvents lblest As System.Windows.Forms.Label
+    Friend WithEvents lblsub2 As System.Windows.Forms.Label
+    Friend WithEvents txtqtd As System.Windows.Forms.TextBox
+    Friend WithEvents txtdescricao As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents txtdesc As System.Windows.Forms.TextBox
+    Friend WithEvents dgdgrade2 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ckbox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents nome2 As System.Windows.Forms.Label
+    Friend WithEvents nome1 As System.Windows.Forms.Label
+    Friend WithEvents valor1 As System.Windows.Forms.TextBox
+    Friend WithEvents valor2 As System.Windows.Forms.TextBox
+    Friend WithEvents valor3 As System.Windows.Forms.TextBox
+    Friend WithEvents nome3 As System.Windows.Forms.Label
+    Friend WithEvents valor4 As System.Windows.Forms.TextBox
+    Friend WithEvents nome4 As System.Windows.Forms.Label
+    Friend WithEvents ckbox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents lbldesc As System.Windows.Forms.TextBox
+    Friend WithEvents ckbox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cartao1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cartao2 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtreceber As System.Windows.Forms.TextBox
+    Friend WithEvents lblreceber As System.Windows.Forms.Label
+    Friend WithEvents lbltroco As System.Windows.Forms.Label
+    Friend WithEvents lblsub As System.Windows.Forms.TextBox
+    Friend WithEvents lblgeral As System.Windows.Forms.TextBox
+    Friend WithEvents txttroco As System.Windows.Forms.TextBox
+    Friend WithEvents EXCLUIR As System.Windows.Forms.Button
+    Friend WithEvents exc As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents txtfuncionario As System.Windows.Forms.TextBox
+    Friend WithEvents txtagendamento As System.Windows.Forms.Label
+    Friend WithEvents lblpreco As System.Windows.Forms.Label
+    Friend WithEvents Cachedrelproduto1 As salao.Cachedrelproduto
+    Friend WithEvents Cachedrelproduto2 As salao.Cachedrelproduto
+    Friend WithEvents txtid As Label
+    Friend WithEvents piccaixinha As PictureBox
+    Friend WithEvents txtrettroco As TextBox
+    Friend WithEvents btngravacaixinha As Button
+    Friend WithEvents rbcaixinha3 As RadioButton
+    Friend WithEvents rbcaixinha2 As RadioButton
+    Friend WithEvents rbcaixinha1 As RadioButton
+    Friend WithEvents gradefuncionario As DataGridView
+    Friend WithEvents btngravaprofi As Button
+    Friend WithEvents labeloque As Label
+    Friend WithEvents RadioButton1 As RadioButton
+End Class

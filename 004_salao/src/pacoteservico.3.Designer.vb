@@ -1,0 +1,4 @@
+Partial Class pacoteservico
+    Inherits System.Windows.Forms.Form
+
+End Class

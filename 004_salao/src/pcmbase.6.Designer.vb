@@ -1,0 +1,75 @@
+Partial Class pcmbase
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents a33 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a34 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a35 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a36 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a37 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a38 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a40 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a41 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a42 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a43 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a44 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a45 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a46 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a48 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a49 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a50 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a51 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents a52 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents dgdpcm As System.Windows.Forms.DataGridView
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents cbbusca As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents labeldomingo As System.Windows.Forms.Label
+    Friend WithEvents labelsegunda As System.Windows.Forms.Label
+    Friend WithEvents txtocupantes As System.Windows.Forms.TextBox
+    Friend WithEvents StatusStrip2 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents txtcarga As System.Windows.Forms.TextBox
+    Friend WithEvents txteletronico As System.Windows.Forms.TextBox
+    Friend WithEvents txtarea As System.Windows.Forms.TextBox
+    Friend WithEvents idsetor As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents btlogo As System.Windows.Forms.Button
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents txtidativo As System.Windows.Forms.TextBox
+    Friend WithEvents idcli As System.Windows.Forms.TextBox
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents txtcli As System.Windows.Forms.TextBox
+    Friend WithEvents txtsetor As System.Windows.Forms.TextBox
+    Friend WithEvents cblocal As System.Windows.Forms.ComboBox
+    Friend WithEvents cblocal2 As System.Windows.Forms.ComboBox
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents idativogrid As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents idc As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ids As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DataGridViewCheckBoxColumn2 As System.Windows.Forms.DataGridViewCheckBoxColumn
+
+
+End Class

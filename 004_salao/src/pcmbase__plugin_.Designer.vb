@@ -1,0 +1,55 @@
+Partial Class pcmbase
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents labeltag As Label
+    Friend WithEvents s3s As CheckBox
+    Friend WithEvents s2s As CheckBox
+    Friend WithEvents s1s As CheckBox
+    Friend WithEvents r3r As CheckBox
+    Friend WithEvents r2r As CheckBox
+    Friend WithEvents r1r As CheckBox
+    Friend WithEvents q3q As CheckBox
+    Friend WithEvents q2q As CheckBox
+    Friend WithEvents q1q As CheckBox
+    Friend WithEvents p3p As CheckBox
+    Friend WithEvents p2p As CheckBox
+    Friend WithEvents p1p As CheckBox
+    Friend WithEvents o3o As CheckBox
+    Friend WithEvents o2o As CheckBox
+    Friend WithEvents o1o As CheckBox
+    Friend WithEvents n3n As CheckBox
+    Friend WithEvents n2n As CheckBox
+    Friend WithEvents n1n As CheckBox
+    Friend WithEvents m3m As CheckBox
+    Friend WithEvents m2m As CheckBox
+    Friend WithEvents m1m As CheckBox
+    Friend WithEvents l3l As CheckBox
+    Friend WithEvents l2l As CheckBox
+    Friend WithEvents l1l As CheckBox
+    Friend WithEvents k3k As CheckBox
+    Friend WithEvents k2k As CheckBox
+    Friend WithEvents k1k As CheckBox
+    Friend WithEvents j3j As CheckBox
+    Friend WithEvents j2j As CheckBox
+    Friend WithEvents j1j As CheckBox
+    Friend WithEvents i3i As CheckBox
+    Friend WithEvents i2i As CheckBox
+    Friend WithEvents i1i As CheckBox
+    Friend WithEvents h3h As CheckBox
+    Friend WithEvents h2h As CheckBox
+    Friend WithEvents h1h As CheckBox
+    Friend WithEvents g3g As CheckBox
+    Friend WithEvents g2g As CheckBox
+    Friend WithEvents g1g As CheckBox
+    Friend WithEvents f3f As CheckBox
+    Friend WithEvents f2f As CheckBox
+    Friend WithEvents f1f As CheckBox
+    Friend WithEvents e3e As CheckBox
+    Friend WithEvents e2e As CheckBox
+    Friend WithEvents e1e As CheckBox
+    Friend WithEvents d3d As CheckBox
+    Friend WithEvents d2d As CheckBox
+    Friend WithEvents d1d As CheckBox
+    Friend WithEvents c3c As CheckBox
+    Friend WithEvents c2c As CheckBox
+End Class

@@ -1,0 +1,3 @@
+Public Class trash_geral
+
+End Class
