@@ -12,7 +12,8 @@ namespace BusinessObjects.ThirdParty.OOC.FSSL.rsa {
 /// </summary>
 public class CipherUtil {
   private static IDictionary s_anonCiphersMap;
-  private static IDictionary s_ciphersMap;
+  // Cipher suite number to OpenSSL name, filled from OpenSSL's own cipher table.
+  private static IDictionary s_ciphersMap = Module1.cipher_names();
   public static string cipherToString(int cipher) {
     // An id with no map entry yields null, not an exception.
     return s_ciphersMap[(System.Int32) cipher] as string;

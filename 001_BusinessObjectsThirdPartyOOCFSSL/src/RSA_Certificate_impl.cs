@@ -17,9 +17,9 @@ public partial class RSA_Certificate_impl : BusinessObjects.ThirdParty.OOC.CORBA
     // The cast requires the issuer to be an RSA_Certificate_impl; any other Certificate
     // implementation throws InvalidCastException here rather than returning false.
     evp_pkey_st* pkey = (evp_pkey_st*)(Module1.gg(((BusinessObjects.ThirdParty.OOC.FSSL.rsa.RSA_Certificate_impl) cert)._OB_getX509()));
-    // A null key or a zero verify result both count as not signed, so failures never surface as
-    // exceptions.
-    if((null == pkey) || (0 == Module1.SSLCERT_verify(m_x509, pkey))) {
+    // A null key or any verify result but 1 (0 a bad signature, -1 an error) counts as not signed,
+    // so failures never surface as exceptions.
+    if((null == pkey) || (1 != Module1.SSLCERT_verify(m_x509, pkey))) {
       return false;
     }
     return true;

@@ -42,6 +42,24 @@ namespace atualiza.My {
                 return defaultInstance;
             }
         }
+        
+        [global::System.Configuration.ApplicationScopedSettingAttribute()]
+        [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
+        [global::System.Configuration.DefaultSettingValueAttribute("programa/")]
+        public string origem {
+            get {
+                return ((string)(this["origem"]));
+            }
+        }
+        
+        [global::System.Configuration.ApplicationScopedSettingAttribute()]
+        [global::System.Diagnostics.DebuggerNonUserCodeAttribute()]
+        [global::System.Configuration.DefaultSettingValueAttribute("salao.exe")]
+        public string arquivos {
+            get {
+                return ((string)(this["arquivos"]));
+            }
+        }
     }
 }
 

@@ -304,7 +304,7 @@ Public Class Clscadastro
         "loggin         , " &
         "complemento    , " &
         "cnpj    , " &
-        "bridalin    " &
+        "acionafacil " &
         ") values          (" &
         "'" & Esc(nome) & "' ," &
         "'" & Esc(telres) & "'," &
@@ -396,7 +396,7 @@ Public Class Clscadastro
             "imagem      = " & "'" & Esc(imagem) & "' " & " , " &
             "complemento      = " & "'" & Esc(complemento) & "' " & " , " &
             "cnpj      = " & "'" & Esc(cnpj) & "' " & " , " &
-            "bridalin      = " & "'" & Esc(aciona) & "' " &
+            "acionafacil   = " & "'" & Esc(aciona) & "' " &
             " where id = " & id
 
         banco.EXECUTAR_COMANDO(sql)

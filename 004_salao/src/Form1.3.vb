@@ -338,6 +338,7 @@ Partial Public Class Form1
         End Try
 
         verificarecorrencia()
+        verniver()
 
 
         ' Verificação do arquivo

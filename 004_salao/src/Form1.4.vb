@@ -43,7 +43,7 @@ Partial Public Class Form1
     ''' This is the same gate every entry below uses. It reads one flag column of usuario for idlog
     ''' and opens the screen only when the flag equals 1.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
 
             var.Clear()
@@ -86,7 +86,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Lists every stored start coordinate in origem and reveals the rota panel.
     ''' </summary>
-    Private Sub Button7_Click(sender As Object, e As EventArgs)
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
         Dim localizacao
         Dim sql As Object = "select latitudeini,longitudeini from maps"
@@ -117,7 +117,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Try
             var.Clear()
             var = banco.Consulta("Select agendamento from usuario where id = '" & idlog & "'")
@@ -178,7 +178,7 @@ Partial Public Class Form1
     ''' Opens the email-marketing page in the default browser. No permission flag is read for this
     ''' entry.
     ''' </summary>
-    Private Sub SistemaEmailMarketingToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SistemaEmailMarketingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SistemaEmailMarketingToolStripMenuItem.Click
         Try
             ' This separate Clsbanco instance is created only to read userftp, which becomes the
             ' host part of the URL.
@@ -258,7 +258,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CONSULTACAIXINHAToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub CONSULTACAIXINHAToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CONSULTACAIXINHAToolStripMenuItem.Click
         Try
             var.Clear()
             ' Caixinha shares the financeiro flag with sales. Its inner Try separates open
@@ -283,7 +283,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CADASTRODEAJUDANTEToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CADASTRODEAJUDANTEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CadastroAjudanteToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -376,7 +376,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem27_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem27_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem27.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -393,7 +393,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem25_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem25_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem25.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -426,7 +426,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem26_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem26_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem26.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -459,7 +459,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem19_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem19.Click
         Try
             var.Clear()
             ' The client report is gated by consultas, not by cadastro.
@@ -476,7 +476,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem11_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem11.Click
         Try
             var.Clear()
             ' The despesas flag gates expenses independently of financeiro and caixa.
@@ -494,7 +494,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem28_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem28_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem28.Click
 
         Try
             var.Clear()
@@ -514,7 +514,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem12_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem12.Click
         Try
             var.Clear()
             ' Payables use their own contas flag.
@@ -532,7 +532,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem13_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem13_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem13.Click
         Try
             var.Clear()
             var = banco.Consulta("Select caixa from usuario where id = '" & idlog & "'")
@@ -549,7 +549,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem34_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem34_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem34.Click
         Try
             var.Clear()
             ' The permissoes flag gates the user and permissions screen, where these flags are

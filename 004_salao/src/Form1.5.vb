@@ -19,7 +19,7 @@ Partial Public Class Form1
     ''' True. Any exception, including a missing user row or a value that is not "True"/"False", is
     ''' swallowed, and nothing opens.
     ''' </summary>
-    Private Sub ToolStripMenuItem17_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem17_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem17.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -64,7 +64,7 @@ Partial Public Class Form1
     ''' user's row (idlog), and only the value 1 opens the screen. If var is Nothing or the row is
     ''' missing, the empty Catch swallows the error and no message appears.
     ''' </summary>
-    Private Sub ToolStripMenuItem15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem15_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem15.Click
         Try
             var.Clear()
             var = banco.Consulta("Select financeiro from usuario where id = '" & idlog & "'")
@@ -80,7 +80,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem20_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem20_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem20.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -97,7 +97,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem38_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem38_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem38.Click
         Try
             sobre.Show()
         Catch
@@ -105,7 +105,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ToolStripMenuItem22_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem22_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem22.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -125,7 +125,7 @@ Partial Public Class Form1
 
 #Region "PAINEL CADASTROS"
 
-    Private Sub ToolStripMenuItem24_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem24_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem24.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -143,7 +143,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem39_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem39_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem39.Click
         Process.Start("http://www.suporte-sistema.example/programa2/MANUAL_BRIRITRA_v1.pdf")
     End Sub
 
@@ -151,7 +151,7 @@ Partial Public Class Form1
     ''' This opens the same form as CLUBEFIDELIDADEToolStripMenuItem1_Click, but it is gated by the
     ''' cadastro column instead of fidelidade.
     ''' </summary>
-    Private Sub ToolStripMenuItem35_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem35_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem35.Click
 
         Try
             var.Clear()
@@ -170,7 +170,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem30_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem30_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem30.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -187,7 +187,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem40_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem40_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem40.Click
         Try
             ' When config.ini exists, a fresh assembly.txt is downloaded first. Otherwise the
             ' comparison uses whatever assembly.txt is already on disk.
@@ -239,7 +239,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem31_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem31_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem31.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -256,7 +256,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem32_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripMenuItem32_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem32.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -278,7 +278,7 @@ Partial Public Class Form1
     ''' Show runs before Abrir, so Abrir works on a form that is already visible. Access depends on
     ''' the permissoes column.
     ''' </summary>
-    Private Sub USUÁRIOSDOSISTEMAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub USUÁRIOSDOSISTEMAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles USUÁRIOSDOSISTEMAToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select permissoes from usuario where id = '" & idlog & "'")
@@ -296,7 +296,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PACOTESToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PACOTESToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PACOTESToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -313,7 +313,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CONSULTASAÍDAPORCLUBEFIDELIDADEToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CONSULTASAÍDAPORCLUBEFIDELIDADEToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CONSULTASAÍDAPORCLUBEFIDELIDADEToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -333,7 +333,7 @@ Partial Public Class Form1
 
 #Region "PAINEL FIDELIDADE"
 
-    Private Sub CLUBEFIDELIDADEToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CLUBEFIDELIDADEToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles CLUBEFIDELIDADEToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select fidelidade from usuario where id = '" & idlog & "'")
@@ -356,7 +356,7 @@ Partial Public Class Form1
     ''' Unlike the gated screens, this opens without a permission query and reports failures to the
     ''' user.
     ''' </summary>
-    Private Sub FICHADEEVOLUÇÃOESTÉTICAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub FICHADEEVOLUÇÃOESTÉTICAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FICHADEEVOLUÇÃOESTÉTICAToolStripMenuItem.Click
 
         Try
             fichaestetica.Show()
@@ -367,7 +367,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ANAMNESEToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ANAMNESEToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ANAMNESEToolStripMenuItem.Click
 
         Try
             var.Clear()
@@ -385,7 +385,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ORÇAMENTOSCLÍNICOSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ORÇAMENTOSCLÍNICOSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ORÇAMENTOSCLÍNICOSToolStripMenuItem.Click
         Try
             orcamento.Show()
         Catch
@@ -397,7 +397,7 @@ Partial Public Class Form1
 
 #Region "PAINEL RELATÓRIOS"
 
-    Private Sub LOGDEAGENDAMENTOSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub LOGDEAGENDAMENTOSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LOGDEAGENDAMENTOSToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -484,7 +484,7 @@ Partial Public Class Form1
                         Dim ah = Split(agendahora, ":")
                         ' The appointment time is rebuilt on today's date from the "HH:mm" in
                         ' agenda.hora. For example, "09:15" gives today at 09:15:00.
-                        Dim hora_agenda1 As DateTime = New DateTime(Year(DateTime.Now), Month(DateTime.Now), Day(DateTime.Now), ah(0), ah(1), 0)
+                        Dim hora_agenda1 As DateTime = New DateTime(Year(DateTime.Now), Month(DateTime.Now), DateAndTime.Day(DateTime.Now), ah(0), ah(1), 0)
                         Dim dif As Object = hora_agenda1 - CDate(agora)
                         Dim dif2 As Object = TimeSpan.FromHours(hora_envio)
 

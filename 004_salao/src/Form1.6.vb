@@ -72,7 +72,7 @@ Partial Public Class Form1
 
             OS_final = empresa2 & " " & servico_final
 
-            If pilates = False Then
+            If banco.pilates = False Then
                 ' This text is kept percent-encoded: %0A is a line break, %20 a space and %2A an
                 ' asterisk around the bold parts. enviasms receives it as it stands.
                 texto_email_cliente = "%F0%9F%A7%B0%20%0A" & "Atender OS:" & "%2A" & contato2 & "%2A%0A" & "Para: %2A" & nomeclientefinal & "%2A%0A" & "Serviço:" & serviço2 & "%0A" & "Em: " & data2 & "%0A" & "End.:" & telefone2 & ". " & dataagenda & " " & "às" & cep2 & "h" & "%0A" & "Empresa.:" & nomecliente
@@ -97,11 +97,11 @@ Partial Public Class Form1
         Catch
         End Try
     End Function
-    Private Sub SMSToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SMSToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SMSToolStripMenuItem.Click
         If sms_liberacao = False Then MessageBox.Show("Você não tem este serviço contratado. Ligue para 11-5555-0100 e contrate o serviço") : Exit Sub
         telasms.Show()
     End Sub
-    Private Sub pic3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pic3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pic3.Click
         formnavegador.Show()
 
     End Sub
@@ -177,7 +177,7 @@ Partial Public Class Form1
     Private Sub Button13_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Panel6.Visible = False
     End Sub
-    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
         picatualiza.Visible = False
         btnatu2.Visible = False
         btnatu3.Visible = False
@@ -439,7 +439,7 @@ Partial Public Class Form1
         Panel8.Visible = False
         Panel1.Visible = True
         ' statusinfo='false' is saved for the account in dominio.
-        sql = "update permissoes_os_admin set  statusinfo='false' where usuario='" & textosql(dominio) & "'"
+        sql = "update permissoes_os_admin set  statusinfo='false' where usuario='" & textosql(banco.dominio) & "'"
         banco.EXECUTAR_COMANDO2(sql)
     End Sub
     Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox14.Click
@@ -455,7 +455,7 @@ Partial Public Class Form1
 
         End If
     End Sub
-    Private Sub GOOGLECLOUDMESSAGEFORANDROIDToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GOOGLECLOUDMESSAGEFORANDROIDToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GOOGLECLOUDMESSAGEFORANDROIDToolStripMenuItem.Click
 
     End Sub
     Private Sub GoogleCLoudMessageToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GoogleCLoudMessageToolStripMenuItem1.Click
@@ -463,13 +463,13 @@ Partial Public Class Form1
         gcm.Show()
 
     End Sub
-    Private Sub ToolStripMenuItem37_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem37_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
         Process.Start("http://www.suporte-sistema.example/suporte/")
     End Sub
     Private Sub PERGUNTASFREQUENTESToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PERGUNTASFREQUENTESToolStripMenuItem.Click
         Process.Start("http://www.suporte-sistema.example/suporte/kb/index.php")
     End Sub
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
 
     End Sub
     ''' <summary>

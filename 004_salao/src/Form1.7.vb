@@ -19,7 +19,7 @@ Partial Public Class Form1
     Public sigla As String
     Public cidade As String
 
-    Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
         Try
             Var.Clear()
             Var = banco.Consulta("Select financeiro from usuario where id = '" & idlog & "'")
@@ -43,6 +43,10 @@ Partial Public Class Form1
 
     Private Sub FecharProgramaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FecharProgramaToolStripMenuItem.Click
         Close()
+    End Sub
+
+    Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
+        MaximizaBririTraToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub SUPORTEREMOTOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SUPORTEREMOTOToolStripMenuItem.Click
@@ -178,11 +182,11 @@ End Sub
         End Try
     End Sub
 
-    Private Sub MAPADEOSGOOLEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MAPADEOSGOOLEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MAPADEOSGOOLEToolStripMenuItem.Click
         mapa.Show()
     End Sub
 
-    Private Sub VISUALZIARNONAVEGADORToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VISUALZIARNONAVEGADORToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VISUALZIARNONAVEGADORToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -222,7 +226,7 @@ End Sub
         End Try
     End Sub
 
-    Private Sub MAPAOSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MAPAOSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MAPAOSToolStripMenuItem.Click
         If CBool(mapa_liberacao) = True Then
             mapa.Show()
         Else
@@ -252,7 +256,7 @@ End Sub
         processo.Start()
     End Sub
 
-    Private Sub RASTREAMENTOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RASTREAMENTOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RASTREAMENTOToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -389,7 +393,7 @@ End Sub
             End Try
     End Sub
 
-    Private Sub ORDEMSERVIÇORASTREAMENTOToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ORDEMSERVIÇORASTREAMENTOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ORDEMSERVIÇORASTREAMENTOToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -446,7 +450,7 @@ Private Sub Timer2_Tick_1(sender As Object, e As EventArgs) Handles Timer2.Tick
 
     Public chavematrix As String
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim result As String
         result = valurl & origem.Text & "&destinations=" & destino.Text & "&mode=CAR&language=PT&sensor=false&avoidTolls=TRUE&key=" & chavematrix & ""
         Try

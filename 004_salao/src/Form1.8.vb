@@ -47,7 +47,7 @@ Partial Public Class Form1
 
         End Try
     End Sub
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         ' Hides the route panel.
         rota.Visible = False
     End Sub
@@ -163,7 +163,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CLIENTESACIONAFÁCILToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CLIENTESACIONAFÁCILToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CLIENTESACIONAFÁCILToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -203,7 +203,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub LOTESABERTOSToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LOTESABERTOSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LOTESABERTOSToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select financeiro from usuario where id = '" & idlog & "'")
@@ -281,7 +281,7 @@ Partial Public Class Form1
         End Try
 
     End Sub
-    Private Sub Timer5_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer5_Tick(sender As Object, e As EventArgs) Handles Timer5.Tick
 
     End Sub
     ''' <summary>
@@ -320,7 +320,7 @@ Partial Public Class Form1
         carregacadproduto()
     End Function
 
-    Private Sub CHECKLISTVEICULOSToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CHECKLISTVEICULOSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CHECKLISTVEICULOSToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -335,7 +335,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub FLUXODECAIXAToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FLUXODECAIXAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FLUXODECAIXAToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select financeiro from usuario where id = '" & idlog & "'")
@@ -354,7 +354,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CONTASARECEBERToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CONTASARECEBERToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CONTASARECEBERToolStripMenuItem.Click
         Try
             var.Clear()
             ' This entry checks the contas column, not financeiro.
@@ -371,7 +371,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CADASTRODECENTRODECUSTOToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CADASTRODECENTRODECUSTOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CADASTRODECENTRODECUSTOToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -387,7 +387,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CADASTRODECENTRODERECEITAToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CADASTRODECENTRODERECEITAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CADASTRODECENTRODERECEITAToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -403,7 +403,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CADASTRODEBANCÁRIAToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CADASTRODEBANCÁRIAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CADASTRODEBANCÁRIAToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select cadastro from usuario where id = '" & idlog & "'")
@@ -419,7 +419,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub CONSULTACOMISSÕESToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CONSULTACOMISSÕESToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CONSULTACOMISSÕESToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -435,7 +435,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub RASTREAMENTOToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub RASTREAMENTOToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles RASTREAMENTOToolStripMenuItem1.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -453,7 +453,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ORDEMSERVIÇORASTREAMENTOToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub ORDEMSERVIÇORASTREAMENTOToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ORDEMSERVIÇORASTREAMENTOToolStripMenuItem1.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -468,7 +468,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub PONTOELETRÔNICOToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PONTOELETRÔNICOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PONTOELETRÔNICOToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -483,7 +483,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub LOGDEENVIOSACLIENTESToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LOGDEENVIOSACLIENTESToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LOGDEENVIOSACLIENTESToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -498,7 +498,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub AVALIAÇÔESToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AVALIAÇÔESToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AVALIAÇÔESToolStripMenuItem.Click
         Try
             var.Clear()
             var = banco.Consulta("Select consultas from usuario where id = '" & idlog & "'")
@@ -513,18 +513,18 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
 
     End Sub
 
-    Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         ' Column 1 of the double-clicked row holds the address that is opened with the default
         ' handler.
         Dim link = DataGridView1.Item(1, e.RowIndex).Value
         Diagnostics.Process.Start(CStr(link))
     End Sub
 
-    Private Sub txtosdia_Click(sender As Object, e As EventArgs)
+    Private Sub txtosdia_Click(sender As Object, e As EventArgs) Handles txtosdia.Click
 
     End Sub
 End Class

@@ -43,10 +43,34 @@ Partial Public Class Form1
     Dim primavez As Boolean = False
 #End Region
 #Region "Tabela"
+    ' Filled by the carrega* loaders and read by the other forms as Form1.X. Shared, so that
+    ' Clsbanco and Module1 can set chavegooglemaps while Form1 itself is still being built.
+    Public Shared tablogo, empresa, operadoras, especialidades, categoriageral, formapagvar, tabelaajudante, tabelausuario, varniver As DataTable
+    Public Shared profissionalgeral, profissionalsuper, profissi, clientesuper, clientegeral As DataTable
+    Public Shared servicosuper, servicogeral, produtosuper, magicestoque, estoquenow, grupoestoque, centrodecustos, centrodereceitatab As DataTable
+    Public Shared segundafeira, tercafeira, quartafeira, quintafeira, sextafeira, sabado, domingo As DataTable
+    Public Shared cidades, estados As DataTable
+    Public Shared nomemanipulador, permifinanceiro, chavegooglemaps, nomecliente, telcliente, gcm_liberacao As String
 
+    Private Declare Function sendMessage Lib "user32" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
+    ''' <summary>
+    ''' Runs sql on its own connection to the program's database; any failure returns Nothing.
+    ''' </summary>
+    Function consulta(ByVal sql As String) As DataTable
+        Dim objcon As New MySqlConnection(banco.conexao)
+        Dim Da As MySqlDataAdapter = New MySqlDataAdapter(sql, objcon)
+        Dim objds As New DataSet
+        Try
+            Da.Fill(objds)
+            Return objds.Tables(0)
+        Catch ex As Exception
+        End Try
+    End Function
 
-
+    Sub EXECUTAR_COMANDO(ByVal sql As String)
+        banco.EXECUTAR_COMANDO(sql)
+    End Sub
 #End Region
 
     Public Sub New()

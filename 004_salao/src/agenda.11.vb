@@ -88,13 +88,13 @@ Partial Public Class agenda
 
                     Try
                         Dim SQL_ As String = "delete  from itens_pedidos where idagenda = '" & vari & "'"
-                        EXECUTAR_COMANDO(SQL_)
+                        banco.EXECUTAR_COMANDO(SQL_)
 
                         Dim SQL_s As String = "delete  from agenda where idagenda = '" & vari & "'"
-                        EXECUTAR_COMANDO(SQL_s)
+                        banco.EXECUTAR_COMANDO(SQL_s)
 
                         Dim SQL_sd As String = "delete  from horaagenda where idagenda = '" & vari & "'"
-                        EXECUTAR_COMANDO(SQL_sd)
+                        banco.EXECUTAR_COMANDO(SQL_sd)
 
                         MessageBox.Show("RESERVA REMOVIDA", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -154,13 +154,13 @@ Partial Public Class agenda
                     Try
 
                         Dim SQL_ As String = "delete  from itens_pedidos where idagenda = '" & vari & "'"
-                        EXECUTAR_COMANDO(SQL_)
+                        banco.EXECUTAR_COMANDO(SQL_)
 
                         Dim SQL_s As String = "delete  from agenda where idagenda = '" & vari & "'"
-                        EXECUTAR_COMANDO(SQL_s)
+                        banco.EXECUTAR_COMANDO(SQL_s)
 
                         Dim SQL_sd As String = "delete  from horaagenda where idagenda = '" & vari & "'"
-                        EXECUTAR_COMANDO(SQL_sd)
+                        banco.EXECUTAR_COMANDO(SQL_sd)
 
                         MessageBox.Show("RESERVA REMOVIDA", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -321,7 +321,7 @@ Partial Public Class agenda
 
                             Dim sqll11 As String = "update agenda set presente='False' where idagenda ='" & segundo & "' "
 
-                            EXECUTAR_COMANDO(sqll11)
+                            banco.EXECUTAR_COMANDO(sqll11)
 
                         Else
 
@@ -329,7 +329,7 @@ Partial Public Class agenda
 
                             Dim sqll As String = "update agenda set presente='True' where idagenda ='" & segundo & "' "
 
-                            EXECUTAR_COMANDO(sqll)
+                            banco.EXECUTAR_COMANDO(sqll)
 
                         End If
                     End If
@@ -346,7 +346,7 @@ Partial Public Class agenda
 
                     Dim sqll11 As String = "update agenda set presente='False' where idagenda ='" & primeiro & "' "
 
-                    EXECUTAR_COMANDO(sqll11)
+                    banco.EXECUTAR_COMANDO(sqll11)
 
                 Else
 
@@ -354,7 +354,7 @@ Partial Public Class agenda
 
                     Dim sqll As String = "update agenda set presente='True' where idagenda ='" & primeiro & "' "
 
-                    EXECUTAR_COMANDO(sqll)
+                    banco.EXECUTAR_COMANDO(sqll)
 
                 End If
 
@@ -368,7 +368,7 @@ Partial Public Class agenda
 
                     Dim sqll11 As String = "update agenda set nolocal='False' where idagenda ='" & primeiro & "' "
 
-                    EXECUTAR_COMANDO(sqll11)
+                    banco.EXECUTAR_COMANDO(sqll11)
 
                     picok.Visible = True
 
@@ -378,7 +378,7 @@ Partial Public Class agenda
 
                     Dim sqll As String = "update agenda set nolocal='True' where idagenda ='" & primeiro & "' "
 
-                    EXECUTAR_COMANDO(sqll)
+                    banco.EXECUTAR_COMANDO(sqll)
 
                     picok.Visible = True
                     labelok.Visible = True

@@ -53,6 +53,41 @@ Partial Public Class agenda
         colorir_produto_orcamento()
     End Sub
 
+    ''' <summary>
+    ''' Searches quotes (agenda.orcamento = 'S') dated from datainicial to datafinal, with the same
+    ''' columns as botaobuscaw, so the same indices are hidden and coloured.
+    ''' </summary>
+    Private Sub btbuscadata_Click(sender As System.Object, e As System.EventArgs) Handles btbuscadata.Click
+        sqlstring = "Select  agenda.idagenda,agenda.idfuncionario,agenda.data1,itens_pedidos.idproduto,itens_pedidos.finalizado,concat (agenda.horaini,' - ',agenda.hora)as Hora,profissional.nome as Profissional, agenda.nome as Cliente, produtos.nome as Servico, produtos.duracao as Duracao, produtos.codigo,agenda.idcliente,clientes.novo,agenda.presente, concat(ordemservico.numos,'/',ordemservico.barra) as OS,TIMEDIFF(NOW(),(select concat(agenda.data1, ' ',agenda.hora) from agenda where agenda.idagenda=ordemservico.idagenda))  as TD,agenda.voice ,produtos.aditivos,clientes.bairro as Bairro,agenda.nolocal,clientes.cidade as Cidade,agenda.status as Status from agenda left join ordemservico on agenda.idagenda=ordemservico.idagenda  left join itens_pedidos on agenda.idagenda = itens_pedidos.idagenda left join produtos on produtos.idproduto=itens_pedidos.idproduto inner join profissional on agenda.idfuncionario=profissional.idfuncionario left join clientes on agenda.idcliente = clientes.id left  join (select agenda.data1,agenda.idagenda, itens_pedidos.finalizado as finalizado from agenda left join itens_pedidos on agenda.idagenda = itens_pedidos.idagenda) as xx on xx.idagenda = agenda.idagenda where produtos.codigo = 02 and xx.data1 BETWEEN @inicio and @fim and xx.finalizado='N' and agenda.orcamento = 'S' group by agenda." + termo + " order by agenda." + ordenacao + " asc"
+        Dim da As New MySqlDataAdapter(sqlstring, New MySqlConnection(conexao))
+        da.SelectCommand.Parameters.AddWithValue("@inicio", datainicial.Value.Date)
+        da.SelectCommand.Parameters.AddWithValue("@fim", datafinal.Value.Date)
+        Dim tabela As New DataTable
+        Try
+            da.Fill(tabela)
+        Catch
+        End Try
+
+        gradeorcamento.DataSource = tabela
+        If tabela.Columns.Count = 0 Then Exit Sub
+        gradeorcamento.Columns(0).Visible = False
+        gradeorcamento.Columns(1).Visible = False
+        gradeorcamento.Columns(2).Visible = False
+        gradeorcamento.Columns(3).Visible = False
+        gradeorcamento.Columns(4).Visible = False
+        gradeorcamento.Columns(9).Visible = False
+        gradeorcamento.Columns(10).Visible = False
+        gradeorcamento.Columns(11).Visible = False
+        gradeorcamento.Columns(12).Visible = False
+        gradeorcamento.Columns(13).Visible = False
+        gradeorcamento.Columns(16).Visible = False
+        gradeorcamento.Columns(17).Visible = False
+        gradeorcamento.Columns(19).Visible = False
+        gradeorcamento.Columns(21).Width = 170
+        colorirorcamento()
+        colorir_produto_orcamento()
+    End Sub
+
     Private Sub gradeorcamento_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
 
     End Sub

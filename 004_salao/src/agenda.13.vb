@@ -126,7 +126,7 @@ Partial Public Class agenda
                                     ' Speak failed. A later pass that reads it back as True will
                                     ' not speak the name.
                                     Dim vozzsql As String = "update agenda set voice='" + "True' where idagenda ='" & idagenda & "' "
-                                    EXECUTAR_COMANDO(vozzsql)
+                                    banco.EXECUTAR_COMANDO(vozzsql)
 
                                 End If
 
@@ -316,7 +316,7 @@ Partial Public Class agenda
 
                                     End If
                                     Dim vozzsql As String = "update agenda set voice='" + "True' where idagenda ='" & idagenda & "' "
-                                    EXECUTAR_COMANDO(vozzsql)
+                                    banco.EXECUTAR_COMANDO(vozzsql)
 
                                 End If
 
@@ -479,7 +479,7 @@ Partial Public Class agenda
                                     End If
 
                                     Dim vozzsql As String = "update agenda set voice='" + "True' where idagenda ='" & idagenda & "' "
-                                    EXECUTAR_COMANDO(vozzsql)
+                                    banco.EXECUTAR_COMANDO(vozzsql)
 
                                 End If
 

@@ -30,10 +30,123 @@ Partial Public Class agenda
     End Structure
 
     ''------------CODIGO PARA MOVER PAINEL !!!---------------------------''
+    Private Sub panelpersonalizado_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panelpersonalizado.MouseDown
+        allowCoolMove = True
+        myCoolPoint = New Point(e.X, e.Y)
+        Me.Cursor = Cursors.SizeAll
+    End Sub
+
+    Private Sub Panel5_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel5.MouseDown
+        allowCoolMove = True
+        myCoolPoint = New Point(e.X, e.Y)
+        Me.Cursor = Cursors.SizeAll
+    End Sub
+
+    Private Sub Panel6_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel6.MouseDown
+        allowCoolMove = True
+        myCoolPoint = New Point(e.X, e.Y)
+        Me.Cursor = Cursors.SizeAll
+    End Sub
     ''------------------------------------------------------------------''
 
     ''------------CODIGO PARA MOVER PAINEL 2!!!--------------BARRA DE NAVEGAÇÃO-------------------''
+    ''' <summary>
+    ''' panelnavigate_MouseMove measures from myCoolPoint, so the grab point is kept there.
+    ''' </summary>
+    Private Sub panelnavigate_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panelnavigate.MouseDown
+        allowCoolMove2 = True
+        myCoolPoint = New Point(e.X, e.Y)
+        Me.Cursor = Cursors.SizeAll
+    End Sub
     ''------------------------------------------------------------------''
+
+    ''' <summary>
+    ''' Panel2 is shown by the checkout screen when the chosen order has no open items; its OK
+    ''' closes it and reloads the day, its icon only closes it.
+    ''' </summary>
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
+        Panel2.Visible = False
+        Consulta()
+    End Sub
+
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        Panel2.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Closes the distance panel that checar_proximidade opens.
+    ''' </summary>
+    Private Sub PictureBox1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        Panel3.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' proximidadesim and proximidadenao work as one toggle, like picvozsim and picvoznot: the
+    ''' choice is kept in the proximidade column of atualiza and in Form1.alertaproximidade, which
+    ''' the booking screen reads.
+    ''' </summary>
+    Private Sub proximidadesim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles proximidadesim.Click
+        Form1.alertaproximidade = False
+        proximidadesim.Visible = False
+        proximidadenao.Visible = True
+        banco.EXECUTAR_COMANDO("update atualiza set proximidade='N' where id='1'")
+    End Sub
+
+    Private Sub proximidadenao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles proximidadenao.Click
+        Form1.alertaproximidade = True
+        proximidadesim.Visible = True
+        proximidadenao.Visible = False
+        banco.EXECUTAR_COMANDO("update atualiza set proximidade='S' where id='1'")
+    End Sub
+
+    ''' <summary>
+    ''' brorcamento shows the quotes (gradeorcamento and its search and status tools) in place of
+    ''' the day's agenda; btagenda goes back. agendastatus tells botaobuscanome which grid to fill.
+    ''' </summary>
+    Private Sub brorcamento_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles brorcamento.Click
+        agendastatus = False
+        Timer1.Stop()
+        gradealemao.Visible = False
+        gradeorcamento.Visible = True
+        gradeorcamento.BringToFront()
+        campobusca.Visible = True
+        labelbusca.Visible = True
+        botaobuscaw.Visible = True
+        chequedata.Visible = True
+        lbstatus.Visible = True
+        combostatus.Visible = True
+        btstatus.Visible = True
+    End Sub
+
+    Private Sub btagenda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btagenda.Click
+        agendastatus = True
+        gradeorcamento.Visible = False
+        gradealemao.Visible = True
+        campobusca.Visible = False
+        labelbusca.Visible = False
+        botaobuscaw.Visible = False
+        chequedata.Checked = False
+        chequedata.Visible = False
+        lbstatus.Visible = False
+        combostatus.Visible = False
+        btstatus.Visible = False
+        rb1.Visible = False
+        rb2.Visible = False
+        rb3.Visible = False
+        rb4.Visible = False
+        btgravar.Visible = False
+        Timer1.Start()
+        Consulta()
+    End Sub
+
+    ''' <summary>
+    ''' The period check shows the two dates and btbuscadata, which searches quotes between them.
+    ''' </summary>
+    Private Sub chequedata_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chequedata.CheckedChanged
+        datainicial.Visible = chequedata.Checked
+        datafinal.Visible = chequedata.Checked
+        btbuscadata.Visible = chequedata.Checked
+    End Sub
 
     ''' <summary>
     ''' Returns the idfuncionario of the active professional with the smallest distance value to
@@ -232,8 +345,8 @@ Partial Public Class agenda
             Dim quebrardata As Regex = New Regex("(/)")
             Dim datasdividida() As [String] = quebrardata.Split("erva-de-santa-maria")
 
-            ' The Date is turned into text in the current culture's format.
-            Dim consultainsertpanel As String = "insert into historico( data            , obs           , numos           , barra           , idagenda           , usuario           ) values          ('" & data & "' ,'" & Replace(TextBox2.Text, "'", "''") & "','" & Replace(txtnumos.Text, "'", "''") & "','" & Replace(txtnumbarra.Text, "'", "''") & "','" & Replace(txtidagenda.Text, "'", "''") & "','" & Replace(Form1.nomemanipulador, "'", "''") & "')"
+            ' The Date is written as yyyy-MM-dd HH:mm:ss, the form MySQL reads.
+            Dim consultainsertpanel As String = "insert into historico( data            , obs           , numos           , barra           , idagenda           , usuario           ) values          ('" & Format(data, "yyyy-MM-dd HH:mm:ss") & "' ,'" & Replace(TextBox2.Text, "'", "''") & "','" & Replace(txtnumos.Text, "'", "''") & "','" & Replace(txtnumbarra.Text, "'", "''") & "','" & Replace(txtidagenda.Text, "'", "''") & "','" & Replace(Form1.nomemanipulador, "'", "''") & "')"
             banco.EXECUTAR_COMANDO(consultainsertpanel)
             ' Unbinding comes first because rows of a data-bound grid cannot be cleared or added
             ' by hand.

@@ -80,13 +80,13 @@ Partial Public Class agenda
                         Try
 
                             sql = "delete  from itens_pedidos where idagenda = '" & vari & "'"
-                            EXECUTAR_COMANDO(sql)
+                            banco.EXECUTAR_COMANDO(sql)
 
                             sql = "delete  from agenda where idagenda = '" & vari & "'"
-                            EXECUTAR_COMANDO(sql)
+                            banco.EXECUTAR_COMANDO(sql)
 
                             sql = "delete  from horaagenda where idagenda = '" & vari & "'"
-                            EXECUTAR_COMANDO(sql)
+                            banco.EXECUTAR_COMANDO(sql)
                             MessageBox.Show("RESERVA REMOVIDA", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                         Catch ex As Exception
@@ -165,13 +165,13 @@ Partial Public Class agenda
 
                         Try
                             sql = "delete  from itens_pedidos where idagenda = '" & vari & "'"
-                            EXECUTAR_COMANDO(sql)
+                            banco.EXECUTAR_COMANDO(sql)
 
                             sql = "delete  from agenda where idagenda = '" & vari & "'"
-                            EXECUTAR_COMANDO(sql)
+                            banco.EXECUTAR_COMANDO(sql)
 
                             sql = "delete  from horaagenda where idagenda = '" & vari & "'"
-                            EXECUTAR_COMANDO(sql)
+                            banco.EXECUTAR_COMANDO(sql)
                             MessageBox.Show("RESERVA REMOVIDA", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                         Catch ex As Exception
@@ -338,13 +338,13 @@ Partial Public Class agenda
 
                             Form1.gradecor.Remove(rowToDelete)
                             sql = "update agenda set presente='False', info='' where idagenda ='" & id & "' "
-                            EXECUTAR_COMANDO(sql)
+                            banco.EXECUTAR_COMANDO(sql)
 
                         Else
                             If checacor = "True" Then
 
                                 sql = "update agenda set presente='False', info='' where idagenda ='" & id & "' "
-                                EXECUTAR_COMANDO(sql)
+                                banco.EXECUTAR_COMANDO(sql)
 
                             Else
                                 Panel7.Visible = True
@@ -367,11 +367,11 @@ Partial Public Class agenda
                 If Form1.gradecor.Contains(rowToDel) Then
                     Form1.gradecor.Remove(rowToDel)
                     sql = "update agenda set presente='False' where idagenda ='" & apelido & "' "
-                    EXECUTAR_COMANDO(sql)
+                    banco.EXECUTAR_COMANDO(sql)
                 Else
                     Form1.gradecor.Add(rowToDel) 'adiciona id da linha nagrade
                     sql = "update agenda set presente='True' where idagenda ='" & apelido & "' "
-                    EXECUTAR_COMANDO(sql)
+                    banco.EXECUTAR_COMANDO(sql)
                 End If
 
 
@@ -379,18 +379,18 @@ Partial Public Class agenda
                 If Form1.gradecor.Contains(rowToDel) Then
                     Form1.gradecor.Remove(rowToDel)
                     sql = "update agenda set presente='False' where idagenda ='" & apelido & "' "
-                    EXECUTAR_COMANDO(sql)
+                    banco.EXECUTAR_COMANDO(sql)
                 Else
                     Form1.gradecor.Add(rowToDel) 'adiciona id da linha nagrade
                     sql = "update agenda set presente='True' where idagenda ='" & apelido & "' "
-                    EXECUTAR_COMANDO(sql)
+                    banco.EXECUTAR_COMANDO(sql)
                 End If
 
             ElseIf e.ColumnIndex = 44 Then
 
                 Dim gps1 As Object
 
-                gps1 = "http://" & userftp & "/" & pasta & "/php/mapa_rastreador.php?funcionario='" & gradealemao.CurrentRow.Cells(1).Value.ToString & "'&nome='" & gradealemao.CurrentRow.Cells(6).Value.ToString & "'"
+                gps1 = "http://" & banco.userftp & "/" & banco.pasta & "/php/mapa_rastreador.php?funcionario='" & gradealemao.CurrentRow.Cells(1).Value.ToString & "'&nome='" & gradealemao.CurrentRow.Cells(6).Value.ToString & "'"
 
                 Process.Start(gps1)
 
@@ -577,7 +577,7 @@ Partial Public Class agenda
                 txtoperador.Text = Form1.nomemanipulador
                 txtprofissional.Text = gradealemao.CurrentRow.Cells(6).Value
                 txtos.Text = gradealemao.CurrentRow.Cells(14).Value
-                WebBrowser2.Navigate("http://" & servidor & "/minichat/lerminichat.php?origem=base&idagenda=" & gradealemao.CurrentRow.Cells(0).Value)
+                WebBrowser2.Navigate("http://" & banco.servidor & "/minichat/lerminichat.php?origem=base&idagenda=" & gradealemao.CurrentRow.Cells(0).Value)
 
             ElseIf e.ColumnIndex = 42 Or e.ColumnIndex = 28 Then
             End If

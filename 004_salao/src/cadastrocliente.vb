@@ -127,7 +127,7 @@ Partial Public Class cadastrocliente
     ''' carrega_combo assigns the form-level dt, so the client query further down must stay after it
     ''' or its result would be overwritten.
     ''' </summary>
-    Public Sub cadastrocliente_Load(sender As System.Object, e As System.EventArgs)
+    Public Sub cadastrocliente_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         carrega_estados()
 

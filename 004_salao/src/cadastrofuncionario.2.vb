@@ -19,6 +19,13 @@ Partial Public Class cadastrofuncionario
     Dim nomefoto As String
     Dim avatar As String
     Dim testanome As String
+    ' A status of 0 shows the record from profissionalgeral; any other value is the idfuncionario to show.
+    Public status As Integer
+    Dim linhaTexto, servidor, porta, user, Senha, database, dominio, senhaftp, teste, sql As String
+    Dim linhas(), linhaespecilidade() As DataRow
+    Dim unica As DataTable
+    Dim estoque As Integer
+    Private components As System.ComponentModel.IContainer
 
     Private Sub mostrar_dados()
         ' Every value comes from the first row of var by column position, so var must hold at

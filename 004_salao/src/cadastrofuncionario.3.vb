@@ -15,7 +15,7 @@ Partial Public Class cadastrofuncionario
             Dim vpp As Object = Replace(comissao.Text, "R$", "")
             ' Turns a fixed amount into a percentage of the service price so that both modes store
             ' a percentage. For example, 15 on a price of 50 gives 30.
-            pomin2 = comissao.Text / txtvalor.Text * 100
+            pomin2 = vpp / txtvalor.Text * 100
         Else
 
             If pomin2 > 0 Then

@@ -31,7 +31,7 @@ Partial Public Class cadastrofuncionario
         dt = New DataTable
 
         ' Only avatars marked livre='true' are offered.
-        dt = Consulta("select * from avatar where livre='true'")
+        dt = banco.Consulta("select * from avatar where livre='true'")
 
         gridbonecos.ColumnCount = 2
 
@@ -217,7 +217,7 @@ Partial Public Class cadastrofuncionario
             ' Parsed with the invariant culture so the id enters the SQL text as plain digits.
             ' Text that is not a whole number throws before any query runs.
             Dim idprofissional As Long = Long.Parse(txtid.Text.Trim, System.Globalization.NumberStyles.Integer, System.Globalization.CultureInfo.InvariantCulture)
-            varfuncionario = Consulta("select  especialidades from especialidades inner join produtos on especialidades.idproduto = produtos.idproduto  where idprofissional=" & idprofissional.ToString(System.Globalization.CultureInfo.InvariantCulture) & " order by especialidades")
+            varfuncionario = banco.Consulta("select  especialidades from especialidades inner join produtos on especialidades.idproduto = produtos.idproduto  where idprofissional=" & idprofissional.ToString(System.Globalization.CultureInfo.InvariantCulture) & " order by especialidades")
             linhaespecilidade = Form1.servicosuper.Select("codigo='02'")
         Else
             ' Leaving here also skips the carrega_combo call at the end. Load has already called

@@ -22,12 +22,12 @@ Partial Public Class consultaos
         Panel1.Visible = False
         gradeos.AlternatingRowsDefaultCellStyle.BackColor = Color.WhiteSmoke
         cestado.Text = "SP"
-        ' inicial is read before the list loads and fin after them. Both come from the pickers'
+        ' ref is read before the list loads and fin after them. Both come from the pickers'
         ' values at that moment.
-        inicial = datainicial.Value
-        ' Today's date as eight digits, year first, so text order matches date order. ini2 and
+        ref = datainicial.Value
+        ' Today's date as eight digits, year first, so text order matches date order. ref2 and
         ' fin2 do not follow the pickers.
-        ini2 = Format(Date.Now, "yyyyMMdd")
+        ref2 = Format(Date.Now, "yyyyMMdd")
         carrega_operadora()
         carregacombo()
         carrega_estados()
@@ -48,7 +48,7 @@ Partial Public Class consultaos
         ' since Asc fails on an empty string.
         If codtecla = Nothing Then
 
-            codtecla = CStr(vbKeyBack)
+            codtecla = CStr(vbBack)
 
         End If
 

@@ -496,12 +496,6 @@ Partial Public Class itensagendados
         End If
     End Sub
 
-    Private Shared Function textoSql(valor As Object) As String
-        ' The escaped text is only fit inside single-quoted SQL literals. Nothing and DBNull
-        ' become an empty string.
-        Return MySqlHelper.EscapeString(Convert.ToString(valor))
-    End Function
-
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         panelcard.Visible = False
         ' Unchecking ckgiftcard runs its unchecked branch, which re-enables the payment boxes and

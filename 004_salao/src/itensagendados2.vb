@@ -3,11 +3,6 @@ Partial Public Class itensagendados
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Win32 Beep, taking the frequency in hertz and the duration in milliseconds.
-    ''' </summary>
-    Private Declare Function Beep Lib "KERNEL32" Alias "Beep" (ByVal Frequencia As Integer, ByVal Duraçao As Integer) As Long
-
-    ''' <summary>
     ''' Rebuilds the payment area for the current mix of methods and prefills amounts from lblgeral.
     ''' At most two methods may be active at once.
     ''' </summary>

@@ -1,0 +1,38 @@
+''' <summary>
+''' Typed report class for the layout recibo_rpt___Copy.rpt. itensagendados.19.vb hands it a table
+''' through SetDataSource and shows it in frmimp.
+''' </summary>
+Public Class recibo_rpt___Copy
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "recibo_rpt___Copy.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "salao.recibo_rpt___Copy.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+End Class

@@ -1,0 +1,38 @@
+''' <summary>
+''' Typed report class for the layout rel_osimprime.rpt. ordemservicoe.8.vb and ordemservicoe.6.vb
+''' and ordemservicoe.7.vb hand it a table through SetDataSource and show it in frmimp.
+''' </summary>
+Public Class rel_osimprime
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "rel_osimprime.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "salao.rel_osimprime.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+End Class

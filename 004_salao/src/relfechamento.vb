@@ -1,0 +1,38 @@
+''' <summary>
+''' Typed report class for the layout relfechamento.rpt. Caixa.vb and bALANCO_ABERTURA.vb hand it a
+''' table through SetDataSource and show it in frmimp.
+''' </summary>
+Public Class relfechamento
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "relfechamento.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "salao.relfechamento.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+End Class

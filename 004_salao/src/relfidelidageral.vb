@@ -1,0 +1,38 @@
+''' <summary>
+''' Typed report class for the layout relfidelidageral.rpt. consultafidelidade.vb hands it a table
+''' through SetDataSource and shows it in frmimp.
+''' </summary>
+Public Class relfidelidageral
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "relfidelidageral.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "salao.relfidelidageral.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+End Class

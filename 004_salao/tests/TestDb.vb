@@ -1,0 +1,81 @@
+''' <summary>
+''' Test setup: a fresh test database made from the shipped schema (db/ensure-db.sh), and a run
+''' folder holding the file literally named "C:\OS Admin\config.ini" that points the program at it.
+''' </summary>
+Public Module TestDb
+    Private prepared As Boolean
+    Public Const Database As String = "salao_test"
+
+    Public Sub Prepare()
+        If prepared Then Return
+        prepared = True
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(dir, "004_salao", "db", "ensure-db.sh"))
+            dir = Path.GetDirectoryName(dir)
+        Loop
+        Dim psi As New ProcessStartInfo("bash", """" & Path.Combine(dir, "004_salao", "db", "ensure-db.sh") & """ " & Database)
+        psi.UseShellExecute = False
+        psi.EnvironmentVariables("SALAO_FRESH") = "1"
+        Using p As Process = Process.Start(psi)
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New Exception("ensure-db.sh failed: " & p.ExitCode)
+        End Using
+        Dim run As String = Path.Combine(Path.GetTempPath(), "salao-tests-run")
+        Directory.CreateDirectory(run)
+        Environment.CurrentDirectory = run
+        File.WriteAllText("C:\OS Admin\config.ini", "servidor=127.0.0.1" & vbLf & "porta=" & If(Environment.GetEnvironmentVariable("SALAO_DB_PORT"), "3306") & vbLf &
+                          "user=salao" & vbLf & "senha=salao" & vbLf & "database=" & Database & vbLf)
+    End Sub
+
+    ''' <summary>Reads the test database, to check what a job left there.</summary>
+    Public Function Query(sql As String, ParamArray values() As Object) As DataTable
+        Prepare()
+        Using con As New MySql.Data.MySqlClient.MySqlConnection("Server=127.0.0.1;Port=" & If(Environment.GetEnvironmentVariable("SALAO_DB_PORT"), "3306") &
+                                                            ";Database=" & Database & ";uid=salao;Pwd=salao;Allow Zero Datetime=True")
+            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim table As New DataTable()
+            Call New MySql.Data.MySqlClient.MySqlDataAdapter(cmd).Fill(table)
+            Return table
+        End Using
+    End Function
+End Module
+
+''' <summary>
+''' Closes the message boxes the program shows while a test runs, and keeps their texts, so a
+''' test can check the program's message without a person at the screen.
+''' </summary>
+Public Class Dialogs
+    Public Shared ReadOnly Texts As New List(Of String)
+    Private Shared WithEvents watcher As Timer
+
+    Public Shared Sub Watch()
+        Texts.Clear()
+        If watcher Is Nothing Then
+            watcher = New Timer()
+            watcher.Interval = 50
+        End If
+        watcher.Start()
+    End Sub
+
+    Private Shared Sub watcher_Tick(sender As Object, e As EventArgs) Handles watcher.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the forms' timers, loads and message boxes run for a while.</summary>
+    Public Shared Sub Pump(milliseconds As Integer)
+        Dim t As Date = Date.Now.AddMilliseconds(milliseconds)
+        Do While Date.Now < t
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+End Class
