@@ -1,15 +1,19 @@
 #!/bin/bash
-# Starts OS Admin: the local MariaDB and its database (db/ensure-db.sh), a run folder holding
-# the file literally named "C:\OS Admin\config.ini" (the program's own setting, pointing at
-# this machine), then mono salao.exe from that folder (under xvfb-run when there is no DISPLAY).
+# Starts OS Admin: the local MariaDB and its database (db/ensure-db.sh), a run folder
+# (prepare-run.sh: "C:\OS Admin\config.ini" pointing at this machine, icons), the stand-in
+# of the program's web back end (stubs/WebBackEnd), then mono salao.exe from that folder
+# (under xvfb-run when there is no DISPLAY).
 set -e
 HERE=$(cd "$(dirname "$0")" && pwd)
 RUN=${SALAO_RUN:-$HOME/salao-run}
 EXE=$HERE/src/bin/Debug/net48/salao.exe
 "$HERE/db/ensure-db.sh" salao
 [ -f "$EXE" ] || dotnet build "$HERE/src/salao.vbproj" -c Debug
-mkdir -p "$RUN"
-printf 'servidor=127.0.0.1\nporta=%s\nuser=%s\nsenha=%s\ndatabase=salao\n' \
-  "${SALAO_DB_PORT:-3306}" "${SALAO_DB_USER:-salao}" "${SALAO_DB_PASS:-salao}" > "$RUN/C:\\OS Admin\\config.ini"
+"$HERE/prepare-run.sh" "$RUN" salao
+WEB=$HERE/../stubs/WebBackEnd/bin/Debug/net48/WebBackEnd.exe
+[ -f "$WEB" ] || dotnet build "$HERE/../stubs/WebBackEnd/WebBackEnd.csproj" -c Debug
+mono "$WEB" "${SALAO_WEB_PORT:-8089}" "$RUN/webbackend.log" & WEBPID=$!
+trap 'kill $WEBPID' EXIT
 cd "$RUN"
-if [ -n "$DISPLAY" ]; then exec mono "$EXE" "$@"; else exec xvfb-run -a mono "$EXE" "$@"; fi
+export LANG=pt_BR.UTF-8   # the program types and reads numbers and dates the Brazilian way (12,50)
+if [ -n "$DISPLAY" ]; then mono "$EXE" "$@"; else xvfb-run -a mono "$EXE" "$@"; fi

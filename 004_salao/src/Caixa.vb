@@ -201,7 +201,7 @@ Public Class Caixa
         Next
 
         sangria.Text = Format(c, "R$ 0.00")
-        totsangria = sangria.Text
+        totsangria = c
 
     End Sub
 

@@ -81,7 +81,7 @@ Public Class Cls_sms
         Dim request As System.Net.WebRequest = System.Net.WebRequest.Create("http://" + banco.userftp + "/" + banco.pasta + "/php/sendgcm.php")
         Dim endereco As String
         ' +55 is prepended, so telefone must hold the number without country code.
-        endereco = "https://api.textmebot.com/send.php?recipient=+55" + telefone + "&apikey=YOUR_API_KEY&text=" + data
+        endereco = request.RequestUri.AbsoluteUri + "?recipient=+55" + telefone + "&apikey=YOUR_API_KEY&text=" + data
         Dim wc As System.Net.WebClient = New System.Net.WebClient()
         Dim s As System.IO.Stream = wc.OpenRead(endereco)
         Dim aReader As StreamReader

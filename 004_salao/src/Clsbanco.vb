@@ -139,9 +139,10 @@ Public Class Clsbanco
                 Loop
 
                 ' Example: servidor=localhost, porta=3306, database=loja and user=app give
-                ' "Server=localhost;Port=3306;Database=loja;uid=app; Pwd=...". Allow Zero Datetime
-                ' makes zero dates load as MySqlDateTime instead of throwing.
-                Config_ini = "Server=" & servidor & ";Port=" & porta & ";Database=" & database & ";uid=" & user & "; Pwd=" & Senha & "; Allow Zero Datetime=True;"
+                ' "Server=localhost;Port=3306;Database=loja;uid=app; Pwd=...". Convert Zero Datetime
+                ' makes zero dates load as DateTime.MinValue instead of throwing, and dates come back as
+                ' DateTime, which prints in the user's culture.
+                Config_ini = "Server=" & servidor & ";Port=" & porta & ";Database=" & database & ";uid=" & user & "; Pwd=" & Senha & "; Convert Zero Datetime=True;"
 
                 ' The same key is stored in both Form1 fields.
                 Form1.chavegooglemaps = chavegoogle
@@ -203,7 +204,7 @@ Public Class Clsbanco
 
                 Loop
 
-                Config_ini = "Server=" & servidor & ";Port=" & porta & ";Database=" & database & ";uid=" & user & "; Pwd=" & Senha & "; Allow Zero Datetime=True;"
+                Config_ini = "Server=" & servidor & ";Port=" & porta & ";Database=" & database & ";uid=" & user & "; Pwd=" & Senha & "; Convert Zero Datetime=True;"
                 Form1.chavegooglemaps = chavegoogle
                 Form1.chavematrix = chavegoogle
 

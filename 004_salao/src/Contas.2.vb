@@ -118,6 +118,7 @@ Partial Public Class Contas
 
             gridcontas.Columns.Clear()
             gridcontas.DataSource = var
+            colunasimagem(gridcontas)
 
             Dim chk2 As New DataGridViewCheckBoxColumn
 

@@ -59,6 +59,7 @@ Partial Public Class Contas
         var.Columns.Add(imageColumn)
 
         gridcontas.DataSource = var
+        colunasimagem(gridcontas)
 
 
         chk.HeaderText = "Status"
@@ -177,7 +178,7 @@ Partial Public Class Contas
     ''' The lowercase key is dropped and its uppercase form is typed in its place, replacing any
     ''' selection.
     ''' </summary>
-    Private Sub txtconta_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtconta_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtconta.KeyPress
         If Char.IsLower(e.KeyChar) = True Then
             Me.txtconta.SelectedText = Char.ToUpper(e.KeyChar)
             e.Handled = True

@@ -29,7 +29,7 @@ Public Class Despesa
                     MessageBox.Show("VOCÊ DEVE SELEIONAR O CENTRO DE CUSTO", "AVISO")
                     cbcentrodecusto.Focus()
                 Else
-                    clsdespesa.M_data = dtdespesa.Text
+                    clsdespesa.M_data = dtdespesa.Value
                     clsdespesa.M_despesa = txtdespesa.Text
                     ' The amount is stored with a dot as decimal separator, so "12,50" is sent as
                     ' "12.50".
@@ -59,7 +59,7 @@ Public Class Despesa
                     MessageBox.Show("VOCÊ DEVE SELEIONAR O CENTRO DE CUSTO", "AVISO")
                     cbcentrodecusto.Focus()
                 Else
-                    clsdespesa.M_data = dtdespesa.Text
+                    clsdespesa.M_data = dtdespesa.Value
                     clsdespesa.M_despesa = txtdespesa.Text
                     clsdespesa.M_valor = Replace(txtvalor.Text, ",", ".")
                     clsdespesa.M_id = txtid.Text

@@ -134,7 +134,7 @@ Partial Public Class Form1
             var = banco.Consulta("Select financeiro from usuario where id = '" & textosql(idlog) & "'")
             Dim financeiro As Integer = var.Rows(0)(0)
             If financeiro = 1 Then
-                imprimir.Show()
+                imprimircupom.Show()
             Else
                 MessageBox.Show("Esta funcionalidade precisa ter liberação para acesso ao Financeiro", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If

@@ -294,7 +294,7 @@ Partial Class Form1
         Me.ToolStripMenuItem.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem6, Me.ToolStripMenuItem10, Me.ToolStripMenuItem16, Me.ToolStripMenuItem18, Me.ToolStripMenuItem23, Me.ToolStripMenuItem33, Me.AnamneseCorporalToolStripMenuItem, Me.GCMToolStripMenuItem, Me.CONVERSASToolStripMenuItem, Me.ToolStripMenuItem36})
         Me.ToolStripMenuItem.Location = New System.Drawing.Point(0, 0)
         Me.ToolStripMenuItem.Name = "ToolStripMenuItem"
-        Me.ToolStripMenuItem.Size = New System.Drawing.Size(1264, 24)
+        Me.ToolStripMenuItem.Size = New System.Drawing.Size(1100, 24)
         Me.ToolStripMenuItem.TabIndex = 0
         '
         'ToolStripMenuItem1
@@ -1011,7 +1011,7 @@ Partial Class Form1
         Me.Panel5.Controls.Add(Me.PictureBox9)
         Me.Panel5.Controls.Add(Me.PictureBox8)
         Me.Panel5.Location = New System.Drawing.Point(1, 25)
-        Me.Panel5.Size = New System.Drawing.Size(300, 120)
+        Me.Panel5.Size = New System.Drawing.Size(261, 120)
         Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel5.Name = "Panel5"
         Me.Panel5.TabIndex = 1
@@ -1022,7 +1022,7 @@ Partial Class Form1
         Me.PictureBox8.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox8.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PictureBox8.Location = New System.Drawing.Point(3, 3)
-        Me.PictureBox8.Size = New System.Drawing.Size(260, 110)
+        Me.PictureBox8.Size = New System.Drawing.Size(226, 110)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.TabIndex = 2
         Me.PictureBox8.TabStop = False
@@ -1032,8 +1032,8 @@ Partial Class Form1
         Me.PictureBox9.Image = Global.salao.My.Resources.Resources.iconclose
         Me.PictureBox9.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox9.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox9.Location = New System.Drawing.Point(270, 3)
-        Me.PictureBox9.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox9.Location = New System.Drawing.Point(235, 3)
+        Me.PictureBox9.Size = New System.Drawing.Size(21, 24)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.TabIndex = 3
         Me.PictureBox9.TabStop = False
@@ -1043,7 +1043,7 @@ Partial Class Form1
         Me.Panel7.Controls.Add(Me.PictureBox14)
         Me.Panel7.Controls.Add(Me.PictureBox13)
         Me.Panel7.Location = New System.Drawing.Point(1, 150)
-        Me.Panel7.Size = New System.Drawing.Size(300, 120)
+        Me.Panel7.Size = New System.Drawing.Size(261, 120)
         Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel7.Name = "Panel7"
         Me.Panel7.TabIndex = 4
@@ -1053,7 +1053,7 @@ Partial Class Form1
         Me.PictureBox13.Image = Global.salao.My.Resources.Resources.infolamina1_fw
         Me.PictureBox13.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PictureBox13.Location = New System.Drawing.Point(3, 3)
-        Me.PictureBox13.Size = New System.Drawing.Size(230, 110)
+        Me.PictureBox13.Size = New System.Drawing.Size(200, 110)
         Me.PictureBox13.Name = "PictureBox13"
         Me.PictureBox13.TabIndex = 5
         Me.PictureBox13.TabStop = False
@@ -1063,8 +1063,8 @@ Partial Class Form1
         Me.PictureBox14.Image = Global.salao.My.Resources.Resources.infosimplesnotificacaopng_fw
         Me.PictureBox14.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox14.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox14.Location = New System.Drawing.Point(240, 3)
-        Me.PictureBox14.Size = New System.Drawing.Size(54, 54)
+        Me.PictureBox14.Location = New System.Drawing.Point(209, 3)
+        Me.PictureBox14.Size = New System.Drawing.Size(47, 54)
         Me.PictureBox14.Name = "PictureBox14"
         Me.PictureBox14.TabIndex = 6
         Me.PictureBox14.TabStop = False
@@ -1075,7 +1075,7 @@ Partial Class Form1
         Me.Panel8.Controls.Add(Me.mensagem)
         Me.Panel8.Controls.Add(Me.motivo)
         Me.Panel8.Location = New System.Drawing.Point(1, 25)
-        Me.Panel8.Size = New System.Drawing.Size(300, 520)
+        Me.Panel8.Size = New System.Drawing.Size(261, 520)
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel8.Visible = False
         Me.Panel8.Name = "Panel8"
@@ -1085,7 +1085,7 @@ Partial Class Form1
         '
         Me.motivo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.motivo.Location = New System.Drawing.Point(3, 3)
-        Me.motivo.Size = New System.Drawing.Size(260, 40)
+        Me.motivo.Size = New System.Drawing.Size(226, 40)
         Me.motivo.Text = "INFORMAÇÕES"
         Me.motivo.Name = "motivo"
         Me.motivo.TabIndex = 8
@@ -1096,7 +1096,7 @@ Partial Class Form1
         Me.mensagem.ReadOnly = True
         Me.mensagem.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.mensagem.Location = New System.Drawing.Point(3, 46)
-        Me.mensagem.Size = New System.Drawing.Size(290, 465)
+        Me.mensagem.Size = New System.Drawing.Size(252, 465)
         Me.mensagem.Name = "mensagem"
         Me.mensagem.TabIndex = 9
         '
@@ -1105,8 +1105,8 @@ Partial Class Form1
         Me.PictureBox12.Image = Global.salao.My.Resources.Resources.iconclose
         Me.PictureBox12.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox12.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox12.Location = New System.Drawing.Point(270, 3)
-        Me.PictureBox12.Size = New System.Drawing.Size(24, 24)
+        Me.PictureBox12.Location = New System.Drawing.Point(235, 3)
+        Me.PictureBox12.Size = New System.Drawing.Size(21, 24)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.TabIndex = 10
         Me.PictureBox12.TabStop = False
@@ -1115,7 +1115,7 @@ Partial Class Form1
         '
         Me.Panel1.Controls.Add(Me.DataGridView1)
         Me.Panel1.Location = New System.Drawing.Point(1, 275)
-        Me.Panel1.Size = New System.Drawing.Size(300, 330)
+        Me.Panel1.Size = New System.Drawing.Size(261, 330)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.TabIndex = 11
         '
@@ -1143,15 +1143,15 @@ Partial Class Form1
         Me.Panel4.Controls.Add(Me.Button3)
         Me.Panel4.Controls.Add(Me.Button5)
         Me.Panel4.Controls.Add(Me.Button1)
-        Me.Panel4.Location = New System.Drawing.Point(310, 25)
-        Me.Panel4.Size = New System.Drawing.Size(170, 580)
+        Me.Panel4.Location = New System.Drawing.Point(270, 25)
+        Me.Panel4.Size = New System.Drawing.Size(148, 580)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.TabIndex = 13
         '
         'Panel2
         '
-        Me.Panel2.Location = New System.Drawing.Point(310, 25)
-        Me.Panel2.Size = New System.Drawing.Size(170, 580)
+        Me.Panel2.Location = New System.Drawing.Point(270, 25)
+        Me.Panel2.Size = New System.Drawing.Size(148, 580)
         Me.Panel2.Visible = False
         Me.Panel2.Name = "Panel2"
         Me.Panel2.TabIndex = 14
@@ -1159,8 +1159,8 @@ Partial Class Form1
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(5, 5)
-        Me.Button1.Size = New System.Drawing.Size(160, 42)
+        Me.Button1.Location = New System.Drawing.Point(4, 5)
+        Me.Button1.Size = New System.Drawing.Size(139, 42)
         Me.Button1.Text = "AGENDA"
         Me.Button1.UseVisualStyleBackColor = True
         Me.Button1.Name = "Button1"
@@ -1169,8 +1169,8 @@ Partial Class Form1
         'Button5
         '
         Me.Button5.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button5.Location = New System.Drawing.Point(5, 53)
-        Me.Button5.Size = New System.Drawing.Size(160, 42)
+        Me.Button5.Location = New System.Drawing.Point(4, 53)
+        Me.Button5.Size = New System.Drawing.Size(139, 42)
         Me.Button5.Text = "AGENDAMENTO"
         Me.Button5.UseVisualStyleBackColor = True
         Me.Button5.Name = "Button5"
@@ -1179,8 +1179,8 @@ Partial Class Form1
         'Button3
         '
         Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.Location = New System.Drawing.Point(5, 101)
-        Me.Button3.Size = New System.Drawing.Size(160, 42)
+        Me.Button3.Location = New System.Drawing.Point(4, 101)
+        Me.Button3.Size = New System.Drawing.Size(139, 42)
         Me.Button3.Text = "CLIENTES"
         Me.Button3.UseVisualStyleBackColor = True
         Me.Button3.Name = "Button3"
@@ -1189,8 +1189,8 @@ Partial Class Form1
         'Button2
         '
         Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(5, 149)
-        Me.Button2.Size = New System.Drawing.Size(160, 42)
+        Me.Button2.Location = New System.Drawing.Point(4, 149)
+        Me.Button2.Size = New System.Drawing.Size(139, 42)
         Me.Button2.Text = "FUNCIONÁRIOS"
         Me.Button2.UseVisualStyleBackColor = True
         Me.Button2.Name = "Button2"
@@ -1199,8 +1199,8 @@ Partial Class Form1
         'Button4
         '
         Me.Button4.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button4.Location = New System.Drawing.Point(5, 197)
-        Me.Button4.Size = New System.Drawing.Size(160, 42)
+        Me.Button4.Location = New System.Drawing.Point(4, 197)
+        Me.Button4.Size = New System.Drawing.Size(139, 42)
         Me.Button4.Text = "PRODUTOS"
         Me.Button4.UseVisualStyleBackColor = True
         Me.Button4.Name = "Button4"
@@ -1209,8 +1209,8 @@ Partial Class Form1
         'Button6
         '
         Me.Button6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button6.Location = New System.Drawing.Point(5, 245)
-        Me.Button6.Size = New System.Drawing.Size(160, 42)
+        Me.Button6.Location = New System.Drawing.Point(4, 245)
+        Me.Button6.Size = New System.Drawing.Size(139, 42)
         Me.Button6.Text = "CAIXA"
         Me.Button6.UseVisualStyleBackColor = True
         Me.Button6.Name = "Button6"
@@ -1219,8 +1219,8 @@ Partial Class Form1
         'Button8
         '
         Me.Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button8.Location = New System.Drawing.Point(5, 293)
-        Me.Button8.Size = New System.Drawing.Size(160, 42)
+        Me.Button8.Location = New System.Drawing.Point(4, 293)
+        Me.Button8.Size = New System.Drawing.Size(139, 42)
         Me.Button8.Text = "PDV"
         Me.Button8.UseVisualStyleBackColor = True
         Me.Button8.Name = "Button8"
@@ -1229,8 +1229,8 @@ Partial Class Form1
         'Button10
         '
         Me.Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button10.Location = New System.Drawing.Point(5, 341)
-        Me.Button10.Size = New System.Drawing.Size(160, 42)
+        Me.Button10.Location = New System.Drawing.Point(4, 341)
+        Me.Button10.Size = New System.Drawing.Size(139, 42)
         Me.Button10.Text = "CONSULTA OS"
         Me.Button10.UseVisualStyleBackColor = True
         Me.Button10.Name = "Button10"
@@ -1239,8 +1239,8 @@ Partial Class Form1
         'Button9
         '
         Me.Button9.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button9.Location = New System.Drawing.Point(5, 389)
-        Me.Button9.Size = New System.Drawing.Size(160, 42)
+        Me.Button9.Location = New System.Drawing.Point(4, 389)
+        Me.Button9.Size = New System.Drawing.Size(139, 42)
         Me.Button9.Text = "FROTA"
         Me.Button9.UseVisualStyleBackColor = True
         Me.Button9.Name = "Button9"
@@ -1249,8 +1249,8 @@ Partial Class Form1
         'Button7
         '
         Me.Button7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button7.Location = New System.Drawing.Point(5, 437)
-        Me.Button7.Size = New System.Drawing.Size(160, 42)
+        Me.Button7.Location = New System.Drawing.Point(4, 437)
+        Me.Button7.Size = New System.Drawing.Size(139, 42)
         Me.Button7.Text = "ROTA"
         Me.Button7.UseVisualStyleBackColor = True
         Me.Button7.Name = "Button7"
@@ -1261,8 +1261,8 @@ Partial Class Form1
         Me.pic3.Image = Global.salao.My.Resources.Resources.newwindow_fw
         Me.pic3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.pic3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.pic3.Location = New System.Drawing.Point(5, 490)
-        Me.pic3.Size = New System.Drawing.Size(160, 42)
+        Me.pic3.Location = New System.Drawing.Point(4, 490)
+        Me.pic3.Size = New System.Drawing.Size(139, 42)
         Me.pic3.Name = "pic3"
         Me.pic3.TabIndex = 25
         Me.pic3.TabStop = False
@@ -1271,8 +1271,8 @@ Partial Class Form1
         '
         Me.Panel13.Controls.Add(Me.GroupBox2)
         Me.Panel13.Controls.Add(Me.GroupBox1)
-        Me.Panel13.Location = New System.Drawing.Point(490, 25)
-        Me.Panel13.Size = New System.Drawing.Size(520, 200)
+        Me.Panel13.Location = New System.Drawing.Point(426, 25)
+        Me.Panel13.Size = New System.Drawing.Size(452, 200)
         Me.Panel13.Name = "Panel13"
         Me.Panel13.TabIndex = 26
         '
@@ -1289,7 +1289,7 @@ Partial Class Form1
         Me.GroupBox1.Controls.Add(Me.Label6)
         Me.GroupBox1.Controls.Add(Me.ostot)
         Me.GroupBox1.Location = New System.Drawing.Point(3, 3)
-        Me.GroupBox1.Size = New System.Drawing.Size(330, 190)
+        Me.GroupBox1.Size = New System.Drawing.Size(287, 190)
         Me.GroupBox1.Text = "ORDENS DE SERVIÇO DO MÊS"
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.TabIndex = 27
@@ -1297,16 +1297,16 @@ Partial Class Form1
         'ostot
         '
         Me.ostot.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ostot.Location = New System.Drawing.Point(10, 22)
-        Me.ostot.Size = New System.Drawing.Size(300, 30)
+        Me.ostot.Location = New System.Drawing.Point(9, 22)
+        Me.ostot.Size = New System.Drawing.Size(261, 30)
         Me.ostot.Text = "0"
         Me.ostot.Name = "ostot"
         Me.ostot.TabIndex = 28
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(10, 60)
-        Me.Label6.Size = New System.Drawing.Size(100, 20)
+        Me.Label6.Location = New System.Drawing.Point(9, 60)
+        Me.Label6.Size = New System.Drawing.Size(87, 20)
         Me.Label6.Text = "FINALIZADAS"
         Me.Label6.Name = "Label6"
         Me.Label6.TabIndex = 29
@@ -1314,8 +1314,8 @@ Partial Class Form1
         'txtosfinal
         '
         Me.txtosfinal.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtosfinal.Location = New System.Drawing.Point(120, 60)
-        Me.txtosfinal.Size = New System.Drawing.Size(80, 20)
+        Me.txtosfinal.Location = New System.Drawing.Point(104, 60)
+        Me.txtosfinal.Size = New System.Drawing.Size(70, 20)
         Me.txtosfinal.Text = "0"
         Me.txtosfinal.Name = "txtosfinal"
         Me.txtosfinal.TabIndex = 30
@@ -1323,16 +1323,16 @@ Partial Class Form1
         'perfinal
         '
         Me.perfinal.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.perfinal.Location = New System.Drawing.Point(210, 60)
-        Me.perfinal.Size = New System.Drawing.Size(110, 20)
+        Me.perfinal.Location = New System.Drawing.Point(183, 60)
+        Me.perfinal.Size = New System.Drawing.Size(96, 20)
         Me.perfinal.Text = "0"
         Me.perfinal.Name = "perfinal"
         Me.perfinal.TabIndex = 31
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(10, 95)
-        Me.Label7.Size = New System.Drawing.Size(100, 20)
+        Me.Label7.Location = New System.Drawing.Point(9, 95)
+        Me.Label7.Size = New System.Drawing.Size(87, 20)
         Me.Label7.Text = "PENDENTES"
         Me.Label7.Name = "Label7"
         Me.Label7.TabIndex = 32
@@ -1340,8 +1340,8 @@ Partial Class Form1
         'txtpendente
         '
         Me.txtpendente.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtpendente.Location = New System.Drawing.Point(120, 95)
-        Me.txtpendente.Size = New System.Drawing.Size(80, 20)
+        Me.txtpendente.Location = New System.Drawing.Point(104, 95)
+        Me.txtpendente.Size = New System.Drawing.Size(70, 20)
         Me.txtpendente.Text = "0"
         Me.txtpendente.Name = "txtpendente"
         Me.txtpendente.TabIndex = 33
@@ -1349,16 +1349,16 @@ Partial Class Form1
         'perpendente
         '
         Me.perpendente.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.perpendente.Location = New System.Drawing.Point(210, 95)
-        Me.perpendente.Size = New System.Drawing.Size(110, 20)
+        Me.perpendente.Location = New System.Drawing.Point(183, 95)
+        Me.perpendente.Size = New System.Drawing.Size(96, 20)
         Me.perpendente.Text = "0"
         Me.perpendente.Name = "perpendente"
         Me.perpendente.TabIndex = 34
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(10, 130)
-        Me.Label8.Size = New System.Drawing.Size(100, 20)
+        Me.Label8.Location = New System.Drawing.Point(9, 130)
+        Me.Label8.Size = New System.Drawing.Size(87, 20)
         Me.Label8.Text = "ORÇAMENTOS"
         Me.Label8.Name = "Label8"
         Me.Label8.TabIndex = 35
@@ -1366,8 +1366,8 @@ Partial Class Form1
         'txtorca
         '
         Me.txtorca.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtorca.Location = New System.Drawing.Point(120, 130)
-        Me.txtorca.Size = New System.Drawing.Size(80, 20)
+        Me.txtorca.Location = New System.Drawing.Point(104, 130)
+        Me.txtorca.Size = New System.Drawing.Size(70, 20)
         Me.txtorca.Text = "0"
         Me.txtorca.Name = "txtorca"
         Me.txtorca.TabIndex = 36
@@ -1375,8 +1375,8 @@ Partial Class Form1
         'percenteorca
         '
         Me.percenteorca.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.percenteorca.Location = New System.Drawing.Point(210, 130)
-        Me.percenteorca.Size = New System.Drawing.Size(110, 20)
+        Me.percenteorca.Location = New System.Drawing.Point(183, 130)
+        Me.percenteorca.Size = New System.Drawing.Size(96, 20)
         Me.percenteorca.Text = "0"
         Me.percenteorca.Name = "percenteorca"
         Me.percenteorca.TabIndex = 37
@@ -1387,8 +1387,8 @@ Partial Class Form1
         Me.GroupBox2.Controls.Add(Me.Label10)
         Me.GroupBox2.Controls.Add(Me.Label11)
         Me.GroupBox2.Controls.Add(Me.txtosdia)
-        Me.GroupBox2.Location = New System.Drawing.Point(340, 3)
-        Me.GroupBox2.Size = New System.Drawing.Size(175, 190)
+        Me.GroupBox2.Location = New System.Drawing.Point(296, 3)
+        Me.GroupBox2.Size = New System.Drawing.Size(152, 190)
         Me.GroupBox2.Text = "HOJE"
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.TabIndex = 38
@@ -1396,8 +1396,8 @@ Partial Class Form1
         'txtosdia
         '
         Me.txtosdia.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtosdia.Location = New System.Drawing.Point(10, 22)
-        Me.txtosdia.Size = New System.Drawing.Size(150, 30)
+        Me.txtosdia.Location = New System.Drawing.Point(9, 22)
+        Me.txtosdia.Size = New System.Drawing.Size(130, 30)
         Me.txtosdia.Text = "0"
         Me.txtosdia.Name = "txtosdia"
         Me.txtosdia.TabIndex = 39
@@ -1405,8 +1405,8 @@ Partial Class Form1
         'Label11
         '
         Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label11.Location = New System.Drawing.Point(10, 60)
-        Me.Label11.Size = New System.Drawing.Size(150, 20)
+        Me.Label11.Location = New System.Drawing.Point(9, 60)
+        Me.Label11.Size = New System.Drawing.Size(130, 20)
         Me.Label11.Text = "0"
         Me.Label11.Name = "Label11"
         Me.Label11.TabIndex = 40
@@ -1414,8 +1414,8 @@ Partial Class Form1
         'Label10
         '
         Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label10.Location = New System.Drawing.Point(10, 95)
-        Me.Label10.Size = New System.Drawing.Size(150, 20)
+        Me.Label10.Location = New System.Drawing.Point(9, 95)
+        Me.Label10.Size = New System.Drawing.Size(130, 20)
         Me.Label10.Text = "0"
         Me.Label10.Name = "Label10"
         Me.Label10.TabIndex = 41
@@ -1423,8 +1423,8 @@ Partial Class Form1
         'pcmlabel
         '
         Me.pcmlabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.pcmlabel.Location = New System.Drawing.Point(10, 130)
-        Me.pcmlabel.Size = New System.Drawing.Size(150, 20)
+        Me.pcmlabel.Location = New System.Drawing.Point(9, 130)
+        Me.pcmlabel.Size = New System.Drawing.Size(130, 20)
         Me.pcmlabel.Text = "0"
         Me.pcmlabel.Name = "pcmlabel"
         Me.pcmlabel.TabIndex = 42
@@ -1434,9 +1434,10 @@ Partial Class Form1
         Me.Panel6.Controls.Add(Me.WebBrowser2)
         Me.Panel6.Controls.Add(Me.Button13)
         Me.Panel6.Controls.Add(Me.Label3)
-        Me.Panel6.Location = New System.Drawing.Point(490, 230)
-        Me.Panel6.Size = New System.Drawing.Size(520, 330)
+        Me.Panel6.Location = New System.Drawing.Point(426, 230)
+        Me.Panel6.Size = New System.Drawing.Size(452, 330)
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel6.Visible = False
         Me.Panel6.Name = "Panel6"
         Me.Panel6.TabIndex = 43
         '
@@ -1444,15 +1445,15 @@ Partial Class Form1
         '
         Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(3, 3)
-        Me.Label3.Size = New System.Drawing.Size(400, 20)
+        Me.Label3.Size = New System.Drawing.Size(348, 20)
         Me.Label3.Text = "NOVIDADES DA VERSÃO"
         Me.Label3.Name = "Label3"
         Me.Label3.TabIndex = 44
         '
         'Button13
         '
-        Me.Button13.Location = New System.Drawing.Point(480, 1)
-        Me.Button13.Size = New System.Drawing.Size(34, 24)
+        Me.Button13.Location = New System.Drawing.Point(418, 1)
+        Me.Button13.Size = New System.Drawing.Size(30, 24)
         Me.Button13.Text = "X"
         Me.Button13.UseVisualStyleBackColor = True
         Me.Button13.Name = "Button13"
@@ -1461,7 +1462,7 @@ Partial Class Form1
         'WebBrowser2
         '
         Me.WebBrowser2.Location = New System.Drawing.Point(3, 28)
-        Me.WebBrowser2.Size = New System.Drawing.Size(512, 297)
+        Me.WebBrowser2.Size = New System.Drawing.Size(445, 297)
         Me.WebBrowser2.MinimumSize = New System.Drawing.Size(20, 20)
         Me.WebBrowser2.Name = "WebBrowser2"
         Me.WebBrowser2.TabIndex = 46
@@ -1475,30 +1476,30 @@ Partial Class Form1
         Me.rota.Controls.Add(Me.Button12)
         Me.rota.Controls.Add(Me.destino)
         Me.rota.Controls.Add(Me.origem)
-        Me.rota.Location = New System.Drawing.Point(490, 230)
-        Me.rota.Size = New System.Drawing.Size(520, 330)
+        Me.rota.Location = New System.Drawing.Point(426, 230)
+        Me.rota.Size = New System.Drawing.Size(452, 330)
         Me.rota.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.rota.Name = "rota"
         Me.rota.TabIndex = 47
         '
         'origem
         '
-        Me.origem.Location = New System.Drawing.Point(80, 8)
-        Me.origem.Size = New System.Drawing.Size(340, 20)
+        Me.origem.Location = New System.Drawing.Point(70, 8)
+        Me.origem.Size = New System.Drawing.Size(296, 20)
         Me.origem.Name = "origem"
         Me.origem.TabIndex = 48
         '
         'destino
         '
-        Me.destino.Location = New System.Drawing.Point(80, 36)
-        Me.destino.Size = New System.Drawing.Size(340, 20)
+        Me.destino.Location = New System.Drawing.Point(70, 36)
+        Me.destino.Size = New System.Drawing.Size(296, 20)
         Me.destino.Name = "destino"
         Me.destino.TabIndex = 49
         '
         'Button12
         '
-        Me.Button12.Location = New System.Drawing.Point(430, 6)
-        Me.Button12.Size = New System.Drawing.Size(84, 50)
+        Me.Button12.Location = New System.Drawing.Point(374, 6)
+        Me.Button12.Size = New System.Drawing.Size(73, 50)
         Me.Button12.Text = "CALCULAR"
         Me.Button12.UseVisualStyleBackColor = True
         Me.Button12.Name = "Button12"
@@ -1507,8 +1508,8 @@ Partial Class Form1
         'kilometragem
         '
         Me.kilometragem.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.kilometragem.Location = New System.Drawing.Point(8, 66)
-        Me.kilometragem.Size = New System.Drawing.Size(200, 20)
+        Me.kilometragem.Location = New System.Drawing.Point(7, 66)
+        Me.kilometragem.Size = New System.Drawing.Size(174, 20)
         Me.kilometragem.Text = "0 km"
         Me.kilometragem.Name = "kilometragem"
         Me.kilometragem.TabIndex = 51
@@ -1516,16 +1517,16 @@ Partial Class Form1
         'tempochegada
         '
         Me.tempochegada.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tempochegada.Location = New System.Drawing.Point(220, 66)
-        Me.tempochegada.Size = New System.Drawing.Size(200, 20)
+        Me.tempochegada.Location = New System.Drawing.Point(191, 66)
+        Me.tempochegada.Size = New System.Drawing.Size(174, 20)
         Me.tempochegada.Text = "0 min"
         Me.tempochegada.Name = "tempochegada"
         Me.tempochegada.TabIndex = 52
         '
         'Button11
         '
-        Me.Button11.Location = New System.Drawing.Point(430, 62)
-        Me.Button11.Size = New System.Drawing.Size(84, 26)
+        Me.Button11.Location = New System.Drawing.Point(374, 62)
+        Me.Button11.Size = New System.Drawing.Size(73, 26)
         Me.Button11.Text = "FECHAR"
         Me.Button11.UseVisualStyleBackColor = True
         Me.Button11.Name = "Button11"
@@ -1534,15 +1535,15 @@ Partial Class Form1
         'WebBrowser3
         '
         Me.WebBrowser3.Location = New System.Drawing.Point(3, 92)
-        Me.WebBrowser3.Size = New System.Drawing.Size(512, 233)
+        Me.WebBrowser3.Size = New System.Drawing.Size(445, 233)
         Me.WebBrowser3.MinimumSize = New System.Drawing.Size(20, 20)
         Me.WebBrowser3.Name = "WebBrowser3"
         Me.WebBrowser3.TabIndex = 54
         '
         'popup
         '
-        Me.popup.Location = New System.Drawing.Point(490, 230)
-        Me.popup.Size = New System.Drawing.Size(300, 150)
+        Me.popup.Location = New System.Drawing.Point(426, 230)
+        Me.popup.Size = New System.Drawing.Size(261, 150)
         Me.popup.Visible = False
         Me.popup.Name = "popup"
         Me.popup.TabIndex = 55
@@ -1552,8 +1553,8 @@ Partial Class Form1
         Me.Panel9.Controls.Add(Me.lbsms)
         Me.Panel9.Controls.Add(Me.smstext)
         Me.Panel9.Controls.Add(Me.PictureBox15)
-        Me.Panel9.Location = New System.Drawing.Point(490, 565)
-        Me.Panel9.Size = New System.Drawing.Size(520, 40)
+        Me.Panel9.Location = New System.Drawing.Point(426, 565)
+        Me.Panel9.Size = New System.Drawing.Size(452, 40)
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel9.Name = "Panel9"
         Me.Panel9.TabIndex = 56
@@ -1563,23 +1564,23 @@ Partial Class Form1
         Me.PictureBox15.Image = Global.salao.My.Resources.Resources.barrasms_fw
         Me.PictureBox15.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PictureBox15.Location = New System.Drawing.Point(3, 3)
-        Me.PictureBox15.Size = New System.Drawing.Size(32, 32)
+        Me.PictureBox15.Size = New System.Drawing.Size(28, 32)
         Me.PictureBox15.Name = "PictureBox15"
         Me.PictureBox15.TabIndex = 57
         Me.PictureBox15.TabStop = False
         '
         'smstext
         '
-        Me.smstext.Location = New System.Drawing.Point(40, 3)
-        Me.smstext.Size = New System.Drawing.Size(400, 32)
+        Me.smstext.Location = New System.Drawing.Point(35, 3)
+        Me.smstext.Size = New System.Drawing.Size(348, 32)
         Me.smstext.Text = ""
         Me.smstext.Name = "smstext"
         Me.smstext.TabIndex = 58
         '
         'lbsms
         '
-        Me.lbsms.Location = New System.Drawing.Point(445, 3)
-        Me.lbsms.Size = New System.Drawing.Size(70, 32)
+        Me.lbsms.Location = New System.Drawing.Point(387, 3)
+        Me.lbsms.Size = New System.Drawing.Size(61, 32)
         Me.lbsms.Text = ""
         Me.lbsms.Visible = False
         Me.lbsms.Name = "lbsms"
@@ -1588,8 +1589,8 @@ Partial Class Form1
         'Panel10
         '
         Me.Panel10.Controls.Add(Me.PictureBox17)
-        Me.Panel10.Location = New System.Drawing.Point(1020, 25)
-        Me.Panel10.Size = New System.Drawing.Size(220, 90)
+        Me.Panel10.Location = New System.Drawing.Point(887, 25)
+        Me.Panel10.Size = New System.Drawing.Size(191, 90)
         Me.Panel10.Name = "Panel10"
         Me.Panel10.TabIndex = 60
         '
@@ -1599,7 +1600,7 @@ Partial Class Form1
         Me.PictureBox17.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox17.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
         Me.PictureBox17.Location = New System.Drawing.Point(3, 3)
-        Me.PictureBox17.Size = New System.Drawing.Size(214, 84)
+        Me.PictureBox17.Size = New System.Drawing.Size(186, 84)
         Me.PictureBox17.Name = "PictureBox17"
         Me.PictureBox17.TabIndex = 61
         Me.PictureBox17.TabStop = False
@@ -1608,8 +1609,8 @@ Partial Class Form1
         '
         Me.PictureBox6.Image = Global.salao.My.Resources.Resources.barrinhaprodutos_fw
         Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox6.Location = New System.Drawing.Point(1020, 120)
-        Me.PictureBox6.Size = New System.Drawing.Size(180, 50)
+        Me.PictureBox6.Location = New System.Drawing.Point(887, 120)
+        Me.PictureBox6.Size = New System.Drawing.Size(157, 50)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.TabIndex = 62
         Me.PictureBox6.TabStop = False
@@ -1619,8 +1620,8 @@ Partial Class Form1
         Me.PictureBox11.Image = Global.salao.My.Resources.Resources.iconprodutos
         Me.PictureBox11.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox11.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox11.Location = New System.Drawing.Point(1200, 120)
-        Me.PictureBox11.Size = New System.Drawing.Size(30, 30)
+        Me.PictureBox11.Location = New System.Drawing.Point(1044, 120)
+        Me.PictureBox11.Size = New System.Drawing.Size(26, 30)
         Me.PictureBox11.Name = "PictureBox11"
         Me.PictureBox11.TabIndex = 63
         Me.PictureBox11.TabStop = False
@@ -1630,8 +1631,8 @@ Partial Class Form1
         Me.PictureBox10.Image = Global.salao.My.Resources.Resources.iconclose
         Me.PictureBox10.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox10.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox10.Location = New System.Drawing.Point(1200, 150)
-        Me.PictureBox10.Size = New System.Drawing.Size(20, 20)
+        Me.PictureBox10.Location = New System.Drawing.Point(1044, 150)
+        Me.PictureBox10.Size = New System.Drawing.Size(17, 20)
         Me.PictureBox10.Name = "PictureBox10"
         Me.PictureBox10.TabIndex = 64
         Me.PictureBox10.TabStop = False
@@ -1641,8 +1642,8 @@ Partial Class Form1
         Me.PictureBox18.Image = Global.salao.My.Resources.Resources.icontempo_fw
         Me.PictureBox18.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox18.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox18.Location = New System.Drawing.Point(1020, 180)
-        Me.PictureBox18.Size = New System.Drawing.Size(60, 60)
+        Me.PictureBox18.Location = New System.Drawing.Point(887, 180)
+        Me.PictureBox18.Size = New System.Drawing.Size(52, 60)
         Me.PictureBox18.Name = "PictureBox18"
         Me.PictureBox18.TabIndex = 65
         Me.PictureBox18.TabStop = False
@@ -1651,8 +1652,8 @@ Partial Class Form1
         '
         Me.picatualiza.Image = Global.salao.My.Resources.Resources.ATUALIZA_fw
         Me.picatualiza.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.picatualiza.Location = New System.Drawing.Point(1020, 250)
-        Me.picatualiza.Size = New System.Drawing.Size(60, 60)
+        Me.picatualiza.Location = New System.Drawing.Point(887, 250)
+        Me.picatualiza.Size = New System.Drawing.Size(52, 60)
         Me.picatualiza.Name = "picatualiza"
         Me.picatualiza.TabIndex = 66
         Me.picatualiza.TabStop = False
@@ -1662,8 +1663,8 @@ Partial Class Form1
         Me.btnatu2.Image = Global.salao.My.Resources.Resources.botaoATUALIZAR_fw
         Me.btnatu2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.btnatu2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.btnatu2.Location = New System.Drawing.Point(1085, 250)
-        Me.btnatu2.Size = New System.Drawing.Size(60, 60)
+        Me.btnatu2.Location = New System.Drawing.Point(944, 250)
+        Me.btnatu2.Size = New System.Drawing.Size(52, 60)
         Me.btnatu2.Name = "btnatu2"
         Me.btnatu2.TabIndex = 67
         Me.btnatu2.TabStop = False
@@ -1673,8 +1674,8 @@ Partial Class Form1
         Me.btnatu3.Image = Global.salao.My.Resources.Resources.botaoNOVIDADES_fw
         Me.btnatu3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.btnatu3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.btnatu3.Location = New System.Drawing.Point(1150, 250)
-        Me.btnatu3.Size = New System.Drawing.Size(60, 60)
+        Me.btnatu3.Location = New System.Drawing.Point(1000, 250)
+        Me.btnatu3.Size = New System.Drawing.Size(52, 60)
         Me.btnatu3.Name = "btnatu3"
         Me.btnatu3.TabIndex = 68
         Me.btnatu3.TabStop = False
@@ -1684,8 +1685,8 @@ Partial Class Form1
         Me.PictureBox7.Image = Global.salao.My.Resources.Resources.iconclose
         Me.PictureBox7.Cursor = System.Windows.Forms.Cursors.Hand
         Me.PictureBox7.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox7.Location = New System.Drawing.Point(1215, 250)
-        Me.PictureBox7.Size = New System.Drawing.Size(20, 20)
+        Me.PictureBox7.Location = New System.Drawing.Point(1057, 250)
+        Me.PictureBox7.Size = New System.Drawing.Size(17, 20)
         Me.PictureBox7.Name = "PictureBox7"
         Me.PictureBox7.TabIndex = 69
         Me.PictureBox7.TabStop = False
@@ -1693,8 +1694,8 @@ Partial Class Form1
         'seta
         '
         Me.seta.Controls.Add(Me.PictureBox16)
-        Me.seta.Location = New System.Drawing.Point(1020, 315)
-        Me.seta.Size = New System.Drawing.Size(120, 60)
+        Me.seta.Location = New System.Drawing.Point(887, 315)
+        Me.seta.Size = New System.Drawing.Size(104, 60)
         Me.seta.Name = "seta"
         Me.seta.TabIndex = 70
         '
@@ -1711,8 +1712,8 @@ Partial Class Form1
         '
         Me.PictureBox5.Image = Global.salao.My.Resources.Resources.logoagendamento_fw
         Me.PictureBox5.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox5.Location = New System.Drawing.Point(1020, 400)
-        Me.PictureBox5.Size = New System.Drawing.Size(220, 120)
+        Me.PictureBox5.Location = New System.Drawing.Point(887, 400)
+        Me.PictureBox5.Size = New System.Drawing.Size(191, 120)
         Me.PictureBox5.Name = "PictureBox5"
         Me.PictureBox5.TabIndex = 72
         Me.PictureBox5.TabStop = False
@@ -1720,32 +1721,32 @@ Partial Class Form1
         'Label1
         '
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(1020, 530)
-        Me.Label1.Size = New System.Drawing.Size(230, 20)
+        Me.Label1.Location = New System.Drawing.Point(887, 530)
+        Me.Label1.Size = New System.Drawing.Size(200, 20)
         Me.Label1.Text = "data"
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 73
         '
         'txtCaminho
         '
-        Me.txtCaminho.Location = New System.Drawing.Point(1020, 555)
-        Me.txtCaminho.Size = New System.Drawing.Size(230, 20)
+        Me.txtCaminho.Location = New System.Drawing.Point(887, 555)
+        Me.txtCaminho.Size = New System.Drawing.Size(200, 20)
         Me.txtCaminho.Text = ""
         Me.txtCaminho.Name = "txtCaminho"
         Me.txtCaminho.TabIndex = 74
         '
         'lblconexao
         '
-        Me.lblconexao.Location = New System.Drawing.Point(1020, 580)
-        Me.lblconexao.Size = New System.Drawing.Size(110, 20)
+        Me.lblconexao.Location = New System.Drawing.Point(887, 580)
+        Me.lblconexao.Size = New System.Drawing.Size(96, 20)
         Me.lblconexao.Text = "CONECTADO"
         Me.lblconexao.Name = "lblconexao"
         Me.lblconexao.TabIndex = 75
         '
         'lblconexao2
         '
-        Me.lblconexao2.Location = New System.Drawing.Point(1130, 580)
-        Me.lblconexao2.Size = New System.Drawing.Size(110, 20)
+        Me.lblconexao2.Location = New System.Drawing.Point(983, 580)
+        Me.lblconexao2.Size = New System.Drawing.Size(96, 20)
         Me.lblconexao2.Text = "SEM CONEXÃO"
         Me.lblconexao2.Name = "lblconexao2"
         Me.lblconexao2.TabIndex = 76
@@ -1754,16 +1755,16 @@ Partial Class Form1
         '
         Me.picoff.Image = Global.salao.My.Resources.Resources.offproximidade_fw
         Me.picoff.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.picoff.Location = New System.Drawing.Point(1240, 580)
-        Me.picoff.Size = New System.Drawing.Size(20, 20)
+        Me.picoff.Location = New System.Drawing.Point(1079, 580)
+        Me.picoff.Size = New System.Drawing.Size(17, 20)
         Me.picoff.Name = "picoff"
         Me.picoff.TabIndex = 77
         Me.picoff.TabStop = False
         '
         'motivo2
         '
-        Me.motivo2.Location = New System.Drawing.Point(490, 610)
-        Me.motivo2.Size = New System.Drawing.Size(520, 20)
+        Me.motivo2.Location = New System.Drawing.Point(426, 610)
+        Me.motivo2.Size = New System.Drawing.Size(452, 20)
         Me.motivo2.Text = ""
         Me.motivo2.Name = "motivo2"
         Me.motivo2.TabIndex = 78
@@ -1771,7 +1772,7 @@ Partial Class Form1
         'pBar1
         '
         Me.pBar1.Location = New System.Drawing.Point(1, 610)
-        Me.pBar1.Size = New System.Drawing.Size(480, 20)
+        Me.pBar1.Size = New System.Drawing.Size(418, 20)
         Me.pBar1.Step = 3
         Me.pBar1.Name = "pBar1"
         Me.pBar1.TabIndex = 79
@@ -1780,7 +1781,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1264, 640)
+        Me.ClientSize = New System.Drawing.Size(1100, 640)
         Me.Controls.Add(Me.pBar1)
         Me.Controls.Add(Me.motivo2)
         Me.Controls.Add(Me.picoff)

@@ -159,15 +159,15 @@ Partial Public Class abastece
             ' These checks compare against the literal placeholder "Selecione", so the combos must
             ' show exactly that text until a choice is made. Any other placeholder text passes the
             ' check.
-            If cbveiculos.Text = "Selecione" Then
+            If cbveiculosz.Text = "Selecione" Then
                 MessageBox.Show("Você precisa selecionar um Veículo")
                 Return
             End If
-            If cbposto.Text = "Selecione" Then
+            If cbpostoz.Text = "Selecione" Then
                 MessageBox.Show("Selecione um fornecedor de combustível")
                 Return
             End If
-            If cbcomb.Text = "Selecione" Then
+            If cbcombz.Text = "Selecione" Then
                 MessageBox.Show("Selecione um tipo de combustívbel")
                 Return
             End If

@@ -72,7 +72,7 @@ Partial Public Class abastece
         ' idabastecimentoz.
         tab = banco.Consulta("select max(idabastecimento)  from abastecimento")
         If (tab.Rows.Count <> 0) Then
-            idabastecimento.Text = tab.Rows(0).Item(0).ToString()
+            idabastecimentoz.Text = tab.Rows(0).Item(0).ToString()
 
         End If
         MessageBox.Show("Despesa de Combustível inserido com sucesso")
@@ -104,16 +104,16 @@ Partial Public Class abastece
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
-        ' Delete acts only on tab 0 (fuel) and tab 2 (maintenance); an empty id leaves without
+        ' Delete acts only on tab 1 (fuel) and tab 0 (maintenance); an empty id leaves without
         ' touching the database.
-        If TabControl1.SelectedIndex = 0 Then
-            If idabastecimento.Text = "" Then
+        If TabControl1.SelectedIndex = 1 Then
+            If idabastecimentoz.Text = "" Then
                 Exit Sub
             Else
                 ' A failed delete shows a message instead of raising.
                 Try
 
-                    sqlstring = "delete from abastecimento where idabastecimento= '" & textoSql(idabastecimento.Text) & "'"
+                    sqlstring = "delete from abastecimento where idabastecimento= '" & textoSql(idabastecimentoz.Text) & "'"
                     banco.EXECUTAR_COMANDO(sqlstring)
                     MessageBox.Show("Despesa de Combustível removida!")
                 Catch ex As Exception
@@ -121,7 +121,7 @@ Partial Public Class abastece
                 End Try
             End If
         End If
-        If TabControl1.SelectedIndex = 2 Then
+        If TabControl1.SelectedIndex = 0 Then
             If idmanutencao.Text = "" Then
                 Exit Sub
             Else
@@ -151,24 +151,24 @@ Partial Public Class abastece
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
 
-        ' Clears the entry fields of the current tab only. Tab 1 also resets cbveiculos, which tab
-        ' 0 uses.
-        If TabControl1.SelectedIndex = 0 Then
-            idabastecimento.Text = ""
-            cbveiculos.Text = "Selecione"
-            cbcomb.Text = "Selecione"
-            cbposto.Text = "Selecione"
-            hodometro.Text = ""
-            preco.Text = ""
-            gasto.Text = ""
-            litros.Text = ""
+        ' Clears the entry fields of the current tab only. Every combo goes back to
+        ' Selecione.
+        If TabControl1.SelectedIndex = 1 Then
+            idabastecimentoz.Text = ""
+            cbveiculosz.Text = "Selecione"
+            cbcombz.Text = "Selecione"
+            cbpostoz.Text = "Selecione"
+            hodometroz.Text = ""
+            precoz.Text = ""
+            gastoz.Text = ""
+            litrosz.Text = ""
 
         Else
-            If TabControl1.SelectedIndex = 1 Then
+            If TabControl1.SelectedIndex = 2 Then
                 TextBox7.Text = ""
                 horario.Text = ""
                 local.Text = ""
-                cbveiculos.Text = "Selecione"
+                cbveiculo2.Text = "Selecione"
                 natureza.Text = "Selecione"
                 infracao.Text = ""
                 cbcondutor.Text = "Selecione"
@@ -176,7 +176,7 @@ Partial Public Class abastece
                 multaplaca.Text = ""
 
             Else
-                If TabControl1.SelectedIndex = 2 Then
+                If TabControl1.SelectedIndex = 0 Then
                     Me.idmanutencao.Text = ""
                     entrada.Value = Date.Now
                     saida.Value = Date.Now
@@ -195,23 +195,23 @@ Partial Public Class abastece
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
 
-        ' Clearing the id before reloading makes the reload start from an empty record. Tab 0
-        ' reloads through abastece_Load, and tabs 1 and 2 through
+        ' Clearing the id before reloading makes the reload start from an empty record. Tab 1
+        ' reloads through abastece_Load, and tabs 2 and 0 through
         ' TabControl1_SelectedIndexChanged.
         panelmulta.Visible = False
 
-        If TabControl1.SelectedIndex = 0 Then
+        If TabControl1.SelectedIndex = 1 Then
             idabastecimento.Text = ""
 
             abastece_Load(sender, e)
 
         Else
-            If TabControl1.SelectedIndex = 1 Then
+            If TabControl1.SelectedIndex = 2 Then
                 TextBox7.Text = ""
                 TabControl1_SelectedIndexChanged(Nothing, Nothing)
 
             Else
-                If TabControl1.SelectedIndex = 2 Then
+                If TabControl1.SelectedIndex = 0 Then
                     idmanutencao.Text = ""
                     Me.TabControl1_SelectedIndexChanged(sender, e)
 

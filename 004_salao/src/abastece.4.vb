@@ -31,10 +31,10 @@ Partial Public Class abastece
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
-        ' The tab order decides which search opens: 2 is fuel, 1 is fines, 0 is maintenance.
-        If TabControl1.SelectedIndex = 2 Then
+        ' The tab order decides which search opens: 1 is fuel, 2 is fines, 0 is maintenance.
+        If TabControl1.SelectedIndex = 1 Then
             pesquisacombustivel.Show()
-        ElseIf TabControl1.SelectedIndex = 1 Then
+        ElseIf TabControl1.SelectedIndex = 2 Then
             pesquisamultas.Show()
         ElseIf TabControl1.SelectedIndex = 0 Then
             pesquisamanutencao.Show()

@@ -165,7 +165,7 @@ Public Class admorcamento
         End If
     End Sub
 
-    Private Sub admorcamento_Load(sender As Object, e As EventArgs)
+    Private Sub admorcamento_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         finalizado = "N"
         aprovado = "S"
 

@@ -289,7 +289,7 @@ Partial Public Class agenda
                 var = banco.Consulta("Select financeiro from usuario where id = '" & Form1.idlog & "'")
                 Dim pefil As Integer = var.Rows(0).Item(0)
                 If pefil = 1 Then
-                    imprimir.Show()
+                    imprimircupom.Show()
                 Else
                     MessageBox.Show("Esta funcionalidade precisa ter liberação para acesso ao Financeiro", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If

@@ -202,6 +202,7 @@ Public Class avaliacao
 
 
             gradeavalia.DataSource = varfinal
+            colunasimagem(gradeavalia)
 
             gradeavalia.Columns(0).Visible = False
             gradeavalia.Columns(5).Visible = False

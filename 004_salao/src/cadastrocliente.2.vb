@@ -82,7 +82,8 @@ Partial Public Class cadastrocliente
             txtestado.Text = VAR.Rows(0)(15).ToString
             txtcidade.Text = VAR.Rows(0)(8).ToString
 
-            calendario.Text = VAR.Rows(0)(9).ToString
+            ' Set as a date, today when empty as the Text setter does: Mono's picker takes as Text only dd/MM/yyyy.
+            calendario.Value = If(VAR.Rows(0)(9).ToString = "", Now, CDate(VAR.Rows(0)(9).ToString))
             txtrg.Text = VAR.Rows(0)(10).ToString
             txtcpf.Text = VAR.Rows(0)(11).ToString
             txtobservacoes.Text = VAR.Rows(0)(12).ToString
@@ -178,7 +179,8 @@ Partial Public Class cadastrocliente
             txtcidade.Text = VAR.Rows(0)(8).ToString
 
 
-            calendario.Text = VAR.Rows(0)(9).ToString
+            ' Set as a date, today when empty as the Text setter does: Mono's picker takes as Text only dd/MM/yyyy.
+            calendario.Value = If(VAR.Rows(0)(9).ToString = "", Now, CDate(VAR.Rows(0)(9).ToString))
             txtrg.Text = VAR.Rows(0)(10).ToString
             txtcpf.Text = VAR.Rows(0)(11).ToString
             txtobservacoes.Text = VAR.Rows(0)(12).ToString
@@ -482,7 +484,8 @@ Partial Public Class cadastrocliente
                 cadastro.excluir()
                 Form1.carregavarcliente()
                 Call MessageBox.Show("Cliente removido com sucesso")
-                util.Limpar_tela(TabControl1.TabPages(0))
+                ' Passed by value: Limpar_tela takes it ByRef, and writing the page back into TabPages(0) fails under Mono.
+                util.Limpar_tela((TabControl1.TabPages(0)))
                 cadastrocliente_Load(Nothing, Nothing)
 
 
@@ -539,7 +542,8 @@ Partial Public Class cadastrocliente
         'apaga foto
         WebBrowser1.Navigate("about:<html><body scroll='no' leftmargin='0' topmargin='0'><img src='http://www.imagens.example/sistema/imgclientes/erroimagem.jpg' width='265' height='220' align='top'></img></body></html>")
         WebBrowser2.Navigate("about:<html><body scroll='no' leftmargin='0' topmargin='0'><img src='http://www.imagens.example/sistema/imgclientes/erroimagem.jpg' width='265' height='220' align='top'></img></body></html>")
-        util.Limpar_tela(TabControl1.TabPages(0))
+        ' Passed by value: Limpar_tela takes it ByRef, and writing the page back into TabPages(0) fails under Mono.
+        util.Limpar_tela((TabControl1.TabPages(0)))
         ' Clearing txtid makes the next save an insert.
         novo = True
         txtnome.Focus()

@@ -193,6 +193,8 @@ Partial Public Class cadastrocliente
             ' Sorting by id descending puts the highest id in row 0; with no clients at all,
             ' valorconsulta keeps whatever value it already had.
             dt = clsban.Consulta("select * from clientes order by id desc")
+            ' mostrar_dados reads the client from VAR.
+            VAR = dt
 
             If dt.Rows.Count <> 0 Then
                 valorconsulta = CInt(dt.Rows(0).Item(0).ToString)
@@ -204,6 +206,9 @@ Partial Public Class cadastrocliente
             txtnome.Focus()
         Else
             dt = clsban.Consulta("select * from clientes where id= '" & status & "' order by id ")
+            ' mostrar_dados2 reads the client from VAR and linhastreta.
+            VAR = dt
+            linhastreta = dt.Select()
 
 
             ' An id with no matching row clears the screen rather than showing the previous

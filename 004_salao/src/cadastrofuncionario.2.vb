@@ -174,12 +174,12 @@ Partial Public Class cadastrofuncionario
         If avatar <> "" Then
             boneco.Visible = True
             gridbonecos.Visible = False
-            boneco.Image = New Bitmap(New MemoryStream(New System.Net.WebClient().DownloadData("http://icones.example/sistema/icones/" & avatar)))
+            boneco.Image = New Bitmap(New MemoryStream(New System.Net.WebClient().DownloadData("http://" & userftp & "/sistema/icones/" & avatar)))
             gravaavatar.Enabled = False
         Else
             boneco.Visible = True
             gridbonecos.Visible = False
-            boneco.Image = New Bitmap(New MemoryStream(New System.Net.WebClient().DownloadData("http://icones.example/sistema/icones/semimagem.png")))
+            boneco.Image = New Bitmap(New MemoryStream(New System.Net.WebClient().DownloadData("http://" & userftp & "/sistema/icones/semimagem.png")))
 
         End If
         util.Mudanca(Me)

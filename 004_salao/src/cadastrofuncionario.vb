@@ -54,7 +54,7 @@ Partial Public Class cadastrofuncionario
         gridbonecos.Columns.Add(imagem)
 
         For K As Integer = 0 To dt.Rows.Count - 1
-            url = "http://icones.example/sistema/icones/" & dt.Rows(K)(1)
+            url = "http://" & userftp & "/sistema/icones/" & dt.Rows(K)(1)
             gridbonecos.Rows(K).Height = 100
             gridbonecos.Columns(2).Width = 238
             ' Each image is downloaded synchronously. If any download fails, the exception skips
@@ -446,13 +446,13 @@ Partial Public Class cadastrofuncionario
             boneco.Visible = True
             gridbonecos.Visible = False
             Dim wc = New WebClient()
-            Dim Im = wc.DownloadData("http://icones.example/sistema/icones/" & avatar)
+            Dim Im = wc.DownloadData("http://" & userftp & "/sistema/icones/" & avatar)
             Dim Stm = New MemoryStream(Im)
             boneco.Image = New Bitmap(Stm)
             gravaavatar.Enabled = False
         Else
             Dim wc = New WebClient()
-            Dim Im = wc.DownloadData("http://icones.example/sistema/icones/semimagem.png")
+            Dim Im = wc.DownloadData("http://" & userftp & "/sistema/icones/semimagem.png")
             Dim Stm = New MemoryStream(Im)
             boneco.Image = New Bitmap(Stm)
             boneco.Visible = True

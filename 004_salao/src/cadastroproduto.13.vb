@@ -258,10 +258,11 @@ Partial Public Class cadastroproduto
             dgdestoqueentrada.Columns.Item(3).HeaderText = "Embalagem"
             dgdestoqueentrada.Columns.Item(4).HeaderText = "Qtd"
             dgdestoqueentrada.Columns.Item(5).HeaderText = "Preço"
-            dgdestoqueentrada.Columns.Item(8).HeaderText = "eço"
+            ' Mono makes no grid column for the byte[] imagem, so column 8 may be missing.
+            If dgdestoqueentrada.Columns.Count > 8 Then dgdestoqueentrada.Columns.Item(8).HeaderText = "eço"
             dgdestoqueentrada.Columns.Item(1).Visible = False
             dgdestoqueentrada.Columns.Item(7).Visible = False
-            dgdestoqueentrada.Columns.Item(8).Visible = False
+            If dgdestoqueentrada.Columns.Count > 8 Then dgdestoqueentrada.Columns.Item(8).Visible = False
             dgdestoqueentrada.Columns.Item(0).Width = 70
             dgdestoqueentrada.Columns.Item(2).Width = 200
             dgdestoqueentrada.Columns.Item(3).Width = 70

@@ -126,7 +126,7 @@ Partial Public Class consultaos
     ''' </summary>
     Private Sub PictureBox3_Click(sender As System.Object, e As System.EventArgs) Handles btfaturar.Click
 
-        If combocentro.Text = "Selecione" Then
+        If UCase(combocentro.Text) = "SELECIONE" Then
             MessageBox.Show("Selecione um Centro de Custo")
         ElseIf txtlote.Text = "" Then
 
@@ -387,5 +387,95 @@ Partial Public Class consultaos
             dtini.Enabled = False
             dtfin.Enabled = False
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Consultar: lists the orders of the period ticked in ckgeral, filtered by company, professional,
+    ''' state, city, operator and the received / not received / cancelled choice.
+    ''' </summary>
+    Public Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Dim filtro As String = ""
+        Dim p As New List(Of MySqlParameter)
+        If cbempresa.Text <> "Todos" And cbempresa.Text <> "" Then
+            filtro &= " and agenda.produto=@empresa"
+            p.Add(New MySqlParameter("@empresa", cbempresa.Text))
+        End If
+        If comboboxpro.Text <> "Todos" And comboboxpro.Text <> "" Then
+            filtro &= " and profissional.nome=@profissional"
+            p.Add(New MySqlParameter("@profissional", comboboxpro.Text))
+        End If
+        If cestado.Text <> "Todos" And cestado.Text <> "" Then
+            filtro &= " and clientes.estado=@estado"
+            p.Add(New MySqlParameter("@estado", cestado.Text))
+            If ccidade.Text <> "Todos" And ccidade.Text <> "" Then
+                filtro &= " and clientes.cidade=@cidade"
+                p.Add(New MySqlParameter("@cidade", ccidade.Text))
+            End If
+        End If
+        If cboperadoras.Enabled And cboperadoras.Text <> "Todos" And cboperadoras.Text <> "" Then
+            filtro &= " and agenda.operadora=@operadora"
+            p.Add(New MySqlParameter("@operadora", cboperadoras.Text))
+        End If
+        listar_os(filtro, ckgeral.Checked, dtini, dtfin, p)
+    End Sub
+
+    ''' <summary>
+    ''' OK beside the OS number: the orders whose number holds the typed text, in the dates of ckos.
+    ''' </summary>
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        Dim p As New List(Of MySqlParameter)
+        p.Add(New MySqlParameter("@numos", "%" & TextBox1.Text.Trim & "%"))
+        listar_os(" and ordemservico.numos like @numos", ckos.Checked, dataini, datafin, p)
+    End Sub
+
+    ''' <summary>
+    ''' OK beside the client: the orders of the clients whose name holds the typed text, in the
+    ''' dates of ckcliente.
+    ''' </summary>
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+        Dim p As New List(Of MySqlParameter)
+        p.Add(New MySqlParameter("@cliente", "%" & TextBox2.Text.Trim & "%"))
+        listar_os(" and agenda.nome like @cliente", ckcliente.Checked, datainicial, datafinal, p)
+    End Sub
+
+    ''' <summary>
+    ''' Fills gradeos with one row per order, in the column order that esconde, colorir,
+    ''' mostrar_total and the double-click read by position: 0-26 ordemservico, 27 OS, 28 Empresa,
+    ''' 29 Data1, 30 Profissional, 31 client, 32 Valor, 41 barra, 42 finalizado, 43 recebido, 44
+    ''' billing received, 45 relacao_caixa, 46 the Enc. check box, 50 Valor_Unitario, 51 desconto,
+    ''' 53 sessao and 54 tp; the logo of the report comes last.
+    ''' </summary>
+    Private Sub listar_os(ByVal filtro As String, ByVal usadatas As Boolean, ByVal ini As DateTimePicker, ByVal fim As DateTimePicker, ByVal p As List(Of MySqlParameter))
+        If usadatas Then
+            filtro &= " and ordemservico.data between @ini and @fim"
+            p.Add(New MySqlParameter("@ini", ini.Value.Date))
+            p.Add(New MySqlParameter("@fim", fim.Value.Date))
+        End If
+        If rbcanceladas.Checked Then
+            filtro &= " and logevento.cancelado='True'"
+        Else
+            filtro &= " and agenda.idagenda is not null and ifnull(logevento.cancelado,'False')<>'True'"
+            If rbnaorecebidas.Checked Then filtro &= " and ordemservico.recebido='False'"
+            If rbrecebidas.Checked Then filtro &= " and ordemservico.recebido='True'"
+        End If
+        Dim sql As String = "select ordemservico.idordemservico,ordemservico.idagenda,ordemservico.horachegada,ordemservico.horasaida,ordemservico.mg,ordemservico.pe,ordemservico.ce,ordemservico.vtr,ordemservico.dp,ordemservico.avarias,ordemservico.dex,ordemservico.pcuti,ordemservico.revele,ordemservico.revhid,ordemservico.lubfec,ordemservico.instom,ordemservico.limpca,ordemservico.limpgo,ordemservico.cac,ordemservico.trocvd,ordemservico.fixob,ordemservico.troclamp,ordemservico.remove,ordemservico.numos,ordemservico.recebido,ordemservico.data,ordemservico.usuario," &
+            "concat(ordemservico.numos,'/',ordemservico.barra) as OS,agenda.produto as Empresa,agenda.data1 as Data,profissional.nome as Profissional,agenda.nome,itens_pedidos.subtotal as Valor,produtos.nome,agenda.operadora as Operadora,ordemservico.senha,ordemservico.outros,clientes.cidade,clientes.estado,ordemservico.equipamento,ordemservico.marcamodelo,ordemservico.barra," &
+            "ifnull(itens_pedidos.finalizado,'N') as finalizado,ifnull(ordemservico.recebido,'False') as recebido,ifnull(faturamento.recebido,'N') as Faturamento,agenda.relacao_caixa,logevento.canceladopor as Cancelado_por,logevento.nomemanipulador as Manipulador,itens_pedidos.subtotal as Subtotal,itens_pedidos.subtotal as Valor_Unitario,ifnull(caixa.desconto,0) as desconto,caixa.subtotal as Subtotal_caixa,ifnull(caixa.sessao,'False') as sessao,ifnull(caixa.tp,'') as tp,logevento.datamodifica as Data_cancelamento,faturamentoos.lote as Lote,faturamento.numnf as NF,(select imagem from logo limit 1) as imagem" &
+            " from ordemservico left join agenda on ordemservico.idagenda=agenda.idagenda left join clientes on agenda.idcliente=clientes.id left join profissional on agenda.idfuncionario=profissional.idfuncionario left join itens_pedidos on itens_pedidos.idagenda=agenda.idagenda left join produtos on itens_pedidos.idproduto=produtos.idproduto" &
+            " left join caixa on caixa.relacao_agenda=agenda.relacao_caixa left join logevento on logevento.idagendamento=ordemservico.idagenda left join faturamentoos on faturamentoos.idagenda=ordemservico.idagenda left join faturamento on faturamento.idfaturamento=faturamentoos.idfaturamento" &
+            " where 1=1" & filtro & " group by ordemservico.idordemservico order by agenda.relacao_caixa, ordemservico.idordemservico"
+        var = MySqlHelper.ExecuteDataset(banco.conexao, sql, p.ToArray()).Tables(0)
+        gradeos.DataSource = Nothing
+        gradeos.Columns.Clear()
+        gradeos.DataSource = var
+        chk.Name = "Checkbox"
+        chk.HeaderText = "Enc."
+        gradeos.Columns.Insert(46, chk)
+        ' The report's logo (imagem, last) is not a grid column to show.
+        If gradeos.Columns.Contains("imagem") Then gradeos.Columns("imagem").Visible = False
+        esconde()
+        array()
+        mostrar_total(var)
+        Button4.Visible = rbnaorecebidas.Checked
     End Sub
 End Class

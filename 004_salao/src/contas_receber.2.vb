@@ -81,6 +81,7 @@ Partial Public Class contas_receber
             ' each rebind. They are appended after the bound columns.
             gridcontas.Columns.Clear()
             gridcontas.DataSource = var
+            colunasimagem(gridcontas)
             Dim Checkbox As New DataGridViewCheckBoxColumn()
             Checkbox.HeaderText = "Status"
             ' Binds the checkbox to the table's pag column, so ticking it edits that row's value.

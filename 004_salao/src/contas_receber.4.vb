@@ -113,6 +113,7 @@ Partial Public Class contas_receber
 
 
                             clscaixa.M_data = dataum
+                            clscaixa.M_dtrecebimento = dataum
                             clscaixa.M_cartao = cbocartao.Text
                             clscaixa.M_operadora = ""
                             clscaixa.M_chaveprimaria = chaveprima
@@ -181,6 +182,7 @@ Partial Public Class contas_receber
                             End If
 
                             clscaixa.M_data = datadois
+                            clscaixa.M_dtrecebimento = datadois
                             clscaixa.M_cartao = cbocartao.Text
                             clscaixa.M_operadora = ""
                             clscaixa.M_chaveprimaria = chaveparcela
@@ -236,7 +238,9 @@ Partial Public Class contas_receber
                 clscaixa.M_data = CDate(data.Text)
                 clscaixa.M_cartao = cbocartao.Text
                 clscaixa.M_operadora = ""
-                clscaixa.Incluir()
+                clscaixa.M_dtrecebimento = clscaixa.M_data
+                clscaixa.M_centrodecusto = cbcentrodereceita.Text
+                clscaixa.Incluirreceita()
 
                 var.Clear()
                 var = clsban.Consulta("select MAX(idcontas) from contas_receber")
@@ -250,7 +254,13 @@ Partial Public Class contas_receber
                 idrecorrente = var.Rows(0).Item(0).ToString
                 clscaixa.M_idrecorrente = idrecorrente
 
-                clscaixa.atualizarcontaspag()
+                ' Links the receivable (not a bill of contaspag) to its recurring record.
+                Dim chavecmd As New MySqlCommand("update contas_receber set chave = @chave where idcontas = @id", New MySqlConnection(conexao))
+                chavecmd.Parameters.AddWithValue("@chave", idrecorrente)
+                chavecmd.Parameters.AddWithValue("@id", idcontas)
+                chavecmd.Connection.Open()
+                chavecmd.ExecuteNonQuery()
+                chavecmd.Connection.Close()
 
                 MessageBox.Show("Receita recorrente incluída com sucesso", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Call contas_receber_Load(sender, e)
@@ -341,7 +351,7 @@ Partial Public Class contas_receber
                 Dim parcelas As Double
                 parcelas = CDbl(Trim(txtvalor.Text)) / CDbl(Trim(txtvezesparcelado.Text))
                 txtvalorparcela.Text = parcelas.ToString
-                txtvalorparcela.Text = System.Math.Round(txtvalorparcela.Text, 2)
+                txtvalorparcela.Text = System.Math.Round(CDbl(txtvalorparcela.Text), 2)
                 Return txtvalorparcela.Text
 
             End If
@@ -539,6 +549,112 @@ Partial Public Class contas_receber
     Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton3.CheckedChanged
         If RadioButton3.Checked = True Then
             termo = "data"
+        End If
+    End Sub
+    ''' <summary>
+    ''' Pesquisar: lists the receivables of the period by the date column in termo, like Load. With
+    ''' chkpes ticked, a form of payment or a centre other than SELECIONE filters the list too.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim sql As String = "select * from contas_receber where " & termo & " between @ini and @fim"
+        If chkpes.Checked = True And cbopes.Text <> "SELECIONE" Then sql &= " and pagamento = @pag"
+        If chkpes.Checked = True And cbcentro.Text <> "SELECIONE" Then sql &= " and centrodecusto = @centro"
+        Dim da As New MySqlDataAdapter(sql & " order by " & termo, conexao)
+        da.SelectCommand.Parameters.AddWithValue("@ini", Format(dataini.Value, "yyyyMMdd"))
+        da.SelectCommand.Parameters.AddWithValue("@fim", Format(Datafim.Value, "yyyyMMdd"))
+        da.SelectCommand.Parameters.AddWithValue("@pag", cbopes.Text)
+        da.SelectCommand.Parameters.AddWithValue("@centro", cbcentro.Text)
+        var = New DataTable
+        da.Fill(var)
+        Dim imagem As New DataColumn("imagem", GetType(Byte()))
+        If Form1.tablogo.Rows.Count > 0 Then
+            imagem.DefaultValue = Form1.tablogo.Rows(0).Item(0)
+        Else
+            imagem.DefaultValue = New Byte() {}
+        End If
+        var.Columns.Add(imagem)
+
+        ' The same columns and indices as Load.
+        gridcontas.Columns.Clear()
+        gridcontas.DataSource = var
+        colunasimagem(gridcontas)
+        Dim Checkbox As New DataGridViewCheckBoxColumn()
+        Checkbox.HeaderText = "Status"
+        Checkbox.DataPropertyName = "pag"
+        Checkbox.Name = "status"
+        gridcontas.Columns.Add(Checkbox)
+        gridcontas.Columns.Add("info", "Info")
+        Dim destino As New DataGridViewComboBoxColumn
+        destino.Width = 50
+        destino.HeaderText = "Destino"
+        destino.Name = "destino"
+        destino.Items.AddRange("BRADESCO", "ITAU", "EMPRESA")
+        destino.DisplayStyleForCurrentCellOnly = True
+        gridcontas.Columns.Add(destino)
+        For Each c As DataGridViewColumn In gridcontas.Columns
+            c.Visible = Not {0, 5, 6, 7, 8, 10, 11, 12, 15, 16, 17, 18, 20, 21, 22, 23, 26}.Contains(c.Index)
+        Next
+        gridcontas.Columns.Item(1).HeaderText = "Receita"
+        gridcontas.Columns.Item(2).HeaderText = "Forma de Pagamento"
+        gridcontas.Columns.Item(3).HeaderText = "Valor"
+        gridcontas.Columns.Item(4).HeaderText = "Data Lanç"
+        gridcontas.Columns.Item(9).HeaderText = "Operadora"
+        gridcontas.Columns.Item(13).HeaderText = "Centro de Receita"
+        gridcontas.Columns.Item(14).HeaderText = "Dt Fat."
+        gridcontas.Columns.Item(19).HeaderText = "Dt Rec."
+        mostrar_total()
+        funcao_cor()
+        array()
+        gridcontas.ClearSelection()
+    End Sub
+
+    ''' <summary>
+    ''' Saves one receivable, due on the date picked, as Contas.finalizar saves one bill.
+    ''' </summary>
+    Private Sub finalizar()
+        clscaixa.M_nomeconta = txtconta.Text
+        clscaixa.M_pagamento = cbopag.Text
+        clscaixa.M_valor = Replace(txtvalor.Text, ",", ".")
+        If cbocartao.Text = "SELECIONE" Then cbocartao.Text = ""
+        clscaixa.M_data = CDate(data.Text)
+        clscaixa.M_dtrecebimento = CDate(data.Text)
+        clscaixa.M_cartao = cbocartao.Text
+        clscaixa.M_centrodecusto = cbcentrodereceita.Text
+        clscaixa.Incluirreceita()
+    End Sub
+
+    ''' <summary>
+    ''' Status (24) receives or un-receives the row: pago and its credit in fluxo_caixa, as
+    ''' Contas does for a bill. Dt Fat. (14) and Dt Rec. (19) open the calendar for Button5.
+    ''' </summary>
+    Private Sub gridcontas_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridcontas.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim linhagrid As DataGridViewRow = gridcontas.Rows(e.RowIndex)
+        If e.ColumnIndex = 24 Then
+            clscaixa.M_idorigem = CInt(linhagrid.Cells(0).Value)
+            If CBool(linhagrid.Cells(12).Value.ToString) = False Then
+                clscaixa.M_data = CDate(linhagrid.Cells(19).Value.ToString)
+                clscaixa.M_descricao = CStr(linhagrid.Cells(1).Value.ToString)
+                clscaixa.M_valor = Replace(linhagrid.Cells(3).Value.ToString, ",", ".")
+                clscaixa.M_centrodecusto = linhagrid.Cells(13).Value.ToString
+                clscaixa.M_origem = "contasreceber"
+                clscaixa.incluifluxocredito()
+                sqlstring = "update contas_receber set pago='True' where idcontas='" & clscaixa.M_idorigem & "'"
+            Else
+                clscaixa.excluirfluxocredito()
+                sqlstring = "update contas_receber set pago='False' where idcontas='" & clscaixa.M_idorigem & "'"
+            End If
+            clsban.EXECUTAR_COMANDO(sqlstring)
+            Button1_Click(sender, e)
+        ElseIf e.ColumnIndex = 14 Or e.ColumnIndex = 19 Then
+            If CBool(linhagrid.Cells(12).Value.ToString) = True Then
+                MessageBox.Show("VOCÊ NÃO PODE MUDAR A DATA DE UMA RECEITA COM STATUS RECEBIDO")
+                Exit Sub
+            End If
+            calenda.SetDate(CDate(linhagrid.Cells(e.ColumnIndex).Value.ToString))
+            origemcalenda = If(e.ColumnIndex = 14, "dtfaturameno", "dtreceber")
+            linha = e.RowIndex
+            Panel15.Visible = True
         End If
     End Sub
 End Class

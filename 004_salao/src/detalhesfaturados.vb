@@ -49,6 +49,7 @@ Public Class detalhesfaturados
         ' imagem column once it is added here. Every row gets the logo bytes, or an empty array
         ' when there is no logo.
         var.Columns.Add(ar_img)
+        colunasimagem(gradeos)
 
         ' Users cannot add rows, so this counts only the orders in the batch.
         qtd.Text = gradeos.Rows.Count 'conta linhas

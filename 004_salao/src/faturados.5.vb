@@ -199,7 +199,7 @@ Partial Public Class faturados
         Dim totdesp As Decimal
 
         Dim result As Single
-        For x = 0 To gradeos.Rows.Count - 1 Step 1
+        For x As Integer = 0 To gradeos.Rows.Count - 1 Step 1
 
             Dim view As Decimal = gradeos.Item(6, x).Value
             If IsDBNull(view) Then

@@ -4,7 +4,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class faturados
     Inherits System.Windows.Forms.Form
 
-    Private Sub faturados(var As Object)
+    Private Sub g(var As Object)
         qtd.Text = ""
         Dim col As Object
         Dim row As Integer = 0
@@ -25,6 +25,7 @@ Partial Public Class faturados
         var.Columns.Add(col)
 
         gradeos.DataSource = var
+        colunasimagem(gradeos)
         chk.HeaderText = "Recebido"
         chk.DataPropertyName = "rec"
         chk.Name = "Checkbox"
@@ -95,6 +96,7 @@ Partial Public Class faturados
         var.Columns.Add(col)
 
         gradeos.DataSource = var
+        colunasimagem(gradeos)
         chk.HeaderText = "Recebido"
         chk.DataPropertyName = "rec"
         chk.Name = "Checrec"

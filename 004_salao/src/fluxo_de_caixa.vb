@@ -33,10 +33,22 @@ Public Class fluxo_de_caixa
         dataini.Value = datainicial1
         Datafim.Value = datafinal1
 
-        ' This query is replaced by Button1_Click at the end of Load, which searches again with
-        ' yyyyMMdd-formatted dates.
-        var = banco.Consulta("select * from fluxo_caixa where data BETWEEN  '" & dataini.Value & "' and  '" & Datafim.Value & "'")
+        ' This query is replaced by Button1_Click at the end of Load, which searches again.
+        var = banco.Consulta("select * from fluxo_caixa where data BETWEEN  '" & Format(dataini.Value, "yyyyMMdd") & "' and  '" & Format(Datafim.Value, "yyyyMMdd") & "'")
+        ' array() below reads imagem, so Load adds it as Button1_Click does.
+        With ima
+            .dataType = Type.GetType("System.Byte[]")
+            .AllowDBNull = True
+            .ColumnName = "imagem"
+            If Form1.tablogo.Rows.Count > 0 Then
+                .DefaultValue = Form1.tablogo.Rows(0).Item(0)
+            Else
+                .DefaultValue = New Byte() {}
+            End If
+            var.Columns.Add(ima)
+        End With
         gridfluxo.DataSource = var
+        colunasimagem(gridfluxo)
         Dim ano
         Dim mes
         Dim meses
@@ -218,6 +230,7 @@ Public Class fluxo_de_caixa
         End With
 
         gridfluxo.DataSource = var
+        colunasimagem(gridfluxo)
         ' Indexes follow the column order of fluxo_caixa plus the appended imagem column at 11.
         ' Reordering the table shifts them.
         gridfluxo.Columns(0).Visible = False

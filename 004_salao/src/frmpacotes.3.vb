@@ -356,7 +356,7 @@ Partial Public Class frmpacotes
 
         Return horario_disponivel
     End Function
-    Private Sub PrintDocument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+    Private Sub PrintDocument_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument.PrintPage
         If diasemana = 2 Then
             diaescrito = "segunda"
         ElseIf diasemana = 3 Then

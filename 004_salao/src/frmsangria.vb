@@ -113,7 +113,7 @@ Public Class frmsangria
     ''' </summary>
     Public Sub mostrar_total_despesa()
         Dim i As Decimal
-        For x = 0 To var.Rows.Count - 1
+        For x As Integer = 0 To var.Rows.Count - 1
 
             If Not (IsDBNull(var.Rows(x))) Then
                 var.Rows(x)(0) = var.Rows(x)(0)
@@ -130,7 +130,7 @@ Public Class frmsangria
     Public Sub mostrar_total_dinheiro()
         Dim i As Decimal
 
-        For x = 0 To var.Rows.Count - 1
+        For x As Integer = 0 To var.Rows.Count - 1
 
             If Not (IsDBNull(var.Rows(x))) Then
                 var.Rows(x)(0) = var.Rows(x)(0)
@@ -159,7 +159,7 @@ Public Class frmsangria
     Public Sub mostrar_total_sangria()
         Dim i As Decimal
 
-        For x = 0 To var.Rows.Count - 1
+        For x As Integer = 0 To var.Rows.Count - 1
             If Not (IsDBNull(var.Rows(x))) Then
                 var.Rows(x)(0) = var.Rows(x)(0)
             Else
@@ -172,7 +172,7 @@ Public Class frmsangria
     End Sub
     Public Sub mostrar_total_fidelidade()
         Dim i As Decimal
-        For x = 0 To var.Rows.Count - 1
+        For x As Integer = 0 To var.Rows.Count - 1
 
             If Not (IsDBNull(var.Rows(x))) Then
                 var.Rows(x)(0) = var.Rows(x)(0)
@@ -187,7 +187,7 @@ Public Class frmsangria
     End Sub
     Public Sub mostrar_total_giftcard()
         Dim i As Decimal
-        For x = 0 To var.Rows.Count - 1
+        For x As Integer = 0 To var.Rows.Count - 1
 
             If Not (IsDBNull(var.Rows(x))) Then
                 var.Rows(x)(0) = var.Rows(x)(0)
@@ -202,7 +202,7 @@ Public Class frmsangria
     End Sub
     Public Sub mostrar_total_caixinha()
         Dim i As Decimal
-        For x = 0 To var.Rows.Count - 1
+        For x As Integer = 0 To var.Rows.Count - 1
 
             If Not (IsDBNull(var.Rows(x))) Then
                 var.Rows(x)(0) = var.Rows(x)(0)
@@ -217,7 +217,7 @@ Public Class frmsangria
     End Sub
     Public Sub mostrar_total_cheque()
         Dim i As Decimal
-        For x = 0 To var.Rows.Count - 1
+        For x As Integer = 0 To var.Rows.Count - 1
 
             If Not (IsDBNull(var.Rows(x))) Then
                 var.Rows(x)(0) = var.Rows(x)(0)

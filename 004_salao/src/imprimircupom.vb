@@ -143,6 +143,31 @@ Public Class imprimircupom
     End Sub
 
     Private Sub imprimircupom_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Opened from the 2ª VIA RECIBO menu with no receipt set: the receipt code (COD on the slip)
+        ' is asked for, the last one offered, and its num_cnf and itens_cnf rows are loaded.
+        If codigo = Nothing Then
+            Dim ultimo As DataTable = banco.Consulta("select max(cod_num_cnf) from num_cnf")
+            codigo = InputBox("Código do recibo", Me.Text, If(ultimo.Rows.Count = 0, "", ultimo.Rows(0).Item(0).ToString)).Trim
+        End If
+        Dim cabecalho As New DataTable
+        Using con As New MySqlConnection(conexao)
+            Dim adaptador As New MySqlDataAdapter("select data_cnf, hora_cnf, atendente, nomecliente from num_cnf where cod_num_cnf = @codigo", con)
+            adaptador.SelectCommand.Parameters.AddWithValue("@codigo", Val(codigo))
+            adaptador.Fill(cabecalho)
+            adaptador = New MySqlDataAdapter("select * from itens_cnf where codigo_cnf = @codigo", con)
+            adaptador.SelectCommand.Parameters.AddWithValue("@codigo", codigo)
+            dados.Clear()
+            adaptador.Fill(dados)
+        End Using
+        If cabecalho.Rows.Count = 0 Or dados.Rows.Count = 0 Then
+            MessageBox.Show("Recibo não encontrado", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            codigo = ""
+            Me.Close()
+            Exit Sub
+        End If
+        datagravacao = CDate(cabecalho.Rows(0).Item(0)).ToShortDateString
+        horagravacao = cabecalho.Rows(0).Item(1).ToString
+        manipulador = cabecalho.Rows(0).Item(2).ToString
+        nomecliente = cabecalho.Rows(0).Item(3).ToString
     End Sub
 End Class

@@ -110,8 +110,8 @@ Partial Public Class itensagendados
 
             dtpacote.Clear()
             For index As Integer = 0 To dgdgrade2.Rows.Count - 1
-                ajudante = dgdgrade2.Rows(index).Cells.Item(33).Value
-                comi = dgdgrade2.Rows(index).Cells.Item(34).Value
+                ajudante = dgdgrade2.Rows(index).Cells.Item(36).Value
+                comi = dgdgrade2.Rows(index).Cells.Item(37).Value
                 idproduto = dgdgrade2.Rows(index).Cells.Item(4).Value
                 var.Clear()
                 dtpacote = banco.Consulta("Select * from produtos where idproduto = '" & idproduto & "' and pacote = 'TRUE' ")

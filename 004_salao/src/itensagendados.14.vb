@@ -29,12 +29,12 @@ Partial Public Class itensagendados
         existe_pacote.Clear()
 
         ' Any failed rule shows a message and exits before anything is written, so every row must
-        ' pass before the sale is recorded. Column 33 is the helper, 34 the commission and 4 the
+        ' pass before the sale is recorded. Column 36 is the helper, 37 the commission and 4 the
         ' product id.
         For i = 0 To dgdgrade2.Rows.Count - 1
 
-            ajudante = dgdgrade2.Rows(i).Cells(33).Value
-            comi = dgdgrade2.Rows(i).Cells(34).Value
+            ajudante = dgdgrade2.Rows(i).Cells(36).Value
+            comi = dgdgrade2.Rows(i).Cells(37).Value
 
             pegar_codigo = dgdgrade2.Rows(i).Cells(4).Value
 
@@ -479,6 +479,146 @@ Partial Public Class itensagendados
             Else
                 lblsub2.Text = txtqtd.Text * lblpreco.Text
             End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' btnfinaliza: FINALIZA OS, or FECHA PEDIDO in the PDV. The handler keeps the button's first
+    ''' name, under which selecionadata calls it back once the closing date is chosen. Each payment
+    ''' method gets one caixa row under a new relacao_agenda, as in the gift card handlers; then the
+    ''' items are written as finished and the receipt is printed. Change left in cash opens the
+    ''' caixinha choices instead of closing the form.
+    ''' </summary>
+    Public Sub Button1_Click(sender As Object, e As EventArgs) Handles btnfinaliza.Click
+        If itensagendadosaberto = False Then
+            MessageBox.Show("Você deve abrir o Caixa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Caixa.Show()
+            Exit Sub
+        End If
+        If dgdgrade2.Rows.Count = 0 Then Exit Sub
+        If ckbox1.Checked = False And ckbox2.Checked = False And ckbox3.Checked = False And fidelidade.Checked = False And ckcortesia.Checked = False And faturado.Checked = False Then
+            MessageBox.Show("VOCÊ DEVE SELECIONAR UMA FORMA DE PAGAMENTO")
+            Exit Sub
+        End If
+        ' An appointment of another day first asks which date the closing takes.
+        If from <> "pdv" And entrouumavez = True And CDate(dgdgrade2.Item(1, 0).Value).Date <> Date.Today Then
+            selecionadata.Show()
+            Exit Sub
+        End If
+        entrouumavez = True
+        Dim dt As DataTable = Consulta("select finalagenda from usuario where id = @id", New MySqlParameter("@id", Form1.idlog))
+        If dt.Rows.Count = 0 OrElse dt.Rows(0).Item(0).ToString <> "1" Then
+            MessageBox.Show("O usuário não tem permissão para Finalizar Agendamentos", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        If ckbox1.Checked And ckbox2.Checked = False And ckbox3.Checked = False And fidelidade.Checked = False Then
+            If txtreceber.Text.Trim = "" OrElse CDec(txtreceber.Text) < CDec(lblgeral.Text) Then
+                MessageBox.Show("O VALOR RECEBIDO ESTÁ MENOR QUE O VALOR TOTAL DO(S) SERVIÇO(S)")
+                txtreceber.Focus()
+                Exit Sub
+            End If
+        ElseIf (ckbox2.Checked Or ckbox3.Checked) And valor4.Visible And IsNumeric(valor4.Text) AndAlso CDec(valor4.Text) < 0 Then
+            MessageBox.Show("O VALOR RECEBIDO ESTÁ MENOR QUE O VALOR TOTAL DO(S) SERVIÇO(S)")
+            Exit Sub
+        End If
+        Dim executa = Sub(sqlx As String, p() As MySqlParameter)
+                          Using con As New MySqlConnection(conexao), cmd As New MySqlCommand(sqlx, con)
+                              cmd.Parameters.AddRange(p)
+                              con.Open()
+                              cmd.ExecuteNonQuery()
+                          End Using
+                      End Sub
+        ' "Data de hoje" in selecionadata (fabula False) moves every row to today.
+        If fabula = False And from <> "pdv" Then
+            For i As Integer = 0 To dgdgrade2.Rows.Count - 1
+                dgdgrade2.Item(1, i).Value = Date.Today
+            Next
+        End If
+        ' {tp, cartao, valor, instalments}; cash in a split is what the other method leaves of the total.
+        Dim total As Decimal = CDec(lblgeral.Text)
+        Dim formas As New List(Of Object())
+        If ckcortesia.Checked Then
+            formas.Add({"CORTESIA", "", total, 0})
+        ElseIf faturado.Checked Then
+            formas.Add({"FATURADO", "", total, 0})
+        ElseIf fidelidade.Checked Then
+            formas.Add({"Fidelidade", "", total, 0})
+        ElseIf ckbox1.Checked And ckbox2.Checked Then
+            formas.Add({"DINHEIRO", "", total - CDec(valor2.Text), 0})
+            formas.Add({"CARTAO", cartao2.Text, CDec(valor2.Text), If(num2.Visible, num2.Text, 0)})
+        ElseIf ckbox1.Checked And ckbox3.Checked Then
+            formas.Add({"DINHEIRO", "", total - CDec(valor2.Text), 0})
+            formas.Add({"CHEQUE", "", CDec(valor2.Text), 0})
+        ElseIf ckbox2.Checked And ckbox3.Checked Then
+            formas.Add({"CARTAO", cartao1.Text, CDec(valor1.Text), If(num1.Visible, num1.Text, 0)})
+            formas.Add({"CHEQUE", "", CDec(valor2.Text), 0})
+        ElseIf ckbox2.Checked And ckbox4.Checked Then
+            formas.Add({"CARTAO", cartao1.Text, CDec(valor1.Text), If(num1.Visible, num1.Text, 0)})
+            formas.Add({"CARTAO", cartao2.Text, CDec(valor2.Text), If(num2.Visible, num2.Text, 0)})
+        ElseIf ckbox2.Checked Then
+            formas.Add({"CARTAO", cartao1.Text, total, If(num1.Visible, num1.Text, 0)})
+        ElseIf ckbox3.Checked Then
+            formas.Add({"CHEQUE", "", total, 0})
+        Else
+            formas.Add({"DINHEIRO", "", total, 0})
+        End If
+        Dim usado As Boolean = True
+        id_agenda = ""
+        For i As Integer = 0 To dgdgrade2.Rows.Count - 1
+            If (dgdgrade2.Item(11, i).Value & "").ToString <> "True" Then usado = False
+            id_agenda = id_agenda & dgdgrade2.Item(0, i).Value & ","
+        Next
+        executa("update clientes set novo = 'N' where id = @id and novo = 'S'", {New MySqlParameter("@id", txtagendamento.Text)})
+        dt = Consulta("select relacao_agenda from caixa order by idcaixa desc limit 1")
+        Dim relacao As Integer = 1
+        If dt.Rows.Count <> 0 AndAlso Not IsDBNull(dt.Rows(0).Item(0)) Then relacao = dt.Rows(0).Item(0) + 1
+        idagendamento = dgdgrade2.Item(0, 0).Value
+        datacaixa = CDate(dgdgrade2.Item(1, 0).Value)
+        For Each f In formas
+            executa("insert into caixa (idagendamento, subtotal, desconto, precototal, datacaixa, tp, cartao, controle, valor, relacao_agenda, sessao) values (@ida, @sub, @des, @tot, @data, @tp, @cartao, '', @valor, @rel, @sessao)",
+                    {New MySqlParameter("@ida", idagendamento), New MySqlParameter("@sub", CDec(lblsub.Text)), New MySqlParameter("@des", CDec(lbldesc.Text)), New MySqlParameter("@tot", total),
+                     New MySqlParameter("@data", datacaixa), New MySqlParameter("@tp", f(0)), New MySqlParameter("@cartao", f(1)), New MySqlParameter("@valor", f(2)),
+                     New MySqlParameter("@rel", relacao), New MySqlParameter("@sessao", usado.ToString)})
+            ' A credit card (instalment counter shown) falls due 30 days apart per instalment.
+            If f(0) = "CARTAO" Then
+                Dim n As Integer = Math.Max(1, CInt(Val(f(3))))
+                Dim vence As Date = datacaixa
+                For p As Integer = 1 To n
+                    If Val(f(3)) > 0 Then vence = vence.AddDays(30)
+                    executa("insert into cartoespag (idagenda, nomecliente, idcliente, data, bandeira, valor, datacompra, numparcelas) values (@ida, @nome, @cli, @data, @band, @valor, @compra, @n)",
+                            {New MySqlParameter("@ida", idagendamento), New MySqlParameter("@nome", txtnome.Text), New MySqlParameter("@cli", txtcliente.Text), New MySqlParameter("@data", vence),
+                             New MySqlParameter("@band", f(1)), New MySqlParameter("@valor", Math.Round(CDec(f(2)) / n, 2)), New MySqlParameter("@compra", datacaixa), New MySqlParameter("@n", n.ToString)})
+                Next
+            End If
+        Next
+        atualiza_agenda()
+        If from = "pdv" Then gravar_itens_pdv()
+        apaga_itens()
+        atualizaitens()
+        checafinalsessao()
+        If fidelidade.Checked Then resgata_fidelidade()
+        If imp = True Then
+            codigo = pega_num_cnf()
+            grava_itens_cnf()
+            For vias As Integer = 0 To banco.qtdvias - 1
+                PrintDocument.Print()
+            Next
+        End If
+        ' Change left in cash: the caixinha choices stay on screen (tip, loyalty points or close).
+        If ckbox1.Checked And txttroco.Visible And IsNumeric(txttroco.Text) AndAlso CDec(txttroco.Text) > 0 Then
+            valortroco = txttroco.Text
+            txtrettroco.Text = txttroco.Text
+            btnfinaliza.Enabled = False
+            Button1.Enabled = False
+            EXCLUIR.Enabled = False
+            piccaixinha.Visible = True
+            piccaixinha.BringToFront()
+            For Each c As Control In {txtrettroco, rbcaixinha1, rbcaixinha2, rbcaixinha3, labeloque}
+                c.Visible = True
+                c.BringToFront()
+            Next
+        Else
+            Me.Close()
         End If
     End Sub
 

@@ -17,7 +17,7 @@ Partial Public Class itensagendados
         Dim itensepacote As String = ""
         For i As Integer = 0 To dgdgrade2.Rows.Count - 1
 
-            itensepacote = dgdgrade2.Rows(i).Cells(33).Value
+            itensepacote = dgdgrade2.Rows(i).Cells(36).Value
             Dim idprofissional As String
             ' In VB, comparing a String with Nothing also treats "" as Nothing, so a blank or
             ' "Selecione" cell leaves the professional at 0.
@@ -65,12 +65,12 @@ Partial Public Class itensagendados
 
             dn = dgdgrade2(15, i).Value
             Dim prod
-            ' prod is 0 whenever no professional is chosen in cell 33. Otherwise it comes from
-            ' cell 35.
-            If dgdgrade2.Rows(i).Cells(33).Value = Nothing Then
+            ' prod is 0 whenever no helper is chosen in the combo (cell 36). Otherwise it is the
+            ' Comissao typed beside it (cell 37).
+            If dgdgrade2.Rows(i).Cells(36).Value = Nothing Then
                 prod = 0
             Else
-                prod = dgdgrade2.Rows(i).Cells(35).Value
+                prod = dgdgrade2.Rows(i).Cells(37).Value
             End If
 
             Module1.sqlstring = ("insert into itens_pedidos (idagenda, " & _

@@ -345,6 +345,7 @@ Public Class lotesabertos
             ' imagem is added after binding, with the logo bytes as its default value. Each report
             ' row then carries the logo; with no logo it carries an empty array.
             var.Columns.Add(newcol)
+            colunasimagem(gradedetalhes)
 
             ''Add CheckBox
             Dim Checkbox As New DataGridViewCheckBoxColumn
@@ -495,6 +496,7 @@ Public Class lotesabertos
             newcol.DefaultValue = New Byte() {}
         End If
         var.Columns.Add(newcol)
+        colunasimagem(gradedetalhes)
 
         ''Add CheckBox
         Dim Checkbox As New DataGridViewCheckBoxColumn

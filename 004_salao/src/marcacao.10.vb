@@ -224,14 +224,14 @@ Partial Public Class marcacao
 
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         If RadioButton1.Checked Then
             labelresidencia.Visible = False
             labelcelular.Visible = True
         End If
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked Then
             labelcelular.Visible = False
             labelresidencia.Visible = True
@@ -339,5 +339,163 @@ Partial Public Class marcacao
         Return texto
     End Function
 
+    ''' <summary>
+    ''' Reserva: switches the screen to reserving a time of the professional with no client. The
+    ''' duration goes in cbduracao; RESERVAR (btngravares) stores it and CANCELAR
+    ''' (btnreservacancela) goes back, both undoing these changes.
+    ''' </summary>
+    Private Sub btnreserva_Click(sender As Object, e As EventArgs) Handles btnreserva.Click
+        lblpreco.Visible = False
+        lbldesc.Visible = False
+        lblcliente.Visible = False
+        txtcliente.Visible = False
+        Button1.Visible = False
+        txtdesc.Visible = False
+        Button2.Visible = False
+        txtqtd.Visible = False
+        lblest.Visible = False
+        lblsub.Visible = False
+        btnok.Visible = False
+        btnnovo.Enabled = False
+        btnfinaliza.Visible = False
+        Button5.Visible = False
+        Total.Visible = False
+        lblgeral.Visible = False
+        cksms.Visible = False
+        fundoplus.Visible = True
+        cbduracao.Visible = True
+        btngravares.Visible = True
+        btnreservacancela.Visible = True
+        btnreserva.Enabled = False
+    End Sub
 
+    Private Sub btnreservacancela_Click(sender As Object, e As EventArgs) Handles btnreservacancela.Click
+        lblpreco.Visible = True
+        lbldesc.Visible = True
+        lblcliente.Visible = True
+        txtcliente.Visible = True
+        Button1.Visible = True
+        txtdesc.Visible = True
+        Button2.Visible = True
+        txtqtd.Visible = True
+        lblest.Visible = True
+        lblsub.Visible = True
+        btnok.Visible = True
+        btnnovo.Enabled = True
+        btnfinaliza.Visible = True
+        Button5.Visible = True
+        Total.Visible = True
+        lblgeral.Visible = True
+        cksms.Visible = True
+        fundoplus.Visible = False
+        cbduracao.Visible = False
+        btngravares.Visible = False
+        btnreservacancela.Visible = False
+        btnreserva.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Visualizar / Gravar OS on the new-client panel: registers the client (gravanewcli).
+    ''' </summary>
+    Private Sub btngrava_Click(sender As Object, e As EventArgs) Handles btngrava.Click
+        gravanewcli()
+    End Sub
+
+    ''' <summary>
+    ''' The search button beside the professional of the new-client panel (Frmpro hands the choice
+    ''' back to idprofioutros and profioutros).
+    ''' </summary>
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        Frmpro.Show()
+        Frmpro.origem2 = "marcacao_outros"
+    End Sub
+
+    ''' <summary>
+    ''' Importar opens the import panel (Panel1); its Cancela closes it and Limpa empties the text.
+    ''' </summary>
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Panel1.Visible = True
+        Panel1.BringToFront()
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        Panel1.Visible = False
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        txtimport.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' The state of the new-client panel fills its city list from Form1.cidades, as typed or picked.
+    ''' </summary>
+    Private Sub txtuf_LostFocus(sender As Object, e As EventArgs) Handles txtuf.LostFocus
+        txtuf_SelectedIndexChanged(sender, e)
+    End Sub
+
+    Private Sub txtuf_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtuf.SelectedIndexChanged
+        Dim rows() As DataRow = Form1.cidades.Select("uf='" & txtuf.Text.Replace("'", "''") & "'")
+        txtcidade.Items.Clear()
+        For Each r As DataRow In rows
+            ' The fourth column of the cities table holds the name, as in carrega_cidades.
+            txtcidade.Items.Add(r(3))
+        Next
+        If txtcidade.Items.Count <> 0 Then txtcidade.Text = txtcidade.Items(0).ToString
+    End Sub
+
+    ''' <summary>
+    ''' A company typed into cbempresa that is not on its list is stored with the next OS.
+    ''' </summary>
+    Private Sub cbempresa_LostFocus(sender As Object, e As EventArgs) Handles cbempresa.LostFocus
+        gravaempresa = cbempresa.Text.Trim <> "" AndAlso cbempresa.FindStringExact(cbempresa.Text) = -1
+    End Sub
+
+    Private Sub grava_empresa()
+        Dim nome As String = cbempresa.Text.Trim.ToUpper
+        Dim achou As DataTable = MySqlHelper.ExecuteDataset(banco.conexao, "select empresa from empresa where empresa=@empresa", New MySqlParameter("@empresa", nome)).Tables(0)
+        If achou.Rows.Count = 0 Then
+            MySqlHelper.ExecuteNonQuery(banco.conexao, "insert into empresa (empresa) values (@empresa)", New MySqlParameter("@empresa", nome))
+        End If
+        gravaempresa = False
+    End Sub
+
+    ''' <summary>
+    ''' The warning beside barra goes away once a barra is typed.
+    ''' </summary>
+    Private Sub barra_LostFocus(sender As Object, e As EventArgs) Handles barra.LostFocus
+        If barra.Text.Trim <> "" And barra.Text.Trim <> "0" Then picbarra.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Retorno OS: checked, the OS field is emptied so that txtnumos_TextChanged puts the screen in
+    ''' search mode (unless btnok_Click_1 checked it itself for an OS it already holds, vemdela);
+    ''' unchecked, the screen goes back to a new OS with the next number.
+    ''' </summary>
+    Private Sub retgarantia_CheckedChanged(sender As Object, e As EventArgs) Handles retgarantia.CheckedChanged
+        If retgarantia.Checked Then
+            If vemdela = False Then txtnumos.Text = ""
+        Else
+            vemdela = False
+            txtcliente.Enabled = True
+            Button1.Enabled = True
+            cbnumos.Visible = False
+            txtnumos.Visible = True
+            btnok.Text = "Gerar OS"
+            txtnumos.Text = CInt(verifica_num_os()).ToString.PadLeft(10, "0")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Emptying the client clears the address shown for the last one.
+    ''' </summary>
+    Private Sub txtcliente_TextChanged(sender As Object, e As EventArgs) Handles txtcliente.TextChanged
+        If txtcliente.Text = "" Then
+            lblcliente.Text = ""
+            lbendereco.Text = ""
+            lbcidade.Text = ""
+            lbbairro.Text = ""
+            lbuf.Text = ""
+            Button6.Visible = False
+        End If
+    End Sub
 End Class

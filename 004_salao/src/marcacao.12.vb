@@ -409,4 +409,20 @@ resto:
             End Get
         End Property
     End Structure
+
+    ''' <summary>
+    ''' The options EUROPE, USS - JUVO, MONDIAL, PT SEG. and BRASIL work like ckfacil: the one
+    ''' checked clears every other option and gives cbprod its full width.
+    ''' </summary>
+    Private Sub seguradora_CheckedChanged(sender As Object, e As EventArgs) Handles ckeuropeauto.CheckedChanged, ckjuvo.CheckedChanged, ckmondial.CheckedChanged, ckporto.CheckedChanged, brasil.CheckedChanged
+        Dim marcado As CheckBox = CType(sender, CheckBox)
+        If marcado.Checked = False Then Exit Sub
+        For Each ck As CheckBox In {ckeuropeauto, ckjuvo, ckmondial, ckporto, brasil, ckfacil, ckike, ckvelox, cktaki, tokio, telecontrol, hydra, roca, atlas, itatiaia, ckuzze, ckkaf}
+            If ck IsNot marcado And ck IsNot Nothing Then ck.Checked = False
+        Next
+        ostextocima.Enabled = False
+        cbprod.Size = New System.Drawing.Size(643, 21)
+        cbempresaimporta.Visible = False
+        picempresa.Visible = False
+    End Sub
 End Class

@@ -37,7 +37,7 @@ Partial Public Class marcacao
 
     End Sub
 
-    Private Sub dgdgrade_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgdgrade_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgdgrade.CellDoubleClick
         dgdgrade.SelectionMode = DataGridViewSelectionMode.FullRowSelect
 
         If dgdgrade.Rows.Count = 0 Then

@@ -20,7 +20,7 @@ Public Class marcacaorcamento
             somaitens()
         End If
     End Sub
-    Public Sub txtdesc_LostFocus(sender As Object, e As System.EventArgs)
+    Public Sub txtdesc_LostFocus(sender As Object, e As System.EventArgs) Handles txtdesc.LostFocus
         var = banco.Consulta("select * from produtos where idproduto= '" + MySqlHelper.EscapeString(txtdesc.Text) + "' order by idproduto")
         If var.Rows.Count = 0 Then
             txtdesc.Text = ""
@@ -50,7 +50,7 @@ Public Class marcacaorcamento
     End Sub
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
         If novo = False Then
-            If Form1.idlog.ToString = "" Then
+            If txtidmedico.Text = "" Then
                 MessageBox.Show("SELECIONE O PROFISSIONAL")
             ElseIf txtdesc.Text = "" Then
                 MessageBox.Show("SELECIONE O PRODUTO")

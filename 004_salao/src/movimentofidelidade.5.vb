@@ -117,7 +117,8 @@ Partial Public Class movimentofidelidade
         grademovimento.Columns(9).Visible = False
         grademovimento.Columns(10).Visible = False
         grademovimento.Columns(11).Visible = False
-        grademovimento.Columns(19).Visible = False
+        ' Column 19 is the logo (imagem); Mono makes no grid column for a Byte() column.
+        If grademovimento.Columns.Count > 19 Then grademovimento.Columns(19).Visible = False
         grademovimento.Columns(1).Width = 75
         grademovimento.Columns(2).Width = 65
         grademovimento.Columns(3).Width = 115
@@ -140,7 +141,7 @@ Partial Public Class movimentofidelidade
         objdt = objds.Tables(0)
         Return objdt
     End Function
-    Private Sub datainicial_Validated(sender As Object, e As EventArgs)
+    Private Sub datainicial_Validated(sender As Object, e As EventArgs) Handles datainicial.Validated
         If IsDate(datainicial.Text) = False Then
             MsgBox(" Data Invalida !! ", MsgBoxStyle.Critical, " Erro na Data ")
             datainicial.Text = ""

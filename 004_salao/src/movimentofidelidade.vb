@@ -97,6 +97,17 @@ Partial Public Class movimentofidelidade
     Dim vari As Integer
     Private banco As New Clsbanco
     Dim var As New DataTable
+    ''' <summary>
+    ''' segue fills the grid's table under this name, and array reads it as var: one table.
+    ''' </summary>
+    Private Property tabela As DataTable
+        Get
+            Return var
+        End Get
+        Set(value As DataTable)
+            var = value
+        End Set
+    End Property
     Dim idpro As Integer
     Dim rel As New dtagendafinalizado.AgendaDataTable
     ''' <summary>

@@ -303,7 +303,7 @@ Partial Class ordemservicoe
             ac = ab.Rows(0)(25)
 
             If origem <> "retgarantia" Then
-                dataos.Text = ac
+                dataos.Value = ac
             End If
 
             If Not IsDBNull(ab.Rows(0)(27)) Then

@@ -175,7 +175,7 @@ Partial Public Class ordemservicoe
         txtavaria.SelectionStart = selecao
     End Sub
 
-    Private Sub txtnomeusuario_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub txtnomeusuario_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtnomeusuario.TextChanged
         Dim selecao As Integer = txtnomeusuario.SelectionStart
         txtnomeusuario.Text = UCase(txtnomeusuario.Text)
         txtnomeusuario.SelectionStart = selecao

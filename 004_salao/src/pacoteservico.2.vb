@@ -193,27 +193,27 @@ Partial Public Class pacoteservico
             Exit Sub
         End If
 
-        Dim idpacote4 As Integer = inserepacote()
+        Dim idpacote4 As Integer = pacote.inserepacote()
 
         Dim dttt As Object = DateTime.Now()
 
         For ii As Integer = 0 To dgdgrade.Rows.Count - 1
-            M_idpacoteDN = idpacote4
-            M_idservico = dgdgrade.Item(0, ii).Value
-            M_nomeservico = dgdgrade.Item(1, ii).Value
-            M_idcliente = txtidcliente.Text
-            M_nomecliente = lblcliente.Text
-            M_servicorealizado = False
-            M_idagenda = 0
-            M_idagendaservico = 0
-            M_dataservico = dttt
-            M_ordenada = False
-            M_aprovado = False
-            M_valor = dgdgrade.Item(2, ii).Value
-            M_qtd = dgdgrade.Item(5, ii).Value
-            M_desc = dgdgrade.Item(3, ii).Value
-            M_total = dgdgrade.Item(6, ii).Value
-            insere_items_pacote()
+            pacote.M_idpacoteDN = idpacote4
+            pacote.M_idservico = dgdgrade.Item(0, ii).Value
+            pacote.M_nomeservico = dgdgrade.Item(1, ii).Value
+            pacote.M_idcliente = txtidcliente.Text
+            pacote.M_nomecliente = lblcliente.Text
+            pacote.M_servicorealizado = False
+            pacote.M_idagenda = 0
+            pacote.M_idagendaservico = 0
+            pacote.M_dataservico = dttt
+            pacote.M_ordenada = False
+            pacote.M_aprovado = False
+            pacote.M_valor = dgdgrade.Item(2, ii).Value
+            pacote.M_qtd = dgdgrade.Item(5, ii).Value
+            pacote.M_desc = dgdgrade.Item(3, ii).Value
+            pacote.M_total = dgdgrade.Item(6, ii).Value
+            pacote.insere_items_pacote()
 
         Next
 
@@ -357,10 +357,10 @@ Partial Public Class pacoteservico
                  " , desco           = '" & d2 & "' " &
                  " , sub              = '" & d3 & "' " &
                  " where idpacoteservico = '" & gridservicos.CurrentRow.Cells(0).Value & "'"
-            EXECUTAR_COMANDO(sql)
+            banco.EXECUTAR_COMANDO(sql)
             soma()
             '' ATUALIZAR NO GRID PACOTES
-            alteraprecopacoteDN()
+            pacote.alteraprecopacoteDN()
 
             var3 = banco.Consulta("select * from pacoteDN where  encerrado='false' order by nomecliente")
             gridmarcados.Columns.Clear()

@@ -170,4 +170,188 @@ Partial Public Class pacoteservico
 
     End Sub
 
+    ''' <summary>
+    ''' Keeps dgdgrade in step with the ticks of a list whose items stand in the order of itens: a
+    ''' ticked item gets a row at its price, with no discount and quantity 1; an unticked one loses
+    ''' its row.
+    ''' </summary>
+    Private Sub marca_itens(ByVal lista As CheckedListBox, ByVal itens As DataRow())
+        For i As Integer = 0 To lista.Items.Count - 1
+            Dim linha As DataGridViewRow = Nothing
+            For Each r As DataGridViewRow In dgdgrade.Rows
+                If r.Cells(1).Value.ToString = lista.Items(i).ToString Then linha = r
+            Next
+            If lista.GetItemChecked(i) And linha Is Nothing Then
+                dgdgrade.Rows.Add(itens(i)(0), itens(i)(2).ToString, itens(i)("preco"), 0, itens(i)("preco"), 1, itens(i)("preco"))
+            ElseIf Not lista.GetItemChecked(i) And linha IsNot Nothing Then
+                dgdgrade.Rows.Remove(linha)
+            End If
+        Next
+        mostrar_total()
+    End Sub
+
+    Private Sub CheckedListBox1_MouseUp(sender As Object, e As EventArgs) Handles CheckedListBox1.MouseUp, CheckedListBox1.SelectedIndexChanged
+        marca_itens(CheckedListBox1, linhas)
+    End Sub
+
+    Private Sub CheckedListBox2_MouseUp(sender As Object, e As EventArgs) Handles CheckedListBox2.MouseUp
+        marca_itens(CheckedListBox2, linhas2)
+    End Sub
+
+    ''' <summary>
+    ''' SERVIÇOS and PRODUTOS show one of the two lists, which lie on top of each other.
+    ''' </summary>
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged, CheckBox2.CheckedChanged
+        Dim outro As CheckBox = If(sender Is CheckBox1, CheckBox2, CheckBox1)
+        If CType(sender, CheckBox).Checked Then outro.Checked = False
+        If Not CheckBox1.Checked And Not CheckBox2.Checked Then CType(sender, CheckBox).Checked = True
+        CheckedListBox1.Visible = CheckBox1.Checked
+        CheckedListBox2.Visible = CheckBox2.Checked
+    End Sub
+
+    ''' <summary>
+    ''' BUSCA narrows both lists to the names that contain the text; items already in the quote
+    ''' stay ticked.
+    ''' </summary>
+    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+        Dim busca As String = " and nome like '%" & TextBox1.Text.Trim.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]") & "%'"
+        linhas = Form1.servicosuper.Select("codigo='02' and sessao='False' and pacote='False' and gift='False'" & busca)
+        linhas2 = Form1.servicosuper.Select("codigo <> '02' and sessao='False' and pacote='False' and gift='False' and qtdatu > 0" & busca)
+        mostrar_dados()
+        mostrar_dados2()
+        For Each r As DataGridViewRow In dgdgrade.Rows
+            For Each lista As CheckedListBox In {CheckedListBox1, CheckedListBox2}
+                Dim j As Integer = lista.Items.IndexOf(r.Cells(1).Value.ToString)
+                If j >= 0 Then lista.SetItemChecked(j, True)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' BUSCA NOME shows only the listed quotes whose client name contains the text.
+    ''' </summary>
+    Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
+        gridmarcados.CurrentCell = Nothing
+        For Each r As DataGridViewRow In gridmarcados.Rows
+            r.Visible = r.Cells(3).Value.ToString.ToUpper.Contains(TextBox2.Text.Trim.ToUpper)
+        Next
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Button6_Click(sender, e)
+        TextBox2_TextChanged(sender, e)
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        txcli.Text = ""
+        txfixo.Text = ""
+        txcel.Text = ""
+        txendereco.Text = ""
+        txbairro.Text = ""
+        Panel2.Visible = True
+        Panel2.BringToFront()
+        txcli.Focus()
+    End Sub
+
+    Private Sub btfechar_Click(sender As Object, e As EventArgs) Handles btfechar.Click
+        Panel2.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Registers the client typed in the NOVO CLIENTE panel and makes it the client of the quote.
+    ''' </summary>
+    Private Sub btsalvar_Click(sender As Object, e As EventArgs) Handles btsalvar.Click
+        If txcli.Text.Trim = "" Then
+            MessageBox.Show("INFORME O NOME DO CLIENTE.")
+            txcli.Focus()
+            Exit Sub
+        End If
+        Using con As New MySql.Data.MySqlClient.MySqlConnection(banco.conexao)
+            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand("insert into clientes (nome, telres, cel, endereco, bairro, cidade, estado, nascimento, novo) values (@nome, @telres, @cel, @endereco, @bairro, @cidade, @estado, '2010-01-01', 'N')", con)
+            cmd.Parameters.AddWithValue("@nome", txcli.Text.Trim.ToUpper)
+            cmd.Parameters.AddWithValue("@telres", txfixo.Text)
+            cmd.Parameters.AddWithValue("@cel", txcel.Text)
+            cmd.Parameters.AddWithValue("@endereco", txendereco.Text)
+            cmd.Parameters.AddWithValue("@bairro", txbairro.Text)
+            cmd.Parameters.AddWithValue("@cidade", txtcidade.Text)
+            cmd.Parameters.AddWithValue("@estado", txtuf.Text)
+            con.Open()
+            cmd.ExecuteNonQuery()
+            txtidcliente.Text = cmd.LastInsertedId
+        End Using
+        Form1.carregavarcliente()
+        lblcliente.Text = txcli.Text.Trim.ToUpper
+        Panel2.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The cities of the chosen state fill txtcidade.
+    ''' </summary>
+    Private Sub txtuf_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtuf.SelectedIndexChanged, txtuf.Validated
+        Dim cidades As DataRow() = Form1.cidades.Select("uf='" & txtuf.Text.Replace("'", "''") & "'")
+        txtcidade.Items.Clear()
+        For i As Integer = 0 To cidades.Length - 1
+            txtcidade.Items.Add(cidades(i)(3))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The PDF column of gridmarcados opens the e-mail panel for the quote of its row, with the
+    ''' client's e-mail filled in. The panel's buttons write the quote as a PDF file in the working
+    ''' folder; btenviaemail also sends it to the typed address through the SMTP server of the
+    ''' application's configuration (system.net/mailSettings).
+    ''' </summary>
+    Private Sub btpdf_Click(sender As Object, e As EventArgs) Handles btpdf.Click
+        If sender Is gridmarcados Then
+            idtrec2 = gridmarcados.CurrentRow.Cells(0).Value
+            nomecliente.Text = gridmarcados.CurrentRow.Cells(3).Value
+            Dim cli As DataRow() = Form1.clientegeral.Select("id='" & gridmarcados.CurrentRow.Cells(1).Value & "'")
+            email.Text = If(cli.Length > 0, cli(0)("email").ToString, "")
+            paemail.Visible = True
+            paemail.BringToFront()
+            Exit Sub
+        End If
+        Dim arquivo As String = "orcamento-" & idtrec2 & ".pdf"
+        Try
+            Dim adaptador As New MySql.Data.MySqlClient.MySqlDataAdapter("select * from servicospacotesDN where idpacoteDN=@id and ordenada='False' order by nomeservico", banco.conexao)
+            adaptador.SelectCommand.Parameters.AddWithValue("@id", idtrec2)
+            var3 = New DataTable
+            adaptador.Fill(var3)
+            Dim col As New DataColumn("imagem", GetType(Byte()))
+            col.DefaultValue = If(Form1.tablogo.Rows.Count > 0, Form1.tablogo.Rows(0)(0), New Byte() {})
+            var3.Columns.Add(col)
+            array()
+            Dim rpc As New rpcnoiva
+            rpc.SetDataSource(CType(rel, DataTable))
+            ExportToPDF(rpc, arquivo)
+            If enviaemail Then
+                Using mensagem As New System.Net.Mail.MailMessage()
+                    Dim dadosempresa As DataTable = banco.Consulta("select email, nomeempresa from maps")
+                    If dadosempresa IsNot Nothing AndAlso dadosempresa.Rows.Count > 0 AndAlso dadosempresa.Rows(0)(0).ToString <> "" Then
+                        mensagem.From = New System.Net.Mail.MailAddress(dadosempresa.Rows(0)(0).ToString, dadosempresa.Rows(0)(1).ToString)
+                    End If
+                    mensagem.To.Add(email.Text.Trim)
+                    mensagem.Subject = "Orçamento " & nomecliente.Text
+                    mensagem.Body = "Segue em anexo o orçamento solicitado."
+                    mensagem.Attachments.Add(New System.Net.Mail.Attachment(arquivo))
+                    Using smtp As New System.Net.Mail.SmtpClient()
+                        smtp.Send(mensagem)
+                    End Using
+                End Using
+                MessageBox.Show("Orçamento enviado para " & email.Text.Trim & ".")
+            Else
+                MessageBox.Show("Orçamento gravado em " & System.IO.Path.GetFullPath(arquivo) & ".")
+            End If
+            paemail.Visible = False
+        Catch ex As Exception
+            MessageBox.Show("Não foi possível gerar o orçamento: " & ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub btenviaemail_Click(sender As Object, e As EventArgs) Handles btenviaemail.Click
+        enviaemail = True
+        btpdf_Click(sender, e)
+        enviaemail = False
+    End Sub
+
 End Class

@@ -18,7 +18,7 @@ Partial Public Class pcmbase
             Exit Sub
         End If
         Dim a
-        If MessageBox.Show("DESEJA MESMO REMOVER A OCORRÊNCIA? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+        If MessageBox.Show("DESEJA MESMO REMOVER A OCORRÊNCIA? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             ' id15 holds the id of the occurrence shown in desc15. The id is escaped because it is
             ' placed inside quotes in the SQL text.
             a = "delete from ocorrenciapmoc where idocorrencia ='" & MySqlHelper.EscapeString(id15.Text) & "' "
@@ -39,7 +39,7 @@ Partial Public Class pcmbase
             Exit Sub
         End If
         Dim a
-        If MessageBox.Show("DESEJA MESMO REMOVER A OCORRÊNCIA? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+        If MessageBox.Show("DESEJA MESMO REMOVER A OCORRÊNCIA? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             a = "delete from ocorrenciapmoc where idocorrencia ='" & MySqlHelper.EscapeString(id16.Text) & "' "
             banco.EXECUTAR_COMANDO(a)
             limpacampos()
@@ -56,7 +56,7 @@ Partial Public Class pcmbase
             Exit Sub
         End If
         Dim a
-        If MessageBox.Show("DESEJA MESMO REMOVER A OCORRÊNCIA? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+        If MessageBox.Show("DESEJA MESMO REMOVER A OCORRÊNCIA? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             a = "delete from ocorrenciapmoc where idocorrencia ='" & MySqlHelper.EscapeString(id17.Text) & "' "
             banco.EXECUTAR_COMANDO(a)
             limpacampos()
@@ -72,7 +72,7 @@ Partial Public Class pcmbase
             Exit Sub
         End If
         Dim a
-        If MessageBox.Show("DESEJA MESMO REMOVER A OCORRÊNCIA? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+        If MessageBox.Show("DESEJA MESMO REMOVER A OCORRÊNCIA? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             a = "delete from ocorrenciapmoc where idocorrencia ='" & MySqlHelper.EscapeString(id18.Text) & "' "
             banco.EXECUTAR_COMANDO(a)
             limpacampos()

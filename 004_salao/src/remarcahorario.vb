@@ -250,7 +250,9 @@ Public Class remarcahorario
 
         banco.EXECUTAR_COMANDO(sqlstring)
 
-        agenda.Consulta()
+        ' Only an agenda already on screen is refreshed: a reschedule started from the agenda of
+        ' one professional has no agenda open, and one built here would have no grid columns.
+        If agenda.IsHandleCreated Then agenda.Consulta()
     End Function
     Private Function apagarhora()
 

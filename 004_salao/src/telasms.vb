@@ -33,6 +33,7 @@ Public Class telasms
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If novo = True Then
             sms.M_horasms = valor_hora
+            sms.Incluirhora()
         Else
             sms.M_horasms = valor_hora
             sms.M_idparametro = idparam

@@ -1,30 +1,36 @@
 ''' <summary>
 ''' Test setup: a fresh test database made from the shipped schema (db/ensure-db.sh), and a run
-''' folder holding the file literally named "C:\OS Admin\config.ini" that points the program at it.
+''' folder (prepare-run.sh) whose "C:\OS Admin\config.ini" points the program at it.
 ''' </summary>
 Public Module TestDb
     Private prepared As Boolean
-    Public Const Database As String = "salao_test"
+    ''' <summary>The test database: salao_test, or the name in SALAO_TEST_DB (one per concurrent run).</summary>
+    Public ReadOnly Database As String = If(Environment.GetEnvironmentVariable("SALAO_TEST_DB"), "salao_test")
 
     Public Sub Prepare()
         If prepared Then Return
         prepared = True
         Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(dir, "004_salao", "db", "ensure-db.sh"))
+        Do Until File.Exists(Path.Combine(dir, "004_salao", "prepare-run.sh"))
             dir = Path.GetDirectoryName(dir)
         Loop
-        Dim psi As New ProcessStartInfo("bash", """" & Path.Combine(dir, "004_salao", "db", "ensure-db.sh") & """ " & Database)
+        Dim run As String = Path.Combine(Path.GetTempPath(), "salao-tests-" & Database)
+        Bash(Path.Combine(dir, "004_salao", "db", "ensure-db.sh"), Database)
+        Bash(Path.Combine(dir, "004_salao", "prepare-run.sh"), run, Database)
+        Environment.CurrentDirectory = run
+        ' An error the program leaves unhandled on the UI thread is kept, not shown in a dialog
+        ' that no one would close.
+        AddHandler Application.ThreadException, Sub(s, e) Dialogs.Errors.Add(e.Exception)
+    End Sub
+
+    Private Sub Bash(script As String, ParamArray args() As String)
+        Dim psi As New ProcessStartInfo("bash", String.Join(" ", {script}.Concat(args).Select(Function(a) """" & a & """")))
         psi.UseShellExecute = False
         psi.EnvironmentVariables("SALAO_FRESH") = "1"
         Using p As Process = Process.Start(psi)
             p.WaitForExit()
-            If p.ExitCode <> 0 Then Throw New Exception("ensure-db.sh failed: " & p.ExitCode)
+            If p.ExitCode <> 0 Then Throw New Exception(script & " failed: " & p.ExitCode)
         End Using
-        Dim run As String = Path.Combine(Path.GetTempPath(), "salao-tests-run")
-        Directory.CreateDirectory(run)
-        Environment.CurrentDirectory = run
-        File.WriteAllText("C:\OS Admin\config.ini", "servidor=127.0.0.1" & vbLf & "porta=" & If(Environment.GetEnvironmentVariable("SALAO_DB_PORT"), "3306") & vbLf &
-                          "user=salao" & vbLf & "senha=salao" & vbLf & "database=" & Database & vbLf)
     End Sub
 
     ''' <summary>Reads the test database, to check what a job left there.</summary>
@@ -49,6 +55,7 @@ End Module
 ''' </summary>
 Public Class Dialogs
     Public Shared ReadOnly Texts As New List(Of String)
+    Public Shared ReadOnly Errors As New List(Of Exception)
     Private Shared WithEvents watcher As Timer
 
     Public Shared Sub Watch()

@@ -1,0 +1,312 @@
+''' <summary>
+''' Booking and service orders: booking an OS (marcacao), reserving a time, consulting the OSs
+''' (consultaos, detalhesos, the OS editor ordemservicoe, evolution sheets), cancelling (cancelaos,
+''' cancelamento), the OS cleaner (correcaoos) and the patient record with its quotes (priconsulta,
+''' marcacaorcamento), driven through the program's own forms on the test database after logging
+''' in as admin.
+''' </summary>
+Public Class BookingTests
+    Implements IDisposable
+
+    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
+        Dim found = f.Controls.Find(name, True)
+        If found.Length > 0 Then Return TryCast(found(0), T)
+        Return TryCast(f.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f), T)
+    End Function
+
+    ''' <summary>A control of the form by name, late bound.</summary>
+    Private Shared Function Ctl(f As Form, name As String) As Object
+        Return Find(Of Control)(f, name)
+    End Function
+
+    Private Shared Function Opened(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Dialogs.Pump(100)
+    End Sub
+
+    Private Shared Sub LostFocus(c As Control)
+        GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Opens a screen the way the main window does: its menu item or shortcut button.</summary>
+    Private Shared Function Abre(Of T As Form)(item As String) As T
+        Dim main = Opened(Of salao.Form1)()
+        Dim c = Find(Of Object)(main, item)
+        If TypeOf c Is ToolStripItem Then CType(c, ToolStripItem).PerformClick() Else Click(CType(c, Control))
+        Dialogs.Pump(200)
+        Return Opened(Of T)()
+    End Function
+
+    ''' <summary>Logs in as admin through Form2, as the start command does, and loads the main window's tables.</summary>
+    Private Shared Sub Login()
+        TestDb.Prepare()
+        Dialogs.Watch()
+        If Opened(Of salao.Form1)() Is Nothing Then
+            Dim f2 As New salao.Form2()
+            f2.Show()
+            Dialogs.Pump(100)
+            Find(Of TextBox)(f2, "txtnome").Text = "admin"
+            Find(Of TextBox)(f2, "txtsenha").Text = "admin"
+            Click(Find(Of PictureBox)(f2, "picaviso"))
+            Dialogs.Pump(500)
+        End If
+        Dim main = Opened(Of salao.Form1)()
+        main.carregavarprofissional()
+        main.carregavarcliente()
+        main.carregavarservico()
+        Dialogs.Texts.Clear()
+    End Sub
+
+    ''' <summary>A client, a professional and a service (codigo '02') of 80.00; returns their ids.</summary>
+    Private Shared Function Cadastros(nome As String) As Integer()
+        TestDb.Query("insert into clientes (nome, endereco, cidade, estado, bairro, novo) values (@p0, 'RUA A 1', 'SAO PAULO', 'SP', 'CENTRO', 'S')", nome)
+        TestDb.Query("insert into profissional (nome, ferias, ativo, segunda, terca, quarta, quinta, sexta, sabado, domingo) values (@p0, 'N', 'True', 'S', 'S', 'S', 'S', 'S', 'S', 'S')", "Prof " & nome)
+        TestDb.Query("insert into produtos (codigo, nome, preco, qtdatu, duracao, sessao, gift, aditivos, pacote, ativo) values ('02', @p0, 80, 100, '00:30', 'False', 'False', 'False', 'False', 'True')", "Servico " & nome)
+        Opened(Of salao.Form1)().carregavarservico()
+        Return {TestDb.Query("select max(id) from clientes").Rows(0)(0), TestDb.Query("select max(idfuncionario) from profissional").Rows(0)(0), TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)}
+    End Function
+
+    ''' <summary>An OS of today as marcacao writes it: agenda, its item and the ordemservico row.</summary>
+    Private Shared Function OS(nome As String, numos As String) As Integer
+        Dim ids = Cadastros(nome)
+        TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, operadora, produto, orcamento) values (@p0, @p1, @p2, '10:00', curdate(), @p3, 'OPER', 'EMPRESA X', 'N')", ids(0), ids(1), nome, numos)
+        Dim id As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
+        TestDb.Query("update agenda set relacao_caixa=idagenda where idagenda=@p0", id)
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, dn) values (@p0, @p1, 80, 1, 'M', 80, 'S', 'N')", id, ids(2))
+        TestDb.Query("insert into ordemservico (idagenda, numos, barra, recebido, data) values (@p0, @p1, '0', 'False', curdate())", id, numos)
+        TestDb.Query("insert into logevento (data, hora, cliente, idagendamento, cancelado) values (curdate(), '10:00', @p0, @p1, 'False')", nome, id)
+        Return id
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name <> "Form1").ToList()
+            Try
+                If TypeOf f Is salao.marcacao Then Find(Of DataGridView)(f, "dgdgrade").Rows.Clear()
+                f.Close()
+            Catch
+            End Try
+        Next
+        Dialogs.Pump(100)
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_GerarOS_BooksTheAppointment_AndWritesItsOS()
+        Login()
+        Dim ids = Cadastros("Cliente Marcacao")
+        Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
+        Ctl(f, "txtcliente").Text = ids(0).ToString
+        f.txtcliente_LostFocus1(Nothing, EventArgs.Empty)
+        Ctl(f, "dataescolha").Value = Date.Today.AddDays(1)
+        Ctl(f, "hora").Text = "10"
+        Ctl(f, "minuto").Text = "00"
+        Ctl(f, "txtfuncionario").Text = ids(1).ToString
+        Ctl(f, "lblfuncionario").Text = "Prof Cliente Marcacao"
+        Ctl(f, "txtdesc").Text = ids(2).ToString
+        f.txtdesc_LostFocus(Nothing, EventArgs.Empty)
+        Ctl(f, "cbempresa").Text = "EMPRESA NOVA"
+        LostFocus(Ctl(f, "cbempresa"))
+        Ctl(f, "cboperadoras").Text = "OPER"
+        Dim numos As String = Ctl(f, "txtnumos").Text
+        Click(Ctl(f, "btnok"))
+        Dialogs.Pump(300)
+
+        Dim os = TestDb.Query("select agenda.idcliente, agenda.idfuncionario, agenda.produto, agenda.operadora from ordemservico inner join agenda on agenda.idagenda=ordemservico.idagenda where ordemservico.numos=@p0", numos)
+        Assert.Equal(1, os.Rows.Count)
+        Assert.Equal(ids(0), CInt(os.Rows(0)("idcliente")))
+        Assert.Equal(ids(1), CInt(os.Rows(0)("idfuncionario")))
+        Assert.Equal("EMPRESA NOVA", os.Rows(0)("produto"))
+        ' A company typed in that was not on the list is stored with the OS.
+        Assert.Equal(1, TestDb.Query("select * from empresa where empresa='EMPRESA NOVA'").Rows.Count)
+        Assert.Equal(1, Ctl(f, "dgdgrade").Rows.Count)
+        ' A service (codigo 02) opens its OS in the editor.
+        Assert.Equal(numos, Ctl(Opened(Of salao.ordemservicoe)(), "txtnumos").Text)
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_GerarOS_WithoutClient_IsRefused()
+        Login()
+        Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
+        Dim antes = TestDb.Query("select count(*) from agenda").Rows(0)(0)
+        Click(Ctl(f, "btnok"))
+        Assert.Contains("SELECIONE O CLIENTE", Dialogs.Texts)
+        Assert.Equal(antes, TestDb.Query("select count(*) from agenda").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_Reserva_StoresATimeWithoutClient_AndCancelaGoesBack()
+        Login()
+        Dim ids = Cadastros("Cliente Reserva")
+        Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
+        Ctl(f, "btnreserva").Visible = True
+        Click(Ctl(f, "btnreserva"))
+        Assert.True(CBool(Ctl(f, "btngravares").Visible))
+        Assert.False(CBool(Ctl(f, "btnok").Visible))
+        Click(Ctl(f, "btnreservacancela"))
+        Assert.False(CBool(Ctl(f, "btngravares").Visible))
+        Assert.True(CBool(Ctl(f, "btnok").Visible))
+
+        Click(Ctl(f, "btnreserva"))
+        Ctl(f, "dataescolha").Value = Date.Today.AddDays(1)
+        Ctl(f, "hora").Text = "15"
+        Ctl(f, "minuto").Text = "00"
+        Ctl(f, "txtfuncionario").Text = ids(1).ToString
+        Ctl(f, "cbduracao").Text = "01:00"
+        Click(Ctl(f, "btngravares"))
+        Dim reserva = TestDb.Query("select nome, idcliente from agenda where idfuncionario=@p0", ids(1))
+        Assert.Equal(1, reserva.Rows.Count)
+        Assert.Equal(0, CInt(reserva.Rows(0)("idcliente")))
+        Assert.True(CBool(Ctl(f, "btnok").Visible))
+    End Sub
+
+    <Fact>
+    Public Sub Consultaos_ListsTheOrders_FindsByNumber_AndShowsTheirDetails()
+        Login()
+        Dim id = OS("Cliente Consulta", "OS-B1")
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Ctl(f, "ckgeral").Checked = False
+        Click(Ctl(f, "Button1"))
+        Dim linhas = Find(Of DataGridView)(f, "gradeos").Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells(23).Value) = "OS-B1").ToList()
+        Assert.Single(linhas)
+        Assert.Equal("Cliente Consulta", linhas(0).Cells(31).Value)
+        Assert.Equal("Enc.", Ctl(f, "gradeos").Columns(46).HeaderText)
+
+        Ctl(f, "TextBox1").Text = "OS-B1"
+        Click(Ctl(f, "Button3"))
+        Assert.Equal(1, Ctl(f, "gradeos").Rows.Count)
+        ' The one service of 80.00, with no discount.
+        Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "vis11").Text)
+        Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "txtvalor").Text)
+        Ctl(f, "TextBox1").Text = "NAO EXISTE"
+        Click(Ctl(f, "Button3"))
+        Assert.Equal(0, Ctl(f, "gradeos").Rows.Count)
+
+        ' Received orders only: this one is not received yet.
+        Ctl(f, "rbrecebidas").Checked = True
+        Ctl(f, "TextBox1").Text = "OS-B1"
+        Click(Ctl(f, "Button3"))
+        Assert.Equal(0, Ctl(f, "gradeos").Rows.Count)
+        Ctl(f, "rbnaorecebidas").Checked = True
+        Click(Ctl(f, "Button3"))
+        Assert.Equal(1, Ctl(f, "gradeos").Rows.Count)
+
+        ' A double-click on the Empresa column opens the order's details with its service.
+        Ctl(f, "gradeos").CurrentCell = Ctl(f, "gradeos").Rows(0).Cells(28)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(28, 0)})
+        Dialogs.Pump(200)
+        Dim d = Opened(Of salao.detalhesos)()
+        Assert.NotNull(d)
+        Assert.Equal("Servico Cliente Consulta", Ctl(d, "gradeitens").Rows(0).Cells("Servico").Value)
+    End Sub
+
+    <Fact>
+    Public Sub Consultaos_DoubleClick_OpensTheOSEditor_WhichPrintsTheOS()
+        Login()
+        OS("Cliente Editor", "OS-E1")
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Ctl(f, "TextBox1").Text = "OS-E1"
+        Click(Ctl(f, "Button3"))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(27, 0)})
+        Dialogs.Pump(300)
+        Dim editor = Opened(Of salao.ordemservicoe)()
+        Assert.NotNull(editor)
+        Assert.Equal("OS-E1", Ctl(editor, "txtnumos").Text)
+        Assert.Equal("EMPRESA X", Ctl(editor, "txtproduto").Text)
+        Click(Ctl(editor, "Button1"))
+        Assert.NotNull(Opened(Of salao.frmimp)())
+    End Sub
+
+    <Fact>
+    Public Sub Consultaos_Data1_OpensTheEvolutionSheets_WhereANewSheetIsStored()
+        Login()
+        OS("Cliente Ficha", "OS-H1")
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Ctl(f, "TextBox1").Text = "OS-H1"
+        Click(Ctl(f, "Button3"))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(29, 0)})
+        Dialogs.Pump(300)
+        ' With no sheet for the OS yet, the new-sheet entry opens at once.
+        Dim m = Opened(Of salao.marcacaoficha)()
+        Assert.NotNull(m)
+        Ctl(m, "txtnomeevolucao").Text = "FICHA UM"
+        Click(Ctl(m, "btnfinaliza"))
+        Dim ficha = TestDb.Query("select nomeevolucao, nomepaciente from evolucaoestetica where numos='OS-H1'")
+        Assert.Equal(1, ficha.Rows.Count)
+        Assert.Equal("FICHA UM", ficha.Rows(0)("nomeevolucao"))
+        Assert.Equal(1, Ctl(Opened(Of salao.fichaestetica)(), "gradealemao").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Consultaos_Faturar_WithoutCostCentre_IsRefused()
+        Login()
+        OS("Cliente Fatura", "OS-F1")
+        TestDb.Query("insert into centrodecustoestoque (nomecentro) values ('CENTRO A')")
+        Opened(Of salao.Form1)().carregacentrodecusto()
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Click(Ctl(f, "PictureBox1"))
+        Ctl(f, "txtlote").Text = "77"
+        Dim antes = TestDb.Query("select count(*) from faturamento").Rows(0)(0)
+        Click(Ctl(f, "btfaturar"))
+        Assert.Contains("Selecione um Centro de Custo", Dialogs.Texts)
+        Assert.Equal(antes, TestDb.Query("select count(*) from faturamento").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Cancelaos_ListsTheFinishedOS_AndCancelamentoRefusesAWrongPassword()
+        Login()
+        OS("Cliente Cancela", "OS-X1")
+        Dim f = Abre(Of salao.cancelaos)("CANCELAMENTODEOSToolStripMenuItem")
+        Ctl(f, "numos").Text = "OS-X"
+        Click(Ctl(f, "Button1"))
+        Assert.Equal(1, Ctl(f, "gradeos").Rows.Count)
+        Assert.Equal("Cliente Cancela", Ctl(f, "gradeos").Rows(0).Cells("Cliente").Value)
+
+        Dim c As New salao.cancelamento()
+        c.cancela = 11
+        c.Show()
+        Dialogs.Pump(100)
+        Ctl(c, "txtnome").Text = "admin"
+        Ctl(c, "txtsenha").Text = "errada"
+        Click(Ctl(c, "picaviso"))
+        Assert.Contains("Não existe este usuário ou a senha foi digitada errada", Dialogs.Texts)
+        Assert.Equal(1, TestDb.Query("select * from ordemservico where numos='OS-X1'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Correcaoos_ListsAnAppointmentLeftWithoutItsProfessional()
+        Login()
+        TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, orcamento) values (0, 99999, 'Cliente Orfao', '10:00', curdate(), 'OS-Z9', 'N')")
+        Dim f = Abre(Of salao.correcaoos)("CORREÇÃODEOSToolStripMenuItem")
+        Dim linhas = Find(Of DataGridView)(f, "grade").Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells("OS").Value) = "OS-Z9")
+        Assert.Single(linhas)
+    End Sub
+
+    <Fact>
+    Public Sub Priconsulta_RegistersTheFirstConsultation_AndMakesAQuote()
+        Login()
+        Dim ids = Cadastros("Paciente Um")
+        Dim p = Abre(Of salao.priconsulta)("CONSULTAToolStripMenuItem")
+        Ctl(p, "txtidcliente").Text = ids(0).ToString
+        Ctl(p, "txtnome").Text = "Paciente Um"
+        Ctl(p, "txtnomepaciente").Text = "Paciente Um"
+        Click(Ctl(p, "btnconsulta"))
+        Assert.Equal(1, TestDb.Query("select * from consulta where idpaciente=@p0", ids(0)).Rows.Count)
+        Assert.False(CBool(Ctl(p, "btnconsulta").Enabled))
+
+        Click(Ctl(p, "btnorcamento"))
+        Dim q = Opened(Of salao.marcacaorcamento)()
+        Ctl(q, "txtidmedico").Text = ids(1).ToString
+        Ctl(q, "lblnomepro").Text = "Prof Paciente Um"
+        Ctl(q, "txtdesc").Text = ids(2).ToString
+        q.txtdesc_LostFocus(Nothing, EventArgs.Empty)
+        Click(Ctl(q, "btnok"))
+        Dim orc = TestDb.Query("select idorcamento, valor, aprovado from orcamento where idcliente=@p0", ids(0))
+        Assert.Equal(1, orc.Rows.Count)
+        Assert.Equal(80D, CDec(orc.Rows(0)("valor")))
+        Assert.Equal("N", orc.Rows(0)("aprovado"))
+        Assert.Equal(1, Ctl(p, "gradeorcamento").Rows.Count)
+    End Sub
+End Class

@@ -1,0 +1,372 @@
+''' <summary>
+''' Checkout and cash: closing a comanda and a PDV sale (itensagendados), the cash box (Caixa,
+''' frmtroco, Pagamentos), withdrawals and the receipt's 2nd copy, driven through the program's
+''' own forms on the test database after logging in as admin.
+''' </summary>
+Public Class CheckoutTests
+    Implements IDisposable
+
+    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
+        Dim found = f.Controls.Find(name, True)
+        If found.Length > 0 Then Return TryCast(found(0), T)
+        Return TryCast(f.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f), T)
+    End Function
+
+    Private Shared Function Opened(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    ''' <summary>The form's default instance, the one the program's own calls (Caixa.tipo, frmtroco.Show ...) use.</summary>
+    Private Shared Function Padrao(Of T As Form)() As T
+        Dim forms = GetType(salao.Form1).Assembly.GetType("salao.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    ''' <summary>Logs in as admin through Form2, as the start command does, and reloads the main window's tables.</summary>
+    Private Shared Sub Login()
+        TestDb.Prepare()
+        ' The program's figures are typed and shown in its users' culture (12,50).
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("pt-BR")
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
+        Dialogs.Watch()
+        If Opened(Of salao.Form1)() Is Nothing Then
+            Dim f2 As New salao.Form2()
+            f2.Show()
+            Dialogs.Pump(100)
+            Find(Of TextBox)(f2, "txtnome").Text = "admin"
+            Find(Of TextBox)(f2, "txtsenha").Text = "admin"
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(f2, "picaviso"), {EventArgs.Empty})
+            Dialogs.Pump(500)
+        End If
+        Dim main = Opened(Of salao.Form1)()
+        main.carregavarprofissional()
+        main.carregavarcliente()
+        main.carregaformpag()
+        main.carregavarprodutoestoque()
+        Dialogs.Texts.Clear()
+    End Sub
+
+    Private Shared WithEvents respondeSim As Timer
+
+    ''' <summary>
+    ''' Answers Yes to the confirmation boxes shown while the next action runs (the Dialogs watcher
+    ''' answers No, so it is paused meanwhile); other boxes are closed as Dialogs does.
+    ''' </summary>
+    Private Shared Sub ConfirmaSim(acao As Action)
+        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
+        watcher.Stop()
+        If respondeSim Is Nothing Then respondeSim = New Timer() With {.Interval = 50}
+        respondeSim.Start()
+        acao()
+        Dialogs.Pump(300)
+        respondeSim.Stop()
+        watcher.Start()
+    End Sub
+
+    Private Shared Sub respondeSim_Tick(sender As Object, e As EventArgs) Handles respondeSim.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+            Dim sim = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Sim"}.Contains(b.Text.Replace("&", "")))
+            If sim IsNot Nothing Then sim.PerformClick() Else f.Close()
+        Next
+    End Sub
+
+    Private Shared Sub AbreCaixa(aberto As Integer)
+        TestDb.Query("delete from abrircaixa")
+        If aberto >= 0 Then TestDb.Query("insert into abrircaixa (caixa_aberto, data, troco) values (@p0, curdate(), 50)", aberto)
+    End Sub
+
+    ''' <summary>An appointment of today with one service of 80.00 on its OS, as marcacao books it; returns its idagenda.</summary>
+    Private Shared Function Agendamento(cliente As String, os As String, Optional gift As String = "False") As Integer
+        TestDb.Query("insert into profissional (nome, ferias) values ('Prof Caixa', 'N')")
+        TestDb.Query("insert into clientes (nome, novo) values (@p0, 'S')", cliente)
+        TestDb.Query("insert into produtos (codigo, nome, preco, sessao, gift, aditivos, pacote) values ('02', 'Corte Caixa', 80, 'False', @p0, 'False', 'False')", gift)
+        TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, operadora, orcamento) select (select max(id) from clientes), (select max(idfuncionario) from profissional), @p0, '10:00', curdate(), @p1, '', 'N'", cliente, os)
+        Dim id As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
+        TestDb.Query("insert into ordemservico (idagenda, numos, barra, data) values (@p0, @p1, '', curdate())", id, os)
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 80, 1, 'M', 80, 'N', 0, 0, 'N' from produtos", id)
+        Return id
+    End Function
+
+    ''' <summary>Opens the comanda of an appointment as marcacao's finish button does.</summary>
+    Private Shared Function Comanda(id As Integer) As salao.itensagendados
+        Dim f As New salao.itensagendados()
+        f.Show()
+        f.from = "marcacao"
+        f.dataexterna = Date.Today
+        Dialogs.Pump(100)
+        f.carregaagendamento(id, "N")
+        Dialogs.Pump(100)
+        Return f
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name <> "Form1").ToList()
+            f.Close()
+        Next
+        Dialogs.Pump(100)
+    End Sub
+
+    <Fact>
+    Public Sub Comanda_PaidInCash_WritesTheCashRow_AndFinishesTheAppointment()
+        Dim id = Agendamento("Cliente Comanda", "OS-C1")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Assert.Equal(1, Find(Of DataGridView)(f, "dgdgrade2").Rows.Count)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(100, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+
+        Dim caixa = TestDb.Query("select tp, valor, relacao_agenda from caixa where idagendamento = @p0", id)
+        Assert.Equal(1, caixa.Rows.Count)
+        Assert.Equal("DINHEIRO", caixa.Rows(0)("tp"))
+        Assert.Equal(80D, CDec(caixa.Rows(0)("valor")))
+        Assert.Equal(caixa.Rows(0)("relacao_agenda"), TestDb.Query("select relacao_caixa from agenda where idagenda = @p0", id).Rows(0)(0))
+        Assert.Equal("S", TestDb.Query("select finalizado from itens_pedidos where idagenda = @p0", id).Rows(0)(0))
+        Assert.Equal(1L, CLng(TestDb.Query("select count(*) from logfinalizado where idagendamento = @p0", id).Rows(0)(0)))
+        Assert.Equal("N", TestDb.Query("select novo from clientes where nome = 'Cliente Comanda'").Rows(0)(0))
+        ' 20.00 of change stays on screen for the caixinha choice.
+        Assert.True(Find(Of TextBox)(f, "txtrettroco").Visible)
+        Assert.Equal(Format(20, "0.00"), Find(Of TextBox)(f, "txtrettroco").Text)
+    End Sub
+
+    <Fact>
+    Public Sub Comanda_SplitInCashAndCard_WritesBothCashRows_AndTheCardInstalments()
+        TestDb.Prepare()
+        TestDb.Query("insert into formapag (nomeforma) select 'Visa Credito' from dual where not exists (select 1 from formapag where nomeforma = 'Visa Credito')")
+        Dim id = Agendamento("Cliente Cartao", "OS-C2")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of CheckBox)(f, "ckbox2").Checked = True
+        Find(Of ComboBox)(f, "cartao2").Text = "Visa Credito"
+        Find(Of NumericUpDown)(f, "num2").Value = 2
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+
+        Dim caixa = TestDb.Query("select tp, cartao, valor from caixa where idagendamento = @p0 order by idcaixa", id)
+        Assert.Equal(2, caixa.Rows.Count)
+        Assert.Equal("DINHEIRO", caixa.Rows(0)("tp"))
+        Assert.Equal(40D, CDec(caixa.Rows(0)("valor")))
+        Assert.Equal("CARTAO", caixa.Rows(1)("tp"))
+        Assert.Equal("Visa Credito", caixa.Rows(1)("cartao"))
+        Assert.Equal(40D, CDec(caixa.Rows(1)("valor")))
+        Dim parcelas = TestDb.Query("select valor, datediff(data, curdate()) from cartoespag where idagenda = @p0 order by data", id)
+        Assert.Equal(2, parcelas.Rows.Count)
+        Assert.Equal(20D, CDec(parcelas.Rows(0)(0)))
+        Assert.Equal(30L, CLng(parcelas.Rows(0)(1)))
+        Assert.Equal(60L, CLng(parcelas.Rows(1)(1)))
+    End Sub
+
+    <Fact>
+    Public Sub Comanda_IsRefused_WithTheCashBoxClosed_LessCashThanTheTotal_OrNoPermission()
+        Dim id = Agendamento("Cliente Recusado", "OS-C3")
+        Login()
+        AbreCaixa(-1)
+        Dim f = Comanda(id)
+        Assert.Equal("ABRA O CAIXA", Find(Of Button)(f, "btnfinaliza").Text)
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(300)
+        Assert.Contains("Você deve abrir o Caixa", Dialogs.Texts)
+        Assert.NotNull(Opened(Of salao.Caixa)())
+        f.Close()
+
+        AbreCaixa(1)
+        f = Comanda(id)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(50, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Contains("O VALOR RECEBIDO ESTÁ MENOR QUE O VALOR TOTAL DO(S) SERVIÇO(S)", Dialogs.Texts)
+
+        TestDb.Query("update usuario set finalagenda = '0' where id = 1")
+        Try
+            Find(Of TextBox)(f, "txtreceber").Text = Format(80, "0.00")
+            Find(Of Button)(f, "btnfinaliza").PerformClick()
+            Dialogs.Pump(200)
+            Assert.Contains("O usuário não tem permissão para Finalizar Agendamentos", Dialogs.Texts)
+        Finally
+            TestDb.Query("update usuario set finalagenda = '1' where id = 1")
+        End Try
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from caixa where idagendamento = @p0", id).Rows(0)(0)))
+        Assert.Equal("N", TestDb.Query("select finalizado from itens_pedidos where idagenda = @p0", id).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub PdvSale_IsClosedToTheCashBox_AsAFinishedProductOrder()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias) select 'Em Aberto', 'N' from dual where not exists (select 1 from profissional where nome = 'Em Aberto')")
+        TestDb.Query("insert into clientes (nome) select 'Balcao' from dual where not exists (select 1 from clientes where nome = 'Balcao')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, valorvenda, qtdatu, sessao, gift, aditivos, pacote) values ('01', 'Shampoo PDV', 15, 15, 10, 'False', 'False', 'False', 'False')")
+        Dim idproduto As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
+        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, 'Shampoo PDV', 15, 10)", idproduto)
+        Login()
+        AbreCaixa(1)
+        Dim f As New salao.itensagendados()
+        f.from = "pdv"
+        f.Show()
+        Dialogs.Pump(100)
+        Assert.Equal("FECHA PEDIDO", Find(Of Button)(f, "btnfinaliza").Text)
+        Find(Of TextBox)(f, "txtdesc").Text = idproduto.ToString
+        f.txtdesc_LostFocus(f, EventArgs.Empty)
+        Find(Of TextBox)(f, "txtqtd").Text = "2"
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Dim idagenda As Integer = CInt(Find(Of Label)(f, "txtagendamento").Text)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(30, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+
+        Dim caixa = TestDb.Query("select tp, valor from caixa where idagendamento = @p0", idagenda)
+        Assert.Equal(1, caixa.Rows.Count)
+        Assert.Equal(30D, CDec(caixa.Rows(0)("valor")))
+        Dim itens = TestDb.Query("select idproduto, quantidade, finalizado, numos from itens_pedidos where idagenda = @p0", idagenda)
+        Assert.Equal(1, itens.Rows.Count)
+        Assert.Equal(idproduto, CInt(itens.Rows(0)("idproduto")))
+        Assert.Equal("S", itens.Rows(0)("finalizado"))
+        Assert.Equal("PRODUTO", itens.Rows(0)("numos"))
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CashBox_OpensWithItsChangeFloat_AndDetailsTodaysCashPayments()
+        Login()
+        AbreCaixa(-1)
+        TestDb.Query("delete from caixa where datacaixa = curdate() and tp = 'DINHEIRO'")
+        Dim c = Padrao(Of salao.Caixa)()
+        c.Show()
+        Dialogs.Pump(200)
+        Assert.Contains("Você deve abrir o Caixa", Dialogs.Texts)
+        Find(Of Button)(c, "Abrir").PerformClick()
+        Dialogs.Pump(200)
+        Dim troco = Opened(Of salao.frmtroco)()
+        Find(Of TextBox)(troco, "txttroco").Text = "75,50"
+        Find(Of Button)(troco, "BTNOK").PerformClick()
+        Dialogs.Pump(300)
+        Dim aberto = TestDb.Query("select caixa_aberto, troco from abrircaixa where data = curdate()")
+        Assert.Equal(1, aberto.Rows.Count)
+        Assert.Equal("1", aberto.Rows(0)(0).ToString)
+        Assert.Equal(75.5D, CDec(aberto.Rows(0)(1)))
+
+        TestDb.Query("insert into caixa (idagendamento, datacaixa, tp, cartao, valor, sessao) values (0, curdate(), 'DINHEIRO', '', 12.5, 'False'), (0, curdate(), 'DINHEIRO', '', 7.5, 'False'), (0, curdate(), 'CARTAO', 'Visa', 99, 'False')")
+        c.Close()
+        c = Padrao(Of salao.Caixa)()
+        c.Show()
+        Dialogs.Pump(200)
+        Find(Of Button)(c, "Button4").PerformClick()
+        Dialogs.Pump(200)
+        Dim p = Opened(Of salao.Pagamentos)()
+        Assert.Equal(2, Find(Of DataGridView)(p, "gradepagamentos").Rows.Count)
+        Assert.Equal(Format(20D, "R$ 0.00"), Find(Of Label)(p, "lbltotal").Text)
+    End Sub
+
+    <Fact>
+    Public Sub Withdrawal_IsRecordedAfterConfirmation_AndRefusedAboveTheCashAvailable()
+        Login()
+        AbreCaixa(1)
+        Dim s As New salao.frmsangria()
+        s.Show()
+        Dialogs.Pump(200)
+        Find(Of TextBox)(s, "valorsangria").Text = "100000"
+        Find(Of ComboBox)(s, "motivosangria").Text = "Saída de Caixa (Sangria)"
+        Find(Of Button)(s, "Button1").PerformClick()
+        Dialogs.Pump(200)
+        Assert.True(Dialogs.Texts.Any(Function(t) t.StartsWith("A sangria não pode ser maior que o total disponível em Dinheiro")))
+
+        Dim antes = CLng(TestDb.Query("select count(*) from sangria").Rows(0)(0))
+        Find(Of TextBox)(s, "valorsangria").Text = "10"
+        ConfirmaSim(Sub() Find(Of Button)(s, "Button1").PerformClick())
+        Dim linha = TestDb.Query("select sangria, motivo, nomemanipulador from sangria where data = curdate() order by sangria desc")
+        Assert.True(antes + 1 = CLng(TestDb.Query("select count(*) from sangria").Rows(0)(0)), String.Join("|", Dialogs.Texts))
+        Assert.Contains(linha.Rows.Cast(Of DataRow)(), Function(r) r("motivo").ToString = "Saída de Caixa (Sangria)" And r("nomemanipulador").ToString = "admin")
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptSecondCopy_LoadsTheReceiptByItsCode_OrSaysItIsMissing()
+        TestDb.Prepare()
+        TestDb.Query("insert into num_cnf (data_cnf, hora_cnf, atendente, nomecliente) values (curdate(), '10:30:00', 'admin', 'Cliente Recibo')")
+        Dim codigo As String = TestDb.Query("select max(cod_num_cnf) from num_cnf").Rows(0)(0).ToString
+        TestDb.Query("insert into itens_cnf (codigo_cnf, cod_serv, descricao, profissional, qtd, vu, vt, sub_total, desconto, total, forma1, valor1, forma2, valor2) values (@p0, '0', 'Corte', 'Ana', 1, 80, 80, 80, 0, 80, 'DINHEIRO', 80, '', null)", codigo)
+        Login()
+        Dim f As New salao.imprimircupom()
+        f.codigo = codigo
+        f.Show()
+        Dialogs.Pump(300)
+        Assert.False(f.IsDisposed)
+        Assert.Equal("Cliente Recibo", f.nomecliente)
+        Assert.Equal("admin", f.manipulador)
+        Assert.Equal(1, f.dados.Rows.Count)
+        Assert.Equal("Corte", f.dados.Rows(0)(3).ToString)
+        Assert.Equal("DINHEIRO", f.dados.Rows(0)(11).ToString)
+
+        f = New salao.imprimircupom()
+        f.codigo = "999999"
+        f.Show()
+        Dialogs.Pump(200)
+        Assert.Contains("Recibo não encontrado", Dialogs.Texts)
+        Assert.True(f.IsDisposed)
+    End Sub
+    <Fact>
+    Public Sub GiftCard_SoldInAComanda_IsListed_AndGetsItsHolderAndNumber()
+        Dim id = Agendamento("Cliente Presente", "OS-C4", "True")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(80, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Dim card = TestDb.Query("select valor, senhagerada, status from giftcard where idagenda = @p0", id)
+        Assert.Equal(1, card.Rows.Count)
+        Assert.Equal(80D, CDec(card.Rows(0)("valor")))
+        Assert.Equal(10, card.Rows(0)("senhagerada").ToString.Length)
+
+        Dim g As New salao.giftcardform()
+        g.Show()
+        Dialogs.Pump(200)
+        Dim grade = Find(Of DataGridView)(g, "gradecard")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(2).Value.ToString = id.ToString)
+        grade.CurrentCell = linha.Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, linha.Index)})
+        Find(Of TextBox)(g, "txtpara").Text = "Maria Presenteada"
+        Find(Of TextBox)(g, "txtcartao").Text = "CARD-77"
+        Find(Of Button)(g, "btngrava").PerformClick()
+        Dialogs.Pump(200)
+        card = TestDb.Query("select para, numerocartao from giftcard where idagenda = @p0", id)
+        Assert.Equal("Maria Presenteada", card.Rows(0)("para"))
+        Assert.Equal("CARD-77", card.Rows(0)("numerocartao"))
+    End Sub
+
+    <Fact>
+    Public Sub Balance_ByPeriod_ListsTheClosedComanda_WithItsPaymentType()
+        Dim id = Agendamento("Cliente Balanco", "OS-C5")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(80, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+
+        Dim b As New salao.Balanco_caixa()
+        b.Show()
+        Dialogs.Pump(100)
+        Find(Of DateTimePicker)(b, "dataini").Value = Date.Today
+        Find(Of DateTimePicker)(b, "Datafim").Value = Date.Today
+        Find(Of RadioButton)(b, "rdndin").Checked = True
+        Find(Of Button)(b, "btnpes").PerformClick()
+        Dialogs.Pump(100)
+        Dim linha = Find(Of DataGridView)(b, "grdbalanco").Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("Cliente").Value.ToString = "Cliente Balanco")
+        Assert.Equal("DINHEIRO", linha.Cells("Tipo").Value)
+        Assert.Equal(80D, CDec(linha.Cells("Valor").Value))
+    End Sub
+
+    <Fact>
+    Public Sub CashBox_ClosesAfterConfirmation_AndShowsItsClosingReport()
+        Login()
+        AbreCaixa(1)
+        Dim c = Padrao(Of salao.Caixa)()
+        c.Show()
+        Dialogs.Pump(200)
+        ConfirmaSim(Sub() Find(Of Button)(c, "btnfecha").PerformClick())
+        Assert.Equal("0", TestDb.Query("select caixa_aberto from abrircaixa where data = curdate()").Rows(0)(0).ToString)
+        Assert.NotNull(Opened(Of salao.frmimp)())
+    End Sub
+End Class

@@ -1,0 +1,392 @@
+''' <summary>
+''' Fleet, vehicle checklists, map settings, QR codes and the time clock, driven through the
+''' program's own forms on the test database, as a user fills them in.
+''' </summary>
+Public Class FleetTests
+
+    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
+        Dim found = f.Controls.Find(name, True)
+        If found.Length > 0 Then Return TryCast(found(0), T)
+        For Each strip In AllControls(f).OfType(Of ToolStrip)()
+            Dim items = strip.Items.Find(name, True)
+            If items.Length > 0 Then Return TryCast(items(0), T)
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each child In AllControls(c)
+                Yield child
+            Next
+        Next
+    End Function
+
+    Private Shared Function Main() As salao.Form1
+        Dim f1 = Application.OpenForms.OfType(Of salao.Form1)().FirstOrDefault()
+        If f1 IsNot Nothing Then Return f1
+        TestDb.Prepare()
+        Dialogs.Watch()
+        Dim f2 As New salao.Form2()
+        f2.Show()
+        Dialogs.Pump(100)
+        Find(Of TextBox)(f2, "txtnome").Text = "admin"
+        Find(Of TextBox)(f2, "txtsenha").Text = "admin"
+        Dim pic = Find(Of PictureBox)(f2, "picaviso")
+        pic.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pic, {EventArgs.Empty})
+        Dialogs.Pump(500)
+        Return Application.OpenForms.OfType(Of salao.Form1)().First()
+    End Function
+
+    Private Shared Function MenuItem(items As ToolStripItemCollection, name As String) As ToolStripItem
+        For Each item In items.OfType(Of ToolStripItem)()
+            If item.Name = name Then Return item
+            If TypeOf item Is ToolStripDropDownItem Then
+                Dim found = MenuItem(CType(item, ToolStripDropDownItem).DropDownItems, name)
+                If found IsNot Nothing Then Return found
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Opens a screen from the main window as a user does: its button or menu item.</summary>
+    Private Shared Function Open(item As String, form As String) As Form
+        Dim f1 = Main()
+        Dialogs.Watch()
+        Dim b = Find(Of Button)(f1, item)
+        If b IsNot Nothing Then
+            b.PerformClick()
+        Else
+            For Each strip In AllControls(f1).OfType(Of MenuStrip)()
+                Dim m = MenuItem(strip.Items, item)
+                If m IsNot Nothing Then m.PerformClick()
+            Next
+        End If
+        Dialogs.Pump(200)
+        Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = form)
+    End Function
+
+    ''' <summary>Answers Yes to the Yes/No boxes shown while the action runs, and closes the others.</summary>
+    Private Shared Sub ConfirmYes(action As Action)
+        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
+        watcher.Stop()
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.GetType().Name <> "MessageBoxForm" Then Continue For
+                                   If f.Controls.OfType(Of Button)().Any(Function(x) x.Text = "Yes") Then
+                                       f.DialogResult = DialogResult.Yes
+                                   Else
+                                       f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Stop()
+        watcher.Start()
+        Dialogs.Pump(200)
+    End Sub
+
+    Private Shared Function ReportRows() As Integer
+        Dim imp = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = "frmimp")
+        Dim grid = AllControls(imp).OfType(Of DataGridView)().First()
+        Dim n = grid.Rows.Count
+        imp.Close()
+        Return n
+    End Function
+
+    Private Shared Sub Frota()
+        TestDb.Prepare()
+        TestDb.Query("insert into veiculos (veiculo, modelo, ano, renavan, chassi, documentacao, placa) values ('Carro Frota', 'Uno', '2010', '123', 'X', 'ok', 'AAA1234')")
+        TestDb.Query("insert into fornecedores (nomefantasia) values ('Posto Frota')")
+        TestDb.Query("insert into condutores (idfuncionario, nome, habilitacao, categoria, vencimento) values (0, 'Condutor Frota', '999', 'B', '2030-01-01')")
+    End Sub
+
+    <Fact>
+    Public Sub Fleet_FuelFineAndMaintenance_AreSavedPerVehicle_AndTheFuelReportShowsThem()
+        Frota()
+        Dim f = Open("Button9", "abastece")
+        Dim tabs = Find(Of TabControl)(f, "TabControl1")
+        tabs.SelectedIndex = 1
+        Find(Of ComboBox)(f, "cbveiculosz").Text = "Carro Frota"
+        Find(Of ComboBox)(f, "cbpostoz").Text = "Posto Frota"
+        Find(Of ComboBox)(f, "cbcombz").Text = "DIESEL"
+        Find(Of TextBox)(f, "precoz").Text = "5"
+        Find(Of TextBox)(f, "gastoz").Text = "100"
+        Find(Of TextBox)(f, "litrosz").Text = "20"
+        Find(Of TextBox)(f, "hodometroz").Text = "1000"
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
+        Dialogs.Pump(100)
+        Dim t = TestDb.Query("select posto, tpcomb, gasto, litros from abastecimento where veiculo = 'Carro Frota'")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal("DIESEL", t.Rows(0)(1).ToString)
+        Assert.Equal(100D, CDec(t.Rows(0)(2)))
+        ' A second fill-up after New is a new row, not an edit of the first; New asks for the
+        ' station again.
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem5").PerformClick()
+        Find(Of ComboBox)(f, "cbveiculosz").Text = "Carro Frota"
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("Selecione um fornecedor de combustível", Dialogs.Texts)
+        Assert.Equal(1, TestDb.Query("select count(*) from abastecimento where veiculo = 'Carro Frota'").Rows(0)(0))
+        Find(Of ComboBox)(f, "cbpostoz").Text = "Posto Frota"
+        Find(Of ComboBox)(f, "cbcombz").Text = "ETANOL"
+        Find(Of TextBox)(f, "precoz").Text = "4"
+        Find(Of TextBox)(f, "gastoz").Text = "40"
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(2, TestDb.Query("select count(*) from abastecimento where veiculo = 'Carro Frota'").Rows(0)(0))
+
+        tabs.SelectedIndex = 2
+        Find(Of ComboBox)(f, "cbveiculo2").Text = "Carro Frota"
+        Find(Of TextBox)(f, "local").Text = "Avenida"
+        Find(Of ComboBox)(f, "natureza").Text = "GRAVE"
+        Find(Of TextBox)(f, "infracao").Text = "Velocidade"
+        Find(Of ComboBox)(f, "cbcondutor").Text = "Condutor Frota"
+        Find(Of TextBox)(f, "multagasto").Text = "195"
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
+        Dialogs.Pump(100)
+        Dim idmulta = TestDb.Query("select idmulta, condutor from multas where veiculo = 'Carro Frota'")
+        Assert.Equal("Condutor Frota", idmulta.Rows(0)(1).ToString)
+        ' The fines search opens from the fines tab and brings the chosen fine back to it.
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem2").PerformClick()
+        Dialogs.Pump(200)
+        Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "pesquisamultas")
+        Dim grade = Find(Of DataGridView)(busca, "grade")
+        grade.CurrentCell = grade.Rows(0).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, 0)})
+        Dialogs.Pump(100)
+        Assert.Equal(idmulta.Rows(0)(0).ToString, Find(Of TextBox)(f, "TextBox7").Text)
+        Assert.Equal("Avenida", Find(Of TextBox)(f, "local").Text)
+
+        tabs.SelectedIndex = 0
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem5").PerformClick()
+        Find(Of ComboBox)(f, "cboficina").Text = "Posto Frota"
+        Find(Of ComboBox)(f, "veiculo").Text = "Carro Frota"
+        Find(Of TextBox)(f, "txtgasto").Text = "300"
+        Find(Of TextBox)(f, "manutencao").Text = "Freios"
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal("Freios", TestDb.Query("select manutencao from manutencao where veiculo = 'Carro Frota'").Rows(0)(0).ToString)
+
+        tabs.SelectedIndex = 1
+        Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
+        Find(Of Button)(f, "Button1").PerformClick()
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.True(ReportRows() >= 1)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Vehicle_AndDriver_AreSaved_AndTheVehicleIsFoundBySearch()
+        Dim f = Open("VEÌCULOSDEFROTAToolStripMenuItem", "cadveiculos")
+        Find(Of ToolStripMenuItem)(f, "NovoToolStripMenuItem").PerformClick()
+        Find(Of TextBox)(f, "veiculo").Text = "Van Frota"
+        Find(Of TextBox)(f, "modelo").Text = "Ducato"
+        Find(Of TextBox)(f, "ano").Text = "2015"
+        Find(Of TextBox)(f, "renavam").Text = "456"
+        Find(Of TextBox)(f, "placa").Text = "BBB2222"
+        Find(Of ToolStripMenuItem)(f, "SalvarToolStripMenuItem").PerformClick()
+        Dialogs.Pump(100)
+        Dim id = TestDb.Query("select idveiculo from veiculos where veiculo = 'Van Frota' and placa = 'BBB2222'").Rows(0)(0)
+
+        Find(Of ToolStripMenuItem)(f, "PesquisarToolStripMenuItem").PerformClick()
+        Dialogs.Pump(200)
+        Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "pesquisacarro")
+        Dim grade = Find(Of DataGridView)(busca, "gradecarro")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(1).Value.ToString = "Van Frota")
+        grade.CurrentCell = linha.Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, linha.Index)})
+        Dialogs.Pump(100)
+        Assert.Equal(id.ToString, Find(Of TextBox)(f, "idveiculo").Text)
+        Assert.Equal("BBB2222", Find(Of TextBox)(f, "placa").Text)
+        f.Close()
+
+        Dim c = Open("CONDUTORESToolStripMenuItem", "cadcondutores")
+        Find(Of ToolStripMenuItem)(c, "NovoToolStripMenuItem").PerformClick()
+        Find(Of TextBox)(c, "nome").Text = "Motorista Novo"
+        Find(Of TextBox)(c, "habilitacao").Text = "12345"
+        Find(Of ComboBox)(c, "categoria").Text = "D"
+        Find(Of ToolStripMenuItem)(c, "SalvarToolStripMenuItem").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal("D", TestDb.Query("select categoria from condutores where nome = 'Motorista Novo'").Rows(0)(0).ToString)
+        Assert.Contains("Condutor inserido com sucesso", Dialogs.Texts)
+        c.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Vehicle_WithoutPlate_IsRefused()
+        Dim f = Open("VEÌCULOSDEFROTAToolStripMenuItem", "cadveiculos")
+        Dim antes = TestDb.Query("select count(*) from veiculos").Rows(0)(0)
+        Find(Of ToolStripMenuItem)(f, "NovoToolStripMenuItem").PerformClick()
+        Find(Of TextBox)(f, "veiculo").Text = "Sem Placa"
+        Find(Of TextBox)(f, "modelo").Text = "X"
+        Find(Of TextBox)(f, "ano").Text = "2000"
+        Find(Of TextBox)(f, "renavam").Text = "1"
+        Find(Of ToolStripMenuItem)(f, "SalvarToolStripMenuItem").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("Você precisa inserir a Placa", Dialogs.Texts)
+        Assert.Equal(antes, TestDb.Query("select count(*) from veiculos").Rows(0)(0))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Checklist_OutAndIn_AreSaved_Found_Printed_AndDeletedTogether()
+        Frota()
+        Dim f = Open("CHECKLISTVEICULOSToolStripMenuItem", "checklist")
+        Find(Of ComboBox)(f, "txtcondutor").Text = "Condutor Frota"
+        Find(Of CheckBox)(f, "ck1").Checked = True
+        Find(Of TextBox)(f, "txtkm").Text = "1500"
+        Find(Of TextBox)(f, "txtobs").Text = "Saida frota"
+        Find(Of ToolStripButton)(f, "ToolStripButton6").PerformClick()
+        Dialogs.Pump(100)
+        Dim id = TestDb.Query("select idcheck, idcondutor, i1 from checklistin where obs = 'Saida frota'")
+        Assert.Equal(1, id.Rows.Count)
+        Assert.Equal("True", id.Rows(0)(2).ToString)
+        Dim idcheck = id.Rows(0)(0).ToString
+        Assert.Equal(TestDb.Query("select idcondutor from condutores where nome = 'Condutor Frota'").Rows(0)(0).ToString, id.Rows(0)(1).ToString)
+        Assert.Equal(idcheck, Find(Of Control)(f, "txtidchecklist").Text)
+
+        Find(Of TextBox)(f, "txtkm2").Text = "1620"
+        Find(Of ToolStripButton)(f, "ToolStripButton3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal("1620", TestDb.Query("select km from checklistiout where idcheckin = @p0", idcheck).Rows(0)(0).ToString)
+
+        Find(Of ToolStripButton)(f, "ToolStripButton8").PerformClick()
+        Find(Of ToolStripButton)(f, "ToolStripButton1").PerformClick()
+        Dialogs.Pump(200)
+        Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "pesquisachecklist")
+        Dim grade = AllControls(busca).OfType(Of DataGridView)().First()
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value.ToString = idcheck)
+        grade.CurrentCell = linha.Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, linha.Index)})
+        Dialogs.Pump(100)
+        Assert.Equal("Saida frota", Find(Of TextBox)(f, "txtobs").Text)
+        Assert.Equal("1620", Find(Of TextBox)(f, "txtkm2").Text)
+
+        Find(Of ToolStripButton)(f, "btnimprimir").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(1, ReportRows())
+
+        ConfirmYes(Sub() Find(Of ToolStripButton)(f, "ToolStripButton7").PerformClick())
+        Assert.Equal(0, TestDb.Query("select count(*) from checklistin where idcheck = @p0", idcheck).Rows(0)(0))
+        Assert.Equal(0, TestDb.Query("select count(*) from checklistiout where idcheckin = @p0", idcheck).Rows(0)(0))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MapSettings_AreSaved_AndReadBack_AndTheMapOpens()
+        Dim f = Open("CONFIGURAÇÕESDEMAPAToolStripMenuItem", "mapaconfig")
+        Find(Of TextBox)(f, "latitudeini").Text = "-23.5"
+        Find(Of TextBox)(f, "longitudeini").Text = "-46.6"
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal("-46.6", TestDb.Query("select longitudeini from maps order by idmaps desc limit 1").Rows(0)(0).ToString)
+        f.Close()
+        Dialogs.Pump(100)
+        f = Open("CONFIGURAÇÕESDEMAPAToolStripMenuItem", "mapaconfig")
+        Assert.Equal("-23.5", Find(Of TextBox)(f, "latitudeini").Text)
+        f.Close()
+
+        Dim m = Open("MAPADEOSGOOLEToolStripMenuItem", "mapa")
+        Assert.True(m.Visible)
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TimeClock_ShowsThisMonthsPunches_AndItsReport()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias) values ('Prof Ponto', 'N')")
+        TestDb.Query("insert into horaponto (idfuncionario, data, diasemana, horasini, horasaida, horavolta, horafim) select max(idfuncionario), curdate(), 'SEG', '08:00:00', '12:00:00', '13:00:00', '17:00:00' from profissional")
+        Dim f = Open("PONTOELETRÔNICOToolStripMenuItem", "tela_ponto")
+        Dim grade = Find(Of DataGridView)(f, "gridponto")
+        Assert.Contains(grade.Rows.Cast(Of DataGridViewRow)(), Function(r) "Prof Ponto".Equals(r.Cells(1).Value))
+        Find(Of Button)(f, "Button2").PerformClick()
+        Dialogs.Pump(100)
+        Assert.True(ReportRows() >= 1)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub QrCode_IsDrawn_ForTheClientPickedInTheSearch()
+        TestDb.Prepare()
+        TestDb.Query("insert into clientes (nome, endereco) values ('Cliente QR', 'Rua QR 1')")
+        Dim q = Open("GERENCIARQRCODToolStripMenuItem", "qrcod")
+        Find(Of Button)(q, "btncliente").PerformClick()
+        Dialogs.Pump(300)
+        Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "FrmConCli")
+        Dim grade = Find(Of DataGridView)(busca, "DgdGrade")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) "Cliente QR".Equals(r.Cells(1).Value))
+        Dim id = linha.Cells(0).Value.ToString
+        grade.CurrentCell = linha.Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, linha.Index)})
+        Dialogs.Pump(100)
+        Assert.EndsWith("-" & id, Find(Of TextBox)(q, "txtQRCode").Text)
+        Assert.NotNull(Find(Of PictureBox)(q, "picqrcod").Image)
+        q.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Asset_IsSaved_WithItsQrCode_AndFoundInTheAssetSearch()
+        TestDb.Prepare()
+        TestDb.Query("insert into clientes (nome) values ('Cliente PCM')")
+        Dim idcli = TestDb.Query("select max(id) from clientes").Rows(0)(0).ToString
+        Dim f = Open("PCMToolStripMenuItem", "pcmbase")
+        Find(Of Control)(f, "txtidcadastro").Text = idcli
+        Find(Of Control)(f, "txtclicadastro").Text = "Cliente PCM"
+        Find(Of Control)(f, "nomeativo").Text = "Split Sala"
+        Find(Of Control)(f, "tagativo").Text = "TAG-PCM-1"
+        Find(Of ToolStripButton)(f, "ToolStripButton3").PerformClick()
+        Dialogs.Pump(100)
+        Dim ativo = TestDb.Query("select idativo, idcliente from ativos where nome = 'Split Sala'")
+        Assert.Equal(idcli, ativo.Rows(0)(1).ToString)
+        Dim qr = TestDb.Query("select qrcod from qrcod where idativo = @p0", ativo.Rows(0)(0))
+        Assert.True(CType(qr.Rows(0)(0), Byte()).Length > 0)
+
+        Find(Of ToolStripButton)(f, "ToolStripButton2").PerformClick()
+        Dialogs.Pump(200)
+        Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmpesquisaativo")
+        Assert.Contains(AllControls(busca).OfType(Of DataGridView)().First().Rows.Cast(Of DataGridViewRow)(), Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) "Split Sala".Equals(c.Value)))
+        busca.Close()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WeeklyPlan_IsSaved_ForTheAssetOfTheChosenClientAndPlace()
+        TestDb.Prepare()
+        TestDb.Query("insert into clientes (nome, endereco) values ('Cliente Plano', 'Rua Plano 1')")
+        Dim idcli = TestDb.Query("select max(id) from clientes").Rows(0)(0)
+        TestDb.Query("insert into setoresativos (nome, departamento, idcliente) values ('Sala Plano', 'TI', @p0)", idcli)
+        TestDb.Query("insert into ativos (nome, local, idcliente) values ('Split Plano', 'Sala Plano | TI', @p0)", idcli)
+        Dim f = Open("PCMToolStripMenuItem", "pcmbase")
+        Find(Of Button)(f, "Button10").PerformClick()
+        Dialogs.Pump(300)
+        Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "FrmConCli")
+        Dim grade = Find(Of DataGridView)(busca, "DgdGrade")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) "Cliente Plano".Equals(r.Cells(1).Value))
+        grade.CurrentCell = linha.Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, linha.Index)})
+        Dialogs.Pump(100)
+        Find(Of ComboBox)(f, "cblocal").SelectedItem = "Sala Plano | TI"
+        Find(Of ComboBox)(f, "cbequipocpm").SelectedItem = "Split Plano"
+        Find(Of RadioButton)(f, "RadioButton1").Checked = True
+        Find(Of DateTimePicker)(f, "calendapcm").Value = New Date(Now.Year, 1, 15)
+        Find(Of NumericUpDown)(f, "numfre").Value = 1
+        Find(Of NumericUpDown)(f, "numsem").Value = 2
+        Find(Of Button)(f, "Button2").PerformClick()
+        Dim plano = Find(Of DataGridView)(f, "gridcpm")
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(plano, {New DataGridViewCellEventArgs(55, plano.Rows.Count - 1)})
+        Dialogs.Pump(100)
+        Dim t = TestDb.Query("select idativo, idcliente, c3, c4, c5, pmoc from cpmativos where equipamento = 'Split Plano'")
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal(TestDb.Query("select idativo from ativos where nome = 'Split Plano'").Rows(0)(0).ToString, t.Rows(0)(0).ToString)
+        Assert.Equal(idcli.ToString, t.Rows(0)(1).ToString)
+        Assert.Equal("True", t.Rows(0)(2).ToString)
+        Assert.Equal("True", t.Rows(0)(3).ToString)
+        Assert.NotEqual("True", t.Rows(0)(4).ToString)
+        f.Close()
+    End Sub
+End Class
