@@ -597,7 +597,6 @@ CREATE TABLE `cpmexecutados` (
   `c50` VARCHAR(10),
   `c51` VARCHAR(10),
   `c52` VARCHAR(10),
-  `«0»` VARCHAR(255),
   PRIMARY KEY (`idexecutado`)
 );
 

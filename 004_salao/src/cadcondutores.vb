@@ -93,7 +93,7 @@ Public Class cadcondutores
         Else
             Button2.Enabled = False
             Dim sql As String
-            sql = "select max(idcondutor),idfuncionario,nome,habilitacao,categoria,vencimento from condutores"
+            sql = "select max(idcondutor),idfuncionario,nome,habilitacao,categoria,vencimento from condutores where idcondutor = (select max(idcondutor) from condutores)"
             Dim tabela As DataTable = banco.Consulta(sql)
             ' With no rows in condutores, max still returns one row whose id is null, so the text
             ' is empty and the fields are left as they are.

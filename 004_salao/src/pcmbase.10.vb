@@ -8,7 +8,8 @@ Partial Public Class pcmbase
     ''' as the record id, and the column index identifies the week.
     ''' </summary>
     Private Sub dgdpcm_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgdpcm.CellValueChanged
-        If dgdpcm.Rows.Count = 0 Then
+        ' Mono also raises this for each cell that Rows.Add fills; only the ticked week cell counts.
+        If dgdpcm.Rows.Count = 0 OrElse e.ColumnIndex < 7 OrElse dgdpcm.CurrentCell Is Nothing OrElse dgdpcm.CurrentCell.ColumnIndex <> e.ColumnIndex Then
 
         Else
             Dim IDV = dgdpcm.Rows(e.RowIndex).Cells(0).Value

@@ -97,8 +97,8 @@ Public Class tela_ponto
         End If
         Dim d1 As String = "01/" & date1 & "/" & Now.Year
         Dim d2 As String = System.DateTime.DaysInMonth(Now.Year, Now.Month) & "/" & date1 & "/" & Now.Year
-        dataini.Value = DateSerial(Now.Year, Now.Month, 1)
-        Datafim.Value = DateSerial(Now.Year, Now.Month + 1, 0)
+        dataini.Value = CDate(d1)
+        Datafim.Value = CDate(d2)
 
         Dim sql As String = "select  idponto,nome,data,diasemana, horasini,horasaida,horavolta,horafim,latitude1,longitude1,foto1,latitude2,longitude2,foto2,latitude3,longitude3,foto3,latitude4,longitude4,foto4" & _
         " from horaponto,profissional where  data BETWEEN   '" & Format(dataini.Value, "yyyyMMdd") & "' and " & "'" & Format(Datafim.Value, "yyyyMMdd") & "' and horaponto.idfuncionario=profissional.idfuncionario"

@@ -64,6 +64,9 @@ Public Class AgendaTests
             Click(Find(Of PictureBox)(f2, "picaviso"))
             Dialogs.Pump(500)
         End If
+        ' The day's agenda reads profissional.ativo of every booking of the day; the register
+        ' (Clscadastrofuncionario) always writes it, professionals made by other screens' tests may not.
+        TestDb.Query("update profissional set ativo='True' where ativo is null")
         Dialogs.Texts.Clear()
         Return Opened(Of salao.Form1)()
     End Function
@@ -80,9 +83,6 @@ Public Class AgendaTests
         Dim cli = TestDb.Query("select max(id) from clientes").Rows(0)(0)
         Dim pro = TestDb.Query("select max(idfuncionario) from profissional").Rows(0)(0)
         Dim prod = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
-        For Each dia In {"segunda", "terca", "quarta", "quinta", "sexta", "sabado", "domingo"}
-            TestDb.Query("insert into " & dia & " (idfuncionario) values (@p0)", pro)
-        Next
         Dim numos = CStr(900000 + TestDb.Query("select count(*) from agenda").Rows(0)(0))
         TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, sms_envio, os, produto, horaini, operadora, prioridade) values (@p0, @p1, @p2, @p3, curdate() + interval @p4 day, 'False', @p5, '', '', '', '')", cli, pro, cliente, hora, dias, numos)
         Dim id As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
@@ -94,6 +94,11 @@ Public Class AgendaTests
 
     ''' <summary>Reloads the main window's tables that the agenda screens read, as its start does.</summary>
     Private Shared Sub Recarrega(main As salao.Form1)
+        ' The register gives every professional one row in each weekday table; the agenda of one
+        ' professional pairs those rows with the professionals by position.
+        For Each dia In {"segunda", "terca", "quarta", "quinta", "sexta", "sabado", "domingo"}
+            TestDb.Query("insert into " & dia & " (idfuncionario) select idfuncionario from profissional where idfuncionario not in (select idfuncionario from " & dia & " where idfuncionario is not null)")
+        Next
         main.carregavarprofissional()
         main.carregavarcategoria()
         main.carregasegundafeira()
@@ -456,9 +461,9 @@ Public Class AgendaTests
         Assert.False(main.alertaproximidade)
     End Sub
 
-    ''' <summary>Closes the screens a test opened; the main window stays for the next test.</summary>
+    ''' <summary>Closes the screens a test opened and the main window, so the next login starts it anew.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name <> "Form1").ToList()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             Try
                 f.Close()
             Catch

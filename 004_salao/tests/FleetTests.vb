@@ -205,6 +205,7 @@ Public Class FleetTests
         Assert.Equal("BBB2222", Find(Of TextBox)(f, "placa").Text)
         f.Close()
 
+        Frota()
         Dim c = Open("CONDUTORESToolStripMenuItem", "cadcondutores")
         Find(Of ToolStripMenuItem)(c, "NovoToolStripMenuItem").PerformClick()
         Find(Of TextBox)(c, "nome").Text = "Motorista Novo"
@@ -214,6 +215,9 @@ Public Class FleetTests
         Dialogs.Pump(100)
         Assert.Equal("D", TestDb.Query("select categoria from condutores where nome = 'Motorista Novo'").Rows(0)(0).ToString)
         Assert.Contains("Condutor inserido com sucesso", Dialogs.Texts)
+        ' The screen then shows the new driver, id and fields of the same row.
+        Assert.Equal(TestDb.Query("select idcondutor from condutores where nome = 'Motorista Novo'").Rows(0)(0).ToString, Find(Of TextBox)(c, "idcondutor").Text)
+        Assert.Equal("Motorista Novo", Find(Of TextBox)(c, "nome").Text)
         c.Close()
     End Sub
 
@@ -303,7 +307,13 @@ Public Class FleetTests
         TestDb.Query("insert into horaponto (idfuncionario, data, diasemana, horasini, horasaida, horavolta, horafim) select max(idfuncionario), curdate(), 'SEG', '08:00:00', '12:00:00', '13:00:00', '17:00:00' from profissional")
         Dim f = Open("PONTOELETRÔNICOToolStripMenuItem", "tela_ponto")
         Dim grade = Find(Of DataGridView)(f, "gridponto")
-        Assert.Contains(grade.Rows.Cast(Of DataGridViewRow)(), Function(r) "Prof Ponto".Equals(r.Cells(1).Value))
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) "Prof Ponto".Equals(r.Cells(1).Value))
+        ' Correcting a clock-in time in the grid saves it.
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(DataGridView).GetMethod("OnCellBeginEdit", flags).Invoke(grade, {New DataGridViewCellCancelEventArgs(4, linha.Index)})
+        linha.Cells(4).Value = "08:30:00"
+        GetType(DataGridView).GetMethod("OnCellEndEdit", flags).Invoke(grade, {New DataGridViewCellEventArgs(4, linha.Index)})
+        Assert.Equal("08:30:00", TestDb.Query("select horasini from horaponto where idponto = @p0", linha.Cells(0).Value).Rows(0)(0).ToString)
         Find(Of Button)(f, "Button2").PerformClick()
         Dialogs.Pump(100)
         Assert.True(ReportRows() >= 1)
@@ -362,6 +372,7 @@ Public Class FleetTests
         TestDb.Query("insert into setoresativos (nome, departamento, idcliente) values ('Sala Plano', 'TI', @p0)", idcli)
         TestDb.Query("insert into ativos (nome, local, idcliente) values ('Split Plano', 'Sala Plano | TI', @p0)", idcli)
         Dim f = Open("PCMToolStripMenuItem", "pcmbase")
+        Find(Of TabControl)(f, "TabControl1").SelectedTab = Find(Of TabPage)(f, "TabPage2")
         Find(Of Button)(f, "Button10").PerformClick()
         Dialogs.Pump(300)
         Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "FrmConCli")
@@ -373,20 +384,38 @@ Public Class FleetTests
         Find(Of ComboBox)(f, "cblocal").SelectedItem = "Sala Plano | TI"
         Find(Of ComboBox)(f, "cbequipocpm").SelectedItem = "Split Plano"
         Find(Of RadioButton)(f, "RadioButton1").Checked = True
-        Find(Of DateTimePicker)(f, "calendapcm").Value = New Date(Now.Year, 1, 15)
+        Find(Of DateTimePicker)(f, "calendapcm").Value = New Date(2026, 1, 15)
         Find(Of NumericUpDown)(f, "numfre").Value = 1
         Find(Of NumericUpDown)(f, "numsem").Value = 2
         Find(Of Button)(f, "Button2").PerformClick()
         Dim plano = Find(Of DataGridView)(f, "gridcpm")
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(plano, {New DataGridViewCellEventArgs(55, plano.Rows.Count - 1)})
         Dialogs.Pump(100)
-        Dim t = TestDb.Query("select idativo, idcliente, c3, c4, c5, pmoc from cpmativos where equipamento = 'Split Plano'")
+        Dim t = TestDb.Query("select idativo, idcliente, c3, c4, c5, pcm from cpmativos where equipamento = 'Split Plano'")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal(TestDb.Query("select idativo from ativos where nome = 'Split Plano'").Rows(0)(0).ToString, t.Rows(0)(0).ToString)
         Assert.Equal(idcli.ToString, t.Rows(0)(1).ToString)
         Assert.Equal("True", t.Rows(0)(2).ToString)
         Assert.Equal("True", t.Rows(0)(3).ToString)
         Assert.NotEqual("True", t.Rows(0)(4).ToString)
+        Assert.Equal("S", t.Rows(0)(5).ToString)
+
+        ' The plan is found by its equipment, and ticking its third week records that execution.
+        Find(Of TabControl)(f, "TabControl1").SelectedTab = Find(Of TabPage)(f, "TabPage4")
+        Find(Of ComboBox)(f, "cbbusca").Text = "Split Plano"
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Dim consulta = Find(Of DataGridView)(f, "dgdpcm")
+        Assert.Equal("Split Plano", consulta.Rows(0).Cells(2).Value.ToString)
+        consulta.CurrentCell = consulta.Rows(0).Cells(9)
+        consulta.Rows(0).Cells(9).Value = True
+        Dialogs.Pump(100)
+        Assert.Equal("true", TestDb.Query("select c3 from cpmexecutados where idativo = (select idcpm from cpmativos where equipamento = 'Split Plano')").Rows(0)(0).ToString)
+        ' A double-click on its place prints the plan.
+        consulta.CurrentCell = consulta.Rows(0).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(consulta, {New DataGridViewCellEventArgs(1, 0)})
+        Dialogs.Pump(100)
+        Assert.True(ReportRows() >= 1)
         f.Close()
     End Sub
 End Class

@@ -2,13 +2,12 @@
 ''' Messaging: the chat (Form6), the SMS lead time (telasms) and the appointment reminder SMS sent on
 ''' Timer2, the push message to professionals (gcm) and the log of messages sent to clients, each
 ''' opened from the main window's menu after the login. The web back end the program posts to
-''' (config.ini's ftp/pasta) is stubs/WebBackEnd, run in this process; its log shows what went out.
+''' (config.ini's ftp/pasta) is stubs/WebBackEnd, which TestDb runs in this process; its log shows what went out.
 ''' </summary>
 Public Class MessagingTests
     Implements IDisposable
 
-    Private Shared ReadOnly WebLog As String = Path.Combine(Path.GetTempPath(), "salao-web-" & TestDb.Database & ".log")
-    Private Shared backEnd As System.Net.HttpListener
+    Private Shared ReadOnly WebLog As String = TestDb.WebLog
 
     Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
         Dim found = f.Controls.Find(name, True)
@@ -19,10 +18,6 @@ Public Class MessagingTests
     ''' <summary>Logs in as the user and opens the main menu's item; returns the main window.</summary>
     Private Shared Function OpenFromMenu(item As String, Optional user As String = "admin", Optional senha As String = "admin") As salao.Form1
         TestDb.Prepare()
-        If backEnd Is Nothing Then
-            File.Delete(WebLog)
-            backEnd = WebBackEnd.Program.Start(CInt(If(Environment.GetEnvironmentVariable("SALAO_WEB_PORT"), "8089")), WebLog)
-        End If
         Dialogs.Watch()
         Dim f2 As New salao.Form2()
         f2.Show()

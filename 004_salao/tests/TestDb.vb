@@ -6,6 +6,8 @@ Public Module TestDb
     Private prepared As Boolean
     ''' <summary>The test database: salao_test, or the name in SALAO_TEST_DB (one per concurrent run).</summary>
     Public ReadOnly Database As String = If(Environment.GetEnvironmentVariable("SALAO_TEST_DB"), "salao_test")
+    ''' <summary>What the stand-in of the program's web back end received (stubs/WebBackEnd).</summary>
+    Public ReadOnly WebLog As String = Path.Combine(Path.GetTempPath(), "salao-web-" & Database & ".log")
 
     Public Sub Prepare()
         If prepared Then Return
@@ -18,6 +20,8 @@ Public Module TestDb
         Bash(Path.Combine(dir, "004_salao", "db", "ensure-db.sh"), Database)
         Bash(Path.Combine(dir, "004_salao", "prepare-run.sh"), run, Database)
         Environment.CurrentDirectory = run
+        File.Delete(WebLog)
+        WebBackEnd.Program.Start(CInt(If(Environment.GetEnvironmentVariable("SALAO_WEB_PORT"), "8089")), WebLog)
         ' An error the program leaves unhandled on the UI thread is kept, not shown in a dialog
         ' that no one would close.
         AddHandler Application.ThreadException, Sub(s, e) Dialogs.Errors.Add(e.Exception)
