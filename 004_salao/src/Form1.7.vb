@@ -280,8 +280,7 @@ End Sub
             verifica = var.Rows(0).Item(0)
             If verifica = 1 Then
                 cadveiculos.Show()
-                cadastrofuncionario.Abrir()
-                cadastrofuncionario.Activate()
+                cadveiculos.Activate()
             Else
                 MessageBox.Show("O usuário não tem permissão para acessar o Cadastro", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
