@@ -134,6 +134,7 @@ Public Class Consulta_Cheque
     Sub mostrar_total()
         Dim total_soma As Decimal
         For i = 0 To gradecheque.Rows.Count - 1
+            If gradecheque.Rows(i).IsNewRow Then Continue For
             If Not IsDBNull(gradecheque.Item(5, i).Value) Then
                 gradecheque.Item(5, i).Value = gradecheque.Item(5, i).Value
             Else : gradecheque.Item(5, i).Value = 0

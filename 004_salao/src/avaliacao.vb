@@ -72,19 +72,19 @@ Public Class avaliacao
             Dim Dr As DataRow
             Dim nomepro As String = Replace(Replace(comboboxpro.Text, "\", "\\"), "'", "''")
 
-            var = banco.Consulta("select idagenda,  sum(p1)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.nome='" & nomepro & "' )as Qtd,profissional.nome from agenda " &
+            var = banco.Consulta("select idagenda,  sum(p1)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario=profissional.idfuncionario )as Qtd,profissional.nome from agenda " &
                                  "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.nome='" & nomepro & "' and idagenda <> ''")
             varfinal.Merge(var)
 
-            var2 = banco.Consulta("select idagenda, sum(p2)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.nome='" & nomepro & "' )as Qtd,profissional.nome from agenda " &
+            var2 = banco.Consulta("select idagenda, sum(p2)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario=profissional.idfuncionario )as Qtd,profissional.nome from agenda " &
             "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.nome='" & nomepro & "' and idagenda <> ''")
             varfinal.Merge(var2)
 
-            var3 = banco.Consulta("select idagenda, sum(p3)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.nome='" & nomepro & "' )as Qtd,profissional.nome from agenda " &
+            var3 = banco.Consulta("select idagenda, sum(p3)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario=profissional.idfuncionario )as Qtd,profissional.nome from agenda " &
             "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.nome='" & nomepro & "' and idagenda <> ''")
             varfinal.Merge(var3)
 
-            var4 = banco.Consulta("select idagenda, sum(p4)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.nome='" & nomepro & "' )as Qtd,profissional.nome from agenda " &
+            var4 = banco.Consulta("select idagenda, sum(p4)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario=profissional.idfuncionario )as Qtd,profissional.nome from agenda " &
             "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.nome='" & nomepro & "' and idagenda <> ''")
             varfinal.Merge(var4)
         Else

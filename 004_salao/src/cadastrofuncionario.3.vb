@@ -303,6 +303,7 @@ Partial Public Class cadastrofuncionario
         Dim diminui As Single = txtestoque.Text - txtqtd.Text
         estoque = diminui
         marcacao.M_identradaproduto = identradaproduto.Text
+        marcacao.M_idproduto = txtdesc.Text
         marcacao.M_qtd = diminui
         marcacao.baixarestoque()
     End Sub

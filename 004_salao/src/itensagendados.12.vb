@@ -361,8 +361,8 @@ Partial Public Class itensagendados
                         Dim linha = Consulta.Rows(i)
                         pegacliente += linha.Item("idpontos")
                         pontosp += linha.Item("acrescimo")
-                        desconto += linha("desconto")
-                        validade = (linha.Item("resgate").ToString)
+                        desconto += Val(linha("desconto").ToString)
+                        If Not IsDBNull(linha.Item("resgate")) Then validade = linha.Item("resgate")
                     Next
                 Else
                     pegacliente = 0

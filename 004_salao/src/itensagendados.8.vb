@@ -114,7 +114,7 @@ Partial Public Class itensagendados
 
                     idsecao = data(0)(0)
                     ' datasessao is written as an unquoted eight-digit yyyyMMdd number.
-                    sqlstring = ("update  sessoes set sessao_realizada=True, id_agenda_sessao=" & idagenda & ", datasessao=" & Format(Date.Now.Date, "yyyyMMdd") & " where id_sessao=" & idsecao)
+                    sqlstring = ("update  sessoes set sessao_realizada='True', id_agenda_sessao=" & idagenda & ", datasessao=" & Format(Date.Now.Date, "yyyyMMdd") & " where id_sessao=" & idsecao)
 
                     executarcomando(sqlstring)
                 End If

@@ -121,7 +121,7 @@ Public Class lotesabertos
                     NF = "⌧"
                 End If
 
-                Dim linhadatabela() As String = {CStr(row("idfaturamento")), CStr(row("cliente")), CStr(row("numlote")), row("Data_entrada").ToString(), row("Data_prevista").ToString(), CStr(row("Centro_Custo")), somatotal, NF, CStr(row("idagenda")), CStr(row("corlote"))}
+                Dim linhadatabela() As String = {CStr(row("idfaturamento")), CStr(row("cliente")), CStr(row("numlote")), row("Data_entrada").ToString(), row("Data_prevista").ToString(), CStr(row("Centro_Custo")), somatotal, NF, CStr(row("idagenda")), row("corlote").ToString()}
                 tabfat.Rows.Add(linhadatabela)
 
                 Dim lnumtabela As String = CStr(nlote)

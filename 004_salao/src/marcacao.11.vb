@@ -467,8 +467,8 @@ Partial Public Class marcacao
     Private Sub barra_TextChanged(sender As Object, e As EventArgs) Handles barra.TextChanged
         ' Assigning Text raises TextChanged again. The second pass finds nothing left to remove,
         ' so it stops there.
-        barra.Text = Replace(barra.Text, ".", "")
-        barra.Text = Replace(barra.Text, ",", "")
+        barra.Text = barra.Text.Replace(".", "")
+        barra.Text = barra.Text.Replace(",", "")
     End Sub
 
     Private Sub cbnumos_LostFocus(sender As Object, e As EventArgs) Handles cbnumos.LostFocus

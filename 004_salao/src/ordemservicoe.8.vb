@@ -66,7 +66,7 @@ Partial Public Class ordemservicoe
             TextBox2.Focus()
         Else
             Dim instrucao As String
-            instrucao = "insert into historico( data            , obs           , numos           , barra           , idagenda           , usuario           ) values          ('" & now1 & "' ,'" & TextBox2.Text & "','" & txtnumos.Text & "','" & barra.Text & "','" & idagenda.Text & "','" & Form1.nomemanipulador & "')"
+            instrucao = "insert into historico( data            , obs           , numos           , barra           , idagenda           , usuario           ) values          ('" & Format(now1, "yyyy-MM-dd HH:mm:ss") & "' ,'" & TextBox2.Text & "','" & txtnumos.Text & "','" & barra.Text & "','" & idagenda.Text & "','" & Form1.nomemanipulador & "')"
             banco.EXECUTAR_COMANDO(instrucao)
             carregaobs()
             TextBox2.Text = ""

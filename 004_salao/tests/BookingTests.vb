@@ -1,9 +1,10 @@
 ''' <summary>
 ''' Booking and service orders: booking an OS (marcacao), reserving a time, consulting the OSs
-''' (consultaos, detalhesos, the OS editor ordemservicoe, evolution sheets), cancelling (cancelaos,
-''' cancelamento), the OS cleaner (correcaoos) and the patient record with its quotes (priconsulta,
-''' marcacaorcamento), driven through the program's own forms on the test database after logging
-''' in as admin.
+''' (consultaos, detalhesos, the OS editor ordemservicoe with its history, photos, attachment, PDF
+''' and QR code, evolution sheets), cancelling (cancelaos, cancelamento), the OS cleaner (correcaoos),
+''' the closing date of an earlier appointment (selecionadata) and the patient record with its
+''' quotes (priconsulta, marcacaorcamento, orcamento, admorcamento), driven through the program's
+''' own forms on the test database after logging in as admin.
 ''' </summary>
 Public Class BookingTests
     Implements IDisposable
@@ -82,6 +83,23 @@ Public Class BookingTests
         Return id
     End Function
 
+    ''' <summary>Runs acao answering Yes to its message box (under Mono the Yes button has no DialogResult).</summary>
+    Private Shared Sub ComSim(acao As Action)
+        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
+        watcher.Stop()
+        Dim t As New Timer With {.Interval = 20}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                   f.DialogResult = DialogResult.Yes
+                               Next
+                           End Sub
+        t.Start()
+        acao()
+        Dialogs.Pump(200)
+        t.Stop()
+        watcher.Start()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name <> "Form1").ToList()
             Try
@@ -97,6 +115,7 @@ Public Class BookingTests
     Public Sub Marcacao_GerarOS_BooksTheAppointment_AndWritesItsOS()
         Login()
         Dim ids = Cadastros("Cliente Marcacao")
+        Abre(Of salao.agenda)("Button1")
         Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
         Ctl(f, "txtcliente").Text = ids(0).ToString
         f.txtcliente_LostFocus1(Nothing, EventArgs.Empty)
@@ -124,6 +143,16 @@ Public Class BookingTests
         Assert.Equal(1, Ctl(f, "dgdgrade").Rows.Count)
         ' A service (codigo 02) opens its OS in the editor.
         Assert.Equal(numos, Ctl(Opened(Of salao.ordemservicoe)(), "txtnumos").Text)
+        ' Its QR code (a JPEG) is stored with the OS and printed with it from the editor.
+        Dim qr = CType(TestDb.Query("select qrcod from ordemservico where numos=@p0", numos).Rows(0)(0), Byte())
+        Assert.Equal({&HFF, &HD8}, qr.Take(2).Select(Function(b) CInt(b)))
+        ' Finishing writes the booked services, which the editor's print reads.
+        Opened(Of salao.ordemservicoe)().Close()
+        Click(Ctl(f, "btnfinaliza"))
+        Assert.Equal(1, TestDb.Query("select * from itens_pedidos inner join agenda on agenda.idagenda=itens_pedidos.idagenda where agenda.os=@p0", numos).Rows.Count)
+        Click(Ctl(Editor(numos), "Button1"))
+        Dim viewer = Find(Of Control)(Opened(Of salao.frmimp)(), "CrystalReportViewer1").Controls.OfType(Of DataGridView)().First()
+        Assert.Equal(qr, CType(viewer.DataSource, DataTable).Rows(0)("qrcod"))
     End Sub
 
     <Fact>
@@ -308,5 +337,174 @@ Public Class BookingTests
         Assert.Equal(80D, CDec(orc.Rows(0)("valor")))
         Assert.Equal("N", orc.Rows(0)("aprovado"))
         Assert.Equal(1, Ctl(p, "gradeorcamento").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Marcacaorcamento_Finaliza_ApprovesTheQuoteChosenInThePatientRecord()
+        Login()
+        Dim ids = Cadastros("Paciente Aprova")
+        TestDb.Query("insert into orcamento (nomecliente, data, finalizado, aprovado, valor, idprofissional, nomepro, idcliente) values ('Paciente Aprova', curdate(), 'N', 'N', 80, @p0, 'Prof Paciente Aprova', @p1)", ids(1), ids(0))
+        Dim idorc As Integer = TestDb.Query("select max(idorcamento) from orcamento").Rows(0)(0)
+        TestDb.Query("insert into itens_orcamento (nomeproduto, preco, quantidade, subtotal, idorcamento, idproduto) values ('Servico Paciente Aprova', 80, 1, 80, @p0, @p1)", idorc, ids(2))
+        Dim p = Abre(Of salao.priconsulta)("CONSULTAToolStripMenuItem")
+        Ctl(p, "txtnome").Text = "Paciente Aprova"
+        Ctl(p, "txtidcliente").Text = ids(0).ToString
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(p, "gradeorcamento"), {New DataGridViewCellEventArgs(1, 0)})
+        Dialogs.Pump(200)
+        Dim q = Opened(Of salao.marcacaorcamento)()
+        Assert.Equal(1, Ctl(q, "dgdgrade").Rows.Count)
+        ComSim(Sub() Click(Ctl(q, "btnfinaliza")))
+        Assert.Equal("S", TestDb.Query("select aprovado from orcamento where idorcamento=@p0", idorc).Rows(0)(0))
+        Assert.Equal("S", Ctl(p, "gradeorcamento").Rows(0).Cells("Aprovado").Value)
+    End Sub
+
+    <Fact>
+    Public Sub Orcamento_ListsTheQuotesByApproval_AndPrintsThem()
+        Login()
+        For Each q In {({"Paciente Nao Aprovado", "N"}), ({"Paciente Aprovado", "S"})}
+            TestDb.Query("insert into orcamento (nomecliente, data, finalizado, aprovado, valor, idprofissional, nomepro, idcliente) values (@p0, curdate(), 'N', @p1, 50, 0, 'Prof Q', 0)", q(0), q(1))
+            TestDb.Query("insert into itens_orcamento (nomeproduto, preco, quantidade, subtotal, idorcamento, idproduto) values ('Limpeza', 25, 2, 50, (select max(idorcamento) from orcamento), 0)")
+        Next
+        Dim f = Abre(Of salao.orcamento)("ORÇAMENTOSCLÍNICOSToolStripMenuItem")
+        Ctl(f, "datainicial").Value = Date.Today.AddDays(-1)
+        Ctl(f, "datafinal").Value = Date.Today
+        Click(Ctl(f, "Button1"))
+        Dim nomes = Find(Of DataGridView)(f, "grademovimento").Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)).ToList()
+        Assert.Equal({"Paciente Nao Aprovado"}, nomes)
+        Assert.Equal(Format(50D, "R$ ##,##0.00"), Ctl(f, "total").Text)
+
+        Ctl(f, "cbaprovado").Checked = True
+        Click(Ctl(f, "Button1"))
+        Click(Ctl(f, "Button3"))
+        Dim imp = Opened(Of salao.frmimp)()
+        Dim g = Find(Of Control)(imp, "CrystalReportViewer1").Controls.OfType(Of DataGridView)().First()
+        Dim linhas = g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))).ToList()
+        Assert.Single(linhas)
+        Assert.Contains("Paciente Aprovado|S|Prof Q|Limpeza", linhas(0))
+    End Sub
+
+    ''' <summary>Finds an OS through consultaos and opens it in the editor with a double-click, as the user does.</summary>
+    Private Shared Function Editor(numos As String) As salao.ordemservicoe
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Ctl(f, "TextBox1").Text = numos
+        Click(Ctl(f, "Button3"))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(27, 0)})
+        Dialogs.Pump(300)
+        Return Opened(Of salao.ordemservicoe)()
+    End Function
+
+    <Fact>
+    Public Sub OrdemServicoe_Historico_StoresAnEntryOfToday_AndRefusesAnEmptyOne()
+        Login()
+        OS("Cliente Historico", "OS-G1")
+        Dim ed = Editor("OS-G1")
+        Click(Ctl(ed, "Button7"))
+        Ctl(ed, "TextBox2").Text = "LIGOU PARA O CLIENTE"
+        Click(Ctl(ed, "Button14"))
+        Assert.Equal(1, TestDb.Query("select * from historico where numos='OS-G1' and obs='LIGOU PARA O CLIENTE'").Rows.Count)
+        Dim g = Find(Of DataGridView)(ed, "dthistorico")
+        Assert.Equal(1, g.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal("LIGOU PARA O CLIENTE", g.Rows(0).Cells(1).Value)
+        Assert.Equal(Date.Today, CDate(g.Rows(0).Cells(0).Value).Date)
+
+        Click(Ctl(ed, "Button14"))
+        Assert.Contains("Preencha a informação", Dialogs.Texts)
+        Assert.Equal(1, TestDb.Query("select * from historico where numos='OS-G1'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OrdemServicoe_Fotos_ShowsTheOrdersPhotosWithTheirTexts()
+        Login()
+        OS("Cliente Fotos", "OS-P1")
+        TestDb.Query("update ordemservico set fotoinicial='p1.jpg', obs1='FRENTE', fotofinal='p2.jpg', obs2='FUNDOS' where numos='OS-P1'")
+        Dim ed = Editor("OS-P1")
+        Assert.True(CBool(Ctl(ed, "botaofoto").Visible))
+        Click(Ctl(ed, "botaofoto"))
+        Dim ft = Opened(Of salao.foto)()
+        Assert.Equal("1 / 2", Ctl(ft, "qt").Text)
+        Assert.Equal("FRENTE", Ctl(ft, "lbdesc").Text)
+        Click(Ctl(ft, "btproxima"))
+        Assert.Equal("2 / 2", Ctl(ft, "qt").Text)
+        Assert.Equal("FUNDOS", Ctl(ft, "lbdesc").Text)
+    End Sub
+
+    <Fact>
+    Public Sub OrdemServicoe_Pdf_ExportsTheOSToAFileNamedByNumberAndBarcode()
+        Login()
+        OS("Cliente Pdf", "OS-D1")
+        Dim arquivo = IO.Path.Combine(Environment.CurrentDirectory, "OS-D1-0.pdf")
+        If IO.File.Exists(arquivo) Then IO.File.Delete(arquivo)
+        Dim ed = Editor("OS-D1")
+        Ctl(ed, "ckimg").Checked = False
+        Click(Ctl(ed, "Button11"))
+        Assert.True(IO.File.Exists(arquivo))
+        Dim b = IO.File.ReadAllBytes(arquivo)
+        Dim texto = Text.Encoding.ASCII.GetString(b)
+        Assert.StartsWith("%PDF", texto)
+        ' The page's text is one deflated stream (after its 2-byte zlib header), each word in hex.
+        Dim i = texto.IndexOf("stream" & vbLf) + 9
+        Using z As New IO.Compression.DeflateStream(New IO.MemoryStream(b, i, b.Length - i), IO.Compression.CompressionMode.Decompress), r As New IO.StreamReader(z)
+            Assert.Contains(String.Concat(Text.Encoding.ASCII.GetBytes("OS-D1").Select(Function(c) c.ToString("X2"))), r.ReadToEnd())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Selecionadata_ClosingAnEarlierAppointment_AsksTheDate_AndTodayDatesTheCash()
+        Login()
+        Dim id = OS("Cliente Anteontem", "OS-S1")
+        TestDb.Query("update agenda set data1=date_sub(curdate(), interval 2 day) where idagenda=@p0", id)
+        TestDb.Query("update itens_pedidos set finalizado='N', identradaproduto=0, idpacoteservico=0 where idagenda=@p0", id)
+        TestDb.Query("delete from abrircaixa")
+        TestDb.Query("insert into abrircaixa (caixa_aberto, data, troco) values (1, curdate(), 50)")
+        ' The comanda of the appointment, opened as the agenda opens it (itensagendados' default instance).
+        Dim forms = GetType(salao.Form1).Assembly.GetType("salao.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim c = CType(forms.GetType().GetProperty("itensagendados").GetValue(forms), salao.itensagendados)
+        c.Show()
+        c.from = "agenda"
+        c.dataexterna = Date.Today.AddDays(-2)
+        c.carregaagendamento(id, "N")
+        Dialogs.Pump(100)
+        Ctl(c, "txtreceber").Text = Format(100, "0.00")
+        Click(Ctl(c, "btnfinaliza"))
+        Dim s = Opened(Of salao.selecionadata)()
+        Assert.NotNull(s)
+        Assert.Equal(0, TestDb.Query("select * from caixa where idagendamento=@p0", id).Rows.Count)
+        Click(Ctl(s, "Button1"))
+        Dim caixa = TestDb.Query("select datacaixa from caixa where idagendamento=@p0", id)
+        Assert.Equal(1, caixa.Rows.Count)
+        Assert.Equal(Date.Today, CDate(caixa.Rows(0)(0)).Date)
+    End Sub
+
+    <Fact>
+    Public Sub Admorcamento_ListsTheApprovedOpenQuotesOfThePeriod()
+        Login()
+        For Each q In {({"Cliente Aprovado", "S"}), ({"Cliente Pendente", "N"})}
+            TestDb.Query("insert into orcamento (nomecliente, data, finalizado, aprovado, valor, idprofissional, nomepro, idcliente) values (@p0, curdate(), 'N', @p1, 50, 0, 'Prof Q', 0)", q(0), q(1))
+        Next
+        Dim f = Abre(Of salao.admorcamento)("ORÇAMENTOToolStripMenuItem")
+        Ctl(f, "datainicial").Value = Date.Today.AddDays(-1)
+        Ctl(f, "datafinal").Value = Date.Today
+        Click(Ctl(f, "Button1"))
+        Dim nomes = CType(Ctl(f, "grademovimento").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Cliente"))).ToList()
+        Assert.Equal({"Cliente Aprovado"}, nomes)
+        Ctl(f, "ckaprovadonao").Checked = True
+        Click(Ctl(f, "Button1"))
+        nomes = CType(Ctl(f, "grademovimento").DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Cliente"))).ToList()
+        Assert.Equal({"Cliente Pendente"}, nomes)
+    End Sub
+
+    <Fact>
+    Public Sub OrdemServicoe_Anexo_OpensTheAttachedPdf_AndRemovesIt()
+        Login()
+        OS("Cliente Anexo", "OS-A1")
+        TestDb.Query("update ordemservico set anexo='laudo.pdf' where numos='OS-A1'")
+        Dim ed = Editor("OS-A1")
+        Assert.Equal("Ver Arquivo", Ctl(ed, "Button12").Text)
+        Click(Ctl(ed, "Button12"))
+        Dim leitor = Opened(Of salao.leitordepdf)()
+        Assert.EndsWith("/anexos/laudo.pdf", CStr(Ctl(leitor, "AxAcroPDF1").src))
+        Click(Ctl(ed, "Button13"))
+        Assert.Equal("", TestDb.Query("select anexo from ordemservico where numos='OS-A1'").Rows(0)(0))
+        Assert.Equal("Anexar Arquivo", Ctl(ed, "Button12").Text)
     End Sub
 End Class

@@ -46,6 +46,17 @@ Public Class CheckoutTests
         Dialogs.Texts.Clear()
     End Sub
 
+    ''' <summary>Clicks a menu item of the main window, as the user opens a screen.</summary>
+    Private Shared Sub Menu(nome As String)
+        Find(Of ToolStripMenuItem)(Opened(Of salao.Form1)(), nome).PerformClick()
+        Dialogs.Pump(200)
+    End Sub
+
+    ''' <summary>The rows the report viewer of frmimp shows.</summary>
+    Private Shared Function LinhasDoRelatorio() As DataGridView
+        Return Find(Of Control)(Opened(Of salao.frmimp)(), "CrystalReportViewer1").Controls.OfType(Of DataGridView)().First()
+    End Function
+
     Private Shared WithEvents respondeSim As Timer
 
     ''' <summary>
@@ -64,9 +75,15 @@ Public Class CheckoutTests
     End Sub
 
     Private Shared Sub respondeSim_Tick(sender As Object, e As EventArgs) Handles respondeSim.Tick
+        ' Under Mono the box's Yes button carries no DialogResult: the answer is set on the box itself.
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-            Dim sim = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Sim"}.Contains(b.Text.Replace("&", "")))
-            If sim IsNot Nothing Then sim.PerformClick() Else f.Close()
+            If f.Controls.OfType(Of Button)().Any(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Sim"}.Contains(b.Text.Replace("&", ""))) Then
+                f.DialogResult = DialogResult.Yes
+            Else
+                Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dialogs.Texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                f.Close()
+            End If
         Next
     End Sub
 
@@ -77,7 +94,7 @@ Public Class CheckoutTests
 
     ''' <summary>An appointment of today with one service of 80.00 on its OS, as marcacao books it; returns its idagenda.</summary>
     Private Shared Function Agendamento(cliente As String, os As String, Optional gift As String = "False") As Integer
-        TestDb.Query("insert into profissional (nome, ferias) values ('Prof Caixa', 'N')")
+        TestDb.Query("insert into profissional (nome, ferias, ativo) values ('Prof Caixa', 'N', 'True')")
         TestDb.Query("insert into clientes (nome, novo) values (@p0, 'S')", cliente)
         TestDb.Query("insert into produtos (codigo, nome, preco, sessao, gift, aditivos, pacote) values ('02', 'Corte Caixa', 80, 'False', @p0, 'False', 'False')", gift)
         TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, operadora, orcamento) select (select max(id) from clientes), (select max(idfuncionario) from profissional), @p0, '10:00', curdate(), @p1, '', 'N'", cliente, os)
@@ -89,7 +106,7 @@ Public Class CheckoutTests
 
     ''' <summary>Opens the comanda of an appointment as marcacao's finish button does.</summary>
     Private Shared Function Comanda(id As Integer) As salao.itensagendados
-        Dim f As New salao.itensagendados()
+        Dim f = Padrao(Of salao.itensagendados)()
         f.Show()
         f.from = "marcacao"
         f.dataexterna = Date.Today
@@ -368,5 +385,210 @@ Public Class CheckoutTests
         ConfirmaSim(Sub() Find(Of Button)(c, "btnfecha").PerformClick())
         Assert.Equal("0", TestDb.Query("select caixa_aberto from abrircaixa where data = curdate()").Rows(0)(0).ToString)
         Assert.NotNull(Opened(Of salao.frmimp)())
+    End Sub
+
+    <Fact>
+    Public Sub Comanda_NewService_IsBookedForTheProfessionalChosenInFrmfuncionario()
+        Dim id = Agendamento("Cliente Escolha", "OS-C6")
+        TestDb.Query("update ordemservico set barra = '1' where idagenda = @p0", id)
+        TestDb.Query("insert into profissional (nome, ferias, ativo) values ('Prof Escolhida', 'N', 'True')")
+        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, sessao, gift, aditivos, pacote) values ('02', 'Escova Caixa', 0, 45, 'False', 'False', 'False', 'False')")
+        Dim servico As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
+        ' The comanda reads the add-on flag of produtos by position (28), one place past aditivos in db/schema.sql.
+        TestDb.Query("update produtos set ativo = 'True', infopro = 'False' where idproduto = @p0", servico)
+        Login()
+        Opened(Of salao.Form1)().carregavarservico()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of TextBox)(f, "txtdesc").Text = servico.ToString
+        f.txtdesc_LostFocus(f, EventArgs.Empty)
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(200)
+        Dim escolha = Opened(Of salao.frmfuncionario)()
+        Find(Of ComboBox)(escolha, "cbopro").Text = "Ninguem"
+        Find(Of Button)(escolha, "Button1").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Contains("Profissional não encontrado", Dialogs.Texts)
+        Find(Of ComboBox)(escolha, "cbopro").Text = "Prof Escolhida"
+        Find(Of Button)(escolha, "Button1").PerformClick()
+        Dialogs.Pump(300)
+
+        Dim nova = TestDb.Query("select a.idagenda, a.os, p.nome, i.idproduto, i.preco from agenda a join profissional p on p.idfuncionario = a.idfuncionario join itens_pedidos i on i.idagenda = a.idagenda where a.idagenda > @p0", id)
+        Assert.Equal(1, nova.Rows.Count)
+        Assert.Equal("OS-C6", nova.Rows(0)("os"))
+        Assert.Equal("Prof Escolhida", nova.Rows(0)("nome"))
+        Assert.Equal(servico, CInt(nova.Rows(0)("idproduto")))
+        Assert.Equal(45D, CDec(nova.Rows(0)("preco")))
+        Assert.Equal("2", TestDb.Query("select barra from ordemservico where idagenda = @p0", nova.Rows(0)("idagenda")).Rows(0)(0).ToString)
+        ' The comanda opens again with both services of the OS.
+        Dim grade = Find(Of DataGridView)(Padrao(Of salao.itensagendados)(), "dgdgrade2")
+        Assert.Equal(2, grade.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Comanda_PaidWithCardAndChequesInInstalments_RecordsTheCheques_ListedAsPostDated()
+        TestDb.Prepare()
+        TestDb.Query("insert into formapag (nomeforma) select 'Visa Credito' from dual where not exists (select 1 from formapag where nomeforma = 'Visa Credito')")
+        Dim id = Agendamento("Cliente Cheque", "OS-C7")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of CheckBox)(f, "ckbox1").Checked = False
+        Find(Of CheckBox)(f, "ckbox3").Checked = True
+        Find(Of CheckBox)(f, "ckbox2").Checked = True
+        Find(Of ComboBox)(f, "cartao1").Text = "Visa Credito"
+        Find(Of TextBox)(f, "valor1").Text = Format(30, "0.00")
+        Find(Of TextBox)(f, "valor2").Text = Format(50, "0.00")
+        Find(Of CheckBox)(f, "ckbox5").Checked = True
+        Dialogs.Pump(200)
+        Dim lanca = Opened(Of salao.lancacheque)()
+        Dim cheques = Find(Of DataGridView)(lanca, "gradecheque")
+        cheques.Rows.Add("Itau", "000123", "", "50")
+        Find(Of Button)(lanca, "btngrava").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Contains("A data esta em branco", Dialogs.Texts)
+        cheques.Item(2, 0).Value = Format(Date.Today.AddDays(30), "dd/MM/yyyy")
+        Find(Of Button)(lanca, "btngrava").PerformClick()
+        Dialogs.Pump(200)
+        Assert.True(lanca.IsDisposed)
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+
+        Dim caixa = TestDb.Query("select tp, valor from caixa where idagendamento = @p0 order by idcaixa", id)
+        Assert.Equal(2, caixa.Rows.Count)
+        Assert.Equal("CARTAO", caixa.Rows(0)("tp"))
+        Assert.Equal(30D, CDec(caixa.Rows(0)("valor")))
+        Assert.Equal("CHEQUE", caixa.Rows(1)("tp"))
+        Assert.Equal(50D, CDec(caixa.Rows(1)("valor")))
+
+        Menu("ToolStripMenuItem15")
+        Dim consulta = Padrao(Of salao.Consulta_Cheque)()
+        Find(Of DateTimePicker)(consulta, "Datafim").Value = Date.Today
+        Find(Of DateTimePicker)(consulta, "dataini").Value = Date.Today.AddDays(60)
+        Find(Of RadioButton)(consulta, "filtro").Checked = True
+        Find(Of Button)(consulta, "Button1").PerformClick()
+        Dialogs.Pump(100)
+        Dim linha = Find(Of DataGridView)(consulta, "gradecheque").Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow AndAlso r.Cells("Cliente").Value.ToString = "Cliente Cheque")
+        Assert.Equal(id, CInt(linha.Cells("Id_Agenda").Value))
+        Assert.Equal("000123", linha.Cells("Numero_Cheque").Value)
+        Assert.Equal(Date.Today.AddDays(30), CDate(linha.Cells("Data").Value))
+    End Sub
+
+    <Fact>
+    Public Sub DailyExpense_IsChecked_Added_ListedForToday_AndPrinted()
+        TestDb.Prepare()
+        TestDb.Query("insert into centrodecustoestoque (nomecentro) values ('LIMPEZA')")
+        TestDb.Query("delete from despesa")
+        Login()
+        Opened(Of salao.Form1)().carregacentrodecusto()
+        Menu("ToolStripMenuItem11")
+        Dim d = Padrao(Of salao.Despesa)()
+        Find(Of TextBox)(d, "txtdespesa").Text = "PAPEL TOALHA"
+        Find(Of TextBox)(d, "txtvalor").Text = ""
+        Find(Of Button)(d, "btngra").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("INFORME O VALOR DA CONTA", Dialogs.Texts)
+        Find(Of TextBox)(d, "txtvalor").Text = "12,50"
+        Find(Of Button)(d, "btngra").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("VOCÊ DEVE SELEIONAR O CENTRO DE CUSTO", Dialogs.Texts)
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from despesa").Rows(0)(0)))
+        Find(Of ComboBox)(d, "cbcentrodecusto").Text = "LIMPEZA"
+        Find(Of Button)(d, "btngra").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("Despesa incluída com sucesso", Dialogs.Texts)
+        Dim linha = TestDb.Query("select iddespesa, valordes, centrodecusto, data = curdate() from despesa")
+        Assert.Equal(1, linha.Rows.Count)
+        Assert.Equal(12.5, CDbl(linha.Rows(0)(1)))
+        Assert.Equal("LIMPEZA", linha.Rows(0)(2))
+        Assert.Equal(1L, CLng(linha.Rows(0)(3)))
+        Assert.Equal(1L, CLng(TestDb.Query("select count(*) from fluxo_caixa where origem = 'despesadiaria' and id = @p0", linha.Rows(0)(0)).Rows(0)(0)))
+        Dim grade = Find(Of DataGridView)(d, "grddespesa")
+        Assert.Equal(1, grade.Rows.Count)
+        Assert.Equal(Format(12.5D, "R$ 0.00"), Find(Of Label)(d, "total").Text)
+
+        Find(Of DateTimePicker)(d, "dataini").Value = Date.Today.AddDays(-1)
+        Find(Of DateTimePicker)(d, "Datafim").Value = Date.Today
+        Find(Of Button)(d, "Button1").PerformClick()
+        Find(Of Button)(d, "Button2").PerformClick()
+        Dialogs.Pump(200)
+        Dim relatorio = LinhasDoRelatorio()
+        Assert.Equal(1, relatorio.Rows.Count)
+        Assert.Equal("PAPEL TOALHA", relatorio.Rows(0).Cells("despesa").Value.ToString)
+    End Sub
+
+    <Fact>
+    Public Sub OpeningHistory_ListsTheDaysFloat_AndTotalsThatDay()
+        Dim id = Agendamento("Cliente Abertura", "OS-C8")
+        For Each tabela In {"caixa", "despesa", "caixinha", "sangria"}
+            TestDb.Query("delete from " & tabela)
+        Next
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(80, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        TestDb.Query("insert into despesa (data, despesa, valordes) values (curdate(), 'CAFE', 10)")
+
+        Menu("CONSULTAABERTURAFECHAMENTODECAIXAToolStripMenuItem")
+        Dim b = Padrao(Of salao.bALANCO_ABERTURA)()
+        Find(Of DateTimePicker)(b, "datainicial").Value = Date.Today.AddDays(-2)
+        Find(Of DateTimePicker)(b, "datafinal").Value = Date.Today
+        Find(Of Button)(b, "Button1").PerformClick()
+        Dialogs.Pump(100)
+        Dim grade = Find(Of DataGridView)(b, "outragrade")
+        Assert.Equal(1, grade.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        grade.CurrentCell = grade.Rows(0).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(0, 0)})
+        Dialogs.Pump(100)
+        Dim dinheiro = CDec(TestDb.Query("select sum(valor) from caixa where tp = 'DINHEIRO' and datacaixa = curdate() and sessao <> 'True'").Rows(0)(0))
+        Assert.Equal(Format(dinheiro, "R$ 0.00"), Find(Of Label)(b, "dinheiro").Text)
+        Assert.Equal(Format(50D, "R$ 0.00"), Find(Of Label)(b, "troco").Text)
+        Assert.Equal(Format(10D, "R$ 0.00"), Find(Of Label)(b, "despesas").Text)
+        Assert.Equal(Format(dinheiro + 50D - 10D, "R$ 0.00"), Find(Of Label)(b, "total").Text)
+        ' Printed: one row per cash row, the expense and the float.
+        Find(Of Button)(b, "Button3").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Equal(3, LinhasDoRelatorio().Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeLeftAsTip_GoesToTheProfessional_WhoWithdrawsItInCaixinha()
+        Dim id = Agendamento("Cliente Caixinha", "OS-C9")
+        TestDb.Query("delete from caixinha")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(100, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Find(Of RadioButton)(f, "rbcaixinha1").Checked = True
+        Dim grade = Find(Of DataGridView)(f, "gradefuncionario")
+        Assert.Equal("Prof Caixa", grade.Rows(0).Cells(1).Value)
+        grade.Rows(0).Cells(2).Value = "15"
+        Find(Of Button)(f, "btngravaprofi").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("O VALOR INSERIDO É MENOR QUE O VALOR DA CAIXINHA. CONFIRA OS VALORES", Dialogs.Texts)
+        grade.Rows(0).Cells(2).Value = "20"
+        Find(Of Button)(f, "btngravaprofi").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(20D, CDec(TestDb.Query("select sum(acrescimo) from caixinha where nomeprofissional = 'Prof Caixa'").Rows(0)(0)))
+
+        Menu("CONSULTACAIXINHAToolStripMenuItem")
+        Dim c = Padrao(Of salao.formcaixinha)()
+        Find(Of ComboBox)(c, "cbopro2").Text = "Prof Caixa"
+        Assert.Equal(Format(20D, "0.00"), Find(Of Label)(c, "Label3").Text)
+        Find(Of TextBox)(c, "txtcaix").Text = "25"
+        Find(Of Button)(c, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("O VALOR PARA RESGATE É MAIOR QUE O QUE O PROFISSIONAL POSSUI.INSIRA UM VALOR IGUAL OU MENOR QUE O TOTAL.", Dialogs.Texts)
+        Find(Of TextBox)(c, "txtcaix").Text = "5"
+        Find(Of Button)(c, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("Resgate Realizado com Sucesso", Dialogs.Texts)
+        Assert.Equal(5D, CDec(TestDb.Query("select sum(desconto) from caixinha where nomeprofissional = 'Prof Caixa'").Rows(0)(0)))
+        Find(Of ComboBox)(c, "cbopro2").Text = "Prof Caixa"
+        Assert.Equal(Format(15D, "0.00"), Find(Of Label)(c, "Label3").Text)
     End Sub
 End Class

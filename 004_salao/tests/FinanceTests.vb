@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Finance and reports: payables (Contas), receivables (contas_receber), cash flow, commissions
-''' (com), billing (faturados) and card receivables (frmcartaos), driven through the program's own
+''' (com), billing and batches (faturados, lotesabertos), card receivables (frmcartaos), withdrawals
+''' (ConsultaRetirada), clients report (Rel_Clientes) and evaluations (avaliacao), driven through the program's own
 ''' forms and handlers on the test database, as the menus open them.
 ''' </summary>
 Public Class FinanceTests
@@ -52,6 +53,52 @@ Public Class FinanceTests
         salao.Form1.operadoras = TestDb.Query("select * from operadora order by nome")
         Dialogs.Watch()
     End Sub
+
+    ''' <summary>Logs in as admin once, then opens a screen from the main window (menu item or button), as a user does.</summary>
+    Private Shared Function Abre(item As String, form As String) As Form
+        Dim f1 = Application.OpenForms.OfType(Of salao.Form1)().FirstOrDefault()
+        If f1 Is Nothing Then
+            Inicia()
+            Dim f2 As New salao.Form2()
+            f2.Show()
+            Dialogs.Pump(100)
+            Find(Of TextBox)(f2, "txtnome").Text = "admin"
+            Find(Of TextBox)(f2, "txtsenha").Text = "admin"
+            Clica(Find(Of PictureBox)(f2, "picaviso"))
+            Dialogs.Pump(500)
+            f1 = Application.OpenForms.OfType(Of salao.Form1)().First()
+        End If
+        Dialogs.Watch()
+        Dim c = Find(Of Control)(f1, item)
+        If c IsNot Nothing Then
+            Clica(c)
+        Else
+            MenuItem(Find(Of MenuStrip)(f1, "ToolStripMenuItem").Items, item).PerformClick()
+        End If
+        Dialogs.Pump(200)
+        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Name = form)
+    End Function
+
+    Private Shared Sub Clica(c As Control)
+        c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function MenuItem(items As ToolStripItemCollection, name As String) As ToolStripMenuItem
+        For Each item In items.OfType(Of ToolStripMenuItem)()
+            If item.Name = name Then Return item
+            Dim found = MenuItem(item.DropDownItems, name)
+            If found IsNot Nothing Then Return found
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The rows the report window shows, then closes it.</summary>
+    Private Shared Function Relatorio() As Integer
+        Dim imp = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = "frmimp")
+        Dim n = Find(Of Control)(imp, "CrystalReportViewer1").Controls.OfType(Of DataGridView)().First().Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow)
+        imp.Close()
+        Return n
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name <> "Form1" AndAlso Not x.IsDisposed).ToList()
@@ -210,5 +257,130 @@ Public Class FinanceTests
         Find(Of ComboBox)(f, "cbocartao").Text = "Todos"
         Dispara(f, "btnpes_Click")
         Assert.Contains(Find(Of DataGridView)(f, "grdbalanco").Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(2).Value) = "CARTAO FIN")
+    End Sub
+    <Fact>
+    Public Sub RecurringBill_IsABillWithItsRecurrence_AndTheSearchPrints()
+        Dim f = Abre("ToolStripMenuItem12", "Contas")
+        Mostra(Find(Of DateTimePicker)(f, "data"))
+        Find(Of RadioButton)(f, "rbrecorrente").Checked = True
+        Find(Of TextBox)(f, "txtconta").Text = "ALUGUEL FIN"
+        Find(Of TextBox)(f, "txtvalor").Text = "900,00"
+        Find(Of ComboBox)(f, "cbopag").Text = "DINHEIRO"
+        Find(Of ComboBox)(f, "cbcentrodecusto").Text = "CUSTO FIN"
+        Find(Of ComboBox)(f, "cbfornecedor").Text = "FORNECEDOR FIN"
+        Find(Of ComboBox)(f, "cbfrequencia").Text = "Mensal"
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dim conta = TestDb.Query("select idcontas, chave from contaspag where nomeconta = 'ALUGUEL FIN'")
+        Assert.Equal("30", TestDb.Query("select dias from recorrente where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0).ToString())
+        Assert.Equal(conta.Rows(0)("chave").ToString(), TestDb.Query("select idrecorrente from recorrente where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0).ToString())
+
+        ' The report holds the bills the search lists.
+        Mostra(Find(Of Button)(f, "Button1"))
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dim n = Find(Of DataGridView)(f, "gridcontas").Rows.Count
+        Assert.True(n > 0)
+        Find(Of Button)(f, "Button2").PerformClick()
+        Assert.Equal(n, Relatorio())
+    End Sub
+
+    <Fact>
+    Public Sub Billing_MakesABatchOfTheForecast_AndOpenBatchesListIt()
+        TestDb.Query("insert into operadora (nome) values ('OPERADORA LOTE FIN')")
+        Inicia()
+        Dim ag = Atendimento("PROFISSIONAL LOTE FIN", "OPERADORA LOTE FIN")
+        TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, recebido, desconto) values (@p0, @p0, 50, 'OPERADORA LOTE FIN', 'N', @p1, 'N', 0)", Date.Today, ag)
+        Dim f = Abre("FATURAMENTOToolStripMenuItem", "faturados")
+        Find(Of ComboBox)(f, "cboperadoras").Text = "OPERADORA LOTE FIN"
+        Find(Of RadioButton)(f, "r1").Checked = True
+        Find(Of Button)(f, "Button5").PerformClick()
+        Dim grade = Find(Of DataGridView)(f, "gradeos")
+        Assert.Equal(1, grade.Rows.Count)
+        grade.Rows(0).Cells("Checkbox").Value = True
+        Find(Of Button)(f, "btacao").PerformClick()
+        Clica(Find(Of PictureBox)(f, "PictureBox3"))
+        Clica(Find(Of PictureBox)(f, "btfaturar"))
+        Assert.Contains("Insira o número da Nota Fiscal", Dialogs.Texts)
+        Find(Of TextBox)(f, "txtnota").Text = "7701"
+        Find(Of TextBox)(f, "txtlote").Text = "904"
+        Find(Of ComboBox)(f, "ComboBox1").Text = "RECEITA FIN"
+        Clica(Find(Of PictureBox)(f, "btfaturar"))
+        Dim fat = TestDb.Query("select numlote, numnf, faturec, corlote from faturamento where idagenda = @p0", ag)
+        Assert.Equal("904", fat.Rows(0)("numlote").ToString())
+        Assert.Equal("S", fat.Rows(0)("faturec"))
+
+        ' Open batches lists the new batch (it has no colour) with its total and its details.
+        Dim l = Abre("LOTESABERTOSToolStripMenuItem", "lotesabertos")
+        Find(Of Button)(l, "Button1").PerformClick()
+        Dim lotes = Find(Of DataGridView)(l, "gradelote")
+        Dim linha = lotes.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "904").Index
+        Assert.Equal(50D, CDec(lotes.Rows(linha).Cells("Valor").Value))
+        Dispara(l, "gradelote_CellClick", New DataGridViewCellEventArgs(lotes.Columns("visualizar").Index, linha))
+        Assert.Equal(1, Find(Of DataGridView)(l, "gradedetalhes").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub WithdrawalsReport_OfAProfessional_ListsAndTotalsThePeriod_AndPrints()
+        Inicia()
+        TestDb.Query("insert into profissional (nome, ferias) values ('PROFISSIONAL RET FIN', 'N')")
+        Dim pro = TestDb.Query("select max(idfuncionario) from profissional").Rows(0)(0)
+        TestDb.Query("insert into retiradafuncionario (data, idfuncionario, nomefun, idproduto, produto, preco, qtd, total) values (@p0, @p1, 'PROFISSIONAL RET FIN', 1, 'SHAMPOO', 10, 2, 20)", Date.Today, pro)
+        TestDb.Query("insert into retiradafuncionario (data, idfuncionario, nomefun, idproduto, produto, preco, qtd, total) values (@p0, @p1, 'PROFISSIONAL RET FIN', 1, 'SHAMPOO', 10, 1, 10)", Date.Today.AddYears(-1), pro)
+        Dim f = Abre("ToolStripMenuItem22", "ConsultaRetirada")
+        Find(Of ComboBox)(f, "cbopro").Text = ""
+        Find(Of Button)(f, "btnpes").PerformClick()
+        Assert.Contains("Você deve escolher um Profissional", Dialogs.Texts)
+        Find(Of ComboBox)(f, "cbopro").Text = "PROFISSIONAL RET FIN"
+        Find(Of DateTimePicker)(f, "dataini").Value = Date.Today.AddDays(-1)
+        Find(Of DateTimePicker)(f, "Datafim").Value = Date.Today
+        Find(Of Button)(f, "btnpes").PerformClick()
+        Assert.Equal(1, Find(Of DataGridView)(f, "grdcomi").Rows.Count)
+        Assert.Equal(Format(20, "R$ 0.00"), Find(Of Label)(f, "valor").Text)
+        Find(Of Button)(f, "Button1").PerformClick()
+        Assert.Equal(1, Relatorio())
+    End Sub
+
+    <Fact>
+    Public Sub ClientsReport_General_ServicesDone_AndBirthdaysOfTheMonth()
+        Inicia()
+        TestDb.Query("insert into clientes (nome, nascimento) values ('CLIENTE ANIV FIN', @p0)", New Date(1990, Date.Today.Month, 1))
+        TestDb.Query("insert into clientes (nome, nascimento) values ('CLIENTE OUTRO FIN', @p0)", New Date(1990, Date.Today.Month, 1).AddMonths(6))
+        Atendimento("PROFISSIONAL CLI FIN", "PARTICULAR")
+        Dim f = Abre("ToolStripMenuItem19", "Rel_Clientes")
+        Find(Of RadioButton)(f, "semfiltro").Checked = True
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dim grade = Find(Of DataGridView)(f, "DgdGrade")
+        Dim clientes = CInt(TestDb.Query("select count(*) from clientes").Rows(0)(0))
+        Assert.Equal(clientes, grade.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        Find(Of Button)(f, "Button2").PerformClick()
+        Assert.Equal(clientes, Relatorio())
+
+        Find(Of RadioButton)(f, "servico").Checked = True
+        Find(Of Button)(f, "Button1").PerformClick()
+        Assert.Contains(grade.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("Servico").Value) = "SERVICO FIN")
+        f.Close()
+
+        ' The birthdays panel of the main window opens the report on this month's birthdays.
+        f = Abre("PictureBox17", "Rel_Clientes")
+        Dim nomes = Find(Of DataGridView)(f, "DgdGrade").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Nome").Value)).ToList()
+        Assert.Contains("CLIENTE ANIV FIN", nomes)
+        Assert.DoesNotContain("CLIENTE OUTRO FIN", nomes)
+    End Sub
+
+    <Fact>
+    Public Sub Evaluation_OfAProfessional_GivesEachQuestionsShareOfTheTopMark()
+        Inicia()
+        TestDb.Query("insert into profissional (nome, ferias) values ('PROFISSIONAL AVAL FIN', 'N')")
+        Dim pro = TestDb.Query("select max(idfuncionario) from profissional").Rows(0)(0)
+        TestDb.Query("insert into agenda (idfuncionario, nome, data1, p1, p2, p3, p4) values (@p0, 'CLIENTE AVAL FIN', @p1, 5, 4, 3, 5)", pro, Date.Today)
+        TestDb.Query("insert into agenda (idfuncionario, nome, data1, p1, p2, p3, p4) values (@p0, 'CLIENTE AVAL FIN', @p1, 5, 4, 5, 5)", pro, Date.Today)
+        Dim f = Abre("AVALIAÇÔESToolStripMenuItem", "avaliacao")
+        Find(Of ComboBox)(f, "comboboxpro").Text = "PROFISSIONAL AVAL FIN"
+        Find(Of DateTimePicker)(f, "dtini").Value = Date.Today
+        Find(Of DateTimePicker)(f, "dtfin").Value = Date.Today
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dim grade = Find(Of DataGridView)(f, "gradeavalia")
+        Assert.Equal({100, 80, 80, 100}, grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells("%").Value)).ToArray())
+        Find(Of Button)(f, "Button2").PerformClick()
+        Assert.Equal(4, Relatorio())
     End Sub
 End Class

@@ -364,25 +364,25 @@ Public Class FleetTests
         f.Close()
     End Sub
 
-    <Fact>
-    Public Sub WeeklyPlan_IsSaved_ForTheAssetOfTheChosenClientAndPlace()
-        TestDb.Prepare()
-        TestDb.Query("insert into clientes (nome, endereco) values ('Cliente Plano', 'Rua Plano 1')")
+    ''' <summary>Saves a weekly plan for weeks 3 and 4 of January 2026 through the PCM screen, as a user does.</summary>
+    Private Shared Function NovoPlano(n As String) As Form
+        TestDb.Query("insert into clientes (nome, endereco) values (@p0, @p1)", "Cliente " & n, "Rua " & n)
         Dim idcli = TestDb.Query("select max(id) from clientes").Rows(0)(0)
-        TestDb.Query("insert into setoresativos (nome, departamento, idcliente) values ('Sala Plano', 'TI', @p0)", idcli)
-        TestDb.Query("insert into ativos (nome, local, idcliente) values ('Split Plano', 'Sala Plano | TI', @p0)", idcli)
+        TestDb.Query("insert into setoresativos (nome, departamento, ocupantes, areaclimatizada, cargatermica, idcliente) values (@p1, 'TI', '4', '20', '9000', @p0)", idcli, "Sala " & n)
+        TestDb.Query("insert into ativos (nome, local, tag, idcliente) values (@p1, @p2, @p3, @p0)", idcli, "Split " & n, "Sala " & n & " | TI", "TAG-" & n)
+        TestDb.Query("insert into maps (nomeempresa, responsavel) select 'Empresa PCM', 'Resp PCM' from dual where not exists (select 1 from maps)")
         Dim f = Open("PCMToolStripMenuItem", "pcmbase")
         Find(Of TabControl)(f, "TabControl1").SelectedTab = Find(Of TabPage)(f, "TabPage2")
         Find(Of Button)(f, "Button10").PerformClick()
         Dialogs.Pump(300)
         Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "FrmConCli")
         Dim grade = Find(Of DataGridView)(busca, "DgdGrade")
-        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) "Cliente Plano".Equals(r.Cells(1).Value))
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) ("Cliente " & n).Equals(r.Cells(1).Value))
         grade.CurrentCell = linha.Cells(1)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, linha.Index)})
         Dialogs.Pump(100)
-        Find(Of ComboBox)(f, "cblocal").SelectedItem = "Sala Plano | TI"
-        Find(Of ComboBox)(f, "cbequipocpm").SelectedItem = "Split Plano"
+        Find(Of ComboBox)(f, "cblocal").SelectedItem = "Sala " & n & " | TI"
+        Find(Of ComboBox)(f, "cbequipocpm").SelectedItem = "Split " & n
         Find(Of RadioButton)(f, "RadioButton1").Checked = True
         Find(Of DateTimePicker)(f, "calendapcm").Value = New Date(2026, 1, 15)
         Find(Of NumericUpDown)(f, "numfre").Value = 1
@@ -391,6 +391,14 @@ Public Class FleetTests
         Dim plano = Find(Of DataGridView)(f, "gridcpm")
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(plano, {New DataGridViewCellEventArgs(55, plano.Rows.Count - 1)})
         Dialogs.Pump(100)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub WeeklyPlan_IsSaved_ForTheAssetOfTheChosenClientAndPlace()
+        TestDb.Prepare()
+        Dim f = NovoPlano("Plano")
+        Dim idcli = TestDb.Query("select id from clientes where nome = 'Cliente Plano'").Rows(0)(0)
         Dim t = TestDb.Query("select idativo, idcliente, c3, c4, c5, pcm from cpmativos where equipamento = 'Split Plano'")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal(TestDb.Query("select idativo from ativos where nome = 'Split Plano'").Rows(0)(0).ToString, t.Rows(0)(0).ToString)
@@ -416,6 +424,71 @@ Public Class FleetTests
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(consulta, {New DataGridViewCellEventArgs(1, 0)})
         Dialogs.Pump(100)
         Assert.True(ReportRows() >= 1)
+        f.Close()
+    End Sub
+
+    ''' <summary>Finds the saved plan in the consult and opens its third week, as a double-click on it does.</summary>
+    Private Shared Function PlanoAberto(n As String) As Form
+        TestDb.Prepare()
+        Dim f = NovoPlano(n)
+        Find(Of TabControl)(f, "TabControl1").SelectedTab = Find(Of TabPage)(f, "TabPage4")
+        Find(Of ComboBox)(f, "cbbusca").Text = "Split " & n
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Dim consulta = Find(Of DataGridView)(f, "dgdpcm")
+        consulta.CurrentCell = consulta.Rows(0).Cells(9)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(consulta, {New DataGridViewCellEventArgs(9, 0)})
+        Dialogs.Pump(100)
+        Dim tab = Find(Of TabControl)(f, "tabpcm")
+        tab.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tab, {EventArgs.Empty})
+        Dialogs.Pump(100)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Plan_PrintsItsQrLabel_AtTheChosenPlaceOfTheSheet()
+        Dim f = PlanoAberto("Etiqueta")
+        Dim qr = Find(Of PictureBox)(f, "PictureBox2")
+        Assert.NotNull(qr.Image)
+        Assert.Equal("TAG-Etiqueta", Find(Of Label)(f, "labeltag").Text)
+        ' Second row of the sheet: one blank label comes before the plan's label.
+        Find(Of TextBox)(f, "txtlinha").Text = "2"
+        qr.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(qr, {EventArgs.Empty})
+        Dialogs.Pump(100)
+        Assert.Equal(2, ReportRows())
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Plan_IsPrinted_WithItsClientPlaceAndCompany()
+        Dim f = PlanoAberto("Impresso")
+        Find(Of Button)(f, "btimprimir").PerformClick()
+        Dialogs.Pump(100)
+        Assert.True(ReportRows() >= 1)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AssetReport_ListsTheClientsAssetsWithQrCode()
+        TestDb.Prepare()
+        TestDb.Query("insert into clientes (nome) values ('Cliente Relatorio')")
+        Dim idcli = TestDb.Query("select max(id) from clientes").Rows(0)(0).ToString
+        Dim f = Open("PCMToolStripMenuItem", "pcmbase")
+        Find(Of TabControl)(f, "TabControl1").SelectedTab = Find(Of TabPage)(f, "TabPage1")
+        For Each nome In {"Split Um", "Split Dois"}
+            Find(Of Control)(f, "txtidcadastro").Text = idcli
+            Find(Of Control)(f, "txtclicadastro").Text = "Cliente Relatorio"
+            Find(Of Control)(f, "nomeativo").Text = nome
+            Find(Of Control)(f, "tagativo").Text = "TAG-" & nome
+            Find(Of ToolStripButton)(f, "ToolStripButton3").PerformClick()
+            Dialogs.Pump(100)
+        Next
+        Find(Of Control)(f, "txtidcadastro").Text = idcli
+        Find(Of ToolStripItem)(f, "ToolStripStatusLabel1").PerformClick()
+        Find(Of RadioButton)(f, "rb2").Checked = True
+        Find(Of Button)(f, "Button9").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(2, ReportRows())
         f.Close()
     End Sub
 End Class

@@ -33,6 +33,37 @@ Public Class PackagesTests
     End Function
 
     ''' <summary>
+    ''' Answers Yes to the confirmation boxes shown while the action runs (Mono's Yes button carries
+    ''' no DialogResult, so the box's own is set) and closes the others; all are kept in Dialogs.Texts.
+    ''' </summary>
+    Private Shared Sub ComSim(acao As Action)
+        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
+        watcher.Stop()
+        Dim sim As New Timer With {.Interval = 20}
+        AddHandler sim.Tick, Sub()
+                                 For Each b As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                     Dialogs.Texts.Add(CStr(b.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b)))
+                                     If b.Controls.OfType(Of Button)().Any(Function(x) x.Text.Replace("&", "") = "Yes") Then b.DialogResult = DialogResult.Yes Else b.Close()
+                                 Next
+                             End Sub
+        sim.Start()
+        acao()
+        Dialogs.Pump(300)
+        sim.Stop()
+        watcher.Start()
+    End Sub
+
+    ''' <summary>The main window's user, as the login leaves it: admin.</summary>
+    Private Shared Sub Admin()
+        Dim forms = GetType(salao.Form1).Assembly.GetType("salao.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        CType(forms.GetType().GetProperty("Form1").GetValue(forms), salao.Form1).idlog = TestDb.Query("select id from usuario where usuario = 'admin'").Rows(0)(0)
+    End Sub
+
+    Private Shared Sub Raise(c As Control, evento As String, args As EventArgs)
+        c.GetType().GetMethod("On" & evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {args})
+    End Sub
+
+    ''' <summary>
     ''' A client and a bridal-day service on file; the quote screen with that client chosen, the
     ''' service ticked in its list, and GERAR ORÇAMENTO pressed.
     ''' </summary>
@@ -67,6 +98,26 @@ Public Class PackagesTests
         Assert.Equal(150D, CDec(itens.Rows(0)(1)))
         Assert.Equal(1, CInt(itens.Rows(0)(2)))
         Assert.Contains(Find(Of DataGridView)(f, "gridmarcados").Rows.Cast(Of DataGridViewRow)(), Function(r) r.Cells(3).Value.ToString = "Noiva Pacotes Um")
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Quote_ServiceQuantityEdited_ChangesTheServiceAndTheQuotePrice()
+        Dim f = SaveQuote("Noiva Pacotes Quatro")
+        Dim grade = Find(Of DataGridView)(f, "gridmarcados")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(3).Value.ToString = "Noiva Pacotes Quatro")
+        grade.CurrentCell = linha.Cells(3)
+        Raise(grade, "CellDoubleClick", New DataGridViewCellEventArgs(3, linha.Index))
+        Dim servicos = Find(Of DataGridView)(f, "gridservicos")
+        servicos.CurrentCell = servicos.Rows(0).Cells(2)
+        Raise(servicos, "CellBeginEdit", New DataGridViewCellCancelEventArgs(2, 0))
+        servicos.Rows(0).Cells(2).Value = "2"
+        Raise(servicos, "CellEndEdit", New DataGridViewCellEventArgs(2, 0))
+        Dialogs.Pump(200)
+        Assert.Equal(Format(300D, "R$ ##,##0.00"), Find(Of Label)(f, "txttot").Text)
+        Dim item = TestDb.Query("select qtd, sub from servicospacotesdn where idpacotedn = @p0", linha.Cells(0).Value)
+        Assert.Equal({2D, 300D}, item.Rows(0).ItemArray.Select(Function(v) CDec(v)).ToArray())
+        Assert.Equal(300D, CDec(TestDb.Query("select preco from pacotedn where idpacotedn = @p0", linha.Cells(0).Value).Rows(0)(0)))
         f.Close()
     End Sub
 
@@ -159,6 +210,70 @@ Public Class PackagesTests
     End Sub
 
     <Fact>
+    Public Sub PackageSessions_AreScheduled_AndTheirBookingsCancelledWithAPassword()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias, numerodefinido, segunda, terca, quarta, quinta, sexta, sabado, domingo) values ('PRO PACOTE', 'N', '1', 'N', 'N', 'N', 'N', 'N', 'N', 'N')")
+        TestDb.Query("insert into clientes (nome) values ('Cliente Agenda Pacote')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, pacote, sessao, ativo) values ('02', 'PACOTE MASSAGEM', 200, 'True', 'False', 'True')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, pacote, sessao, ativo, duracao, idpacote) select '02', 'SESSAO MASSAGEM', 0, 'False', 'True', 'True', '00:30', max(idproduto) from produtos where nome = 'PACOTE MASSAGEM'")
+        TestDb.Query("insert into agenda (idcliente, nome, data1) select max(id), 'Cliente Agenda Pacote', curdate() from clientes where nome = 'Cliente Agenda Pacote'")
+        Dim venda As Integer = TestDb.Query("select max(idagenda) from agenda where nome = 'Cliente Agenda Pacote'").Rows(0)(0)
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, subtotal, finalizado) select @p0, idproduto, 200, 1, 200, 'S' from produtos where nome = 'PACOTE MASSAGEM'", venda)
+        TestDb.Query("insert into sessoes (id_sessao_produto, id_cliente, sessao_realizada, id_agenda, finalizado, ordenada) select p.idproduto, a.idcliente, 'False', a.idagenda, 'False', 'False' from produtos p, agenda a, (select 1 union all select 2) n where p.nome = 'SESSAO MASSAGEM' and a.idagenda = @p0", venda)
+        Dim f = Open(Of salao.frmpacotes)()
+        Admin()
+
+        ' The package, then its sessions, then the scheduling panel: one day a week from next week.
+        Dim pacotes = Find(Of DataGridView)(f, "gradepacote")
+        pacotes.CurrentCell = pacotes.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value.ToString = "Cliente Agenda Pacote").Cells(0)
+        Raise(pacotes, "DoubleClick", EventArgs.Empty)
+        Raise(Find(Of DataGridView)(f, "gradesessoes"), "DoubleClick", EventArgs.Empty)
+        Assert.True(Find(Of Panel)(f, "painel").Visible)
+        Find(Of ComboBox)(f, "cbopro").SelectedItem = "PRO PACOTE"
+        Dim dia = Date.Today.AddDays(7)
+        Find(Of DateTimePicker)(f, "dataescolha").Value = dia
+        Find(Of ComboBox)(f, "hora").Text = "10"
+        Find(Of ComboBox)(f, "minuto").Text = "00"
+        Find(Of Button)(f, "btnPrint").PerformClick()
+        Dialogs.Pump(1500)
+        Dim datas = Find(Of ListView)(f, "listafinal")
+        Assert.Equal({dia, dia.AddDays(7)}, datas.Items.Cast(Of ListViewItem)().Select(Function(x) CDate(x.SubItems(1).Text)).ToArray())
+        Assert.All(datas.Items.Cast(Of ListViewItem)(), Sub(x) Assert.Equal("Livre", x.SubItems(3).Text))
+        Find(Of Button)(f, "Button3").PerformClick()
+        Find(Of Button)(f, "Button2").PerformClick()
+        Dialogs.Pump(9000)
+        Assert.Contains("Marcação realizada com Sucesso", Dialogs.Texts)
+        Dim marcadas = TestDb.Query("select a.data1, i.idagendasessao from sessoes s join agenda a on a.idagenda = s.id_agenda_sessao join itens_pedidos i on i.idagenda = a.idagenda where s.id_agenda = @p0 and s.ordenada = 'True' order by a.data1", venda)
+        Assert.Equal({dia, dia.AddDays(7)}, marcadas.Rows.Cast(Of DataRow)().Select(Function(r) CDate(r(0))).ToArray())
+        Assert.All(marcadas.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(venda, CInt(r(1))))
+
+        ' The booked dates, cancelled after a Yes and the password of a user.
+        Find(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+        Dim marcados = Find(Of DataGridView)(f, "gridmarcados")
+        marcados.CurrentCell = marcados.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(3).Value) = venda).Cells(0)
+        Raise(marcados, "DoubleClick", EventArgs.Empty)
+        Assert.Equal(2, Find(Of DataGridView)(f, "griddatas").Rows.Count)
+        ComSim(Sub() Raise(Find(Of DataGridView)(f, "griddatas"), "DoubleClick", EventArgs.Empty))
+        Dim senha = Application.OpenForms.OfType(Of salao.Form2)().First()
+        Find(Of TextBox)(senha, "txtnome").Text = "admin"
+        Find(Of TextBox)(senha, "txtsenha").Text = "errada"
+        Raise(Find(Of PictureBox)(senha, "picaviso"), "Click", EventArgs.Empty)
+        Dialogs.Pump(200)
+        Assert.Contains("Não existe este usuário ou a senha foi digitada errada", Dialogs.Texts)
+        Assert.False(Find(Of Panel)(f, "Panel2").Visible)
+        Find(Of TextBox)(senha, "txtsenha").Text = "admin"
+        Raise(Find(Of PictureBox)(senha, "picaviso"), "Click", EventArgs.Empty)
+        Dialogs.Pump(200)
+        Assert.True(Find(Of Panel)(f, "Panel2").Visible)
+        Find(Of Button)(f, "Button6").PerformClick()
+        Dialogs.Pump(9000)
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from sessoes where id_agenda = @p0 and (ordenada = 'True' or id_agenda_sessao is not null)", venda).Rows(0)(0)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from agenda where nome = 'Cliente Agenda Pacote' and idagenda <> @p0", venda).Rows(0)(0)))
+        Assert.Equal(2L, CLng(TestDb.Query("select count(*) from logevento where cliente = 'Cliente Agenda Pacote' and cancelado = 'True' and canceladopor = 'admin'").Rows(0)(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub LoyaltyRedemptions_OfThePeriod_AreListed()
         TestDb.Prepare()
         TestDb.Query("insert into profissional (nome, ferias) values ('PRO FIDELIDADE', 'N')")
@@ -173,6 +288,78 @@ Public Class PackagesTests
         Dim linha = Find(Of DataGridView)(f, "grademovimento").Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(1).Value.ToString = "Cliente Fidelidade")
         Assert.Equal("MANICURE FIDELIDADE", linha.Cells(2).Value.ToString)
         Assert.Equal("PRO FIDELIDADE", linha.Cells(3).Value.ToString)
+        f.Close()
+    End Sub
+
+    ''' <summary>The comanda of an appointment of today for the client: one service of 80.00 on its OS.</summary>
+    Private Shared Function Comanda(cliente As String, servico As String) As salao.itensagendados
+        TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, operadora, orcamento) select (select max(id) from clientes where nome = @p0), (select max(idfuncionario) from profissional), @p0, '10:00', curdate(), concat('OS-', @p0), '', 'N'", cliente)
+        Dim id As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
+        TestDb.Query("insert into ordemservico (idagenda, numos, barra, data) values (@p0, concat('OS-', @p1), '', curdate())", id, cliente)
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 80, 1, 'M', 80, 'N', 0, 0, 'N' from produtos where nome = @p1", id, servico)
+        Dim f As New salao.itensagendados()
+        f.Show()
+        f.from = "marcacao"
+        f.dataexterna = Date.Today
+        Dialogs.Pump(100)
+        f.carregaagendamento(id, "N")
+        Dialogs.Pump(100)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub LoyaltyPoints_AreCreditedFromTheChangeOfAFinishedComanda_AtTheValueOfAPoint()
+        TestDb.Prepare()
+        Dialogs.Watch()
+        Admin()
+        TestDb.Query("insert into paramfidelis (valorpontos, valor1, valor2, valor3, valor4, valor5, valor6) values (10, 0, 100, 200, 300, 400, 500)")
+        TestDb.Query("insert into profissional (nome, ferias) values ('PRO PONTOS', 'N')")
+        TestDb.Query("insert into clientes (nome, novo) values ('Cliente Pontos', 'N')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, sessao, gift, aditivos, pacote) values ('02', 'ESCOVA PONTOS', 80, 'False', 'False', 'False', 'False')")
+        TestDb.Query("insert into abrircaixa (caixa_aberto, data, troco) values (1, curdate(), 50)")
+        Dim f = Comanda("Cliente Pontos", "ESCOVA PONTOS")
+        Find(Of TextBox)(f, "txtreceber").Text = Format(105, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        ' 25.00 of change at 10.00 a point: 2 points for the client.
+        Find(Of RadioButton)(f, "rbcaixinha2").Checked = True
+        ComSim(Sub() Find(Of Button)(f, "btngravacaixinha").PerformClick())
+        Assert.Contains(Dialogs.Texts, Function(t) t.Contains("CREDITADOS PARA O CLIENTE É DE :   2 "))
+        Dim pontos = TestDb.Query("select acrescimo, data from fidelidade where idcliente = (select max(id) from clientes where nome = 'Cliente Pontos')")
+        Assert.Equal(1, pontos.Rows.Count)
+        Assert.Equal(2, CInt(pontos.Rows(0)(0)))
+        Assert.Equal(Date.Today, CDate(pontos.Rows(0)(1)))
+
+        ' A second comanda of 80.00 paid in points: 8 from the first and 2 from its change are not enough.
+        Dim g = Comanda("Cliente Pontos", "ESCOVA PONTOS")
+        Find(Of CheckBox)(g, "fidelidade").Checked = True
+        Dialogs.Pump(200)
+        Assert.Contains("O CLIENTE NÃO POSSUI PONTOS SUFICIENTES NO CLUB FIDELIDADE. SELECIONE OUTRA FORMA DE PAGAMENTO", Dialogs.Texts)
+        g.Close()
+
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PackageSession_FinishedInItsComanda_IsDone_AndClosesThePackage()
+        TestDb.Prepare()
+        Dialogs.Watch()
+        Admin()
+        TestDb.Query("insert into profissional (nome, ferias) values ('PRO SESSAO FEITA', 'N')")
+        TestDb.Query("insert into clientes (nome, novo) values ('Cliente Sessao Feita', 'N')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, pacote, sessao, gift, aditivos) values ('02', 'SESSAO LIMPEZA', 80, 'False', 'True', 'False', 'False')")
+        TestDb.Query("insert into abrircaixa (caixa_aberto, data, troco) values (1, curdate(), 50)")
+        TestDb.Query("insert into agenda (idcliente, nome, data1) select max(id), 'Cliente Sessao Feita', curdate() from clientes")
+        Dim venda As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
+        ' The package's only session, booked for today.
+        Dim f = Comanda("Cliente Sessao Feita", "SESSAO LIMPEZA")
+        TestDb.Query("insert into sessoes (id_sessao_produto, id_cliente, sessao_realizada, id_agenda, finalizado, ordenada, id_agenda_sessao) select (select max(idproduto) from produtos where nome = 'SESSAO LIMPEZA'), (select max(id) from clientes where nome = 'Cliente Sessao Feita'), 'False', @p0, 'False', 'True', max(idagenda) from agenda", venda)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(0, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(300)
+        Dim sessao = TestDb.Query("select sessao_realizada, finalizado, datasessao from sessoes where id_agenda = @p0", venda)
+        Assert.Equal({"True", "True"}, {sessao.Rows(0)(0).ToString, sessao.Rows(0)(1).ToString})
+        Assert.Equal(Date.Today, CDate(sessao.Rows(0)(2)))
         f.Close()
     End Sub
 

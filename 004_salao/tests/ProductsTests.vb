@@ -141,8 +141,9 @@ Public Class ProductsTests
         Dim grade = Find(Of DataGridView)(f, "gridgrupo")
         Dim linha = grade.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value.ToString = id)
         grade.CurrentCell = linha.Cells(2)
-        ' The list's visible button column opens the product in the edit panel.
-        Dim botao = grade.Columns.Cast(Of DataGridViewColumn).Last(Function(c) c.Visible AndAlso TypeOf c Is DataGridViewButtonColumn)
+        ' The list's Editar button column opens the product in the edit panel.
+        Dim botao = grade.Columns("btneditar")
+        Assert.True(botao.Visible)
         f.gridgrupo_CellClick(grade, New DataGridViewCellEventArgs(botao.Index, linha.Index))
         Assert.Equal("GEL EDITAR", Find(Of TextBox)(f, "txtnomprod").Text)
         Find(Of TextBox)(f, "txtnomprod").Text = "GEL EDITADO"
@@ -152,6 +153,46 @@ Public Class ProductsTests
         Assert.Equal("GEL EDITADO", t.Rows(0)(0).ToString)
         Assert.Equal(7D, CDec(t.Rows(0)(1)))
         Assert.Equal("CABELO", t.Rows(0)(2).ToString)
+        f.Close()
+    End Sub
+
+    ''' <summary>Answers Yes to the message boxes the action opens (Mono's Yes button sets no DialogResult).</summary>
+    Private Shared Sub ConfirmYes(action As Action)
+        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
+        watcher.Stop()
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                   If m.Controls.OfType(Of Button)().Any(Function(x) x.Text = "Yes") Then m.DialogResult = DialogResult.Yes Else m.Close()
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Stop()
+        watcher.Start()
+        Dialogs.Pump(200)
+    End Sub
+
+    <Fact>
+    Public Sub Product_IsDeletedFromTheProductList_OnlyWithoutStock()
+        TestDb.Prepare()
+        TestDb.Query("insert into produtos (codigo, nome, qtdatu, ativo) values ('01', 'GEL EXCLUIR', 0, 'True'), ('01', 'GEL COM ESTOQUE', 3, 'True')")
+        LoadMain()
+        Dim f = Open(DefaultForm(Of salao.cadastroproduto)())
+        Find(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+        Click(f, "ALTERAÇÃODEPRODUTOSToolStripMenuItem")
+        Dim grade = Find(Of DataGridView)(f, "gridgrupo")
+        Dim botao = grade.Columns("btn")
+        Assert.True(botao.Visible)
+        For Each nome In {"GEL COM ESTOQUE", "GEL EXCLUIR"}
+            Dim linha = grade.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = nome)
+            grade.CurrentCell = linha.Cells(2)
+            ConfirmYes(Sub() f.gridgrupo_CellClick(grade, New DataGridViewCellEventArgs(botao.Index, linha.Index)))
+        Next
+        Assert.Equal(0, Count("select count(*) from produtos where nome = 'GEL EXCLUIR'"))
+        ' A product with stock is kept.
+        Assert.Equal(1, Count("select count(*) from produtos where nome = 'GEL COM ESTOQUE'"))
+        Assert.False(Find(Of GroupBox)(f, "GroupBox3").Visible)
         f.Close()
     End Sub
 
