@@ -10,12 +10,6 @@ Public Class AgendaTests
 
     Private Const Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
 
-    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
-        Dim found = f.Controls.Find(name, True)
-        If found.Length > 0 Then Return TryCast(found(0), T)
-        Return TryCast(f.GetType().GetProperty(name, Flags).GetValue(f), T)
-    End Function
-
     Private Shared Function Opened(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
@@ -123,34 +117,6 @@ Public Class AgendaTests
         Next
         Return -1
     End Function
-
-    ''' <summary>
-    ''' Answers Yes to the confirmation boxes shown while the action runs (the Dialogs watcher
-    ''' would answer No; Mono's Yes button carries no DialogResult, so the box's own is set); other
-    ''' message boxes are kept in Dialogs.Texts and closed, as the watcher does.
-    ''' </summary>
-    Private Shared Sub ComSim(acao As Action)
-        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
-        watcher.Stop()
-        Dim sim As New Timer With {.Interval = 20}
-        AddHandler sim.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                     If f.GetType().Name <> "MessageBoxForm" Then Continue For
-                                     If f.Controls.OfType(Of Button)().Any(Function(x) x.DialogResult = DialogResult.Yes OrElse x.Text.Replace("&", "") = "Yes") Then
-                                         f.DialogResult = DialogResult.Yes
-                                     Else
-                                         Dim field = f.GetType().GetField("msgbox_text", Flags)
-                                         Dialogs.Texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
-                                         f.Close()
-                                     End If
-                                 Next
-                             End Sub
-        sim.Start()
-        acao()
-        Dialogs.Pump(300)
-        sim.Stop()
-        watcher.Start()
-    End Sub
 
     <Fact>
     Public Sub DiaDaAgenda_MostraOsAgendamentosDaDataEscolhida()
@@ -265,7 +231,7 @@ Public Class AgendaTests
         Find(Of DateTimePicker)(r, "dataescolha").Value = Date.Today.AddDays(1)
         Find(Of Control)(r, "hora").Text = "14"
         Find(Of Control)(r, "minuto").Text = "00"
-        ComSim(Sub() Click(Find(Of Button)(r, "btnfinaliza")))
+        Dialogs.AnswerYes(Sub() Click(Find(Of Button)(r, "btnfinaliza")))
         Dim a = TestDb.Query("select data1, hora from agenda where idagenda=@p0", id).Rows(0)
         Assert.Equal(Date.Today.AddDays(1), CDate(a(0)))
         Assert.Equal("14:00:00", a(1).ToString)
@@ -295,7 +261,7 @@ Public Class AgendaTests
         Find(Of DateTimePicker)(r, "dataescolha").Value = Date.Today.AddDays(2)
         Find(Of Control)(r, "hora").Text = "15"
         Find(Of Control)(r, "minuto").Text = "30"
-        ComSim(Sub() Click(Find(Of Button)(r, "btnfinaliza")))
+        Dialogs.AnswerYes(Sub() Click(Find(Of Button)(r, "btnfinaliza")))
         Dim a = TestDb.Query("select data1, hora, status_sms from agenda where idagenda=@p0", id).Rows(0)
         Assert.Equal(Date.Today.AddDays(2), CDate(a(0)))
         Assert.Equal("15:30:00", a(1).ToString)
@@ -318,10 +284,10 @@ Public Class AgendaTests
         Find(Of DateTimePicker)(r, "dataescolha").Value = amanha
         Find(Of Control)(r, "hora").Text = "14"
         Find(Of Control)(r, "minuto").Text = "00"
-        ComSim(Sub() Click(Find(Of Button)(r, "btnfinaliza")))
+        Dialogs.AnswerYes(Sub() Click(Find(Of Button)(r, "btnfinaliza")))
         Assert.Contains(Dialogs.Texts, Function(t) t.StartsWith("Esse profissional não aceita agendamentos"))
         Find(Of DateTimePicker)(r, "dataescolha").Value = Date.Today.AddDays(-1)
-        ComSim(Sub() Click(Find(Of Button)(r, "btnfinaliza")))
+        Dialogs.AnswerYes(Sub() Click(Find(Of Button)(r, "btnfinaliza")))
         Assert.Contains(Dialogs.Texts, Function(t) t.StartsWith("O HORÁRIO QUE DESEJA AGENDAR ESTA INCORRETO"))
         Assert.Equal(Date.Today, CDate(TestDb.Query("select data1 from agenda where idagenda=@p0", id).Rows(0)(0)))
     End Sub

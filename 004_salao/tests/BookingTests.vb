@@ -9,12 +9,6 @@
 Public Class BookingTests
     Implements IDisposable
 
-    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
-        Dim found = f.Controls.Find(name, True)
-        If found.Length > 0 Then Return TryCast(found(0), T)
-        Return TryCast(f.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f), T)
-    End Function
-
     ''' <summary>A control of the form by name, late bound.</summary>
     Private Shared Function Ctl(f As Form, name As String) As Object
         Return Find(Of Control)(f, name)
@@ -82,23 +76,6 @@ Public Class BookingTests
         TestDb.Query("insert into logevento (data, hora, cliente, idagendamento, cancelado) values (curdate(), '10:00', @p0, @p1, 'False')", nome, id)
         Return id
     End Function
-
-    ''' <summary>Runs acao answering Yes to its message box (under Mono the Yes button has no DialogResult).</summary>
-    Private Shared Sub ComSim(acao As Action)
-        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
-        watcher.Stop()
-        Dim t As New Timer With {.Interval = 20}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                   f.DialogResult = DialogResult.Yes
-                               Next
-                           End Sub
-        t.Start()
-        acao()
-        Dialogs.Pump(200)
-        t.Stop()
-        watcher.Start()
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name <> "Form1").ToList()
@@ -353,7 +330,7 @@ Public Class BookingTests
         Dialogs.Pump(200)
         Dim q = Opened(Of salao.marcacaorcamento)()
         Assert.Equal(1, Ctl(q, "dgdgrade").Rows.Count)
-        ComSim(Sub() Click(Ctl(q, "btnfinaliza")))
+        Dialogs.AnswerYes(Sub() Click(Ctl(q, "btnfinaliza")))
         Assert.Equal("S", TestDb.Query("select aprovado from orcamento where idorcamento=@p0", idorc).Rows(0)(0))
         Assert.Equal("S", Ctl(p, "gradeorcamento").Rows(0).Cells("Aprovado").Value)
     End Sub

@@ -6,12 +6,6 @@
 Public Class CheckoutTests
     Implements IDisposable
 
-    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
-        Dim found = f.Controls.Find(name, True)
-        If found.Length > 0 Then Return TryCast(found(0), T)
-        Return TryCast(f.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(f), T)
-    End Function
-
     Private Shared Function Opened(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
@@ -57,35 +51,6 @@ Public Class CheckoutTests
         Return Find(Of Control)(Opened(Of salao.frmimp)(), "CrystalReportViewer1").Controls.OfType(Of DataGridView)().First()
     End Function
 
-    Private Shared WithEvents respondeSim As Timer
-
-    ''' <summary>
-    ''' Answers Yes to the confirmation boxes shown while the next action runs (the Dialogs watcher
-    ''' answers No, so it is paused meanwhile); other boxes are closed as Dialogs does.
-    ''' </summary>
-    Private Shared Sub ConfirmaSim(acao As Action)
-        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
-        watcher.Stop()
-        If respondeSim Is Nothing Then respondeSim = New Timer() With {.Interval = 50}
-        respondeSim.Start()
-        acao()
-        Dialogs.Pump(300)
-        respondeSim.Stop()
-        watcher.Start()
-    End Sub
-
-    Private Shared Sub respondeSim_Tick(sender As Object, e As EventArgs) Handles respondeSim.Tick
-        ' Under Mono the box's Yes button carries no DialogResult: the answer is set on the box itself.
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-            If f.Controls.OfType(Of Button)().Any(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Sim"}.Contains(b.Text.Replace("&", ""))) Then
-                f.DialogResult = DialogResult.Yes
-            Else
-                Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Dialogs.Texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
-                f.Close()
-            End If
-        Next
-    End Sub
 
     Private Shared Sub AbreCaixa(aberto As Integer)
         TestDb.Query("delete from abrircaixa")
@@ -291,7 +256,7 @@ Public Class CheckoutTests
 
         Dim antes = CLng(TestDb.Query("select count(*) from sangria").Rows(0)(0))
         Find(Of TextBox)(s, "valorsangria").Text = "10"
-        ConfirmaSim(Sub() Find(Of Button)(s, "Button1").PerformClick())
+        Dialogs.AnswerYes(Sub() Find(Of Button)(s, "Button1").PerformClick())
         Dim linha = TestDb.Query("select sangria, motivo, nomemanipulador from sangria where data = curdate() order by sangria desc")
         Assert.True(antes + 1 = CLng(TestDb.Query("select count(*) from sangria").Rows(0)(0)), String.Join("|", Dialogs.Texts))
         Assert.Contains(linha.Rows.Cast(Of DataRow)(), Function(r) r("motivo").ToString = "Saída de Caixa (Sangria)" And r("nomemanipulador").ToString = "admin")
@@ -382,7 +347,7 @@ Public Class CheckoutTests
         Dim c = Padrao(Of salao.Caixa)()
         c.Show()
         Dialogs.Pump(200)
-        ConfirmaSim(Sub() Find(Of Button)(c, "btnfecha").PerformClick())
+        Dialogs.AnswerYes(Sub() Find(Of Button)(c, "btnfecha").PerformClick())
         Assert.Equal("0", TestDb.Query("select caixa_aberto from abrircaixa where data = curdate()").Rows(0)(0).ToString)
         Assert.NotNull(Opened(Of salao.frmimp)())
     End Sub

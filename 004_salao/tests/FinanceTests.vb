@@ -7,10 +7,6 @@
 Public Class FinanceTests
     Implements IDisposable
 
-    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
-        Return TryCast(f.Controls.Find(name, True).FirstOrDefault(), T)
-    End Function
-
     ''' <summary>The form's default instance, the one the program's menus open.</summary>
     Private Shared Function Padrao(Of T As Form)() As T
         Dim forms = GetType(salao.Form1).Assembly.GetType("salao.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)

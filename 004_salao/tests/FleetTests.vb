@@ -4,25 +4,6 @@
 ''' </summary>
 Public Class FleetTests
 
-    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
-        Dim found = f.Controls.Find(name, True)
-        If found.Length > 0 Then Return TryCast(found(0), T)
-        For Each strip In AllControls(f).OfType(Of ToolStrip)()
-            Dim items = strip.Items.Find(name, True)
-            If items.Length > 0 Then Return TryCast(items(0), T)
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each child In AllControls(c)
-                Yield child
-            Next
-        Next
-    End Function
-
     Private Shared Function Main() As salao.Form1
         Dim f1 = Application.OpenForms.OfType(Of salao.Form1)().FirstOrDefault()
         If f1 IsNot Nothing Then Return f1
@@ -66,28 +47,6 @@ Public Class FleetTests
         Dialogs.Pump(200)
         Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = form)
     End Function
-
-    ''' <summary>Answers Yes to the Yes/No boxes shown while the action runs, and closes the others.</summary>
-    Private Shared Sub ConfirmYes(action As Action)
-        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
-        watcher.Stop()
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.GetType().Name <> "MessageBoxForm" Then Continue For
-                                   If f.Controls.OfType(Of Button)().Any(Function(x) x.Text = "Yes") Then
-                                       f.DialogResult = DialogResult.Yes
-                                   Else
-                                       f.Close()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        action()
-        t.Stop()
-        watcher.Start()
-        Dialogs.Pump(200)
-    End Sub
 
     Private Shared Function ReportRows() As Integer
         Dim imp = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Name = "frmimp")
@@ -275,7 +234,7 @@ Public Class FleetTests
         Dialogs.Pump(100)
         Assert.Equal(1, ReportRows())
 
-        ConfirmYes(Sub() Find(Of ToolStripButton)(f, "ToolStripButton7").PerformClick())
+        Dialogs.AnswerYes(Sub() Find(Of ToolStripButton)(f, "ToolStripButton7").PerformClick())
         Assert.Equal(0, TestDb.Query("select count(*) from checklistin where idcheck = @p0", idcheck).Rows(0)(0))
         Assert.Equal(0, TestDb.Query("select count(*) from checklistiout where idcheckin = @p0", idcheck).Rows(0)(0))
         f.Close()

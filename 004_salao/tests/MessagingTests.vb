@@ -9,12 +9,6 @@ Public Class MessagingTests
 
     Private Shared ReadOnly WebLog As String = TestDb.WebLog
 
-    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
-        Dim found = f.Controls.Find(name, True)
-        If found.Length > 0 Then Return TryCast(found(0), T)
-        Return TryCast(f.GetType().GetProperty(name, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public).GetValue(f), T)
-    End Function
-
     ''' <summary>Logs in as the user and opens the main menu's item; returns the main window.</summary>
     Private Shared Function OpenFromMenu(item As String, Optional user As String = "admin", Optional senha As String = "admin") As salao.Form1
         TestDb.Prepare()

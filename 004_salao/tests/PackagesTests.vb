@@ -5,11 +5,6 @@
 ''' </summary>
 Public Class PackagesTests
 
-    Private Shared Function Find(Of T As Class)(f As Control, name As String) As T
-        Dim found = f.Controls.Find(name, True)
-        Return If(found.Length > 0, TryCast(found(0), T), Nothing)
-    End Function
-
     ''' <summary>
     ''' Opens a form's default instance, the one the menus show and the program's other classes
     ''' read, with Form1's tables loaded as at start-up.
@@ -31,27 +26,6 @@ Public Class PackagesTests
         Dialogs.Pump(200)
         Return f
     End Function
-
-    ''' <summary>
-    ''' Answers Yes to the confirmation boxes shown while the action runs (Mono's Yes button carries
-    ''' no DialogResult, so the box's own is set) and closes the others; all are kept in Dialogs.Texts.
-    ''' </summary>
-    Private Shared Sub ComSim(acao As Action)
-        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
-        watcher.Stop()
-        Dim sim As New Timer With {.Interval = 20}
-        AddHandler sim.Tick, Sub()
-                                 For Each b As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                     Dialogs.Texts.Add(CStr(b.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b)))
-                                     If b.Controls.OfType(Of Button)().Any(Function(x) x.Text.Replace("&", "") = "Yes") Then b.DialogResult = DialogResult.Yes Else b.Close()
-                                 Next
-                             End Sub
-        sim.Start()
-        acao()
-        Dialogs.Pump(300)
-        sim.Stop()
-        watcher.Start()
-    End Sub
 
     ''' <summary>The main window's user, as the login leaves it: admin.</summary>
     Private Shared Sub Admin()
@@ -253,7 +227,7 @@ Public Class PackagesTests
         marcados.CurrentCell = marcados.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(3).Value) = venda).Cells(0)
         Raise(marcados, "DoubleClick", EventArgs.Empty)
         Assert.Equal(2, Find(Of DataGridView)(f, "griddatas").Rows.Count)
-        ComSim(Sub() Raise(Find(Of DataGridView)(f, "griddatas"), "DoubleClick", EventArgs.Empty))
+        Dialogs.AnswerYes(Sub() Raise(Find(Of DataGridView)(f, "griddatas"), "DoubleClick", EventArgs.Empty))
         Dim senha = Application.OpenForms.OfType(Of salao.Form2)().First()
         Find(Of TextBox)(senha, "txtnome").Text = "admin"
         Find(Of TextBox)(senha, "txtsenha").Text = "errada"
@@ -323,7 +297,7 @@ Public Class PackagesTests
         Dialogs.Pump(200)
         ' 25.00 of change at 10.00 a point: 2 points for the client.
         Find(Of RadioButton)(f, "rbcaixinha2").Checked = True
-        ComSim(Sub() Find(Of Button)(f, "btngravacaixinha").PerformClick())
+        Dialogs.AnswerYes(Sub() Find(Of Button)(f, "btngravacaixinha").PerformClick())
         Assert.Contains(Dialogs.Texts, Function(t) t.Contains("CREDITADOS PARA O CLIENTE É DE :   2 "))
         Dim pontos = TestDb.Query("select acrescimo, data from fidelidade where idcliente = (select max(id) from clientes where nome = 'Cliente Pontos')")
         Assert.Equal(1, pontos.Rows.Count)

@@ -5,37 +5,6 @@
 ''' </summary>
 Public Class ProductsTests
 
-    Private Shared Function Find(Of T As Class)(f As Form, name As String) As T
-        Dim found = f.Controls.Find(name, True)
-        If found.Length > 0 Then Return TryCast(found(0), T)
-        For Each strip In AllControls(f).OfType(Of ToolStrip)()
-            Dim item = FindItem(strip.Items, name)
-            If item IsNot Nothing Then Return TryCast(item, T)
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Function FindItem(items As ToolStripItemCollection, name As String) As ToolStripItem
-        For Each item As ToolStripItem In items
-            If item.Name = name Then Return item
-            Dim menu = TryCast(item, ToolStripDropDownItem)
-            If menu IsNot Nothing Then
-                Dim found = FindItem(menu.DropDownItems, name)
-                If found IsNot Nothing Then Return found
-            End If
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
-        For Each c As Control In parent.Controls
-            Yield c
-            For Each child In AllControls(c)
-                Yield child
-            Next
-        Next
-    End Function
-
     ''' <summary>Loads Form1's shared tables as at start-up.</summary>
     Private Shared Sub LoadMain()
         TestDb.Prepare()
@@ -156,23 +125,6 @@ Public Class ProductsTests
         f.Close()
     End Sub
 
-    ''' <summary>Answers Yes to the message boxes the action opens (Mono's Yes button sets no DialogResult).</summary>
-    Private Shared Sub ConfirmYes(action As Action)
-        Dim watcher = CType(GetType(Dialogs).GetField("_watcher", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timer)
-        watcher.Stop()
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each m As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                   If m.Controls.OfType(Of Button)().Any(Function(x) x.Text = "Yes") Then m.DialogResult = DialogResult.Yes Else m.Close()
-                               Next
-                           End Sub
-        t.Start()
-        action()
-        t.Stop()
-        watcher.Start()
-        Dialogs.Pump(200)
-    End Sub
-
     <Fact>
     Public Sub Product_IsDeletedFromTheProductList_OnlyWithoutStock()
         TestDb.Prepare()
@@ -187,7 +139,7 @@ Public Class ProductsTests
         For Each nome In {"GEL COM ESTOQUE", "GEL EXCLUIR"}
             Dim linha = grade.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = nome)
             grade.CurrentCell = linha.Cells(2)
-            ConfirmYes(Sub() f.gridgrupo_CellClick(grade, New DataGridViewCellEventArgs(botao.Index, linha.Index)))
+            Dialogs.AnswerYes(Sub() f.gridgrupo_CellClick(grade, New DataGridViewCellEventArgs(botao.Index, linha.Index)))
         Next
         Assert.Equal(0, Count("select count(*) from produtos where nome = 'GEL EXCLUIR'"))
         ' A product with stock is kept.

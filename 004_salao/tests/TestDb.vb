@@ -51,6 +51,42 @@ Public Module TestDb
             Return table
         End Using
     End Function
+
+    ''' <summary>
+    ''' A control of the form by name, else a tool strip item of that name, else the form's field
+    ''' of that name (components such as timers); Nothing when none is found.
+    ''' </summary>
+    Public Function Find(Of T As Class)(f As Control, name As String) As T
+        Dim found = f.Controls.Find(name, True)
+        If found.Length > 0 Then Return TryCast(found(0), T)
+        For Each strip In AllControls(f).OfType(Of ToolStrip)()
+            Dim item = FindItem(strip.Items, name)
+            If item IsNot Nothing Then Return TryCast(item, T)
+        Next
+        Dim member = f.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
+        Return If(member Is Nothing, Nothing, TryCast(member.GetValue(f), T))
+    End Function
+
+    Public Function FindItem(items As ToolStripItemCollection, name As String) As ToolStripItem
+        For Each item As ToolStripItem In items
+            If item.Name = name Then Return item
+            Dim menu = TryCast(item, ToolStripDropDownItem)
+            If menu IsNot Nothing Then
+                Dim found = FindItem(menu.DropDownItems, name)
+                If found IsNot Nothing Then Return found
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    Public Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each child In AllControls(c)
+                Yield child
+            Next
+        Next
+    End Function
 End Module
 
 ''' <summary>
@@ -89,4 +125,34 @@ Public Class Dialogs
             Threading.Thread.Sleep(10)
         Loop
     End Sub
+
+    ''' <summary>
+    ''' Runs the action answering Yes to the confirmation boxes it shows (the watcher answers No, and
+    ''' under Mono the Yes button carries no DialogResult, so the box's own is set); every box's text
+    ''' is kept in Texts and the other boxes are closed, as the watcher does.
+    ''' </summary>
+    Public Shared Sub AnswerYes(action As Action)
+        If watcher IsNot Nothing Then watcher.Stop()
+        Dim yes As New Timer With {.Interval = 20}
+        AddHandler yes.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                     Texts.Add(TextOf(f))
+                                     If f.Controls.OfType(Of Button)().Any(Function(b) b.DialogResult = DialogResult.Yes OrElse {"Yes", "Sim"}.Contains(b.Text.Replace("&", ""))) Then
+                                         f.DialogResult = DialogResult.Yes
+                                     Else
+                                         f.Close()
+                                     End If
+                                 Next
+                             End Sub
+        yes.Start()
+        action()
+        Pump(300)
+        yes.Stop()
+        If watcher IsNot Nothing Then watcher.Start()
+    End Sub
+
+    Private Shared Function TextOf(box As Form) As String
+        Dim field = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(field Is Nothing, box.Text, CStr(field.GetValue(box)))
+    End Function
 End Class
