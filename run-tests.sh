@@ -1,6 +1,6 @@
 #!/bin/bash
 # Builds every part (OSAdmin.sln) and runs every tests/ project under Mono (xunit 2.9.3 console
-# runner, inside xvfb-run), with the local MariaDB started for the program's tests.
+# runner, on one Xvfb), with the local MariaDB started for the program's tests.
 # Prints one closing line "N passed, N failed".
 set -e
 cd "$(dirname "$0")"
@@ -10,9 +10,26 @@ export LANG=pt_BR.UTF-8   # the program types and reads numbers and dates the Br
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 OUT=$(mktemp -d)
 status=0
-run() {  # run DLL XML [xunit options]: one test process
-  local dll=$1 xml=$2; shift 2
-  (cd "$(dirname "$dll")" && timeout 1200 xvfb-run -a mono "$RUNNER" "$(basename "$dll")" -noshadow -parallel none -xml "$xml" "$@") || status=1
+xstart() {  # the X server (Xvfb) the test processes share; -displayfd tells its display once ready
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp -noreset 3>"$OUT/display" >>"$OUT/xvfb.log" 2>&1 & XVFB=$!
+  for i in $(seq 1 100); do [ -s "$OUT/display" ] && break; sleep 0.1; done
+  export DISPLAY=:$(cat "$OUT/display")
+}
+xstart
+trap 'kill $XVFB' EXIT
+run() {  # run DLL XML [xunit options]: one test process; its output is shown whole when it fails
+  local dll=$1 xml=$2 rc=0; shift 2
+  kill -0 $XVFB 2>/dev/null || xstart
+  (cd "$(dirname "$dll")" && timeout -k 10 600 mono "$RUNNER" "$(basename "$dll")" -noshadow -parallel none -verbose -xml "$xml" "$@") \
+    </dev/null >"${xml%.xml}.log" 2>&1 || rc=$?
+  grep -a "Total:" "${xml%.xml}.log" || true
+  if [ $rc != 0 ]; then
+    status=1
+    grep -a -v "^ALSA\|STARTING\|FINISHED" "${xml%.xml}.log" | tail -80
+    if [ $rc = 124 ] || [ $rc = 137 ]; then
+      echo "TIMED OUT: $(basename "$xml" .xml), at $(grep -a STARTING "${xml%.xml}.log" | tail -1)"
+    fi
+  fi
 }
 for dll in 00[123]_*/tests/bin/Debug/net48/*.Tests.dll; do
   run "$dll" "$OUT/$(basename "$dll" .dll).xml"

@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Test setup: a fresh test database made from the shipped schema (db/ensure-db.sh), and a run
 ''' folder (prepare-run.sh) whose "C:\OS Admin\config.ini" points the program at it.
 ''' </summary>
@@ -17,11 +17,20 @@ Public Module TestDb
             dir = Path.GetDirectoryName(dir)
         Loop
         Dim run As String = Path.Combine(Path.GetTempPath(), "salao-tests-" & Database)
+        ' The web back end listens on SALAO_WEB_PORT, else on a port free now, so that no other
+        ' process on the machine (an earlier test process among them) answers in its place;
+        ' prepare-run.sh writes that port into config.ini.
+        If Environment.GetEnvironmentVariable("SALAO_WEB_PORT") Is Nothing Then
+            Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            probe.Start()
+            Environment.SetEnvironmentVariable("SALAO_WEB_PORT", CStr(CType(probe.LocalEndpoint, Net.IPEndPoint).Port))
+            probe.Stop()
+        End If
         Bash(Path.Combine(dir, "004_salao", "db", "ensure-db.sh"), Database)
         Bash(Path.Combine(dir, "004_salao", "prepare-run.sh"), run, Database)
         Environment.CurrentDirectory = run
         File.Delete(WebLog)
-        WebBackEnd.Program.Start(CInt(If(Environment.GetEnvironmentVariable("SALAO_WEB_PORT"), "8089")), WebLog)
+        WebBackEnd.Program.Start(CInt(Environment.GetEnvironmentVariable("SALAO_WEB_PORT")), WebLog)
         ' An error the program leaves unhandled on the UI thread is kept, not shown in a dialog
         ' that no one would close.
         AddHandler Application.ThreadException, Sub(s, e) Dialogs.Errors.Add(e.Exception)
