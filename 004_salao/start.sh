@@ -7,9 +7,10 @@ set -e
 HERE=$(cd "$(dirname "$0")" && pwd)
 RUN=${SALAO_RUN:-$HOME/salao-run}
 EXE=$HERE/src/bin/Debug/net48/salao.exe
-"$HERE/db/ensure-db.sh" salao
+DB=${SALAO_DB:-salao}   # the database (SALAO_FRESH=1 makes it anew from the shipped schema)
+"$HERE/db/ensure-db.sh" "$DB"
 [ -f "$EXE" ] || dotnet build "$HERE/src/salao.vbproj" -c Debug
-"$HERE/prepare-run.sh" "$RUN" salao
+"$HERE/prepare-run.sh" "$RUN" "$DB"
 WEB=$HERE/../stubs/WebBackEnd/bin/Debug/net48/WebBackEnd.exe
 [ -f "$WEB" ] || dotnet build "$HERE/../stubs/WebBackEnd/WebBackEnd.csproj" -c Debug
 mono "$WEB" "${SALAO_WEB_PORT:-8089}" "$RUN/webbackend.log" & WEBPID=$!
