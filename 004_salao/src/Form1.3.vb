@@ -114,6 +114,7 @@ Partial Public Class Form1
         pBar1.PerformStep()
         carregavarprofissional()
         pBar1.PerformStep()
+        carregavarcliente()
         pBar1.PerformStep()
 
         carregavarservico()

@@ -487,6 +487,7 @@ Partial Public Class Form1
                         Dim hora_agenda1 As DateTime = New DateTime(Year(DateTime.Now), Month(DateTime.Now), DateAndTime.Day(DateTime.Now), ah(0), ah(1), 0)
                         Dim dif As Object = hora_agenda1 - CDate(agora)
                         Dim dif2 As Object = TimeSpan.FromHours(hora_envio)
+                        If dif > dif2 Then Continue For
 
                         ' A reminder is handed to finaliza_sms only when the profissional ativo
                         ' column also reads False.

@@ -257,6 +257,7 @@ Partial Public Class abastece
 
         ' The grid must be bound before corrigemulta runs, because it hides columns by index.
         grademulta.DataSource = (tab)
+        colunasimagem(grademulta)
         ' With no rows, relmulta and labelmulta keep the previous search's values.
         If tab.Rows.Count > 0 Then
             array2()
@@ -345,6 +346,7 @@ Partial Public Class abastece
         tab.Columns.Add(Column)
 
         grademanutencao.DataSource = (tab)
+        colunasimagem(grademanutencao)
         If tab.Rows.Count > 0 Then
             arraymanutencao()
             somamanutencao()

@@ -556,6 +556,7 @@ Partial Public Class contas_receber
     ''' chkpes ticked, a form of payment or a centre other than SELECIONE filters the list too.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        var.Clear()
         Dim sql As String = "select * from contas_receber where " & termo & " between @ini and @fim"
         If chkpes.Checked = True And cbopes.Text <> "SELECIONE" Then sql &= " and pagamento = @pag"
         If chkpes.Checked = True And cbcentro.Text <> "SELECIONE" Then sql &= " and centrodecusto = @centro"

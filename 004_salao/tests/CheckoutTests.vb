@@ -210,6 +210,34 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub PdvSale_ChangeLeftAsTip_IsSharedAmongTheSellersWithoutAHelper()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias) select 'Em Aberto', 'N' from dual where not exists (select 1 from profissional where nome = 'Em Aberto')")
+        TestDb.Query("insert into clientes (nome) select 'Balcao' from dual where not exists (select 1 from clientes where nome = 'Balcao')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, valorvenda, qtdatu, sessao, gift, aditivos, pacote) values ('03', 'Creme PDV', 15, 15, 10, 'False', 'False', 'False', 'False')")
+        Dim idproduto As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
+        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, 'Creme PDV', 15, 10)", idproduto)
+        Login()
+        AbreCaixa(1)
+        Dim f As New salao.itensagendados()
+        f.from = "pdv"
+        f.Show()
+        Dialogs.Pump(100)
+        Find(Of TextBox)(f, "txtdesc").Text = idproduto.ToString
+        f.txtdesc_LostFocus(f, EventArgs.Empty)
+        Find(Of TextBox)(f, "txtqtd").Text = "2"
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(50, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Find(Of RadioButton)(f, "rbcaixinha1").Checked = True
+        Dim grade = Find(Of DataGridView)(f, "gradefuncionario")
+        Assert.Equal("Em Aberto", grade.Rows(0).Cells(1).Value)
+        Assert.Equal(20D, CDec(grade.Rows(0).Cells(2).Value))
+    End Sub
+
+    <Fact>
     Public Sub CashBox_OpensWithItsChangeFloat_AndDetailsTodaysCashPayments()
         Login()
         AbreCaixa(-1)

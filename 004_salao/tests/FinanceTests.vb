@@ -152,7 +152,13 @@ Public Class FinanceTests
         Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "RECEITA X FIN").Index
         Assert.NotEqual("0", Find(Of Label)(f, "lbmenor3").Text)
 
-        Dispara(f, "gridcontas_CellContentClick", New DataGridViewCellEventArgs(24, linha))
+        ' The user's click on the receive cell.
+        Mostra(grade)
+        Dim celula = grade.GetCellDisplayRectangle(24, linha, False)
+        Dim clique As New MouseEventArgs(MouseButtons.Left, 1, celula.X + celula.Width \ 2, celula.Y + celula.Height \ 2, 0)
+        For Each evento In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            grade.GetType().GetMethod(evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {clique})
+        Next
         Assert.Equal("True", TestDb.Query("select pago from contas_receber where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0))
         Assert.Equal(200D, CDec(TestDb.Query("select credito from fluxo_caixa where origem = 'contasreceber' and id = @p0", conta.Rows(0)("idcontas")).Rows(0)(0)))
     End Sub
@@ -312,6 +318,23 @@ Public Class FinanceTests
         Assert.Equal(50D, CDec(lotes.Rows(linha).Cells("Valor").Value))
         Dispara(l, "gradelote_CellClick", New DataGridViewCellEventArgs(lotes.Columns("visualizar").Index, linha))
         Assert.Equal(1, Find(Of DataGridView)(l, "gradedetalhes").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ReceivableOfAnOS_SentToANewBatch_IsListedInOpenBatches()
+        Inicia()
+        Dim ag = Atendimento("PROFISSIONAL REC LOTE FIN", "")
+        TestDb.Query("insert into contas_receber (nomeconta, pagamento, valor, data, dtlancamento, dtrecebimento, centrodecusto, idagenda) values ('RECEITA LOTE FIN', 'DINHEIRO', 70, @p0, @p0, @p0, 'RECEITA FIN', @p1)", Date.Today, ag)
+        Dim f = Abre("CONTASARECEBERToolStripMenuItem", "contas_receber")
+        Dispara(f, "Button1_Click")
+        Dim grade = Find(Of DataGridView)(f, "gridcontas")
+        grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "RECEITA LOTE FIN").Selected = True
+        Dialogs.AnswerYes(Sub() Dispara(f, "Button2_Click"))
+        Dim lote = TestDb.Query("select lote from contas_receber where nomeconta = 'RECEITA LOTE FIN'").Rows(0)(0).ToString()
+
+        Dim l = Abre("LOTESABERTOSToolStripMenuItem", "lotesabertos")
+        Find(Of Button)(l, "Button1").PerformClick()
+        Assert.Contains(Find(Of DataGridView)(l, "gradelote").Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(2).Value) = lote)
     End Sub
 
     <Fact>

@@ -136,6 +136,18 @@ Public Class FleetTests
         Find(Of Button)(f, "Button3").PerformClick()
         Dialogs.Pump(100)
         Assert.True(ReportRows() >= 1)
+
+        ' The fines and maintenance searches list them, the logo column hidden.
+        tabs.SelectedIndex = 2
+        Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
+        Find(Of Button)(f, "pesmulta").PerformClick()
+        Assert.Equal("R$ " & FormatNumber(195, 2), Find(Of Label)(f, "labelmulta").Text)
+        Assert.False(Find(Of DataGridView)(f, "grademulta").Columns("imagem").Visible)
+        tabs.SelectedIndex = 0
+        Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
+        Find(Of Button)(f, "Button7").PerformClick()
+        Assert.Equal("Freios", Find(Of DataGridView)(f, "grademanutencao").Rows(0).Cells("manutencao").Value)
+        Assert.False(Find(Of DataGridView)(f, "grademanutencao").Columns("imagem").Visible)
         f.Close()
     End Sub
 

@@ -116,18 +116,20 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Timer2_SendsTheAppointmentReminderSms_AndMarksItSent_ButNotToAProfessionalWithoutMobile()
+    Public Sub Timer2_SendsTheAppointmentReminderSms_AndMarksItSent_ButNotToAProfessionalWithoutMobile_NorBeforeTheLeadTime()
         TestDb.Prepare()
         TestDb.Query("insert into clientes (nome, endereco) values ('Cliente Lembrete', 'Rua das Flores 10')")
         TestDb.Query("insert into produtos (codigo, nome, ativo) values ('SMS1', 'Corte Lembrete', 'True')")
-        For Each p In {New String() {"Profissional Celular", "(21) 98765-4321", "OS-SMS-1"}, New String() {"Profissional Sem Celular", "", "OS-SMS-2"}}
+        ' OS-SMS-3 is due at 23:59, beyond the lead time.
+        For Each p In {New String() {"Profissional Celular", "(21) 98765-4321", "OS-SMS-1", "00:00"}, New String() {"Profissional Sem Celular", "", "OS-SMS-2", "00:00"}, New String() {"Profissional Celular", "(21) 98765-4321", "OS-SMS-3", "23:59"}}
             TestDb.Query("insert into profissional (nome, cel, ativo, ferias) values (@p0, @p1, 'False', 'N')", p(0), p(1))
-            TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, sms_envio, status_sms) select (select max(id) from clientes where nome = 'Cliente Lembrete'), (select max(idfuncionario) from profissional where nome = @p0), 'Cliente Lembrete', '10:00', curdate(), @p1, 'True', 'False'", p(0), p(2))
+            TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, sms_envio, status_sms) select (select max(id) from clientes where nome = 'Cliente Lembrete'), (select max(idfuncionario) from profissional where nome = @p0), 'Cliente Lembrete', @p2, curdate(), @p1, 'True', 'False'", p(0), p(2), p(3))
             TestDb.Query("insert into itens_pedidos (idagenda, idproduto) select (select max(idagenda) from agenda where os = @p0), (select max(idproduto) from produtos where nome = 'Corte Lembrete')", p(2))
         Next
         ' Other tests' appointments of today are left out: a bad flag in one stops the whole pass.
         TestDb.Query("update agenda set status_sms = 'True' where data1 = curdate() and ifnull(os, '') not like 'OS-SMS-%'")
         Dim f1 = OpenFromMenu(Nothing)
+        f1.hora_envio = 0
         Raise(Find(Of Timer)(f1, "Timer2"), "OnTick")
         Dialogs.Pump(500)
         Dim enviado = Received()
@@ -135,6 +137,8 @@ Public Class MessagingTests
         Assert.Contains("Atender OS:*OS-SMS-1*", enviado)
         Assert.Contains("Serviço:Corte Lembrete", enviado)
         Assert.DoesNotContain("OS-SMS-2", enviado)
+        Assert.DoesNotContain("OS-SMS-3", enviado)
+        Assert.Equal("False", TestDb.Query("select status_sms from agenda where os = 'OS-SMS-3'").Rows(0)(0))
         Assert.Equal("True", TestDb.Query("select status_sms from agenda where os = 'OS-SMS-1'").Rows(0)(0))
         Assert.Equal("False", TestDb.Query("select status_sms from agenda where os = 'OS-SMS-2'").Rows(0)(0))
         Assert.StartsWith("Atender OS:OS-SMS-1 Para: Cliente Lembrete", Find(Of Label)(f1, "smstext").Text)
