@@ -421,6 +421,7 @@ Partial Public Class Form1
         End Try
 
         Timer2.Start()
+        Timer1.Start()
         inicia = False
 
         statusos()

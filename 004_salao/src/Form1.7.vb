@@ -49,6 +49,38 @@ Partial Public Class Form1
         MaximizaBririTraToolStripMenuItem_Click(sender, e)
     End Sub
 
+    ''' <summary>
+    ''' A left click on the tray icon brings the window back as MAXIMIZAR does; the right button
+    ''' keeps ContextMenuStrip1.
+    ''' </summary>
+    Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
+        If e.Button = MouseButtons.Left Then MaximizaBririTraToolStripMenuItem_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The tray icon's only balloon is the update notice: hovering shows it again while an update
+    ''' waits (picatualiza), without SetBalloonTip2's voice.
+    ''' </summary>
+    Private Sub NotifyIcon1_MouseMove(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseMove
+        If picatualiza.Visible = True Then NotifyIcon1.ShowBalloonTip(30000)
+    End Sub
+
+    ''' <summary>
+    ''' Closing the main window ends the program (FECHAR PROGRAMA only calls Close): the screens
+    ''' still open close with it and the tray icon goes. A screen that refuses to close (marcacao
+    ''' with items booked) keeps the main window open.
+    ''' </summary>
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        For Each tela As Form In My.Application.OpenForms.Cast(Of Form)().ToList()
+            If tela IsNot Me Then tela.Close()
+        Next
+        If My.Application.OpenForms.Count > 1 Then
+            e.Cancel = True
+            Exit Sub
+        End If
+        NotifyIcon1.Visible = False
+    End Sub
+
     Private Sub SUPORTEREMOTOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SUPORTEREMOTOToolStripMenuItem.Click
         If System.IO.File.Exists("C:/OS Admin/TeamViewer_dalmetix.exe") = False Then
             MessageBox.Show("O OS Admin fará o Download do assistente para Suporte Remoto. Você deve fazer o Download. Ao terminar o Download o sistema executará o assistente.")

@@ -320,6 +320,29 @@ Partial Public Class Form1
         carregacadproduto()
     End Function
 
+    ''' <summary>
+    ''' Every 30 seconds a look at the atualiza row: whether the database answers shows CONECTADO
+    ''' or SEM CONEXÃO with picoff, and a counter another station raised (chamaatualizaentradaestoque,
+    ''' atucadproduto) reloads what it stands for, as those raise it here.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        tabtab = consulta("Select carregavarprodutoestoque, cadproduto from atualiza")
+        Dim conectado As Boolean = tabtab IsNot Nothing AndAlso tabtab.Rows.Count > 0
+        lblconexao.Visible = conectado
+        lblconexao2.Visible = Not conectado
+        picoff.Visible = Not conectado
+        If Not conectado Then Exit Sub
+        If tabtab.Rows(0)(0).ToString <> Convert.ToString(nretatualizaprod) Then
+            natualizaprodutos = tabtab.Rows(0)(0)
+            nretatualizaprod = natualizaprodutos
+            carregavarprodutoestoque()
+        End If
+        If tabtab.Rows(0)(1).ToString <> Convert.ToString(ncadprodutos) Then
+            ncadprodutos = tabtab.Rows(0)(1)
+            carregacadproduto()
+        End If
+    End Sub
+
     Private Sub CHECKLISTVEICULOSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CHECKLISTVEICULOSToolStripMenuItem.Click
         Try
             var.Clear()

@@ -989,6 +989,7 @@ Partial Class Form1
         '
         'Timer1
         '
+        Me.Timer1.Interval = 30000
         '
         'Timer2
         '

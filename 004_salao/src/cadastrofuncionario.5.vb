@@ -131,8 +131,48 @@ Partial Public Class cadastrofuncionario
         End If
     End Sub
 
+    ''' <summary>
+    ''' Moving through executadas with the keyboard shows the service's commission as a click does;
+    ''' a change made with the mouse button down is a click, which executadas_Click handles itself.
+    ''' </summary>
+    Private Sub executadas_SelectedIndexChanged(sender As Object, e As EventArgs) Handles executadas.SelectedIndexChanged
+        If executadas.Focused And executadas.SelectedIndex >= 0 And Control.MouseButtons = MouseButtons.None Then executadas_Click(sender, e)
+    End Sub
+
     Private Sub porvalor_CheckedChanged(sender As Object, e As EventArgs) Handles porvalor.CheckedChanged
         If executadas.Text <> "" Then pegacomissao()
+    End Sub
+
+    ''' <summary>
+    ''' App access is saved with the login and password beside it (gravar_dados): checking it with
+    ''' either one missing asks for them.
+    ''' </summary>
+    Private Sub cbapp_CheckedChanged(sender As Object, e As EventArgs) Handles cbapp.CheckedChanged
+        If cbapp.Checked And (txtloginpro.Text.Trim = "" Or txtsenhapro.Text.Trim = "") Then
+            MessageBox.Show("Preencha o login e a senha do profissional para o acesso ao App")
+            txtloginpro.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The communication flag (recursowhats) is for messages to the professional, which go to the
+    ''' mobile (Form1.finaliza_sms sends none without it): checking it with no mobile asks for one.
+    ''' </summary>
+    Private Sub cbcomunica_CheckedChanged(sender As Object, e As EventArgs) Handles cbcomunica.CheckedChanged
+        If cbcomunica.Checked And Not txtcelular.Text.Any(AddressOf Char.IsDigit) Then
+            MessageBox.Show("Preencha o celular do profissional, para onde vão as comunicações")
+            txtcelular.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Situação: radio1 is "N", the professional at work; on vacation (radio2) he is out of the
+    ''' weekday tables, which list only ferias='N', so the days he takes bookings are closed.
+    ''' </summary>
+    Private Sub radio1_CheckedChanged(sender As Object, e As EventArgs) Handles radio1.CheckedChanged
+        For Each dia As CheckBox In {chksegunda, chkterca, chkquarta, chkquinta, chksexta, chksabado, chkdomingo}
+            dia.Enabled = radio1.Checked
+        Next
     End Sub
 
     ''' <summary>
@@ -144,6 +184,15 @@ Partial Public Class cadastrofuncionario
 
     Private Sub disnao_CheckedChanged(sender As Object, e As EventArgs) Handles disnao.CheckedChanged
         dissim.Checked = Not disnao.Checked
+    End Sub
+
+    ''' <summary>
+    ''' The photo opens large from the address it was loaded from, as ordemservicoe shows an image.
+    ''' </summary>
+    Private Sub vaso_Click(sender As Object, e As EventArgs) Handles vaso.Click
+        If String.IsNullOrEmpty(vaso.ImageLocation) Then Exit Sub
+        visualizador_de_imagem.urlimagem = vaso.ImageLocation
+        visualizador_de_imagem.Show()
     End Sub
 
     ''' <summary>

@@ -1,8 +1,9 @@
 ''' <summary>
 ''' PESQUISA DE PRODUTOS: product and service search. The caller sets tela (and origem) before
-''' Show; a double-click or Enter hands the chosen idproduto back to that form: 1 marcacao, 2 and
-''' 10 itensagendados (comanda, venda de produtos), 5 itensagendados service swap, 3
-''' cadastrofuncionario withdrawal, 4 marcacaorcamento; any other opens it in cadastroproduto.
+''' Show; a double-click or Enter hands the chosen idproduto back to that form: 1 marcacao (its
+''' other services' code box when origem is "marcacao_outros"), 2 and 10 itensagendados (comanda,
+''' venda de produtos), 5 itensagendados service swap, 3 cadastrofuncionario withdrawal, 4
+''' marcacaorcamento; any other opens it in cadastroproduto.
 ''' </summary>
 Public Class frmpesquisaproduto
     Public tela As Integer
@@ -57,8 +58,13 @@ Public Class frmpesquisaproduto
 
         Select Case tela
             Case 1
-                marcacao.txtdesc.Text = id
-                marcacao.txtdesc_LostFocus(sender, e)
+                If origem = "marcacao_outros" Then
+                    marcacao.idservoutros.Text = id
+                    marcacao.idservoutros_LostFocus(sender, e)
+                Else
+                    marcacao.txtdesc.Text = id
+                    marcacao.txtdesc_LostFocus(sender, e)
+                End If
             Case 2, 5, 10
                 ' tela 5 comes from a double-click on a booked service: the choice replaces it.
                 If tela = 5 Then itensagendados.vemdatroca = True

@@ -411,6 +411,16 @@ Partial Public Class marcacao
     End Sub
 
     ''' <summary>
+    ''' The search button beside the other services' code: frmpesquisaproduto hands the service
+    ''' picked back into idservoutros, whose LostFocus code fills in the rest.
+    ''' </summary>
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        frmpesquisaproduto.tela = 1
+        frmpesquisaproduto.origem = "marcacao_outros"
+        frmpesquisaproduto.Show()
+    End Sub
+
+    ''' <summary>
     ''' Importar opens the import panel (Panel1); its Cancela closes it and Limpa empties the text.
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -424,6 +434,43 @@ Partial Public Class marcacao
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         txtimport.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Importar: the text pasted in txtimport (after ostextocima, the OS text, when the source
+    ''' checked above uses it), one "LABEL: value" a line, fills the new-client panel that btnnovo
+    ''' opens: CLIENTE, TELEFONE, ENDERECO, BAIRRO, ESTADO (a name in full becomes its UF through
+    ''' consultauf), CIDADE and SERVICO. The service picked in cbprod and the company in
+    ''' cbempresaimporta come along.
+    ''' </summary>
+    Private Sub btnprocessa_Click(sender As Object, e As EventArgs) Handles btnprocessa.Click
+        If txtimport.Text.Trim = "" Then
+            MessageBox.Show("Cole no campo o texto a importar")
+            txtimport.Focus()
+            Exit Sub
+        End If
+        Dim texto As String = txtimport.Text
+        If ostextocima.Enabled Then texto = ostextocima.Text & vbLf & texto
+        Dim campos As New Dictionary(Of String, String)
+        For Each linha As String In Split(texto, vbLf)
+            Dim p As Integer = linha.IndexOf(":")
+            If p > 0 Then campos(linha.Substring(0, p).Trim.ToUpper) = linha.Substring(p + 1).Trim
+        Next
+        Dim valor = Function(rotulo As String) If(campos.ContainsKey(rotulo), campos(rotulo), "")
+        Button4_Click(sender, e)
+        txtnome.Text = valor("CLIENTE")
+        txtfone.Text = valor("TELEFONE")
+        txtenderecooutros.Text = valor("ENDERECO")
+        txtbairrooutros.Text = valor("BAIRRO")
+        txtuf.Text = If(consultauf(valor("ESTADO").ToUpper), valor("ESTADO"))
+        txtcidade.Text = valor("CIDADE")
+        txtdescricaooutros.Text = valor("SERVICO")
+        If cbprod.SelectedIndex > 0 AndAlso cbprod.SelectedValue IsNot Nothing Then
+            idservoutros.Text = cbprod.SelectedValue.ToString
+            txtservicooutros.Text = cbprod.Text
+        End If
+        If cbempresaimporta.Visible And cbempresaimporta.SelectedIndex > 0 Then cbempresaoutros.Text = cbempresaimporta.Text
+        Panel1.Visible = False
     End Sub
 
     ''' <summary>
@@ -486,12 +533,27 @@ Partial Public Class marcacao
     End Sub
 
     ''' <summary>
+    ''' The client's address opens on the map in the browser, the URL built as agenda's grids build
+    ''' theirs: address, district, city and state, spaces turned into "+".
+    ''' </summary>
+    Private Sub lbendereco_Click(sender As Object, e As EventArgs) Handles lbendereco.Click
+        If lbendereco.Text.Trim = "" Then Exit Sub
+        Dim partes = From parte In {lbendereco.Text, lbbairro.Text, lbcidade.Text, lbuf.Text} Where parte.Trim <> "" Select parte.Trim.Replace(" ", "+")
+        Try
+            Process.Start("http://maps.google.com/maps?q=" & String.Join("+", partes))
+        Catch ex As Exception
+            MessageBox.Show("Não foi possível abrir o mapa: " & ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Emptying the client clears the address shown for the last one.
     ''' </summary>
     Private Sub txtcliente_TextChanged(sender As Object, e As EventArgs) Handles txtcliente.TextChanged
         If txtcliente.Text = "" Then
             lblcliente.Text = ""
             lbendereco.Text = ""
+            lbendereco.Visible = False
             lbcidade.Text = ""
             lbbairro.Text = ""
             lbuf.Text = ""

@@ -383,7 +383,7 @@ Partial Public Class marcacao
         profioutros.Text = drc10(0).Item(1).ToString
     End Sub
 
-    Private Sub idservoutros_LostFocus(sender As Object, e As EventArgs) Handles idservoutros.LostFocus
+    Sub idservoutros_LostFocus(sender As Object, e As EventArgs) Handles idservoutros.LostFocus
         If idservoutros.Text = "" Then
             Exit Sub
         End If

@@ -240,6 +240,9 @@ Partial Public Class marcacao
         lbcidade.Text = result2(0)(8).ToString
         lbbairro.Text = result2(0)(23).ToString
         lbuf.Text = result2(0)(15).ToString
+        ' The address shows, and opens on the map when clicked (lbendereco_Click), while no item is
+        ' booked: it stands over the top of dgdgrade.
+        lbendereco.Visible = lbendereco.Text <> "" And dgdgrade.Rows.Count = 0
 
     End Sub
 

@@ -54,6 +54,14 @@ Partial Public Class pacoteservico
     End Sub
 
 
+    ''' <summary>
+    ''' A click on a quantity, discount or subtotal opens it for editing at once (CellEndEdit then
+    ''' saves it); the Remove button of column 6 is gridservicos_CellClick's, so it is left to it.
+    ''' </summary>
+    Private Sub gridservicos_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridservicos.CellContentClick
+        If e.RowIndex >= 0 AndAlso {"qtd", "desco", "sub"}.Contains(gridservicos.Columns(e.ColumnIndex).Name) Then gridservicos.BeginEdit(True)
+    End Sub
+
     Public Sub soma()
 
         Dim i As Integer
@@ -420,8 +428,14 @@ Partial Public Class pacoteservico
 
         gridservicos.Columns.Add("nomeservico", "Serviço")
 
-
+        ' The columns gridmarcados_CellDoubleClick builds, which soma, CellEndEdit and the Remove
+        ' button of gridservicos_CellClick (column 6) read by position.
+        gridservicos.Columns.Add("qtd", "Qtd")
         gridservicos.Columns.Add("preco", "Preço")
+        gridservicos.Columns.Add("desco", "Desc")
+        gridservicos.Columns.Add("sub", "Sub Tot")
+        gridservicos.Columns(1).ReadOnly = True
+        gridservicos.Columns(3).ReadOnly = True
 
         Dim BtnCol As New DataGridViewButtonColumn
         gridservicos.Columns.Add(BtnCol)
@@ -431,7 +445,7 @@ Partial Public Class pacoteservico
         BtnCol.UseColumnTextForButtonValue = True
         BtnCol.Width = 80
         For i = 0 To var3.Rows.Count - 1
-            gridservicos.Rows.Add(var3.Rows(i).Item(0).ToString, var3.Rows(i).Item(3).ToString, var3.Rows(i).Item(12).ToString)
+            gridservicos.Rows.Add(var3.Rows(i).Item(0).ToString, var3.Rows(i).Item(3).ToString, var3.Rows(i).Item(13).ToString, var3.Rows(i).Item(12).ToString, var3.Rows(i).Item(14).ToString, var3.Rows(i).Item(15).ToString)
 
 
         Next

@@ -136,6 +136,15 @@ Partial Public Class pacoteservico
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' A click on a price, discount, quantity or subtotal opens it for editing at once, as the double
+    ''' click does (CellEndEdit then works out the row); the name and the total stay as they are.
+    ''' </summary>
+    Private Sub dgdgrade_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgdgrade.CellContentClick
+        If e.RowIndex >= 0 AndAlso {"preco", "desc", "qtd", "subtotal"}.Contains(dgdgrade.Columns(e.ColumnIndex).Name) Then dgdgrade.BeginEdit(True)
+    End Sub
+
     Private Sub dgdgrade_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles dgdgrade.CellFormatting
         If dgdgrade.Columns(e.ColumnIndex).Name = "preco" _
         Or dgdgrade.Columns(e.ColumnIndex).Name = "subtotal" _

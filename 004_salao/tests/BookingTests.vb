@@ -96,6 +96,8 @@ Public Class BookingTests
         Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
         Ctl(f, "txtcliente").Text = ids(0).ToString
         f.txtcliente_LostFocus1(Nothing, EventArgs.Empty)
+        ' The client's address shows, to open on the map, while nothing is booked.
+        Assert.True(CBool(Ctl(f, "lbendereco").Visible))
         Ctl(f, "dataescolha").Value = Date.Today.AddDays(1)
         Ctl(f, "hora").Text = "10"
         Ctl(f, "minuto").Text = "00"
@@ -140,6 +142,42 @@ Public Class BookingTests
         Click(Ctl(f, "btnok"))
         Assert.Contains("SELECIONE O CLIENTE", Dialogs.Texts)
         Assert.Equal(antes, TestDb.Query("select count(*) from agenda").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_Importar_FillsTheNewClientPanel_AndRefusesAnEmptyText()
+        Login()
+        Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
+        Click(Ctl(f, "Button7"))
+        Click(Ctl(f, "btnprocessa"))
+        Assert.Contains("Cole no campo o texto a importar", Dialogs.Texts)
+        Assert.True(CBool(Ctl(f, "Panel1").Visible))
+        Ctl(f, "txtimport").Text = String.Join(vbCrLf, "CLIENTE: Cliente Importado", "TELEFONE: 11988882222", "ENDERECO: RUA B 2", "BAIRRO: CENTRO", "ESTADO: SAO PAULO", "CIDADE: CAMPINAS", "SERVICO: TROCA DE CHUVEIRO")
+        Click(Ctl(f, "btnprocessa"))
+        Assert.False(CBool(Ctl(f, "Panel1").Visible))
+        Assert.True(CBool(Ctl(f, "fundonew").Visible))
+        Assert.Equal({"Cliente Importado", "11988882222", "RUA B 2", "CENTRO", "SP", "CAMPINAS", "TROCA DE CHUVEIRO"},
+                     {"txtnome", "txtfone", "txtenderecooutros", "txtbairrooutros", "txtuf", "txtcidade", "txtdescricaooutros"}.Select(Function(c) CStr(Ctl(f, c).Text)))
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_OtherServiceSearch_HandsThePickBackIntoItsCode()
+        Login()
+        Dim ids = Cadastros("Cliente Outros")
+        Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
+        Click(Ctl(f, "btnnovo"))
+        Ctl(f, "txtnome").Text = "Cliente Outros"
+        Ctl(f, "idprofioutros").Text = ids(1).ToString
+        Click(Ctl(f, "Button11"))
+        Dim pesquisa = Opened(Of salao.frmpesquisaproduto)()
+        Ctl(pesquisa, "TxtCampo").Text = "Servico Cliente Outros"
+        Dim grade As DataGridView = Ctl(pesquisa, "DgdGrade")
+        grade.CurrentCell = grade.Rows(0).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, 0)})
+        Dialogs.Pump(200)
+        Assert.Equal(ids(2).ToString, Ctl(f, "idservoutros").Text)
+        Assert.Equal("Servico Cliente Outros", Ctl(f, "txtservicooutros").Text)
+        Assert.Null(Opened(Of salao.frmpesquisaproduto)())
     End Sub
 
     <Fact>

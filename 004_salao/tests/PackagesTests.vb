@@ -39,9 +39,9 @@ Public Class PackagesTests
 
     ''' <summary>
     ''' A client and a bridal-day service on file; the quote screen with that client chosen, the
-    ''' service ticked in its list, and GERAR ORÇAMENTO pressed.
+    ''' service ticked in its list, and GERAR ORÇAMENTO pressed (unless gerar is False).
     ''' </summary>
-    Private Shared Function SaveQuote(cliente As String) As salao.pacoteservico
+    Private Shared Function SaveQuote(cliente As String, Optional gerar As Boolean = True) As salao.pacoteservico
         TestDb.Prepare()
         TestDb.Query("insert into clientes (nome, email) values (@p0, 'noiva@localhost')", cliente)
         TestDb.Query("insert into produtos (codigo, nome, preco, sessao, pacote, gift, ativo, qtdatu) select '02', 'PENTEADO NOIVA', 150, 'False', 'False', 'False', 'True', 0 from dual where not exists (select 1 from produtos where nome = 'PENTEADO NOIVA')")
@@ -54,7 +54,7 @@ Public Class PackagesTests
         lista.SelectedIndex = i
         Assert.Equal(1, Find(Of DataGridView)(f, "dgdgrade").Rows.Count)
         Assert.Equal(Format(150D, "R$ ##,##0.00"), Find(Of Label)(f, "total").Text)
-        Find(Of Button)(f, "Button3").PerformClick()
+        If gerar Then Find(Of Button)(f, "Button3").PerformClick()
         Dialogs.Pump(200)
         Return f
     End Function
@@ -92,6 +92,45 @@ Public Class PackagesTests
         Dim item = TestDb.Query("select qtd, sub from servicospacotesdn where idpacotedn = @p0", linha.Cells(0).Value)
         Assert.Equal({2D, 300D}, item.Rows(0).ItemArray.Select(Function(v) CDec(v)).ToArray())
         Assert.Equal(300D, CDec(TestDb.Query("select preco from pacotedn where idpacotedn = @p0", linha.Cells(0).Value).Rows(0)(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub QuoteServices_OpenForEditingOnAClick_AndRemovingOneKeepsTheirColumns()
+        Dim f = SaveQuote("Noiva Pacotes Cinco")
+        Dim grade = Find(Of DataGridView)(f, "gridmarcados")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(3).Value.ToString = "Noiva Pacotes Cinco")
+        TestDb.Query("insert into servicospacotesdn (idpacotedn, nomeservico, ordenada, preco, qtd, desco, sub) values (@p0, 'MAQUIAGEM NOIVA', 'False', 90, 1, 0, 90)", linha.Cells(0).Value)
+        grade.CurrentCell = linha.Cells(3)
+        Raise(grade, "CellDoubleClick", New DataGridViewCellEventArgs(3, linha.Index))
+        Dim servicos = Find(Of DataGridView)(f, "gridservicos")
+        servicos.CurrentCell = servicos.Rows(0).Cells(2)
+        Raise(servicos, "CellContentClick", New DataGridViewCellEventArgs(2, 0))
+        Assert.True(servicos.IsCurrentCellInEditMode)
+        servicos.CancelEdit()
+        servicos.EndEdit()
+        ' Remove (column 6) takes one service out; the grid is built again with the same columns.
+        servicos.CurrentCell = servicos.Rows(0).Cells(1)
+        Dialogs.AnswerYes(Sub() Raise(servicos, "CellClick", New DataGridViewCellEventArgs(6, 0)))
+        Assert.DoesNotContain("Erro ao excluir o serviço", Dialogs.Texts)
+        Assert.Equal(1, TestDb.Query("select count(*) from servicospacotesdn where idpacotedn = @p0", linha.Cells(0).Value).Rows(0)(0))
+        Assert.Equal("btn", servicos.Columns(6).Name)
+        Assert.Equal(1, servicos.Rows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub QuoteGrid_AClickOnAPrice_OpensItForEditing()
+        Dim f = SaveQuote("Noiva Pacotes Seis", False)
+        Dim grade = Find(Of DataGridView)(f, "dgdgrade")
+        grade.CurrentCell = grade.Rows(0).Cells(2)
+        Raise(grade, "CellContentClick", New DataGridViewCellEventArgs(2, 0))
+        Assert.True(grade.IsCurrentCellInEditMode)
+        grade.CancelEdit()
+        grade.EndEdit()
+        grade.CurrentCell = grade.Rows(0).Cells(1)
+        Raise(grade, "CellContentClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.False(grade.IsCurrentCellInEditMode)
         f.Close()
     End Sub
 
