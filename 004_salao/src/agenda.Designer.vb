@@ -296,6 +296,7 @@ Partial Class agenda
         Me.txtcategoria.Name = "txtcategoria"
         Me.txtcategoria.Size = New System.Drawing.Size(170, 21)
         Me.txtcategoria.TabIndex = 3
+        Me.txtcategoria.Text = "Todos"
         '
         'Label3
         '
@@ -312,6 +313,7 @@ Partial Class agenda
         Me.nomes.Name = "nomes"
         Me.nomes.Size = New System.Drawing.Size(190, 21)
         Me.nomes.TabIndex = 5
+        Me.nomes.Text = "Todos"
         '
         'lblnome
         '

@@ -367,6 +367,8 @@ Partial Public Class marcacao
         btngravares.Visible = True
         btnreservacancela.Visible = True
         btnreserva.Enabled = False
+        ' Above fundoplus, as in the designer's order: under Mono the picture shown late comes up on top of them.
+        For Each c As Control In New Control() {txtfuncionario, Button3, lblfuncionario, dataescolha, hora, Label5, minuto, Label2, cbduracao, btngravares, btnreservacancela} : c.BringToFront() : Next
     End Sub
 
     Private Sub btnreservacancela_Click(sender As Object, e As EventArgs) Handles btnreservacancela.Click

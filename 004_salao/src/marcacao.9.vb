@@ -282,6 +282,7 @@ Partial Public Class marcacao
         btngrava.Visible = True
         btncancela.Visible = True
         fundonew.Visible = True
+        fundonew.BringToFront()
 
         txtnome.Visible = True
         txtfone.Visible = True

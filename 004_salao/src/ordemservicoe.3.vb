@@ -154,6 +154,7 @@ Partial Public Class ordemservicoe
                 ordem.M_senha = txtsenha.Text.Trim
                 ordem.M_outros = txtoutros.Text.Trim
                 ordem.M_produto = txtproduto.Text.Trim
+                ordem.M_operadora = txtoperadora.Text.Trim
                 ordem.M_equipamento = txtequipamento.Text
                 ordem.M_marcamodelo = txtmarcamodelo.Text
                 ordem.M_complemento = txtcomple.Text

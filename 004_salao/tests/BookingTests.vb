@@ -90,10 +90,11 @@ Public Class BookingTests
 
     <Fact>
     Public Sub Marcacao_GerarOS_BooksTheAppointment_AndWritesItsOS()
+        ' As the program is joined at the start: login, then the main window's AGENDAMENTO button,
+        ' with no other screen (the agenda among them) opened first.
         Login()
         Dim ids = Cadastros("Cliente Marcacao")
-        Abre(Of salao.agenda)("Button1")
-        Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
+        Dim f = Abre(Of salao.marcacao)("Button5")
         Ctl(f, "txtcliente").Text = ids(0).ToString
         f.txtcliente_LostFocus1(Nothing, EventArgs.Empty)
         Ctl(f, "dataescolha").Value = Date.Today.AddDays(1)
@@ -123,13 +124,55 @@ Public Class BookingTests
         ' Its QR code (a JPEG) is stored with the OS and printed with it from the editor.
         Dim qr = CType(TestDb.Query("select qrcod from ordemservico where numos=@p0", numos).Rows(0)(0), Byte())
         Assert.Equal({&HFF, &HD8}, qr.Take(2).Select(Function(b) CInt(b)))
-        ' Finishing writes the booked services, which the editor's print reads.
-        Opened(Of salao.ordemservicoe)().Close()
-        Click(Ctl(f, "btnfinaliza"))
+        ' The editor has the client's address from its row; state and city are picked from the
+        ' lists a fresh install ships. Its Gravar stores the OS and the address, and finishes the
+        ' booking, which writes the booked services that the editor's print reads.
+        Dim ed = Opened(Of salao.ordemservicoe)()
+        Assert.Equal("CENTRO", Ctl(ed, "txtbairro").Text)
+        Ctl(ed, "txtuf").SelectedIndex = Ctl(ed, "txtuf").Items.IndexOf("RJ")
+        Ctl(ed, "txtcidade").SelectedIndex = Ctl(ed, "txtcidade").Items.IndexOf("Cabo Frio")
+        Ctl(ed, "txtdex").Text = "NAO LIGA"
+        Ctl(ed, "txtpec").Text = "NENHUMA"
+        Click(Ctl(ed, "btngrava"))
+        Assert.Equal("NAO LIGA", TestDb.Query("select dex from ordemservico where numos=@p0", numos).Rows(0)(0))
+        Dim cli = TestDb.Query("select estado, cidade, bairro from clientes where id=@p0", ids(0)).Rows(0)
+        Assert.Equal(New Object() {"RJ", "Cabo Frio", "CENTRO"}, cli.ItemArray)
         Assert.Equal(1, TestDb.Query("select * from itens_pedidos inner join agenda on agenda.idagenda=itens_pedidos.idagenda where agenda.os=@p0", numos).Rows.Count)
         Click(Ctl(Editor(numos), "Button1"))
         Dim viewer = Find(Of Control)(Opened(Of salao.frmimp)(), "CrystalReportViewer1").Controls.OfType(Of DataGridView)().First()
         Assert.Equal(qr, CType(viewer.DataSource, DataTable).Rows(0)("qrcod"))
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_ComplementoDeOS_StoresASecondServiceUnderTheSameNumber()
+        Login()
+        Dim id = OS("Cliente Complemento", "OS-C1")
+        Dim a = TestDb.Query("select agenda.idcliente, agenda.idfuncionario, itens_pedidos.idproduto from agenda inner join itens_pedidos on itens_pedidos.idagenda=agenda.idagenda where agenda.idagenda=@p0", id).Rows(0)
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "txtcliente").Text = a(0).ToString
+        f.txtcliente_LostFocus1(Nothing, EventArgs.Empty)
+        Ctl(f, "dataescolha").Value = Date.Today.AddDays(1)
+        Ctl(f, "hora").Text = "11"
+        Ctl(f, "minuto").Text = "00"
+        Ctl(f, "txtfuncionario").Text = a(1).ToString
+        Ctl(f, "lblfuncionario").Text = "Prof Cliente Complemento"
+        Ctl(f, "txtdesc").Text = a(2).ToString
+        f.txtdesc_LostFocus(Nothing, EventArgs.Empty)
+        Ctl(f, "cbempresa").Text = "EMPRESA X"
+        Ctl(f, "cboperadoras").Text = "OPER"
+        ' The number and barra of an OS on file: Yes to the complement, then another barra.
+        Ctl(f, "txtnumos").Text = "OS-C1"
+        Ctl(f, "barra").Text = "0"
+        Dialogs.AnswerYes(Sub() Click(Ctl(f, "btnok")))
+        Assert.Contains(Dialogs.Texts, Function(t) t.Contains("COMPLEMENTO DE OS"))
+        Ctl(f, "barra").Text = "1"
+        Click(Ctl(f, "btnok"))
+        Dim ed = Opened(Of salao.ordemservicoe)()
+        Ctl(ed, "txtdex").Text = "SEGUNDO SERVICO"
+        Ctl(ed, "txtpec").Text = "NENHUMA"
+        Click(Ctl(ed, "btngrava"))
+        Assert.Equal("OPER", TestDb.Query("select operadora from ordemservico where numos='OS-C1' and barra='1'").Rows(0)(0))
+        Assert.Equal(2L, TestDb.Query("select count(*) from itens_pedidos inner join agenda on agenda.idagenda=itens_pedidos.idagenda where agenda.os='OS-C1'").Rows(0)(0))
     End Sub
 
     <Fact>
@@ -151,6 +194,13 @@ Public Class BookingTests
         Click(Ctl(f, "btnreserva"))
         Assert.True(CBool(Ctl(f, "btngravares").Visible))
         Assert.False(CBool(Ctl(f, "btnok").Visible))
+        ' On the screen RESERVAR stands above the white background of the reserve mode (fundoplus).
+        Dialogs.Pump(300)
+        Dim b As Control = Ctl(f, "btngravares")
+        Using tela As New Bitmap(1, 1)
+            Graphics.FromImage(tela).CopyFromScreen(b.PointToScreen(New Point(b.Width \ 2, 3)), Point.Empty, New Size(1, 1))
+            Assert.NotEqual(Color.White.ToArgb(), tela.GetPixel(0, 0).ToArgb())
+        End Using
         Click(Ctl(f, "btnreservacancela"))
         Assert.False(CBool(Ctl(f, "btngravares").Visible))
         Assert.True(CBool(Ctl(f, "btnok").Visible))
@@ -183,6 +233,8 @@ Public Class BookingTests
         Ctl(f, "TextBox1").Text = "OS-B1"
         Click(Ctl(f, "Button3"))
         Assert.Equal(1, Ctl(f, "gradeos").Rows.Count)
+        ' The grid's width is shared among the columns shown, so each can be read.
+        Assert.All(CType(Ctl(f, "gradeos"), DataGridView).Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible), Sub(c) Assert.InRange(c.Width, 60, 2000))
         ' The one service of 80.00, with no discount.
         Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "vis11").Text)
         Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "txtvalor").Text)
