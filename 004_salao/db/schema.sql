@@ -1007,7 +1007,7 @@ CREATE TABLE `itens_pedidos` (
   `comiajudante` DECIMAL(15,2),
   `identradaproduto` INT,
   `idpacoteservico` INT,
-  `dn` VARCHAR(255),
+  `dn` VARCHAR(255) DEFAULT 'N',
   `idagendasessao` INT,
   `numos` VARCHAR(255),
   PRIMARY KEY (`iditens_pedidos`)
@@ -2046,8 +2046,8 @@ CREATE TABLE `sessoes` (
   `id_cliente` INT,
   `sessao_realizada` VARCHAR(10),
   `id_agenda` INT,
-  `finalizado` VARCHAR(10),
-  `ordenada` VARCHAR(10),
+  `finalizado` VARCHAR(10) DEFAULT 'False',
+  `ordenada` VARCHAR(10) DEFAULT 'False',
   `id_agenda_sessao` INT,
   `datasessao` DATE,
   PRIMARY KEY (`id_sessao`)

@@ -143,6 +143,9 @@ Partial Public Class consultaos
             gradeos.Columns(56).Visible = False
             colorir()
         End If
+        ' Fill mode shares the grid's width among the visible columns; Mono shares it again only on a
+        ' layout, not when a column is hidden, so the columns left would keep 1/58 of the width.
+        gradeos.PerformLayout()
 
 
 

@@ -300,11 +300,11 @@ Partial Public Class itensagendados
 
                     Me.Close()
 
-                    movimentofidelidade.Button1_Click(sender, e)
+                    If movimentofidelidade.IsHandleCreated Then movimentofidelidade.Button1_Click(sender, e)
 
                 Else
                     Me.Close()
-                    movimentofidelidade.Button1_Click(sender, e)
+                    If movimentofidelidade.IsHandleCreated Then movimentofidelidade.Button1_Click(sender, e)
 
                 End If
 

@@ -617,6 +617,10 @@ Partial Public Class itensagendados
                 c.Visible = True
                 c.BringToFront()
             Next
+            ' The tip-to-professional grid and its buttons, shown by the radios, sit over the item grid too.
+            For Each c As Control In {panelprofissional, gradefuncionario, btngravaprofi, btngravacaixinha}
+                c.BringToFront()
+            Next
         Else
             Me.Close()
         End If

@@ -250,6 +250,11 @@ Public Class remarcahorario
 
         banco.EXECUTAR_COMANDO(sqlstring)
 
+        ' The agenda of one professional reads horaagenda: its rows move too, as long as the service lasts.
+        horafinal = Convert.ToString(MySqlHelper.ExecuteScalar(conexao, "select ifnull(duracao,'00:00:00') from produtos where idproduto=@id", New MySqlParameter("@id", dgdgrade2.Item(4, 0).Value)))
+        apagarhora()
+        gravar_horaagenda(txtagendamento.Text)
+
         ' Only an agenda already on screen is refreshed: a reschedule started from the agenda of
         ' one professional has no agenda open, and one built here would have no grid columns.
         If agenda.IsHandleCreated Then agenda.Consulta()

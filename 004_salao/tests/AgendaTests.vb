@@ -267,6 +267,12 @@ Public Class AgendaTests
         Assert.Equal("15:30:00", a(1).ToString)
         Assert.Equal("False", a(2))
         Assert.Null(Opened(Of salao.remarcahorario)())
+        ' The agenda of one professional reads horaagenda: its rows move too, for the service's 30 minutes.
+        Dim horas = TestDb.Query("select data1, hora from horaagenda where idagenda=@p0 order by hora", id).Rows.Cast(Of DataRow)()
+        Assert.Equal({"15:30:00", "15:40:00", "15:50:00", "15:59:00"}, horas.Select(Function(x) x(1).ToString()))
+        Assert.All(horas, Sub(x) Assert.Equal(Date.Today.AddDays(2), CDate(x(0))))
+        f.Consulta()
+        Assert.Equal("", Convert.ToString(g(col, linha).Value))
     End Sub
 
     <Fact>

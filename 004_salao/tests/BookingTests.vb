@@ -199,6 +199,9 @@ Public Class BookingTests
         Click(Ctl(f, "Button3"))
         Assert.Equal(1, Ctl(f, "gradeos").Rows.Count)
 
+        ' Mono paints the shown columns over the whole grid (Fill); their widths say so too, or a click's
+        ' hit test would name another column than the one under the pointer.
+        Assert.True(Ctl(f, "gradeos").Columns(28).Width > Ctl(f, "gradeos").Width \ 10)
         ' A double-click on the Empresa column opens the order's details with its service.
         Ctl(f, "gradeos").CurrentCell = Ctl(f, "gradeos").Rows(0).Cells(28)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(28, 0)})
@@ -279,6 +282,29 @@ Public Class BookingTests
         Click(Ctl(c, "picaviso"))
         Assert.Contains("Não existe este usuário ou a senha foi digitada errada", Dialogs.Texts)
         Assert.Equal(1, TestDb.Query("select * from ordemservico where numos='OS-X1'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Cancelamento_WithTheRightPassword_DeletesTheFinishedOS()
+        Login()
+        Dim id = OS("Cliente Cancelada", "OS-X2")
+        TestDb.Query("insert into caixa (relacao_agenda, idagendamento, tp, valor, subtotal, desconto, datacaixa) values (@p0, @p0, 'DINHEIRO', 80, 80, 0, curdate())", id)
+        Dim f = Abre(Of salao.cancelaos)("CANCELAMENTODEOSToolStripMenuItem")
+        Ctl(f, "numos").Text = "OS-X2"
+        Click(Ctl(f, "Button1"))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(1, 0)})
+        Dialogs.Pump(200)
+        Click(Ctl(Opened(Of salao.itensagendados)(), "EXCLUIR"))
+        Dim senha = Opened(Of salao.Form2)()
+        Ctl(senha, "txtnome").Text = "admin"
+        Ctl(senha, "txtsenha").Text = "admin"
+        Dialogs.AnswerYes(Sub() Click(Ctl(senha, "picaviso")))
+        ' The movement screen was never opened: nothing of it runs afterwards.
+        Dialogs.Pump(500)
+        Assert.Contains("Procedimento Excluído com Sucesso", Dialogs.Texts)
+        Assert.Equal(0, TestDb.Query("select * from ordemservico where numos='OS-X2'").Rows.Count)
+        Assert.Equal(0, TestDb.Query("select * from caixa where relacao_agenda=@p0", id).Rows.Count)
+        Assert.Null(Opened(Of salao.itensagendados)())
     End Sub
 
     <Fact>

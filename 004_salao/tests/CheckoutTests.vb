@@ -518,6 +518,33 @@ Public Class CheckoutTests
         Assert.Equal(3, LinhasDoRelatorio().Rows.Count)
     End Sub
 
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Shared Function XOpenDisplay(name As IntPtr) As IntPtr
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Shared Function XTranslateCoordinates(display As IntPtr, src As IntPtr, dest As IntPtr, x As Integer, y As Integer, ByRef destX As Integer, ByRef destY As Integer, ByRef child As IntPtr) As Boolean
+    End Function
+    <Runtime.InteropServices.DllImport("libX11.so.6")>
+    Private Shared Function XCloseDisplay(display As IntPtr) As Integer
+    End Function
+
+    ''' <summary>The control of the form that the X server shows where two controls overlap: the one a click there reaches.</summary>
+    Private Shared Function NaFrente(f As Form, a As Control, b As Control) As Control
+        Dim area = Rectangle.Intersect(a.Bounds, b.Bounds)
+        Dim d = XOpenDisplay(IntPtr.Zero)
+        Dim w = f.Handle, x = area.X + area.Width \ 2, y = area.Y + area.Height \ 2, filho As IntPtr
+        Do While XTranslateCoordinates(d, w, w, x, y, x, y, filho) AndAlso filho <> IntPtr.Zero
+            XTranslateCoordinates(d, w, filho, x, y, x, y, IntPtr.Zero)
+            w = filho
+        Loop
+        XCloseDisplay(d)
+        Dim c = Control.FromChildHandle(w)
+        Do While c IsNot Nothing AndAlso c.Parent IsNot f
+            c = c.Parent
+        Loop
+        Return c
+    End Function
+
     <Fact>
     Public Sub ChangeLeftAsTip_GoesToTheProfessional_WhoWithdrawsItInCaixinha()
         Dim id = Agendamento("Cliente Caixinha", "OS-C9")
@@ -530,6 +557,10 @@ Public Class CheckoutTests
         Dialogs.Pump(200)
         Find(Of RadioButton)(f, "rbcaixinha1").Checked = True
         Dim grade = Find(Of DataGridView)(f, "gradefuncionario")
+        ' The tip grid and its button are shown over the item grid, where they can be clicked.
+        Dialogs.Pump(100)
+        Assert.Same(grade, NaFrente(f, grade, Find(Of DataGridView)(f, "dgdgrade2")))
+        Assert.Same(Find(Of Button)(f, "btngravaprofi"), NaFrente(f, Find(Of Button)(f, "btngravaprofi"), Find(Of DataGridView)(f, "dgdgrade2")))
         Assert.Equal("Prof Caixa", grade.Rows(0).Cells(1).Value)
         grade.Rows(0).Cells(2).Value = "15"
         Find(Of Button)(f, "btngravaprofi").PerformClick()

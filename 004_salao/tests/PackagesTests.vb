@@ -193,7 +193,8 @@ Public Class PackagesTests
         TestDb.Query("insert into agenda (idcliente, nome, data1) select max(id), 'Cliente Agenda Pacote', curdate() from clientes where nome = 'Cliente Agenda Pacote'")
         Dim venda As Integer = TestDb.Query("select max(idagenda) from agenda where nome = 'Cliente Agenda Pacote'").Rows(0)(0)
         TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, subtotal, finalizado) select @p0, idproduto, 200, 1, 200, 'S' from produtos where nome = 'PACOTE MASSAGEM'", venda)
-        TestDb.Query("insert into sessoes (id_sessao_produto, id_cliente, sessao_realizada, id_agenda, finalizado, ordenada) select p.idproduto, a.idcliente, 'False', a.idagenda, 'False', 'False' from produtos p, agenda a, (select 1 union all select 2) n where p.nome = 'SESSAO MASSAGEM' and a.idagenda = @p0", venda)
+        ' The package's two sessions, as marcacao.gravar_itens_sessao writes them when the package is sold.
+        TestDb.Query("insert into sessoes (id_sessao_produto, id_cliente, sessao_realizada, id_agenda) select p.idproduto, a.idcliente, 'False', a.idagenda from produtos p, agenda a, (select 1 union all select 2) n where p.nome = 'SESSAO MASSAGEM' and a.idagenda = @p0", venda)
         Dim f = Open(Of salao.frmpacotes)()
         Admin()
 
@@ -270,7 +271,8 @@ Public Class PackagesTests
         TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, operadora, orcamento) select (select max(id) from clientes where nome = @p0), (select max(idfuncionario) from profissional), @p0, '10:00', curdate(), concat('OS-', @p0), '', 'N'", cliente)
         Dim id As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
         TestDb.Query("insert into ordemservico (idagenda, numos, barra, data) values (@p0, concat('OS-', @p1), '', curdate())", id, cliente)
-        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 80, 1, 'M', 80, 'N', 0, 0, 'N' from produtos where nome = @p1", id, servico)
+        ' Without dn, as frmpacotes.gravar_itens writes a package session's item.
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico) select @p0, max(idproduto), 80, 1, 'M', 80, 'N', 0, 0 from produtos where nome = @p1", id, servico)
         Dim f As New salao.itensagendados()
         f.Show()
         f.from = "marcacao"
