@@ -18,3 +18,8 @@ INSERT INTO atualiza (id, fala, proximidade, carregavarprofissional, carregavarc
   carregaajudante, numero, minutos, autobaixa, cidade, estado, atualizaagenda, modo, cadproduto)
 VALUES (1, 'N', 'N', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0', '0',
   '0', '0', '10', 'N', '', '', '3', '', '0');
+
+-- avatar: the pictures a professional can take (FUNCIONÁRIOS, avatar); nome is the file the
+-- program loads from the web back end's sistema/icones/, livre 'true' until one is taken.
+INSERT INTO avatar (idavatar, nome, livre) VALUES (1, 'boneco1.png', 'true'), (2, 'boneco2.png', 'true'),
+  (3, 'boneco3.png', 'true'), (4, 'boneco4.png', 'true'), (5, 'boneco5.png', 'true'), (6, 'boneco6.png', 'true');

@@ -12,7 +12,7 @@ Public Class Form3
 
         sqlstring = "Select  nome,site from profissional where ferias='N' order by nome"
         Dim dtx As New DataTable
-        dtx = Consulta(sqlstring)
+        dtx = colunalogica(Consulta(sqlstring), "site")
 
 
         Dim colnome As New DataGridViewTextBoxColumn

@@ -192,7 +192,8 @@ Partial Public Class cadastrofuncionario
     End Function
 
     ''' <summary>
-    ''' Returns the highest idespecialidades as text. The caller adds 1 to build the next id.
+    ''' Returns the highest idespecialidades, 0 while there is none. The caller adds 1 to build the
+    ''' next id.
     ''' </summary>
     Public Function maxidespecilidades()
 
@@ -202,7 +203,7 @@ Partial Public Class cadastrofuncionario
         varverifica = banco.Consulta("select max(idespecialidades) from especialidades")
 
         If varverifica.Rows.Count <> 0 Then
-            vc = varverifica.Rows(0)(0).ToString
+            vc = Val(varverifica.Rows(0)(0).ToString)
         Else
 
         End If

@@ -62,7 +62,7 @@ Partial Public Class cadastroproduto
             produto.M_nomeproduto = txtnumproduto.Text
             produto.M_local = txtloc.Text
             produto.M_tipo = textapresentacao.Text
-            produto.M_data = Format(DateTimePicker1.Value, "yyyyMMdd")
+            produto.M_data = DateTimePicker1.Value
             produto.M_notacompra = TextBox6.Text
             produto.M_qtdcompra = txtqtdcomprada.Text
             produto.M_valor = txtvalorunitario.Text
@@ -74,7 +74,7 @@ Partial Public Class cadastroproduto
             produto.M_fornecedor = cbfornecedor.Text
             produto.M_centrodecusto = cbcentrodecusto.Text
             produto.M_obs = TextBox11.Text
-            produto.M_datavalidade = Format(datavalidade.Value, "yyyyMMdd")
+            produto.M_datavalidade = datavalidade.Value
             produto.M_lote = txtlote.Text
 
             ' Must run before the next lines, which read the estoque value it loads.
@@ -94,12 +94,12 @@ Partial Public Class cadastroproduto
             produto.incluirentradaestoque()
 
             ' The payable's data column takes the expiry picker and dtlancamento takes the
-            ' purchase date. Both use yyyy/MM/dd, unlike the yyyyMMdd strings set on produto. The
-            ' invoice number goes into operadora with an "NF: " prefix.
+            ' purchase date, both as yyyy/MM/dd. The invoice number goes into operadora with an "NF: "
+            ' prefix.
             Dim sqlpag As String = "insert into contaspag (nomeconta,pagamento,valor,data,agencia,conta,banco,cartao,operadora,cheque,chave,centrodecusto,dtlancamento,fornecedor ) values  ('" & MySqlHelper.EscapeString(txtnumproduto.Text) & "', '" & MySqlHelper.EscapeString(cbopag.Text) & "','" & MySqlHelper.EscapeString(Replace(txtvalortotal.Text, "R$", "")) & "','" & Format(datavalidade.Value, "yyyy/MM/dd") & "','','','','','NF: " & MySqlHelper.EscapeString(TextBox6.Text) & "','','','" & MySqlHelper.EscapeString(cbcentrodecusto.Text) & "','" & Format(DateTimePicker1.Value, "yyyy/MM/dd") & "' ,'" & MySqlHelper.EscapeString(cbfornecedor.Text) & "')"
             banco.EXECUTAR_COMANDO(sqlpag)
 
-            Form1.carregavarprodutoestoque()
+            Form1.chamaatualizaentradaestoque()
 
             ' Both comparisons are plain text, so "10" against "10,00" counts as a change and
             ' triggers alteracusto.
@@ -449,7 +449,9 @@ Partial Public Class cadastroproduto
                     txtloc.Text = myrow(0).Item(3)
                     textapresentacao.Text = myrow(0).Item(4)
 
-                    DateTimePicker1.Text = myrow(0).Item(6).ToString()
+                    ' The dates go in as dates: Mono's DateTimePicker reads a Text only in its own
+                    ' display format, where the .NET one parses any date text.
+                    DateTimePicker1.Value = myrow(0).Item(6)
                     TextBox6.Text = myrow(0).Item(7).ToString()
                     textocod.Text = myrow(0).Item(8)
                     txtqtdcomprada.Text = myrow(0).Item(18)
@@ -467,7 +469,7 @@ Partial Public Class cadastroproduto
                     If IsDBNull(myrow(0).Item(16)) = True Then
                         datavalidade.Text = ""
                     Else
-                        datavalidade.Text = myrow(0).Item(16).ToString
+                        datavalidade.Value = myrow(0).Item(16)
                     End If
                     If IsDBNull(myrow(0).Item(17)) = True Then
                         txtlote.Text = ""

@@ -389,6 +389,7 @@ sai:
                 If MessageBox.Show("DESEJA MESMO REMOVER O PRODUTO? ATENÇÃO!!!", "", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     produto.M_idproduto = pcsnome_produto
                     produto.excluirproduto()
+                    Form1.atucadproduto()
                     ' Reloads the product list after deletion. A refusal reloads it too.
                     Call ALTERAÇÃODEPRODUTOSToolStripMenuItem_Click(sender, e)
                 Else

@@ -99,7 +99,9 @@ Partial Public Class cadastroproduto
 
                 produto.M_datavalidade = Date.Now.ToShortDateString
                 produto.incluirentradaestoque()
+                Form1.chamaatualizaentradaestoque()
             End If
+            Form1.atucadproduto()
 
             GroupBox3.Text = "INCLUSÃO DE PRODUTOS"
             lbtitulogeral.Text = "INCLUSÃO DE PRODUTOS"
@@ -174,6 +176,7 @@ Partial Public Class cadastroproduto
 
             ' Editing sets no stock quantity and writes no stock entry.
             produto.alterar()
+            Form1.atucadproduto()
 
 
         End If
@@ -295,7 +298,8 @@ Partial Public Class cadastroproduto
     End Sub
     ''' <summary>
     ''' Columns and DataSource are cleared first so that reopening the list does not stack the added
-    ''' columns twice.
+    ''' columns twice. The current cell is let go before, as Mono's button cell, left while its rows
+    ''' are cleared, throws.
     ''' </summary>
     Private Sub ALTERAÇÃODEPRODUTOSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ALTERAÇÃODEPRODUTOSToolStripMenuItem.Click
         TextBox1.Text = ""
@@ -308,6 +312,7 @@ Partial Public Class cadastroproduto
         GroupBox2.Visible = True
         GroupBox3.Visible = False
         GroupBox12.Visible = False
+        gridgrupo.CurrentCell = Nothing
         gridgrupo.Columns.Clear()
         gridgrupo.DataSource = Nothing
         Dim btn As New DataGridViewButtonColumn()

@@ -10,7 +10,9 @@ Public Class centrodereceita
 
     Private Sub centrodereceita_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Load runs again after every save, toggle and delete. Clearing first stops the Ativo and
-        ' delete columns from being added twice.
+        ' delete columns from being added twice. The current cell is let go first: Mono's button
+        ' cell, left while its rows are cleared, throws.
+        gridgrupo.CurrentCell = Nothing
         gridgrupo.Columns.Clear()
         gridgrupo.DataSource = Nothing
 
@@ -181,14 +183,15 @@ Public Class centrodereceita
             produto.alterar_ativocentroreceita()
             Call centrodereceita_Load(sender, e)
         End If
-        If e.ColumnIndex = 1 And gridgrupo.Columns(e.ColumnIndex).Name = "btn" Then
+        ' The delete button and the id and name are found by name, in either column layout.
+        If gridgrupo.Columns(e.ColumnIndex).Name = "btn" Then
             Dim id
-            id = gridgrupo.CurrentRow.Cells(2).Value
+            id = gridgrupo.CurrentRow.Cells("idcentrodereceita").Value
             Dim grupo
-            grupo = gridgrupo.CurrentRow.Cells(3).Value
+            grupo = gridgrupo.CurrentRow.Cells("nomecentro").Value
             var2.Clear()
-            ' Operators refer to a centre by its name, so this looks up the name in cell 3 rather
-            ' than the id.
+            ' Operators refer to a centre by its name, so this looks up the name rather than the
+            ' id.
             var2 = banco.Consulta("select * from operadora where centrodereceita = '" & Sqltexto(grupo) & "'")
             If var2.Rows.Count = 0 Then
                 ' Only an explicit Yes continues to the delete. Any other answer leaves the row
@@ -198,7 +201,7 @@ Public Class centrodereceita
                     Exit Sub
                 End If
                 produto.M_idcentrodecusto = id
-                produto.excluirnomecusto()
+                produto.excluirnomereceita()
                 Call centrodereceita_Load(sender, e)
             Else
                 MessageBox.Show("Este nome de Grupo está sendo utilizado no cadastro de produtos. Para remover um Grupo ele não pode estar sendo usado por nenhum produto no estoque. Para não ser mais utilizado clique em alterar para desativar este nome e assim não ser utilizado em novos cadastros.", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -209,14 +212,10 @@ Public Class centrodereceita
         Try
             If gridgrupo.Columns.Item(e.ColumnIndex).Name = "Ativo" Then
                 ' Ativo is an unbound column. Its tick is copied from the stored ativo value in
-                ' cell 4, or from cell 2 in the other column layout below.
-                Dim select2 = gridgrupo.Rows(e.RowIndex).Cells(4).Value
-
-                If select2 = True Then
-                    Me.gridgrupo.Rows(e.RowIndex).Cells(0).Value = True
-                Else
-                    Me.gridgrupo.Rows(e.RowIndex).Cells(0).Value = False
-                End If
+                ' cell 4, or from cell 2 in the other column layout below, only when it differs:
+                ' each value set repaints the cell, and each paint runs this handler again.
+                Dim select2 As Boolean = gridgrupo.Rows(e.RowIndex).Cells(4).Value = True
+                If Not Equals(Me.gridgrupo.Rows(e.RowIndex).Cells(0).Value, select2) Then Me.gridgrupo.Rows(e.RowIndex).Cells(0).Value = select2
             End If
             If gridgrupo.Columns.Item(e.ColumnIndex).Name = "ativo" Then
                 If Not e Is Nothing Then
@@ -244,13 +243,8 @@ Public Class centrodereceita
             End If
         Catch
             If gridgrupo.Columns.Item(e.ColumnIndex).Name = "Ativo" Then
-                Dim select2 = gridgrupo.Rows(e.RowIndex).Cells(2).Value
-
-                If select2 = True Then
-                    Me.gridgrupo.Rows(e.RowIndex).Cells(3).Value = True
-                Else
-                    Me.gridgrupo.Rows(e.RowIndex).Cells(3).Value = False
-                End If
+                Dim select2 As Boolean = gridgrupo.Rows(e.RowIndex).Cells(2).Value = True
+                If Not Equals(Me.gridgrupo.Rows(e.RowIndex).Cells(3).Value, select2) Then Me.gridgrupo.Rows(e.RowIndex).Cells(3).Value = select2
             End If
             If gridgrupo.Columns.Item(e.ColumnIndex).Name = "ativo" Then
                 If Not e Is Nothing Then

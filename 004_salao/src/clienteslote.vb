@@ -17,7 +17,7 @@ Public Class clienteslote
     Private Sub clienteslote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sqlstring = "Select  nome,acionafacil from clientes  order by nome"
         Dim objconsulta As New DataTable
-        objconsulta = Consulta(sqlstring)
+        objconsulta = colunalogica(Consulta(sqlstring), "acionafacil")
         Dim mstrCol1 As New DataGridViewTextBoxColumn
         mstrCol1.DataPropertyName = "nome"
         mstrCol1.HeaderText = "Nome"

@@ -10,9 +10,10 @@ Public Class clscadastroproduto
     Dim banco As Clsbanco = New Clsbanco()
     ''' <summary>
     ''' Every method overwrites sql before running it. Numeric and boolean fields are quoted in the
-    ''' statements like text.
+    ''' statements like text. data and datavalidade are dates, as Format writes them out: given a
+    ''' text, Format returns the pattern itself.
     ''' </summary>
-    Dim id As Integer, codigo, nome, categoria As String, qtdatu As Integer, preco, descricao As String, qtdmin As Integer, duracao As String, site, pacote As Boolean, numero As Integer, sessao As Boolean, idpacote As Integer, analise, embalagem As String, vinculo As Integer, nomevinculo, gift, nomegrupo As String, idgrupo As Integer, grupo_ativo As Boolean, nomenovo, sql As String, idproduto As Integer, nomeproduto, nomedogrupo As String, tipo, valor, local As String, codbarras As String, fabricante, estminimo, estideal, estinicial, valorcusto, porcentagem, valorvenda, ncm, obs, ativo, aditivos, infopro As String, estoque As Integer, data, notacompra, qtdcompra, valortotal, fornecedor, centrodecusto, datavalidade, lote As String, identradaproduto, idcentrodecusto As Integer, qtdpedido As String
+    Dim id As Integer, codigo, nome, categoria As String, qtdatu As Integer, preco, descricao As String, qtdmin As Integer, duracao As String, site, pacote As Boolean, numero As Integer, sessao As Boolean, idpacote As Integer, analise, embalagem As String, vinculo As Integer, nomevinculo, gift, nomegrupo As String, idgrupo As Integer, grupo_ativo As Boolean, nomenovo, sql As String, idproduto As Integer, nomeproduto, nomedogrupo As String, tipo, valor, local As String, codbarras As String, fabricante, estminimo, estideal, estinicial, valorcusto, porcentagem, valorvenda, ncm, obs, ativo, aditivos, infopro As String, estoque As Integer, data As Date, notacompra, qtdcompra, valortotal, fornecedor, centrodecusto As String, datavalidade As Date, lote As String, identradaproduto, idcentrodecusto As Integer, qtdpedido As String
 
     Public Property M_infopro As String
         Get
@@ -863,6 +864,20 @@ Public Class clscadastroproduto
         banco.EXECUTAR_COMANDO(sql)
         Form1.carregacentrodecusto()
         MessageBox.Show("CENTRO DE CUSTO REMOVIDO COM SUCESSO")
+    End Sub
+
+    ''' <summary>
+    ''' Also keyed by M_idcentrodecusto.
+    ''' </summary>
+    Public Sub excluirnomereceita()
+        Using con As New MySqlConnection(banco.conexao)
+            Dim cmd As New MySqlCommand("delete from centrodereceita where idcentrodereceita = @id", con)
+            cmd.Parameters.AddWithValue("@id", idcentrodecusto)
+            con.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        Form1.carregacentrodereceita()
+        MessageBox.Show("CENTRO DE RECEITA REMOVIDO COM SUCESSO")
     End Sub
 
     Public Sub excluirentrada()

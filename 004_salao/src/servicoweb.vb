@@ -66,7 +66,7 @@ Public Class servicoweb
         ' Only products with CODIGO '02' are listed, so only those can be changed on this screen.
         sqlstring = "Select  nome,site from produtos WHERE CODIGO='02' order by nome"
         Dim dt As New DataTable
-        dt = Consulta(sqlstring)
+        dt = colunalogica(Consulta(sqlstring), "site")
         Dim c1check As DataGridViewCheckBoxColumn
         Dim c1 As New DataGridViewTextBoxColumn()
 

@@ -23,6 +23,7 @@ Public Class statusprofissional
             End If
 
         Next
+        dt = colunalogica(dt, "ferias")
 
         Dim c1 As New DataGridViewTextBoxColumn()
 

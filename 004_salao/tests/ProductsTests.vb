@@ -44,6 +44,23 @@ Public Class ProductsTests
         Return CInt(TestDb.Query(sql, values).Rows(0)(0))
     End Function
 
+    ''' <summary>
+    ''' Clicks a grid cell as the user does: the cell becomes current and is pressed (a button cell
+    ''' stays pressed while the click runs), then the click event (OnCellContentClick or OnCellClick).
+    ''' </summary>
+    Private Shared Sub ClickCell(celula As DataGridViewCell, Optional evento As String = "OnCellContentClick")
+        Dim grade = celula.DataGridView
+        Dim metodo = Function(nome As String) grade.GetType().GetMethod(nome, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        grade.CurrentCell = celula
+        metodo("OnCellMouseDown").Invoke(grade, {New DataGridViewCellMouseEventArgs(celula.ColumnIndex, celula.RowIndex, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+        metodo(evento).Invoke(grade, {New DataGridViewCellEventArgs(celula.ColumnIndex, celula.RowIndex)})
+    End Sub
+
+    ''' <summary>The names the product list shows (column 2 of produtosuper).</summary>
+    Private Shared Function Nomes(grade As DataGridView) As IEnumerable(Of String)
+        Return grade.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(2).Value.ToString).ToList()
+    End Function
+
     <Fact>
     Public Sub Service_IsSavedWithPriceAndDuration_AndOneWithoutPriceIsRefused()
         LoadMain()
@@ -85,16 +102,23 @@ Public Class ProductsTests
         Find(Of TextBox)(f, "txtestinicial").Text = "4"
         Find(Of TextBox)(f, "txtvalorcusto").Text = "3"
         Find(Of TextBox)(f, "txtvalorvenda").Text = "9"
+        Dim contadores = TestDb.Query("select cadproduto, carregavarprodutoestoque from atualiza").Rows(0)
         Click(f, "Button6")
         Assert.Contains("PRODUTO INSERIDO COM SUCESSO", Dialogs.Texts)
         Dim p = TestDb.Query("select idproduto, nomedogrupo, qtdatu, ativo from produtos where nome = @p0", "SHAMPOO PRODUTOS")
         Assert.Equal(1, p.Rows.Count)
         Assert.Equal("CABELO", p.Rows(0)(1).ToString)
         Assert.Equal("True", p.Rows(0)(3).ToString)
-        Dim entrada = TestDb.Query("select qtdcomprada, valortotal from entradaprodutosestoque where idproduto = @p0", p.Rows(0)(0))
+        Dim entrada = TestDb.Query("select qtdcomprada, valortotal from entradaprodutosestoque where idproduto = @p0 and data = curdate()", p.Rows(0)(0))
         Assert.Equal(1, entrada.Rows.Count)
         Assert.Equal(4D, CDec(entrada.Rows(0)(0)))
         Assert.Equal(12D, CDec(entrada.Rows(0)(1)))
+        ' Both counters the other stations compare are raised, and the product list offers it at once.
+        Dim agora = TestDb.Query("select cadproduto, carregavarprodutoestoque from atualiza").Rows(0)
+        Assert.Equal(CInt(contadores(0)) + 1, CInt(agora(0)))
+        Assert.Equal(CInt(contadores(1)) + 1, CInt(agora(1)))
+        Click(f, "ALTERAÇÃODEPRODUTOSToolStripMenuItem")
+        Assert.Contains("SHAMPOO PRODUTOS", Nomes(Find(Of DataGridView)(f, "gridgrupo")))
         f.Close()
     End Sub
 
@@ -122,6 +146,8 @@ Public Class ProductsTests
         Assert.Equal("GEL EDITADO", t.Rows(0)(0).ToString)
         Assert.Equal(7D, CDec(t.Rows(0)(1)))
         Assert.Equal("CABELO", t.Rows(0)(2).ToString)
+        Click(f, "ALTERAÇÃODEPRODUTOSToolStripMenuItem")
+        Assert.Contains("GEL EDITADO", Nomes(grade))
         f.Close()
     End Sub
 
@@ -134,14 +160,14 @@ Public Class ProductsTests
         Find(Of TabControl)(f, "TabControl1").SelectedIndex = 1
         Click(f, "ALTERAÇÃODEPRODUTOSToolStripMenuItem")
         Dim grade = Find(Of DataGridView)(f, "gridgrupo")
-        Dim botao = grade.Columns("btn")
-        Assert.True(botao.Visible)
+        Assert.True(grade.Columns("btn").Visible)
+        ' The list is built anew after each click, the refused one too.
         For Each nome In {"GEL COM ESTOQUE", "GEL EXCLUIR"}
             Dim linha = grade.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = nome)
-            grade.CurrentCell = linha.Cells(2)
-            Dialogs.AnswerYes(Sub() f.gridgrupo_CellClick(grade, New DataGridViewCellEventArgs(botao.Index, linha.Index)))
+            Dialogs.AnswerYes(Sub() ClickCell(linha.Cells("btn"), "OnCellClick"))
         Next
         Assert.Equal(0, Count("select count(*) from produtos where nome = 'GEL EXCLUIR'"))
+        Assert.DoesNotContain("GEL EXCLUIR", Nomes(grade))
         ' A product with stock is kept.
         Assert.Equal(1, Count("select count(*) from produtos where nome = 'GEL COM ESTOQUE'"))
         Assert.False(Find(Of GroupBox)(f, "GroupBox3").Visible)
@@ -168,10 +194,32 @@ Public Class ProductsTests
         Find(Of ComboBox)(f, "cbfornecedor").SelectedItem = "FORNECEDOR ESTOQUE"
         Find(Of ComboBox)(f, "cbcentrodecusto").SelectedItem = "CUSTO ESTOQUE"
         Find(Of ComboBox)(f, "cbopag").Text = "PIX"
+        Dim contador = Count("select carregavarprodutoestoque from atualiza")
         Click(f, "Button7")
         Assert.Equal("5", TestDb.Query("select qtdatu from produtos where idproduto = @p0", id).Rows(0)(0).ToString)
-        Assert.Equal(1, Count("select count(*) from entradaprodutosestoque where idproduto = @p0 and qtdcomprada = 3 and fornecedor = 'FORNECEDOR ESTOQUE'", id))
+        Assert.Equal(1, Count("select count(*) from entradaprodutosestoque where idproduto = @p0 and qtdcomprada = 3 and fornecedor = 'FORNECEDOR ESTOQUE' and data = curdate()", id))
+        Assert.Equal(contador + 1, Count("select carregavarprodutoestoque from atualiza"))
         Assert.Equal(1, Count("select count(*) from contaspag where nomeconta = 'CREME ESTOQUE' and pagamento = 'PIX' and centrodecusto = 'CUSTO ESTOQUE'"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StockEntry_OpensFromThePurchaseList_WithItsDates()
+        TestDb.Prepare()
+        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, valorvenda, tipo, porcentagem, ativo) values ('01', 'TONICO COMPRA', 2, 5, 8, 'Un', 60, 'True')")
+        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, local, tipo, data, codbarras, qtdcomprada, valorcusto, valortotal, fornecedor, centrodecusto, datavalidade, qtdpedido) " &
+                     "select idproduto, nome, '', 'Un', '2024-03-05', '', 2, 5, 10, 'FORNECEDOR COMPRA', 'CUSTO COMPRA', '2025-06-30', 2 from produtos where nome = 'TONICO COMPRA'")
+        LoadMain()
+        Dim f = Open(DefaultForm(Of salao.cadastroproduto)())
+        Find(Of TabControl)(f, "TabControl1").SelectedIndex = 2
+        Click(f, "ToolStripMenuItem3")
+        ' The purchase's Compras button opens it in the entry panel.
+        Dim grade = Find(Of DataGridView)(f, "dgdestoqueentrada")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = "TONICO COMPRA")
+        ClickCell(linha.Cells("btneditar"))
+        Assert.Equal("TONICO COMPRA", Find(Of TextBox)(f, "txtnumproduto").Text)
+        Assert.Equal(#3/5/2024#, Find(Of DateTimePicker)(f, "DateTimePicker1").Value.Date)
+        Assert.Equal(#6/30/2025#, Find(Of DateTimePicker)(f, "datavalidade").Value.Date)
         f.Close()
     End Sub
 
@@ -338,6 +386,25 @@ Public Class ProductsTests
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("10", t.Rows(0)(0).ToString)
         f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RevenueCentre_IsDeletedFromItsList_AndTheCostCentreOfTheSameIdStays()
+        TestDb.Prepare()
+        TestDb.Query("insert into centrodereceita (nomecentro, ativo) values ('RECEITA EXCLUIR', 'True')")
+        Dim id = TestDb.Query("select idcentrodereceita from centrodereceita where nomecentro = 'RECEITA EXCLUIR'").Rows(0)(0)
+        TestDb.Query("insert ignore into centrodecustoestoque (idcentrodecusto, nomecentro, ativo) values (@p0, 'CUSTO MESMO ID', 'True')", id)
+        LoadMain()
+        Dim c = Open(DefaultForm(Of salao.centrodereceita)())
+        Dim grade = Find(Of DataGridView)(c, "gridgrupo")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow).First(Function(r) "RECEITA EXCLUIR".Equals(r.Cells("nomecentro").Value))
+        ' The row's Excluir button: the list is then built anew.
+        Dialogs.AnswerYes(Sub() ClickCell(linha.Cells("btn")))
+        Assert.Contains("CENTRO DE RECEITA REMOVIDO COM SUCESSO", Dialogs.Texts)
+        Assert.Equal(0, Count("select count(*) from centrodereceita where nomecentro = 'RECEITA EXCLUIR'"))
+        Assert.Equal(1, Count("select count(*) from centrodecustoestoque where idcentrodecusto = @p0", id))
+        Assert.DoesNotContain("RECEITA EXCLUIR", grade.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells("nomecentro").Value)))
+        c.Close()
     End Sub
 
     <Fact>
