@@ -5621,3 +5621,8 @@ INSERT INTO tb_cidades (id, estado, uf, nome) VALUES
 (5562,27,'TO','Tupiratins'),
 (5563,27,'TO','Wanderlândia'),
 (5564,27,'TO','Xambioá');
+
+-- avatar: the pictures a professional can take (FUNCIONÁRIOS, avatar); nome is the file the
+-- program loads from the web back end's sistema/icones/, livre 'true' until one is taken.
+INSERT INTO avatar (idavatar, nome, livre) VALUES (1, 'boneco1.png', 'true'), (2, 'boneco2.png', 'true'),
+  (3, 'boneco3.png', 'true'), (4, 'boneco4.png', 'true'), (5, 'boneco5.png', 'true'), (6, 'boneco6.png', 'true');
