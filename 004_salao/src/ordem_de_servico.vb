@@ -532,9 +532,9 @@ Public Class ordem_de_servico
     ''' </summary>
     Public Sub alterar()
         ' NOVO ENDEREÇO
-        sql = " update clientes set endereco    = '" & MySqlHelper.EscapeString(Replace(endereco, "'", "")) & "' " _
-              & " , bairro        = '" & MySqlHelper.EscapeString(Replace(bairro, "'", "")) & "' " _
-               & " , cidade        = '" & MySqlHelper.EscapeString(Replace(cidade, "'", "")) & "' " _
+        sql = " update clientes set endereco    = '" & MySqlHelper.EscapeString(endereco.Replace("'", "")) & "' " _
+              & " , bairro        = '" & MySqlHelper.EscapeString(bairro.Replace("'", "")) & "' " _
+               & " , cidade        = '" & MySqlHelper.EscapeString(cidade.Replace("'", "")) & "' " _
               & " , estado        = '" & MySqlHelper.EscapeString(uf) & "' " _
                & " , complemento   = '" & MySqlHelper.EscapeString(complemento) & "' " _
               & " where id       =  '" & idcliente & "' "

@@ -50,8 +50,8 @@ Partial Public Class ordemservicoe
                 ordem.M_avarias = txtavaria.Text.Trim
                 ' Single quotes are removed from these two fields, so an apostrophe typed here is
                 ' not saved.
-                ordem.M_dex = Replace(txtdex.Text.Trim, "'", "")
-                ordem.M_pcuti = Replace(txtpec.Text, "'", "")
+                ordem.M_dex = txtdex.Text.Trim.Replace("'", "")
+                ordem.M_pcuti = txtpec.Text.Replace("'", "")
                 If cbrevele.Checked = True Then
                     ordem.M_revele = True
                 Else
@@ -270,8 +270,8 @@ Partial Public Class ordemservicoe
 
             ordem.M_dp = txtdp.Text
             ordem.M_avarias = txtavaria.Text
-            ordem.M_dex = Replace(txtdex.Text, "'", "")
-            ordem.M_pcuti = Replace(txtpec.Text, "'", "")
+            ordem.M_dex = txtdex.Text.Replace("'", "")
+            ordem.M_pcuti = txtpec.Text.Replace("'", "")
 
             If cbrevele.Checked = True Then
                 ordem.M_revele = True

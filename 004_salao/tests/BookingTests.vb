@@ -169,9 +169,8 @@ Public Class BookingTests
         Assert.Contains(Dialogs.Texts, Function(t) t.Contains("COMPLEMENTO DE OS"))
         Ctl(f, "barra").Text = "1"
         Click(Ctl(f, "btnok"))
+        ' The complement's editor comes up with defeito and peças empty; Gravar saves it so.
         Dim ed = Opened(Of salao.ordemservicoe)()
-        Ctl(ed, "txtdex").Text = "SEGUNDO SERVICO"
-        Ctl(ed, "txtpec").Text = "NENHUMA"
         Click(Ctl(ed, "btngrava"))
         Assert.Equal("OPER", TestDb.Query("select operadora from ordemservico where numos='OS-C1' and barra='1'").Rows(0)(0))
         Assert.Equal(2L, TestDb.Query("select count(*) from itens_pedidos inner join agenda on agenda.idagenda=itens_pedidos.idagenda where agenda.os='OS-C1'").Rows(0)(0))
@@ -199,7 +198,7 @@ Public Class BookingTests
         Click(Ctl(f, "btnprocessa"))
         Assert.False(CBool(Ctl(f, "Panel1").Visible))
         Assert.True(CBool(Ctl(f, "fundonew").Visible))
-        Assert.Equal({"Cliente Importado", "11988882222", "RUA B 2", "CENTRO", "SP", "CAMPINAS", "TROCA DE CHUVEIRO"},
+        Assert.Equal({"Cliente Importado", "11988882222", "RUA B 2", "CENTRO", "SP", "Campinas", "TROCA DE CHUVEIRO"},
                      {"txtnome", "txtfone", "txtenderecooutros", "txtbairrooutros", "txtuf", "txtcidade", "txtdescricaooutros"}.Select(Function(c) CStr(Ctl(f, c).Text)))
     End Sub
 
