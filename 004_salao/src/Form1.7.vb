@@ -74,7 +74,7 @@ Partial Public Class Form1
         For Each tela As Form In My.Application.OpenForms.Cast(Of Form)().ToList()
             If tela IsNot Me Then tela.Close()
         Next
-        If My.Application.OpenForms.Count > 1 Then
+        If My.Application.OpenForms.Cast(Of Form)().Any(Function(tela) tela IsNot Me And tela.Visible) Then
             e.Cancel = True
             Exit Sub
         End If
