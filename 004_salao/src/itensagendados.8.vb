@@ -328,14 +328,14 @@ Partial Public Class itensagendados
 
                 txtdesc.Text = ""
 
-                lbldesc.Text = ""
+                txtdescricao.Text = ""
                 lblest.Text = ""
                 lblpreco.Text = ""
 
                 ' Quantity is reset to 1 before mostrar_dados3 runs, so the subtotal there never
                 ' sees an empty box.
                 txtqtd.Text = 1
-                lblsub.Text = ""
+                lblsub2.Text = ""
                 identradaproduto.Text = ""
                 mostrar_dados3()
 
@@ -349,12 +349,12 @@ Partial Public Class itensagendados
 
                     txtdesc.Text = ""
 
-                    lbldesc.Text = ""
+                    txtdescricao.Text = ""
                     lblest.Text = ""
                     lblpreco.Text = ""
 
                     txtqtd.Text = 1
-                    lblsub.Text = ""
+                    lblsub2.Text = ""
 
                 Else
                     mostrar_dados4()

@@ -210,6 +210,40 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub PdvSale_ACodeOfNoStockedProductLeftInTheEntryBox_ClearsOnlyThatEntry_AndTheSaleCloses()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias) select 'Em Aberto', 'N' from dual where not exists (select 1 from profissional where nome = 'Em Aberto')")
+        TestDb.Query("insert into clientes (nome) select 'Balcao' from dual where not exists (select 1 from clientes where nome = 'Balcao')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, valorvenda, qtdatu, sessao, gift, aditivos, pacote) values ('01', 'Tonico PDV', 15, 15, 10, 'False', 'False', 'False', 'False')")
+        Dim idproduto As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
+        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, 'Tonico PDV', 15, 10)", idproduto)
+        Login()
+        AbreCaixa(1)
+        Dim f As New salao.itensagendados()
+        f.from = "pdv"
+        f.Show()
+        Dialogs.Pump(100)
+        Find(Of TextBox)(f, "txtdesc").Text = idproduto.ToString
+        f.txtdesc_LostFocus(f, EventArgs.Empty)
+        Find(Of TextBox)(f, "txtqtd").Text = "2"
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Dim idagenda As Integer = CInt(Find(Of Label)(f, "txtagendamento").Text)
+        Find(Of TextBox)(f, "txtdesc").Text = "9999"
+        f.txtdesc_LostFocus(f, EventArgs.Empty)
+        Assert.Equal("", Find(Of Label)(f, "txtdescricao").Text)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(30, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+
+        Dim caixa = TestDb.Query("select subtotal, desconto, valor from caixa where idagendamento = @p0", idagenda)
+        Assert.Equal(1, caixa.Rows.Count)
+        Assert.Equal(30D, CDec(caixa.Rows(0)("subtotal")))
+        Assert.Equal(0D, CDec(caixa.Rows(0)("desconto")))
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub PdvSale_ChangeLeftAsTip_IsSharedAmongTheSellersWithoutAHelper()
         TestDb.Prepare()
         TestDb.Query("insert into profissional (nome, ferias) select 'Em Aberto', 'N' from dual where not exists (select 1 from profissional where nome = 'Em Aberto')")
