@@ -46,9 +46,11 @@ Public Class cad_centro_de_custo
     ''' <summary>
     ''' Also called after every save, toggle and delete. Clearing columns and DataSource first stops
     ''' the checkbox and button columns being added again on each reload. If the table has no rows,
-    ''' the grid is left with no columns.
+    ''' the grid is left with no columns. The current cell is let go first: Mono's button cell, left
+    ''' while its rows are cleared, throws.
     ''' </summary>
     Private Sub cad_centro_de_custo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.gridgrupo.CurrentCell = Nothing
         Me.gridgrupo.Columns.Clear()
         Me.gridgrupo.DataSource = Nothing
 
@@ -75,8 +77,8 @@ Public Class cad_centro_de_custo
         If varcentrodecusto.Rows.Count <> 0 Then
 
             ' The handlers below accept two column orders. Either the added columns come first
-            ' (Ativo 0, btn 1, id 2, name 3, bound ativo 4), or the bound columns do (id 0, name
-            ' 1, ativo 2, Ativo 3, btn 4).
+            ' (Ativo 0, btn 1, id 2, name 3, bound ativo 4, valorcusto 5), or the bound columns do
+            ' (id 0, name 1, ativo 2, valorcusto 3, Ativo 4, btn 5).
             Me.gridgrupo.DataSource = varcentrodecusto
             Me.gridgrupo.Columns.AddRange(ativo)
             Me.gridgrupo.Columns.AddRange(coladeletar)
@@ -179,7 +181,7 @@ Public Class cad_centro_de_custo
             cad_centro_de_custo_Load(sender, e)
 
         End If
-        If e.ColumnIndex = 3 And Me.gridgrupo.Columns(e.ColumnIndex).HeaderText = "Ativo" Then
+        If e.ColumnIndex = 4 And Me.gridgrupo.Columns(e.ColumnIndex).HeaderText = "Ativo" Then
 
             Dim iddaprofissa As Object = Me.gridgrupo.CurrentRow.Cells(0).Value
             var2.Clear()
@@ -198,13 +200,13 @@ Public Class cad_centro_de_custo
 
         ' Deletion is refused while any produtos, profissional or abastecimento row uses this
         ' name. Each blocking table shows its own message, so up to three can appear before
-        ' anything else happens.
-        If e.ColumnIndex = 1 And Me.gridgrupo.Columns(e.ColumnIndex).Name = "btn" Then
+        ' anything else happens. The button, id and name are found by name, in either column order.
+        If Me.gridgrupo.Columns(e.ColumnIndex).Name = "btn" Then
 
             ' Rows are matched by name, not by id, so a rename changes which records count as
             ' using it.
-            Dim iddogrupo As Object = Me.gridgrupo.CurrentRow.Cells(2).Value
-            Dim nogrupo As Object = Me.gridgrupo.CurrentRow.Cells(3).Value
+            Dim iddogrupo As Object = Me.gridgrupo.CurrentRow.Cells("idcentrodecusto").Value
+            Dim nogrupo As Object = Me.gridgrupo.CurrentRow.Cells("nomecentro").Value
             Dim x, y, z As String
             x = "No"
             y = "No"
@@ -246,46 +248,21 @@ Public Class cad_centro_de_custo
 
             End If
         End If
-        ' In this column order only produtos is checked before deleting.
-        If e.ColumnIndex = 4 And Me.gridgrupo.Columns(e.ColumnIndex).Name = "btn" Then
-            Dim iddogrupo As Object = Me.gridgrupo.CurrentRow.Cells(0).Value
-            Dim nogrupo As Object = Me.gridgrupo.CurrentRow.Cells(1).Value
-
-
-            var2.Clear()
-            var2 = banco.Consulta("select * from produtos where nomedogrupo = '" & textosql(nogrupo) & "'")
-            If var2.Rows.Count = 0 Then
-
-                If (MessageBox.Show("DESEJA MESMO REMOVER O GRUPO? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes) Then
-                Else
-                    Exit Sub
-                End If
-                produto.M_idcentrodecusto = iddogrupo
-                produto.excluirnomecusto()
-                cad_centro_de_custo_Load(sender, e)
-            Else
-                MessageBox.Show("Este nome de Grupo está sendo utilizado no cadastro de produtos. Para remover um Grupo ele não pode estar sendo usado por nenhum produto no estoque. Para não ser mais utilizado clique em alterar para desativar este nome e assim não ser utilizado em novos cadastros.", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
-        End If
 
     End Sub
     ''' <summary>
     ''' 'Ativo' is the checkbox column added in Load; 'ativo' is handled separately as the bound
-    ''' column. The first block assumes the added-columns-first order. If it throws, the Catch
-    ''' repeats the same work with the other order's indices, copying cell 2 into cell 3.
+    ''' column. The first block reads the stored value of either column order. If it throws, the
+    ''' Catch repeats the same work with the bound-columns-first indices, copying cell 2 into cell 4.
     ''' </summary>
     Private Sub gridgrupo_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles gridgrupo.CellFormatting
         Try
             If Me.gridgrupo.Columns(e.ColumnIndex).Name = "Ativo" Then
-                Dim x As Object = Me.gridgrupo.Rows(e.RowIndex).Cells(4).Value
-
-                If x = True Then
-                    ' Mirrors the stored state into the checkbox so it matches the database on
-                    ' every repaint.
-                    Me.gridgrupo.Rows(e.RowIndex).Cells(0).Value = True
-                Else
-                    Me.gridgrupo.Rows(e.RowIndex).Cells(0).Value = False
-                End If
+                ' Mirrors the stored state (cell 4, or cell 2 when the bound columns come first) into
+                ' the checkbox, only when it differs: each value set repaints the cell, and each
+                ' paint runs this handler again.
+                Dim x As Boolean = Me.gridgrupo.Rows(e.RowIndex).Cells(If(e.ColumnIndex = 0, 4, 2)).Value = True
+                If Not Equals(Me.gridgrupo.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, x) Then Me.gridgrupo.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = x
             End If
 
             If Me.gridgrupo.Columns(e.ColumnIndex).Name = "ativo" Then
@@ -318,13 +295,8 @@ Public Class cad_centro_de_custo
             End If
         Catch
             If Me.gridgrupo.Columns(e.ColumnIndex).Name = "Ativo" Then
-                Dim x As Object = Me.gridgrupo.Rows(e.RowIndex).Cells(2).Value
-
-                If x = True Then
-                    Me.gridgrupo.Rows(e.RowIndex).Cells(3).Value = True
-                Else
-                    Me.gridgrupo.Rows(e.RowIndex).Cells(3).Value = False
-                End If
+                Dim x As Boolean = Me.gridgrupo.Rows(e.RowIndex).Cells(2).Value = True
+                If Not Equals(Me.gridgrupo.Rows(e.RowIndex).Cells(4).Value, x) Then Me.gridgrupo.Rows(e.RowIndex).Cells(4).Value = x
             End If
 
             If Me.gridgrupo.Columns(e.ColumnIndex).Name = "ativo" Then

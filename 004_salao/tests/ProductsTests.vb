@@ -408,6 +408,32 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
+    Public Sub CostCentre_IsToggledAndDeletedFromItsList_InEitherColumnOrder()
+        TestDb.Prepare()
+        For Each nome In {"CUSTO FICA", "CUSTO SAI 1", "CUSTO SAI 2"}
+            TestDb.Query("insert into centrodecustoestoque (nomecentro, ativo) values (@p0, 'True')", nome)
+        Next
+        LoadMain()
+        Dim c = Open(DefaultForm(Of salao.cad_centro_de_custo)())
+        Find(Of TabControl)(c, "TabControl1").SelectedIndex = 1
+        Dialogs.Pump(200)
+        Dim grade = Find(Of DataGridView)(c, "gridgrupo")
+        Dim celula = Function(nome As String, coluna As String) grade.Rows.Cast(Of DataGridViewRow).First(Function(r) nome.Equals(r.Cells("nomecentro").Value)).Cells(grade.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.Name = coluna).Index)
+        ' The first list has the check box and the button first; after each reload on screen the
+        ' stored columns come first.
+        Dialogs.AnswerYes(Sub() ClickCell(celula("CUSTO SAI 1", "btn")))
+        ClickCell(celula("CUSTO FICA", "Ativo"))
+        Dialogs.Pump(200)
+        Dialogs.AnswerYes(Sub() ClickCell(celula("CUSTO SAI 2", "btn")))
+        Assert.Equal(2, Dialogs.Texts.Where(Function(m) m = "CENTRO DE CUSTO REMOVIDO COM SUCESSO").Count)
+        Assert.Equal(0, Count("select count(*) from centrodecustoestoque where nomecentro like 'CUSTO SAI%'"))
+        Assert.Equal("False", TestDb.Query("select ativo from centrodecustoestoque where nomecentro = 'CUSTO FICA'").Rows(0)(0))
+        Assert.Empty(grade.Rows.Cast(Of DataGridViewRow).Where(Function(r) Convert.ToString(r.Cells("nomecentro").Value).StartsWith("CUSTO SAI")))
+        Assert.Equal(False, celula("CUSTO FICA", "Ativo").Value)
+        c.Close()
+    End Sub
+
+    <Fact>
     Public Sub CompanyAndBankAccount_AreRegistered()
         LoadMain()
         Dim f = Open(DefaultForm(Of salao.cadastro_empresaForm)())
