@@ -81,6 +81,31 @@ Public Class CheckoutTests
         Return f
     End Function
 
+    ''' <summary>
+    ''' A PDV sale (the counter professional and client, the cash box open) with 2 of a product of
+    ''' 15.00 in stock typed into the product box and added; returns the sale's form.
+    ''' </summary>
+    Private Shared Function VendaPdv(codigo As String, produto As String) As salao.itensagendados
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias) select 'Em Aberto', 'N' from dual where not exists (select 1 from profissional where nome = 'Em Aberto')")
+        TestDb.Query("insert into clientes (nome) select 'Balcao' from dual where not exists (select 1 from clientes where nome = 'Balcao')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, valorvenda, qtdatu, sessao, gift, aditivos, pacote) values (@p0, @p1, 15, 15, 10, 'False', 'False', 'False', 'False')", codigo, produto)
+        Dim idproduto As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
+        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, @p1, 15, 10)", idproduto, produto)
+        Login()
+        AbreCaixa(1)
+        Dim f As New salao.itensagendados()
+        f.from = "pdv"
+        f.Show()
+        Dialogs.Pump(100)
+        Find(Of TextBox)(f, "txtdesc").Text = idproduto.ToString
+        f.txtdesc_LostFocus(f, EventArgs.Empty)
+        Find(Of TextBox)(f, "txtqtd").Text = "2"
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Return f
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Name <> "Form1").ToList()
             f.Close()
@@ -175,24 +200,9 @@ Public Class CheckoutTests
 
     <Fact>
     Public Sub PdvSale_IsClosedToTheCashBox_AsAFinishedProductOrder()
-        TestDb.Prepare()
-        TestDb.Query("insert into profissional (nome, ferias) select 'Em Aberto', 'N' from dual where not exists (select 1 from profissional where nome = 'Em Aberto')")
-        TestDb.Query("insert into clientes (nome) select 'Balcao' from dual where not exists (select 1 from clientes where nome = 'Balcao')")
-        TestDb.Query("insert into produtos (codigo, nome, preco, valorvenda, qtdatu, sessao, gift, aditivos, pacote) values ('01', 'Shampoo PDV', 15, 15, 10, 'False', 'False', 'False', 'False')")
+        Dim f = VendaPdv("01", "Shampoo PDV")
         Dim idproduto As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
-        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, 'Shampoo PDV', 15, 10)", idproduto)
-        Login()
-        AbreCaixa(1)
-        Dim f As New salao.itensagendados()
-        f.from = "pdv"
-        f.Show()
-        Dialogs.Pump(100)
         Assert.Equal("FECHA PEDIDO", Find(Of Button)(f, "btnfinaliza").Text)
-        Find(Of TextBox)(f, "txtdesc").Text = idproduto.ToString
-        f.txtdesc_LostFocus(f, EventArgs.Empty)
-        Find(Of TextBox)(f, "txtqtd").Text = "2"
-        Find(Of Button)(f, "Button3").PerformClick()
-        Dialogs.Pump(100)
         Dim idagenda As Integer = CInt(Find(Of Label)(f, "txtagendamento").Text)
         Find(Of TextBox)(f, "txtreceber").Text = Format(30, "0.00")
         Find(Of Button)(f, "btnfinaliza").PerformClick()
@@ -211,23 +221,7 @@ Public Class CheckoutTests
 
     <Fact>
     Public Sub PdvSale_ACodeOfNoStockedProductLeftInTheEntryBox_ClearsOnlyThatEntry_AndTheSaleCloses()
-        TestDb.Prepare()
-        TestDb.Query("insert into profissional (nome, ferias) select 'Em Aberto', 'N' from dual where not exists (select 1 from profissional where nome = 'Em Aberto')")
-        TestDb.Query("insert into clientes (nome) select 'Balcao' from dual where not exists (select 1 from clientes where nome = 'Balcao')")
-        TestDb.Query("insert into produtos (codigo, nome, preco, valorvenda, qtdatu, sessao, gift, aditivos, pacote) values ('01', 'Tonico PDV', 15, 15, 10, 'False', 'False', 'False', 'False')")
-        Dim idproduto As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
-        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, 'Tonico PDV', 15, 10)", idproduto)
-        Login()
-        AbreCaixa(1)
-        Dim f As New salao.itensagendados()
-        f.from = "pdv"
-        f.Show()
-        Dialogs.Pump(100)
-        Find(Of TextBox)(f, "txtdesc").Text = idproduto.ToString
-        f.txtdesc_LostFocus(f, EventArgs.Empty)
-        Find(Of TextBox)(f, "txtqtd").Text = "2"
-        Find(Of Button)(f, "Button3").PerformClick()
-        Dialogs.Pump(100)
+        Dim f = VendaPdv("01", "Tonico PDV")
         Dim idagenda As Integer = CInt(Find(Of Label)(f, "txtagendamento").Text)
         Find(Of TextBox)(f, "txtdesc").Text = "9999"
         f.txtdesc_LostFocus(f, EventArgs.Empty)
@@ -245,23 +239,7 @@ Public Class CheckoutTests
 
     <Fact>
     Public Sub PdvSale_ChangeLeftAsTip_IsSharedAmongTheSellersWithoutAHelper()
-        TestDb.Prepare()
-        TestDb.Query("insert into profissional (nome, ferias) select 'Em Aberto', 'N' from dual where not exists (select 1 from profissional where nome = 'Em Aberto')")
-        TestDb.Query("insert into clientes (nome) select 'Balcao' from dual where not exists (select 1 from clientes where nome = 'Balcao')")
-        TestDb.Query("insert into produtos (codigo, nome, preco, valorvenda, qtdatu, sessao, gift, aditivos, pacote) values ('03', 'Creme PDV', 15, 15, 10, 'False', 'False', 'False', 'False')")
-        Dim idproduto As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
-        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, 'Creme PDV', 15, 10)", idproduto)
-        Login()
-        AbreCaixa(1)
-        Dim f As New salao.itensagendados()
-        f.from = "pdv"
-        f.Show()
-        Dialogs.Pump(100)
-        Find(Of TextBox)(f, "txtdesc").Text = idproduto.ToString
-        f.txtdesc_LostFocus(f, EventArgs.Empty)
-        Find(Of TextBox)(f, "txtqtd").Text = "2"
-        Find(Of Button)(f, "Button3").PerformClick()
-        Dialogs.Pump(100)
+        Dim f = VendaPdv("03", "Creme PDV")
         Find(Of TextBox)(f, "txtreceber").Text = Format(50, "0.00")
         Find(Of Button)(f, "btnfinaliza").PerformClick()
         Dialogs.Pump(200)
