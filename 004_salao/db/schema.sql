@@ -201,7 +201,6 @@ CREATE TABLE `centrodecustoestoque` (
   `idcentrodecusto` INT NOT NULL AUTO_INCREMENT,
   `nomecentro` VARCHAR(255),
   `ativo` VARCHAR(255) DEFAULT 'True',
-  `valorcusto` DECIMAL(15,2),
   PRIMARY KEY (`idcentrodecusto`)
 );
 

@@ -155,7 +155,9 @@ Partial Public Class cadastroproduto
         GroupBox12.Visible = False
 
         ' Clearing columns and the data source first stops columns from an earlier binding staying
-        ' on the grid.
+        ' on the grid. The current cell is let go first: Mono's check box cell, left while its
+        ' column is cleared, throws.
+        gridgrupo.CurrentCell = Nothing
         gridgrupo.Columns.Clear()
         gridgrupo.DataSource = Nothing
 

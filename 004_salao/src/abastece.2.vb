@@ -349,7 +349,7 @@ Partial Public Class abastece
 
         Dim dtvencimento As Date = multavencimento.Value.ToShortDateString
 
-        Dim dtentrada As Date = multavencimento.Value.ToShortDateString
+        Dim dtentrada As Date = datamulta.Value.ToShortDateString
 
         Dim dtsaida As Date = datapagamento.Value.ToShortDateString
 

@@ -9,18 +9,12 @@ Partial Public Class abastece
         ' ToShortDateString drops the time of day; the string converts back to Date at midnight,
         ' and the date is written to MySQL as yyyy-MM-dd.
         Dim ven As Date = multavencimento.Value.ToShortDateString
-        Dim venc As Date = multavencimento.Value.ToShortDateString
+        Dim venc As Date = datamulta.Value.ToShortDateString
         Dim pag As Date = datapagamento.Value.ToShortDateString
-        ' CDec parses with the current culture, so the text must already be a plain number.
-        Dim preco As Decimal = CDec(Me.preco.Text)
-        Dim gasto2 As Decimal = CDec(Me.gasto.Text)
-
-        gasto2 = CDec(Replace(gasto2, "R$ ", ""))
-        preco = CDec(Replace(preco, "R$ ", ""))
 
 
-        ' Both dia and vencimento take their date from multavencimento; the row is chosen by
-        ' TextBox7.
+        ' dia takes its date from datamulta and vencimento from multavencimento; the row is chosen
+        ' by TextBox7.
         sql = " update multas set " _
                 & " veiculo = '" & textoSql(cbveiculo2.Text) & "'  ," _
                 & " dia = '" & Format(venc, "yyyy-MM-dd") & "'  ," _

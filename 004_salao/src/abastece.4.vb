@@ -316,12 +316,12 @@ Partial Public Class abastece
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
-        ' This uses the same range pickers as the fines search.
-        Dim datacompletai = Me.dataini2.Value
+        ' The maintenance panel's own range: DateTimePicker2 is its start, DateTimePicker1 its end.
+        Dim datacompletai = Me.DateTimePicker2.Value
         Dim datai As Date = datacompletai
         Dim setdatai = Format(datai, "yyyyMMdd")
 
-        Dim datacompletaf = Me.datafin2.Value
+        Dim datacompletaf = Me.DateTimePicker1.Value
         Dim dataf As Date = datacompletaf
         Dim setdataf = Format(dataf, "yyyyMMdd")
 

@@ -49,7 +49,7 @@ Partial Public Class abastece
                 natureza.Text = tab.Rows(0).Item(5).ToString
                 infracao.Text = tab.Rows(0).Item(6).ToString
                 cbcondutor.Text = tab.Rows(0).Item(7).ToString
-                vencimento.Value = tab.Rows(0).Item(8).ToString
+                multavencimento.Value = tab.Rows(0).Item(8).ToString
                 datapagamento.Value = tab.Rows(0).Item(9).ToString
                 multagasto.Text = tab.Rows(0).Item(10).ToString
                 multaplaca.Text = tab.Rows(0).Item(11).ToString

@@ -77,8 +77,8 @@ Public Class cad_centro_de_custo
         If varcentrodecusto.Rows.Count <> 0 Then
 
             ' The handlers below accept two column orders. Either the added columns come first
-            ' (Ativo 0, btn 1, id 2, name 3, bound ativo 4, valorcusto 5), or the bound columns do
-            ' (id 0, name 1, ativo 2, valorcusto 3, Ativo 4, btn 5).
+            ' (Ativo 0, btn 1, id 2, name 3, bound ativo 4), or the bound columns do (id 0, name
+            ' 1, ativo 2, Ativo 3, btn 4).
             Me.gridgrupo.DataSource = varcentrodecusto
             Me.gridgrupo.Columns.AddRange(ativo)
             Me.gridgrupo.Columns.AddRange(coladeletar)
@@ -181,7 +181,7 @@ Public Class cad_centro_de_custo
             cad_centro_de_custo_Load(sender, e)
 
         End If
-        If e.ColumnIndex = 4 And Me.gridgrupo.Columns(e.ColumnIndex).HeaderText = "Ativo" Then
+        If e.ColumnIndex = 3 And Me.gridgrupo.Columns(e.ColumnIndex).HeaderText = "Ativo" Then
 
             Dim iddaprofissa As Object = Me.gridgrupo.CurrentRow.Cells(0).Value
             var2.Clear()
@@ -200,13 +200,13 @@ Public Class cad_centro_de_custo
 
         ' Deletion is refused while any produtos, profissional or abastecimento row uses this
         ' name. Each blocking table shows its own message, so up to three can appear before
-        ' anything else happens. The button, id and name are found by name, in either column order.
-        If Me.gridgrupo.Columns(e.ColumnIndex).Name = "btn" Then
+        ' anything else happens.
+        If e.ColumnIndex = 1 And Me.gridgrupo.Columns(e.ColumnIndex).Name = "btn" Then
 
             ' Rows are matched by name, not by id, so a rename changes which records count as
             ' using it.
-            Dim iddogrupo As Object = Me.gridgrupo.CurrentRow.Cells("idcentrodecusto").Value
-            Dim nogrupo As Object = Me.gridgrupo.CurrentRow.Cells("nomecentro").Value
+            Dim iddogrupo As Object = Me.gridgrupo.CurrentRow.Cells(2).Value
+            Dim nogrupo As Object = Me.gridgrupo.CurrentRow.Cells(3).Value
             Dim x, y, z As String
             x = "No"
             y = "No"
@@ -248,21 +248,41 @@ Public Class cad_centro_de_custo
 
             End If
         End If
+        ' In this column order only produtos is checked before deleting.
+        If e.ColumnIndex = 4 And Me.gridgrupo.Columns(e.ColumnIndex).Name = "btn" Then
+            Dim iddogrupo As Object = Me.gridgrupo.CurrentRow.Cells(0).Value
+            Dim nogrupo As Object = Me.gridgrupo.CurrentRow.Cells(1).Value
+
+
+            var2.Clear()
+            var2 = banco.Consulta("select * from produtos where nomedogrupo = '" & textosql(nogrupo) & "'")
+            If var2.Rows.Count = 0 Then
+
+                If (MessageBox.Show("DESEJA MESMO REMOVER O GRUPO? ATENÇÃO!!!", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes) Then
+                Else
+                    Exit Sub
+                End If
+                produto.M_idcentrodecusto = iddogrupo
+                produto.excluirnomecusto()
+                cad_centro_de_custo_Load(sender, e)
+            Else
+                MessageBox.Show("Este nome de Grupo está sendo utilizado no cadastro de produtos. Para remover um Grupo ele não pode estar sendo usado por nenhum produto no estoque. Para não ser mais utilizado clique em alterar para desativar este nome e assim não ser utilizado em novos cadastros.", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        End If
 
     End Sub
     ''' <summary>
     ''' 'Ativo' is the checkbox column added in Load; 'ativo' is handled separately as the bound
-    ''' column. The first block reads the stored value of either column order. If it throws, the
-    ''' Catch repeats the same work with the bound-columns-first indices, copying cell 2 into cell 4.
+    ''' column. The first block assumes the added-columns-first order. If it throws, the Catch
+    ''' repeats the same work with the other order's indices, copying cell 2 into cell 3.
     ''' </summary>
     Private Sub gridgrupo_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles gridgrupo.CellFormatting
         Try
             If Me.gridgrupo.Columns(e.ColumnIndex).Name = "Ativo" Then
-                ' Mirrors the stored state (cell 4, or cell 2 when the bound columns come first) into
-                ' the checkbox, only when it differs: each value set repaints the cell, and each
-                ' paint runs this handler again.
-                Dim x As Boolean = Me.gridgrupo.Rows(e.RowIndex).Cells(If(e.ColumnIndex = 0, 4, 2)).Value = True
-                If Not Equals(Me.gridgrupo.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, x) Then Me.gridgrupo.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = x
+                ' Mirrors the stored state into the checkbox, only when it differs: each value set
+                ' repaints the cell, and each paint runs this handler again.
+                Dim x As Boolean = Me.gridgrupo.Rows(e.RowIndex).Cells(4).Value = True
+                If Not Equals(Me.gridgrupo.Rows(e.RowIndex).Cells(0).Value, x) Then Me.gridgrupo.Rows(e.RowIndex).Cells(0).Value = x
             End If
 
             If Me.gridgrupo.Columns(e.ColumnIndex).Name = "ativo" Then
@@ -296,7 +316,7 @@ Public Class cad_centro_de_custo
         Catch
             If Me.gridgrupo.Columns(e.ColumnIndex).Name = "Ativo" Then
                 Dim x As Boolean = Me.gridgrupo.Rows(e.RowIndex).Cells(2).Value = True
-                If Not Equals(Me.gridgrupo.Rows(e.RowIndex).Cells(4).Value, x) Then Me.gridgrupo.Rows(e.RowIndex).Cells(4).Value = x
+                If Not Equals(Me.gridgrupo.Rows(e.RowIndex).Cells(3).Value, x) Then Me.gridgrupo.Rows(e.RowIndex).Cells(3).Value = x
             End If
 
             If Me.gridgrupo.Columns(e.ColumnIndex).Name = "ativo" Then

@@ -105,20 +105,37 @@ Public Class FleetTests
         Find(Of TextBox)(f, "infracao").Text = "Velocidade"
         Find(Of ComboBox)(f, "cbcondutor").Text = "Condutor Frota"
         Find(Of TextBox)(f, "multagasto").Text = "195"
+        ' The fine's own date is stored as its day, the due date as its vencimento.
+        Find(Of DateTimePicker)(f, "datamulta").Value = Date.Today.AddDays(-5)
+        Find(Of DateTimePicker)(f, "multavencimento").Value = Date.Today.AddDays(10)
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
         Dialogs.Pump(100)
-        Dim idmulta = TestDb.Query("select idmulta, condutor from multas where veiculo = 'Carro Frota'")
+        Dim idmulta = TestDb.Query("select idmulta, condutor, dia, vencimento from multas where veiculo = 'Carro Frota'")
         Assert.Equal("Condutor Frota", idmulta.Rows(0)(1).ToString)
+        Assert.Equal(Date.Today.AddDays(-5), CDate(idmulta.Rows(0)(2)))
+        Assert.Equal(Date.Today.AddDays(10), CDate(idmulta.Rows(0)(3)))
+        Find(Of DateTimePicker)(f, "multavencimento").Value = Date.Today
         ' The fines search opens from the fines tab and brings the chosen fine back to it.
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem2").PerformClick()
         Dialogs.Pump(200)
         Dim busca = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "pesquisamultas")
+        Find(Of DateTimePicker)(busca, "dataini").Value = Date.Today.AddDays(-5)
+        Find(Of Button)(busca, "Button1").PerformClick()
         Dim grade = Find(Of DataGridView)(busca, "grade")
         grade.CurrentCell = grade.Rows(0).Cells(1)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, 0)})
         Dialogs.Pump(100)
         Assert.Equal(idmulta.Rows(0)(0).ToString, Find(Of TextBox)(f, "TextBox7").Text)
         Assert.Equal("Avenida", Find(Of TextBox)(f, "local").Text)
+        ' Saving the opened fine updates it, its two dates as they were.
+        Find(Of TextBox)(f, "local").Text = "Avenida B"
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("Multa atualizada com sucesso", Dialogs.Texts)
+        Dim multa = TestDb.Query("select local, dia, vencimento from multas where veiculo = 'Carro Frota'")
+        Assert.Equal("Avenida B", multa.Rows(0)(0).ToString)
+        Assert.Equal(Date.Today.AddDays(-5), CDate(multa.Rows(0)(1)))
+        Assert.Equal(Date.Today.AddDays(10), CDate(multa.Rows(0)(2)))
 
         tabs.SelectedIndex = 0
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem5").PerformClick()
@@ -126,6 +143,7 @@ Public Class FleetTests
         Find(Of ComboBox)(f, "veiculo").Text = "Carro Frota"
         Find(Of TextBox)(f, "txtgasto").Text = "300"
         Find(Of TextBox)(f, "manutencao").Text = "Freios"
+        Find(Of DateTimePicker)(f, "entrada").Value = Date.Today.AddDays(-7)
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
         Dialogs.Pump(100)
         Assert.Equal("Freios", TestDb.Query("select manutencao from manutencao where veiculo = 'Carro Frota'").Rows(0)(0).ToString)
@@ -137,17 +155,27 @@ Public Class FleetTests
         Dialogs.Pump(100)
         Assert.True(ReportRows() >= 1)
 
-        ' The fines and maintenance searches list them, the logo column hidden.
+        ' The fines and maintenance searches list them by their own panel's dates, the logo
+        ' column hidden, each search as the first.
         tabs.SelectedIndex = 2
         Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
-        Find(Of Button)(f, "pesmulta").PerformClick()
-        Assert.Equal("R$ " & FormatNumber(195, 2), Find(Of Label)(f, "labelmulta").Text)
-        Assert.False(Find(Of DataGridView)(f, "grademulta").Columns("imagem").Visible)
+        Find(Of DateTimePicker)(f, "dataini2").Value = Date.Today.AddDays(-5)
+        For i = 1 To 2
+            Find(Of Button)(f, "pesmulta").PerformClick()
+            Assert.Equal("R$ " & FormatNumber(195, 2), Find(Of Label)(f, "labelmulta").Text)
+            Assert.Equal(12, Find(Of DataGridView)(f, "grademulta").Columns("imagem").Index)
+            Assert.False(Find(Of DataGridView)(f, "grademulta").Columns("imagem").Visible)
+        Next
         tabs.SelectedIndex = 0
         Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
-        Find(Of Button)(f, "Button7").PerformClick()
-        Assert.Equal("Freios", Find(Of DataGridView)(f, "grademanutencao").Rows(0).Cells("manutencao").Value)
-        Assert.False(Find(Of DataGridView)(f, "grademanutencao").Columns("imagem").Visible)
+        Find(Of DateTimePicker)(f, "DateTimePicker2").Value = Date.Today.AddDays(-8)
+        Find(Of DateTimePicker)(f, "DateTimePicker1").Value = Date.Today.AddDays(-6)
+        For i = 1 To 2
+            Find(Of Button)(f, "Button7").PerformClick()
+            Assert.Equal("Freios", Find(Of DataGridView)(f, "grademanutencao").Rows(0).Cells("manutencao").Value)
+            Assert.Equal(9, Find(Of DataGridView)(f, "grademanutencao").Columns("imagem").Index)
+            Assert.False(Find(Of DataGridView)(f, "grademanutencao").Columns("imagem").Visible)
+        Next
         f.Close()
     End Sub
 

@@ -434,6 +434,28 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
+    Public Sub CostCentre_IsToggledAndDeletedFromTheProductsList()
+        TestDb.Prepare()
+        For Each nome In {"CUSTO LISTA FICA", "CUSTO LISTA SAI"}
+            TestDb.Query("insert into centrodecustoestoque (nomecentro, ativo) values (@p0, 'True')", nome)
+        Next
+        LoadMain()
+        Dim f = Open(DefaultForm(Of salao.cadastroproduto)())
+        Find(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+        Click(f, "ALTERAÇÃODECENTRODECUSTOSEXCLUSÃODECENTRODECUSTOSToolStripMenuItem")
+        Dim grade = Find(Of DataGridView)(f, "gridgrupo")
+        Dim celula = Function(nome As String, coluna As String) grade.Rows.Cast(Of DataGridViewRow).First(Function(r) nome.Equals(r.Cells("nomecentro").Value)).Cells(grade.Columns.Cast(Of DataGridViewColumn).First(Function(k) k.Name = coluna).Index)
+        ' The Ativo tick toggles the centre and the list is built anew; X deletes it.
+        ClickCell(celula("CUSTO LISTA FICA", "Ativo"), "OnCellClick")
+        Dialogs.AnswerYes(Sub() ClickCell(celula("CUSTO LISTA SAI", "btn"), "OnCellClick"))
+        Assert.Equal("False", TestDb.Query("select ativo from centrodecustoestoque where nomecentro = 'CUSTO LISTA FICA'").Rows(0)(0))
+        Assert.Equal(0, Count("select count(*) from centrodecustoestoque where nomecentro = 'CUSTO LISTA SAI'"))
+        Assert.Equal(1, Dialogs.Texts.Where(Function(m) m.StartsWith("DESEJA MESMO REMOVER O CENTRO DE CUSTO")).Count)
+        Assert.False(Find(Of GroupBox)(f, "GroupBox3").Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub CompanyAndBankAccount_AreRegistered()
         LoadMain()
         Dim f = Open(DefaultForm(Of salao.cadastro_empresaForm)())
