@@ -138,7 +138,7 @@ Partial Public Class cadastrofuncionario
                         MessageBoxDefaultButton.Button2)
 
                     Else
-                        funcionario.A_idproduto = pegaidproduto2()
+                        funcionario.A_idproduto = identificacao
                         funcionario.A_idprofissional = txtid.Text
                         funcionario.A_especialidades = temp
                         ' Each of these lines overwrites A_comissao. Only the last one is kept:

@@ -96,10 +96,8 @@ Partial Public Class cadastroproduto
             ' The payable's data column takes the expiry picker and dtlancamento takes the
             ' purchase date, both as yyyy/MM/dd. The invoice number goes into operadora with an "NF: "
             ' prefix.
-            Dim sqlpag As String = "insert into contaspag (nomeconta,pagamento,valor,data,agencia,conta,banco,cartao,operadora,cheque,chave,centrodecusto,dtlancamento,fornecedor ) values  ('" & MySqlHelper.EscapeString(txtnumproduto.Text) & "', '" & MySqlHelper.EscapeString(cbopag.Text) & "','" & MySqlHelper.EscapeString(Replace(txtvalortotal.Text, "R$", "")) & "','" & Format(datavalidade.Value, "yyyy/MM/dd") & "','','','','','NF: " & MySqlHelper.EscapeString(TextBox6.Text) & "','','','" & MySqlHelper.EscapeString(cbcentrodecusto.Text) & "','" & Format(DateTimePicker1.Value, "yyyy/MM/dd") & "' ,'" & MySqlHelper.EscapeString(cbfornecedor.Text) & "')"
+            Dim sqlpag As String = "insert into contaspag (nomeconta,pagamento,valor,data,agencia,conta,banco,cartao,operadora,cheque,chave,centrodecusto,dtlancamento,fornecedor ) values  ('" & MySqlHelper.EscapeString(txtnumproduto.Text) & "', '" & MySqlHelper.EscapeString(cbopag.Text) & "','" & MySqlHelper.EscapeString(Replace(Replace(txtvalortotal.Text, "R$", ""), ",", ".")) & "','" & Format(datavalidade.Value, "yyyy/MM/dd") & "','','','','','NF: " & MySqlHelper.EscapeString(TextBox6.Text) & "','','','" & MySqlHelper.EscapeString(cbcentrodecusto.Text) & "','" & Format(DateTimePicker1.Value, "yyyy/MM/dd") & "' ,'" & MySqlHelper.EscapeString(cbfornecedor.Text) & "')"
             banco.EXECUTAR_COMANDO(sqlpag)
-
-            Form1.chamaatualizaentradaestoque()
 
             ' Both comparisons are plain text, so "10" against "10,00" counts as a change and
             ' triggers alteracusto.
@@ -115,6 +113,9 @@ Partial Public Class cadastroproduto
                 produto.M_porcentagem = txtmarginlucro.Text
                 produto.alteracusto()
             End If
+
+            ' The reload comes after the new sale price, so the PDV sells at it.
+            Form1.chamaatualizaentradaestoque()
 
             limpaentrada()
 

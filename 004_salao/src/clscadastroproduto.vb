@@ -564,10 +564,10 @@ Public Class clscadastroproduto
                 & "valorcusto        , valortotal        , fornecedor        , centrodecusto        , " _
                 & "obs        , datavalidade        , lote        , qtdpedido        ) values " _
                 & "       ('" & idproduto & "' ,'" & Escapar(Replace(nomeproduto, "'", "")) & "','" & Escapar(local) & "','" _
-                & Escapar(tipo) & "','" & Escapar(valor) & "','" _
+                & Escapar(tipo) & "','" & Escapar(Replace(valor, ",", ".")) & "','" _
                 & Escapar(Format(data, "yyyy-MM-dd")) & "','" & Escapar(notacompra) & "','" _
                 & Escapar(codbarras) & "','" & Escapar(fabricante) & "','" & Escapar(qtdcompra) & "','" _
-                & Escapar(valorcusto) & "','" & Escapar(valortotal) & "','" _
+                & Escapar(Replace(valorcusto, ",", ".")) & "','" & Escapar(Replace(valortotal, ",", ".")) & "','" _
                 & Escapar(fornecedor) & "','" & Escapar(centrodecusto) _
                 & "','" & Escapar(Replace(obs, "'", "")) _
                 & "','" & Escapar(Format(datavalidade, "yyyy-MM-dd")) & "','" _
@@ -712,13 +712,13 @@ Public Class clscadastroproduto
 
     ''' <summary>
     ''' Recomputes the sale price from a new cost. The percentage is read from column 22 of the
-    ''' matching row in Form1.servicosuper, not from M_porcentagem, which is only stored. Example:
+    ''' matching row in Form1.produtosuper, not from M_porcentagem, which is only stored. Example:
     ''' cost "20" with a stored 50 gives a sale price of 30. This method neither reloads a list nor
     ''' shows a message.
     ''' </summary>
     Public Sub alteracusto()
         Dim linha_localizada() As DataRow, percentual, result
-        linha_localizada = Form1.servicosuper.Select("idproduto='" & idproduto & "'")
+        linha_localizada = Form1.produtosuper.Select("idproduto='" & idproduto & "'")
         ' If no row matches, result stays Nothing and valorvenda is written as an empty string.
         If linha_localizada.Length <> 0 Then
             percentual = linha_localizada(0)(22)

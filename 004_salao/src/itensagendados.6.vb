@@ -223,21 +223,21 @@ Partial Public Class itensagendados
         Form1.carregavarprodutoestoque()
     End Sub
     ''' <summary>
-    ''' The new stock is the quantity read for the stock entry minus qtd, e.g. 10 - 3 = 7.
+    ''' The new stock is the product's current stock minus qtd, e.g. 10 - 3 = 7.
     ''' </summary>
     Private Sub baixarestoquepdv(produto As Object, qtd As Object, idproduto As Object)
         Dim estoqueatual As Object
-        estoqueatual = valorestoquepdv(idproduto)
+        estoqueatual = valorestoquepdv(produto)
         qtd = estoqueatual - qtd
-        sqlstring = "update produtos set qtdatu = '" & qtd & "' where idproduto = '" & idproduto & "'"
+        sqlstring = "update produtos set qtdatu = '" & qtd & "' where idproduto = '" & produto & "'"
         executarcomando(sqlstring)
     End Sub
     ''' <summary>
-    ''' With no matching entry row this returns 0, so the stock written becomes minus the quantity
-    ''' sold.
+    ''' With no matching product row this returns 0, so the stock written becomes minus the
+    ''' quantity sold.
     ''' </summary>
     Private Function valorestoquepdv(idproduto As Object) As Integer
-        var = banco.Consulta("select qtdcomprada from entradaprodutosestoque where identradaproduto='" & idproduto & "'")
+        var = banco.Consulta("select qtdatu from produtos where idproduto='" & idproduto & "'")
         Dim qtds As Integer
         If var.Rows.Count = 0 Then
         Else

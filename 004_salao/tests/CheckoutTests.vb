@@ -83,7 +83,8 @@ Public Class CheckoutTests
 
     ''' <summary>
     ''' A PDV sale (the counter professional and client, the cash box open) with 2 of a product of
-    ''' 15.00 in stock typed into the product box and added; returns the sale's form.
+    ''' 15.00 in stock (10 left of an entry of 12) typed into the product box and added; returns
+    ''' the sale's form.
     ''' </summary>
     Private Shared Function VendaPdv(codigo As String, produto As String) As salao.itensagendados
         TestDb.Prepare()
@@ -91,7 +92,7 @@ Public Class CheckoutTests
         TestDb.Query("insert into clientes (nome) select 'Balcao' from dual where not exists (select 1 from clientes where nome = 'Balcao')")
         TestDb.Query("insert into produtos (codigo, nome, preco, valorvenda, qtdatu, sessao, gift, aditivos, pacote) values (@p0, @p1, 15, 15, 10, 'False', 'False', 'False', 'False')", codigo, produto)
         Dim idproduto As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
-        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, @p1, 15, 10)", idproduto, produto)
+        TestDb.Query("insert into entradaprodutosestoque (idproduto, nomedoproduto, valor, qtdcomprada) values (@p0, @p1, 15, 12)", idproduto, produto)
         Login()
         AbreCaixa(1)
         Dim f As New salao.itensagendados()
@@ -216,6 +217,8 @@ Public Class CheckoutTests
         Assert.Equal(idproduto, CInt(itens.Rows(0)("idproduto")))
         Assert.Equal("S", itens.Rows(0)("finalizado"))
         Assert.Equal("PRODUTO", itens.Rows(0)("numos"))
+        ' The product's own stock is lowered: 10 - 2.
+        Assert.Equal(8, CInt(TestDb.Query("select qtdatu from produtos where idproduto = @p0", idproduto).Rows(0)(0)))
         Assert.True(f.IsDisposed)
     End Sub
 

@@ -175,11 +175,12 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
-    Public Sub StockEntry_RaisesTheStock_AndRecordsThePayable()
+    Public Sub StockEntry_RaisesTheStock_RecordsThePayable_AndRepricesTheProduct()
         TestDb.Prepare()
         TestDb.Query("insert into fornecedores (pessoa, razaosocial, nomefantasia) values ('Juridica', 'FORNECEDOR ESTOQUE LTDA', 'FORNECEDOR ESTOQUE')")
         TestDb.Query("insert into centrodecustoestoque (nomecentro) values ('CUSTO ESTOQUE')")
-        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, valorvenda, tipo, ativo) values ('01', 'CREME ESTOQUE', 2, 5, 8, 'Un', 'True')")
+        ' Its code is a bar code, as the register stores it, not one of the services' (<= '03').
+        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, valorvenda, tipo, porcentagem, ativo) values ('7891000', 'CREME ESTOQUE', 2, 5, 8, 'Un', 60, 'True')")
         Dim id = TestDb.Query("select idproduto from produtos where nome = 'CREME ESTOQUE'").Rows(0)(0).ToString
         LoadMain()
         Dim f = Open(DefaultForm(Of salao.cadastroproduto)())
@@ -191,15 +192,21 @@ Public Class ProductsTests
         f.TextBox2_Leave(Nothing, EventArgs.Empty)
         Assert.Equal("CREME ESTOQUE", Find(Of TextBox)(f, "txtnumproduto").Text)
         Find(Of NumericUpDown)(f, "txtqtdcomprada").Value = 3
+        ' A new unit cost, typed with the decimal comma.
+        Find(Of TextBox)(f, "txtvalorunitario").Text = "11,50"
         Find(Of ComboBox)(f, "cbfornecedor").SelectedItem = "FORNECEDOR ESTOQUE"
         Find(Of ComboBox)(f, "cbcentrodecusto").SelectedItem = "CUSTO ESTOQUE"
         Find(Of ComboBox)(f, "cbopag").Text = "PIX"
         Dim contador = Count("select carregavarprodutoestoque from atualiza")
         Click(f, "Button7")
         Assert.Equal("5", TestDb.Query("select qtdatu from produtos where idproduto = @p0", id).Rows(0)(0).ToString)
-        Assert.Equal(1, Count("select count(*) from entradaprodutosestoque where idproduto = @p0 and qtdcomprada = 3 and fornecedor = 'FORNECEDOR ESTOQUE' and data = curdate()", id))
+        Assert.Equal(1, Count("select count(*) from entradaprodutosestoque where idproduto = @p0 and qtdcomprada = 3 and fornecedor = 'FORNECEDOR ESTOQUE' and data = curdate() and valor = 11.50 and valorcusto = 11.50 and valortotal = 34.50", id))
         Assert.Equal(contador + 1, Count("select carregavarprodutoestoque from atualiza"))
-        Assert.Equal(1, Count("select count(*) from contaspag where nomeconta = 'CREME ESTOQUE' and pagamento = 'PIX' and centrodecusto = 'CUSTO ESTOQUE'"))
+        Assert.Equal(1, Count("select count(*) from contaspag where nomeconta = 'CREME ESTOQUE' and pagamento = 'PIX' and centrodecusto = 'CUSTO ESTOQUE' and valor = 34.50"))
+        ' The new cost and the sale price from it and the product's 60 %: 11,50 + 6,90.
+        Assert.Equal(1, Count("select count(*) from produtos where idproduto = @p0 and preco = 11.5 and valorvenda = 18.40", id))
+        ' The PDV's product list is reloaded with that price.
+        Assert.Equal(18.4D, CDec(salao.Form1.estoquenow.Select("idproduto = " & id)(0)("valorvenda")))
         f.Close()
     End Sub
 
