@@ -240,6 +240,9 @@ Partial Public Class marcacao
                         lblgeral.Text = Format(CSng(lblgeral.Text) + CSng(lblsub.Text), "0.00")
 
                         numeroagendamento = mostrar_ultimo_agendamento()
+                        ' Its hours, as long as the service lasts, as the reserve writes them.
+                        horafinal = durapro.Text
+                        gravar_horaagenda(numeroagendamento)
                         numerolog = mostrar_ultimo_idlog()
                         m.M_id = numeroagendamento
                         m.M_idlog = numerolog
@@ -466,6 +469,9 @@ Partial Public Class marcacao
                 lblgeral.Text = Format(CSng(lblgeral.Text) + CSng(lblsub.Text), "0.00")
 
                 numeroagendamento = mostrar_ultimo_agendamento()
+                ' Its hours, as long as the service lasts, as the reserve writes them.
+                horafinal = durapro.Text
+                gravar_horaagenda(numeroagendamento)
                 numerolog = mostrar_ultimo_idlog()
                 m.M_id = numeroagendamento
                 m.M_idlog = numerolog

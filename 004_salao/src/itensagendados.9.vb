@@ -255,6 +255,8 @@ Partial Public Class itensagendados
 
                     comando = "delete from agenda where idagenda=" & qtdcancelado
                     banco.EXECUTAR_COMANDO(comando)
+                    ' Its hours go with it, as the other cancels of a booking take them.
+                    MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(banco.conexao, "delete from horaagenda where idagenda=@id", New MySql.Data.MySqlClient.MySqlParameter("@id", qtdcancelado))
 
                     If sessao = True Then
                         If var.Rows.Count > 0 Then

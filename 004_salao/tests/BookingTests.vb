@@ -140,6 +140,10 @@ Public Class BookingTests
         Dim cli = TestDb.Query("select estado, cidade, bairro from clientes where id=@p0", ids(0)).Rows(0)
         Assert.Equal(New Object() {"RJ", "Cabo Frio", "CENTRO"}, cli.ItemArray)
         Assert.Equal(1, TestDb.Query("select * from itens_pedidos inner join agenda on agenda.idagenda=itens_pedidos.idagenda where agenda.os=@p0", numos).Rows.Count)
+        ' The agenda of one professional reads horaagenda: the booking keeps its hours, once, for the service's 30 minutes.
+        Dim horas = TestDb.Query("select horaagenda.idfuncionario, horaagenda.data1, horaagenda.hora from horaagenda inner join agenda on agenda.idagenda=horaagenda.idagenda where agenda.os=@p0 order by hora", numos).Rows.Cast(Of DataRow)()
+        Assert.Equal({"10:00:00", "10:10:00", "10:20:00", "10:29:00"}, horas.Select(Function(x) x(2).ToString()))
+        Assert.All(horas, Sub(x) Assert.Equal({ids(1), Date.Today.AddDays(1)}, {CInt(x(0)), CDate(x(1))}))
         Click(Ctl(Editor(numos), "Button1"))
         Dim viewer = Find(Of Control)(Opened(Of salao.frmimp)(), "CrystalReportViewer1").Controls.OfType(Of DataGridView)().First()
         Assert.Equal(qr, CType(viewer.DataSource, DataTable).Rows(0)("qrcod"))
@@ -174,6 +178,9 @@ Public Class BookingTests
         Click(Ctl(ed, "btngrava"))
         Assert.Equal("OPER", TestDb.Query("select operadora from ordemservico where numos='OS-C1' and barra='1'").Rows(0)(0))
         Assert.Equal(2L, TestDb.Query("select count(*) from itens_pedidos inner join agenda on agenda.idagenda=itens_pedidos.idagenda where agenda.os='OS-C1'").Rows(0)(0))
+        ' The complement keeps its own hours, as a first booking does.
+        Dim horas = TestDb.Query("select horaagenda.hora from horaagenda inner join agenda on agenda.idagenda=horaagenda.idagenda where agenda.os='OS-C1' order by hora").Rows.Cast(Of DataRow)()
+        Assert.Equal({"11:00:00", "11:10:00", "11:20:00", "11:29:00"}, horas.Select(Function(x) x(0).ToString()))
     End Sub
 
     <Fact>

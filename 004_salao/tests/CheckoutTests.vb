@@ -166,6 +166,21 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub Comanda_CancelarOS_DeletesTheAppointment_AndFreesItsHours()
+        Dim id = Agendamento("Cliente Cancelado", "OS-C9")
+        TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda = @p0", id)
+        Login()
+        Find(Of Button)(Comanda(id), "Button1").PerformClick()
+        Dialogs.Pump(100)
+        Dim c = Padrao(Of salao.cancelamento)()
+        Find(Of TextBox)(c, "txtnome").Text = "admin"
+        Find(Of TextBox)(c, "txtsenha").Text = "admin"
+        Dialogs.AnswerYes(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(c, "picaviso"), {EventArgs.Empty}))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from agenda where idagenda = @p0", id).Rows(0)(0)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", id).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub Comanda_IsRefused_WithTheCashBoxClosed_LessCashThanTheTotal_OrNoPermission()
         Dim id = Agendamento("Cliente Recusado", "OS-C3")
         Login()
