@@ -7,6 +7,7 @@ cd "$(dirname "$0")"
 dotnet build OSAdmin.sln -c Debug -nologo -v q
 bash 004_salao/db/ensure-db.sh salao_test
 export LANG=pt_BR.UTF-8   # the program types and reads numbers and dates the Brazilian way
+export FONTCONFIG_FILE=$PWD/004_salao/fonts.conf   # the fonts the forms are laid out for, as start.sh
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 OUT=$(mktemp -d)
 status=0

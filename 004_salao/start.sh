@@ -17,4 +17,5 @@ mono "$WEB" "${SALAO_WEB_PORT:-8089}" "$RUN/webbackend.log" & WEBPID=$!
 trap 'kill $WEBPID' EXIT
 cd "$RUN"
 export LANG=pt_BR.UTF-8   # the program types and reads numbers and dates the Brazilian way (12,50)
+export FONTCONFIG_FILE=$HERE/fonts.conf   # the fonts the forms are laid out for (Microsoft Sans Serif)
 if [ -n "$DISPLAY" ]; then mono "$EXE" "$@"; else xvfb-run -a mono "$EXE" "$@"; fi

@@ -68,6 +68,9 @@ Public Class agendafeminina
         Panel5.Visible = False
         diasemana = Weekday(datamomento)
         gradefeminina.BackgroundColor = Color.Beige
+        ' Mono draws no text in a cell less than its font's height plus 4 pixels high, where .NET
+        ' clips it: the rows are made that high for the grid's 12 pt bold.
+        gradefeminina.RowTemplate.Height = gradefeminina.DefaultCellStyle.Font.Height + 4
 
         Dim arlist As ArrayList
         arlist = New ArrayList()

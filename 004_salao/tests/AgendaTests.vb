@@ -320,6 +320,15 @@ Public Class AgendaTests
         Dim col = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Prof Cli Coluna").Index
         Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value.ToString = "10:30:00")
         Assert.Contains(numos & "/1", linha.Cells(col).Value.ToString)
+        ' On the screen the hours stand in their cells: the first one shown has more colours than
+        ' its background and lines.
+        Dialogs.Pump(300)
+        Dim r = g.GetCellDisplayRectangle(0, g.FirstDisplayedScrollingRowIndex, False)
+        Using tela As New Bitmap(r.Width, r.Height)
+            Graphics.FromImage(tela).CopyFromScreen(g.PointToScreen(r.Location), Point.Empty, r.Size)
+            Dim cores = (From x In Enumerable.Range(0, r.Width) From y In Enumerable.Range(0, r.Height) Select tela.GetPixel(x, y).ToArgb()).Distinct().Count()
+            Assert.True(cores > 4, cores & " colours")
+        End Using
     End Sub
 
     <Fact>
