@@ -318,10 +318,11 @@ Public Class Clscaixa
         clsbanco.EXECUTAR_COMANDO(sql)
 
     End Sub
-    Sub Incluirreceita()
+    Sub Incluirreceita(Optional ByVal idagenda As String = "")
         ' Unlike Incluir, M_valor goes in unchanged, so a comma decimal reaches the SQL as typed.
-        ' Dtlancamento is always today, and the product and agenda columns are empty.
-        sql = "insert into contas_receber (nomeconta,pagamento,valor,data,agencia,conta,banco,cartao,operadora,cheque,chave,centrodecusto,dtlancamento,idproduto,idpro,idagenda,codproduto,dtrecebimento ) values  ('" & Escapar(M_nomeconta) & "', '" & Escapar(M_pagamento) & "','" & Escapar(M_valor) & "','" & Format(M_data, "yyyy/MM/dd") & "','" & Escapar(M_agencia) & "','" & Escapar(M_conta) & "','" & Escapar(M_banco) & "','" & Escapar(M_cartao) & "','" & Escapar(M_observacao) & "','" & Escapar(M_cheque) & "','" & M_chaveprimaria & "','" & Escapar(M_centrodecusto) & "','" & Format(Date.Now, "yyyy/MM/dd") & "','','','','','" & Format(M_dtrecebimento, "yyyy/MM/dd") & "')"
+        ' Dtlancamento is always today and the product columns are empty; idagenda is the OS of a
+        ' comanda closed as FATURADO, empty for a receivable typed in.
+        sql = "insert into contas_receber (nomeconta,pagamento,valor,data,agencia,conta,banco,cartao,operadora,cheque,chave,centrodecusto,dtlancamento,idproduto,idpro,idagenda,codproduto,dtrecebimento ) values  ('" & Escapar(M_nomeconta) & "', '" & Escapar(M_pagamento) & "','" & Escapar(M_valor) & "','" & Format(M_data, "yyyy/MM/dd") & "','" & Escapar(M_agencia) & "','" & Escapar(M_conta) & "','" & Escapar(M_banco) & "','" & Escapar(M_cartao) & "','" & Escapar(M_observacao) & "','" & Escapar(M_cheque) & "','" & M_chaveprimaria & "','" & Escapar(M_centrodecusto) & "','" & Format(Date.Now, "yyyy/MM/dd") & "','','','" & Escapar(idagenda) & "','','" & Format(M_dtrecebimento, "yyyy/MM/dd") & "')"
         clsbanco.EXECUTAR_COMANDO(sql)
     End Sub
 

@@ -55,7 +55,8 @@ Partial Public Class consultaos
                         'Aguard Enc
                         gradeos.Rows(e.RowIndex).Cells("Checkbox").Style.BackColor = Color.Green
                         gradeos.Rows(e.RowIndex).Cells("Checkbox").Style.SelectionBackColor = Color.Green
-                        gradeos.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = True
+                        ' The tick is already True: Mono raises CellValueChanged for a Value set to
+                        ' what it holds, so writing it again here recursed until the commit failed.
 
                         gradeos.Invalidate()
 
@@ -97,7 +98,8 @@ Partial Public Class consultaos
 
     ''' <summary>
     ''' Commits a checkbox click at once so CellValueChanged fires on the click itself instead of
-    ''' only when the cell loses focus.
+    ''' only when the cell loses focus. Mono raises no dirty state for a check box cell: there the
+    ''' tick is committed when the next click moves the current cell or the grid loses the focus.
     ''' </summary>
     Private Sub gradeos_CurrentCellDirtyStateChanged(sender As Object, e As System.EventArgs) Handles gradeos.CurrentCellDirtyStateChanged
 
@@ -123,6 +125,8 @@ Partial Public Class consultaos
 
         If total > 0 Then
             Panel1.Visible = True
+            ' Above gradeos, as in the designer's order: under Mono the panel shown late maps under it.
+            Panel1.BringToFront()
             Label1.Text = "Você possui " & total & " OS selecionadas para serem enviadas para Faturamento. Deseja continuar?"
             ' The client box is filled from the operator choice before the confirmation panel is
             ' used.

@@ -207,17 +207,19 @@ Partial Public Class consultaos
 
             Dim desct As Decimal
             desct = 0.0
-            ' The group by gives one row per billed order; the filters keep only finished items,
-            ' received orders and this billing while it is still not received.
-            tabl = banco.Consulta("select distinct caixa.subtotal as Valor ,caixa.desconto,itens_pedidos.subtotal from faturamento inner join faturamentoos on faturamento.idfaturamento=faturamentoos.idfaturamento inner join agenda on agenda.idagenda=faturamentoos.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join ordemservico on ordemservico.idagenda=agenda.idagenda inner join clientes on agenda.idcliente=clientes.id inner join caixa on caixa.relacao_agenda=agenda.relacao_caixa where itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='N' and faturamento.idfaturamento='" & i & "' group by faturamentoos.idagenda ")
+            ' The group by gives one row per billed order, two orders of equal values included;
+            ' the filters keep only finished items, received orders and this billing while it is
+            ' still not received.
+            tabl = banco.Consulta("select caixa.subtotal as Valor ,caixa.desconto,itens_pedidos.subtotal from faturamento inner join faturamentoos on faturamento.idfaturamento=faturamentoos.idfaturamento inner join agenda on agenda.idagenda=faturamentoos.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join ordemservico on ordemservico.idagenda=agenda.idagenda inner join clientes on agenda.idcliente=clientes.id inner join caixa on caixa.relacao_agenda=agenda.relacao_caixa where itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='N' and faturamento.idfaturamento='" & i & "' group by faturamentoos.idagenda ")
 
             '//////////   SUBTOTAL DA ORDEM
             Dim subtb06, desctb06
             subtb06 = tabl.Rows(0)(0)
             desctb06 = tabl.Rows(0)(1)
-            ' Discount ratio taken from the first row only and applied to every row. Example:
-            ' subtotal 200 and desconto 20 give 0.1. An empty result makes Rows(0) throw, and a
-            ' subtotal of 0 gives an infinite or NaN ratio.
+            ' Discount ratio of a row's comanda: subtotal 200 and desconto 20 give 0.1. Row 0's
+            ' comes first, so an empty result makes Rows(0) throw, and a subtotal of 0 gives an
+            ' infinite or NaN ratio; each row then takes its own, as a batch's OSs may come from
+            ' comandas with different discounts.
             Dim disco As Double = Convert.ToDouble(tabl.Rows(0)(1)) / Convert.ToDouble(tabl.Rows(0)(0))
 
 
@@ -234,6 +236,7 @@ Partial Public Class consultaos
 
                     ' Example with ratio 0.1: an item subtotal of 50 gives calculo 5 and adds 45
                     ' to desct, so the total is each item less its share of the discount.
+                    disco = Convert.ToDouble(tabl.Rows(j)(1)) / Convert.ToDouble(tabl.Rows(j)(0))
                     calculo = Convert.ToDouble(tabl.Rows(j)(2)) * disco
                     ''desconto do tb06
                     desc06 = Convert.ToDouble(tabl.Rows(j)(2)) - calculo

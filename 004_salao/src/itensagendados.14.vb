@@ -590,6 +590,20 @@ Partial Public Class itensagendados
                              New MySqlParameter("@band", f(1)), New MySqlParameter("@valor", Math.Round(CDec(f(2)) / n, 2)), New MySqlParameter("@compra", datacaixa), New MySqlParameter("@n", n.ToString)})
                 Next
             End If
+            ' Billed to the OS's operator: its receivable, due on the closing date, under the
+            ' operator's revenue centre, for CONTAS A RECEBER and the batches made from it.
+            If f(0) = "FATURADO" Then
+                For Each op As DataRow In Consulta("select agenda.operadora, operadora.centrodereceita from agenda left join operadora on operadora.nome = agenda.operadora where agenda.idagenda = @ida", New MySqlParameter("@ida", idagendamento)).Rows
+                    Dim receita As New Clscaixa
+                    receita.M_nomeconta = op(0).ToString
+                    receita.M_pagamento = f(0)
+                    receita.M_valor = Replace(f(2), ",", ".")
+                    receita.M_centrodecusto = op(1).ToString
+                    receita.M_data = datacaixa
+                    receita.M_dtrecebimento = datacaixa
+                    receita.Incluirreceita(idagendamento)
+                Next
+            End If
         Next
         atualiza_agenda()
         If from = "pdv" Then gravar_itens_pdv()

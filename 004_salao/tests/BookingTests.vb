@@ -599,4 +599,50 @@ Public Class BookingTests
         Assert.Equal("", TestDb.Query("select anexo from ordemservico where numos='OS-A1'").Rows(0)(0))
         Assert.Equal("Anexar Arquivo", Ctl(ed, "Button12").Text)
     End Sub
+
+    <Fact>
+    Public Sub Consultaos_Lote_BillsEveryTickedOS_EachLessItsOwnDiscount()
+        Login()
+        Dim ids = {OS("Cliente Lote A", "OS-L1"), OS("Cliente Lote B", "OS-L2"), OS("Cliente Lote C", "OS-L3")}
+        ' Closed in the comanda as OS() leaves them: two at 80.00, the third with 8.00 off.
+        For Each id In ids
+            TestDb.Query("insert into caixa (idagendamento, subtotal, desconto, precototal, datacaixa, tp, valor, relacao_agenda) values (@p0, 80, @p1, 80 - @p1, curdate(), 'FATURADO', 80 - @p1, @p0)", id, If(id = ids(2), 8, 0))
+        Next
+        TestDb.Query("insert into centrodecustoestoque (nomecentro) values ('CENTRO LOTE')")
+        Opened(Of salao.Form1)().carregacentrodecusto()
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Ctl(f, "rbnaorecebidas").Checked = True
+        Ctl(f, "TextBox1").Text = "OS-L"
+        Click(Ctl(f, "Button3"))
+        ' Each tick a click on its check box through the grid's own mouse handling; Enviar takes the
+        ' focus from the grid, as its click does.
+        Dim g As DataGridView = Ctl(f, "gradeos")
+        For r = 0 To 2
+            Dim c = g.GetCellDisplayRectangle(46, r, False)
+            Dim m As New MouseEventArgs(MouseButtons.Left, 1, c.X + c.Width \ 2, c.Y + c.Height \ 2, 0)
+            For Each evento In {"OnMouseDown", "OnMouseClick", "OnMouseUp"}
+                GetType(DataGridView).GetMethod(evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {m})
+            Next
+        Next
+        Ctl(f, "Button4").Focus()
+        Click(Ctl(f, "Button4"))
+        Assert.StartsWith("Você possui 3 OS", CStr(Ctl(f, "Label1").Text))
+        ' The panel is shown in front of the grid: its white is on screen where both lie.
+        Dim painel As Control = Ctl(f, "Panel1")
+        Using tela As New Bitmap(1, 1), gr = Graphics.FromImage(tela)
+            gr.CopyFromScreen(painel.PointToScreen(New Point(8, 40)), Point.Empty, New Size(1, 1))
+            Assert.Equal(Color.White.ToArgb(), tela.GetPixel(0, 0).ToArgb())
+        End Using
+
+        Click(Ctl(f, "PictureBox1"))
+        Ctl(f, "txtnota").Text = "9101"
+        Ctl(f, "txtlote").Text = "91"
+        Ctl(f, "combocentro").Text = "CENTRO LOTE"
+        Ctl(f, "cbclientes").Text = "OPER"
+        Click(Ctl(f, "btfaturar"))
+        Dim fat = TestDb.Query("select idfaturamento, valor from faturamento where numlote = '91'")
+        Assert.Equal(3L, CLng(TestDb.Query("select count(*) from faturamentoos where idfaturamento = @p0", fat.Rows(0)(0)).Rows(0)(0)))
+        Assert.Equal(232D, CDec(fat.Rows(0)("valor")))
+        Assert.All(ids, Sub(id) Assert.Equal("True", TestDb.Query("select recebido from ordemservico where idagenda = @p0", id).Rows(0)(0)))
+    End Sub
 End Class

@@ -166,6 +166,29 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub Comanda_Faturado_LeavesTheReceivableOfTheOS_ForItsOperator()
+        Dim id = Agendamento("Cliente Faturado", "OS-C9")
+        TestDb.Query("insert into operadora (nome, centrodereceita) values ('CONVENIO C9', 'RECEITA C9')")
+        TestDb.Query("update agenda set operadora = 'CONVENIO C9' where idagenda = @p0", id)
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of CheckBox)(f, "faturado").Checked = True
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+
+        Assert.Equal("FATURADO", TestDb.Query("select tp from caixa where idagendamento = @p0", id).Rows(0)(0))
+        ' What CONTAS A RECEBER, its batches and the OS cancel read: the OS's agenda, the operator
+        ' billed and its revenue centre, the value, due on the closing date.
+        Dim r = TestDb.Query("select nomeconta, pagamento, centrodecusto, valor, dtlancamento, dtrecebimento from contas_receber where idagenda = @p0", id)
+        Assert.Equal(1, r.Rows.Count)
+        Assert.Equal(New Object() {"CONVENIO C9", "FATURADO", "RECEITA C9"}, r.Rows(0).ItemArray.Take(3))
+        Assert.Equal(80D, CDec(r.Rows(0)("valor")))
+        Assert.Equal(Date.Today, CDate(r.Rows(0)("dtlancamento")))
+        Assert.Equal(Date.Today, CDate(r.Rows(0)("dtrecebimento")))
+    End Sub
+
+    <Fact>
     Public Sub Comanda_IsRefused_WithTheCashBoxClosed_LessCashThanTheTotal_OrNoPermission()
         Dim id = Agendamento("Cliente Recusado", "OS-C3")
         Login()
