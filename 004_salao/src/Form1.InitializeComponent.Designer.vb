@@ -1723,6 +1723,7 @@ Partial Class Form1
         '
         Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(887, 530)
+        Me.Label1.AutoSize = True
         Me.Label1.Size = New System.Drawing.Size(200, 20)
         Me.Label1.Text = "data"
         Me.Label1.Name = "Label1"
