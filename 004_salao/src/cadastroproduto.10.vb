@@ -86,7 +86,7 @@ Partial Public Class cadastroproduto
 
             ' qtdatu is written from the same expression as M_qtdpedido, so the product row and
             ' the entry record carry the same stock figure.
-            sql = " update produtos set porcentagem    = '" & MySqlHelper.EscapeString(txtmarginlucro.Text) & "'  " &
+            sql = " update produtos set porcentagem    = '" & MySqlHelper.EscapeString(Replace(txtmarginlucro.Text, ",", ".")) & "'  " &
                   ", qtdatu       = '" & MySqlHelper.EscapeString(CStr(estoque + txtqtdcomprada.Text)) & "' " &
                  " where idproduto   = '" & MySqlHelper.EscapeString(TextBox2.Text) & "'"
             banco.EXECUTAR_COMANDO(sql)
@@ -111,11 +111,15 @@ Partial Public Class cadastroproduto
                 produto.M_idproduto = TextBox2.Text
                 produto.M_valor = txtvalorunitario.Text
                 produto.M_porcentagem = txtmarginlucro.Text
+                ' alteracusto reads the margin just written from produtosuper.
+                Form1.carregacadproduto()
                 produto.alteracusto()
             End If
 
-            ' The reload comes after the new sale price, so the PDV sells at it.
+            ' The reloads come after the new cost and sale price, so the PDV sells at them and the
+            ' next entry and the product register show them.
             Form1.chamaatualizaentradaestoque()
+            Form1.atucadproduto()
 
             limpaentrada()
 
@@ -252,12 +256,12 @@ Partial Public Class cadastroproduto
         estoque = qtdproduto.Rows(0).Item(0).ToString
     End Sub
     ''' <summary>
-    ''' Sums every recorded purchase of the product. SUM returns NULL when there are no entries,
-    ''' which is shown as 0.
+    ''' Shows the product's current stock, qtdatu, as estoque_atual reads it and the entry's edit
+    ''' panel shows it. A NULL qtdatu is shown as 0.
     ''' </summary>
     Private Sub levantaestoque()
         var2.Clear()
-        var2 = banco.Consulta("select SUM(qtdcomprada) from entradaprodutosestoque where idproduto='" & MySqlHelper.EscapeString(TextBox2.Text) & "'")
+        var2 = banco.Consulta("select qtdatu from produtos where idproduto='" & MySqlHelper.EscapeString(TextBox2.Text) & "'")
         Dim y = var2.Rows(0).Item(0)
         If IsDBNull(y) Then
 

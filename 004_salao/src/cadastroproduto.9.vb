@@ -55,7 +55,7 @@ Partial Public Class cadastroproduto
             produto.M_estideal = txtestideal.Text
             produto.M_qtdatu = txtestinicial.Text
             produto.M_preco = Replace(txtvalorcusto.Text, ",", ".") ' uso para começar o produto no estoque inicial
-            produto.M_porcentagem = txtporcentagem.Text
+            produto.M_porcentagem = Replace(txtporcentagem.Text, ",", ".")
             produto.M_valorvenda = Replace(txtvalorvenda.Text, ",", ".")
             produto.M_ncm = txtncm.Text
             produto.M_descricao = txtobs.Text
@@ -91,6 +91,7 @@ Partial Public Class cadastroproduto
                 produto.M_qtdcompra = txtestinicial.Text
                 produto.M_qtdpedido = txtestinicial.Text
                 produto.M_valorcusto = Replace(txtvalorcusto.Text, ",", ".")
+                produto.M_valor = produto.M_valorcusto
                 ' Total cost = opening quantity × unit cost. For example, 4 units at 2,5 give 10.
                 ' Replace then turns any decimal comma in the result into a dot before it is
                 ' stored.
@@ -161,7 +162,7 @@ Partial Public Class cadastroproduto
             produto.M_qtdmin = txtestmin.Text
             produto.M_estideal = txtestideal.Text
             produto.M_preco = Replace(txtvalorcusto.Text, ",", ".") ' uso para começar o produto no estoque inicial
-            produto.M_porcentagem = txtporcentagem.Text
+            produto.M_porcentagem = Replace(txtporcentagem.Text, ",", ".")
             produto.M_valorvenda = Replace(txtvalorvenda.Text, ",", ".")
             produto.M_ncm = txtncm.Text
             produto.M_descricao = txtobs.Text

@@ -726,10 +726,11 @@ Public Class clscadastroproduto
             ' multiplying.
             result = valorcusto + ((valorcusto * percentual) / 100)
         End If
-        ' The cost also goes into preco. Commas become dots, so "20,5" is stored as "20.5".
+        ' The cost also goes into preco. Commas become dots, so "20,5" is stored as "20.5", and so
+        ' does the margin.
         sql = " update produtos set preco        = '" & Escapar(Replace(valorcusto, ",", ".")) & "' " _
           & " , valorvenda            = '" & Escapar(Replace(result, ",", ".")) & "' " _
-          & " , porcentagem            = '" & Escapar(porcentagem) & "' " _
+          & " , porcentagem            = '" & Escapar(Replace(porcentagem, ",", ".")) & "' " _
           & " where idproduto   = '" & idproduto & "'"
         banco.EXECUTAR_COMANDO(sql)
 

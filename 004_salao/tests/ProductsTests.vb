@@ -101,18 +101,22 @@ Public Class ProductsTests
         Find(Of ComboBox)(f, "cbtipo").Text = "Un - unidade"
         Find(Of TextBox)(f, "txtestinicial").Text = "4"
         Find(Of TextBox)(f, "txtvalorcusto").Text = "3"
+        Find(Of TextBox)(f, "txtporcentagem").Text = "50,5"
         Find(Of TextBox)(f, "txtvalorvenda").Text = "9"
         Dim contadores = TestDb.Query("select cadproduto, carregavarprodutoestoque from atualiza").Rows(0)
         Click(f, "Button6")
         Assert.Contains("PRODUTO INSERIDO COM SUCESSO", Dialogs.Texts)
-        Dim p = TestDb.Query("select idproduto, nomedogrupo, qtdatu, ativo from produtos where nome = @p0", "SHAMPOO PRODUTOS")
+        Dim p = TestDb.Query("select idproduto, nomedogrupo, qtdatu, ativo, porcentagem from produtos where nome = @p0", "SHAMPOO PRODUTOS")
         Assert.Equal(1, p.Rows.Count)
         Assert.Equal("CABELO", p.Rows(0)(1).ToString)
         Assert.Equal("True", p.Rows(0)(3).ToString)
-        Dim entrada = TestDb.Query("select qtdcomprada, valortotal from entradaprodutosestoque where idproduto = @p0 and data = curdate()", p.Rows(0)(0))
+        Assert.Equal(50.5D, CDec(p.Rows(0)(4)))
+        Dim entrada = TestDb.Query("select qtdcomprada, valortotal, valor from entradaprodutosestoque where idproduto = @p0 and data = curdate()", p.Rows(0)(0))
         Assert.Equal(1, entrada.Rows.Count)
         Assert.Equal(4D, CDec(entrada.Rows(0)(0)))
         Assert.Equal(12D, CDec(entrada.Rows(0)(1)))
+        ' Its unit value, as a stock entry of the entry screen has, for the report of stock entries.
+        Assert.Equal(3D, CDec(entrada.Rows(0)(2)))
         ' Both counters the other stations compare are raised, and the product list offers it at once.
         Dim agora = TestDb.Query("select cadproduto, carregavarprodutoestoque from atualiza").Rows(0)
         Assert.Equal(CInt(contadores(0)) + 1, CInt(agora(0)))
@@ -125,7 +129,7 @@ Public Class ProductsTests
     <Fact>
     Public Sub Product_IsEditedFromTheProductList()
         TestDb.Prepare()
-        TestDb.Query("insert into produtos (codigo, nome, nomedogrupo, tipo, qtdatu, preco, valorvenda, ativo) values ('01', 'GEL EDITAR', 'CABELO', 'Un - unidade', 2, 3, 6, 'True')")
+        TestDb.Query("insert into produtos (codigo, nome, nomedogrupo, tipo, qtdatu, preco, porcentagem, valorvenda, ativo) values ('01', 'GEL EDITAR', 'CABELO', 'Un - unidade', 2, 3, 50.5, 6, 'True')")
         Dim id = TestDb.Query("select idproduto from produtos where nome = 'GEL EDITAR'").Rows(0)(0).ToString
         LoadMain()
         Dim f = Open(DefaultForm(Of salao.cadastroproduto)())
@@ -142,10 +146,12 @@ Public Class ProductsTests
         Find(Of TextBox)(f, "txtnomprod").Text = "GEL EDITADO"
         Find(Of TextBox)(f, "txtvalorvenda").Text = "7"
         Click(f, "Button6")
-        Dim t = TestDb.Query("select nome, valorvenda, nomedogrupo from produtos where idproduto = @p0", id)
+        Dim t = TestDb.Query("select nome, valorvenda, nomedogrupo, porcentagem from produtos where idproduto = @p0", id)
         Assert.Equal("GEL EDITADO", t.Rows(0)(0).ToString)
         Assert.Equal(7D, CDec(t.Rows(0)(1)))
         Assert.Equal("CABELO", t.Rows(0)(2).ToString)
+        ' The margin shown as "50,50" keeps its decimals.
+        Assert.Equal(50.5D, CDec(t.Rows(0)(3)))
         Click(f, "ALTERAÇÃODEPRODUTOSToolStripMenuItem")
         Assert.Contains("GEL EDITADO", Nomes(grade))
         f.Close()
@@ -180,7 +186,7 @@ Public Class ProductsTests
         TestDb.Query("insert into fornecedores (pessoa, razaosocial, nomefantasia) values ('Juridica', 'FORNECEDOR ESTOQUE LTDA', 'FORNECEDOR ESTOQUE')")
         TestDb.Query("insert into centrodecustoestoque (nomecentro) values ('CUSTO ESTOQUE')")
         ' Its code is a bar code, as the register stores it, not one of the services' (<= '03').
-        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, valorvenda, tipo, porcentagem, ativo) values ('7891000', 'CREME ESTOQUE', 2, 5, 8, 'Un', 60, 'True')")
+        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, valorvenda, tipo, porcentagem, ativo) values ('7891000', 'CREME ESTOQUE', 2, 5, 8, 'Un', 50.5, 'True')")
         Dim id = TestDb.Query("select idproduto from produtos where nome = 'CREME ESTOQUE'").Rows(0)(0).ToString
         LoadMain()
         Dim f = Open(DefaultForm(Of salao.cadastroproduto)())
@@ -203,10 +209,27 @@ Public Class ProductsTests
         Assert.Equal(1, Count("select count(*) from entradaprodutosestoque where idproduto = @p0 and qtdcomprada = 3 and fornecedor = 'FORNECEDOR ESTOQUE' and data = curdate() and valor = 11.50 and valorcusto = 11.50 and valortotal = 34.50", id))
         Assert.Equal(contador + 1, Count("select carregavarprodutoestoque from atualiza"))
         Assert.Equal(1, Count("select count(*) from contaspag where nomeconta = 'CREME ESTOQUE' and pagamento = 'PIX' and centrodecusto = 'CUSTO ESTOQUE' and valor = 34.50"))
-        ' The new cost and the sale price from it and the product's 60 %: 11,50 + 6,90.
-        Assert.Equal(1, Count("select count(*) from produtos where idproduto = @p0 and preco = 11.5 and valorvenda = 18.40", id))
+        ' The new cost and the sale price from it and the product's 50,50 %, kept with its decimals:
+        ' 11,50 + 5,8075.
+        Assert.Equal(1, Count("select count(*) from produtos where idproduto = @p0 and preco = 11.5 and valorvenda = 17.31 and porcentagem = 50.5", id))
         ' The PDV's product list is reloaded with that price.
-        Assert.Equal(18.4D, CDec(salao.Form1.estoquenow.Select("idproduto = " & id)(0)("valorvenda")))
+        Assert.Equal(17.31D, CDec(salao.Form1.estoquenow.Select("idproduto = " & id)(0)("valorvenda")))
+
+        ' The next entry of the same screen shows the new cost, and one at a new cost and margin
+        ' prices the product from both: 20 + 60,5 %.
+        Find(Of TextBox)(f, "TextBox2").Text = id
+        f.TextBox2_Leave(Nothing, EventArgs.Empty)
+        Assert.Equal(11.5D, CDec(Find(Of TextBox)(f, "txtvalorunitario").Text))
+        ' Its current stock, 2 + 3, not the 3 its entries bought.
+        Assert.Equal("5", Find(Of TextBox)(f, "TextBox9").Text)
+        Find(Of NumericUpDown)(f, "txtqtdcomprada").Value = 1
+        Find(Of TextBox)(f, "txtvalorunitario").Text = "20"
+        Find(Of TextBox)(f, "txtmarginlucro").Text = "60,5"
+        Find(Of ComboBox)(f, "cbfornecedor").SelectedItem = "FORNECEDOR ESTOQUE"
+        Find(Of ComboBox)(f, "cbcentrodecusto").SelectedItem = "CUSTO ESTOQUE"
+        Click(f, "Button7")
+        Assert.Equal(1, Count("select count(*) from produtos where idproduto = @p0 and qtdatu = 6 and preco = 20 and valorvenda = 32.10 and porcentagem = 60.5", id))
+        Assert.Equal(32.1D, CDec(salao.Form1.estoquenow.Select("idproduto = " & id)(0)("valorvenda")))
         f.Close()
     End Sub
 
