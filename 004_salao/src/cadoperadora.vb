@@ -88,7 +88,7 @@ Public Class cadoperadora
                     linhas = Form1.operadoras.Select("nome='" & cboperadora.Text.ToUpper.Replace("'", "''") & "'")
 
                     If linhas.Length = 0 Then
-                        sql = "insert into operadora (nome,vcprimeiro,vcsegundo) values ('" & textosql(cboperadora.Text.ToUpper) & "','" & numero1.Value & "','" & numero2.Value & "')"
+                        sql = "insert into operadora (nome,vcprimeiro,vcsegundo,centrodereceita) values ('" & textosql(cboperadora.Text.ToUpper) & "','" & numero1.Value & "','" & numero2.Value & "','" & textosql(cbcentrodereceita.Text) & "')"
                         Me.banco.EXECUTAR_COMANDO(sql)
                         MessageBox.Show("OPERADORA CADASTRADO COM SUCESSO", "Aviso", MessageBoxButtons.OK)
                         Form1.carregaoperadora()

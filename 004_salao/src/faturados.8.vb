@@ -90,7 +90,7 @@ Partial Public Class faturados
                                         & " inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda" _
                                         & " inner join clientes on clientes.id=agenda.idcliente" _
                                         & " inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
-                                        & " where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.centrodecusto='" & MySqlHelper.EscapeString(combocentro.Text) & "' and itens_pedidos.finalizado='S'  and ordemservico.recebido='True' and  faturamento.recebido='N' and faturamento.faturec='R' group by agenda.os order by numlote")
+                                        & " where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.centrodecusto='" & MySqlHelper.EscapeString(combocentro.Text) & "' and itens_pedidos.finalizado='S'  and ordemservico.recebido='True' and  faturamento.recebido='S' and faturamento.faturec='R' group by agenda.os order by numlote")
             Else
 
                 varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Previsto, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita , valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote,faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo,faturamento.obs,faturamento.faturec,faturamento.idcontas,faturamento.corlote" _
@@ -98,7 +98,7 @@ Partial Public Class faturados
                                         & " inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda" _
                                         & " inner join clientes on clientes.id=agenda.idcliente" _
                                         & " inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
-                                        & " and datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.cliente='" & MySqlHelper.EscapeString(cboperadoras.Text) & "' and faturamento.centrodecusto='" & MySqlHelper.EscapeString(combocentro.Text) & "' and faturamento.faturec='R' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='N' group by agenda.os order by numlote")
+                                        & " and datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.cliente='" & MySqlHelper.EscapeString(cboperadoras.Text) & "' and faturamento.centrodecusto='" & MySqlHelper.EscapeString(combocentro.Text) & "' and faturamento.faturec='R' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='S' group by agenda.os order by numlote")
             End If
 
             var = varfatu

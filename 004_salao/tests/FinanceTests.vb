@@ -286,7 +286,7 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
-    Public Sub Billing_MakesABatchOfTheForecast_AndOpenBatchesListIt()
+    Public Sub Billing_MakesABatchOfTheForecast_OpenBatchesListIt_AndOnceReceivedItIsListedReceived()
         TestDb.Query("insert into operadora (nome) values ('OPERADORA LOTE FIN')")
         Inicia()
         Dim ag = Atendimento("PROFISSIONAL LOTE FIN", "OPERADORA LOTE FIN")
@@ -318,6 +318,22 @@ Public Class FinanceTests
         Assert.Equal(50D, CDec(lotes.Rows(linha).Cells("Valor").Value))
         Dispara(l, "gradelote_CellClick", New DataGridViewCellEventArgs(lotes.Columns("visualizar").Index, linha))
         Assert.Equal(1, Find(Of DataGridView)(l, "gradedetalhes").Rows.Count)
+
+        ' RECEBER of the billed batch: FATURADOS REC. then lists it, by date and by its number.
+        ' r1, the forecast mode the batch was made in, lies outside r2's panel.
+        Find(Of RadioButton)(f, "r1").Checked = False
+        Find(Of RadioButton)(f, "r2").Checked = True
+        Dispara(f, "Button1_Click")
+        grade.Rows(0).Cells("Checkbox").Value = True
+        Find(Of Button)(f, "btacao").PerformClick()
+        Clica(Find(Of PictureBox)(f, "PictureBox3"))
+        Assert.Equal("S", TestDb.Query("select recebido from faturamento where idagenda = @p0", ag).Rows(0)(0))
+        Find(Of RadioButton)(f, "r3").Checked = True
+        Dispara(f, "Button1_Click")
+        Assert.Equal(1, grade.Rows.Count)
+        Find(Of TextBox)(f, "nunlote").Text = "904"
+        Dispara(f, "Button4_Click")
+        Assert.Equal(1, grade.Rows.Count)
     End Sub
 
     <Fact>

@@ -389,9 +389,10 @@ Public Class ProductsTests
         Assert.Equal(0, Count("select count(*) from operadora where nome = @p0", "OPERADORA PRODUTOS"))
         Find(Of ComboBox)(f, "cbcentrodereceita").Text = "RECEITA PRODUTOS"
         Click(f, "btnajugrava")
-        Dim t = TestDb.Query("select vcprimeiro from operadora where nome = @p0", "OPERADORA PRODUTOS")
+        Dim t = TestDb.Query("select vcprimeiro, centrodereceita from operadora where nome = @p0", "OPERADORA PRODUTOS")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal("10", t.Rows(0)(0).ToString)
+        Assert.Equal("RECEITA PRODUTOS", t.Rows(0)(1).ToString)
         f.Close()
     End Sub
 
