@@ -810,6 +810,7 @@ Public Class agendafeminina
         var4 = banco.Consulta(sql)
         If var4.Rows.Count <> 0 Then
             vari = var4.Rows(0)(1)
+            remarcahorario.origem = "agendafeminina"
             remarcahorario.carregaagendamento(vari, vari)
             remarcahorario.Show()
 

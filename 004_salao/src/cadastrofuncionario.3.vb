@@ -519,6 +519,14 @@ Partial Public Class cadastrofuncionario
 
                         Me.gravar_dados()
                         Form1.carregavarprofissional()
+                        ' The agenda of one professional pairs these tables with the professionals by position.
+                        Form1.carregasegundafeira()
+                        Form1.carregatercafeira()
+                        Form1.carregaquartafeira()
+                        Form1.carregaquintafeira()
+                        Form1.carregasextafeira()
+                        Form1.carregasabado()
+                        Form1.carregadomingo()
                     End If
                 End If
             End If

@@ -429,6 +429,8 @@ Partial Public Class itensagendados
                 RadioButton6.Checked = False
                 RadioButton7.Checked = False
                 escolha.Visible = True
+                ' Above dgdgrade2, as in the designer's order: under Mono the group shown late maps under it.
+                escolha.BringToFront()
             End If
 
         End If

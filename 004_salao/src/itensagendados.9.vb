@@ -32,6 +32,8 @@ Partial Public Class itensagendados
 
             sql = "delete from agenda where idagenda = '" & dgdgrade2.CurrentRow.Cells(0).Value & "'"
             banco.EXECUTAR_COMANDO(sql)
+            ' Its hours go with it, as CANCELAR OS takes them.
+            MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(banco.conexao, "delete from horaagenda where idagenda=@id", New MySql.Data.MySqlClient.MySqlParameter("@id", dgdgrade2.CurrentRow.Cells(0).Value))
 
             If cancelaos = True Then
                 sql2 = "delete  from ordemservico where idagenda = '" & dgdgrade2.CurrentRow.Cells(0).Value & "'"

@@ -2,6 +2,8 @@ Imports MySql.Data.MySqlClient
 
 Public Class remarcahorario
     Public recebe
+    ' The screen that opened it, set before carregaagendamento: "agendafeminina" or none (the agenda).
+    Public origem As String
     Dim datainvertida
     Dim status As Boolean
 
@@ -156,10 +158,12 @@ Public Class remarcahorario
 
     Private Sub levantaitens(ByVal pedido)
         Dim data As Date
-        data = DateTime.Now.Date
+        ' The booking is looked up on the date of the screen that opened it, then origem is let go.
+        data = If(origem = "agendafeminina", agendafeminina.verificadata.Value, agenda.verificadata.Value)
+        origem = ""
         sqlstring = "select agenda.idagenda as Agenda, agenda.data1 as Data, profissional.nome as Profissional, agenda.hora as Hora, itens_pedidos.idproduto as Produto," & _
                                  "produtos.nome as Servico,itens_pedidos.tipo as TS,itens_pedidos.preco as Preco,itens_pedidos.quantidade as Quantidade,itens_pedidos.subtotal as SubTotal,agenda.horaini " & _
-                                  " from profissional,clientes,itens_pedidos,agenda,produtos where clientes.id = '" & txtid.Text & "' and agenda.data1 = '" & Format(agenda.verificadata.Value, "yyyyMMdd") & "'" & _
+                                  " from profissional,clientes,itens_pedidos,agenda,produtos where clientes.id = '" & txtid.Text & "' and agenda.data1 = '" & Format(data, "yyyyMMdd") & "'" & _
                                   "and itens_pedidos.finalizado <> 'S' " & _
                                   " and agenda.idcliente = clientes.id and agenda.idagenda = itens_pedidos.idagenda and itens_pedidos.idproduto = produtos.idproduto and agenda.idagenda = " & _
                                   "'" & txtagendamento.Text & "'" & _

@@ -246,10 +246,13 @@ Public Class AgendaTests
     <Fact>
     Public Sub Remarcar_PelaAgendaDoProfissional()
         Dim main = Login()
-        Dim id = Agendamento("Cli Remarca Prof")
+        ' A booking of tomorrow, found on the date the agenda of one professional shows (the day's agenda shows today).
+        Dim id = Agendamento("Cli Remarca Prof", 1)
         TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda=@p0", id)
         Recarrega(main)
         Dim f = Abre(Of salao.agendafeminina)("AGENDAPORPROFISSIONALToolStripMenuItem")
+        Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(1)
+        Click(Find(Of Button)(f, "Button2"))
         Dim g = Find(Of DataGridView)(f, "gradefeminina")
         Dim col = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Prof Cli Remarca Prof").Index
         Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value.ToString = "10:30:00").Index

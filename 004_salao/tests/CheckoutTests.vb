@@ -182,6 +182,37 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub Comanda_RemovingItsOnlyService_DeletesTheAppointment_AndFreesItsHours()
+        Dim id = Agendamento("Cliente Sem Servico", "OS-C11")
+        TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda = @p0", id)
+        ' A product sold in the comanda beside the service, so the comanda offers to remove the service.
+        TestDb.Query("insert into produtos (codigo, nome, preco, qtdatu, sessao, gift, aditivos, pacote) values ('01', 'Shampoo Caixa', 20, 5, 'False', 'False', 'False', 'False')")
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 20, 1, 'P', 20, 'N', 0, 0, 'N' from produtos", id)
+        Login()
+        Dim f = Comanda(id)
+        Dim g = Find(Of DataGridView)(f, "dgdgrade2")
+        Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(5).Value.ToString = "Corte Caixa").Index
+        g.CurrentCell = g(1, linha)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, linha)})
+        Dialogs.Pump(100)
+        ' The choice is shown in front of the grid: its colour is on screen where both lie.
+        Dim escolha = Find(Of Control)(f, "escolha")
+        Using tela As New Bitmap(1, 1), gr = Graphics.FromImage(tela)
+            gr.CopyFromScreen(escolha.PointToScreen(New Point(10, 100)), Point.Empty, New Size(1, 1))
+            Assert.Equal(escolha.BackColor.ToArgb(), tela.GetPixel(0, 0).ToArgb())
+        End Using
+        Dialogs.AnswerYes(Sub() Find(Of RadioButton)(f, "RadioButton6").Checked = True)
+        Dim c = Padrao(Of salao.cancelamento)()
+        Find(Of TextBox)(c, "txtnome").Text = "admin"
+        Find(Of TextBox)(c, "txtsenha").Text = "admin"
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(c, "picaviso"), {EventArgs.Empty})
+        Dialogs.Pump(200)
+        Assert.Contains("EXISTE SOMENTE UM SERVIÇO", String.Join("|", Dialogs.Texts))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from agenda where idagenda = @p0", id).Rows(0)(0)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", id).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub Comanda_Faturado_LeavesTheReceivableOfTheOS_ForItsOperator()
         Dim id = Agendamento("Cliente Faturado", "OS-C10")
         TestDb.Query("insert into operadora (nome, centrodereceita) values ('CONVENIO C9', 'RECEITA C9')")
