@@ -175,6 +175,9 @@ Public Class Frmpro
     Public Sub FrmConCli_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim dt As DataTable
+        ' Mono draws no text in a cell less than its font's height plus 4 pixels high, 5 with the
+        ' grid's raised cell borders, where .NET clips it: the rows are made that high for its 11.25 pt.
+        DgdGrade.RowTemplate.Height = DgdGrade.DefaultCellStyle.Font.Height + 5
 
         ' Only the "cadfunc" caller gets the vacation toggle and its picture.
         If orientacao = "cadfunc" Then

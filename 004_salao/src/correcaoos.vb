@@ -14,6 +14,10 @@ Public Class correcaoos
     Private Sub correcaoos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Panel1.Visible = False
+        ' Mono draws no text in a cell less than its line's height plus 4 pixels high, where .NET
+        ' clips it: the rows are made that high for the grid's 14.25 pt, whose line Mono measures
+        ' one pixel above the font's height.
+        grade.RowTemplate.Height = TextRenderer.MeasureText("0", grade.DefaultCellStyle.Font).Height + 4
         ' Picks agenda rows that have unfinished items but no ordemservico row. The group by keeps
         ' one row per idagenda.
         tab = banco.Consulta("select  agenda.idagenda,agenda.os as OS,agenda.nome as Cliente from agenda inner join ordemservico  ON agenda.idagenda <> ordemservico.idagenda inner join itens_pedidos on agenda.idagenda = itens_pedidos.idagenda and agenda.idagenda not in (select idagenda from ordemservico) where itens_pedidos.finalizado='N' group by agenda.idagenda order by agenda.idagenda asc")

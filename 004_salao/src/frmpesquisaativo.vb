@@ -2,6 +2,10 @@ Public Class frmpesquisaativo
     Dim banco As New Clsbanco
     Private Sub frmpesquisaativo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TxtCampo.Text = ""
+        ' Mono draws no text in a cell less than its font's height plus 4 pixels high, 5 with the
+        ' grid's raised cell borders, where .NET clips it: the rows are made that high for the
+        ' alternate rows' 12 pt.
+        DgdGrade.RowTemplate.Height = DgdGrade.AlternatingRowsDefaultCellStyle.Font.Height + 5
         DgdGrade.Columns.Clear()
         DgdGrade.DataSource = Nothing
         Dim dt As DataTable

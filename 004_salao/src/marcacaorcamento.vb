@@ -49,7 +49,9 @@ Public Class marcacaorcamento
 
     End Sub
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
-        If novo = False Then
+        ' A new quote is stored with its first item, so an incomplete entry takes the item's checks
+        ' below, which refuse it, before anything is stored.
+        If novo = False OrElse txtidmedico.Text = "" OrElse txtdesc.Text = "" OrElse txtqtd.Text = "" OrElse lblpreco.Text = "" OrElse txtqtd.Text = 0 Then
             If txtidmedico.Text = "" Then
                 MessageBox.Show("SELECIONE O PROFISSIONAL")
             ElseIf txtdesc.Text = "" Then

@@ -408,8 +408,18 @@ Public Class BookingTests
         Login()
         TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, orcamento) values (0, 99999, 'Cliente Orfao', '10:00', curdate(), 'OS-Z9', 'N')")
         Dim f = Abre(Of salao.correcaoos)("CORREÇÃODEOSToolStripMenuItem")
-        Dim linhas = Find(Of DataGridView)(f, "grade").Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells("OS").Value) = "OS-Z9")
+        Dim g = Find(Of DataGridView)(f, "grade")
+        Dim linhas = g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells("OS").Value) = "OS-Z9")
         Assert.Single(linhas)
+        ' On the screen the OS stands in its cell, in the grid's 14.25 pt: the cell has more colours
+        ' than its background and lines.
+        Dialogs.Pump(300)
+        Dim c = g.GetCellDisplayRectangle(g.Columns("OS").Index, linhas.First().Index, False)
+        Using tela As New Bitmap(c.Width, c.Height)
+            Graphics.FromImage(tela).CopyFromScreen(g.PointToScreen(c.Location), Point.Empty, c.Size)
+            Dim cores = (From x In Enumerable.Range(0, c.Width) From y In Enumerable.Range(0, c.Height) Select tela.GetPixel(x, y).ToArgb()).Distinct().Count()
+            Assert.True(cores > 4, cores & " colours")
+        End Using
     End Sub
 
     <Fact>
@@ -436,6 +446,23 @@ Public Class BookingTests
         Assert.Equal(80D, CDec(orc.Rows(0)("valor")))
         Assert.Equal("N", orc.Rows(0)("aprovado"))
         Assert.Equal(1, Ctl(p, "gradeorcamento").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Marcacaorcamento_NovoOrcamento_WithoutProfessionalOrService_IsRefused()
+        Login()
+        Dim ids = Cadastros("Paciente Recusa")
+        Dim p = Abre(Of salao.priconsulta)("CONSULTAToolStripMenuItem")
+        Ctl(p, "txtidcliente").Text = ids(0).ToString
+        Ctl(p, "txtnome").Text = "Paciente Recusa"
+        Click(Ctl(p, "btnorcamento"))
+        Dim q = Opened(Of salao.marcacaorcamento)()
+        Click(Ctl(q, "btnok"))
+        Ctl(q, "txtidmedico").Text = ids(1).ToString
+        Ctl(q, "lblnomepro").Text = "Prof Paciente Recusa"
+        Click(Ctl(q, "btnok"))
+        Assert.Equal({"SELECIONE O PROFISSIONAL", "SELECIONE O PRODUTO"}, Dialogs.Texts)
+        Assert.Equal(0, TestDb.Query("select * from orcamento where idcliente=@p0", ids(0)).Rows.Count)
     End Sub
 
     <Fact>
