@@ -166,6 +166,14 @@ Public Class CheckoutTests
         Assert.Equal(60L, CLng(parcelas.Rows(1)(1)))
     End Sub
 
+    ''' <summary>The cancel's authorisation (cancelamento): the admin's name and password, then its button.</summary>
+    Private Sub Autoriza()
+        Dim c = Padrao(Of salao.cancelamento)()
+        Find(Of TextBox)(c, "txtnome").Text = "admin"
+        Find(Of TextBox)(c, "txtsenha").Text = "admin"
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(c, "picaviso"), {EventArgs.Empty})
+    End Sub
+
     <Fact>
     Public Sub Comanda_CancelarOS_DeletesTheAppointment_AndFreesItsHours()
         Dim id = Agendamento("Cliente Cancelado", "OS-C9")
@@ -173,10 +181,7 @@ Public Class CheckoutTests
         Login()
         Find(Of Button)(Comanda(id), "Button1").PerformClick()
         Dialogs.Pump(100)
-        Dim c = Padrao(Of salao.cancelamento)()
-        Find(Of TextBox)(c, "txtnome").Text = "admin"
-        Find(Of TextBox)(c, "txtsenha").Text = "admin"
-        Dialogs.AnswerYes(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(c, "picaviso"), {EventArgs.Empty}))
+        Dialogs.AnswerYes(Sub() Autoriza())
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from agenda where idagenda = @p0", id).Rows(0)(0)))
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", id).Rows(0)(0)))
     End Sub
@@ -202,10 +207,7 @@ Public Class CheckoutTests
             Assert.Equal(escolha.BackColor.ToArgb(), tela.GetPixel(0, 0).ToArgb())
         End Using
         Dialogs.AnswerYes(Sub() Find(Of RadioButton)(f, "RadioButton6").Checked = True)
-        Dim c = Padrao(Of salao.cancelamento)()
-        Find(Of TextBox)(c, "txtnome").Text = "admin"
-        Find(Of TextBox)(c, "txtsenha").Text = "admin"
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(c, "picaviso"), {EventArgs.Empty})
+        Autoriza()
         Dialogs.Pump(200)
         Assert.Contains("EXISTE SOMENTE UM SERVIÇO", String.Join("|", Dialogs.Texts))
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from agenda where idagenda = @p0", id).Rows(0)(0)))
