@@ -74,7 +74,8 @@ Public iditenspedidos As Integer
                         itensagendados.cancelaos = False
                     End If
                     itensagendados.removeprod()
-                    itensagendados.dgdgrade2.Rows.Remove(numerolinha)
+                    ' The row goes from the grid's table: Mono's Rows.Remove leaves a bound row's data in place.
+                    numerolinha.DataBoundItem.Row.Table.Rows.Remove(numerolinha.DataBoundItem.Row)
                     itensagendados.somaitens()
                     Me.Close()
                 End If

@@ -337,7 +337,7 @@ Partial Public Class itensagendados
                 End If
             Next
             Dim meuServicovalor As Object() = listas.ToArray
-            ' When the count is not exactly 1, no cancellation is opened from this branch.
+            ' The only service takes the whole OS (11); one of several goes alone as an item (9).
             If meuServicovalor.Length = 1 Then
                 If MessageBox.Show("EXISTE SOMENTE UM SERVIÇO VINCULADO AOS ADITIVOS E PRODUTOS NA OS. SE VOCÊ REMOVER O SERVIÇO TODOS OS DADOS NA OS SERÃO PERDIDOS" + vbNewLine + vbNewLine +
                                    "SE VAI MUDAR O PROFISSIONAL RECOMENDAMOS INSERIR UM NOVO SERVIÇO E PROFISSIONAL ANTES DE REMOVER ESTE SERVIÇO" + vbNewLine +
@@ -351,6 +351,11 @@ Partial Public Class itensagendados
                 End If
                 cancelamento.cancela = 11
                 cancelamento.RadioButton2.Checked = True
+                cancelamento.Show()
+            ElseIf meuServicovalor.Length > 1 Then
+                cancelamento.cancela = 9
+                cancelamento.RadioButton2.Checked = True
+                cancelamento.numerolinha = dgdgrade2.CurrentRow
                 cancelamento.Show()
             End If
 

@@ -441,6 +441,8 @@ Partial Public Class itensagendados
     Public Function removeprod()
         devolver_estoque()
         exclui_itens(cod)
+        ' A service's hours go with it, as excluiagenda takes them.
+        If dgdgrade2.CurrentRow.Cells(17).Value = "02" Then MySqlHelper.ExecuteNonQuery(banco.conexao, "delete from horaagenda where idagenda=@id", New MySqlParameter("@id", dgdgrade2.CurrentRow.Cells(0).Value))
         Form1.carregavarprodutoestoque()
         ' The cancellation is logged against the agendamento in the current row, using cell 0.
         sql = " update logevento set canceladopor        = '" & MySqlHelper.EscapeString(If(removedor, "")) & "' " & _

@@ -215,6 +215,38 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub Comanda_RemovingOneOfTwoServices_RemovesItsItemAndHours_AndKeepsTheOther()
+        Dim id = Agendamento("Cliente Dois Servicos", "OS-C12")
+        ' A service keeps the stock count PRODUTOS gives it (1).
+        TestDb.Query("update produtos set qtdatu = 1 where idproduto = (select idproduto from itens_pedidos where idagenda = @p0)", id)
+        ' A second service added in the comanda: its own agenda row and OS row under the same OS number.
+        TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, operadora, orcamento) select idcliente, idfuncionario, nome, '10:30', data1, os, operadora, orcamento from agenda where idagenda = @p0", id)
+        Dim outro As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
+        TestDb.Query("insert into ordemservico (idagenda, numos, barra, data) values (@p0, 'OS-C12', '2', curdate())", outro)
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn from itens_pedidos where idagenda = @p1", outro, id)
+        TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda in (@p0, @p1)", id, outro)
+        Login()
+        Dim f = Comanda(id)
+        Dim g = Find(Of DataGridView)(f, "dgdgrade2")
+        Assert.Equal(2, g.Rows.Count)
+        ' The booked service goes, as the comanda advises once a new one is in.
+        Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = id).Index
+        g.CurrentCell = g(1, linha)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, linha)})
+        Dialogs.Pump(100)
+        Find(Of RadioButton)(f, "RadioButton6").Checked = True
+        Autoriza()
+        Dialogs.Pump(200)
+        Assert.Equal(outro, CInt(g.Rows.Cast(Of DataGridViewRow).Single().Cells(0).Value))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from itens_pedidos where idagenda = @p0", id).Rows(0)(0)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", id).Rows(0)(0)))
+        Assert.Equal(1L, CLng(TestDb.Query("select count(*) from itens_pedidos where idagenda = @p0", outro).Rows(0)(0)))
+        Assert.Equal(1L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", outro).Rows(0)(0)))
+        ' A service gives no stock back.
+        Assert.Equal(1D, CDec(TestDb.Query("select qtdatu from produtos where idproduto = (select idproduto from itens_pedidos where idagenda = @p0)", outro).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub Comanda_Faturado_LeavesTheReceivableOfTheOS_ForItsOperator()
         Dim id = Agendamento("Cliente Faturado", "OS-C10")
         TestDb.Query("insert into operadora (nome, centrodereceita) values ('CONVENIO C9', 'RECEITA C9')")
