@@ -717,6 +717,9 @@ Public Class agendafeminina
                 If var4.Rows.Count <> 0 Then
                     vari = var4.Rows(0)(1)
 
+                    ' The booking's hour, as the day's agenda hands it on: a service added on the
+                    ' comanda is booked at it (itensagendados.gravar_agendamento).
+                    itensagendados.txthora.Text = Convert.ToString(MySqlHelper.ExecuteScalar(banco.conexao, "select hora from agenda where idagenda=@id", New MySqlParameter("@id", vari)))
                     itensagendados.Show()
                     itensagendados.Abrir()
                     itensagendados.dataconsulta = verificadata.Value

@@ -81,6 +81,8 @@ Public Class frmfuncionario
                 End If
                 itensagendados.gravar_agendamento()
                 numeroagendamento = mostrar_ultimo_agendamento()
+                ' Its hours, as long as the service lasts, as the booking writes them.
+                itensagendados.gravar_horaagenda(numeroagendamento)
                 itensagendados.txtid.Text = numeroagendamento
             End If
 
@@ -95,6 +97,7 @@ Public Class frmfuncionario
             marcacao.alterar()
             itensagendados.Show()
             itensagendados.dataconsulta = Me.dataconsulta
+            itensagendados.txthora.Text = hora
             itensagendados.carregaagendamento(numeroagendamento, "N")
             Me.Close()
         Else

@@ -162,14 +162,18 @@ Partial Public Class itensagendados
                 Else
                     ' Outside the PDV the item goes through frmfuncionario. The professional can
                     ' be changed only in servico mode and is locked in the other modes.
+                    ' frmfuncionario opens the comanda anew once the item is written, on the
+                    ' comanda's date (its rows' Data: dataconsulta is emptied once they are loaded)
+                    ' and with its hour.
+                    frmfuncionario.hora = txthora.Text
                     If modoos = "servico" Then
-                        frmfuncionario.dataconsulta = dataconsulta
+                        frmfuncionario.dataconsulta = dgdgrade2.Item(1, 0).Value
                         frmfuncionario.Show()
                         frmfuncionario.cbopro.Text = nomefunc.Text
                         frmfuncionario.cbopro.Enabled = True
                         frmfuncionario.idproduto = txtdesc.Text
                     Else
-                        frmfuncionario.dataconsulta = dataconsulta
+                        frmfuncionario.dataconsulta = dgdgrade2.Item(1, 0).Value
                         frmfuncionario.Show()
                         If modoos = "aditivo" Or modoos = "produto" Or from = "pdv" Then
 

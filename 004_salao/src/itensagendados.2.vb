@@ -295,6 +295,20 @@ Partial Public Class itensagendados
 
     End Sub
 
+    ''' <summary>
+    ''' The hours of a service added here, in horaagenda, as a booking writes its own
+    ''' (marcacao.gravar_horaagenda): from the hour gravar_agendamento gave its agenda row, one row
+    ''' every 10 minutes of the service's duration, the last one 9 minutes after the one before.
+    ''' </summary>
+    Sub gravar_horaagenda(numeroagenda As Integer)
+        Dim linha As DataRow = MySqlHelper.ExecuteDataset(banco.conexao, "select agenda.idfuncionario, agenda.hora, agenda.data1, agenda.nome, ifnull(produtos.duracao, '00:00:00') from agenda, produtos where agenda.idagenda=@id and produtos.idproduto=@produto", New MySqlParameter("@id", numeroagenda), New MySqlParameter("@produto", txtdesc.Text)).Tables(0).Rows(0)
+        Dim dividir As Integer = TimeSpan.Parse(linha(4).ToString).TotalMinutes / 10
+        For I = 0 To dividir
+            Dim minutos As Integer = If(I = dividir And I > 0, I * 10 - 1, I * 10)
+            MySqlHelper.ExecuteNonQuery(banco.conexao, "insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) values (@id, @funcionario, @hora, @data, @cliente)", New MySqlParameter("@id", numeroagenda), New MySqlParameter("@funcionario", linha(0)), New MySqlParameter("@hora", CType(linha(1), TimeSpan).Add(TimeSpan.FromMinutes(minutos))), New MySqlParameter("@data", linha(2)), New MySqlParameter("@cliente", linha(3)))
+        Next
+    End Sub
+
     Private Shared Function textosql(valor As Object) As String
         ' Convert.ToString yields "" for Nothing; EscapeString escapes quotes and backslashes so
         ' the value fits inside a single-quoted literal.

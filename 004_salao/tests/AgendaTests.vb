@@ -335,6 +335,42 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub AgendaDoProfissional_ServicoAcrescentadoNaComanda_FicaNaHoraENaDataDoAgendamento()
+        Dim main = Login()
+        ' A booking of tomorrow at 10:30 with its hours, opened on the date the agenda of one
+        ' professional shows (the day's agenda shows today).
+        Dim id = Agendamento("Cli Comanda Prof", 1)
+        TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda=@p0", id)
+        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, duracao, ativo, aditivos) values ('02', 'Escova Comanda Prof', 1, 40, '00:40', 'True', 'False')")
+        Dim servico As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
+        ' The comanda reads the session flag of its services, as the product register writes it.
+        TestDb.Query("update produtos set sessao='False' where sessao is null")
+        Recarrega(main)
+        main.carregavarservico()
+        Dim f = Abre(Of salao.agendafeminina)("AGENDAPORPROFISSIONALToolStripMenuItem")
+        Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(1)
+        Click(Find(Of Button)(f, "Button2"))
+        Dim g = Find(Of DataGridView)(f, "gradefeminina")
+        Dim col = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Prof Cli Comanda Prof").Index
+        DoubleClick(g, col, g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value.ToString = "10:30:00").Index)
+        Dim comanda = Opened(Of salao.itensagendados)()
+        Find(Of TextBox)(comanda, "txtdesc").Text = servico.ToString
+        comanda.txtdesc_LostFocus(comanda, EventArgs.Empty)
+        Click(Find(Of Button)(comanda, "Button3"))
+        Click(Find(Of Button)(Opened(Of salao.frmfuncionario)(), "Button1"))
+        Dialogs.Pump(300)
+        ' Booked at the booking's hour, as from the day's agenda, with its hours for its 40 minutes.
+        Dim nova = TestDb.Query("select idagenda, hora from agenda where os=(select os from agenda where idagenda=@p0) and idagenda<>@p0", id).Rows(0)
+        Assert.Equal("10:30:00", nova(1).ToString)
+        Dim horas = TestDb.Query("select hora from horaagenda where idagenda=@p0 and data1=curdate() + interval 1 day order by hora", nova(0)).Rows.Cast(Of DataRow)()
+        Assert.Equal({"10:30:00", "10:40:00", "10:50:00", "11:00:00", "11:09:00"}, horas.Select(Function(x) x(0).ToString()))
+        ' The comanda opens again with both services of that date.
+        Dim volta = Opened(Of salao.itensagendados)()
+        Assert.NotNull(volta)
+        Assert.Equal(2, Find(Of DataGridView)(volta, "dgdgrade2").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub StatusProfissional_AlternaADisponibilidade()
         Dim main = Login()
         Agendamento("Cli Status")

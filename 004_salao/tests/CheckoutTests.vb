@@ -471,7 +471,7 @@ Public Class CheckoutTests
         Dim id = Agendamento("Cliente Escolha", "OS-C6")
         TestDb.Query("update ordemservico set barra = '1' where idagenda = @p0", id)
         TestDb.Query("insert into profissional (nome, ferias, ativo) values ('Prof Escolhida', 'N', 'True')")
-        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, sessao, gift, aditivos, pacote) values ('02', 'Escova Caixa', 0, 45, 'False', 'False', 'False', 'False')")
+        TestDb.Query("insert into produtos (codigo, nome, qtdatu, preco, duracao, sessao, gift, aditivos, pacote) values ('02', 'Escova Caixa', 0, 45, '00:20', 'False', 'False', 'False', 'False')")
         Dim servico As Integer = TestDb.Query("select max(idproduto) from produtos").Rows(0)(0)
         ' The comanda reads the add-on flag of produtos by position (28), one place past aditivos in db/schema.sql.
         TestDb.Query("update produtos set ativo = 'True', infopro = 'False' where idproduto = @p0", servico)
@@ -479,6 +479,8 @@ Public Class CheckoutTests
         Opened(Of salao.Form1)().carregavarservico()
         AbreCaixa(1)
         Dim f = Comanda(id)
+        ' The booking's hour, as the agenda hands it on when it opens the comanda.
+        Find(Of TextBox)(f, "txthora").Text = "10:00:00"
         Find(Of TextBox)(f, "txtdesc").Text = servico.ToString
         f.txtdesc_LostFocus(f, EventArgs.Empty)
         Find(Of Button)(f, "Button3").PerformClick()
@@ -499,9 +501,13 @@ Public Class CheckoutTests
         Assert.Equal(servico, CInt(nova.Rows(0)("idproduto")))
         Assert.Equal(45D, CDec(nova.Rows(0)("preco")))
         Assert.Equal("2", TestDb.Query("select barra from ordemservico where idagenda = @p0", nova.Rows(0)("idagenda")).Rows(0)(0).ToString)
-        ' The comanda opens again with both services of the OS.
+        ' Its hours, for its 20 minutes from the hour it is booked at, go to the chosen professional.
+        Dim horas = TestDb.Query("select h.hora from horaagenda h join profissional p on p.idfuncionario = h.idfuncionario where h.idagenda = @p0 and p.nome = 'Prof Escolhida' and h.data1 = curdate() and h.cliente = 'Cliente Escolha' order by h.hora", nova.Rows(0)("idagenda")).Rows.Cast(Of DataRow)()
+        Assert.Equal({"10:00:00", "10:10:00", "10:19:00"}, horas.Select(Function(x) x(0).ToString()))
+        ' The comanda opens again with both services of the OS, and the booking's hour.
         Dim grade = Find(Of DataGridView)(Padrao(Of salao.itensagendados)(), "dgdgrade2")
         Assert.Equal(2, grade.Rows.Count)
+        Assert.Equal("10:00:00", Find(Of TextBox)(Padrao(Of salao.itensagendados)(), "txthora").Text)
     End Sub
 
     <Fact>
