@@ -61,7 +61,7 @@ Partial Public Class abastece
 
             idabastecimentoz.Text = tab.Rows(0).Item(0).ToString
             vencimentoz.Value = CType(tab.Rows(0).Item(1).ToString, Date)
-            cbpos.Text = tab.Rows(0).Item(2).ToString
+            cbpostoz.Text = tab.Rows(0).Item(2).ToString
             cbcombz.Text = tab.Rows(0).Item(3).ToString
             ' Money values are shown with an "R$ " prefix, so they must be stripped before these
             ' texts are parsed back as numbers.
@@ -69,7 +69,7 @@ Partial Public Class abastece
             hodometroz.Text = tab.Rows(0).Item(5).ToString
             gastoz.Text = "R$ " & tab.Rows(0).Item(6).ToString
             litrosz.Text = tab.Rows(0).Item(7)
-            cbcombz.Text = tab.Rows(0).Item(8).ToString
+            cbveiculosz.Text = tab.Rows(0).Item(8).ToString
 
         End If
     End Sub

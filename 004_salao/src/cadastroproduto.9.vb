@@ -177,6 +177,8 @@ Partial Public Class cadastroproduto
 
             ' Editing sets no stock quantity and writes no stock entry.
             produto.alterar()
+            ' The PDV sells from estoquenow, so it is reloaded with the new sale price.
+            Form1.chamaatualizaentradaestoque()
             Form1.atucadproduto()
 
 
@@ -276,7 +278,7 @@ Partial Public Class cadastroproduto
         Try
 
             Select Case e.KeyChar
-                Case "," : Exit Sub
+                Case "," : e.Handled = False : Exit Sub
                 Case Else
                     Dim tvlunit = Format(CDec(e.KeyChar.ToString), "R$ 0,00")
             End Select

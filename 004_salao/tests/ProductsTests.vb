@@ -144,14 +144,23 @@ Public Class ProductsTests
         f.gridgrupo_CellClick(grade, New DataGridViewCellEventArgs(botao.Index, linha.Index))
         Assert.Equal("GEL EDITAR", Find(Of TextBox)(f, "txtnomprod").Text)
         Find(Of TextBox)(f, "txtnomprod").Text = "GEL EDITADO"
-        Find(Of TextBox)(f, "txtvalorvenda").Text = "7"
+        ' The sale price typed key by key, its decimal comma with the digits.
+        Dim venda = Find(Of TextBox)(f, "txtvalorvenda")
+        venda.Text = ""
+        For Each c In "7,50"
+            Dim tecla As New KeyPressEventArgs(c)
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(venda, {tecla})
+            If Not tecla.Handled Then venda.AppendText(c)
+        Next
         Click(f, "Button6")
         Dim t = TestDb.Query("select nome, valorvenda, nomedogrupo, porcentagem from produtos where idproduto = @p0", id)
         Assert.Equal("GEL EDITADO", t.Rows(0)(0).ToString)
-        Assert.Equal(7D, CDec(t.Rows(0)(1)))
+        Assert.Equal(7.5D, CDec(t.Rows(0)(1)))
         Assert.Equal("CABELO", t.Rows(0)(2).ToString)
         ' The margin shown as "50,50" keeps its decimals.
         Assert.Equal(50.5D, CDec(t.Rows(0)(3)))
+        ' The PDV's product list is reloaded with the new price.
+        Assert.Equal(7.5D, CDec(salao.Form1.estoquenow.Select("idproduto = " & id)(0)("valorvenda")))
         Click(f, "ALTERAÇÃODEPRODUTOSToolStripMenuItem")
         Assert.Contains("GEL EDITADO", Nomes(grade))
         f.Close()
