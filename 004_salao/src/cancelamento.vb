@@ -55,7 +55,7 @@ Public iditenspedidos As Integer
                         itensagendados.cancelaos = False
                     End If
                     itensagendados.exclui_itens(itensagendados.cod)
-                    itensagendados.dgdgrade2.Rows.Remove(numerolinha)
+                    numerolinha.DataBoundItem.Row.Table.Rows.Remove(numerolinha.DataBoundItem.Row)
                     itensagendados.somaitens()
                     Me.Close()
                 End If

@@ -216,6 +216,8 @@ Public Class relagenda
 
 
                 itensagendados.nfinalizado = 0
+                ' The booking's hour, as the agendas hand it on: a service added on the comanda is booked at it.
+                itensagendados.txthora.Text = dgdagenda.CurrentRow.Cells(2).Value.ToString
                 itensagendados.Show()
                 itensagendados.carregaagendamento(dgdagenda.CurrentRow.Cells(0).Value.ToString, dgdagenda.CurrentRow.Cells(7).Value.ToString)
                 Me.Close()

@@ -247,6 +247,33 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub Comanda_RemovingAnAdditive_RemovesItsItem_AndShowsAndTotalsTheRest()
+        Dim id = Agendamento("Cliente Aditivo", "OS-C13")
+        ' An additive added to the booked service, then a second service added in the comanda.
+        TestDb.Query("insert into produtos (codigo, nome, preco, sessao, gift, aditivos, pacote) values ('02', 'Hidratacao Caixa', 30, 'False', 'False', 'True', 'False')")
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 30, 1, 'M', 30, 'N', 0, 0, 'N' from produtos", id)
+        TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, operadora, orcamento) select idcliente, idfuncionario, nome, '10:30', data1, os, operadora, orcamento from agenda where idagenda = @p0", id)
+        Dim outro As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
+        TestDb.Query("insert into ordemservico (idagenda, numos, barra, data) values (@p0, 'OS-C13', '2', curdate())", outro)
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn from itens_pedidos where idagenda = @p1 and preco = 80", outro, id)
+        Login()
+        Dim f = Comanda(id)
+        Dim g = Find(Of DataGridView)(f, "dgdgrade2")
+        Assert.Equal(3, g.Rows.Count)
+        Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(5).Value.ToString = "Hidratacao Caixa").Index
+        g.CurrentCell = g(1, linha)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, linha)})
+        Dialogs.Pump(100)
+        Find(Of RadioButton)(f, "RadioButton6").Checked = True
+        Autoriza()
+        Dialogs.Pump(200)
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from itens_pedidos where idagenda = @p0 and preco = 30", id).Rows(0)(0)))
+        ' The comanda shows the two services and totals them.
+        Assert.Equal({id, outro}, g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)).OrderBy(Function(x) x))
+        Assert.Equal(Format(160, "0.00"), Find(Of Control)(f, "lblgeral").Text)
+    End Sub
+
+    <Fact>
     Public Sub Comanda_Faturado_LeavesTheReceivableOfTheOS_ForItsOperator()
         Dim id = Agendamento("Cliente Faturado", "OS-C10")
         TestDb.Query("insert into operadora (nome, centrodereceita) values ('CONVENIO C9', 'RECEITA C9')")
@@ -510,9 +537,19 @@ Public Class CheckoutTests
         Login()
         Opened(Of salao.Form1)().carregavarservico()
         AbreCaixa(1)
-        Dim f = Comanda(id)
-        ' The booking's hour, as the agenda hands it on when it opens the comanda.
-        Find(Of TextBox)(f, "txthora").Text = "10:00:00"
+        ' Opened from the client's open bookings (Consulta Agendamentos, as AGENDAMENTO's button for
+        ' them shows them), which hands the booking's hour on to the comanda.
+        Dim r = Padrao(Of salao.relagenda)()
+        r.estatus = 1
+        r.idcliente = CInt(TestDb.Query("select idcliente from agenda where idagenda = @p0", id).Rows(0)(0))
+        r.Show()
+        Find(Of CheckBox)(r, "nao").Checked = True
+        r.btnpes_Click(r, EventArgs.Empty)
+        Dim lista = Find(Of DataGridView)(r, "dgdagenda")
+        lista.CurrentCell = lista(1, 0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lista, {New DataGridViewCellEventArgs(1, 0)})
+        Dialogs.Pump(100)
+        Dim f = Padrao(Of salao.itensagendados)()
         Find(Of TextBox)(f, "txtdesc").Text = servico.ToString
         f.txtdesc_LostFocus(f, EventArgs.Empty)
         Find(Of Button)(f, "Button3").PerformClick()
