@@ -174,6 +174,13 @@ Public Class CheckoutTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(c, "picaviso"), {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A double-click on a row of the comanda's grid, which opens its choice (escolha).</summary>
+    Private Shared Sub EscolheLinha(g As DataGridView, linha As Integer)
+        g.CurrentCell = g(1, linha)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, linha)})
+        Dialogs.Pump(100)
+    End Sub
+
     <Fact>
     Public Sub Comanda_CancelarOS_DeletesTheAppointment_AndFreesItsHours()
         Dim id = Agendamento("Cliente Cancelado", "OS-C9")
@@ -197,9 +204,7 @@ Public Class CheckoutTests
         Dim f = Comanda(id)
         Dim g = Find(Of DataGridView)(f, "dgdgrade2")
         Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(5).Value.ToString = "Corte Caixa").Index
-        g.CurrentCell = g(1, linha)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, linha)})
-        Dialogs.Pump(100)
+        EscolheLinha(g, linha)
         ' The choice is shown in front of the grid: its colour is on screen where both lie.
         Dim escolha = Find(Of Control)(f, "escolha")
         Using tela As New Bitmap(1, 1), gr = Graphics.FromImage(tela)
@@ -231,9 +236,7 @@ Public Class CheckoutTests
         Assert.Equal(2, g.Rows.Count)
         ' The booked service goes, as the comanda advises once a new one is in.
         Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = id).Index
-        g.CurrentCell = g(1, linha)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, linha)})
-        Dialogs.Pump(100)
+        EscolheLinha(g, linha)
         Find(Of RadioButton)(f, "RadioButton6").Checked = True
         Autoriza()
         Dialogs.Pump(200)
@@ -261,9 +264,7 @@ Public Class CheckoutTests
         Dim g = Find(Of DataGridView)(f, "dgdgrade2")
         Assert.Equal(3, g.Rows.Count)
         Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(5).Value.ToString = "Hidratacao Caixa").Index
-        g.CurrentCell = g(1, linha)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, linha)})
-        Dialogs.Pump(100)
+        EscolheLinha(g, linha)
         Find(Of RadioButton)(f, "RadioButton6").Checked = True
         Autoriza()
         Dialogs.Pump(200)
