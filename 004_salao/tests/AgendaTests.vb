@@ -327,11 +327,8 @@ Public Class AgendaTests
         ' its background and lines.
         Dialogs.Pump(300)
         Dim r = g.GetCellDisplayRectangle(0, g.FirstDisplayedScrollingRowIndex, False)
-        Using tela As New Bitmap(r.Width, r.Height)
-            Graphics.FromImage(tela).CopyFromScreen(g.PointToScreen(r.Location), Point.Empty, r.Size)
-            Dim cores = (From x In Enumerable.Range(0, r.Width) From y In Enumerable.Range(0, r.Height) Select tela.GetPixel(x, y).ToArgb()).Distinct().Count()
-            Assert.True(cores > 4, cores & " colours")
-        End Using
+        Dim cores = TestDb.Cores(g, r)
+        Assert.True(cores > 4, cores & " colours")
     End Sub
 
     <Fact>

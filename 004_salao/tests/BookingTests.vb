@@ -57,6 +57,14 @@ Public Class BookingTests
     End Sub
 
     ''' <summary>A client, a professional and a service (codigo '02') of 80.00; returns their ids.</summary>
+    ''' <summary>CONSULTA (priconsulta) opened on the client of Cadastros.</summary>
+    Private Shared Function Ficha(ids As Integer(), nome As String) As salao.priconsulta
+        Dim p = Abre(Of salao.priconsulta)("CONSULTAToolStripMenuItem")
+        Ctl(p, "txtidcliente").Text = ids(0).ToString
+        Ctl(p, "txtnome").Text = nome
+        Return p
+    End Function
+
     Private Shared Function Cadastros(nome As String) As Integer()
         TestDb.Query("insert into clientes (nome, endereco, cidade, estado, bairro, novo) values (@p0, 'RUA A 1', 'SAO PAULO', 'SP', 'CENTRO', 'S')", nome)
         TestDb.Query("insert into profissional (nome, ferias, ativo, segunda, terca, quarta, quinta, sexta, sabado, domingo) values (@p0, 'N', 'True', 'S', 'S', 'S', 'S', 'S', 'S', 'S')", "Prof " & nome)
@@ -415,20 +423,15 @@ Public Class BookingTests
         ' than its background and lines.
         Dialogs.Pump(300)
         Dim c = g.GetCellDisplayRectangle(g.Columns("OS").Index, linhas.First().Index, False)
-        Using tela As New Bitmap(c.Width, c.Height)
-            Graphics.FromImage(tela).CopyFromScreen(g.PointToScreen(c.Location), Point.Empty, c.Size)
-            Dim cores = (From x In Enumerable.Range(0, c.Width) From y In Enumerable.Range(0, c.Height) Select tela.GetPixel(x, y).ToArgb()).Distinct().Count()
-            Assert.True(cores > 4, cores & " colours")
-        End Using
+        Dim cores = TestDb.Cores(g, c)
+        Assert.True(cores > 4, cores & " colours")
     End Sub
 
     <Fact>
     Public Sub Priconsulta_RegistersTheFirstConsultation_AndMakesAQuote()
         Login()
         Dim ids = Cadastros("Paciente Um")
-        Dim p = Abre(Of salao.priconsulta)("CONSULTAToolStripMenuItem")
-        Ctl(p, "txtidcliente").Text = ids(0).ToString
-        Ctl(p, "txtnome").Text = "Paciente Um"
+        Dim p = Ficha(ids, "Paciente Um")
         Ctl(p, "txtnomepaciente").Text = "Paciente Um"
         Click(Ctl(p, "btnconsulta"))
         Assert.Equal(1, TestDb.Query("select * from consulta where idpaciente=@p0", ids(0)).Rows.Count)
@@ -452,9 +455,7 @@ Public Class BookingTests
     Public Sub Marcacaorcamento_NovoOrcamento_WithoutProfessionalOrService_IsRefused()
         Login()
         Dim ids = Cadastros("Paciente Recusa")
-        Dim p = Abre(Of salao.priconsulta)("CONSULTAToolStripMenuItem")
-        Ctl(p, "txtidcliente").Text = ids(0).ToString
-        Ctl(p, "txtnome").Text = "Paciente Recusa"
+        Dim p = Ficha(ids, "Paciente Recusa")
         Click(Ctl(p, "btnorcamento"))
         Dim q = Opened(Of salao.marcacaorcamento)()
         Click(Ctl(q, "btnok"))

@@ -69,6 +69,13 @@ Public Class CheckoutTests
         Return id
     End Function
 
+    ''' <summary>The hours of the given appointments in horaagenda, one row at each one's hour, as the agenda reads them.</summary>
+    Private Shared Sub Horas(ParamArray ids() As Integer)
+        For Each id In ids
+            TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda = @p0", id)
+        Next
+    End Sub
+
     ''' <summary>Opens the comanda of an appointment as marcacao's finish button does.</summary>
     Private Shared Function Comanda(id As Integer) As salao.itensagendados
         Dim f = Padrao(Of salao.itensagendados)()
@@ -184,7 +191,7 @@ Public Class CheckoutTests
     <Fact>
     Public Sub Comanda_CancelarOS_DeletesTheAppointment_AndFreesItsHours()
         Dim id = Agendamento("Cliente Cancelado", "OS-C9")
-        TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda = @p0", id)
+        Horas(id)
         Login()
         Find(Of Button)(Comanda(id), "Button1").PerformClick()
         Dialogs.Pump(100)
@@ -196,7 +203,7 @@ Public Class CheckoutTests
     <Fact>
     Public Sub Comanda_RemovingItsOnlyService_DeletesTheAppointment_AndFreesItsHours()
         Dim id = Agendamento("Cliente Sem Servico", "OS-C11")
-        TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda = @p0", id)
+        Horas(id)
         ' A product sold in the comanda beside the service, so the comanda offers to remove the service.
         TestDb.Query("insert into produtos (codigo, nome, preco, qtdatu, sessao, gift, aditivos, pacote) values ('01', 'Shampoo Caixa', 20, 5, 'False', 'False', 'False', 'False')")
         TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 20, 1, 'P', 20, 'N', 0, 0, 'N' from produtos", id)
@@ -229,7 +236,7 @@ Public Class CheckoutTests
         Dim outro As Integer = TestDb.Query("select max(idagenda) from agenda").Rows(0)(0)
         TestDb.Query("insert into ordemservico (idagenda, numos, barra, data) values (@p0, 'OS-C12', '2', curdate())", outro)
         TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn from itens_pedidos where idagenda = @p1", outro, id)
-        TestDb.Query("insert into horaagenda (idagenda, idfuncionario, hora, data1, cliente) select idagenda, idfuncionario, hora, data1, nome from agenda where idagenda in (@p0, @p1)", id, outro)
+        Horas(id, outro)
         Login()
         Dim f = Comanda(id)
         Dim g = Find(Of DataGridView)(f, "dgdgrade2")

@@ -88,6 +88,14 @@ Public Module TestDb
         Return Nothing
     End Function
 
+    ''' <summary>How many colours the screen shows in the rectangle r of control c.</summary>
+    Public Function Cores(c As Control, r As Rectangle) As Integer
+        Using tela As New Bitmap(r.Width, r.Height)
+            Graphics.FromImage(tela).CopyFromScreen(c.PointToScreen(r.Location), Point.Empty, r.Size)
+            Return (From x In Enumerable.Range(0, r.Width) From y In Enumerable.Range(0, r.Height) Select tela.GetPixel(x, y).ToArgb()).Distinct().Count()
+        End Using
+    End Function
+
     Public Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
         For Each c As Control In parent.Controls
             Yield c
