@@ -88,7 +88,7 @@ Partial Public Class abastece
                 & " posto           = '" & textoSql(Me.cbpostoz.Text) & "'  ," _
                 & " tpcomb           = '" & textoSql(Me.cbcombz.Text) & "'  ," _
                 & " preco              = '" & Replace(preco, ",", ".") & "'  ," _
-                & " hodometro              = '" & textoSql(Me.hodometroz.Text) & "'  ," _
+                & " hodometro              = '" & textoSql(Replace(Me.hodometroz.Text, ",", ".")) & "'  ," _
                 & " gasto              = '" & Replace(gasto, ",", ".") & "'  ," _
                 & " litros              = '" & textoSql(Replace(litrosz.Text, ",", ".")) & "'  ," _
                 & " veiculo              = '" & textoSql(Me.cbveiculosz.Text) & "'  where idabastecimento = '" & textoSql(Me.idabastecimentoz.Text) & "'"

@@ -194,6 +194,8 @@ Partial Public Class agenda
                 End If
 
                 itensagendados.dataconsulta = gradeorcamento.CurrentRow.Cells(2).Value
+                ' The booking's hour (Hora is "horaini - hora"), as the day's grid hands it on.
+                itensagendados.txthora.Text = LTrim(Split(gradeorcamento.CurrentRow.Cells(5).Value, "-")(1))
 
                 itensagendados.Show()
                 itensagendados.Abrir()

@@ -627,6 +627,7 @@ Partial Public Class itensagendados
             EXCLUIR.Enabled = False
             piccaixinha.Visible = True
             piccaixinha.BringToFront()
+            rbcaixinha3_CheckedChanged(rbcaixinha3, EventArgs.Empty) ' the button of the ticked choice ("Fechar")
             For Each c As Control In {txtrettroco, rbcaixinha1, rbcaixinha2, rbcaixinha3, labeloque}
                 c.Visible = True
                 c.BringToFront()

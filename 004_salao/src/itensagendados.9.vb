@@ -163,7 +163,7 @@ Partial Public Class itensagendados
         Dim codigo As Integer
 
         codigo = dgdgrade2.CurrentRow.Cells(4).Value
-        If verificacodigo2() = 2 Then
+        If dgdgrade2.CurrentRow.Cells(17).Value = "02" Then
             Return
         End If
         If txtqtd.Enabled = True Then

@@ -175,6 +175,10 @@ Public Class AgendaTests
         Assert.True(g.Visible)
         Assert.True(Linha(g, "Cli Orc Dentro") >= 0)
         Assert.Equal(-1, Linha(g, "Cli Orc Fora"))
+        ' A double-click on its service opens its comanda at the booking's hour.
+        DoubleClick(g, 8, Linha(g, "Cli Orc Dentro"))
+        Assert.Equal("10:30:00", Find(Of TextBox)(Opened(Of salao.itensagendados)(), "txthora").Text)
+        Opened(Of salao.itensagendados)().Close()
         Click(Find(Of Button)(f, "btagenda"))
         Assert.True(Find(Of DataGridView)(f, "gradealemao").Visible)
         Assert.False(g.Visible)
@@ -323,10 +327,10 @@ Public Class AgendaTests
         Dim col = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Prof Cli Coluna").Index
         Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value.ToString = "10:30:00")
         Assert.Contains(numos & "/1", linha.Cells(col).Value.ToString)
-        ' On the screen the hours stand in their cells: the first one shown has more colours than
-        ' its background and lines.
+        ' On the screen the hours stand in their cells: the first one shown whole has more colours
+        ' than its background and lines.
         Dialogs.Pump(300)
-        Dim r = g.GetCellDisplayRectangle(0, g.FirstDisplayedScrollingRowIndex, False)
+        Dim r = Enumerable.Range(0, g.RowCount).Select(Function(i) g.GetCellDisplayRectangle(0, i, True)).First(Function(x) x.Height = g.RowTemplate.Height)
         Dim cores = TestDb.Cores(g, r)
         Assert.True(cores > 4, cores & " colours")
     End Sub

@@ -143,6 +143,9 @@ Public Class CheckoutTests
         ' 20.00 of change stays on screen for the caixinha choice.
         Assert.True(Find(Of TextBox)(f, "txtrettroco").Visible)
         Assert.Equal(Format(20, "0.00"), Find(Of TextBox)(f, "txtrettroco").Text)
+        ' With the button of the ticked choice ("Fechar").
+        Assert.True(Find(Of Button)(f, "btngravacaixinha").Visible)
+        Assert.Equal("Fechar", Find(Of Button)(f, "btngravacaixinha").Text)
     End Sub
 
     <Fact>
@@ -254,6 +257,30 @@ Public Class CheckoutTests
         Assert.Equal(1L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", outro).Rows(0)(0)))
         ' A service gives no stock back.
         Assert.Equal(1D, CDec(TestDb.Query("select qtdatu from produtos where idproduto = (select idproduto from itens_pedidos where idagenda = @p0)", outro).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Comanda_RemovingAProduct_WithNoOrA13DigitBarcode_RemovesItsItem_AndGivesItsStockBack()
+        Dim id = Agendamento("Cliente Produtos", "OS-C14")
+        ' Sold beside the service: a product saved with no barcode and one with an EAN-13.
+        Dim produtos = {"", "7891234567895"}
+        For Each codigo In produtos
+            TestDb.Query("insert into produtos (codigo, nome, preco, qtdatu, sessao, gift, aditivos, pacote) values (@p0, @p1, 20, 5, 'False', 'False', 'False', 'False')", codigo, "Creme " & codigo.Length)
+            TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 20, 1, 'P', 20, 'N', 0, 0, 'N' from produtos", id)
+        Next
+        Login()
+        Dim f = Comanda(id)
+        Dim g = Find(Of DataGridView)(f, "dgdgrade2")
+        For Each codigo In produtos
+            EscolheLinha(g, g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(5).Value.ToString = "Creme " & codigo.Length).Index)
+            Find(Of RadioButton)(f, "RadioButton6").Checked = True
+            Autoriza()
+            Dialogs.Pump(200)
+            Dim produto = TestDb.Query("select idproduto, qtdatu from produtos where nome = @p0", "Creme " & codigo.Length).Rows(0)
+            Assert.Equal(0L, CLng(TestDb.Query("select count(*) from itens_pedidos where idagenda = @p0 and idproduto = @p1", id, produto(0)).Rows(0)(0)))
+            Assert.Equal(6D, CDec(produto(1)))
+        Next
+        Assert.Equal("Corte Caixa", g.Rows.Cast(Of DataGridViewRow).Single().Cells(5).Value.ToString)
     End Sub
 
     <Fact>

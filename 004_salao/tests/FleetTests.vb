@@ -98,18 +98,20 @@ Public Class FleetTests
         Dialogs.Pump(100)
         Assert.Equal(2, TestDb.Query("select count(*) from abastecimento where veiculo = 'Carro Frota'").Rows(0)(0))
         ' Opened again, the screen shows the last fill-up; saved with other litres, it keeps its
-        ' station, fuel and vehicle.
+        ' station, fuel and vehicle, and the odometer's decimals.
         f.Close()
         f = Open("Button9", "abastece")
         tabs = Find(Of TabControl)(f, "TabControl1")
         tabs.SelectedIndex = 1
         Find(Of TextBox)(f, "litrosz").Text = "10"
+        Find(Of TextBox)(f, "hodometroz").Text = "15655,5"
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
         Dialogs.Pump(100)
         Assert.Contains("Despesa de Combustível atualizada com sucesso", Dialogs.Texts)
-        Dim ultimo = TestDb.Query("select posto, tpcomb, veiculo, litros from abastecimento order by idabastecimento desc limit 1").Rows(0)
+        Dim ultimo = TestDb.Query("select posto, tpcomb, veiculo, litros, hodometro from abastecimento order by idabastecimento desc limit 1").Rows(0)
         Assert.Equal({"Posto Frota", "ETANOL", "Carro Frota"}, {ultimo(0).ToString, ultimo(1).ToString, ultimo(2).ToString})
         Assert.Equal(10D, CDec(ultimo(3)))
+        Assert.Equal(15655.5D, CDec(ultimo(4)))
 
         tabs.SelectedIndex = 2
         Find(Of ComboBox)(f, "cbveiculo2").Text = "Carro Frota"
