@@ -56,7 +56,6 @@ Public Class BookingTests
         Dialogs.Texts.Clear()
     End Sub
 
-    ''' <summary>A client, a professional and a service (codigo '02') of 80.00; returns their ids.</summary>
     ''' <summary>CONSULTA (priconsulta) opened on the client of Cadastros.</summary>
     Private Shared Function Ficha(ids As Integer(), nome As String) As salao.priconsulta
         Dim p = Abre(Of salao.priconsulta)("CONSULTAToolStripMenuItem")
@@ -65,6 +64,7 @@ Public Class BookingTests
         Return p
     End Function
 
+    ''' <summary>A client, a professional and a service (codigo '02') of 80.00; returns their ids.</summary>
     Private Shared Function Cadastros(nome As String) As Integer()
         TestDb.Query("insert into clientes (nome, endereco, cidade, estado, bairro, novo) values (@p0, 'RUA A 1', 'SAO PAULO', 'SP', 'CENTRO', 'S')", nome)
         TestDb.Query("insert into profissional (nome, ferias, ativo, segunda, terca, quarta, quinta, sexta, sabado, domingo) values (@p0, 'N', 'True', 'S', 'S', 'S', 'S', 'S', 'S', 'S')", "Prof " & nome)

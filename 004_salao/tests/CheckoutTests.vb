@@ -184,7 +184,7 @@ Public Class CheckoutTests
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(c, "picaviso"), {EventArgs.Empty})
     End Sub
 
-    ''' <summary>A double-click on a row of the comanda's grid, which opens its choice (escolha).</summary>
+    ''' <summary>A double-click on a row of a grid: on the comanda's it opens the row's choice (escolha).</summary>
     Private Shared Sub EscolheLinha(g As DataGridView, linha As Integer)
         g.CurrentCell = g(1, linha)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, linha)})
@@ -580,10 +580,7 @@ Public Class CheckoutTests
         r.Show()
         Find(Of CheckBox)(r, "nao").Checked = True
         r.btnpes_Click(r, EventArgs.Empty)
-        Dim lista = Find(Of DataGridView)(r, "dgdagenda")
-        lista.CurrentCell = lista(1, 0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lista, {New DataGridViewCellEventArgs(1, 0)})
-        Dialogs.Pump(100)
+        EscolheLinha(Find(Of DataGridView)(r, "dgdagenda"), 0)
         Dim f = Padrao(Of salao.itensagendados)()
         Find(Of TextBox)(f, "txtdesc").Text = servico.ToString
         f.txtdesc_LostFocus(f, EventArgs.Empty)
