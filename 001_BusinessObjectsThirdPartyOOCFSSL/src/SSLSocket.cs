@@ -48,21 +48,18 @@ public partial class SSLSocket : ISSLSocket {
       while(true) {
         ret = Module1.SSL_connect(s);
         err = Module1.SSL_get_error(s, ret);
-        // Error 1 is the SSL error code; the session is freed here because it was never stored in
-        // m_ssl.
-        if(1 == err) {
+        // Error 1 is the SSL error code and 5 is a syscall error; the session is freed here because
+        // it was never stored in m_ssl.
+        if(1 == err || 5 == err) {
           if(null != s) {
             Module1.SSL_free(s);
           }
           throw new NO_PERMISSION();
         }
-        // Codes 2 and 3 (want read or write) and 5 (syscall) retry; with a blocking socket this
-        // busy-loops until the handshake settles.
+        // Codes 2 and 3 (want read or write) retry; with a blocking socket this busy-loops until
+        // the handshake settles.
         if(1 <= err) {
           if(3 >= err) {
-            continue;
-          }
-          if(5 == err) {
             continue;
           }
         }
@@ -101,7 +98,7 @@ public partial class SSLSocket : ISSLSocket {
       while(true) {
         ret = Module1.SSL_accept(s);
         err = Module1.SSL_get_error(s, ret);
-        if(1 == err) {
+        if(1 == err || 5 == err) {
           if(null != s) {
             Module1.SSL_free(s);
           }
@@ -109,9 +106,6 @@ public partial class SSLSocket : ISSLSocket {
         }
         if(1 <= err) {
           if(3 >= err) {
-            continue;
-          }
-          if(5 == err) {
             continue;
           }
         }
