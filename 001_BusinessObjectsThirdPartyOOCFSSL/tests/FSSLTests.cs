@@ -67,12 +67,8 @@ public class FSSLTests {
 
   /// <summary>Runs accept on the server context and connect on the client context over a loopback pair.</summary>
   static void Handshake(ContextData server, ContextData client, out object serverResult, out object clientResult) {
-    TcpListener listener = new TcpListener(IPAddress.Loopback, 0);
-    listener.Start();
-    Socket cs = new Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp);
-    cs.Connect(listener.LocalEndpoint);
-    Socket ss = listener.AcceptSocket();
-    listener.Stop();
+    Socket[] pair = Pair();
+    Socket cs = pair[0], ss = pair[1];
     object sr = null, cr = null;
     Thread st = new Thread(() => { try { sr = server.accept(ss); } catch(Exception e) { sr = e; } });
     Thread ct = new Thread(() => { try { cr = client.connect(cs); } catch(Exception e) { cr = e; } });
@@ -121,6 +117,46 @@ public class FSSLTests {
     Handshake(Context(new Decider(true), 0x002F), Context(new Decider(true), 0x0035), out s, out c);
     Assert.IsType<NO_PERMISSION>(c);
     Assert.IsType<NO_PERMISSION>(s);
+  }
+
+  /// <summary>A connected loopback pair: the client's end, then the server's.</summary>
+  static Socket[] Pair() {
+    TcpListener listener = new TcpListener(IPAddress.Loopback, 0);
+    listener.Start();
+    Socket cs = new Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp);
+    cs.Connect(listener.LocalEndpoint);
+    Socket ss = listener.AcceptSocket();
+    listener.Stop();
+    return new Socket[] { cs, ss };
+  }
+
+  /// <summary>Runs a handshake on one end of a pair once the bare other end has sent its first bytes and
+  /// reset the connection (a close with zero linger).</summary>
+  static object HandshakeAfterReset(Func<Socket, ISSLSocket> handshake, bool onServer, byte[] first) {
+    Socket[] pair = Pair();
+    Socket peer = pair[onServer ? 0 : 1];
+    peer.Send(first);
+    peer.LingerState = new LingerOption(true, 0);
+    peer.Close();
+    object result = null;
+    Thread t = new Thread(() => { try { result = handshake(pair[onServer ? 1 : 0]); } catch(Exception e) { result = e; } });
+    t.IsBackground = true;
+    t.Start();
+    Assert.True(t.Join(20000), "handshake did not finish");
+    return result;
+  }
+
+  [Fact]
+  public void PeerResetDuringHandshake_FailsConnectAndAcceptWithNoPermission() {
+    Assert.IsType<NO_PERMISSION>(HandshakeAfterReset(Context(new Decider(true)).connect, false, new byte[0]));
+    // The server gets a client's hello, read from a real client by a bare server end.
+    Socket[] pair = Pair();
+    ContextData client = Context(new Decider(true));
+    new Thread(() => { try { client.connect(pair[0]); } catch(NO_PERMISSION) { } }) { IsBackground = true }.Start();
+    byte[] hello = new byte[4096];
+    Array.Resize(ref hello, pair[1].Receive(hello));
+    pair[1].Close();
+    Assert.IsType<NO_PERMISSION>(HandshakeAfterReset(Context(new Decider(true)).accept, true, hello));
   }
 
   [Fact]
