@@ -32,7 +32,7 @@ internal static unsafe class Module1 {
   internal delegate int VerifyCallback(int preverify_ok, void* x509_store_ctx);
 
   [DllImport(SSL)] internal static extern void SSL_CTX_free(ssl_ctx_st* ctx);
-  [DllImport(SSL)] static extern void* SSL_new(void* ctx);
+  [DllImport(SSL)] internal static extern void* SSL_new(void* ctx);
   [DllImport(SSL)] internal static extern int SSL_set_fd(ssl_st* s, int fd);
   [DllImport(SSL)] internal static extern void SSL_set_connect_state(ssl_st* s);
   [DllImport(SSL)] internal static extern void SSL_set_accept_state(ssl_st* s);
@@ -56,7 +56,7 @@ internal static unsafe class Module1 {
   [DllImport(SSL)] static extern ushort SSL_CIPHER_get_protocol_id(void* c);
   [DllImport(SSL)] static extern IntPtr SSL_CIPHER_get_name(void* c);
 
-  [DllImport(CRYPTO)] static extern void* X509_get0_pubkey(void* x);
+  [DllImport(CRYPTO)] internal static extern void* X509_get0_pubkey(void* x);
   [DllImport(CRYPTO)] static extern int X509_verify(void* x, evp_pkey_st* pkey);
   [DllImport(CRYPTO)] static extern int OPENSSL_sk_num(void* sk);
   [DllImport(CRYPTO)] static extern void* OPENSSL_sk_value(void* sk, int i);
@@ -73,14 +73,6 @@ internal static unsafe class Module1 {
   [DllImport(CRYPTO)] static extern void* X509_STORE_CTX_get0_chain(void* ctx);
   [DllImport(CRYPTO)] internal static extern int X509_STORE_CTX_get_error_depth(void* ctx);
 
-  /// <summary>A new session from a context (SSL_new).</summary>
-  internal static void* gi(void* ctx) {
-    return SSL_new(ctx);
-  }
-  /// <summary>A certificate's public key, owned by the certificate (X509_get0_pubkey).</summary>
-  internal static void* gg(void* x509) {
-    return X509_get0_pubkey(x509);
-  }
   /// <summary>X509_verify: 1 signed by the key, 0 not, -1 error.</summary>
   internal static int SSLCERT_verify(void* x509, evp_pkey_st* pkey) {
     int r = X509_verify(x509, pkey);

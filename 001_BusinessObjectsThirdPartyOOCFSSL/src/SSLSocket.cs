@@ -39,7 +39,7 @@ public partial class SSLSocket : ISSLSocket {
       // The decider is set per thread so certificate checks made during this handshake can reach
       // it.
       thr.setTrustDecider(m_decider);
-      s = (ssl_st*)(Module1.gi(m_ctx));
+      s = (ssl_st*)(Module1.SSL_new(m_ctx));
       if(null == s) {
         throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
       }
@@ -89,7 +89,7 @@ public partial class SSLSocket : ISSLSocket {
       }
       thr = ThreadContext.instance();
       thr.setTrustDecider(m_decider);
-      s = (ssl_st*)(Module1.gi(m_ctx));
+      s = (ssl_st*)(Module1.SSL_new(m_ctx));
       if(null == s) {
         throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
       }
