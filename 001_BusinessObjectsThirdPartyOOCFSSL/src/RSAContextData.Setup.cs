@@ -98,7 +98,7 @@ public partial class RSAContextData {
     }
   }
 #pragma warning disable 465
-  /// <summary>Cleanup, called as Finalize() by hj: frees the native context.</summary>
+  /// <summary>Cleanup, called as Finalize() by Dispose: frees the native context.</summary>
   void Finalize() {
     destroy();
   }

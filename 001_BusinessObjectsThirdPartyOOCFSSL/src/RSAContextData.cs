@@ -80,7 +80,7 @@ public partial class RSAContextData : ContextData {
       Monitor.Exit(this);
     }
   }
-  void hj() {
+  void Dispose() {
     GC.SuppressFinalize(this);
     Finalize();
   }

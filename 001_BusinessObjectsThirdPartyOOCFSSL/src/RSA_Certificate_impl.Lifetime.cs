@@ -17,7 +17,7 @@ public partial class RSA_Certificate_impl {
     m_data = Module1.x509_to_der(x);
   }
 #pragma warning disable 465
-  /// <summary>Cleanup, called as Finalize() by go: releases the native certificate.</summary>
+  /// <summary>Cleanup, called as Finalize() by Dispose: releases the native certificate.</summary>
   unsafe void Finalize() {
     if(null != m_x509) {
       Module1.X509_free(m_x509);

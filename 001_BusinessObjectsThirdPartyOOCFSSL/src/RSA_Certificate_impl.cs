@@ -27,7 +27,7 @@ public partial class RSA_Certificate_impl : BusinessObjects.ThirdParty.OOC.CORBA
   internal unsafe void * _OB_getX509() {
     return m_x509;
   }
-  public void go() {
+  public void Dispose() {
     GC.SuppressFinalize(this);
     Finalize();
   }

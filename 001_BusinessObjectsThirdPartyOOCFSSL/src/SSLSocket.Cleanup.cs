@@ -3,7 +3,7 @@ using System;
 namespace BusinessObjects.ThirdParty.OOC.FSSL.rsa {
 public partial class SSLSocket {
 #pragma warning disable 465
-  /// <summary>Cleanup, called as Finalize() by hi: frees the session, leaving the socket open.</summary>
+  /// <summary>Cleanup, called as Finalize() by Dispose: frees the session, leaving the socket open.</summary>
   unsafe void Finalize() {
     if(null != m_ssl) {
       Module1.SSL_free((ssl_st*)(m_ssl));

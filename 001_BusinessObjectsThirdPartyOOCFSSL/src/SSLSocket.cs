@@ -210,7 +210,7 @@ public partial class SSLSocket : ISSLSocket {
   virtual public void SetSocketOption(System.Net.Sockets.SocketOptionLevel optionLevel, System.Net.Sockets.SocketOptionName optionName, System.Int32 optionValue) {
     m_socket.SetSocketOption(optionLevel, optionName, optionValue);
   }
-  void hi() {
+  void Dispose() {
     GC.SuppressFinalize(this);
     Finalize();
   }
