@@ -16,7 +16,7 @@ public class CipherUtil {
   private static IDictionary s_ciphersMap = Module1.cipher_names();
   public static string cipherToString(int cipher) {
     // An id with no map entry yields null, not an exception.
-    return s_ciphersMap[(System.Int32) cipher] as string;
+    return s_ciphersMap[cipher] as string;
   }
   [return: MarshalAs(UnmanagedType.U1)]
   public static bool anonCiphers(int[] cipher) {

@@ -26,7 +26,7 @@ public partial class RSAContextData : ContextData {
       ISSLSocket ret;
 
       decider = m_decider;
-      ctx = (ssl_ctx_st*)((ssl_ctx_st*)(ctx_));
+      ctx = (ssl_ctx_st*)(ctx_);
       if((null != ctx) && (null != decider)) {
         ret = new SSLSocket(socket, ctx, decider);
         // The handshake runs under this object's lock, so concurrent connects on the same context
@@ -48,7 +48,7 @@ public partial class RSAContextData : ContextData {
       ISSLSocket ret;
 
       decider = m_decider;
-      ctx = (ssl_ctx_st*)((ssl_ctx_st*)(ctx_));
+      ctx = (ssl_ctx_st*)(ctx_);
       if((null != ctx) && (null != decider)) {
         ret = new SSLSocket(socket, ctx, decider);
         ret.accept();
@@ -70,10 +70,9 @@ public partial class RSAContextData : ContextData {
   virtual unsafe public void destroy() {
     Monitor.Enter(this);
     try {
-      void* ctx = (void *)(ctx_);
-      if(ctx != null) {
-        Module1.SSL_CTX_free(((ssl_ctx_st*)(ctx)));
-        ctx_ = (void *)(System.IntPtr)0;
+      if(ctx_ != null) {
+        Module1.SSL_CTX_free(((ssl_ctx_st*)(ctx_)));
+        ctx_ = null;
       }
     }
     finally {

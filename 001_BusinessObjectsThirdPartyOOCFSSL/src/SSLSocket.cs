@@ -18,7 +18,7 @@ public partial class SSLSocket : ISSLSocket {
   /// The context is only borrowed; each handshake creates its own session from it.
   /// </summary>
   unsafe public SSLSocket(System.Net.Sockets.Socket socket, ssl_ctx_st* ctx, BusinessObjects.ThirdParty.OOC.FSSL.TrustDecider decider) {
-    m_ctx = (void *)(ctx);
+    m_ctx = ctx;
     m_socket = socket;
     m_decider = decider;
   }
@@ -43,7 +43,7 @@ public partial class SSLSocket : ISSLSocket {
       if(null == s) {
         throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
       }
-      Module1.SSL_set_fd(s, ((int) ((System.IntPtr)m_socket.Handle)));
+      Module1.SSL_set_fd(s, (int) m_socket.Handle);
       Module1.SSL_set_connect_state(s);
       while(true) {
         ret = Module1.SSL_connect(s);
@@ -68,7 +68,7 @@ public partial class SSLSocket : ISSLSocket {
       }
       // Cleared only on the success path; the throw above leaves the decider set on this thread.
       thr.setTrustDecider(null);
-      m_ssl = (void *)(s);
+      m_ssl = s;
     }
     finally {
       Monitor.Exit(this);
@@ -93,7 +93,7 @@ public partial class SSLSocket : ISSLSocket {
       if(null == s) {
         throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
       }
-      Module1.SSL_set_fd(s, ((int) ((System.IntPtr)m_socket.Handle)));
+      Module1.SSL_set_fd(s, (int) m_socket.Handle);
       Module1.SSL_set_accept_state(s);
       while(true) {
         ret = Module1.SSL_accept(s);
@@ -112,7 +112,7 @@ public partial class SSLSocket : ISSLSocket {
         break;
       }
       thr.setTrustDecider(null);
-      m_ssl = (void *)(s);
+      m_ssl = s;
     }
     finally {
       Monitor.Exit(this);
@@ -130,7 +130,7 @@ public partial class SSLSocket : ISSLSocket {
     }
     hbuf = GCHandle.Alloc(buffer, GCHandleType.Pinned);
     System.IntPtr point = Marshal.UnsafeAddrOfPinnedArrayElement(buffer, offset);
-    int ret = Module1.SSL_read(((ssl_st*)(m_ssl)), ((sbyte*)(void*)(point)), size);
+    int ret = Module1.SSL_read(((ssl_st*)(m_ssl)), ((sbyte*)(point)), size);
     if(hbuf.IsAllocated) {
       hbuf.Free();
     }
@@ -147,7 +147,7 @@ public partial class SSLSocket : ISSLSocket {
     }
     hbuf = GCHandle.Alloc(buffer, GCHandleType.Pinned);
     System.IntPtr point = Marshal.UnsafeAddrOfPinnedArrayElement(buffer, offset);
-    int ret = Module1.SSL_write(((ssl_st*)(m_ssl)), ((sbyte*)(void*)(point)), size);
+    int ret = Module1.SSL_write(((ssl_st*)(m_ssl)), ((sbyte*)(point)), size);
     if(hbuf.IsAllocated) {
       hbuf.Free();
     }
@@ -157,12 +157,11 @@ public partial class SSLSocket : ISSLSocket {
     // The socket is closed before the session is freed, so no close notification is sent to the
     // peer.
     m_socket.Close();
-    void* p = (void *)(m_ssl);
-    if(p != null) {
-      Module1.SSL_free(((ssl_st*)(p)));
+    if(m_ssl != null) {
+      Module1.SSL_free(((ssl_st*)(m_ssl)));
       // Zeroing m_ssl makes a second Close skip the free, and later Receive or Send throw
       // NO_RESOURCES.
-      m_ssl = (void *)(System.IntPtr)0;
+      m_ssl = null;
     }
   }
   virtual public System.Net.EndPoint RemoteEndPoint {
@@ -192,7 +191,7 @@ public partial class SSLSocket : ISSLSocket {
         if(0 < n) {
           do {
             x = Module1.SSL_get_peer_cert_chain_item(((ssl_st*)(m_ssl)), i);
-            if(x == (void *)(System.IntPtr)0) {
+            if(x == null) {
               throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
             }
             chain[i] = new RSA_Certificate_impl(x);
