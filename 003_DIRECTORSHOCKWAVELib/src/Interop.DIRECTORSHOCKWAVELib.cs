@@ -304,10 +304,9 @@ namespace DIRECTORSHOCKWAVELib
 
         public void add_ExternalEvent(_ShockwaveEvents_ExternalEventEventHandler handler)
         {
-            object obj2;
             // All add and remove methods lock this same object, so the connection point, the list
             // and their null state change together.
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 // The connection point and the sink list are created on the first add. They are
@@ -333,14 +332,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void add_Progress(_ShockwaveEvents_ProgressEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_ConnectionPoint == null)
@@ -357,14 +355,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void add_ReadyStateChange(_ShockwaveEvents_ReadyStateChangeEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_ConnectionPoint == null)
@@ -381,14 +378,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void add_SetStatus(_ShockwaveEvents_SetStatusEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_ConnectionPoint == null)
@@ -405,7 +401,7 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
@@ -430,8 +426,7 @@ namespace DIRECTORSHOCKWAVELib
 
         public void remove_ExternalEvent(_ShockwaveEvents_ExternalEventEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 // A null list means nothing is subscribed, so removal does nothing.
@@ -472,14 +467,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void remove_Progress(_ShockwaveEvents_ProgressEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_aEventSinkHelpers != null)
@@ -508,14 +502,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void remove_ReadyStateChange(_ShockwaveEvents_ReadyStateChangeEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_aEventSinkHelpers != null)
@@ -544,14 +537,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void remove_SetStatus(_ShockwaveEvents_SetStatusEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_aEventSinkHelpers != null)
@@ -580,7 +572,7 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
     }

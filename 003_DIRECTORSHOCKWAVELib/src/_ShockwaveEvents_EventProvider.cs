@@ -18,8 +18,7 @@ namespace DIRECTORSHOCKWAVELib
         public void Finalize()
 #pragma warning restore 0465
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_ConnectionPoint != null)
@@ -39,7 +38,7 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
     }
