@@ -434,10 +434,10 @@ namespace DIRECTORSHOCKWAVELib
                 {
                     _ShockwaveEvents_SinkHelper helper;
                     int count = this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    while (num2 < count)
+                    int i = 0;
+                    while (i < count)
                     {
-                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         // Only the first helper holding an equal delegate is removed, so a handler
                         // added twice has two sinks and needs two removals. Delegate equality
                         // compares target and method, so a fresh delegate for the same method and
@@ -445,7 +445,7 @@ namespace DIRECTORSHOCKWAVELib
                         // unchanged.
                         if ((helper.m_ExternalEventDelegate != null) && helper.m_ExternalEventDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             // count was read before RemoveAt, so a value of 1 means the list is
                             // now empty. Only then is the connection point released and both
@@ -461,7 +461,7 @@ namespace DIRECTORSHOCKWAVELib
                             // shifted list with the old count.
                             break;
                         }
-                        num2++;
+                        i++;
                     }
                 }
             }
@@ -480,13 +480,13 @@ namespace DIRECTORSHOCKWAVELib
                 {
                     _ShockwaveEvents_SinkHelper helper;
                     int count = this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    while (num2 < count)
+                    int i = 0;
+                    while (i < count)
                     {
-                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if ((helper.m_ProgressDelegate != null) && helper.m_ProgressDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
@@ -496,7 +496,7 @@ namespace DIRECTORSHOCKWAVELib
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
                 }
             }
@@ -515,13 +515,13 @@ namespace DIRECTORSHOCKWAVELib
                 {
                     _ShockwaveEvents_SinkHelper helper;
                     int count = this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    while (num2 < count)
+                    int i = 0;
+                    while (i < count)
                     {
-                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if ((helper.m_ReadyStateChangeDelegate != null) && helper.m_ReadyStateChangeDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
@@ -531,7 +531,7 @@ namespace DIRECTORSHOCKWAVELib
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
                 }
             }
@@ -550,13 +550,13 @@ namespace DIRECTORSHOCKWAVELib
                 {
                     _ShockwaveEvents_SinkHelper helper;
                     int count = this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    while (num2 < count)
+                    int i = 0;
+                    while (i < count)
                     {
-                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if ((helper.m_SetStatusDelegate != null) && helper.m_SetStatusDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
@@ -566,7 +566,7 @@ namespace DIRECTORSHOCKWAVELib
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
                 }
             }
