@@ -181,10 +181,10 @@ namespace DIRECTORSHOCKWAVELib
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(1)]
-        void SetInstallerMessage([MarshalAs(UnmanagedType.BStr)] string __MIDL_0011);
+        void SetInstallerMessage([MarshalAs(UnmanagedType.BStr)] string message);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(2)]
-        void SetInstallerProgress(int __MIDL_0012);
+        void SetInstallerProgress(int progress);
     }
 
     /// <summary>
@@ -256,10 +256,10 @@ namespace DIRECTORSHOCKWAVELib
     {
         [DispId(1)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern void SetInstallerMessage([MarshalAs(UnmanagedType.BStr)] string __MIDL_0011);
+        public virtual extern void SetInstallerMessage([MarshalAs(UnmanagedType.BStr)] string message);
         [DispId(2)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern void SetInstallerProgress(int __MIDL_0012);
+        public virtual extern void SetInstallerProgress(int progress);
     }
 
     /// <summary>
