@@ -414,7 +414,7 @@ namespace DIRECTORSHOCKWAVELib
         private void Init()
         {
             IConnectionPoint ppCP = null;
-            Guid riid = new Guid(new byte[] { 0xc9, 0x1b, 0x6b, 0x16, 0x9c, 0x3f, 0xcf, 0x11, 0x80, 0x75, 0x44, 0x45, 0x53, 0x54, 0, 0 });
+            Guid riid = typeof(_ShockwaveEvents).GUID;
             // FindConnectionPoint looks up the source for the interface ID in riid. The result is
             // kept for all later Advise and Unadvise calls.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out ppCP);
