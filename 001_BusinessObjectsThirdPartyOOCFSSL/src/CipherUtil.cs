@@ -20,19 +20,19 @@ public class CipherUtil {
   }
   [return: MarshalAs(UnmanagedType.U1)]
   public static bool anonCiphers(int[] cipher) {
-    int[] ciphers;
-    bool r;
+    int[] adhCiphers;
+    bool found;
     int j;
     int m;
     int i;
     int n;
     
-    ciphers = FSSL.ADH_ciphers;
-    r = false;
+    adhCiphers = FSSL.ADH_ciphers;
+    found = false;
     i = 0;
     n = cipher.Length;
     if(0 < n) {
-      m = ciphers.Length;
+      m = adhCiphers.Length;
       do {
         j = 0;
         if(0 >= m) {
@@ -42,14 +42,14 @@ public class CipherUtil {
         
         value = cipher[i];
         do {
-          r = ((ciphers[j] == value)? true:r);
+          found = ((adhCiphers[j] == value)? true:found);
           j += 1;
         } while(j < m);
-        if(!r) {
+        if(!found) {
           return false;
         }
         // Reset so a match on one cipher cannot carry over to the next.
-        r = false;
+        found = false;
         i += 1;
       } while(i < n);
     }
