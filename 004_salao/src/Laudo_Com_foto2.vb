@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout Laudo_Com_foto2.rpt. itensagendados.19.vb hands it a table
+''' Typed report class for the layout Laudo_Com_foto2.rpt. itensagendados.FotoLaudo.vb hands it a table
 ''' through SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class Laudo_Com_foto2

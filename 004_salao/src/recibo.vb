@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Typed DataSet of the CrystalReport2, recibosimlificado, recibo_rpt, recibo_rpt___Copy,
-''' Laudo_Com_foto2 reports, filled by itensagendados.17.vb (receipt); itensagendados.19.vb sets
+''' Laudo_Com_foto2 reports, filled by itensagendados.Recibo.vb (receipt); itensagendados.FotoLaudo.vb sets
 ''' url. Its one table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class recibo

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout recibo_rpt.rpt. itensagendados.18.vb hands it a table through
+''' Typed report class for the layout recibo_rpt.rpt. itensagendados.Laudo.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class recibo_rpt

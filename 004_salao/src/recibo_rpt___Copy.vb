@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout recibo_rpt___Copy.rpt. itensagendados.19.vb hands it a table
+''' Typed report class for the layout recibo_rpt___Copy.rpt. itensagendados.FotoLaudo.vb hands it a table
 ''' through SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class recibo_rpt___Copy

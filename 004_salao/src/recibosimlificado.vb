@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout recibosimlificado.rpt. itensagendados.17.vb hands it a table
+''' Typed report class for the layout recibosimlificado.rpt. itensagendados.Recibo.vb hands it a table
 ''' through SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class recibosimlificado
