@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout ativosrel.rpt. pcmbase.17.vb hands it a table through
+''' Typed report class for the layout ativosrel.rpt. pcmbase.Relatorio.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class ativosrel

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout pcm_consult.rpt. pcmbase.8.vb hands it a table through
+''' Typed report class for the layout pcm_consult.rpt. pcmbase.GridPcm.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class pcm_consult

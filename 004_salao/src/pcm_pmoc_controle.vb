@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout pcm_pmoc_controle.rpt. pcmbase.15.vb hands it a table through
+''' Typed report class for the layout pcm_pmoc_controle.rpt. pcmbase.Imprimir.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class pcm_pmoc_controle

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the qrcod_mail report, filled by pcmbase.17.vb (QR labels). Its one table
+''' Typed DataSet of the qrcod_mail report, filled by pcmbase.Relatorio.vb (QR labels). Its one table
 ''' takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class qrcodimprimi

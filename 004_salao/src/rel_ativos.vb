@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the ativosreldet, ativosrel reports, filled by pcmbase.4.vb (assets). Its one
+''' Typed DataSet of the ativosreldet, ativosrel reports, filled by pcmbase.ArraySetores.vb (assets). Its one
 ''' table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class rel_ativos
