@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Typed DataSet of the rel_faturados, rel_recebidos, rel_previstos, rel_analise reports, filled by
-''' faturados.3.vb (billing). Its one table takes, by position, the array the caller passes to
+''' faturados.PesquisaPeriodo.vb (billing). Its one table takes, by position, the array the caller passes to
 ''' Rows.Add.
 ''' </summary>
 Public Class faturamento

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout rel_previstos.rpt. faturados.5.vb hands it a table through
+''' Typed report class for the layout rel_previstos.rpt. faturados.PesquisaGeral.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class rel_previstos
