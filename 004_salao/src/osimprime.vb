@@ -1,6 +1,6 @@
 ''' <summary>
-''' Typed DataSet of the rel_osimprime, rel_previa reports, filled by ordemservicoe.6.vb (printed
-''' service order); ordemservicoe.8.vb sets url. Its one table takes, by position, the array the
+''' Typed DataSet of the rel_osimprime, rel_previa reports, filled by ordemservicoe.Impressao.vb (printed
+''' service order); ordemservicoe.AnexosHistorico.vb sets url. Its one table takes, by position, the array the
 ''' caller passes to Rows.Add.
 ''' </summary>
 Public Class osimprime

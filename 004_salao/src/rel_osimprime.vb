@@ -1,6 +1,6 @@
 ''' <summary>
-''' Typed report class for the layout rel_osimprime.rpt. ordemservicoe.8.vb and ordemservicoe.6.vb
-''' and ordemservicoe.7.vb hand it a table through SetDataSource and show it in frmimp.
+''' Typed report class for the layout rel_osimprime.rpt. ordemservicoe.AnexosHistorico.vb and ordemservicoe.Impressao.vb
+''' and ordemservicoe.Laudo.vb hand it a table through SetDataSource and show it in frmimp.
 ''' </summary>
 Public Class rel_osimprime
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass

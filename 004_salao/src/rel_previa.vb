@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout rel_previa.rpt. ordemservicoe.8.vb hands it a table through
+''' Typed report class for the layout rel_previa.rpt. ordemservicoe.AnexosHistorico.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class rel_previa
