@@ -48,7 +48,7 @@ Partial Public Class consultaos
         ' since Asc fails on an empty string.
         If codtecla = Nothing Then
 
-            codtecla = CStr(vbBack)
+            codtecla = vbBack
 
         End If
 

@@ -635,7 +635,7 @@ Partial Public Class contas_receber
             clscaixa.M_idorigem = CInt(linhagrid.Cells(0).Value)
             If CBool(linhagrid.Cells(12).Value.ToString) = False Then
                 clscaixa.M_data = CDate(linhagrid.Cells(19).Value.ToString)
-                clscaixa.M_descricao = CStr(linhagrid.Cells(1).Value.ToString)
+                clscaixa.M_descricao = linhagrid.Cells(1).Value.ToString
                 clscaixa.M_valor = Replace(linhagrid.Cells(3).Value.ToString, ",", ".")
                 clscaixa.M_centrodecusto = linhagrid.Cells(13).Value.ToString
                 clscaixa.M_origem = "contasreceber"
