@@ -91,7 +91,7 @@ Partial Public Class faturados
             End If
             If varfatu.Rows.Count > 0 Then
                 var = varfatu
-                g(var)
+                mostrar_faturados(var)
                 Call colorir2()
             End If
         ElseIf r3.Checked = True Then

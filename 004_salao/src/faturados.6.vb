@@ -72,7 +72,7 @@ Partial Public Class faturados
                                        & " where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.cliente='" & escaparsql(cboperadoras.Text) & "' and faturamento.faturec='S' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='N' group by agenda.os")
             End If
             var = varfatu
-            g(var)
+            mostrar_faturados(var)
         ElseIf r3.Checked = True Then
 
 

@@ -4,7 +4,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class faturados
     Inherits System.Windows.Forms.Form
 
-    Private Sub g(var As Object)
+    Private Sub mostrar_faturados(var As Object)
         qtd.Text = ""
         Dim col As Object
         Dim row As Integer = 0
@@ -75,7 +75,7 @@ Partial Public Class faturados
         array()
     End Sub
     ''' <summary>
-    ''' Same grid setup as faturados, but with all cells read-only and the action button set to
+    ''' Same grid setup as mostrar_faturados, but with all cells read-only and the action button set to
     ''' CANCELAR.
     ''' </summary>
     Private Sub recebidos(var As Object)

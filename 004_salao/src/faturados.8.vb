@@ -80,7 +80,7 @@ Partial Public Class faturados
 
             var = varfatu
 
-            Call g(var)
+            Call mostrar_faturados(var)
             colorir2()
         ElseIf r3.Checked = True Then
 
