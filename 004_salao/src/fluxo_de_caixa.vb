@@ -345,7 +345,7 @@ Public Class fluxo_de_caixa
         Dim frm As fluxo_caixa = New fluxo_caixa
         Tabela = rel
         ' rel holds the rows of the last search, not dates picked since.
-        frm.SetDataSource(CType(Tabela, DataTable))
+        frm.SetDataSource(Tabela)
         frmimp.CrystalReportViewer1.ReportSource = frm
     End Sub
 End Class

@@ -331,7 +331,7 @@ Partial Public Class pacoteservico
             var3.Columns.Add(col)
             array()
             Dim rpc As New rpcnoiva
-            rpc.SetDataSource(CType(rel, DataTable))
+            rpc.SetDataSource(rel)
             ExportToPDF(rpc, arquivo)
             If enviaemail Then
                 Using mensagem As New System.Net.Mail.MailMessage()
