@@ -7,8 +7,6 @@
 Public Class MessagingTests
     Implements IDisposable
 
-    Private Shared ReadOnly WebLog As String = TestDb.WebLog
-
     ''' <summary>Logs in as the user and opens the main menu's item; returns the main window.</summary>
     Private Shared Function OpenFromMenu(item As String, Optional user As String = "admin", Optional senha As String = "admin") As salao.Form1
         TestDb.Prepare()
