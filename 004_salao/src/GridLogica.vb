@@ -3,7 +3,7 @@
 ''' .NET one also reads the text 'True' / 'False' the program stores: over a text column every
 ''' 'True' shows unticked and a click can only tick. colunalogica gives back a copy of the table
 ''' whose column holds Booleans ('True' in any case is True, anything else False), so a batch
-''' screen's check boxes show, set and clear the flag; its save writes 'True' / 'False' as before.
+''' screen's check boxes show, set and clear the flag; its save writes the text 'True' / 'False'.
 ''' </summary>
 Module GridLogica
     Function colunalogica(ByVal tabela As DataTable, ByVal coluna As String) As DataTable

@@ -55,8 +55,8 @@ Partial Public Class consultaos
                         'Aguard Enc
                         gradeos.Rows(e.RowIndex).Cells("Checkbox").Style.BackColor = Color.Green
                         gradeos.Rows(e.RowIndex).Cells("Checkbox").Style.SelectionBackColor = Color.Green
-                        ' The tick is already True: Mono raises CellValueChanged for a Value set to
-                        ' what it holds, so writing it again here recursed until the commit failed.
+                        ' The tick is already True and is not written again: Mono raises CellValueChanged
+                        ' for a Value set to what it holds, which would run this handler again.
 
                         gradeos.Invalidate()
 
