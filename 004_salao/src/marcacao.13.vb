@@ -102,10 +102,9 @@ Partial Public Class marcacao
                     End If
                     dt1.Rows.Add(dtlocalizacao.Rows(i).Item(0), dtlocalizacao.Rows(i).Item(1), dtlocalizacao.Rows(i).Item(2), dtlocalizacao.Rows(i).Item(3), distArray(i), durArray(i))
                 Next
-                Dim dtbuscaproximidade = dt1
 
                 ' Ties go to the first matching row in table order.
-                Dim rowsArry() As DataRow = dtbuscaproximidade.Select("distancia=" & menor & "")
+                Dim rowsArry() As DataRow = dt1.Select("distancia=" & menor & "")
                 nomeprofiproximidade = rowsArry(0).Item(1)
                 Return rowsArry(0).Item(0)
 
