@@ -283,7 +283,7 @@ Partial Public Class marcacao
     End Sub
 
     Private Sub txtnumos_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtnumos.LostFocus
-        txtnumos.Text = CStr(txtnumos.Text).ToUpper()
+        txtnumos.Text = txtnumos.Text.ToUpper()
 
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class pacoteservico
         For i As Integer = 0 To linhas.Length - 1
             ' Column 2 of each row is the item text, and grid column 1 is compared against it when
             ' rows are removed.
-            CheckedListBox1.Items.Add(CStr(linhas(i)(2).ToString)) 'campo pro
+            CheckedListBox1.Items.Add(linhas(i)(2).ToString) 'campo pro
 
         Next
 
@@ -18,7 +18,7 @@ Partial Public Class pacoteservico
         Dim texto As String = ""
 
         For i As Integer = 0 To linhas2.Length - 1
-            CheckedListBox2.Items.Add(CStr(linhas2(i)(2).ToString)) 'campo pro
+            CheckedListBox2.Items.Add(linhas2(i)(2).ToString) 'campo pro
 
         Next
 
