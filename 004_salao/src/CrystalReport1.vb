@@ -1,6 +1,6 @@
 ''' <summary>
-''' Typed report class for the layout CrystalReport1.rpt. cadastroproduto.12.vb and
-''' CADASTROPRODUTO.11.vb hand it a table through SetDataSource and show it in frmimp.
+''' Typed report class for the layout CrystalReport1.rpt. cadastroproduto.Etiquetas.vb and
+''' cadastroproduto.CodigoBarras.vb hand it a table through SetDataSource and show it in frmimp.
 ''' </summary>
 Public Class CrystalReport1
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the relproduto report, filled by cadastroproduto.13.vb and Frmproduto_falta.vb
+''' Typed DataSet of the relproduto report, filled by cadastroproduto.ProdutosEmFalta.vb and Frmproduto_falta.vb
 ''' (products). Its one table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class Dtproduto

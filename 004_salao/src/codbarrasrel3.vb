@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the CrystalReport1 report, filled by cadastroproduto.12.vb (labels of a
+''' Typed DataSet of the CrystalReport1 report, filled by cadastroproduto.Etiquetas.vb (labels of a
 ''' search). Its one table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class codbarrasrel3

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the CrystalReport1 report, filled by CADASTROPRODUTO.11.vb (labels of a stock
+''' Typed DataSet of the CrystalReport1 report, filled by cadastroproduto.CodigoBarras.vb (labels of a stock
 ''' entry). Its one table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class datacodbarras

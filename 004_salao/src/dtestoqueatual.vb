@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the relestoque report, filled by cadastroproduto.15.vb (current stock). Its one
+''' Typed DataSet of the relestoque report, filled by cadastroproduto.RelatorioEstoque.vb (current stock). Its one
 ''' table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class dtestoqueatual

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Typed DataSet of the relatorio_entrada_estoque, grafico_entrada_estoque reports, filled by
-''' cadastroproduto.15.vb (stock entries). Its one table takes, by position, the array the caller
+''' cadastroproduto.RelatorioEstoque.vb (stock entries). Its one table takes, by position, the array the caller
 ''' passes to Rows.Add.
 ''' </summary>
 Public Class entradaestoque

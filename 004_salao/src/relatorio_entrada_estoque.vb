@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout relatorio_entrada_estoque.rpt. cadastroproduto.15.vb hands it
+''' Typed report class for the layout relatorio_entrada_estoque.rpt. cadastroproduto.RelatorioEstoque.vb hands it
 ''' a table through SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class relatorio_entrada_estoque
