@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the relchecklistveiculo_entrada report, filled by checklist.6.vb (vehicle
+''' Typed DataSet of the relchecklistveiculo_entrada report, filled by checklist.RelatorioChegada.vb (vehicle
 ''' checklist, entry). Its one table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class dt_checklist_out

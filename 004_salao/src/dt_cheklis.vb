@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the relchecklistveiculo report, filled by checklist.5.vb (vehicle checklist).
+''' Typed DataSet of the relchecklistveiculo report, filled by checklist.RelatorioSaida.vb (vehicle checklist).
 ''' Its one table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class dt_cheklis

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout relchecklistveiculo.rpt. checklist.7.vb hands it a table
+''' Typed report class for the layout relchecklistveiculo.rpt. checklist.GravarExcluir.vb hands it a table
 ''' through SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class relchecklistveiculo

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout relchecklistveiculo_entrada.rpt. checklist.8.vb hands it a
+''' Typed report class for the layout relchecklistveiculo_entrada.rpt. checklist.ItensChegada.vb hands it a
 ''' table through SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class relchecklistveiculo_entrada
