@@ -1,4 +1,0 @@
-Partial Class checklist
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class pacoteservico
-    Inherits System.Windows.Forms.Form
-
-End Class
