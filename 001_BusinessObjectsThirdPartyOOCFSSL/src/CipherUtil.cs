@@ -13,7 +13,7 @@ namespace BusinessObjects.ThirdParty.OOC.FSSL.rsa {
 public class CipherUtil {
   private static IDictionary s_anonCiphersMap;
   // Cipher suite number to OpenSSL name, filled from OpenSSL's own cipher table.
-  private static IDictionary s_ciphersMap = Module1.cipher_names();
+  private static IDictionary s_ciphersMap = OpenSSL.cipher_names();
   public static string cipherToString(int cipher) {
     // An id with no map entry yields null, not an exception.
     return s_ciphersMap[cipher] as string;

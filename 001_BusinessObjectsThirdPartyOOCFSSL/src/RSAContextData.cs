@@ -71,7 +71,7 @@ public partial class RSAContextData : ContextData {
     Monitor.Enter(this);
     try {
       if(ctx_ != null) {
-        Module1.SSL_CTX_free(((ssl_ctx_st*)(ctx_)));
+        OpenSSL.SSL_CTX_free(((ssl_ctx_st*)(ctx_)));
         ctx_ = null;
       }
     }

@@ -16,10 +16,10 @@ public partial class RSA_Certificate_impl : BusinessObjects.ThirdParty.OOC.CORBA
   public override unsafe bool is_signed_by(BusinessObjects.ThirdParty.OOC.FSSL.Certificate cert) {
     // The cast requires the issuer to be an RSA_Certificate_impl; any other Certificate
     // implementation throws InvalidCastException here rather than returning false.
-    evp_pkey_st* pkey = (evp_pkey_st*)(Module1.X509_get0_pubkey(((BusinessObjects.ThirdParty.OOC.FSSL.rsa.RSA_Certificate_impl) cert)._OB_getX509()));
+    evp_pkey_st* pkey = (evp_pkey_st*)(OpenSSL.X509_get0_pubkey(((BusinessObjects.ThirdParty.OOC.FSSL.rsa.RSA_Certificate_impl) cert)._OB_getX509()));
     // A null key or any verify result but 1 (0 a bad signature, -1 an error) counts as not signed,
     // so failures never surface as exceptions.
-    if((null == pkey) || (1 != Module1.SSLCERT_verify(m_x509, pkey))) {
+    if((null == pkey) || (1 != OpenSSL.SSLCERT_verify(m_x509, pkey))) {
       return false;
     }
     return true;

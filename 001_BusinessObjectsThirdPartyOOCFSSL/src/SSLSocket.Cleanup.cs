@@ -6,7 +6,7 @@ public partial class SSLSocket {
   /// <summary>Cleanup, called as Finalize() by Dispose: frees the session, leaving the socket open.</summary>
   unsafe void Finalize() {
     if(null != m_ssl) {
-      Module1.SSL_free((ssl_st*)(m_ssl));
+      OpenSSL.SSL_free((ssl_st*)(m_ssl));
       m_ssl = null;
     }
   }

@@ -39,20 +39,20 @@ public partial class SSLSocket : ISSLSocket {
       // The decider is set per thread so certificate checks made during this handshake can reach
       // it.
       thr.setTrustDecider(m_decider);
-      s = (ssl_st*)(Module1.SSL_new(m_ctx));
+      s = (ssl_st*)(OpenSSL.SSL_new(m_ctx));
       if(null == s) {
         throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
       }
-      Module1.SSL_set_fd(s, (int) m_socket.Handle);
-      Module1.SSL_set_connect_state(s);
+      OpenSSL.SSL_set_fd(s, (int) m_socket.Handle);
+      OpenSSL.SSL_set_connect_state(s);
       while(true) {
-        ret = Module1.SSL_connect(s);
-        err = Module1.SSL_get_error(s, ret);
+        ret = OpenSSL.SSL_connect(s);
+        err = OpenSSL.SSL_get_error(s, ret);
         // Error 1 is the SSL error code and 5 is a syscall error; the session is freed here because
         // it was never stored in m_ssl.
         if(1 == err || 5 == err) {
           if(null != s) {
-            Module1.SSL_free(s);
+            OpenSSL.SSL_free(s);
           }
           throw new NO_PERMISSION();
         }
@@ -89,18 +89,18 @@ public partial class SSLSocket : ISSLSocket {
       }
       thr = ThreadContext.instance();
       thr.setTrustDecider(m_decider);
-      s = (ssl_st*)(Module1.SSL_new(m_ctx));
+      s = (ssl_st*)(OpenSSL.SSL_new(m_ctx));
       if(null == s) {
         throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
       }
-      Module1.SSL_set_fd(s, (int) m_socket.Handle);
-      Module1.SSL_set_accept_state(s);
+      OpenSSL.SSL_set_fd(s, (int) m_socket.Handle);
+      OpenSSL.SSL_set_accept_state(s);
       while(true) {
-        ret = Module1.SSL_accept(s);
-        err = Module1.SSL_get_error(s, ret);
+        ret = OpenSSL.SSL_accept(s);
+        err = OpenSSL.SSL_get_error(s, ret);
         if(1 == err || 5 == err) {
           if(null != s) {
-            Module1.SSL_free(s);
+            OpenSSL.SSL_free(s);
           }
           throw new NO_PERMISSION();
         }
@@ -130,7 +130,7 @@ public partial class SSLSocket : ISSLSocket {
     }
     hbuf = GCHandle.Alloc(buffer, GCHandleType.Pinned);
     System.IntPtr point = Marshal.UnsafeAddrOfPinnedArrayElement(buffer, offset);
-    int ret = Module1.SSL_read(((ssl_st*)(m_ssl)), ((sbyte*)(point)), size);
+    int ret = OpenSSL.SSL_read(((ssl_st*)(m_ssl)), ((sbyte*)(point)), size);
     if(hbuf.IsAllocated) {
       hbuf.Free();
     }
@@ -147,7 +147,7 @@ public partial class SSLSocket : ISSLSocket {
     }
     hbuf = GCHandle.Alloc(buffer, GCHandleType.Pinned);
     System.IntPtr point = Marshal.UnsafeAddrOfPinnedArrayElement(buffer, offset);
-    int ret = Module1.SSL_write(((ssl_st*)(m_ssl)), ((sbyte*)(point)), size);
+    int ret = OpenSSL.SSL_write(((ssl_st*)(m_ssl)), ((sbyte*)(point)), size);
     if(hbuf.IsAllocated) {
       hbuf.Free();
     }
@@ -158,7 +158,7 @@ public partial class SSLSocket : ISSLSocket {
     // peer.
     m_socket.Close();
     if(m_ssl != null) {
-      Module1.SSL_free(((ssl_st*)(m_ssl)));
+      OpenSSL.SSL_free(((ssl_st*)(m_ssl)));
       // Zeroing m_ssl makes a second Close skip the free, and later Receive or Send throw
       // NO_RESOURCES.
       m_ssl = null;
@@ -183,14 +183,14 @@ public partial class SSLSocket : ISSLSocket {
     void* x;
     int i;
     
-    if(null != Module1.SSL_get_peer_cert_chain(((ssl_st*)(m_ssl)))) {
-      n = Module1.SSL_get_peer_cert_chain_count(((ssl_st*)(m_ssl)));
+    if(null != OpenSSL.SSL_get_peer_cert_chain(((ssl_st*)(m_ssl)))) {
+      n = OpenSSL.SSL_get_peer_cert_chain_count(((ssl_st*)(m_ssl)));
       BusinessObjects.ThirdParty.OOC.FSSL.Certificate[] chain = new BusinessObjects.ThirdParty.OOC.FSSL.Certificate[n];
       {
         i = 0;
         if(0 < n) {
           do {
-            x = Module1.SSL_get_peer_cert_chain_item(((ssl_st*)(m_ssl)), i);
+            x = OpenSSL.SSL_get_peer_cert_chain_item(((ssl_st*)(m_ssl)), i);
             if(x == null) {
               throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
             }

@@ -18,7 +18,7 @@ namespace BusinessObjects.ThirdParty.OOC.FSSL.rsa {
 /// <summary>
 /// The native calls, bound to OpenSSL 3 (libssl.so.3, libcrypto.so.3).
 /// </summary>
-internal static unsafe class Module1 {
+internal static unsafe class OpenSSL {
   const string SSL = "libssl.so.3";
   const string CRYPTO = "libcrypto.so.3";
 
