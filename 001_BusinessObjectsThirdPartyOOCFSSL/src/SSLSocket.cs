@@ -18,7 +18,7 @@ public partial class SSLSocket : ISSLSocket {
   /// The context is only borrowed; each handshake creates its own session from it.
   /// </summary>
   unsafe public SSLSocket(System.Net.Sockets.Socket socket, ssl_ctx_st* ctx, BusinessObjects.ThirdParty.OOC.FSSL.TrustDecider decider) {
-    m_ctx = (void *)(ctx);
+    m_ctx = ctx;
     m_socket = socket;
     m_decider = decider;
   }
@@ -39,30 +39,27 @@ public partial class SSLSocket : ISSLSocket {
       // The decider is set per thread so certificate checks made during this handshake can reach
       // it.
       thr.setTrustDecider(m_decider);
-      s = (ssl_st*)(Module1.gi(m_ctx));
+      s = (ssl_st*)(OpenSSL.SSL_new(m_ctx));
       if(null == s) {
         throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
       }
-      Module1.SSL_set_fd(s, ((int) ((System.IntPtr)m_socket.Handle)));
-      Module1.SSL_set_connect_state(s);
+      OpenSSL.SSL_set_fd(s, (int) m_socket.Handle);
+      OpenSSL.SSL_set_connect_state(s);
       while(true) {
-        ret = Module1.SSL_connect(s);
-        err = Module1.SSL_get_error(s, ret);
-        // Error 1 is the SSL error code; the session is freed here because it was never stored in
-        // m_ssl.
-        if(1 == err) {
+        ret = OpenSSL.SSL_connect(s);
+        err = OpenSSL.SSL_get_error(s, ret);
+        // Error 1 is the SSL error code and 5 is a syscall error; the session is freed here because
+        // it was never stored in m_ssl.
+        if(1 == err || 5 == err) {
           if(null != s) {
-            Module1.SSL_free(s);
+            OpenSSL.SSL_free(s);
           }
           throw new NO_PERMISSION();
         }
-        // Codes 2 and 3 (want read or write) and 5 (syscall) retry; with a blocking socket this
-        // busy-loops until the handshake settles.
+        // Codes 2 and 3 (want read or write) retry; with a blocking socket this busy-loops until
+        // the handshake settles.
         if(1 <= err) {
           if(3 >= err) {
-            continue;
-          }
-          if(5 == err) {
             continue;
           }
         }
@@ -71,7 +68,7 @@ public partial class SSLSocket : ISSLSocket {
       }
       // Cleared only on the success path; the throw above leaves the decider set on this thread.
       thr.setTrustDecider(null);
-      m_ssl = (void *)(s);
+      m_ssl = s;
     }
     finally {
       Monitor.Exit(this);
@@ -92,18 +89,18 @@ public partial class SSLSocket : ISSLSocket {
       }
       thr = ThreadContext.instance();
       thr.setTrustDecider(m_decider);
-      s = (ssl_st*)(Module1.gi(m_ctx));
+      s = (ssl_st*)(OpenSSL.SSL_new(m_ctx));
       if(null == s) {
         throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
       }
-      Module1.SSL_set_fd(s, ((int) ((System.IntPtr)m_socket.Handle)));
-      Module1.SSL_set_accept_state(s);
+      OpenSSL.SSL_set_fd(s, (int) m_socket.Handle);
+      OpenSSL.SSL_set_accept_state(s);
       while(true) {
-        ret = Module1.SSL_accept(s);
-        err = Module1.SSL_get_error(s, ret);
-        if(1 == err) {
+        ret = OpenSSL.SSL_accept(s);
+        err = OpenSSL.SSL_get_error(s, ret);
+        if(1 == err || 5 == err) {
           if(null != s) {
-            Module1.SSL_free(s);
+            OpenSSL.SSL_free(s);
           }
           throw new NO_PERMISSION();
         }
@@ -111,14 +108,11 @@ public partial class SSLSocket : ISSLSocket {
           if(3 >= err) {
             continue;
           }
-          if(5 == err) {
-            continue;
-          }
         }
         break;
       }
       thr.setTrustDecider(null);
-      m_ssl = (void *)(s);
+      m_ssl = s;
     }
     finally {
       Monitor.Exit(this);
@@ -136,7 +130,7 @@ public partial class SSLSocket : ISSLSocket {
     }
     hbuf = GCHandle.Alloc(buffer, GCHandleType.Pinned);
     System.IntPtr point = Marshal.UnsafeAddrOfPinnedArrayElement(buffer, offset);
-    int ret = Module1.SSL_read(((ssl_st*)(m_ssl)), ((sbyte*)(void*)(point)), size);
+    int ret = OpenSSL.SSL_read(((ssl_st*)(m_ssl)), ((sbyte*)(point)), size);
     if(hbuf.IsAllocated) {
       hbuf.Free();
     }
@@ -153,7 +147,7 @@ public partial class SSLSocket : ISSLSocket {
     }
     hbuf = GCHandle.Alloc(buffer, GCHandleType.Pinned);
     System.IntPtr point = Marshal.UnsafeAddrOfPinnedArrayElement(buffer, offset);
-    int ret = Module1.SSL_write(((ssl_st*)(m_ssl)), ((sbyte*)(void*)(point)), size);
+    int ret = OpenSSL.SSL_write(((ssl_st*)(m_ssl)), ((sbyte*)(point)), size);
     if(hbuf.IsAllocated) {
       hbuf.Free();
     }
@@ -163,12 +157,11 @@ public partial class SSLSocket : ISSLSocket {
     // The socket is closed before the session is freed, so no close notification is sent to the
     // peer.
     m_socket.Close();
-    void* p = (void *)(m_ssl);
-    if(p != null) {
-      Module1.SSL_free(((ssl_st*)(p)));
+    if(m_ssl != null) {
+      OpenSSL.SSL_free(((ssl_st*)(m_ssl)));
       // Zeroing m_ssl makes a second Close skip the free, and later Receive or Send throw
       // NO_RESOURCES.
-      m_ssl = (void *)(System.IntPtr)0;
+      m_ssl = null;
     }
   }
   virtual public System.Net.EndPoint RemoteEndPoint {
@@ -190,15 +183,15 @@ public partial class SSLSocket : ISSLSocket {
     void* x;
     int i;
     
-    if(null != Module1.SSL_get_peer_cert_chain(((ssl_st*)(m_ssl)))) {
-      n = Module1.SSL_get_peer_cert_chain_count(((ssl_st*)(m_ssl)));
+    if(null != OpenSSL.SSL_get_peer_cert_chain(((ssl_st*)(m_ssl)))) {
+      n = OpenSSL.SSL_get_peer_cert_chain_count(((ssl_st*)(m_ssl)));
       BusinessObjects.ThirdParty.OOC.FSSL.Certificate[] chain = new BusinessObjects.ThirdParty.OOC.FSSL.Certificate[n];
       {
         i = 0;
         if(0 < n) {
           do {
-            x = Module1.SSL_get_peer_cert_chain_item(((ssl_st*)(m_ssl)), i);
-            if(x == (void *)(System.IntPtr)0) {
+            x = OpenSSL.SSL_get_peer_cert_chain_item(((ssl_st*)(m_ssl)), i);
+            if(x == null) {
               throw new BusinessObjects.ThirdParty.OOC.FSSL.InternalError();
             }
             chain[i] = new RSA_Certificate_impl(x);
@@ -216,7 +209,7 @@ public partial class SSLSocket : ISSLSocket {
   virtual public void SetSocketOption(System.Net.Sockets.SocketOptionLevel optionLevel, System.Net.Sockets.SocketOptionName optionName, System.Int32 optionValue) {
     m_socket.SetSocketOption(optionLevel, optionName, optionValue);
   }
-  void hi() {
+  void Dispose() {
     GC.SuppressFinalize(this);
     Finalize();
   }

@@ -181,10 +181,10 @@ namespace DIRECTORSHOCKWAVELib
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(1)]
-        void SetInstallerMessage([MarshalAs(UnmanagedType.BStr)] string __MIDL_0011);
+        void SetInstallerMessage([MarshalAs(UnmanagedType.BStr)] string message);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         [DispId(2)]
-        void SetInstallerProgress(int __MIDL_0012);
+        void SetInstallerProgress(int progress);
     }
 
     /// <summary>
@@ -256,10 +256,10 @@ namespace DIRECTORSHOCKWAVELib
     {
         [DispId(1)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern void SetInstallerMessage([MarshalAs(UnmanagedType.BStr)] string __MIDL_0011);
+        public virtual extern void SetInstallerMessage([MarshalAs(UnmanagedType.BStr)] string message);
         [DispId(2)]
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-        public virtual extern void SetInstallerProgress(int __MIDL_0012);
+        public virtual extern void SetInstallerProgress(int progress);
     }
 
     /// <summary>
@@ -304,10 +304,9 @@ namespace DIRECTORSHOCKWAVELib
 
         public void add_ExternalEvent(_ShockwaveEvents_ExternalEventEventHandler handler)
         {
-            object obj2;
             // All add and remove methods lock this same object, so the connection point, the list
             // and their null state change together.
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 // The connection point and the sink list are created on the first add. They are
@@ -333,14 +332,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void add_Progress(_ShockwaveEvents_ProgressEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_ConnectionPoint == null)
@@ -357,14 +355,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void add_ReadyStateChange(_ShockwaveEvents_ReadyStateChangeEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_ConnectionPoint == null)
@@ -381,14 +378,13 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void add_SetStatus(_ShockwaveEvents_SetStatusEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_ConnectionPoint == null)
@@ -405,7 +401,7 @@ namespace DIRECTORSHOCKWAVELib
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
@@ -418,7 +414,7 @@ namespace DIRECTORSHOCKWAVELib
         private void Init()
         {
             IConnectionPoint ppCP = null;
-            Guid riid = new Guid(new byte[] { 0xc9, 0x1b, 0x6b, 0x16, 0x9c, 0x3f, 0xcf, 0x11, 0x80, 0x75, 0x44, 0x45, 0x53, 0x54, 0, 0 });
+            Guid riid = typeof(_ShockwaveEvents).GUID;
             // FindConnectionPoint looks up the source for the interface ID in riid. The result is
             // kept for all later Advise and Unadvise calls.
             this.m_ConnectionPointContainer.FindConnectionPoint(ref riid, out ppCP);
@@ -430,8 +426,7 @@ namespace DIRECTORSHOCKWAVELib
 
         public void remove_ExternalEvent(_ShockwaveEvents_ExternalEventEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 // A null list means nothing is subscribed, so removal does nothing.
@@ -439,10 +434,10 @@ namespace DIRECTORSHOCKWAVELib
                 {
                     _ShockwaveEvents_SinkHelper helper;
                     int count = this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    while (num2 < count)
+                    int i = 0;
+                    while (i < count)
                     {
-                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         // Only the first helper holding an equal delegate is removed, so a handler
                         // added twice has two sinks and needs two removals. Delegate equality
                         // compares target and method, so a fresh delegate for the same method and
@@ -450,7 +445,7 @@ namespace DIRECTORSHOCKWAVELib
                         // unchanged.
                         if ((helper.m_ExternalEventDelegate != null) && helper.m_ExternalEventDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             // count was read before RemoveAt, so a value of 1 means the list is
                             // now empty. Only then is the connection point released and both
@@ -466,33 +461,32 @@ namespace DIRECTORSHOCKWAVELib
                             // shifted list with the old count.
                             break;
                         }
-                        num2++;
+                        i++;
                     }
                 }
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void remove_Progress(_ShockwaveEvents_ProgressEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_aEventSinkHelpers != null)
                 {
                     _ShockwaveEvents_SinkHelper helper;
                     int count = this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    while (num2 < count)
+                    int i = 0;
+                    while (i < count)
                     {
-                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if ((helper.m_ProgressDelegate != null) && helper.m_ProgressDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
@@ -502,33 +496,32 @@ namespace DIRECTORSHOCKWAVELib
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
                 }
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void remove_ReadyStateChange(_ShockwaveEvents_ReadyStateChangeEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_aEventSinkHelpers != null)
                 {
                     _ShockwaveEvents_SinkHelper helper;
                     int count = this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    while (num2 < count)
+                    int i = 0;
+                    while (i < count)
                     {
-                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if ((helper.m_ReadyStateChangeDelegate != null) && helper.m_ReadyStateChangeDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
@@ -538,33 +531,32 @@ namespace DIRECTORSHOCKWAVELib
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
                 }
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
 
         public void remove_SetStatus(_ShockwaveEvents_SetStatusEventHandler handler)
         {
-            object obj2;
-            Monitor.Enter(obj2 = this);
+            Monitor.Enter(this);
             try
             {
                 if (this.m_aEventSinkHelpers != null)
                 {
                     _ShockwaveEvents_SinkHelper helper;
                     int count = this.m_aEventSinkHelpers.Count;
-                    int num2 = 0;
-                    while (num2 < count)
+                    int i = 0;
+                    while (i < count)
                     {
-                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[num2];
+                        helper = (_ShockwaveEvents_SinkHelper) this.m_aEventSinkHelpers[i];
                         if ((helper.m_SetStatusDelegate != null) && helper.m_SetStatusDelegate.Equals(handler))
                         {
-                            this.m_aEventSinkHelpers.RemoveAt(num2);
+                            this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
@@ -574,13 +566,13 @@ namespace DIRECTORSHOCKWAVELib
                             }
                             break;
                         }
-                        num2++;
+                        i++;
                     }
                 }
             }
             finally
             {
-                Monitor.Exit(obj2);
+                Monitor.Exit(this);
             }
         }
     }
