@@ -32,6 +32,7 @@ Public Class Balanco_caixa
             ' relatorio 2 picks rel_dinheiro for the summary report and rel_analitico for the
             ' detailed one. relatorio 1 picks rel_balanco and rel_anacartao.
             relatorio = 2
+            coluna = ""
 
             Call esconder()
         Else
@@ -140,6 +141,7 @@ Public Class Balanco_caixa
     Sub array()
         Dim campos(13) As Object
         Dim indice As Integer
+        Me.rel.Clear()
         For indice = 0 To Me.var.Rows.Count - 1
             If Not IsDBNull(Me.var.Rows(indice).Item("data")) Then
                 campos(0) = Me.var.Rows(indice).Item("data")
@@ -224,6 +226,7 @@ Public Class Balanco_caixa
             Else
                 campos(13) = 0
             End If
+            Me.rel.Rows.Add(campos)
         Next
     End Sub
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -233,8 +236,8 @@ Public Class Balanco_caixa
             MessageBox.Show("Você deve realizar a pesquisa", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             ' AllowUserToAddRows is False, so Rows.Count is the number of results. A single result
-            ' is refused the same way as an empty grid.
-            If Me.grdbalanco.Rows.Count = 1 Then
+            ' is printed like any other result.
+            If Me.grdbalanco.Rows.Count < 1 Then
                 MessageBox.Show("Você deve realizar a pesquisa", "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
                 ' geral and analitico share Panel1, so exactly one of them is checked and exactly
@@ -281,13 +284,14 @@ Public Class Balanco_caixa
     Dim rel As New dtbalanco.caixaDataTable
     Dim relatorio As Integer
     ''' <summary>
-    ''' coluna stays empty until a cash, card or cheque search sets it. The unfiltered search leaves
-    ''' whatever value it already had.
+    ''' coluna stays empty until a cash, card or cheque search sets it. The unfiltered search sets
+    ''' it back to empty.
     ''' </summary>
     Dim coluna As String
     Public Sub mostrar_total(ByVal var2)
         Dim id, i As Integer
         Dim ver As Integer
+        Dim zero_somado As Boolean
         Dim soma, descontovalor, valor, percentual, valor_total, desconto, total, total2, valores As Decimal
 
         For i = 0 To var2.Rows.Count - 1
@@ -340,7 +344,7 @@ Public Class Balanco_caixa
                     ver = id
                 Next
 
-            ElseIf id = 0 Then
+            ElseIf id = 0 AndAlso Not zero_somado Then
 
                 For Each linha As DataRow In var2.Select("relacao_caixa = '" & id & "'")
                     descontovalor = linha.Item("Desconto")
@@ -349,9 +353,12 @@ Public Class Balanco_caixa
                         valor_total = linha.Item("Valor")
                     Else
                         total = linha.Item("Sub_total")
-                        ' This branch has no zero guard. A Sub_total of 0 makes the Decimal
-                        ' division throw. Example: Desconto 10 and Sub_total 50 give 0.2. A Valor
+                        ' A Sub_total of 0 is replaced by 1, as in the branch above, so the Decimal
+                        ' division cannot throw. Example: Desconto 10 and Sub_total 50 give 0.2. A Valor
                         ' of 60 then gives a Desconto of 12 and a Sub_total of 48.
+                        If total = 0 Then
+                            total = 1
+                        End If
                         percentual = (descontovalor) / (total)
                         valor = (linha.Item("Valor")) * (percentual)
                         linha.Item("Desconto") = valor
@@ -376,6 +383,7 @@ Public Class Balanco_caixa
                     ver = id
                 Next
             End If
+            If id = 0 Then zero_somado = True
             valores = valores + grdbalanco.Item(9, i).Value
             ' The loop has already rewritten Desconto on the bound rows by this point, so total2
             ' sums the recalculated discounts. A DBNull in grid column 9 or 10 fails the Decimal
@@ -431,7 +439,7 @@ Public Class Balanco_caixa
                         e.Value = Format(e.Value, "R$ 0.00")
                         e.FormattingApplied = True
                     Catch ex As System.FormatException
-                        MsgBox("Valor invalido.", e.Value.ToString)
+                        MsgBox("Valor invalido. " & e.Value.ToString)
                     End Try
 
                 End If
