@@ -12,7 +12,7 @@ Partial Public Class cadastroproduto
         ' matching rows Compute returns DBNull, which the next check turns into 0.
         Dim qtd As Object = Form1.magicestoque.Compute("Sum(Quantidade)", "identradaproduto <> '0'")
         x = qtd
-        cloneqtd.Text = x
+        cloneqtd.Text = x.ToString
         If IsDBNull(x) Then
             TextBox9.Text = 0
         Else
@@ -117,7 +117,7 @@ Partial Public Class cadastroproduto
         ' A blank or whitespace-only name is refused before any query runs.
         If txtcentrodecusto.Text.Trim = "" Then
             MessageBox.Show("Você precisa inserir um nome para o Centro de Custo")
-            txtnomegrupo.Focus()
+            txtcentrodecusto.Focus()
         Else
             ' Backslashes and single quotes are doubled so the name stays inside the MySQL string
             ' literal, where a backslash acts as an escape by default.
@@ -374,7 +374,7 @@ Partial Public Class cadastroproduto
                     Else
                         x3(7) = ""
                     End If
-                    If Not (IsDBNull(formataCodigoBarras(CStr(var2.Rows(i3).Item("codbarras"))))) Then
+                    If Not (IsDBNull(var2.Rows(i3).Item("codbarras"))) Then
                         x3(8) = (formataCodigoBarras(CStr(var2.Rows(i3).Item("codbarras"))))
                     Else
                         x3(8) = ""
@@ -390,40 +390,40 @@ Partial Public Class cadastroproduto
                         x3(10) = ""
                     End If
                     If Not (IsDBNull(var2.Rows(i3).Item("valorcusto"))) Then
-                        x3(10) = (var2.Rows(i3).Item("valorcusto"))
+                        x3(11) = (var2.Rows(i3).Item("valorcusto"))
                     Else
-                        x3(10) = ""
+                        x3(11) = ""
                     End If
                     If Not (IsDBNull(var2.Rows(i3).Item("valortotal"))) Then
-                        x3(10) = (var2.Rows(i3).Item("valortotal"))
+                        x3(12) = (var2.Rows(i3).Item("valortotal"))
                     Else
-                        x3(10) = ""
+                        x3(12) = ""
                     End If
                     If Not (IsDBNull(var2.Rows(i3).Item("fornecedor"))) Then
-                        x3(10) = (var2.Rows(i3).Item("fornecedor"))
+                        x3(13) = (var2.Rows(i3).Item("fornecedor"))
                     Else
-                        x3(10) = ""
+                        x3(13) = ""
                     End If
                     If Not (IsDBNull(var2.Rows(i3).Item("centrodecusto"))) Then
-                        x3(10) = (var2.Rows(i3).Item("centrodecusto"))
+                        x3(14) = (var2.Rows(i3).Item("centrodecusto"))
                     Else
-                        x3(10) = ""
+                        x3(14) = ""
                     End If
                     If Not (IsDBNull(var2.Rows(i3).Item("obs"))) Then
-                        x3(10) = (var2.Rows(i3).Item("obs"))
+                        x3(15) = (var2.Rows(i3).Item("obs"))
                     Else
-                        x3(10) = ""
+                        x3(15) = ""
                     End If
 
                     If Not (IsDBNull(var2.Rows(i3).Item("datavalidade"))) Then
-                        x3(10) = (var2.Rows(i3).Item("datavalidade"))
+                        x3(16) = (var2.Rows(i3).Item("datavalidade"))
                     Else
-                        x3(10) = ""
+                        x3(16) = ""
                     End If
                     If Not (IsDBNull(var2.Rows(i3).Item("lote"))) Then
-                        x3(10) = (var2.Rows(i3).Item("lote"))
+                        x3(17) = (var2.Rows(i3).Item("lote"))
                     Else
-                        x3(10) = ""
+                        x3(17) = ""
                     End If
 
                     ' The same array goes into every row. Rows.Add copies its values, so later
