@@ -19,10 +19,9 @@ Partial Public Class cadastroproduto
                             ' The flag is compared as the text "True". Any other value, including
                             ' "False", is shown as inactive.
                             If e.Value = "True" Then
-                                ' verresultado carries the active flag from the "ativo" cell to
-                                ' the "Alterar" cell. Alterar shows whichever ativo cell was
-                                ' formatted last, so ativo must be formatted before Alterar in the
-                                ' same row.
+                                ' verresultado records the active flag of the last formatted
+                                ' "ativo" cell. The "Alterar" cell reads the flag from the
+                                ' "ativo" cell of its own row.
                                 verresultado = True
                                 e.Value = "GRUPO ATIVO"
                                 e.FormattingApplied = True
@@ -42,7 +41,8 @@ Partial Public Class cadastroproduto
             If Me.gridgrupo.Columns(e.ColumnIndex).Name =
       "Alterar" Then
                 Try
-                    If verresultado = True Then
+                    Dim valorativo As Object = Me.gridgrupo.Rows(e.RowIndex).Cells("ativo").Value
+                    If Not valorativo Is Nothing AndAlso Not IsDBNull(valorativo) AndAlso valorativo.ToString = "True" Then
                         e.Value = True
                         e.FormattingApplied = True
                     Else
