@@ -106,10 +106,10 @@ Public Class Caixa
         Dim c As Decimal
 
         For i = 0 To var.Rows.Count - 1
-            If Not IsDBNull(var.Rows(i)) Then
+            If Not IsDBNull(var.Rows(i).Item(0)) Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             c = c + var.Rows(i).Item(0)
         Next
@@ -122,10 +122,10 @@ Public Class Caixa
         Dim c As Decimal
 
         For i = 0 To var.Rows.Count - 1
-            If Not IsDBNull(var.Rows(i)) Then
+            If Not IsDBNull(var.Rows(i).Item(0)) Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             c = c + var.Rows(i).Item(0)
         Next
@@ -138,11 +138,11 @@ Public Class Caixa
         Dim c As Decimal
 
         For i = 0 To var.Rows.Count - 1
-            If Not IsDBNull(var.Rows(i)) Then
+            If Not IsDBNull(var.Rows(i).Item(0)) Then
 
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             c = c + var.Rows(i).Item(0)
         Next
@@ -192,10 +192,10 @@ Public Class Caixa
         Dim c As Decimal
 
         For i = 0 To var.Rows.Count - 1
-            If Not IsDBNull(var.Rows(i)) Then
+            If Not IsDBNull(var.Rows(i).Item(0)) Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             c = c + var.Rows(i).Item(0)
         Next
@@ -209,10 +209,10 @@ Public Class Caixa
         Dim c As Decimal
 
         For i = 0 To var.Rows.Count - 1
-            If Not IsDBNull(var.Rows(i)) Then
+            If Not IsDBNull(var.Rows(i).Item(0)) Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             c = c + var.Rows(i).Item(0)
         Next
@@ -227,10 +227,10 @@ Public Class Caixa
         Dim c As Decimal
 
         For i = 0 To var.Rows.Count - 1
-            If Not IsDBNull(var.Rows(i)) Then
+            If Not IsDBNull(var.Rows(i).Item(0)) Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             c = c + var.Rows(i).Item(0)
         Next
@@ -245,10 +245,10 @@ Public Class Caixa
         Dim c As Decimal
 
         For i = 0 To var.Rows.Count - 1
-            If Not IsDBNull(var.Rows(i)) Then
+            If Not IsDBNull(var.Rows(i).Item(0)) Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             c = c + var.Rows(i).Item(0)
         Next
@@ -263,10 +263,10 @@ Public Class Caixa
         Dim c As Decimal
 
         For i = 0 To var.Rows.Count - 1
-            If Not IsDBNull(var.Rows(i)) Then
+            If Not IsDBNull(var.Rows(i).Item(0)) Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             c = c + var.Rows(i).Item(0)
         Next
