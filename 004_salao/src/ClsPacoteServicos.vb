@@ -222,7 +222,7 @@ Public Class ClsPacoteServicos
         valor2 = Format(valor2, "0.00")
 
         sqlstring = "insert into pacoteDN (idpacoteDN,        datapacoteDN,     idcliente,        nomecliente,      manipulador,      idagenda,         preco             ) values (" & 'valores
-                         "'','" & Format(Data_hoje, "yyyy-MM-dd") & "','" & SqlTexto(pacoteservico.txtidcliente.Text) & "','" & SqlTexto(pacoteservico.lblcliente.Text) & "','" & SqlTexto(Form1.nomemanipulador) & "','" & idagenda & "','" & valor2 & "')"
+                         "'','" & Format(Data_hoje, "yyyy-MM-dd") & "','" & SqlTexto(pacoteservico.txtidcliente.Text) & "','" & SqlTexto(pacoteservico.lblcliente.Text) & "','" & SqlTexto(Form1.nomemanipulador) & "','" & idagenda & "','" & valor2.ToString(Globalization.CultureInfo.InvariantCulture) & "')"
         banco.EXECUTAR_COMANDO(sqlstring)
 
         var2 = banco.Consulta("select max(idpacoteDN) from pacoteDN")
@@ -280,6 +280,7 @@ Public Class ClsPacoteServicos
 
         valor = Replace(valor, "R$", "")
         ' A comma decimal becomes a dot. For example, "R$ 45,50" becomes " 45.50".
+        valor = Replace(valor, ".", "")
         valor = Replace(valor, ",", ".")
         sqlstring = "insert into servicospacotesDN (idpacoteservico,        idpacoteDN,     id_servico,        nomeservico,        id_cliente,      nomecliente,        servico_realizado,      id_agenda,         id_agenda_servico,         dataservico,         ordenada,         aprovado,         preco,        qtd,         desco,        sub         ) values (" & 'valores
                          "'','" & idpacoteDN & "','" & idservico & "','" & SqlTexto(nomeservico) & "','" & idcliente & "','" & SqlTexto(nomecliente) & "','" & SqlTexto(servicorealizado) & "','" & idagenda & "','" & idagendaservico & "','" & Format(Data_hoje, "yyyy-MM-dd") & "','" & False & "','" & False & "','" & SqlTexto(valor) & "','" & qtd & "','" & SqlTexto(desc) & "','" & SqlTexto(total) & "')"
