@@ -56,16 +56,17 @@ Public Class Clsbanco
     Public chavegoogle As String
 
     ''' <summary>
-    ''' Any exception is discarded without a message. When the command throws, Fechar is not
-    ''' reached.
+    ''' Any exception is discarded without a message. Fechar runs whether or not the command
+    ''' throws.
     ''' </summary>
     Sub EXECUTAR_COMANDO(ByVal sql As String)
         Try
             Dim ObjCmd As New MySqlCommand(sql, objcon)
             Abrir()
             ObjCmd.ExecuteNonQuery()
-            Fechar()
         Catch
+        Finally
+            Fechar()
         End Try
     End Sub
     ''' <summary>
@@ -78,7 +79,12 @@ Public Class Clsbanco
         Try
 
             If System.IO.File.Exists("C:\OS Admin\config.ini") Then
-                Dim objReader As New System.IO.StreamReader("C:\OS Admin\config.ini")
+                Using objReader As New System.IO.StreamReader("C:\OS Admin\config.ini")
+                ' Defaults for settings the file may leave out.
+                imprimir = False
+                qtdvias = 0
+                cnpjcliente = 0
+                pilates = False
                 Do While objReader.EndOfStream <> True
                     linhaTexto = Trim(objReader.ReadLine())
                     If Mid(linhaTexto, 1, 8) = "servidor" Then
@@ -90,7 +96,7 @@ Public Class Clsbanco
                         porta = Mid(linhaTexto, 7, 27)
                     ElseIf Mid(linhaTexto, 1, 4) = "user" Then
                         user = Mid(linhaTexto, 6, 27)
-                    ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                    ElseIf Mid(linhaTexto, 1, 6) = "senha=" Then
                         ' The line length is used as the count, so the password keeps every
                         ' remaining character, including any "=".
                         Senha = Mid(linhaTexto, 7, linhaTexto.Length)
@@ -128,15 +134,11 @@ Public Class Clsbanco
                         chavegoogle = Mid(linhaTexto, 7, linhaTexto.Length)
 
                     Else
-                        ' Any unmatched line, blank lines included, resets these four settings.
-                        ' Line order matters: a blank line after "impressao=" sets imprimir back
-                        ' to "False".
-                        imprimir = False
-                        qtdvias = 0
-                        cnpjcliente = 0
-                        pilates = False
+                        ' Any unmatched line, blank lines included, is ignored. The four settings
+                        ' get their defaults before the loop.
                     End If
                 Loop
+                End Using
 
                 ' Example: servidor=localhost, porta=3306, database=loja and user=app give
                 ' "Server=localhost;Port=3306;Database=loja;uid=app; Pwd=...". Convert Zero Datetime
@@ -161,7 +163,7 @@ Public Class Clsbanco
                         porta = Mid(linhaTexto, 7, 27)
                     ElseIf Mid(linhaTexto, 1, 4) = "user" Then
                         user = Mid(linhaTexto, 6, 27)
-                    ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                    ElseIf Mid(linhaTexto, 1, 6) = "senha=" Then
                         Senha = Mid(linhaTexto, 7, linhaTexto.Length)
                     ElseIf Mid(linhaTexto, 1, 8) = "database" Then
                         database = Mid(linhaTexto, 10, 30)
@@ -172,7 +174,7 @@ Public Class Clsbanco
                         porta = Mid(linhaTexto, 7, 27)
                     ElseIf Mid(linhaTexto, 1, 4) = "user" Then
                         user = Mid(linhaTexto, 6, 27)
-                    ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                    ElseIf Mid(linhaTexto, 1, 6) = "senha=" Then
                         Senha = Mid(linhaTexto, 7, 30)
                     ElseIf Mid(linhaTexto, 1, 8) = "database" Then
                         database = Mid(linhaTexto, 10, 30)
@@ -211,7 +213,11 @@ Public Class Clsbanco
                 Return Config_ini
             End If
 
-        Catch
+        Catch eX As Exception
+            ' Only a failure before the connection string was built is shown; Form1's own
+            ' fields build a Clsbanco while Form1 is being made, and the Form1 lines above then
+            ' throw after Config_ini is set.
+            If Config_ini Is Nothing Then MessageBox.Show(eX.Message)
         End Try
     End Function
     ''' <summary>
@@ -259,7 +265,7 @@ Public Class Clsbanco
 
     ''' <summary>
     ''' Shares objds with Consulta2, and each call clears it. On any error a message is shown and
-    ''' Nothing is returned, so callers must handle Nothing. A failing Fill skips Fechar.
+    ''' Nothing is returned, so callers must handle Nothing. Fechar runs even when Fill fails.
     ''' </summary>
     Function Consulta(ByVal sql As Object) As DataTable
         Try
@@ -270,11 +276,12 @@ Public Class Clsbanco
             ObjAdp.Fill(objds)
             objdt = objds.Tables(0)
 
-            Fechar()
             Return (objdt)
 
         Catch eX As Exception
             MsgBox("Existe um problema na consulta com o banco de dados. Verifique suas conexões.")
+        Finally
+            Fechar()
         End Try
     End Function
     ''' <summary>
