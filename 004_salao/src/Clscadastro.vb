@@ -30,6 +30,7 @@ Public Class Clscadastro
     Private complemento As String
     Private aciona As String
     Private cnpj As String
+    Private emailanterior As String
     Private sender As Object
     Private e As EventArgs
     Dim sms As New Cls_sms
@@ -399,6 +400,14 @@ Public Class Clscadastro
             "acionafacil   = " & "'" & Esc(aciona) & "' " &
             " where id = " & id
 
+        ' The e-mail before the update, so alteraremail finds the mailing row by it.
+        Dim da As New MySqlDataAdapter("select email from clientes where id = @id", banco.conexao)
+        da.SelectCommand.Parameters.AddWithValue("@id", id)
+        Dim anterior As New DataTable
+        da.Fill(anterior)
+        emailanterior = ""
+        If anterior.Rows.Count <> 0 Then emailanterior = anterior.Rows(0).Item(0).ToString()
+
         banco.EXECUTAR_COMANDO(sql)
         cadastrocliente.tempoimagem.Visible = False
         MessageBox.Show("Cadastro atualizado com sucesso")
@@ -408,7 +417,8 @@ Public Class Clscadastro
         Dim tabela As DataTable
         Dim idemail As String
 
-        tabela = banco.Consulta("select idemail from emails where email = '" & Esc(email) & "'")
+        Dim emailbusca As String = If(String.IsNullOrEmpty(emailanterior), email, emailanterior)
+        tabela = banco.Consulta("select idemail from emails where email = '" & Esc(emailbusca) & "'")
         If tabela.Rows.Count <> 0 Then
             idemail = tabela.Rows(0).Item(0)
         Else
