@@ -25,7 +25,9 @@ Public Class ColorCheckBox
         '  A BRUSH THAT IS DEFINED BY A SOLID COLOR.
         If Me.Checked = True Then
             ' CHECKED IS ALSO TRUE WHEN THE BOX IS INDETERMINATE.
-            e.Graphics.FillRectangle(New SolidBrush(Me.CheckRegionColor), CheckRegion)
+            Using RegionBrush As New SolidBrush(Me.CheckRegionColor)
+                e.Graphics.FillRectangle(RegionBrush, CheckRegion)
+            End Using
         End If
     End Sub
 End Class
