@@ -8,7 +8,7 @@ Public Class Consulta_Cheque
     Dim clsbanco As New Clsbanco
     Dim var As New DataTable
     ''' <summary>
-    ''' The customer option has no branch here because cliente() already runs on every keystroke in
+    ''' The customer option reruns cliente() here too, since otherwise it only runs on keystrokes in
     ''' TextBox1.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -19,6 +19,9 @@ Public Class Consulta_Cheque
         If banco.Checked = True Then
             bancofill()
 
+        End If
+        If RadioButton1.Checked = True Then
+            cliente()
         End If
     End Sub
 
@@ -91,6 +94,7 @@ Public Class Consulta_Cheque
 
         Else
         End If
+        array()
     End Sub
 
 
@@ -118,7 +122,7 @@ Public Class Consulta_Cheque
     Private Sub btnlimpa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlimpa.Click
         var.Clear()
         gradecheque.DataSource = var
-        total.Text = Format(total.Text, "R$ 0,00")
+        total.Text = Format(0D, "R$ 0.00")
 
     End Sub
 
