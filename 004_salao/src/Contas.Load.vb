@@ -29,6 +29,7 @@ Partial Public Class Contas
         Dim i As Integer
         unica = Form1.centrodecustos
         cbcentrodecusto.Items.Clear()
+        cbcentro.Items.Clear()
         If unica.Rows.Count <> 0 Then
             cbcentrodecusto.Items.Add("SELECIONE")
             cbcentro.Items.Add("SELECIONE")
@@ -285,7 +286,7 @@ Partial Public Class Contas
 
 
                     Catch fex As FormatException
-                        MsgBox("Valor invalido.", e.Value.ToString)
+                        MsgBox("Valor invalido.", , e.Value.ToString)
                     End Try
                 End If
             End If
@@ -351,7 +352,7 @@ Partial Public Class Contas
 
         If fdfd.Columns.Item(e.ColumnIndex).Name = "Alterar" Then
             Try
-                If sessao = True Then
+                If Convert.ToString(fdfd.Rows(e.RowIndex).Cells("ativo").Value) = "True" Then
                     e.Value = True
                     e.FormattingApplied = True
                 Else
