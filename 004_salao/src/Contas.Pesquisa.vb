@@ -354,9 +354,11 @@ Partial Public Class Contas
             MessageBox.Show("Você deve insere apenas números na QUANTIDADE DE PARCELAS")
             Me.txtvezesparcelado.Text = ""
             Me.txtvezesparcelado.Focus()
+        ElseIf CDbl(Trim(Me.txtvezesparcelado.Text)) = 0 Then
+            txtvezesparcelado.Focus()
         Else
             Dim total As Double
-            ' The count is rejected above when it is empty or "0", so this division never divides
+            ' The count is rejected above when it is empty or zero, so this division never divides
             ' by zero.
             total = Trim(Me.txtvalor.Text) / Trim(Me.txtvezesparcelado.Text)
             txtvalorparcela.Text = total.ToString
