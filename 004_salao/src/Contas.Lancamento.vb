@@ -74,7 +74,7 @@ Partial Public Class Contas
                             Case "Quinzenal"
                                 valor = 15
 
-                            Case "Bimestral"
+                            Case "Bimestral", "Bimenstral"
                                 valor = 60
 
                             Case "Trimestral"
@@ -163,7 +163,7 @@ Partial Public Class Contas
                             Case "Quinzenal"
                                 valor = 15
 
-                            Case "Bimestral"
+                            Case "Bimestral", "Bimenstral"
                                 valor = 60
 
                             Case "Trimestral"
@@ -234,7 +234,7 @@ Partial Public Class Contas
                     Case "Quinzenal"
                         valor = 15
 
-                    Case "Bimestral"
+                    Case "Bimestral", "Bimenstral"
                         valor = 60
 
                     Case "Trimestral"
@@ -253,6 +253,8 @@ Partial Public Class Contas
                 If cbocartao.Text = "SELECIONE" Then cbocartao.Text = ""
                 clscaixa.M_data = CDate(data.Text)
                 clscaixa.M_cartao = cbocartao.Text
+                clscaixa.M_centrodecusto = cbcentrodecusto.Text
+                clscaixa.M_fornecedor = cbfornecedor.Text
                 clscaixa.M_dtlancamento = Now
                 ' The first bill must be inserted before anything else, because its idcontas is
                 ' read back next with MAX(idcontas).
@@ -456,9 +458,10 @@ Partial Public Class Contas
 
             dtvenc = gridcontas.Rows(i).Cells(8).Value.ToString
             recebido = gridcontas.Rows(i).Cells(10).Value
+            If IsDBNull(gridcontas.Item(4, i).Value) Then gridcontas.Item(4, i).Value = 0
             ' Counts day boundaries from today to the due date: due today gives 0, tomorrow 1,
             ' yesterday -1.
-            dias = DateDiff("d", Now, dtvenc)
+            dias = DateDiff("d", Today, dtvenc.Date)
             ' Unpaid bills fall into three buckets: 0 to 3 days is due soon, 4 or more is later,
             ' and below 0 is overdue. A bill due in 3 days is "soon", one due in 4 is "later".
             ' Paid bills are counted apart, whatever their date.
@@ -532,10 +535,10 @@ Partial Public Class Contas
 
         ' Each percentage is measured against all rows, paid ones included, so the four figures
         ' add up to 100. Example: 3 paid out of 8 rows gives 37.5, shown as "37,5 %". With no
-        ' rows, 0/0 is NaN; FormatNumber then returns the pt-BR NaN text tested below, and the
+        ' rows, 0/0 is NaN; the check below tests the ratio itself for NaN, and the
         ' label shows just "%".
         percentual = FormatNumber((recebidos / gridcontas.Rows.Count) * 100, 1)
-        If percentual = "NaN (Não é um número)" Then
+        If Double.IsNaN(recebidos / gridcontas.Rows.Count) Then
             lbperrecebido.Text = "%"
         Else
             lbperrecebido.Text = percentual & " " & "%"
@@ -543,14 +546,14 @@ Partial Public Class Contas
 
         '3 DIAS OU MAIS
         percentual = FormatNumber((acima / gridcontas.Rows.Count) * 100, 1)
-        If percentual = "NaN (Não é um número)" Then
+        If Double.IsNaN(acima / gridcontas.Rows.Count) Then
             lb3diamais.Text = "%"
         Else
             lb3diamais.Text = percentual & " " & "%"
         End If
         'MENOS DE 3 DIAS - NÃO RECEBIDO
         percentual = FormatNumber((ind2d / gridcontas.Rows.Count) * 100, 1)
-        If percentual = "NaN (Não é um número)" Then
+        If Double.IsNaN(ind2d / gridcontas.Rows.Count) Then
             lbmenor.Text = "%"
         Else
             lbmenor.Text = percentual & " " & "%"
@@ -558,7 +561,7 @@ Partial Public Class Contas
 
         'VENCIDAS
         percentual = FormatNumber((vencidai / gridcontas.Rows.Count) * 100, 1)
-        If percentual = "NaN (Não é um número)" Then
+        If Double.IsNaN(vencidai / gridcontas.Rows.Count) Then
             lbpervencido.Text = "%"
         Else
             lbpervencido.Text = percentual & " " & "%"
