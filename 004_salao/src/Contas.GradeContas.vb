@@ -174,9 +174,9 @@ Partial Public Class Contas
             Dim dataatual As Date = CDate((gridcontas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString))
             Dim status As Boolean = gridcontas.Rows(e.RowIndex).Cells(14).Value
 
-            ' Days from now to the due date: zero means due today, negative means overdue. For a
+            ' Days from today to the due date: zero means due today, negative means overdue. For a
             ' bill due two days ago, x is -2 and the row reads "Vencido a 2 dia(s)".
-            Dim x As Integer = DateDiff("d", Now, dataatual)
+            Dim x As Integer = DateDiff("d", Today, dataatual)
 
             If status = False Then
 
@@ -299,7 +299,7 @@ Partial Public Class Contas
                 If MessageBox.Show("Existe uma Despesa Recorrente agregada a esta Despesa. Você deseja remover a Despesa Recorrente agregada junto ou somente esta Despesa? Se for Junto despesa e despesa recorrente clique sim e so for somente esta despesa clique não", "AVISO",
          MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
-                    sqlstring = "delete from contaspag where chave=" & idcontps
+                    sqlstring = "delete from contaspag where idcontas=" & idcontps
                     clsban.EXECUTAR_COMANDO(sqlstring)
 
 
