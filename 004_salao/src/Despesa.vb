@@ -284,7 +284,7 @@ Public Class Despesa
     Private Sub btnlimpa_Click(sender As Object, e As EventArgs) Handles btnlimpa.Click
         var2.Clear()
         grddespesa.DataSource = var2
-        total.Text = Format(total.Text, "R$ 0,00")
+        total.Text = Format(0D, "R$ 0.00")
     End Sub
 
 
@@ -358,11 +358,11 @@ Public Class Despesa
 
         Try
             ' IsNumeric and CDec follow the current culture. Text that is not a number is reset to
-            ' "0.00".
+            ' "0,00".
             If IsNumeric(txtvalor.Text) = True Then
                 txtvalor.Text = Format(CDec(txtvalor.Text), "0.00")
             Else
-                txtvalor.Text = "0.00"
+                txtvalor.Text = "0,00"
             End If
         Catch
 
