@@ -52,10 +52,10 @@ Partial Public Class Form1
                 ' total of 0 and a count of 0 the division is 0/0, which gives NaN rather than an
                 ' exception. Example: 3 finished of 12 formats as 25 with two decimals, then " %".
                 Dim percent = FormatNumber((CDbl(Me.txtosfinal.Text) / CDbl(Me.ostot.Text)) * 100, 2) & " %"
-                ' This matches the text FormatNumber produces for NaN, so it only catches 0/0 when
-                ' the current culture spells NaN this way. The label then shows a bare 0 with no
+                ' This tests the ratio itself for NaN, so it catches 0/0 under any culture. The
+                ' label then shows a bare 0 with no
                 ' percent sign.
-                If percent = "NaN (Não é um número) %" Then
+                If Double.IsNaN(CDbl(Me.txtosfinal.Text) / CDbl(Me.ostot.Text)) Then
 
                     Me.perfinal.Text = 0
                 Else
@@ -70,7 +70,7 @@ Partial Public Class Form1
             If var.Rows.Count <> 0 Then
                 Me.txtpendente.Text = var.Rows(0)(0)
                 Dim percent = FormatNumber((CDbl(Me.txtpendente.Text) / CDbl(Me.ostot.Text)) * 100, 2) & " %"
-                If percent = "NaN (Não é um número) %" Then
+                If Double.IsNaN(CDbl(Me.txtpendente.Text) / CDbl(Me.ostot.Text)) Then
 
                     Me.perpendente.Text = 0
                 Else
@@ -82,7 +82,7 @@ Partial Public Class Form1
             If var.Rows.Count <> 0 Then
                 Me.txtorca.Text = var.Rows(0)(0)
                 Dim percent = FormatNumber((CDbl(Me.txtorca.Text) / CDbl(Me.ostot.Text)) * 100, 2) & " %"
-                If percent = "NaN (Não é um número) %" Then
+                If Double.IsNaN(CDbl(Me.txtorca.Text) / CDbl(Me.ostot.Text)) Then
 
                     Me.percenteorca.Text = 0
                 Else
@@ -103,7 +103,7 @@ Partial Public Class Form1
                 Me.Label11.Text = var.Rows(0)(0)
                 ' This reads txtosdia.Text, so today's total above must be set first.
                 Dim percent = FormatNumber((CDbl(Me.Label11.Text) / CDbl(Me.txtosdia.Text)) * 100, 2) & " %"
-                If percent = "NaN (Não é um número) %" Then
+                If Double.IsNaN(CDbl(Me.Label11.Text) / CDbl(Me.txtosdia.Text)) Then
 
                     Me.Label10.Text = 0
                 Else
