@@ -417,6 +417,7 @@ Partial Public Class Form1
 
             Dim ler As New StreamReader("C:\OS Admin\versao.txt")
             txtCaminho.Text = ler.ReadToEnd
+            ler.Close()
             Me.Text = "OS Admin " + txtCaminho.Text
         Catch
         End Try
@@ -434,7 +435,7 @@ Partial Public Class Form1
         Try
 
 
-            If Not File.Exists(Application.StartupPath + "C:\OS Admin\Zen.Barcode.Core.dll") Then
+            If Not File.Exists(Path.Combine(Application.StartupPath, "Zen.Barcode.Core.dll")) Then
 
                 If Not File.Exists("C:\OS Admin\Zen.Barcode.Core.dll") Then
                     My.Computer.Network.DownloadFile(
@@ -447,7 +448,7 @@ Partial Public Class Form1
 
             End If
 
-            If Not File.Exists(Application.StartupPath + "C:\OS Admin\AxInterop.AcroPDFLib.dll") Then
+            If Not File.Exists(Path.Combine(Application.StartupPath, "AxInterop.AcroPDFLib.dll")) Then
 
                 If Not File.Exists("C:\OS Admin\AxInterop.AcroPDFLib.dll") Then
                     My.Computer.Network.DownloadFile(
@@ -459,7 +460,7 @@ Partial Public Class Form1
 
 
             End If
-            If Not File.Exists(Application.StartupPath + "C:\OS Admin\Interop.AcroPDFLib.dll") Then
+            If Not File.Exists(Path.Combine(Application.StartupPath, "Interop.AcroPDFLib.dll")) Then
 
                 If Not File.Exists("C:\OS Admin\Interop.AcroPDFLib.dll") Then
                     My.Computer.Network.DownloadFile(
@@ -472,7 +473,7 @@ Partial Public Class Form1
 
             End If
 
-            If Not File.Exists(Application.StartupPath + "C:\OS Admin\Montserrat-VariableFont_wght.ttf") Then
+            If Not File.Exists(Path.Combine(Application.StartupPath, "Montserrat-VariableFont_wght.ttf")) Then
                 If Not File.Exists("C:\OS Admin\Montserrat-VariableFont_wght.ttf") Then
                     My.Computer.Network.DownloadFile(
 "http://www.atualizacoes.example/programa/fonts/Montserrat/Montserrat-VariableFont_wght.ttf",
@@ -534,6 +535,7 @@ Partial Public Class Form1
                 ' abre pela data do primeiro dia e do último dia.
 
                 For i = 0 To recorrentes.Rows.Count - 1
+                    Try
 
                     ' Pega a data de vencimento original
 
@@ -586,6 +588,9 @@ Partial Public Class Form1
 
                     ' Cada pagamento atualiza o ultimo pagamento.
 
+                    Catch ex As Exception
+                        MessageBox.Show("Não foi possível lançar uma conta recorrente: " & ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End Try
 
                 Next
 
@@ -621,6 +626,7 @@ Partial Public Class Form1
 
 
         Catch
+            MessageBox.Show("O usuário não tem permissão para acessar Agendamentos", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
 
