@@ -185,7 +185,7 @@ Partial Public Class Form1
             Dim servidor As New Clsbanco
             ' On .NET Framework, Process.Start with a URL goes through the shell and opens the
             ' default browser. Any failure is swallowed with no message.
-            Process.Start("http://www." & servidor.userftp & "/email/index.hmtl")
+            Process.Start("http://www." & servidor.userftp & "/email/index.html")
         Catch
 
         End Try
