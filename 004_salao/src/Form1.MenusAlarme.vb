@@ -194,8 +194,8 @@ Partial Public Class Form1
             If File.Exists("C:\OS Admin\config.ini") = True Then
                 Try
                     ' The arguments are no credentials, no progress UI, a 500 ms connection
-                    ' timeout and overwrite on. A timeout or failure is swallowed here, so the
-                    ' user sees no message.
+                    ' timeout and overwrite on. A timeout or failure is reported to the user
+                    ' with a message.
                     My.Computer.Network.DownloadFile("http://www.suporte-sistema.example/programa/assembly.txt", "C:/OS Admin/assembly.txt", "", "", False, 500, True)
                     Dim igual As Boolean = comparaArquivos.comparador("C:\OS Admin\versao.txt", "C:\OS Admin\assembly.txt")
                     ' Equal files mean no update, so all three update indicators are hidden.
@@ -208,7 +208,7 @@ Partial Public Class Form1
                         atu()
                     End If
                 Catch ex As Exception
-
+                    MsgBox("Não foi possível verificar atualizações: " & ex.Message, MsgBoxStyle.Exclamation)
                 End Try
 
             Else
@@ -476,9 +476,10 @@ Partial Public Class Form1
             var = banco.Consulta("select agenda.idagenda,agenda.idcliente,agenda.idfuncionario,agenda.nome,agenda.hora,agenda.data1,agenda.sms_envio,agenda.status_sms,profissional.ativo,agenda.avisoinicio,agenda.avisonolocal,agenda.avisofinalizado from agenda,profissional where agenda.data1 = '" & Format(agora, "yyyyMMdd") & "' and agenda.idfuncionario=profissional.idfuncionario")
             If var.Rows.Count > 0 Then
                 For vinda As Integer = 0 To var.Rows.Count - 1
+                    Try
                     ' The columns hold text, and VB converts them to Boolean for these
-                    ' comparisons. A value that is not "True"/"False" throws, and the Catch ends
-                    ' the whole loop, skipping the remaining rows.
+                    ' comparisons. A value that is not "True"/"False" throws, and the inner
+                    ' Catch skips only that row.
                     If var.Rows(vinda).Item(6).ToString = True And var.Rows(vinda).Item(7).ToString = False Then
                         Dim agendahora As Object = var.Rows(vinda).Item(4).ToString
                         Dim ah = Split(agendahora, ":")
@@ -504,6 +505,9 @@ Partial Public Class Form1
                         Dim atrazo As Object = var.Rows(vinda).Item(10).ToString
                         Dim final As Object = var.Rows(vinda).Item(11).ToString
                     End If
+                    Catch
+
+                    End Try
                 Next
             End If
 
