@@ -4,8 +4,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Texts the professional about a booking. Every failure is swallowed by the empty Catch, so
-    ''' the caller cannot tell whether a message went out.
+    ''' Texts the professional about a booking. Any failure is reported to the user in a message
+    ''' box.
     ''' </summary>
     Private Function finaliza_sms(ByVal idagenda, ByVal idcliente, ByVal idfuncionario, ByVal nomeclientefinal, ByVal hora, ByVal data, ByVal sms_envio, ByVal status_sms)
         Try
@@ -94,7 +94,8 @@ Partial Public Class Form1
                 ' Setting smstext raises smstext_TextChanged, which shows Panel9.
                 smstext.Text = texto_email_finalsms
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show("Não foi possível enviar o SMS do agendamento: " & ex.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Function
     Private Sub SMSToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SMSToolStripMenuItem.Click
@@ -110,8 +111,8 @@ Partial Public Class Form1
     End Sub
     ''' <summary>
     ''' Each screen is opened the same way. One column of the usuario row for idlog is read, and
-    ''' only the value 1 opens the screen. If no row exists, Rows(0) throws, the empty Catch
-    ''' swallows it, and neither the screen nor a message appears.
+    ''' only the value 1 opens the screen. If no row exists, Rows(0) throws; most handlers swallow
+    ''' it silently, while the weekly agenda shows an error message.
     ''' </summary>
     Private Sub AGENDASEMANALToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AGENDASEMANALToolStripMenuItem.Click
         Try
@@ -124,7 +125,8 @@ Partial Public Class Form1
             Else
                 MessageBox.Show("O usuário não tem permissão para acessar a tela de Agenda Semanal", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show("Não foi possível verificar a permissão para a Agenda Semanal: " & ex.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub ªVIARECIBOToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ªVIARECIBOToolStripMenuItem.Click
