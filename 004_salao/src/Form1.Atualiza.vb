@@ -28,8 +28,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' Each menu handler below follows one pattern. It reads a single permission column from the
     ''' usuario row for idlog and opens the module only when that value is 1. Any other value shows
-    ''' a warning. If there is no row, or the value is NULL, the conversion throws and the click
-    ''' ends with nothing shown.
+    ''' a warning. If there is no row, or the value is NULL, the conversion throws and is caught
+    ''' by the handler.
     ''' </summary>
     Private Sub CONFIGURAÇÕESGERAISToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CONFIGURAÇÕESGERAISToolStripMenuItem.Click
         Try
@@ -44,7 +44,7 @@ Partial Public Class Form1
                 MessageBox.Show("Esta consulta precisa ter liberação para acesso a Cadastro", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error) 'exclamation informação erro pergunta
             End If
         Catch
-
+            MessageBox.Show("Não foi possível verificar a permissão do usuário. Se o problema persistir entre em contato com o suporte", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
@@ -224,7 +224,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Loads agenda, location and counter settings from the atualiza table into the public fields.
-    ''' Any exception is swallowed, so fields not yet reached keep their previous values.
+    ''' Any exception is reported to the user, and fields not yet reached keep their previous values.
     ''' </summary>
     Private Sub carregaForm()
         Try
@@ -240,9 +240,9 @@ Partial Public Class Form1
                 natualizaprodutos = dv("carregavarprodutoestoque")
                 ' Both counters start out equal to the stored value.
                 nretatualizaprod = natualizaprodutos
-                ' Only cidade, estado and atualizaagenda are checked for NULL. A NULL in numero,
-                ' carregavarprodutoestoque, minutos or autobaixa throws, which ends the load and
-                ' skips carregavarprodutoestoque.
+                ' Only cidade, estado, atualizaagenda and proximidade are checked for NULL. A NULL
+                ' in numero, carregavarprodutoestoque, minutos or autobaixa throws, which ends the
+                ' load and skips carregavarprodutoestoque.
                 minutoconfig = dv("minutos")
                 autobaixa = dv("autobaixa")
                 If IsDBNull(dv("cidade")) = False Then
@@ -267,7 +267,7 @@ Partial Public Class Form1
                 numerointerno = dv("numero")
                 a = dv("proximidade")
                 ' Only an exact "S" turns the proximity alert on; any other text leaves it off.
-                If a = "S" Then
+                If Not IsDBNull(a) AndAlso a = "S" Then
                     alertaproximidade = True
                 Else
                     alertaproximidade = False
@@ -277,7 +277,7 @@ Partial Public Class Form1
             ' only if no row threw.
             carregavarprodutoestoque() ' carrega produtos e estoque JUNTOS
         Catch
-
+            MessageBox.Show("Não foi possível carregar as configurações. Se o problema persistir entre em contato com o suporte", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
