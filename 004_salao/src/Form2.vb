@@ -286,7 +286,8 @@ Public Class Form2
 
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show("Não foi possível validar o usuário. Verifique sua conexão com o banco de dados." & vbCrLf & ex.Message)
         End Try
 
 
