@@ -43,7 +43,7 @@ Partial Class Form3
         Me.Button1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button1.Image = My.Resources.Resources.gravar
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.Button1.Location = New System.Drawing.Point(317, 381)
+        Me.Button1.Location = New System.Drawing.Point(317, 31)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(98, 45)
         Me.Button1.TabIndex = 1
