@@ -19,6 +19,7 @@ Public Class Form5
                 End If
 
             Catch ex As Exception
+                MsgBox("Não foi possível verificar atualizações: " & ex.Message, MsgBoxStyle.Critical)
 
             End Try
 
@@ -37,6 +38,7 @@ Public Class Form5
                 End If
 
             Catch ex As Exception
+                MsgBox("Não foi possível verificar atualizações: " & ex.Message, MsgBoxStyle.Critical)
 
             End Try
         End If
