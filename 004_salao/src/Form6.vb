@@ -14,6 +14,11 @@ Public Class Form6
             txtJid.Text &= "@chat.example"
         End If
         jid = New Jid(txtJid.Text)
+        Dim portNumber As Integer
+        If Not Integer.TryParse(TextBox2.Text, portNumber) Then
+            BtnLogin.Enabled = True
+            Exit Sub
+        End If
         With objXmpp
             .Server = "chat.example"
             .Username = jid.User
@@ -22,15 +27,18 @@ Public Class Form6
             .Username = jid.User
             .Password = txtPassword.Text
             .UseStartTLS = True
-            .Port = Integer.Parse(TextBox2.Text)
+            .Port = portNumber
             .Open()
-            AddHandler .OnAuthError, AddressOf OnAuthError
-            AddHandler .OnLogin, AddressOf OnLogin
-            AddHandler .OnPresence, AddressOf OnPresence
-            AddHandler .OnMessage, AddressOf MsgReceived
-            AddHandler .OnClose, AddressOf OnClose
-            AddHandler .OnError, AddressOf OnError
-            AddHandler .OnRosterItem, AddressOf addlist
+            If Not _handlersAdded Then
+                AddHandler .OnAuthError, AddressOf OnAuthError
+                AddHandler .OnLogin, AddressOf OnLogin
+                AddHandler .OnPresence, AddressOf OnPresence
+                AddHandler .OnMessage, AddressOf MsgReceived
+                AddHandler .OnClose, AddressOf OnClose
+                AddHandler .OnError, AddressOf OnError
+                AddHandler .OnRosterItem, AddressOf addlist
+                _handlersAdded = True
+            End If
         End With
         InitRosterListView()
     End Sub
@@ -122,11 +130,19 @@ Public Class Form6
     End Sub
 
     Private Sub OnClose(ByVal sender As Object)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(Of Object)(AddressOf OnClose), sender)
+            Return
+        End If
         CheckForIllegalCrossThreadCalls = False
         LblStatus.Text = "Logout"
         LblStatus.ForeColor = Color.Red
     End Sub
     Private Sub OnError(ByVal sender As Object, ByVal ex As Exception)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(Of Object, Exception)(AddressOf OnError), sender, ex)
+            Return
+        End If
         CheckForIllegalCrossThreadCalls = False
         LblStatus.Text = "OnError"
         LblStatus.ForeColor = Color.Red
@@ -134,15 +150,24 @@ Public Class Form6
     Private WithEvents TmrContact As New Timer
     Private Sub TmrContact_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TmrContact.Tick
         TmrContact.Stop()
+        RemoveHandler objXmpp.OnPresence, AddressOf OnPresence
         AddHandler objXmpp.OnPresence, AddressOf OnPresence
         TmrContact.Start()
     End Sub
     Private Sub OnAuthError(ByVal sender As Object, ByVal e As agsXMPP.Xml.Dom.Element)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(Of Object, agsXMPP.Xml.Dom.Element)(AddressOf OnAuthError), sender, e)
+            Return
+        End If
         CheckForIllegalCrossThreadCalls = False
         LblStatus.Text = "OnAuthError"
         LblStatus.ForeColor = Color.Red
     End Sub
     Private Sub OnLogin(ByVal sender As Object)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(Of Object)(AddressOf OnLogin), sender)
+            Return
+        End If
         CheckForIllegalCrossThreadCalls = False
         _wait = False
         LblStatus.Text = "Logged In"
@@ -194,6 +219,10 @@ Public Class Form6
     End Sub
 
     Private Sub OnPresence(ByVal sender As Object, ByVal pres As Presence)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(Of Object, Presence)(AddressOf OnPresence), sender, pres)
+            Return
+        End If
         CheckForIllegalCrossThreadCalls = False
         Dim presType = pres.Type.ToString()
         Dim status = pres.Status
@@ -236,6 +265,10 @@ Public Class Form6
         End If
     End Sub
     Private Sub MsgReceived(ByVal sender As Object, ByVal msg As agsXMPP.protocol.client.Message)
+        If Me.InvokeRequired Then
+            Me.BeginInvoke(New Action(Of Object, agsXMPP.protocol.client.Message)(AddressOf MsgReceived), sender, msg)
+            Return
+        End If
         Dim fromJid = msg.From.ToString()
         Dim arr() As String
         arr = fromJid.Split("/"c)
@@ -257,7 +290,7 @@ Public Class Form6
     Private Sub BtnSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSend.Click
         Try
             objXmpp.Send(New agsXMPP.protocol.client.Message(New Jid(TxtTo.Text), agsXMPP.protocol.client.MessageType.chat, TxtMsgOut.Text, txtAssunto.Text))
-            rctext.AppendText("<font color=red>" + System.Environment.NewLine + txtJid.Text + "<" + Now + "> :" + vbNewLine + TxtMsgOut.Text + System.Environment.NewLine)
+            rctext.AppendText(System.Environment.NewLine + txtJid.Text + "<" + Now + "> :" + vbNewLine + TxtMsgOut.Text + System.Environment.NewLine)
             rctext.ScrollToCaret()
             TxtMsgOut.Clear()
         Catch ex As Exception
@@ -270,6 +303,7 @@ Public Class Form6
     End Sub
     Dim Receiver As String
     Dim _wait As Boolean
+    Dim _handlersAdded As Boolean
 
     Private Sub Form6_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
