@@ -47,7 +47,7 @@ Public Class FrmConCli
 
                     'pesquisa por número de celular
 
-                    If linhas.Length = 0 Then
+                    If linhas.Length = 0 AndAlso tabclientesuper.Columns.Contains("cel") Then
                         linhas = tabclientesuper.Select("cel LIKE '%" & filtro & "%' OR cel ='" & filtro & "'")
                     End If
 
@@ -187,8 +187,8 @@ Public Class FrmConCli
                 marcacao.txtcliente.Text = DgdGrade.CurrentRow.Cells(0).Value.ToString
                 marcacao.lblcliente.Text = DgdGrade.CurrentRow.Cells(1).Value.ToString
                 marcacao.lbendereco.Text = DgdGrade.CurrentRow.Cells(4).Value.ToString
-                marcacao.lbcidade.Text = DgdGrade.CurrentRow.Cells(5).Value.ToString
-                marcacao.lbbairro.Text = DgdGrade.CurrentRow.Cells(6).Value.ToString
+                marcacao.lbcidade.Text = DgdGrade.CurrentRow.Cells("cidade").Value.ToString
+                marcacao.lbbairro.Text = DgdGrade.CurrentRow.Cells("bairro").Value.ToString
                 marcacao.lbuf.Text = DgdGrade.CurrentRow.Cells(7).Value.ToString
                 marcacao.txtcomplemento.Text = DgdGrade.CurrentRow.Cells(8).Value.ToString
 
@@ -283,7 +283,7 @@ Public Class FrmConCli
             Me.Close()
         Else
             ' A blank customer number opens no record.
-            If DgdGrade.CurrentRow.Cells(0).Value.ToString = "" Then
+            If Convert.ToString(DgdGrade.CurrentRow.Cells(0).Value) = "" Then
                 Exit Sub
             End If
             ' Load runs only on the first Show, and before status is assigned. It is called again
@@ -329,7 +329,7 @@ Public Class FrmConCli
 
     Private Sub DgdGrade_KeyDown(sender As Object, e As KeyEventArgs) Handles DgdGrade.KeyDown
         ' verifica se tem alguma linha selecionada
-        If DgdGrade.CurrentRow IsNot Nothing AndAlso DgdGrade.CurrentRow.Cells(0).Value.ToString <> "" Then
+        If DgdGrade.CurrentRow IsNot Nothing AndAlso Convert.ToString(DgdGrade.CurrentRow.Cells(0).Value) <> "" Then
             If e.KeyCode = Keys.Enter Then
                 ' The Enter key copies fewer fields than a double-click and runs no follow-up
                 ' handlers on the target form.
@@ -355,7 +355,7 @@ Public Class FrmConCli
                     fichaestetica.txtprofissional.Text = DgdGrade.CurrentRow.Cells(2).Value.ToString
                     Me.Close()
 
-                ElseIf origem = "agendageminina" Then
+                ElseIf origem = "agendafeminina" Then
                     If marcacao.marcacaoaberta = True Then
                         marcacao.txtcliente.Text = DgdGrade.CurrentRow.Cells(0).Value.ToString
                         marcacao.lblcliente.Text = DgdGrade.CurrentRow.Cells(1).Value.ToString
