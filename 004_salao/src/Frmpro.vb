@@ -15,8 +15,9 @@ Public Class Frmpro
 
         ' Columns are cleared first because mostranumero appends a button column on every call;
         ' without clearing, a second "Especialidades" column would appear and index 3 would no
-        ' longer be the button. An empty search box matches every professional not on vacation.
-        sql = "Select idfuncionario,nome as Nome ,ativo  as status from profissional where  nome LIKE '%" & MySqlHelper.EscapeString(TxtCampo.Text) & "%'  and ferias='N'  order by nome"
+        ' longer be the button. An empty search box matches every professional in the selected
+        ' vacation state.
+        sql = "Select idfuncionario,nome as Nome ,ativo  as status from profissional where  nome LIKE '%" & MySqlHelper.EscapeString(TxtCampo.Text) & "%'  and ferias='" & If(rb2.Checked, "S", "N") & "'  order by nome"
 
         dt = banco.Consulta(sql)
 
@@ -247,8 +248,7 @@ Public Class Frmpro
 
     Private Sub DgdGrade_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DgdGrade.KeyDown
         Dim urlp As Object
-        ' "ficha" and "prontuario" differ here: "ficha" has no branch, so Enter for it goes to the
-        ' final Else.
+        ' "ficha" and "prontuario" each have their own branch, as on double-click.
         If e.KeyCode = Keys.Enter Then
             If origem2 = "marcacao" Then
 
@@ -270,6 +270,13 @@ Public Class Frmpro
 
                 marcacaorcamento.txtidmedico.Text = DgdGrade.CurrentRow.Cells(0).Value.ToString
                 marcacaorcamento.lblnomepro.Text = DgdGrade.CurrentRow.Cells(1).Value.ToString
+
+                Me.Close()
+                Exit Sub
+            ElseIf origem2 = "ficha" Then
+
+                marcacaoficha.txtidmedico.Text = DgdGrade.CurrentRow.Cells(0).Value.ToString
+                marcacaoficha.lblnomepro.Text = DgdGrade.CurrentRow.Cells(1).Value.ToString
 
                 Me.Close()
                 Exit Sub
