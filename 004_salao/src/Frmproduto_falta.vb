@@ -124,8 +124,8 @@ Public Class Frmproduto_falta
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Exactly one grid row means no search was done. Any other count goes on to the report.
-        If DgdGrade.Rows.Count = 1 Then
+        ' A grid with no data row means no search was done. Any other count goes on to the report.
+        If DgdGrade.Rows.Count = 0 OrElse (DgdGrade.Rows.Count = 1 AndAlso DgdGrade.Rows(0).IsNewRow) Then
 
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
