@@ -349,6 +349,7 @@ Partial Public Class marcacao
                             cboperadoras.Text = "Selecione"
                             cbfcm.Text = "Normal"
                         Else
+                            dgdgrade.Rows(dgdgrade.Rows.Count - 1).Cells(10).Value = numeroagendamento
                             gravar_ordemservico(numeroagendamento, txtnumos.Text, pesqbarra, cboperadoras.Text, dataescolha.Value, "")
                             numeroidordemservico = mostrar_ultimo_os()
                         End If
@@ -476,6 +477,7 @@ Partial Public Class marcacao
                 m.M_id = numeroagendamento
                 m.M_idlog = numerolog
                 m.alterar()
+                dgdgrade.Rows(dgdgrade.Rows.Count - 1).Cells(10).Value = numeroagendamento
 
                 ordemservicoe.txtnomepro.Text = lblfuncionario.Text
                 ordemservicoe.txtidfuncionario.Text = txtfuncionario.Text
