@@ -42,7 +42,7 @@ Module Module1
             ' If the file is absent, or reading throws, the function returns Nothing and the maps
             ' key is not set.
             If File.Exists("C:\OS Admin\config.ini") = True Then
-                Dim sr As StreamReader = New StreamReader("C:\OS Admin\config.ini")
+                Using sr As StreamReader = New StreamReader("C:\OS Admin\config.ini")
                 Do While sr.EndOfStream <> True
                     var = Trim(sr.ReadLine())
                     If Mid(var, 1, 8) = "servidor" Then
@@ -57,7 +57,7 @@ Module Module1
                                 user = Mid(var, 6, 27)
                             Else
 
-                                If Mid(var, 1, 5) = "senha" Then
+                                If Mid(var, 1, 6) = "senha=" Then
                                     senha = Mid(var, 7, 30)
                                 Else
 
@@ -88,10 +88,11 @@ Module Module1
                 chavemaps = keyma
                 Form1.chavegooglemaps = keyma
                 Exit Function
+                End Using
 
             End If
             If File.Exists("C:\OS Admin\config.ini") Then
-                Dim sr As StreamReader = New StreamReader("C:\OS Admin\config.ini")
+                Using sr As StreamReader = New StreamReader("C:\OS Admin\config.ini")
                 ' entra no LOOP enquanto a sr não atingir o final do arquivo
                 Do While sr.EndOfStream <> True
                     ' readline mostra a linha de leitura do aqrquivo
@@ -109,7 +110,7 @@ Module Module1
                                 user = Mid(var, 6, 27)
                             Else
 
-                                If Mid(var, 1, 5) = "senha" Then
+                                If Mid(var, 1, 6) = "senha=" Then
                                     senha = Mid(var, 7, 30)
                                 Else
 
@@ -139,6 +140,7 @@ Module Module1
                 chavemaps = keyma
                 Form1.chavegooglemaps = keyma
                 Exit Function
+                End Using
             End If
 
         Catch
@@ -155,9 +157,12 @@ Module Module1
     Sub executarcomando(ByVal sqlstring As String)
         Dim objcon As New MySqlConnection(conexao)
         Dim objcmd As New MySqlCommand(sqlstring, objcon)
-        objcon.Open()
-        objcmd.ExecuteNonQuery()
-        objcon.Close()
+        Try
+            objcon.Open()
+            objcmd.ExecuteNonQuery()
+        Finally
+            objcon.Close()
+        End Try
 
     End Sub
     ''' <summary>
