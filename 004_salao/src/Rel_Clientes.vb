@@ -188,12 +188,12 @@ Public Class Rel_Clientes
         ' Shows price and subtotal with two decimals, for example 35.5 becomes "35.50".
         If DgdGrade.Columns(e.ColumnIndex).Name = "subtotal" Or DgdGrade.Columns(e.ColumnIndex).Name = "preco" Then
             If Not e Is Nothing Then
-                If Not e.Value Is Nothing Then
+                If Not e.Value Is Nothing AndAlso Not IsDBNull(e.Value) Then
                     Try
                         e.Value = Format(CSng(e.Value), "0.00")
                         e.FormattingApplied = True
-                    Catch ex As FormatException
-                        MsgBox("Valor invalido.", CInt(e.Value.ToString()))
+                    Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException
+                        MsgBox("Valor invalido.")
                     End Try
                 End If
             End If
