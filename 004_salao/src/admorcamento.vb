@@ -93,9 +93,10 @@ Public Class admorcamento
         dcaprovado.HeaderText = "Aprocado"
 
         Dim dcfinalizado As New DataGridViewCheckBoxColumn()
-        dcfinalizado.DataPropertyName = "aprovado"
-        dcfinalizado.HeaderText = "Aprocado"
+        dcfinalizado.DataPropertyName = "finalizado"
+        dcfinalizado.HeaderText = "Finalizado"
 
+        grademovimento.Columns.Clear()
         grademovimento.Columns.AddRange(dcidorcamento, dccliente, dcnomecliente, dcdata, dcvalor, dcidpro,
                  dcnomepro, dcfinalizado, dcaprovado)
         grademovimento.DataSource = dt
