@@ -544,7 +544,8 @@ Partial Public Class agenda
 
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
