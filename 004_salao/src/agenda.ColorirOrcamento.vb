@@ -3,13 +3,14 @@ Partial Public Class agenda
 
     Private Sub colorirorcamento()
 
-        ' Any exception on any row ends the whole pass silently. Later rows keep their previous
-        ' colours and ClearSelection is skipped.
+        ' An exception on a row silently skips the rest of that row, and the pass goes on
+        ' with the next row.
         Try
 
             If nomes.Text = "Todos" Then
 
                 For k As Integer = 0 To gradeorcamento.Rows.Count - 1
+                    Try
 
                     Dim idagenda As Object = gradeorcamento.Item(0, k).Value
 
@@ -30,7 +31,7 @@ Partial Public Class agenda
 
                     Dim hora As Object = gradeorcamento.Item(5, k).Value.ToString
                     ' Keeps the text after the first "-", so "09:00 - 10:00" gives "10:00". A
-                    ' value without "-" throws here, and the outer Catch then ends the whole pass.
+                    ' value without "-" throws here, and the Catch for the row then skips the rest of it.
                     Dim horaseparada = Split(hora, "-")
                     hora = horaseparada(1).ToString
                     hora = hora.Replace(" ", "")
@@ -75,8 +76,8 @@ Partial Public Class agenda
                                 ElseIf confirmaveis = "True" Then
                                     gradeorcamento.Item(15, k).Style.BackColor = Color.GreenYellow
                                     ' gradealemao is indexed with this grid's row number, so it
-                                    ' needs at least as many rows. Otherwise the exception ends
-                                    ' the pass through the outer Catch.
+                                    ' needs at least as many rows. Otherwise the exception skips
+                                    ' the rest of this row.
                                     gradealemao.Item(15, k).Style.ForeColor = Color.Black
 
                                 Else
@@ -179,17 +180,16 @@ Partial Public Class agenda
 
                             End If
                             Dim j As Integer = 0
-                            ' The colour for listed rows comes from treta, which holds row k's
-                            ' column 13, so every row found in gradecor gets row k's status. The
+                            ' The colour for listed rows comes from each row's own column 13. The
                             ' outer loop repeats the same pass once per gradecor entry, and an
                             ' empty gradecor recolours nothing.
                             For j = 0 To Form1.gradecor.Count - 1
                                 For z As Integer = 0 To gradeorcamento.Rows.Count - 1
                                     nome = gradeorcamento.Item(0, z).Value
                                     Dim idage As Object = gradeorcamento.Item(0, z).Value
-                                    Dim cfirmados As Object = treta
+                                    Dim cfirmados As Object = gradeorcamento.Item(13, z).Value
                                     If Form1.gradecor.Contains(nome) Then
-                                        If treta = "CONFIRMADO" Then
+                                        If cfirmados = "CONFIRMADO" Then
                                             gradeorcamento.Item(15, z).Style.BackColor = Color.Orange
 
                                         Else
@@ -208,10 +208,14 @@ Partial Public Class agenda
                     Else
 
                     End If
+                    Catch
+
+                    End Try
                 Next
             ElseIf txtcategoria.Text = "Todos" Then
 
                 For k As Integer = 0 To gradeorcamento.Rows.Count - 1
+                    Try
 
                     Dim idagenda As Object = gradeorcamento.Item(0, k).Value
 
@@ -299,7 +303,7 @@ Partial Public Class agenda
                                     ' Speech needs column 10 to be "02", but the update below
                                     ' marks every overdue unannounced row. Rows with other values
                                     ' are therefore recorded as announced without being spoken.
-                                    If Not IsDBNull(gradeorcamento.Item(10, k).Value) And gradeorcamento.Item(10, k).Value = "02" Then
+                                    If Not IsDBNull(gradeorcamento.Item(10, k).Value) AndAlso gradeorcamento.Item(10, k).Value = "02" Then
                                         Try
 
                                             If avisovoz = True Then
@@ -386,9 +390,13 @@ Partial Public Class agenda
                         End If
 
                     End If
+                    Catch
+
+                    End Try
                 Next
             Else
                 For x As Integer = 0 To gradeorcamento.Rows.Count - 1
+                    Try
                     Dim idagenda As Object = gradeorcamento.Item(0, x).Value
 
                     treta = gradeorcamento.Item(10, x).Value
@@ -404,7 +412,7 @@ Partial Public Class agenda
                     ' In this layout the end time is column 3, the flag column 9, confirmation
                     ' column 10, the announced value column 13 and voz column 16. There is no
                     ' empty-end fallback here, so an empty end time reaches CDate and throws into
-                    ' the outer Catch.
+                    ' the Catch for the row.
                     Dim hora As Object = gradeorcamento.Item(3, x).Value.ToString
                     Dim horaseparada = Split(hora, "-")
                     hora = horaseparada(1).ToString
@@ -513,8 +521,8 @@ Partial Public Class agenda
                             End If
 
                             Dim c As Integer = 0
-                            ' As above, treta holds row x's column 10, and the pass repeats once
-                            ' per gradecor entry.
+                            ' Here treta holds row x's column 10, so every listed row gets row x's
+                            ' status, and the pass repeats once per gradecor entry.
                             For c = 0 To Form1.gradecor.Count - 1
                                 For cc As Integer = 0 To gradeorcamento.Rows.Count - 1
                                     nome = gradeorcamento.Item(0, cc).Value
@@ -538,6 +546,9 @@ Partial Public Class agenda
                     Else
 
                     End If
+                    Catch
+
+                    End Try
                 Next
             End If
             ' Selected cells draw in the selection colour instead of their back colour, so
