@@ -205,9 +205,9 @@ Partial Public Class agenda
 
             Else
 
-                For x As Integer = 0 To gradealemao.Rows.Count - 1
+                For x As Integer = 0 To gradeorcamento.Rows.Count - 1
 
-                    If gradeorcamento.Item(7, x).Value.ToString > 2 Then
+                    If gradeorcamento.Item(10, x).Value.ToString > 2 Then
 
                         gradeorcamento.Item(4, x).Style.BackColor = Color.PaleGreen
                         gradeorcamento.Item(3, x).Style.BackColor = Color.PaleGreen
@@ -236,8 +236,13 @@ Partial Public Class agenda
             btgravar.Visible = True
             c = gradeorcamento.CurrentRow.Cells(0).Value
             Dim status = gradeorcamento.Item(21, e.RowIndex).Value
+            rb1.Checked = False
+            rb2.Checked = False
+            rb3.Checked = False
+            rb4.Checked = False
+            rbescolhido = 0
             ' These four strings must match btgravar_Click exactly so a status saved there selects
-            ' the same radio button here. Any other status leaves rbescolhido as it was.
+            ' the same radio button here. Any other status leaves no radio button selected.
             If status = "Aguardando Seguradora" Then
                 rb1.Checked = True
                 rbescolhido = 1
@@ -264,9 +269,10 @@ Partial Public Class agenda
             statusescolhido = "Aguardando Peças"
         ElseIf rbescolhido = 4 Then
             statusescolhido = "Negociação"
+        Else
+            Exit Sub
         End If
-        ' If rbescolhido is not 1 to 4, statusescolhido is Nothing and the update writes an empty
-        ' status.
+        ' If rbescolhido is not 1 to 4, nothing is saved.
         Dim g = "update agenda set status='" & statusescolhido & "' " & " where idagenda ='" & MySqlHelper.EscapeString(CStr(c & "")) & "' "
 
         banco.EXECUTAR_COMANDO(g)
@@ -353,11 +359,11 @@ Partial Public Class agenda
                     ' Rows.Add below needs the grid unbound, so the DataSource is cleared as well.
                     dthistorico.Rows.Clear()
                     dthistorico.DataSource = Nothing
-                    Panel5.Visible = True
                     txtnumos.Text = b(0)
-                    ' With no slash, b has one element and b(2) throws after Panel5 is already
+                    ' With no slash, b has one element and b(2) throws before Panel5 is
                     ' shown. The Catch at the end swallows it.
                     txtnumbarra.Text = Trim(b(2))
+                    Panel5.Visible = True
                     txtidagenda.Text = gradealemao.Rows(e.RowIndex).Cells(0).Value.ToString
                     Dim historico = banco.Consulta("select data,obs, usuario,corpersonalizada,idhistorico from historico where numos='" & MySqlHelper.EscapeString(b(0)) & "' and barra='" & MySqlHelper.EscapeString(Trim(b(2))) & "' order by idhistorico desc")
                     If historico.Rows.Count >= 0 Then
