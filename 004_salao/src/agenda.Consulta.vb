@@ -152,9 +152,9 @@ Partial Public Class agenda
                 End If
             Else
                 ' This text is set by carrega_combofuncionario when the category has no
-                ' professional. The grid then shows whatever table var last held.
+                ' professional. The grid is then left empty.
                 If nomes.Text = "Categoria sem Profissional" Then
-                    gradealemao.DataSource = var
+                    gradealemao.DataSource = Nothing
                     Exit Sub
                 Else
                     ' sqlstring still holds the text from the previous call, so this runs the last
@@ -188,10 +188,12 @@ Partial Public Class agenda
             Dim x, y, z
 
             Dim ckc6 As New DataGridViewImageCell
-            ' Image.FromFile throws if the file is missing at this fixed path, and it loads once
-            ' per row.
-            c1.Value = Image.FromFile("c:\OS Admin\imagens\check.png")
-            c2.Value = Image.FromFile("c:\OS Admin\imagens\delete.png")
+            ' Image.FromFile throws if the file is missing at this fixed path; each image loads
+            ' once per form.
+            Static imgcheck As Image = Image.FromFile("c:\OS Admin\imagens\check.png")
+            Static imgdelete As Image = Image.FromFile("c:\OS Admin\imagens\delete.png")
+            c1.Value = imgcheck
+            c2.Value = imgdelete
             ' Column 40 is profissional.ativo (aliased status), compared as text.
             If gradealemao.Item(40, i).Value = "True" Then
                 c3.Value = My.Resources.notalk2_fw
