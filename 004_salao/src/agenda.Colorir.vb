@@ -188,6 +188,7 @@ Partial Public Class agenda
                                             ' starts.
                                             threadVoz.ApartmentState = Threading.ApartmentState.STA
                                             nomecli = gradealemao(7, linha).Value
+                                            threadVoz.Start()
                                         End If
 
                                     Catch
@@ -349,24 +350,24 @@ Partial Public Class agenda
                             'pegando a cor pela gradecor
                             indiceCor = 0
                             ' Rows whose column 0 value is contained in Form1.gradecor get column
-                            ' 15 recolored, orange when treta is "CONFIRMADO" and GreenYellow
-                            ' otherwise. This inner loop also overwrites idAgenda, so the notices
-                            ' after the row loop use the id of the last row visited here.
+                            ' 15 recolored, orange when the row's own column 13 is "CONFIRMADO" and
+                            ' GreenYellow otherwise. This inner loop also overwrites idAgenda, so the
+                            ' id is read again from the row before the notices.
                             For indiceCor = 0 To Form1.gradecor.Count - 1
 
                                 For linhaCor = 0 To gradealemao.Rows.Count - 1
                                     nome = gradealemao(0, linhaCor).Value
 
                                     idAgenda = gradealemao(0, linhaCor).Value
-                                    statusConfirmacao = treta
+                                    statusConfirmacao = gradealemao(13, linhaCor).Value
 
                                     If Form1.gradecor.Contains(nome) Then
 
-                                        If treta = "CONFIRMADO" Then
+                                        If statusConfirmacao = "CONFIRMADO" Then
                                             gradealemao(15, linhaCor).Style.BackColor = Color.Orange
                                         Else
                                             gradealemao(15, linhaCor).Style.BackColor = Color.GreenYellow
-                                            gradealemao(15, linha).Style.ForeColor = Color.Black
+                                            gradealemao(15, linhaCor).Style.ForeColor = Color.Black
 
                                         End If
 
@@ -380,12 +381,10 @@ Partial Public Class agenda
                         End If
 
                     End If
-                Next
 
-                ' These notices run once, after the row loop. They act on avisoEntrada,
-                ' avisoInicio, avisoNoLocal, avisoFinalizado, idAgenda and tokenCliente as the
-                ' last row read left them. With no rows the flags stay Nothing and nothing is
-                ' sent.
+                ' These notices run for each row, with avisoEntrada, avisoInicio, avisoNoLocal,
+                ' avisoFinalizado, idAgenda and tokenCliente as read from that row.
+                idAgenda = gradealemao(0, linha).Value
                 If avisoEntrada = "S" Then
                     ' The flag is cleared in the table before the push, so a push that fails
                     ' inside its Catch is not retried on a later pass. If the update itself
@@ -440,11 +439,12 @@ Partial Public Class agenda
 
                 End If
 
+                Next
+
             ElseIf txtcategoria.Text = "Todos" Then
 
                 ' This layout also reads bloqueioTotal from column 41 and the state in column 42.
-                ' It sends the customer notices inside the loop, one set per late row, rather than
-                ' once after it.
+                ' It sends the customer notices inside the loop, one set per late row.
                 For linha2 = 0 To Me.gradealemao.Rows.Count - 1
 
                     encerrado = gradealemao(21, linha2).Value
@@ -999,6 +999,7 @@ Partial Public Class agenda
                                                 threadVoz3.ApartmentState = Threading.ApartmentState.STA
 
                                                 nomecli = gradealemao(7, linha3).Value
+                                                threadVoz3.Start()
 
 
                                             End If
@@ -1133,15 +1134,15 @@ Partial Public Class agenda
                                     nome = gradealemao(0, linhaCor3).Value
 
                                     idAgenda = gradealemao(0, linhaCor3).Value
-                                    statusConfirmacao = treta
+                                    statusConfirmacao = gradealemao(13, linhaCor3).Value
 
                                     If Form1.gradecor.Contains(nome) Then
 
-                                        If treta = "CONFIRMADO" Then
+                                        If statusConfirmacao = "CONFIRMADO" Then
                                             gradealemao(12, linhaCor3).Style.BackColor = Color.Orange
                                         Else
                                             gradealemao(12, linhaCor3).Style.BackColor = Color.GreenYellow
-                                            gradealemao(15, linha3).Style.ForeColor = Color.Black
+                                            gradealemao(15, linhaCor3).Style.ForeColor = Color.Black
 
                                         End If
 
@@ -1159,8 +1160,7 @@ Partial Public Class agenda
 
 
             ' Starts a background picture load per row. An empty column 28 skips the row. An empty
-            ' column 30 exits the whole method, skipping the remaining rows and the ClearSelection
-            ' below.
+            ' column 30 also skips the row.
             linhaImagem = 0
             For linhaImagem = 0 To Me.gradealemao.Rows.Count - 1
                 threadImagem = New System.Threading.Thread(AddressOf Me.Fill222)
@@ -1177,7 +1177,7 @@ Partial Public Class agenda
                     corCelula = h_cell.ToString
 
                     If imagemMarcada.length < 1 Then
-                        Exit Sub
+                        Continue For
                     End If
                     ' Color.ToString gives "Color [PaleVioletRed]" only for the named color. An
                     ' equal color built from ARGB values prints its components instead and would
