@@ -52,12 +52,19 @@ Partial Public Class agenda
             STREAM_REQUEST.Close()
             WEB_RESPONSE.Close()
         Catch Ex As Exception
+            Dim webEx As WebException = TryCast(Ex, WebException)
+            If webEx IsNot Nothing AndAlso webEx.Response IsNot Nothing Then webEx.Response.Close()
+        Finally
+            If READ_STREAM IsNot Nothing Then READ_STREAM.Close()
+            If STREAM_REQUEST IsNot Nothing Then STREAM_REQUEST.Close()
+            If WEB_RESPONSE IsNot Nothing Then WEB_RESPONSE.Close()
         End Try
         ' resultado is "OK" only when the server returned that status description. After any
         ' exception it is still Nothing and the test is false.
         If resultado = "OK" Then
         Else
         End If
+        Return resultado
 
 
     End Function
@@ -72,7 +79,7 @@ Partial Public Class agenda
 
         Try
             Dim s = CreateObject("SAPI.spvoice")
-            s.speak(("Atençaõ! Falta" & v & "minutos para o fim do prazo de atendimento do cliente ") & nomecli & " ")
+            s.speak(("Atençaõ! Falta " & v & " minutos para o fim do prazo de atendimento do cliente ") & nomecli & " ")
         Catch
         End Try
     End Sub
