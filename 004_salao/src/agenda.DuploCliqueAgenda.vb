@@ -581,7 +581,8 @@ Partial Public Class agenda
 
             ElseIf e.ColumnIndex = 42 Or e.ColumnIndex = 28 Then
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 
         End Try
