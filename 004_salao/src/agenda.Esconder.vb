@@ -223,12 +223,13 @@ Partial Public Class agenda
 
 
         Next
-        url = urldistancematrix & tmp & "&destinations=" & endereco & "&mode=CAR&language=PT&sensor=false&key=" & Form1.chavegooglemaps & " "
+        url = urldistancematrix & tmp & "&destinations=" & Uri.EscapeDataString(endereco & "").Replace("%2B", "+") & "&mode=CAR&language=PT&sensor=false&key=" & Form1.chavegooglemaps & " "
 
 
         proxyHTTP = New WebClient
         proxyHTTP.Encoding = Encoding.UTF8
         iTexto2 = proxyHTTP.DownloadString(url)
+        proxyHTTP.Dispose()
 
         ileitor = New XmlTextReader(url)
         ileitor.DtdProcessing = DtdProcessing.Ignore
@@ -256,12 +257,11 @@ Partial Public Class agenda
                     teste.Push(ileitor.ReadElementString())
                 End If
                 ijanela += 1
-            Else
-                ileitor.Read()
             End If
 
 
         End While
+        ileitor.Close()
         resultado = teste.ToArray
         resultado2 = teste2.ToArray
         Array.Reverse(resultado)
