@@ -136,7 +136,7 @@ Public Class agendafeminina
                         If gradefeminina.Rows(n).Cells(0).Value = x And var2.Rows(J1)(13) = "False" Then 'horas menores
                             Dim celula As DataGridViewCell = gradefeminina.Rows(n).Cells(X1 + 1)
 
-                            celula.Value += var2.Rows(J1)(14).ToString()
+                            celula.Value += var2.Rows(J1)(7).ToString()
                             gradefeminina.Rows(n).Cells(X1 + 1).Style.BackColor = Color.Red
                             gradefeminina.Rows(n).Cells(X1 + 1).Style.ForeColor = Color.White
                             Exit Do
@@ -144,13 +144,13 @@ Public Class agendafeminina
                         ElseIf gradefeminina.Rows(n).Cells(0).Value = x And var2.Rows(J1)(13) = "True" Then 'horas menores
                             Dim celula As DataGridViewCell = gradefeminina.Rows(n).Cells(X1 + 1)
 
-                            celula.Value += var2.Rows(J1)(14).ToString() + "-"
+                            celula.Value += var2.Rows(J1)(7).ToString() + "-"
                             gradefeminina.Rows(n).Cells(X1 + 1).Style.BackColor = Color.Green
                             gradefeminina.Rows(n).Cells(X1 + 1).Style.ForeColor = Color.White
                             Exit Do
                         ElseIf gradefeminina.Rows(n).Cells(0).Value = x And var2.Rows(J1)(13) = "CONFIRMADO" Then 'horas menores
                             Dim celula As DataGridViewCell = gradefeminina.Rows(n).Cells(X1 + 1)
-                            celula.Value += var2.Rows(J1)(14).ToString() + "-"
+                            celula.Value += var2.Rows(J1)(7).ToString() + "-"
                             gradefeminina.Rows(n).Cells(X1 + 1).Style.BackColor = Color.Orange
                             gradefeminina.Rows(n).Cells(X1 + 1).Style.ForeColor = Color.White
                             Exit Do
