@@ -171,7 +171,7 @@ Public Class avaliacao
             For Each row As DataRow In myDV.Rows
                 Dim qtda = row("Soma") 'Datarow From DataTable
                 If IsDBNull(qtda) = True Then
-                    Exit Sub
+                    row("%") = DBNull.Value
                 Else
                     Dim qtdt = row("Qtd")
                     Dim soma = (qtda / qtdt) * 100 / 5
