@@ -158,10 +158,10 @@ Public Class bALANCO_ABERTURA
         Dim total As Decimal
         For i As Integer = 0 To var.Rows.Count - 1
 
-            If IsDBNull(var.Rows(i)) = False Then
+            If IsDBNull(var.Rows(i).Item(0)) = False Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             total += var.Rows(i).Item(0)
         Next
@@ -173,10 +173,10 @@ Public Class bALANCO_ABERTURA
         Dim total As Decimal
         For i As Integer = 0 To var.Rows.Count - 1
 
-            If IsDBNull(var.Rows(i)) = False Then
+            If IsDBNull(var.Rows(i).Item(0)) = False Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             total += var.Rows(i).Item(0)
         Next
@@ -188,10 +188,10 @@ Public Class bALANCO_ABERTURA
         Dim total As Decimal
         For i As Integer = 0 To var.Rows.Count - 1
 
-            If IsDBNull(var.Rows(i)) = False Then
+            If IsDBNull(var.Rows(i).Item(0)) = False Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             total += var.Rows(i).Item(0)
         Next
@@ -260,10 +260,10 @@ Public Class bALANCO_ABERTURA
         Dim total As Decimal
         For i As Integer = 0 To var.Rows.Count - 1
 
-            If IsDBNull(var.Rows(i)) = False Then
+            If IsDBNull(var.Rows(i).Item(0)) = False Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             total += var.Rows(i).Item(0)
         Next
@@ -274,10 +274,10 @@ Public Class bALANCO_ABERTURA
 
         Dim total As Decimal
         For i As Integer = 0 To var.Rows.Count - 1
-            If IsDBNull(var.Rows(i)) = False Then
+            If IsDBNull(var.Rows(i).Item(0)) = False Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             total += var.Rows(i).Item(0)
         Next
@@ -292,10 +292,10 @@ Public Class bALANCO_ABERTURA
 
         Dim total As Decimal
         For i As Integer = 0 To var.Rows.Count - 1
-            If IsDBNull(var.Rows(i)) = False Then
+            If IsDBNull(var.Rows(i).Item(0)) = False Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             total += var.Rows(i).Item(0)
         Next
@@ -309,10 +309,10 @@ Public Class bALANCO_ABERTURA
 
         Dim total As Decimal
         For i As Integer = 0 To var.Rows.Count - 1
-            If IsDBNull(var.Rows(i)) = False Then
+            If IsDBNull(var.Rows(i).Item(0)) = False Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             total += var.Rows(i).Item(0)
         Next
@@ -325,10 +325,10 @@ Public Class bALANCO_ABERTURA
         Dim total As Decimal
         For i As Integer = 0 To var.Rows.Count - 1
 
-            If IsDBNull(var.Rows(i)) = False Then
+            If IsDBNull(var.Rows(i).Item(0)) = False Then
                 var.Rows(i).Item(0) = var.Rows(i).Item(0)
             Else
-                var.Rows(0).Item(i).Value = 0
+                var.Rows(i).Item(0) = 0
             End If
             total += var.Rows(i).Item(0)
         Next
@@ -433,7 +433,7 @@ Public Class bALANCO_ABERTURA
                             e.FormattingApplied = True
                         End If
                     Catch formatEx As FormatException
-                        MsgBox("Valor invalido.", e.Value.ToString())
+                        MsgBox("Valor invalido. " & e.Value.ToString())
                     End Try
                 End If
             End If
