@@ -95,8 +95,10 @@ Public Class buscaprodutos
 
         ' Doubling quotes keeps typed apostrophes from ending the Select string literal.
         Dim filtro As String = TxtCampo.Text.Replace("'", "''")
+        ' Wildcard and bracket characters are wrapped in brackets so LIKE treats them literally.
+        Dim filtroLike As String = System.Text.RegularExpressions.Regex.Replace(filtro, "[\[\]\*%]", "[$0]")
         ' AND binds before OR here, so the codigo test applies only to the exact-name match.
-        Dim r As DataRow() = tabletinha.Select("nome LIKE '%" & filtro & "%' OR nome ='" & filtro & "' and codigo='02'")
+        Dim r As DataRow() = tabletinha.Select("nome LIKE '%" & filtroLike & "%' OR nome ='" & filtro & "' and codigo='02'")
 
         If r.Length = 0 Then
             If IsNumeric(TxtCampo.Text) = True Then
