@@ -12,7 +12,7 @@ Public Class cadajudante
     End Sub
 
     Private Sub btnajugrava_Click(sender As Object, e As EventArgs) Handles btnajugrava.Click
-        If cbajudante.Text.Trim = "" Then
+        If cbajudante.Text.Trim = "" OrElse cbajudante.Text = "Preencha o Ajudante" Then
             MessageBox.Show("PREENCHA O NOME DO AJUDANTE", "Ajudante em Branco", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -53,7 +53,7 @@ Public Class cadajudante
     End Sub
 
     Private Sub btnexclui_Click(sender As Object, e As EventArgs) Handles btnexclui.Click
-        If cbajudante.Text.Trim = "" Then
+        If cbajudante.Text.Trim = "" OrElse Form1.tabelaajudante.Select("ajudante='" & cbajudante.Text.Replace("'", "''") & "'").Length = 0 Then
             MessageBox.Show("Escolha a Categoria que Deseja Excluir", "Ajudante em Branco", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
