@@ -30,7 +30,7 @@ Public Class cadastro_empresaForm
     End Sub
 
     Private Sub btnajugrava_Click(sender As Object, e As EventArgs) Handles btnajugrava.Click
-        If cbempresa.Text.Trim = "" Then
+        If cbempresa.Text.Trim = "" OrElse cbempresa.Text = "Preencha a Empresa" Then
             MessageBox.Show("PREENCHA O NOME DA EMPRESA", "EMPRESA EM BRANCO", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -52,7 +52,7 @@ Public Class cadastro_empresaForm
     End Sub
 
     Private Sub btnexclui_Click(sender As Object, e As EventArgs) Handles btnexclui.Click
-        If cbempresa.Text.Trim = "" Then
+        If cbempresa.Text.Trim = "" OrElse Form1.empresa.Select("empresa='" & cbempresa.Text.ToUpper.Replace("'", "''") & "'").Length = 0 Then
             MessageBox.Show("Escolha a Empresa que Deseja Excluir", "Empresa em Branco", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
