@@ -58,8 +58,8 @@ Partial Public Class cadastrocliente
 
     ''' <summary>
     ''' Fills the screen like mostrar_dados, but takes the image, state, password, authorisation,
-    ''' login, obs2, complement and flag columns from the first row of linhastreta. That row must be
-    ''' the same client as VAR row 0. Unlike mostrar_dados, it does not fill txtcnpj.
+    ''' login, obs2, complement, company number and flag columns from the first row of linhastreta.
+    ''' That row must be the same client as VAR row 0. Like mostrar_dados, it also fills txtcnpj.
     ''' </summary>
     Private Sub mostrar_dados2()
 
@@ -139,6 +139,7 @@ Partial Public Class cadastrocliente
             txtloggin.Text = linhastreta(0)(18).ToString
             txtobs2.Text = linhastreta(0)(20).ToString
             txtcomple.Text = linhastreta(0)(25).ToString
+            txtcnpj.Text = linhastreta(0)(26).ToString
             Dim mostra As Object = linhastreta(0)(28).ToString
 
             ' Column 28 holds the text of a Boolean, as written by ckaciona.Checked.ToString when
@@ -232,7 +233,7 @@ Partial Public Class cadastrocliente
             txtobs2.Text = VAR.Rows(0)(20).ToString
             txtcomple.Text = VAR.Rows(0)(25).ToString
             txtcnpj.Text = VAR.Rows(0)(26).ToString
-            Dim verifica As Object = VAR.Rows(0)(28)
+            Dim verifica As Object = VAR.Rows(0)(28).ToString
 
 
             ' Same rule as in mostrar_dados2: only the text True checks the box.
