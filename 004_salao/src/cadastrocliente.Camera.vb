@@ -25,7 +25,7 @@ Partial Public Class cadastrocliente
                 linhaTexto = Trim(arquivo.ReadLine())
 
                 ' The first matching prefix wins, so a key whose name begins with an earlier key's
-                ' name is taken by that earlier branch. Values start one character past "key=":
+                ' name is taken by that earlier branch unless that branch excludes it. Values start one character past "key=":
                 ' "servidor=db1" read from position 10 gives "db1". The length argument caps the
                 ' value, 38 characters here, and a shorter line just returns what remains.
                 If Mid(linhaTexto, 1, 8) = "servidor" Then
@@ -34,7 +34,7 @@ Partial Public Class cadastrocliente
                     porta = Mid(linhaTexto, 7, 27)
                 ElseIf Mid(linhaTexto, 1, 4) = "user" Then
                     user = Mid(linhaTexto, 6, 27)
-                ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                ElseIf Mid(linhaTexto, 1, 5) = "senha" And Mid(linhaTexto, 1, 8) <> "senhaftp" Then
                     Senha = Mid(linhaTexto, 7, 30)
                 ElseIf Mid(linhaTexto, 1, 8) = "database" Then
                     database = Mid(linhaTexto, 10, 30)
@@ -48,6 +48,7 @@ Partial Public Class cadastrocliente
                     senhaftp = Mid(linhaTexto, 10, 30)
                 End If
             Loop
+            arquivo.Close()
             Return Config_ini
         Else
             If File.Exists("C:\OS Admin\config.ini") Then
@@ -61,7 +62,7 @@ Partial Public Class cadastrocliente
                         porta = Mid(linhaTexto, 7, 27)
                     ElseIf Mid(linhaTexto, 1, 4) = "user" Then
                         user = Mid(linhaTexto, 6, 27)
-                    ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                    ElseIf Mid(linhaTexto, 1, 5) = "senha" And Mid(linhaTexto, 1, 8) <> "senhaftp" Then
                         Senha = Mid(linhaTexto, 7, 30)
                     ElseIf Mid(linhaTexto, 1, 8) = "database" Then
                         database = Mid(linhaTexto, 10, 30)
@@ -232,6 +233,7 @@ Partial Public Class cadastrocliente
             tempFileName = System.IO.Path.GetTempFileName
 
             image.Save(tempFileName, ImageFormat.Jpeg)
+            System.IO.File.Delete(tempFileName)
             ' Abrindo a caixa de dialogo para o usuário selecionar o local e o nome para
             ' salvar o arquivo
 
@@ -324,7 +326,7 @@ Partial Public Class cadastrocliente
                         req.ContentLength = formDataBytes.Length + New System.IO.FileInfo(FilePath).Length + boundaryBytes.Length
                         req.Method = "POST"
 
-                        Dim stream As System.IO.Stream = req.GetRequestStream()
+                        Using stream As System.IO.Stream = req.GetRequestStream()
                         stream.Write(formDataBytes, 0, formDataBytes.Length)
 
                         buff = My.Computer.FileSystem.ReadAllBytes(FilePath)
@@ -334,6 +336,8 @@ Partial Public Class cadastrocliente
                         stream.Write(boundaryBytes, 0, boundaryBytes.Length)
 
                         stream.Close() 'Fecha a stream, que agora possui o arquivo
+                        End Using
+                        req.GetResponse().Close()
                         tempoimagem.Visible = False
                         titulofoto2.Visible = True
 
@@ -448,7 +452,7 @@ Partial Public Class cadastrocliente
 
                         req.GetLifetimeService()
 
-                        Dim objStream As IO.Stream = req.GetRequestStream()
+                        Using objStream As IO.Stream = req.GetRequestStream()
 
                         objStream.Write(formDataBytes, 0, formDataBytes.Length)
 
@@ -458,6 +462,8 @@ Partial Public Class cadastrocliente
 
                         objStream.Write(byoundaryBytes, 0, byoundaryBytes.Length)
                         objStream.Close()
+                        End Using
+                        req.GetResponse().Close()
 
                         ' Incluirfoto runs before alterar, so a failure in alterar happens after
                         ' the photo call has already been made.
