@@ -31,8 +31,7 @@ Partial Public Class cadastrocliente
             Else
                 selecionar.Filter = "(Jpeg Files) *.jpg | *.jpg"
                 selecionar.Title = "Selecione um arquivo JPG para inserir no campo Foto"
-                selecionar.ShowDialog()
-                If selecionar.FileName = "" Or selecionar.FileName = "OpenFileDialog1" Then
+                If selecionar.ShowDialog() <> DialogResult.OK Or selecionar.FileName = "" Or selecionar.FileName = "OpenFileDialog1" Then
 
                 Else
                     Try
@@ -67,13 +66,16 @@ Partial Public Class cadastrocliente
                         request.ContentType = "multipart/form-data; boundary=" & boundary
                         request.ContentLength = startHeader.Length + New FileInfo(filePath).Length + endBoundary.Length
                         request.Method = "POST"
-                        Dim requestStream As Stream = request.GetRequestStream()
-                        requestStream.Write(startHeader, 0, startHeader.Length)
-                        fileBytes = My.Computer.FileSystem.ReadAllBytes(filePath)
-                        requestStream.Write(fileBytes, 0, fileBytes.Length)
-                        requestStream.Write(endBoundary, 0, endBoundary.Length)
+                        Using requestStream As Stream = request.GetRequestStream()
+                            requestStream.Write(startHeader, 0, startHeader.Length)
+                            fileBytes = My.Computer.FileSystem.ReadAllBytes(filePath)
+                            requestStream.Write(fileBytes, 0, fileBytes.Length)
+                            requestStream.Write(endBoundary, 0, endBoundary.Length)
 
-                        requestStream.Close()
+                            requestStream.Close()
+                        End Using
+                        Using resposta As WebResponse = request.GetResponse()
+                        End Using
                         Call cadastro.Incluirfoto()
                         tempoimagem.Visible = False
                         vaso.Visible = True
@@ -98,11 +100,12 @@ Partial Public Class cadastrocliente
 
             selecionar.Filter = "(Jpeg Files) *.jpg | *.jpg"
             selecionar.Title = "Selecione um arquivo JPG para inserir no campo Foto"
-            selecionar.ShowDialog()
-            If selecionar.FileName = "" Or selecionar.FileName = "OpenFileDialog1" Then
+            If selecionar.ShowDialog() <> DialogResult.OK Or selecionar.FileName = "" Or selecionar.FileName = "OpenFileDialog1" Then
                 picaviso.Visible = True
             Else
-                vaso.Image = Image.FromFile(selecionar.FileName)
+                Using imgArquivo As Image = Image.FromFile(selecionar.FileName)
+                    vaso.Image = New Bitmap(imgArquivo)
+                End Using
 
 
                 Try
@@ -135,13 +138,16 @@ Partial Public Class cadastrocliente
                     request.ContentType = "multipart/form-data; boundary=" & boundary
                     request.ContentLength = startHeader.Length + New FileInfo(filePath).Length + endBoundary.Length
                     request.Method = "POST"
-                    Dim requestStream As Stream = request.GetRequestStream()
-                    requestStream.Write(startHeader, 0, startHeader.Length)
-                    fileBytes = My.Computer.FileSystem.ReadAllBytes(filePath)
-                    requestStream.Write(fileBytes, 0, fileBytes.Length)
-                    requestStream.Write(endBoundary, 0, endBoundary.Length)
+                    Using requestStream As Stream = request.GetRequestStream()
+                        requestStream.Write(startHeader, 0, startHeader.Length)
+                        fileBytes = My.Computer.FileSystem.ReadAllBytes(filePath)
+                        requestStream.Write(fileBytes, 0, fileBytes.Length)
+                        requestStream.Write(endBoundary, 0, endBoundary.Length)
 
-                    requestStream.Close()
+                        requestStream.Close()
+                    End Using
+                    Using resposta As WebResponse = request.GetResponse()
+                    End Using
 
                     Dim cami = "http://" & userftp & "/" & "" & pasta & "" & "/imgclientes/ampli/" & selecionar.SafeFileName
                     WebBrowser1.Navigate("about:" & "<html><body scroll='no' leftmargin='0' topmargin='0'><img src='" & " " & cami & "' " & "width='265' height='220' align='top'></img></body></html>")
@@ -154,7 +160,7 @@ Partial Public Class cadastrocliente
                     cadastro.M_cel = txtcelular.Text
                     cadastro.M_email = txtemail.Text
                     cadastro.M_endereco = txtendereco.Text
-                    cadastro.M_cel = txtcep.Text
+                    cadastro.M_cel = txtcelular.Text
                     cadastro.M_cep = txtcep.Text
                     cadastro.M_cidade = txtcidade.Text
                     cadastro.M_nascimento = calendario.Value.Date
@@ -270,14 +276,15 @@ Partial Public Class cadastrocliente
                 Call cadastro.incluirfidelis()
                 txtpontos.Text = CInt(txtpontos.Text) - CInt(txtresgata.Text)
                 txtresgata.Text = ""
-                data.Text = Format(Date.Now, "dd/MM/yyyy hh:mm:ss")
+                data.Text = Format(Date.Now, "dd/MM/yyyy HH:mm:ss")
                 Call cadastrocliente_Load(sender, e)
 
             Else
                 MessageBox.Show("O USUÁRIO NÃO TEM PERMISSÃO PARA RESGATAR PONTOS", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 txtresgata.Text = ""
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -306,7 +313,8 @@ Partial Public Class cadastrocliente
                 MessageBox.Show("O USUÁRIO NÃO TEM PERMISSÃO PARA INSERIR PONTOS", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 coloca.Text = ""
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -409,8 +417,8 @@ Partial Public Class cadastrocliente
 
 
                 End If
-            Catch
-
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End Try
 
