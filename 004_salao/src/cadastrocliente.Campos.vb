@@ -38,6 +38,12 @@ Partial Public Class cadastrocliente
         End If
     End Sub
 
+    Private apagando As Boolean
+
+    Private Sub txtcidade_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtcidade.KeyDown
+        apagando = (e.KeyCode = System.Windows.Forms.Keys.Back Or e.KeyCode = System.Windows.Forms.Keys.Delete)
+    End Sub
+
     Private Sub txtcidade_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcidade.TextChanged
         Dim cmb As System.Windows.Forms.ComboBox
         cmb = sender
@@ -49,7 +55,7 @@ Partial Public Class cadastrocliente
         msg = cmb.Text
         index = cmb.SelectionStart
         lng = index
-        If lng <> 0 Then
+        If lng <> 0 And Not apagando Then
             found = False
 
             For i = 0 To cmb.Items.Count - 1
