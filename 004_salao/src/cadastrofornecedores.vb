@@ -52,15 +52,15 @@ Public Class cadastrofornecedores
         txttelefone2.Text = var.Rows(0).Item(12).ToString
         txtddd3.Text = var.Rows(0).Item(13).ToString
         txttelefone3.Text = var.Rows(0).Item(14).ToString
-        txtdddfax.Text = var.Rows(0).Item(15)
-        txttelfax.Text = var.Rows(0).Item(16)
-        txtemail.Text = var.Rows(0).Item(17)
-        txtwww.Text = var.Rows(0).Item(18)
-        cmbinscricao.Text = var.Rows(0).Item(19)
-        txtvalorinscricao.Text = var.Rows(0).Item(20)
-        txtinscricaoest.Text = var.Rows(0).Item(21)
-        txtinscricaomun.Text = var.Rows(0).Item(22)
-        cmbatividade.Text = var.Rows(0).Item(23)
+        txtdddfax.Text = var.Rows(0).Item(15).ToString
+        txttelfax.Text = var.Rows(0).Item(16).ToString
+        txtemail.Text = var.Rows(0).Item(17).ToString
+        txtwww.Text = var.Rows(0).Item(18).ToString
+        cmbinscricao.Text = var.Rows(0).Item(19).ToString
+        txtvalorinscricao.Text = var.Rows(0).Item(20).ToString
+        txtinscricaoest.Text = var.Rows(0).Item(21).ToString
+        txtinscricaomun.Text = var.Rows(0).Item(22).ToString
+        cmbatividade.Text = var.Rows(0).Item(23).ToString
     End Sub
     Private Sub gravar_dados()
         ' An empty code means the screen holds a new record, so it is inserted; otherwise the
@@ -90,6 +90,8 @@ Public Class cadastrofornecedores
             fornecedores.M_inscricaomun = txtinscricaomun.Text
             fornecedores.M_atividade = cmbatividade.Text
             fornecedores.incluir()
+            status = 0
+            cadastrofornecedores_Load(Nothing, Nothing)
         Else
             fornecedores.M_codigo = txtcodigo.Text
             fornecedores.M_pessoa = cmbinscricao.Text
@@ -131,7 +133,7 @@ Public Class cadastrofornecedores
         ' company name, trade name.
         If cmbinscricao.Text = "" Or cmbinscricao.Text = "SELECIONE" Then
             MessageBox.Show("Você deve selecioanar pessoa Jurídica ou Física")
-            cmbpessoa.Focus()
+            cmbinscricao.Focus()
             Exit Sub
         End If
         If txtrazaosocial.Text = "" Then
