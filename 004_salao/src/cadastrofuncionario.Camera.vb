@@ -219,7 +219,7 @@ Partial Public Class cadastrofuncionario
                     porta = Mid(linhaTexto, 7, 27)
                 ElseIf Mid(linhaTexto, 1, 4) = "user" Then
                     user = Mid(linhaTexto, 6, 27)
-                ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                ElseIf Mid(linhaTexto, 1, 5) = "senha" And Mid(linhaTexto, 1, 8) <> "senhaftp" Then
                     Senha = Mid(linhaTexto, 7, 30)
                 ElseIf Mid(linhaTexto, 1, 8) = "database" Then
                     database = Mid(linhaTexto, 10, 30)
@@ -234,6 +234,7 @@ Partial Public Class cadastrofuncionario
                 End If
 
             End While
+            arq.Close()
         Else
             If File.Exists("C:\OS Admin\config.ini") Then
 
@@ -247,7 +248,7 @@ Partial Public Class cadastrofuncionario
                         porta = Mid(linhaTexto, 7, 27)
                     ElseIf Mid(linhaTexto, 1, 4) = "user" Then
                         user = Mid(linhaTexto, 6, 27)
-                    ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                    ElseIf Mid(linhaTexto, 1, 5) = "senha" And Mid(linhaTexto, 1, 8) <> "senhaftp" Then
                         Senha = Mid(linhaTexto, 7, 30)
                     ElseIf Mid(linhaTexto, 1, 8) = "database" Then
                         database = Mid(linhaTexto, 10, 30)
@@ -485,6 +486,7 @@ Partial Public Class cadastrofuncionario
 
             sfdImage.Filter = "Images (*.JPG)|*.JPG"
             sfdImage.Title = "Imagem da Web Cam"
+            sfdImage.FileName = ""
 
 
             ' Confirming the dialog writes the JPEG to the chosen path; that path feeds both
@@ -693,7 +695,7 @@ Partial Public Class cadastrofuncionario
                     ' 30000-byte photo and a 20-byte trailer give 30140.
                     request.ContentLength = postHeader.Length + New FileInfo(localFile).Length + boundaryBytes.Length
                     request.Method = "POST"
-                    Dim requestStream As Stream = request.GetRequestStream()
+                    Using requestStream As Stream = request.GetRequestStream()
 
                     'Write data to the request stream.
                     requestStream.Write(postHeader, 0, postHeader.Length)
@@ -701,6 +703,8 @@ Partial Public Class cadastrofuncionario
                     requestStream.Write(fileData, 0, fileData.Length)
                     requestStream.Write(boundaryBytes, 0, boundaryBytes.Length)
                     requestStream.Close()
+                    End Using
+                    request.GetResponse().Close()
 
                     tempoimagem.Visible = False
                     titulofoto2.Visible = True
@@ -751,13 +755,14 @@ Partial Public Class cadastrofuncionario
                     btnParar.Visible = False
 
                     vaso.Visible = True
-                    vaso.Load("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
+                    vaso.LoadAsync("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
 
                 End Try
 
             Else 'aqui fica sem nome
                 ' This branch runs when the save dialog is not confirmed. No record fields are set
                 ' here and alterar is not called.
+                If sfdImage.FileName <> "" Then
                 Try
 
                     tempoimagem.Visible = True
@@ -849,9 +854,10 @@ Partial Public Class cadastrofuncionario
                     btnParar.Visible = False
 
                     vaso.Visible = True
-                    vaso.Load("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
+                    vaso.LoadAsync("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
 
                 End Try
+                End If
 
 
             End If
