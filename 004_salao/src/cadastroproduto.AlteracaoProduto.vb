@@ -9,7 +9,7 @@ Partial Public Class cadastroproduto
             retornaSoNumero = ""
             Exit Function
         End If
-        Dim numerodigitos As Integer = Len(Trim(Numero))
+        Dim numerodigitos As Integer = Len(Numero)
         For i As Integer = 1 To numerodigitos
             If Asc(Mid(Numero, i, 1)) >= 48 And Asc(Mid(Numero, i, 1)) <= 57 Or Asc(Mid(Numero, i, 1)) = 44 Or Asc(Mid(Numero, i, 1)) = 46 Then
                 NumeroAux = NumeroAux & Mid(Numero, i, 1)
