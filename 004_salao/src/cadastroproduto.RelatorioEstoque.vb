@@ -153,7 +153,7 @@ Partial Public Class cadastroproduto
 
     Private Sub txtmarginlucro_TextChanged(sender As Object, e As EventArgs) Handles txtmarginlucro.TextChanged
         ' An empty or "0" margin leaves the sale price as it was.
-        If txtmarginlucro.Text = "" Or txtmarginlucro.Text = "0" Then
+        If txtmarginlucro.Text = "" Or txtmarginlucro.Text = "0" Or Not IsNumeric(txtmarginlucro.Text) Or Not IsNumeric(txtvalorunitario.Text) Then
 
         Else
             ' Price from margin: unit * margin / 100 + unit, so unit 50 and margin 40 give 70.00.
@@ -259,8 +259,8 @@ Partial Public Class cadastroproduto
         If txtmarginlucro.Text = "" Then
             txtmarginlucro.Text = 0
         Else
-            ' A cost of exactly "0" is replaced by "1" before it is used as the divisor.
-            If txtvalorcusto.Text = "0" Then
+            ' A cost of zero is replaced by "1" before it is used as the divisor.
+            If CDec(txtvalorcusto.Text) = 0 Then
                 MessageBox.Show("O valor de Custo não pode ser zero.")
                 txtvalorcusto.Text = "1"
             End If
@@ -303,6 +303,9 @@ Partial Public Class cadastroproduto
         If txtmarginlucro.Text = "" Then
             txtmarginlucro.Text = 0
         Else
+            If CDec(txtvalorunitario.Text) = 0 Then
+                Exit Sub
+            End If
             ' Margin from price: (sale - unit) * 100 / unit, so unit 50 and sale 70 give 40.00.
             ' Writing txtmarginlucro raises its TextChanged, which recomputes txtvlenda from the
             ' rounded margin.
