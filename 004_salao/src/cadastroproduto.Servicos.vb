@@ -146,7 +146,7 @@ Partial Public Class cadastroproduto
                     myRows = Form1.servicosuper.Select("idproduto= '" & id & "' " & " and codigo = '02' and ativo='True' and pacote='True'")
                     If myRows.Length = 0 Then
                     Else
-                        cbpacote.Text = linhas(0)(2).ToString
+                        cbpacote.Text = myRows(0)(2).ToString
                     End If
                 Else
                     If sessao = False And pacote = False And gift = False Then
@@ -288,7 +288,7 @@ Partial Public Class cadastroproduto
             produto.M_aditivos = True
 
         Else
-            produto.M_gift = False
+            produto.M_gift = rdbgift.Checked
             produto.M_aditivos = False
 
         End If
@@ -387,7 +387,7 @@ Partial Public Class cadastroproduto
             lbtxtpreco.Text = Replace(lbtxtpreco.Text, ".", ",")
             ' The label is reformatted from the normalised price text, so it matches what was
             ' saved.
-            lbtxtpreco.Text = Format(CDec(txtpreco.Text), "R$ 0.00")
+            lbtxtpreco.Text = Format(Decimal.Parse(txtpreco.Text, Globalization.CultureInfo.InvariantCulture), "R$ 0.00")
 
 
         End If
