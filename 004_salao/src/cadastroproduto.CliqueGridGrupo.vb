@@ -121,8 +121,8 @@ sai2:
         ElseIf e.ColumnIndex = 3 Then
 
             ' Column 3 toggles the active flag. The current flag is read again from the table, so
-            ' the toggle flips the stored value rather than the one shown in the grid. Rows(0)
-            ' needs the id to exist in grupoestoque.
+            ' the toggle flips the stored value rather than the one shown in the grid. An id
+            ' that is no longer in the table ends the click.
             If titulodatagrid.Text = "Nome Grupo" Then
                 Dim iii As Boolean
                 idgrupo = gridgrupo.CurrentRow.Cells(0).Value
@@ -130,6 +130,7 @@ sai2:
 
                 var2.Clear()
                 var2 = banco.Consulta("select ativo from grupoestoque where idgrupo= '" & idgrupo & "'")
+                If var2.Rows.Count = 0 Then Exit Sub
                 iii = var2.Rows(0).Item(0)
                 If iii = True Then
                     ' M_alterarnomegrupoproduto receives the new state, which is the opposite of
@@ -153,6 +154,7 @@ sai2:
 
                 var2.Clear()
                 var2 = banco.Consulta("select ativo from centrodecustoestoque where idcentrodecusto= '" & idcentrocusto & "'")
+                If var2.Rows.Count = 0 Then Exit Sub
                 iii = var2.Rows(0).Item(0)
                 If iii = True Then
                     produto.M_idcentrodecusto = idcentrocusto
@@ -178,6 +180,7 @@ sai2:
 
                 var2.Clear()
                 var2 = banco.Consulta("select ativo from produtos where idproduto= '" & idproduto & "'")
+                If var2.Rows.Count = 0 Then Exit Sub
                 iii = var2.Rows(0).Item(0)
                 If iii = True Then
                     produto.M_idproduto = idproduto
@@ -382,7 +385,8 @@ sai:
 
             var2.Clear()
             var2 = banco.Consulta("select qtdatu from produtos where idproduto = '" & pcsnome_produto & "'")
-            ' Rows(0) needs the product id to exist in produtos.
+            If var2.Rows.Count = 0 Then Exit Sub
+            ' A product id that is no longer in produtos ends the click.
             Dim apx As Integer = var2.Rows(0).Item(0)
 
             If apx = 0 Then
