@@ -71,11 +71,16 @@ Public Class cadoperadora
         Dim primeiroval As String
         If cboperadora.Text = "Escolha a Operadora" Or cboperadora.Text = "Nome da Operadora" Or cboperadora.Text = "" Then
             MessageBox.Show("SELECIONE A OPERADORA")
-        ElseIf cbcentrodereceita.Text = "SELECIONE" Or cboperadora.Text = "" Then
+        ElseIf cbcentrodereceita.Text = "SELECIONE" Or cbcentrodereceita.Text = "" Then
             MessageBox.Show("SELECIONE O CENTRO DE RECEITA")
-        ElseIf numero1.Text = "0" Or cboperadora.Text = "" Then
+        ElseIf numero1.Text = "0" Or numero1.Text = "" Then
             MessageBox.Show("Vencto 1 não pode ser 0 ou estar em branco")
         Else
+            Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter("Select idoperadora from operadora where nome = @nome", banco.conexao)
+            da.SelectCommand.Parameters.AddWithValue("@nome", cboperadora.Text)
+            Dim atual As New DataTable
+            da.Fill(atual)
+            If atual.Rows.Count = 0 OrElse atual.Rows(0)(0).ToString <> idoperadora.Text Then idoperadora.Text = ""
             If idoperadora.Text <> "" Then '''''''''Altera a operadora
                 sqlstring = " update operadora set vcprimeiro   = '" & numero1.Value & "'  , vcsegundo           = '" & (numero2.Value) & "'  , vcunico           = '" & primeiroval & "'  , centrodereceita           = '" & textosql(cbcentrodereceita.Text) & "'  , carencia           = '" & numcarencia.Value & "'  , rec1           = '" & dtrec1.Value & "'  , rec2           = '" & dtrec2.Value & "'  where idoperadora = " & idoperadora.Text & ""
                 banco.EXECUTAR_COMANDO(sqlstring)
@@ -124,6 +129,7 @@ Public Class cadoperadora
     End Sub
     Private Sub cboperadora_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboperadora.SelectedIndexChanged
         var = banco.Consulta("Select * from operadora where nome = '" & textosql(cboperadora.Text) & "'")
+        If var.Rows.Count = 0 Then Exit Sub
         numero1.Enabled = True
         numero2.Enabled = True
         idoperadora.Text = var.Rows(0)(0)
