@@ -10,7 +10,7 @@ Public Class cadveiculos
     Public Sub cadveiculos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         If origem = "local" Then
-            sql = "select max(idveiculo),idveiculo,veiculo,modelo,ano,renavan,chassi,documentacao,placa,count(idveiculo) from veiculos"
+            sql = "select m.maxid,v.idveiculo,v.veiculo,v.modelo,v.ano,v.renavan,v.chassi,v.documentacao,v.placa,m.total from (select max(idveiculo) as maxid,count(idveiculo) as total from veiculos) m left join veiculos v on v.idveiculo = m.maxid"
             tab = banco.Consulta(sql)
             idveiculo.Text = tab.Rows(0).Item(1).ToString
 
