@@ -185,7 +185,8 @@ Public iditenspedidos As Integer
                     End If
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
