@@ -15,6 +15,7 @@ Public Class cancelaos
     End Sub
 
     Private Sub gradeos_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gradeos.CellDoubleClick
+        If Me.gradeos.CurrentRow Is Nothing Then Exit Sub
         Dim id = Me.gradeos.CurrentRow.Cells(0).Value
 
         Try
