@@ -79,7 +79,7 @@ Public Class checastatuspro
         Dim cont As Object = Me.gradepro.Columns.Count
 
         ' Only Nome, Status and Tipo react to a double-click; Bairro does not.
-        If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Or e.ColumnIndex = 3 Then
+        If e.RowIndex >= 0 AndAlso (e.ColumnIndex = 1 Or e.ColumnIndex = 2 Or e.ColumnIndex = 3) Then
             ' Any failure, such as no row for the id, is ignored and the grid is left unchanged.
             Try
                 'update status
