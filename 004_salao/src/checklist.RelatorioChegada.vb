@@ -20,8 +20,7 @@ Partial Public Class checklist
         Dim rowIndex As Integer = 0
 
 
-        ' The same array is filled again for every row. Each slot below is written on every pass
-        ' except slot 58.
+        ' The same array is filled again for every row. Each slot below is written on every pass.
         For rowIndex = 0 To var.Rows.Count - 1
 
 
@@ -93,12 +92,11 @@ Partial Public Class checklist
             ' midnight can carry different dates.
             values(56) = Date.Now
             If Not IsDBNull(var.Rows(rowIndex).item("km")) Then values(57) = var.Rows(rowIndex).item("km") Else values(57) = 0
-            ' Only the presence of horasaida is tested. Its stored value is never copied, and the
-            ' slot gets the current time as short text.
+            ' The stored horasaida is copied as text. A missing time becomes empty text.
             If Not IsDBNull(var.Rows(rowIndex).item("horasaida")) Then
-                Dim currentTime As Date
-                currentTime = Now
-                values(58) = currentTime.ToShortTimeString
+                values(58) = var.Rows(rowIndex).item("horasaida").ToString
+            Else
+                values(58) = ""
             End If
             If Not IsDBNull(var.Rows(rowIndex).item("condutor")) Then values(59) = var.Rows(rowIndex).item("condutor") Else values(59) = ""
             If Not IsDBNull(var.Rows(rowIndex).item("obs")) Then values(60) = var.Rows(rowIndex).item("obs") Else values(60) = ""
