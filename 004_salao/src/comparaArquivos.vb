@@ -23,17 +23,17 @@ Public Class comparaArquivos
             Dim reader As System.IO.StreamReader
             Dim fs = New FileStream(caminhoArq1, FileMode.Open)
             reader = New System.IO.StreamReader(fs)
-            bytesArq1 = ENC.GetBytes(reader.ReadToEnd())
+            bytesArq1 = New BinaryReader(fs).ReadBytes(CInt(fs.Length))
 
-            Dim hash1 = ENC.GetString(md5.ComputeHash(bytesArq1))
+            Dim hash1 = Convert.ToBase64String(md5.ComputeHash(bytesArq1))
             reader.Close()
             fs.Close()
 
             fs = New FileStream(caminhoArq2, FileMode.Open)
             reader = New System.IO.StreamReader(fs)
-            bytesArq2 = ENC.GetBytes(reader.ReadToEnd())
+            bytesArq2 = New BinaryReader(fs).ReadBytes(CInt(fs.Length))
 
-            Dim hash2 = ENC.GetString(md5.ComputeHash(bytesArq2))
+            Dim hash2 = Convert.ToBase64String(md5.ComputeHash(bytesArq2))
             Dim resul = hash1 = hash2
             reader.Close()
             fs.Close()
