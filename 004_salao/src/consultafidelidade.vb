@@ -81,9 +81,10 @@ Public Class consultafidelidade
                 End If
                 grademovimento.DataSource = var
             Catch ex As Exception
-                ' Any failure lands here, including an unparsable date. The totals below still
-                ' run, on whatever var holds.
-                MessageBox.Show("Nada encontrado na faixa selecionada")
+                ' Any failure lands here, including an unparsable date. The search stops here, so
+                ' the totals below do not run.
+                MessageBox.Show("Erro na consulta: " & ex.Message)
+                Exit Sub
             End Try
         Else
             MessageBox.Show("Você deve inserir as datas")
@@ -161,9 +162,9 @@ Public Class consultafidelidade
                 Dim dr As DataRow = var.Rows(i)
                 cboprod.Items.Add(dr("nome"))
             Next
-            cbopro.Enabled = True
+            cboprod.Enabled = True
             Try
-                cbopro.Text = cbopro.Items.Item(0).ToString
+                cboprod.Text = cboprod.Items.Item(0).ToString
             Catch
 
             End Try
@@ -190,12 +191,12 @@ Public Class consultafidelidade
 
     Public Sub mostrar_total(var2 As DataTable)
 
-        Dim totalpontos As Integer
+        Dim totalpontos As Decimal
 
         For i As Integer = 0 To var2.Rows.Count - 1
             ' Column 0 must stay Pontos. Grid rows match table rows only because
-            ' AllowUserToAddRows is False. Each running sum is converted back to Integer with
-            ' half-to-even rounding: adding 2.5 and then 3.5 gives 2, then 6.
+            ' AllowUserToAddRows is False. The running sum is kept as Decimal, so fractional
+            ' points add up without rounding.
             totalpontos += grademovimento.Item(0, i).Value
         Next
 
