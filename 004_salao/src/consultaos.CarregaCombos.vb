@@ -102,7 +102,7 @@ Partial Public Class consultaos
                 ccidade.Enabled = True
                 Me.ccidade.Text = cbempresa.Items(0).ToString
             Else
-                ccidade.Text = ccidade.Items(0).ToString
+                ccidade.Text = String.Empty
             End If
         End If
     End Sub
