@@ -27,6 +27,7 @@ Partial Public Class consultaos
     ''' follow the query's column order.
     ''' </summary>
     Private Sub gradeos_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gradeos.CellDoubleClick
+        If e.ColumnIndex < 0 Then Exit Sub
         If gradeos.Columns(e.ColumnIndex).HeaderText = "Empresa" Then
             detalhesos.os = gradeos.CurrentRow.Cells(23).Value
             detalhesos.oscli.Text = gradeos.CurrentRow.Cells(23).Value
@@ -229,8 +230,8 @@ Partial Public Class consultaos
                             pesquisa = banco.Consulta("select * from caixa where relacao_agenda='" & idagenorde & "'")
                             desconta = pesquisa.Rows(0).Item(2)
                             conta = pesquisa.Rows(0).Item(3)
-                            ' If the division throws, cortesia_desconto keeps the value from the
-                            ' previous group and is applied to this one.
+                            ' If the division throws, this group gets no ratio discount.
+                            cortesia_desconto = 0
                             Try
                                 If (conta = 0 And desconta = 0) Then
                                     cortesia_desconto = 0
@@ -319,6 +320,7 @@ Partial Public Class consultaos
                         End If
 
 
+                        cortesia = 0
                         Try
                             If (conta = 0 And desconta = 0) Then
                                 cortesia = 0
