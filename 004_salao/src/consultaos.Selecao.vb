@@ -173,7 +173,7 @@ Partial Public Class consultaos
                 rowx.Cells(46).Style.BackColor = Color.Gold
                 rowx.Cells(46).Style.SelectionBackColor = Color.Gold
 
-            ElseIf Ok = "N" And OpOp = False And OpFat = "S" Then
+            ElseIf Not (Ok = "S" And OpOp = False And OpFat = "N") Then
 
                 rowx.Cells(57).Style.BackColor = Color.SkyBlue
                 rowx.Cells(57).Style.SelectionBackColor = Color.SkyBlue
