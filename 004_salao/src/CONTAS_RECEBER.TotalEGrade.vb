@@ -48,9 +48,10 @@ Partial Public Class contas_receber
 
             pag = CStr(gridcontas.Rows(x).Cells(19).Value.ToString) 'DATA NCIMENTO
             status = CBool(gridcontas.Rows(x).Cells(12).Value)
-            ' DateDiff with "d" counts calendar-day boundaries, so the time of Now does not
-            ' matter: a row due tomorrow gives 1 at any hour today.
-            diferenca = DateDiff("d", Now, pag) 'DIFERENCA EM DIAS PARA O ANIVERSARIO
+            If IsDBNull(gridcontas.Item(3, x).Value) Then gridcontas.Item(3, x).Value = 0
+            ' DateDiff with "d" counts whole days, so it starts from Today, not Now: a row due
+            ' tomorrow gives 1 at any hour today.
+            diferenca = DateDiff("d", Today, pag) 'DIFERENCA EM DIAS PARA O ANIVERSARIO
 
             If status = False Then 'E novo se o credito foi utilizado
                 ' A zero difference means the row is due today and is counted in the same due-soon
@@ -107,11 +108,11 @@ Partial Public Class contas_receber
         Dim tot_linhas As Object = gridcontas.Rows.Count
         Dim result As Object
         ' Shares are over all rows, received ones included: 3 received out of 12 rows gives 25.0
-        ' %. With no rows, 0 / 0 gives NaN. The check compares against the Portuguese NaN text, so
+        ' %. With no rows, 0 / 0 gives NaN. The check tests the ratio itself for NaN, so
         ' the label then shows only "%".
         result = FormatNumber((r / tot_linhas * 100), 1)
 
-        If result = "NaN (Não é um número)" Then
+        If Double.IsNaN(r / tot_linhas) Then
             lbperrecebido.Text = "%"
         Else
             lbperrecebido.Text = result & " %"
@@ -120,7 +121,7 @@ Partial Public Class contas_receber
 
         result = FormatNumber(n / tot_linhas * 100, 1)
 
-        If result = "NaN (Não é um número)" Then
+        If Double.IsNaN(n / tot_linhas) Then
             lb3diamais.Text = "%"
         Else
             lb3diamais.Text = result & " %"
@@ -129,7 +130,7 @@ Partial Public Class contas_receber
 
         result = FormatNumber(a / tot_linhas * 100, 1)
 
-        If result = "NaN (Não é um número)" Then
+        If Double.IsNaN(a / tot_linhas) Then
             lbmenor.Text = "%"
         Else
             lbmenor.Text = result & " %"
@@ -139,7 +140,7 @@ Partial Public Class contas_receber
 
         result = FormatNumber(h / tot_linhas * 100, 1)
 
-        If result = "NaN (Não é um número)" Then
+        If Double.IsNaN(h / tot_linhas) Then
             lbpervencido.Text = "%"
         Else
             lbpervencido.Text = result & " %"
@@ -282,7 +283,7 @@ Partial Public Class contas_receber
                 Dim status As Boolean
                 status = CBool(gridcontas.Rows(e.RowIndex).Cells(12).Value)
 
-                Dim diferenca As Integer = DateDiff("d", Now, pag) 'DIFERENCA EM DIAS PARA O ANIVERSARIOS
+                Dim diferenca As Integer = DateDiff("d", Today, pag) 'DIFERENCA EM DIAS PARA O ANIVERSARIOS
                 If status = False Then
                     If diferenca = 0 Then
                         gridcontas.Rows(e.RowIndex).Cells(25).Value = "Vence hoje"
@@ -332,7 +333,7 @@ Partial Public Class contas_receber
                     Dim comissao As Date = CStr(gridcontas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString)
                     Dim statuscaixa As Boolean = CBool(gridcontas.Rows(e.RowIndex).Cells(12).Value)
 
-                    Dim diferenca As Integer = DateDiff("d", Now, comissao) 'DIFERENCA EM DIAS PARA O ANIVERSARIO
+                    Dim diferenca As Integer = DateDiff("d", Today, comissao) 'DIFERENCA EM DIAS PARA O ANIVERSARIO
 
                     ' An unreceived FATURADO row turns orange only when it is due today or
                     ' overdue. Rows due 1 or more days ahead keep their style.
