@@ -28,7 +28,7 @@ Partial Public Class contas_receber
                 Exit Sub
             End If
 
-            If cbopag.Text = "CARTÃO" And cbocartao.Text = "SELECIONE" Then
+            If (cbopag.Text = "CARTÃO DE CRÉDITO" Or cbopag.Text = "CARTÃO DE DÉBITO") And cbocartao.Text = "SELECIONE" Then
 
                 MessageBox.Show("Você deve selecionar o Cartão escolhido")
                 cbocartao.Focus()
@@ -84,7 +84,7 @@ Partial Public Class contas_receber
                                 valor = 30
                             Case = "Quinzenal"
                                 valor = 15
-                            Case = "Bimestral"
+                            Case = "Bimestral", "Bimenstral"
                                 valor = 60
                             Case = "Trimestral"
                                 valor = 90
@@ -155,7 +155,7 @@ Partial Public Class contas_receber
                                 valor = 30
                             Case = "Quinzenal"
                                 valor = 15
-                            Case = "Bimestral"
+                            Case = "Bimestral", "Bimenstral"
                                 valor = 60
                             Case = "Trimestral"
                                 valor = 90
@@ -218,7 +218,7 @@ Partial Public Class contas_receber
                         valor = 30
                     Case = "Quinzenal"
                         valor = 15
-                    Case = "Bimestral"
+                    Case = "Bimestral", "Bimenstral"
                         valor = 60
                     Case = "Trimestral"
                         valor = 90
@@ -344,6 +344,10 @@ Partial Public Class contas_receber
                 If IsNumeric(Trim(txtvezesparcelado.Text)) = False Then
                     MessageBox.Show("Você deve insere apenas números na QUANTIDADE DE PARCELAS")
                     txtvezesparcelado.Text = ""
+                    txtvezesparcelado.Focus()
+                    Exit Function
+                End If
+                If CDbl(Trim(txtvezesparcelado.Text)) = 0 Then
                     txtvezesparcelado.Focus()
                     Exit Function
                 End If
