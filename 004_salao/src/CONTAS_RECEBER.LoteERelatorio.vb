@@ -39,7 +39,7 @@ Partial Public Class contas_receber
             Dim myArray() = teste2.Split(",")
 
 
-            If r.Cells("dtlancamento").Style.BackColor = Color.FromArgb(myArray(0), myArray(1), myArray(2), myArray(3)) Then
+            If myArray.Length >= 4 AndAlso r.Cells("dtlancamento").Style.BackColor = Color.FromArgb(myArray(0), myArray(1), myArray(2), myArray(3)) Then
                 gridcontas.ClearSelection()
                 Exit Function
 
@@ -57,9 +57,11 @@ Partial Public Class contas_receber
             ' The cell text must parse as a Date. It is then written as eight digits, year then
             ' month then day.
             data = Format(dia, "yyyyMMdd")
-            Dim dia1 As Date = r.Cells("dtrecebimento").Value.ToString()
+            If Not IsDBNull(r.Cells("dtrecebimento").Value) Then
+                Dim dia1 As Date = r.Cells("dtrecebimento").Value.ToString()
 
-            data1 = Format(dia1, "yyyyMMdd")
+                data1 = Format(dia1, "yyyyMMdd")
+            End If
 
 
             ' A decimal comma becomes a dot, so "12,50" is stored as "12.50". Here corlote goes in
@@ -96,9 +98,11 @@ Partial Public Class contas_receber
             Dim dia As Date = r.Cells("dtlancamento").Value.ToString()
 
             data = Format(dia, "yyyyMMdd")
-            Dim dia1 As Date = r.Cells("dtrecebimento").Value.ToString()
+            If Not IsDBNull(r.Cells("dtrecebimento").Value) Then
+                Dim dia1 As Date = r.Cells("dtrecebimento").Value.ToString()
 
-            data1 = Format(dia1, "yyyyMMdd")
+                data1 = Format(dia1, "yyyyMMdd")
+            End If
 
 
             sqlstring = "insert  faturamento (datafatu,  dataprevi,  centrodecusto,  valor,    cliente,      faturec,      idagenda,     numlote,      idcontas,      corlote      ) values (     '" & data & "'" & ",'" & data1 & "'" & ",'" & sqltexto(r.Cells("centrodecusto").Value.ToString) & "'" & ",'" & sqltexto(Replace(r.Cells("valor").Value, ",", ".")) & "'" & ",'" & sqltexto(r.Cells("nomeconta").Value.ToString) & "'" & ",'" & "S" & "'" & ",'" & sqltexto(r.Cells("idagenda").Value) & "'" & ",'" & lote & "'" & ",'" & sqltexto(r.Cells("idcontas").Value.ToString) & "'" & ",'" & sqltexto(cor) & "'" & ")"
@@ -278,7 +282,7 @@ Partial Public Class contas_receber
             vetor(10) = lbvol5.Text
             vetor(11) = total.Text
 
-            If Not IsDBNull(var.Rows(vol)("pago")) = True Or Not -IsDBNull(var.Rows(vol)("pago")) = 0 Then
+            If Not IsDBNull(var.Rows(vol)("pago")) Then
                 vetor(12) = var.Rows(vol)("pago")
             Else
                 vetor(12) = False
