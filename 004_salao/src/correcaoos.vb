@@ -20,7 +20,7 @@ Public Class correcaoos
         grade.RowTemplate.Height = TextRenderer.MeasureText("0", grade.DefaultCellStyle.Font).Height + 4
         ' Picks agenda rows that have unfinished items but no ordemservico row. The group by keeps
         ' one row per idagenda.
-        tab = banco.Consulta("select  agenda.idagenda,agenda.os as OS,agenda.nome as Cliente from agenda inner join ordemservico  ON agenda.idagenda <> ordemservico.idagenda inner join itens_pedidos on agenda.idagenda = itens_pedidos.idagenda and agenda.idagenda not in (select idagenda from ordemservico) where itens_pedidos.finalizado='N' group by agenda.idagenda order by agenda.idagenda asc")
+        tab = banco.Consulta("select  agenda.idagenda,agenda.os as OS,agenda.nome as Cliente from agenda inner join itens_pedidos on agenda.idagenda = itens_pedidos.idagenda and agenda.idagenda not in (select idagenda from ordemservico) where itens_pedidos.finalizado='N' group by agenda.idagenda order by agenda.idagenda asc")
 
         ' Adds agenda rows whose idfuncionario has no match in profissional.
         tab2 = banco.Consulta("Select agenda.idagenda ,agenda.os as OS,agenda.nome as Cliente  from agenda where agenda.idfuncionario not in (select idfuncionario from profissional)")
@@ -31,7 +31,7 @@ Public Class correcaoos
         grade.DataSource = tab
         If tab.Rows.Count > 0 Then
             grade.Columns(0).Width = 60
-            grade.Columns(0).Width = 120
+            grade.Columns(1).Width = 120
         End If
 
     End Sub
@@ -107,7 +107,7 @@ Public Class correcaoos
             End If
             If tab.Rows.Count > 0 Then
                 grade.Columns(0).Width = 60
-                grade.Columns(0).Width = 120
+                grade.Columns(1).Width = 120
             End If
             Panel1.Visible = False
             textos.Text = ""
