@@ -729,6 +729,8 @@ Public Class evolucao
             lista1.Columns.Add("Profissional", 100)
             lista1.Columns.Add("Dur")
             lista1.Columns.Add("Id")
+            lista1.Columns(2).Width = 0
+            lista1.Columns(3).Width = 0
             For h = 0 To var.Rows.Count - 1
                 hora = var.Rows(h).Item(5)
                 arr(0) = hora.ToString()
@@ -765,6 +767,8 @@ Public Class evolucao
             lista2.Columns.Add("Profissional", 100)
             lista2.Columns.Add("Dur")
             lista2.Columns.Add("Id")
+            lista2.Columns(2).Width = 0
+            lista2.Columns(3).Width = 0
             For h = 0 To var.Rows.Count - 1
                 hora = var.Rows(h).Item(5)
                 arr(0) = hora.ToString()
@@ -799,6 +803,8 @@ Public Class evolucao
             lista3.Columns.Add("Profissional", 100)
             lista3.Columns.Add("Dur")
             lista3.Columns.Add("Id")
+            lista3.Columns(2).Width = 0
+            lista3.Columns(3).Width = 0
             For h = 0 To var.Rows.Count - 1
                 hora = var.Rows(h).Item(5)
                 arr(0) = hora.ToString()
@@ -833,6 +839,8 @@ Public Class evolucao
             lista4.Columns.Add("Profissional", 100)
             lista4.Columns.Add("Dur")
             lista4.Columns.Add("Id")
+            lista4.Columns(2).Width = 0
+            lista4.Columns(3).Width = 0
             For h = 0 To var.Rows.Count - 1
                 hora = var.Rows(h).Item(5)
                 arr(0) = hora.ToString()
@@ -867,6 +875,8 @@ Public Class evolucao
             lista5.Columns.Add("Profissional", 100)
             lista5.Columns.Add("Dur")
             lista5.Columns.Add("Id")
+            lista5.Columns(2).Width = 0
+            lista5.Columns(3).Width = 0
             For h = 0 To var.Rows.Count - 1
                 hora = var.Rows(h).Item(5)
                 arr(0) = hora.ToString()
@@ -901,6 +911,8 @@ Public Class evolucao
             lista6.Columns.Add("Profissional", 100)
             lista6.Columns.Add("Dur")
             lista6.Columns.Add("Id")
+            lista6.Columns(2).Width = 0
+            lista6.Columns(3).Width = 0
             For h = 0 To var.Rows.Count - 1
                 hora = var.Rows(h).Item(5)
                 arr(0) = hora.ToString()
@@ -935,6 +947,8 @@ Public Class evolucao
             lista7.Columns.Add("Profissional", 100)
             lista7.Columns.Add("Dur")
             lista7.Columns.Add("Id")
+            lista7.Columns(2).Width = 0
+            lista7.Columns(3).Width = 0
             For h = 0 To var.Rows.Count - 1
                 hora = var.Rows(h).Item(5)
                 arr(0) = hora.ToString()
