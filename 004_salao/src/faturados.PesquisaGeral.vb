@@ -115,7 +115,7 @@ Partial Public Class faturados
                                           "inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda " +
                                           "inner join clientes on clientes.id=agenda.idcliente " +
                                           "inner join ordemservico on ordemservico.idagenda=agenda.idagenda " +
-                                          "where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.cliente='" & MySqlHelper.EscapeString(cboperadoras.Text) & "' and faturamento.faturec='R' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='R' " +
+                                          "where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.cliente='" & MySqlHelper.EscapeString(cboperadoras.Text) & "' and faturamento.faturec='R' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='S' " +
                                           "group by agenda.os order by numlote")
 
             End If
@@ -201,9 +201,11 @@ Partial Public Class faturados
         Dim result As Single
         For x As Integer = 0 To gradeos.Rows.Count - 1 Step 1
 
-            Dim view As Decimal = gradeos.Item(6, x).Value
-            If IsDBNull(view) Then
+            Dim view As Decimal
+            If IsDBNull(gradeos.Item(6, x).Value) Then
                 view = 0.0
+            Else
+                view = gradeos.Item(6, x).Value
             End If
             Dim viewdesc As Decimal
             ' A null discount counts as zero, so rows without a lot adjustment still add up.
@@ -233,7 +235,7 @@ Partial Public Class faturados
         ' the grid shows the change.
         sqlstring = "update faturamento set recebido='S' where idfaturamento='" & MySqlHelper.EscapeString(Convert.ToString(idfatu)) & "'"
         banco.EXECUTAR_COMANDO(sqlstring)
-        ' Only values 1 to 5 rerun a search.
+        ' Values 1 to 6 rerun a search; 6 is Button5's own.
         If num = 1 Then
             Button1_Click(sender, e)
         ElseIf num = 2 Then
@@ -242,7 +244,7 @@ Partial Public Class faturados
             Button3_Click(sender, e)
         ElseIf num = 4 Then
             Button4_Click(sender, e)
-        ElseIf num = 5 Then
+        ElseIf num = 5 Or num = 6 Then
             Button5_Click(sender, e)
         End If
         ' The panel is hidden only after the refresh.
@@ -329,7 +331,7 @@ Partial Public Class faturados
             Button3_Click(sender, e)
         ElseIf num = 4 Then
             Button4_Click(sender, e)
-        ElseIf num = 5 Then
+        ElseIf num = 5 Or num = 6 Then
             Button5_Click(sender, e)
         End If
         Panel6.Visible = False
