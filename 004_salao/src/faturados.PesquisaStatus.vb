@@ -85,6 +85,7 @@ Partial Public Class faturados
                 varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Faturamento, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita , valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote,faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo,faturamento.obs,faturamento.idcontas,faturamento.corlote from faturamento inner join faturamentoos on faturamento.idfaturamento=faturamentoos.idfaturamento inner join agenda on agenda.idagenda=faturamentoos.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
                                        & " where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "'  and faturamento.centrodecusto='" & escaparsql(combocentro.Text) & "' and faturamento.cliente='" & escaparsql(cboperadoras.Text) & "' and faturamento.faturec='S' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='S' group by agenda.os")
             End If
+            var = varfatu
             recebidos(var)
         Else
 
