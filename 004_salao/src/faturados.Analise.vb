@@ -266,11 +266,13 @@ Partial Public Class faturados
 
             ' Renames every record that has the old lot, not just this row. For example, changing
             ' lot 12 to 15 moves every record in lot 12 to lot 15. The grid is then updated to
-            ' match on every row.
+            ' match on every row of the old lot.
             sqlstring = " update faturamento set numlote   = '" & MySqlHelper.EscapeString(lotenovo.ToString()) & "' " & " where numlote = '" & MySqlHelper.EscapeString(vlt.ToString()) & "'"
             banco.EXECUTAR_COMANDO(sqlstring)
             For i = 0 To gradeos.RowCount - 1
-                gradeos.Rows(i).Cells("Lote").Value = lotenovo
+                If Convert.ToString(gradeos.Rows(i).Cells("Lote").Value) = vlt.ToString() Then
+                    gradeos.Rows(i).Cells("Lote").Value = lotenovo
+                End If
             Next
         End If
 
@@ -301,7 +303,9 @@ Partial Public Class faturados
             banco.EXECUTAR_COMANDO(sqlstring)
             For i = 0 To gradeos.RowCount - 1
 
-                gradeos.Rows(i).Cells("NF").Value = notanova
+                If Convert.ToString(gradeos.Rows(i).Cells("Lote").Value) = lote.ToString() Then
+                    gradeos.Rows(i).Cells("NF").Value = notanova
+                End If
             Next
 
 
