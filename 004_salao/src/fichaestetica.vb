@@ -98,6 +98,7 @@ Public Class fichaestetica
     Private Sub gradesessao_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gradesessao.CellDoubleClick
         ' If gradealemao has no current row, the Catch repeats the same steps using the values
         ' cached from row 0 instead.
+        If gradesessao.CurrentRow Is Nothing Then Exit Sub
         Try
 
             marcacaoficha.lblstatus.Text = "Editar O.S da " & gradealemao.CurrentRow.Cells(2).Value & ""
