@@ -5,6 +5,8 @@ Public Class fluxo_de_caixa
     Dim banco As New Clsbanco
     Dim var As DataTable
     Dim rel As New fluxocaixa.DataTableDataTable
+    Private Shared ReadOnly fonteDestaque As New Font("Arial", 11, FontStyle.Bold)
+    Private relatorioAnterior As fluxo_caixa
 
 
     Private Sub fluxo_de_caixa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -175,7 +177,7 @@ Public Class fluxo_de_caixa
                         e.Value = Format(CDec(e.Value), "R$ 0.00")
                         e.FormattingApplied = True
                         gridfluxo.Rows(e.RowIndex).Cells(3).Style.ForeColor = Color.Red
-                        gridfluxo.Rows(e.RowIndex).Cells(3).Style.Font = New Font("Arial", 11, FontStyle.Bold)
+                        gridfluxo.Rows(e.RowIndex).Cells(3).Style.Font = fonteDestaque
 
                     End If
                 End If
@@ -194,7 +196,7 @@ Public Class fluxo_de_caixa
                         e.Value = Format(CDec(e.Value), "R$ 0.00")
                         e.FormattingApplied = True
                         gridfluxo.Rows(e.RowIndex).Cells(4).Style.ForeColor = Color.RoyalBlue
-                        gridfluxo.Rows(e.RowIndex).Cells(4).Style.Font = New Font("Arial", 11, FontStyle.Bold)
+                        gridfluxo.Rows(e.RowIndex).Cells(4).Style.Font = fonteDestaque
                     Else
 
                     End If
@@ -347,5 +349,10 @@ Public Class fluxo_de_caixa
         ' rel holds the rows of the last search, not dates picked since.
         frm.SetDataSource(Tabela)
         frmimp.CrystalReportViewer1.ReportSource = frm
+        If relatorioAnterior IsNot Nothing Then
+            relatorioAnterior.Dispose()
+        End If
+        relatorioAnterior = frm
+        reportDocument.Dispose()
     End Sub
 End Class
