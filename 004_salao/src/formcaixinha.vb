@@ -220,14 +220,18 @@ Public Class formcaixinha
 
             ' Both texts are parsed with the current culture, so the balance format and the typed
             ' amount must use the same decimal separator.
+            If CSng(txtcaix.Text) < 0 Then
+                MessageBox.Show("INSIRA UM VALOR PARA RESGATE.")
+                Return
+            End If
             If CSng(txtcaix.Text) > CSng(Label3.Text) Then
                 MessageBox.Show("O VALOR PARA RESGATE É MAIOR QUE O QUE O PROFISSIONAL POSSUI.INSIRA UM VALOR IGUAL OU MENOR QUE O TOTAL.")
                 Return
             End If
 
-            ' A withdrawal is stored as a row with acrescimo 0.00 and the typed text as desconto,
+            ' A withdrawal is stored as a row with acrescimo 0.00 and the typed amount as desconto,
             ' dated today.
-            Dim sql As String = "insert into caixinha (acrescimo,desconto,nomeprofissional,data) values ('0.00','" & txtcaix.Text.Replace("\", "\\").Replace("'", "''") & "','" & cbopro2.Text.Replace("\", "\\").Replace("'", "''") & "','" & Format(Date.Now.Date, "yyyy-MM-dd") & "' )"
+            Dim sql As String = "insert into caixinha (acrescimo,desconto,nomeprofissional,data) values ('0.00','" & CDec(txtcaix.Text).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & "','" & cbopro2.Text.Replace("\", "\\").Replace("'", "''") & "','" & Format(Date.Now.Date, "yyyy-MM-dd") & "' )"
             banco.EXECUTAR_COMANDO(sql)
             MessageBox.Show("Resgate Realizado com Sucesso", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.None)
             ' Reloads the combos so the list reflects the new row, then returns to the first tab.
@@ -236,7 +240,7 @@ Public Class formcaixinha
             txtcaix.Text = ""
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
