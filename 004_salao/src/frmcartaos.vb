@@ -89,7 +89,7 @@ Public Class frmcartaos
         For i As Integer = 0 To var2.Rows.Count - 1
             ' Sums the grid cells rather than var2, so the grid must already be bound to the same
             ' rows.
-            soma += grdbalanco.Item(6, i).Value
+            If Not IsDBNull(grdbalanco.Item(6, i).Value) Then soma += grdbalanco.Item(6, i).Value
         Next
         ' With a pt-BR culture, 1234.5 shows as "R$ 1.234,50".
         total.Text = Format(soma, "R$ ##,##0.00")
