@@ -100,6 +100,18 @@ Public Class frmfidelis
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
+        ' A point value is needed: the comanda divides by it. An empty band counts as 0, as its
+        ' TextChanged handler makes a cleared one.
+        If txtpontos.Text = "" Then
+            MessageBox.Show("Você deve informar o valor dos pontos")
+            txtpontos.Focus()
+            Exit Sub
+        End If
+        For Each campo As TextBox In {valor1, valor2, valor3, valor4, valor5, valor6}
+            If campo.Text = "" Then
+                campo.Text = 0
+            End If
+        Next
         ' Checks run band by band and stop at the first failure. Resetting a field to 0 also
         ' refreshes the next band's start label through its TextChanged handler.
         If CInt(valor2.Text) <= CInt(valor1.Text) Then
@@ -123,8 +135,8 @@ Public Class frmfidelis
             valor6.Text = 0
             valor6.Focus()
         Else
-            ' The hidden idparametro holds the key of the row loaded at startup. Empty means no
-            ' settings row exists yet, so one is added; otherwise that row is updated.
+            ' The hidden idparametro holds the key of the row loaded at startup or added here. Empty
+            ' means no settings row exists yet, so one is added; otherwise that row is updated.
             If idparametro.Text = "" Then
                 fidelis.M_valorpontos = CInt(txtpontos.Text)
                 fidelis.M_valor1 = CInt(valor1.Text)
@@ -134,6 +146,11 @@ Public Class frmfidelis
                 fidelis.M_valor5 = CInt(valor5.Text)
                 fidelis.M_valor6 = CInt(valor6.Text)
                 fidelis.Incluirparam()
+                sql = "select * from paramfidelis"
+                var = clsban.Consulta(sql)
+                If var.Rows.Count > 0 Then
+                    idparametro.Text = var.Rows(0).Item("idparametro")
+                End If
             Else
                 fidelis.M_idparametro = CInt(idparametro.Text)
                 fidelis.M_valorpontos = CInt(txtpontos.Text)
