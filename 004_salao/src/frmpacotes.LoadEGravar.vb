@@ -324,7 +324,7 @@ Partial Public Class frmpacotes
                             Exit Sub
                         End If
                         ' Any value other than the text "True" is shown as Pendente. This also
-                        ' sets sessao for the Check cell of the same row.
+                        ' sets sessao.
                         If e.Value = "True" Then
                             sessao = True
                             e.Value = "Sessão Realizada"
@@ -387,12 +387,12 @@ Partial Public Class frmpacotes
 
 
 
-        ' The Check cell shows the sessao value left by the last sessao_realizada cell formatted.
-        ' It only matches its own row when that row's sessao_realizada cell is formatted first.
+        ' The Check cell shows the sessao_realizada value of its own row.
         If gradesessoes.Columns(e.ColumnIndex).Name = "Check" Then
 
             Try
 
+                sessao = Convert.ToString(gradesessoes.Rows(e.RowIndex).Cells("sessao_realizada").Value) = "True"
 
                 If sessao Then
 
