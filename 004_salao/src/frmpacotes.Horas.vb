@@ -86,6 +86,8 @@ Partial Public Class frmpacotes
         Dim botao As Boolean = hrtotal.Contains("2/1/0001")
         If botao = True Then
             MessageBox.Show("Esse horário ultrapassa a agenda do dia de hoje. Agende um horário para o dia de amanha.")
+            hrcerta = 0
+            Return 0
         Else
             hrtotal = SOMAHORAS2(hrtotal, "00:01:00")
             hrcompara = CDate(hrtotal)
@@ -373,8 +375,10 @@ Partial Public Class frmpacotes
             diaescrito = "domingo"
         End If
 
-        e.Graphics.DrawString(hoje, New Font("arial", 10, FontStyle.Bold), Brushes.Black, 0, 30)
-        e.Graphics.DrawString(diaescrito, New Font("arial", 10, FontStyle.Bold), Brushes.Black, 80, 30)
+        Using fonte As New Font("arial", 10, FontStyle.Bold)
+            e.Graphics.DrawString(hoje, fonte, Brushes.Black, 0, 30)
+            e.Graphics.DrawString(diaescrito, fonte, Brushes.Black, 80, 30)
+        End Using
     End Sub
     Private Function verificanumero()
         If numero <> 0 Or vzssemana.Value <> 0 Then
@@ -456,7 +460,8 @@ Partial Public Class frmpacotes
                 var = banco.Consulta("select count(sessao_realizada) from sessoes where  id_agenda='" & Convert.ToString(gradepacote.CurrentRow.Cells(3).Value).Replace("'", "''") & "' and id_agenda_sessao is NULL and ordenada = 'False'")
                 dispagendamento.Text = var.Rows(0)(0).ToString
                 txtpendente2.Text = var.Rows(0)(0).ToString
-            Catch
+            Catch ex As Exception
+                MessageBox.Show("Não foi possível carregar os dados das sessões deste pacote: " & ex.Message)
             End Try
 
         End If
