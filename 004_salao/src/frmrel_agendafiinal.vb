@@ -84,6 +84,7 @@ Public Class frmrel_agendafiinal
             ElseIf Cliente.Checked = True Then
                 consultafidelidade.tiporel = 4
                 consultafidelidade.relatoriofidelidade_Click(sender, e)
+                Me.Close()
 
             ElseIf geral.Checked = True Then
                 Me.Close()
