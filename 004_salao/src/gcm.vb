@@ -33,14 +33,14 @@ Public Class gcm
             request = WebRequest.Create("http://" + banco.userftp + "/" + banco.pasta + "/php/sendgcm.php")
             request.Method = "POST"
 
-            Dim strRequest As String = "titulo=" + RemoveAcentos(titulonotsim.Text) +
-                "&mensagem=" + RemoveAcentos(msgnotsimples.Text) +
+            Dim strRequest As String = "titulo=" + Uri.EscapeDataString(RemoveAcentos(titulonotsim.Text)) +
+                "&mensagem=" + Uri.EscapeDataString(RemoveAcentos(msgnotsimples.Text)) +
                 "&id=" + numid.Text +
                 "&count=" + numcontagem.Text +
                 "&tipo=" + "SimpleNotification" +
-                 "&profissional=" + comboboxpro.Text +
+                 "&profissional=" + Uri.EscapeDataString(comboboxpro.Text) +
                 "&color=" + cor +
-                "&icone=" + icone
+                "&icone=" + Uri.EscapeDataString(icone & "")
 
             Dim byteRequest As Byte() = System.Text.Encoding.UTF8.GetBytes(strRequest)
             request.ContentType = "application/x-www-form-urlencoded"
@@ -48,24 +48,29 @@ Public Class gcm
             ' since accented text takes more bytes.
             request.ContentLength = byteRequest.Length
             objstream = request.GetRequestStream()
-            objstream.Write(byteRequest, 0, byteRequest.Length)
-            objstream.Close()
+            Using objstream
+                objstream.Write(byteRequest, 0, byteRequest.Length)
+                objstream.Close()
+            End Using
 
-            Dim response As WebResponse = request.GetResponse()
-            res = CType(response, HttpWebResponse).StatusDescription
-            objstream = response.GetResponseStream()
+            Using response As WebResponse = request.GetResponse()
+                res = CType(response, HttpWebResponse).StatusDescription
+                objstream = response.GetResponseStream()
 
-            Dim sreader As New StreamReader(objstream)
-            Dim serverres As String = sreader.ReadToEnd()
-            sreader.Close()
-            objstream.Close()
-            response.Close()
+                Using sreader As New StreamReader(objstream)
+                    Dim serverres As String = sreader.ReadToEnd()
+                    sreader.Close()
+                    objstream.Close()
+                End Using
+                response.Close()
+            End Using
 
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show("Erro ao enviar a mensagem: " & ex.Message)
+            Exit Sub
         End Try
-        ' Only a status description of "OK" counts as sent. Any exception leaves res empty, so no
-        ' message appears, and the form is reset either way.
+        ' Only a status description of "OK" counts as sent. Any exception shows its message and
+        ' leaves the form as typed; otherwise the form is reset.
         If (res = "OK") Then
             MessageBox.Show("MENSAGEM ENVIADA COM SUCESSO")
         End If
