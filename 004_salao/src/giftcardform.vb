@@ -109,7 +109,7 @@ Public Class giftcardform
                     Try
                         ' Null values are left unformatted.
                         If IsDBNull(e.Value) Then Return
-                        e.Value = Format(Int(e.Value), "R$ 0.00")
+                        e.Value = Format(CDec(e.Value), "R$ 0.00")
                         e.FormattingApplied = True
                     Catch ex As FormatException
                         MsgBox("Valor invalido.", e.Value.ToString)
