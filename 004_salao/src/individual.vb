@@ -76,7 +76,11 @@ Public Class individual
             totmovimento.Text = mostravalortotal(dtinicio2, dtfim2)
 
         Catch ex As Exception
-            MessageBox.Show("Nenhum resultado encontrado na faixa de pesquisa")
+            gradeindividual.DataSource = Nothing
+            totcorte.Text = ""
+            totdesconto.Text = ""
+            totmovimento.Text = ""
+            MessageBox.Show("Falha na pesquisa: " & ex.Message)
         End Try
 
 
@@ -91,34 +95,48 @@ Public Class individual
         objcomando.Parameters.AddWithValue("@nome", If(selecionado, ""))
         objconx.Open()
 
-        objdr = objcomando.ExecuteReader()
+        Try
+            objdr = objcomando.ExecuteReader()
 
-        ' Read has to run to move onto the single result row before Item(0) is read. The empty
-        ' block is only that step.
-        If objdr.Read() Then
+            ' Read has to run to move onto the single result row before Item(0) is read. The empty
+            ' block is only that step.
+            If objdr.Read() Then
 
-        End If
+            End If
 
-        Return objdr.Item(0)
+            Return objdr.Item(0)
+        Finally
+            If objdr IsNot Nothing Then
+                objdr.Close()
+            End If
+            objconx.Close()
+        End Try
     End Function
 
     Private Function mostradescontos(ByRef parametro, ByRef parametro2)
 
         ' When no rows match, SUM returns NULL, while COUNT still returns 0. The NULL result
-        ' cannot be put into the Text box, so it ends in the catch message above.
+        ' is returned as 0.
         sqlstring = " select sum(desconto) from caixa,agenda,profissional where datacaixa BETWEEN " & parametro & " and " & parametro2 & " and caixa.idagendamento = agenda.idagenda and agenda.idfuncionario = profissional.idfuncionario and profissional.nome = @nome"
         Dim objconx As New MySqlConnection(conexao)
         Dim objcomando As New MySqlCommand(sqlstring, objconx)
         objcomando.Parameters.AddWithValue("@nome", If(selecionado, ""))
         objconx.Open()
 
-        objdr = objcomando.ExecuteReader()
+        Try
+            objdr = objcomando.ExecuteReader()
 
-        If objdr.Read() Then
+            If objdr.Read() Then
 
-        End If
+            End If
 
-        Return objdr.Item(0)
+            Return If(IsDBNull(objdr.Item(0)), 0, objdr.Item(0))
+        Finally
+            If objdr IsNot Nothing Then
+                objdr.Close()
+            End If
+            objconx.Close()
+        End Try
     End Function
 
     Private Function mostravalortotal(ByRef parametro, ByRef parametro2)
@@ -129,13 +147,20 @@ Public Class individual
         objcomando.Parameters.AddWithValue("@nome", If(selecionado, ""))
         objconx.Open()
 
-        objdr = objcomando.ExecuteReader()
+        Try
+            objdr = objcomando.ExecuteReader()
 
-        If objdr.Read() Then
+            If objdr.Read() Then
 
-        End If
+            End If
 
-        Return objdr.Item(0)
+            Return If(IsDBNull(objdr.Item(0)), 0, objdr.Item(0))
+        Finally
+            If objdr IsNot Nothing Then
+                objdr.Close()
+            End If
+            objconx.Close()
+        End Try
     End Function
 
     Private Sub btnimp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnimp.Click
