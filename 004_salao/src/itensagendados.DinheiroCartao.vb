@@ -51,7 +51,7 @@ Partial Public Class itensagendados
             ' nome4/valor4 fields are toggled. Otherwise the card-only layout is rebuilt with the
             ' whole total in valor1.
             If ckbox4.Visible = True And ckbox4.Checked = True Then
-                nome3.Visible = True
+                nome3.Visible = False
                 valor3.Visible = False
                 nome4.Visible = True
                 valor4.Visible = True
@@ -122,7 +122,7 @@ Partial Public Class itensagendados
             ckbox5.Checked = False
             ckbox5.Visible = False
             lbltroco.Visible = False
-            txttroco.Visible = True
+            txttroco.Visible = False
             txtreceber.Text = ""
             txtreceber.Top = 460
             txtreceber.Left = 644
