@@ -4,6 +4,7 @@ Partial Public Class itensagendados
 
     Private Sub valor1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles valor1.TextChanged
 
+        Try
         If ckbox1.Checked = True And ckbox2.Checked = True And ckbox3.Checked = False Then
             If valor1.Text = "" Then
                 valor1.Text = 0
@@ -53,6 +54,8 @@ Partial Public Class itensagendados
             End If
 
         End If
+        Catch ex As InvalidCastException
+        End Try
     End Sub
 
     Private Sub valor1_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles valor1.Validated
@@ -196,6 +199,7 @@ Partial Public Class itensagendados
 
                             End If
 
+                            coluna = "no"
                             If produto.Rows.Count <> 0 Then
 
                                 If produto.Rows(0).Item(10) = True Then
@@ -312,7 +316,8 @@ Partial Public Class itensagendados
                 MessageBox.Show("Esta funcionalidade precisa ter liberação para Cancelamento de Vendas", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
-        Catch
+        Catch ex As Exception
+            MessageBox.Show("Erro ao excluir o Agendamento", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -336,8 +341,8 @@ Partial Public Class itensagendados
                         End If
 
                         e.FormattingApplied = True
-                    Catch ex As FormatException
-                        MsgBox("Valor invalido.", e.Value.ToString)
+                    Catch ex As InvalidCastException
+                        MsgBox("Valor invalido. " & e.Value.ToString)
                     End Try
                 End If
             End If
