@@ -11,7 +11,7 @@ Partial Public Class itensagendados
 
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
         If TextBox1.Text.Trim() <> "" Then
-            Dim dtgiftcartao As DataTable = banco.Consulta("Select valor,idagenda from giftcard where senhagerada = '" & EscapaTexto(TextBox1.Text) & "' or numerocartao='" & EscapaTexto(TextBox1.Text) & "'")
+            Dim dtgiftcartao As DataTable = banco.Consulta("Select valor,idagenda from giftcard where (senhagerada = '" & EscapaTexto(TextBox1.Text) & "' or numerocartao='" & EscapaTexto(TextBox1.Text) & "') and status <> 'False'")
             If dtgiftcartao.Rows.Count <> 0 Then
                 valorfinal = CDec(dtgiftcartao.Rows(0).Item(0))
                 idagendacartao = CInt(dtgiftcartao.Rows(0).Item(1))
@@ -172,6 +172,16 @@ Partial Public Class itensagendados
 
             registro = dsjudante.Rows(0).Item(0)
 
+            If ((registro = 1)) Then
+
+            Else
+
+                MessageBox.Show("O usuário não tem permissão para Finalizar Agendamentos", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+                Return
+
+            End If
+
             dsjudante = banco.Consulta("Select novo from clientes usuario where id = '" & EscapaTexto(txtagendamento.Text) & "'")
 
             If (dsjudante.Rows(0).Item(0).ToString = "S") Then
@@ -196,15 +206,6 @@ Partial Public Class itensagendados
                 End If
             End If
 
-            If ((registro = 1)) Then
-
-            Else
-
-                MessageBox.Show("O usuário não tem permissão para Finalizar Agendamentos", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-                Return
-
-            End If
             Dim cont As Single
             Dim array() = {txtreceber.Text, txtgranafalta.Text, Nothing}
 
