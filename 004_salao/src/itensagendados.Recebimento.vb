@@ -146,17 +146,6 @@ Partial Public Class itensagendados
         ' that user row to exist.
         fidelidade = existe_pacote.Rows(0).Item(0)
 
-        'cliente deixa de ser novo
-        existe_pacote = banco.Consulta("Select novo from clientes usuario where id = '" & MySqlHelper.EscapeString(txtagendamento.Text) & "'")
-
-        ' This runs before the permission and amount checks below, so the client is marked as no
-        ' longer new even when those checks stop the sale. Rows(0) needs a client row for the id
-        ' in txtagendamento.
-        If existe_pacote.Rows(0).Item(0).ToString() = "S" Then
-            sqlstring = "update clientes set novo ='N'  where id = '" & MySqlHelper.EscapeString(txtagendamento.Text) & "'"
-            executarcomando(sqlstring)
-        End If
-
         '---------------------------------------------
         'sessao controla cada operação
 
@@ -201,6 +190,17 @@ Partial Public Class itensagendados
             txtreceber.Focus()
             Exit Sub
 
+        End If
+
+        'cliente deixa de ser novo
+        existe_pacote = banco.Consulta("Select novo from clientes usuario where id = '" & MySqlHelper.EscapeString(txtagendamento.Text) & "'")
+
+        ' This runs after the permission and amount checks above, so the client stays new when
+        ' those checks stop the sale. Rows(0) needs a client row for the id
+        ' in txtagendamento.
+        If existe_pacote.Rows(0).Item(0).ToString() = "S" Then
+            sqlstring = "update clientes set novo ='N'  where id = '" & MySqlHelper.EscapeString(txtagendamento.Text) & "'"
+            executarcomando(sqlstring)
         End If
 
         'aqui vai finalizar a venda   txtagendamento
@@ -460,13 +460,13 @@ Partial Public Class itensagendados
     ''' </summary>
     Private Sub txtqtd_TextChanged(sender As Object, e As EventArgs) Handles txtqtd.TextChanged
         If libera = True Then
-            If txtqtd.Text = "" Or lblpreco.Text = "" Then
+            If Not IsNumeric(txtqtd.Text) Or lblpreco.Text = "" Then
                 lblsub2.Text = ""
             Else
                 lblsub2.Text = txtqtd.Text * lblpreco.Text
             End If
         ElseIf txtdesc.Text <> "" Then
-            If txtqtd.Text = "" Or lblpreco.Text = "" Then
+            If Not IsNumeric(txtqtd.Text) Or lblpreco.Text = "" Then
                 lblsub2.Text = ""
             ElseIf CInt(txtqtd.Text) > CInt(lblest.Text) Then
                 If eservico = True Then
