@@ -122,6 +122,9 @@ Partial Public Class itensagendados
                         datatable.Rows.Add(agendamento, da, nomefunc.Text, he, txtdesc.Text, txtdescricao.Text, TS, lblpreco.Text, txtqtd.Text, lblsub2.Text, lblpreco.Text, "False", "False", identradaproduto.Text, "0", "N", txtfuncionario.Text, "", "")
                         dgdgrade2.DataSource = datatable
                     Else
+                        Dim agor2 As DateTime = DateTime.Now
+                        da = agor2.Date
+                        he = agor2.Hour & ":" & agor2.Minute
                         datatable.Rows.Add(txtagendamento.Text, da, nomefunc.Text, he, txtdesc.Text, txtdescricao.Text, TS, lblpreco.Text, txtqtd.Text, lblsub2.Text, lblpreco.Text, "False", "False", identradaproduto.Text, "0", "N", txtfuncionario.Text, "", "")
                         dgdgrade2.DataSource = datatable
                     End If
