@@ -132,8 +132,8 @@ Partial Public Class itensagendados
             Else
                 rw(12) = ""
             End If
-            If Not IsDBNull(tabdata.Rows(1)(4)) Then
-                rw(13) = tabdata.Rows(1)(4)
+            If Not IsDBNull(tabdata.Rows(i)(4)) Then
+                rw(13) = tabdata.Rows(i)(4)
             Else
                 rw(13) = ""
             End If
@@ -221,7 +221,7 @@ Partial Public Class itensagendados
             End If
             rw(30) = Me.tipolaudo
             rw(31) = Me.tipolaudo2
-            If Not IsDBNull(tabdata.Rows(i)(39)) Then
+            If tabdata.Columns.Count > 39 AndAlso Not IsDBNull(tabdata.Rows(i)(39)) Then
                 rw(32) = tabdata.Rows(i)(39)
             Else
                 rw(32) = ""
@@ -229,13 +229,13 @@ Partial Public Class itensagendados
             ' The receipt buttons set tipolaudo to "RECIBO", so they take the Else branch. With
             ' "ORÇAMENTO", column 40 replaces rw(32) and rw(33) is not assigned.
             If Me.tipolaudo = "ORÇAMENTO" Then
-                If Not IsDBNull(tabdata.Rows(i)(40)) Then
+                If tabdata.Columns.Count > 40 AndAlso Not IsDBNull(tabdata.Rows(i)(40)) Then
                     rw(32) = tabdata.Rows(i)(40)
                 Else
                     rw(32) = ""
                 End If
             Else
-                If Not IsDBNull(tabdata.Rows(i)(40)) Then
+                If tabdata.Columns.Count > 40 AndAlso Not IsDBNull(tabdata.Rows(i)(40)) Then
                     rw(33) = tabdata.Rows(i)(40)
                 Else
                     rw(33) = ""
