@@ -125,16 +125,15 @@ Partial Public Class itensagendados
                             ' ordinal 30 and its note at 33.
                             Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(30), TABFOTO.Rows(CONTA)(33)}
 
-                            gridbonecos.Rows.Add(row1)
+                            Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                             IMAGEM4 = TABFOTO.Rows(0)(30)
 
                             CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM4
-                            ' The image is written to a fixed row index (0 for the first slot
-                            ' through 9 for the tenth), not to the row just added.
-                            gridbonecos.Rows(1).Height = 100
+                            ' From this slot on, the image is written to the row just added.
+                            gridbonecos.Rows(linha).Height = 100
                             gridbonecos.Columns(3).Width = 238
-                            gridbonecos.Rows(1).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
 
                         Catch
 
@@ -156,14 +155,14 @@ Partial Public Class itensagendados
                             ' note three columns later.
                             Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(35), TABFOTO.Rows(CONTA)(38)}
 
-                            gridbonecos.Rows.Add(row1)
+                            Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                             IMAGEM6 = TABFOTO.Rows(0)(35)
 
                             CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM6
-                            gridbonecos.Rows(2).Height = 100
+                            gridbonecos.Rows(linha).Height = 100
                             gridbonecos.Columns(3).Width = 238
-                            gridbonecos.Rows(2).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
 
                         Catch
 
@@ -183,14 +182,14 @@ Partial Public Class itensagendados
 
                             Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(36), TABFOTO.Rows(CONTA)(39)}
 
-                            gridbonecos.Rows.Add(row1)
+                            Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                             IMAGEM61 = TABFOTO.Rows(0)(36)
 
                             CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM61
-                            gridbonecos.Rows(3).Height = 100
+                            gridbonecos.Rows(linha).Height = 100
                             gridbonecos.Columns(3).Width = 238
-                            gridbonecos.Rows(3).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
 
                         Catch
 
@@ -210,14 +209,14 @@ Partial Public Class itensagendados
 
                             Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(37), TABFOTO.Rows(CONTA)(40)}
 
-                            gridbonecos.Rows.Add(row1)
+                            Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                             IMAGEM62 = TABFOTO.Rows(0)(37)
 
                             CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM62
-                            gridbonecos.Rows(4).Height = 100
+                            gridbonecos.Rows(linha).Height = 100
                             gridbonecos.Columns(3).Width = 238
-                            gridbonecos.Rows(4).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
 
                         Catch
 
@@ -239,14 +238,14 @@ Partial Public Class itensagendados
                             ' 59/60, 61/62, 63/64), with the file name first.
                             Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(55), TABFOTO.Rows(CONTA)(56)}
 
-                            gridbonecos.Rows.Add(row1)
+                            Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                             IMAGEM63 = TABFOTO.Rows(0)(55)
 
                             CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM63
-                            gridbonecos.Rows(5).Height = 100
+                            gridbonecos.Rows(linha).Height = 100
                             gridbonecos.Columns(3).Width = 238
-                            gridbonecos.Rows(5).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
 
                         Catch
 
@@ -262,19 +261,19 @@ Partial Public Class itensagendados
 
                         IMAGEM54 = TABFOTO.Rows(CONTA)(57)
 
+                        Try
                         Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(57), TABFOTO.Rows(CONTA)(58)}
 
-                        ' Only the download is inside Try in this slot. A failure while building
-                        ' or adding the row is not caught here and ends the handler.
-                        gridbonecos.Rows.Add(row1)
+                        ' As in the other slots, a failure while building or adding the row
+                        ' skips only this slot.
+                        Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                         IMAGEM64 = TABFOTO.Rows(0)(57)
 
                         CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM64
-                        gridbonecos.Rows(6).Height = 100
+                        gridbonecos.Rows(linha).Height = 100
                         gridbonecos.Columns(3).Width = 238
-                        Try
-                            gridbonecos.Rows(6).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
                         Catch
 
                         End Try
@@ -292,14 +291,14 @@ Partial Public Class itensagendados
 
                             Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(59), TABFOTO.Rows(CONTA)(60)}
 
-                            gridbonecos.Rows.Add(row1)
+                            Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                             IMAGEM65 = TABFOTO.Rows(0)(59)
 
                             CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM65
-                            gridbonecos.Rows(7).Height = 100
+                            gridbonecos.Rows(linha).Height = 100
                             gridbonecos.Columns(3).Width = 238
-                            gridbonecos.Rows(7).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
 
                         Catch
 
@@ -319,14 +318,14 @@ Partial Public Class itensagendados
 
                             Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(61), TABFOTO.Rows(CONTA)(62)}
 
-                            gridbonecos.Rows.Add(row1)
+                            Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                             IMAGEM76 = TABFOTO.Rows(0)(61)
 
                             CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM76
-                            gridbonecos.Rows(8).Height = 100
+                            gridbonecos.Rows(linha).Height = 100
                             gridbonecos.Columns(3).Width = 238
-                            gridbonecos.Rows(8).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
 
                         Catch
 
@@ -346,14 +345,14 @@ Partial Public Class itensagendados
 
                             Dim row1 As String() = New String() {TABFOTO.Rows(CONTA)(0), TABFOTO.Rows(CONTA)(63), TABFOTO.Rows(CONTA)(64)}
 
-                            gridbonecos.Rows.Add(row1)
+                            Dim linha As Integer = gridbonecos.Rows.Add(row1)
 
                             IMAGEM77 = TABFOTO.Rows(0)(63)
 
                             CAMINHO = "http://" & banco.servidor & "/sistema/fotos/" & IMAGEM77
-                            gridbonecos.Rows(9).Height = 100
+                            gridbonecos.Rows(linha).Height = 100
                             gridbonecos.Columns(3).Width = 238
-                            gridbonecos.Rows(9).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
+                            gridbonecos.Rows(linha).Cells(3).Value = New System.Drawing.Bitmap(New IO.MemoryStream(client.DownloadData(CAMINHO)))
 
                         Catch
 
