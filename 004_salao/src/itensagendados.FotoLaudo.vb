@@ -97,7 +97,7 @@ Partial Public Class itensagendados
             tamanho = msg.Trim.Length
             pos = msg.LastIndexOf(",")
             mensagem = Mid(msg, 1, pos)
-            Dim sendgcm As String = PHP("http://" & banco.servidor & "/sistema/php/sendgcm.php", "POST", "titulo=Fotos&mensagem=" & mensagem & "&os=" & txtos.Text & "-" & barrija & "&dominio=" & banco.servidor & "&id=" & id & "&obs1=" & obs1 & " ")
+            Dim sendgcm As String = PHP("http://" & banco.servidor & "/sistema/php/sendgcm.php", "POST", "titulo=Fotos&mensagem=" & WebUtility.UrlEncode(mensagem) & "&os=" & WebUtility.UrlEncode(txtos.Text & "-" & barrija) & "&dominio=" & WebUtility.UrlEncode(banco.servidor) & "&id=" & id & "&obs1=" & WebUtility.UrlEncode(obs1) & " ")
 
 
         Catch
@@ -111,7 +111,7 @@ Partial Public Class itensagendados
         Try
             Dim request As WebRequest
             Dim response As WebResponse
-            Dim reader As StreamReader
+            Dim reader As StreamReader = Nothing
             Dim datastream As Stream
             Dim readStream As String
             request = WebRequest.Create("http://" & banco.userftp & "/" & banco.pasta & "/fotolaudosistema/gerafotolaudo.php")
@@ -123,13 +123,16 @@ Partial Public Class itensagendados
             datastream.Write(byteArray, 0, byteArray.Length)
             datastream.Close()
             response = request.GetResponse
-            res = CType(response, HttpWebResponse).StatusDescription
-            datastream = response.GetResponseStream
-            reader = New StreamReader(datastream)
-            readStream = reader.ReadToEnd()
-            reader.Close()
-            datastream.Close()
-            response.Close()
+            Try
+                res = CType(response, HttpWebResponse).StatusDescription
+                datastream = response.GetResponseStream
+                reader = New StreamReader(datastream)
+                readStream = reader.ReadToEnd()
+            Finally
+                If reader IsNot Nothing Then reader.Close()
+                If datastream IsNot Nothing Then datastream.Close()
+                response.Close()
+            End Try
             Panel6.Visible = False
 
             Dim Creport As New CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -147,7 +150,7 @@ Partial Public Class itensagendados
             frmimp.CrystalReportViewer1.ReportSource = domain
 
         Catch ex As Exception
-
+            MessageBox.Show("ERRO AO GERAR O LAUDO COM FOTOS: " & ex.Message)
         End Try
         If res = "OK" Then
 
