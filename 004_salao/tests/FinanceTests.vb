@@ -418,4 +418,54 @@ Public Class FinanceTests
         Find(Of Button)(f, "Button2").PerformClick()
         Assert.Equal(4, Relatorio())
     End Sub
+
+    <Fact>
+    Public Sub Settings_AnFtpPasswordAfterTheDatabasePassword_LeavesTheConnectionWorking()
+        Inicia()
+        Dim ini = "C:\OS Admin\config.ini"
+        Dim original = File.ReadAllText(ini)
+        Try
+            File.WriteAllText(ini, original & "senhaftp=ftpfin" & vbLf)
+            Dim banco As New salao.Clsbanco
+            Assert.Equal("ftpfin", banco.senhaftp)
+            Assert.Equal(1, banco.Consulta("select 1").Rows.Count)
+        Finally
+            File.WriteAllText(ini, original)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TipWithdrawal_WithCents_IsStoredWithItsCents()
+        Inicia()
+        TestDb.Query("insert into profissional (nome, ferias) values ('PROF CAIXINHA FIN', 'N')")
+        TestDb.Query("insert into caixinha (acrescimo, desconto, nomeprofissional, data) values (20, 0, 'PROF CAIXINHA FIN', curdate())")
+        Dim c = Padrao(Of salao.formcaixinha)()
+        c.Show()
+        Find(Of ComboBox)(c, "cbopro2").Text = "PROF CAIXINHA FIN"
+        Find(Of TextBox)(c, "txtcaix").Text = "5,50"
+        Find(Of Button)(c, "Button3").PerformClick()
+        Assert.Equal(5.5D, CDec(TestDb.Query("select sum(desconto) from caixinha where nomeprofissional = 'PROF CAIXINHA FIN'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Bill_DueInFourDays_IsCountedAsLater_NotAsDueSoon()
+        Inicia()
+        Dim f = Padrao(Of salao.Contas)()
+        f.Show()
+        Mostra(Find(Of DateTimePicker)(f, "data"))
+        Find(Of DateTimePicker)(f, "data").Value = Date.Today.AddDays(4)
+        Find(Of TextBox)(f, "txtconta").Text = "AGUA FIN"
+        Find(Of TextBox)(f, "txtvalor").Text = "30,00"
+        Find(Of ComboBox)(f, "cbopag").Text = "DINHEIRO"
+        Find(Of ComboBox)(f, "cbcentrodecusto").Text = "CUSTO FIN"
+        Find(Of ComboBox)(f, "cbfornecedor").Text = "FORNECEDOR FIN"
+        Dispara(f, "Button3_Click")
+        Find(Of DateTimePicker)(f, "dataini").Value = Date.Today.AddDays(4)
+        Find(Of DateTimePicker)(f, "Datafim").Value = Date.Today.AddDays(4)
+        Dispara(f, "Button1_Click")
+        Dim acima = Find(Of Label)(f, "lbacima").Text, menor3 = Find(Of Label)(f, "lbmenor3").Text
+        TestDb.Query("delete from contaspag where nomeconta = 'AGUA FIN'")
+        Assert.Equal("1", acima)
+        Assert.Equal("0", menor3)
+    End Sub
 End Class
