@@ -496,6 +496,32 @@ Public Class CheckoutTests
         Assert.True(f.IsDisposed)
     End Sub
     <Fact>
+    Public Sub ClosedComanda_OpenedFromCancelamentoDeOS_PrintsItsReceipt()
+        Dim id = Agendamento("Cliente Reimpressao", "OS-C15")
+        ' The salon's own record, which heads the receipt.
+        TestDb.Query("insert into maps (nomeempresa) select 'Salao Caixa' from dual where not exists (select 1 from maps)")
+        ' Comandas whose cash rows an earlier test deleted free their payment relation, which the
+        ' next comanda closed would take again.
+        TestDb.Query("update agenda set relacao_caixa = null where relacao_caixa not in (select relacao_agenda from caixa where relacao_agenda is not null)")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(80, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+
+        Menu("CANCELAMENTODEOSToolStripMenuItem")
+        Dim c = Padrao(Of salao.cancelaos)()
+        Find(Of TextBox)(c, "numos").Text = "OS-C15"
+        Find(Of Button)(c, "Button1").PerformClick()
+        EscolheLinha(Find(Of DataGridView)(c, "gradeos"), 0)
+        Find(Of Button)(Padrao(Of salao.itensagendados)(), "btrecibo").PerformClick()
+        Dialogs.Pump(200)
+        Dim linha = LinhasDoRelatorio().Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("servico").Value.ToString = "Corte Caixa")
+        Assert.Equal("Cliente Reimpressao", linha.Cells("cliente").Value.ToString)
+    End Sub
+
+    <Fact>
     Public Sub GiftCard_SoldInAComanda_IsListed_AndGetsItsHolderAndNumber()
         Dim id = Agendamento("Cliente Presente", "OS-C4", "True")
         Login()
