@@ -317,16 +317,16 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
-    Public Sub AgendaDoProfissional_MostraAOSNaColunaDoProfissional()
+    Public Sub AgendaDoProfissional_MostraOClienteNaColunaDoProfissional()
         Dim main = Login()
-        Dim id = Agendamento("Cli Coluna")
+        Agendamento("Cli Coluna")
         Recarrega(main)
-        Dim numos = TestDb.Query("select os from agenda where idagenda=@p0", id).Rows(0)(0).ToString
         Dim f = Abre(Of salao.agendafeminina)("AGENDAPORPROFISSIONALToolStripMenuItem")
         Dim g = Find(Of DataGridView)(f, "gradefeminina")
         Dim col = g.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.HeaderText = "Prof Cli Coluna").Index
         Dim linha = g.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value.ToString = "10:30:00")
-        Assert.Contains(numos & "/1", linha.Cells(col).Value.ToString)
+        ' The client's name, as the agenda's own refresh (Consulta) writes it and the cell's panel reads it.
+        Assert.Contains("Cli Coluna", linha.Cells(col).Value.ToString)
         ' On the screen the hours stand in their cells: the first one shown whole has more colours
         ' than its background and lines.
         Dialogs.Pump(300)
