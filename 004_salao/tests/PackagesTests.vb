@@ -41,19 +41,19 @@ Public Class PackagesTests
     ''' A client and a bridal-day service on file; the quote screen with that client chosen, the
     ''' service ticked in its list, and GERAR ORÇAMENTO pressed (unless gerar is False).
     ''' </summary>
-    Private Shared Function SaveQuote(cliente As String, Optional gerar As Boolean = True) As salao.pacoteservico
+    Private Shared Function SaveQuote(cliente As String, Optional gerar As Boolean = True, Optional servico As String = "PENTEADO NOIVA", Optional preco As Decimal = 150D) As salao.pacoteservico
         TestDb.Prepare()
         TestDb.Query("insert into clientes (nome, email) values (@p0, 'noiva@localhost')", cliente)
-        TestDb.Query("insert into produtos (codigo, nome, preco, sessao, pacote, gift, ativo, qtdatu) select '02', 'PENTEADO NOIVA', 150, 'False', 'False', 'False', 'True', 0 from dual where not exists (select 1 from produtos where nome = 'PENTEADO NOIVA')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, sessao, pacote, gift, ativo, qtdatu) select '02', @p0, @p1, 'False', 'False', 'False', 'True', 0 from dual where not exists (select 1 from produtos where nome = @p0)", servico, preco)
         Dim f = Open(Of salao.pacoteservico)()
         Find(Of TextBox)(f, "txtidcliente").Text = TestDb.Query("select max(id) from clientes where nome = @p0", cliente).Rows(0)(0).ToString
         Find(Of Label)(f, "lblcliente").Text = cliente
         Dim lista = Find(Of CheckedListBox)(f, "CheckedListBox1")
-        Dim i = lista.Items.IndexOf("PENTEADO NOIVA")
+        Dim i = lista.Items.IndexOf(servico)
         lista.SetItemChecked(i, True)
         lista.SelectedIndex = i
         Assert.Equal(1, Find(Of DataGridView)(f, "dgdgrade").Rows.Count)
-        Assert.Equal(Format(150D, "R$ ##,##0.00"), Find(Of Label)(f, "total").Text)
+        Assert.Equal(Format(preco, "R$ ##,##0.00"), Find(Of Label)(f, "total").Text)
         If gerar Then Find(Of Button)(f, "Button3").PerformClick()
         Dialogs.Pump(200)
         Return f
@@ -72,6 +72,13 @@ Public Class PackagesTests
         Assert.Equal(150D, CDec(itens.Rows(0)(1)))
         Assert.Equal(1, CInt(itens.Rows(0)(2)))
         Assert.Contains(Find(Of DataGridView)(f, "gridmarcados").Rows.Cast(Of DataGridViewRow)(), Function(r) r.Cells(3).Value.ToString = "Noiva Pacotes Um")
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Quote_PriceWithCents_IsSavedWithItsCents()
+        Dim f = SaveQuote("Noiva Pacotes Centavos", servico:="MAQUIAGEM CENTAVOS", preco:=45.5D)
+        Assert.Equal(45.5D, CDec(TestDb.Query("select preco from pacotedn where nomecliente = @p0", "Noiva Pacotes Centavos").Rows(0)(0)))
         f.Close()
     End Sub
 
