@@ -542,4 +542,18 @@ Public Class ProductsTests
         Assert.Equal("FORNECEDOR PRODUTOS", Find(Of TextBox)(f, "txtnomefantasia").Text)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub Supplier_SavedAgainAfterItsInsert_IsUpdated_NotInsertedTwice()
+        LoadMain()
+        Dim f = Open(DefaultForm(Of salao.cadastrofornecedores)())
+        Click(f, "ToolStripButton4")
+        Find(Of ComboBox)(f, "cmbinscricao").Text = "Juridica"
+        Find(Of TextBox)(f, "txtrazaosocial").Text = "FORNECEDOR DUAS VEZES LTDA"
+        Find(Of TextBox)(f, "txtnomefantasia").Text = "FORNECEDOR DUAS VEZES"
+        Click(f, "ToolStripButton5")
+        Click(f, "ToolStripButton5")
+        Assert.Equal(1, Count("select count(*) from fornecedores where razaosocial = @p0", "FORNECEDOR DUAS VEZES LTDA"))
+        f.Close()
+    End Sub
 End Class
