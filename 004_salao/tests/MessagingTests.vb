@@ -144,6 +144,54 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
+    Public Sub Timer2_SendsTheReminder_AfterAnAppointmentWhoseProfessionalHasNoStatus()
+        TestDb.Prepare()
+        TestDb.Query("insert into clientes (nome, endereco) values ('Cliente Sem Status', 'Rua 2')")
+        TestDb.Query("insert into produtos (codigo, nome, ativo) values ('SMS2', 'Corte Sem Status', 'True')")
+        ' The first appointment's professional has no ativo value; the second one's is 'False'.
+        TestDb.Query("insert into profissional (nome, cel, ferias) values ('Profissional Sem Status', '(21) 98765-0001', 'N')")
+        TestDb.Query("insert into profissional (nome, cel, ativo, ferias) values ('Profissional Com Status', '(21) 98765-0002', 'False', 'N')")
+        For Each p In {New String() {"Profissional Sem Status", "OS-NULO-1"}, New String() {"Profissional Com Status", "OS-NULO-2"}}
+            TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, sms_envio, status_sms) select (select max(id) from clientes where nome = 'Cliente Sem Status'), (select max(idfuncionario) from profissional where nome = @p0), 'Cliente Sem Status', '00:00', curdate(), @p1, 'True', 'False'", p(0), p(1))
+            TestDb.Query("insert into itens_pedidos (idagenda, idproduto) select (select max(idagenda) from agenda where os = @p0), (select max(idproduto) from produtos where nome = 'Corte Sem Status')", p(1))
+        Next
+        TestDb.Query("update agenda set status_sms = 'True' where data1 = curdate() and ifnull(os, '') not like 'OS-NULO-%'")
+        Try
+            Dim f1 = OpenFromMenu(Nothing)
+            f1.hora_envio = 0
+            Raise(Find(Of Timer)(f1, "Timer2"), "OnTick")
+            Dialogs.Pump(500)
+            Assert.Contains("Atender OS:*OS-NULO-2*", Received())
+            Assert.Equal("True", TestDb.Query("select status_sms from agenda where os = 'OS-NULO-2'").Rows(0)(0))
+        Finally
+            TestDb.Query("update agenda set status_sms = 'True' where os like 'OS-NULO-%'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Chat_LoggedOutAndInAgain_ShowsAReceivedMessageOnce()
+        Dim outro As New agsXMPP.XmppClientConnection With {.Server = "chat.example", .Username = "recepcao", .Password = "r"}
+        OpenFromMenu("CONVERSASToolStripMenuItem")
+        outro.Open()
+        Dim chat = Opened("Form6")
+        Find(Of TextBox)(chat, "txtJid").Text = "caixa"
+        Find(Of TextBox)(chat, "txtPassword").Text = "c"
+        Find(Of Button)(chat, "BtnLogin").PerformClick()
+        Dialogs.Pump(300)
+        Find(Of Button)(chat, "BtnLogout").PerformClick()
+        Find(Of Button)(chat, "BtnLogin").PerformClick()
+        Dialogs.Pump(300)
+        Assert.Equal("Logged In", Find(Of Label)(chat, "LblStatus").Text)
+        outro.Send(New agsXMPP.protocol.client.Message(New agsXMPP.Jid("caixa@chat.example"), agsXMPP.protocol.client.MessageType.chat, "Chegou o cliente"))
+        Dialogs.Pump(300)
+        Dim texto = Find(Of TextBox)(chat, "rctext").Text
+        Assert.Equal(texto.IndexOf("Chegou o cliente"), texto.LastIndexOf("Chegou o cliente"))
+        Assert.Contains("Chegou o cliente", texto)
+        Find(Of Button)(chat, "BtnLogout").PerformClick()
+        outro.Close()
+    End Sub
+
+    <Fact>
     Public Sub PushMessage_GoesToTheBackEnd_ForTheChosenProfessional_AndNeedsATitle()
         TestDb.Prepare()
         TestDb.Query("insert into profissional (nome, ferias) values ('Profissional Push', 'N')")
