@@ -129,7 +129,7 @@ Public Class tela_ponto
                     'UID
                     user = Mid(linhaTexto, 6, 27)
 
-                ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                ElseIf Mid(linhaTexto, 1, 5) = "senha" And Mid(linhaTexto, 1, 8) <> "senhaftp" Then
                     'Senha
                     Senha = Mid(linhaTexto, 7, 30)
                 ElseIf Mid(linhaTexto, 1, 8) = "database" Then
@@ -168,7 +168,7 @@ Public Class tela_ponto
                         'UID
                         user = Mid(linhaTexto, 6, 27)
 
-                    ElseIf Mid(linhaTexto, 1, 5) = "senha" Then
+                    ElseIf Mid(linhaTexto, 1, 5) = "senha" And Mid(linhaTexto, 1, 8) <> "senhaftp" Then
                         'Senha
                         Senha = Mid(linhaTexto, 7, 30)
                     ElseIf Mid(linhaTexto, 1, 8) = "database" Then
