@@ -49,7 +49,7 @@ Partial Public Class cadastroproduto
             Else
                 ' Single quotes are doubled so the DataTable filter still parses, so d'agua
                 ' becomes 'd''agua'.
-                datalinha = Form1.grupoestoque.Select("nomegrupo LIKE '%" + TextBox1.Text.Replace("'", "''") + "%' OR nomegrupo ='" + TextBox1.Text.Replace("'", "''") + "'")
+                datalinha = Form1.grupoestoque.Select("nomegrupo LIKE '%" + System.Text.RegularExpressions.Regex.Replace(TextBox1.Text.Replace("'", "''"), "[\[\]\*%]", "[$0]") + "%' OR nomegrupo ='" + TextBox1.Text.Replace("'", "''") + "'")
 
             End If
 
@@ -112,7 +112,7 @@ Partial Public Class cadastroproduto
                 ReDim datalinha(-1)
                 Exit Sub
             Else
-                datalinha = Form1.centrodecustos.Select("nomecentro LIKE '%" + TextBox1.Text.Replace("'", "''") + "%' OR nomecentro ='" + TextBox1.Text.Replace("'", "''") + "'")
+                datalinha = Form1.centrodecustos.Select("nomecentro LIKE '%" + System.Text.RegularExpressions.Regex.Replace(TextBox1.Text.Replace("'", "''"), "[\[\]\*%]", "[$0]") + "%' OR nomecentro ='" + TextBox1.Text.Replace("'", "''") + "'")
             End If
 
             Dim identro As Object = New DataGridViewTextBoxColumn
@@ -167,7 +167,7 @@ Partial Public Class cadastroproduto
                 ReDim datalinha(-1)
                 Exit Sub
             Else
-                datalinha = Form1.produtosuper.Select("nome LIKE '%" + TextBox1.Text.Replace("'", "''") + "%' OR nome ='" + TextBox1.Text.Replace("'", "''") + "'")
+                datalinha = Form1.produtosuper.Select("nome LIKE '%" + System.Text.RegularExpressions.Regex.Replace(TextBox1.Text.Replace("'", "''"), "[\[\]\*%]", "[$0]") + "%' OR nome ='" + TextBox1.Text.Replace("'", "''") + "'")
                 ' Only when no name matches does the search try an exact product code.
                 If datalinha.Length = 0 Then
                     datalinha = Form1.produtosuper.Select("codigo='" + TextBox1.Text.Replace("'", "''") + "'")

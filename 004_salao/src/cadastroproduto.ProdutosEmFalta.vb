@@ -39,7 +39,7 @@ Partial Public Class cadastroproduto
                 Else
                     ' Single quotes are doubled so that a name containing an apostrophe does not
                     ' break the DataTable filter expression.
-                    drc = Form1.magicestoque.Select("nomedoproduto LIKE '%" & Replace(TextBox3.Text, "'", "''") & "%' OR nomedoproduto= '" & Replace(TextBox3.Text, "'", "''") & "'")
+                    drc = Form1.magicestoque.Select("nomedoproduto LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(TextBox3.Text, "'", "''"), "[\[\]\*%]", "[$0]") & "%' OR nomedoproduto= '" & Replace(TextBox3.Text, "'", "''") & "'")
                     Dim col1 = New DataGridViewTextBoxColumn()
                     col1.Name = "identradaproduto"
                     col1.HeaderText = "Identradaproduto"
@@ -123,7 +123,7 @@ Partial Public Class cadastroproduto
 
                 ' Same apostrophe escaping as the purchase search, but the filter runs on
                 ' estoquenow's "nome" field.
-                drc = Form1.estoquenow.Select("nome LIKE '%" & Replace(TextBox3.Text, "'", "''") & "%' OR nome= '" & Replace(TextBox3.Text, "'", "''") & "'")
+                drc = Form1.estoquenow.Select("nome LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(TextBox3.Text, "'", "''"), "[\[\]\*%]", "[$0]") & "%' OR nome= '" & Replace(TextBox3.Text, "'", "''") & "'")
 
 
                 Dim col1 = New DataGridViewTextBoxColumn()
