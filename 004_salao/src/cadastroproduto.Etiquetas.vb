@@ -44,7 +44,7 @@ Partial Public Class cadastroproduto
                     Else
                         row(1) = ""
                     End If
-                    If Not IsDBNull(formataCodigoBarras(var3.Rows(0)("codigo"))) Then
+                    If Not IsDBNull(var3.Rows(0)("codigo")) Then
                         row(2) = ""
                     Else
                         row(2) = ""
@@ -80,7 +80,7 @@ Partial Public Class cadastroproduto
                             row(2) = ""
                         End If
                     ElseIf RadioButton2.Checked = True Then
-                        If Not IsDBNull(formataCodigoBarras(var3.Rows(i)("codigo"))) Then
+                        If Not IsDBNull(var3.Rows(i)("codigo")) Then
                             row(2) = formataCodigoBarras(var3.Rows(i)("codigo"))
                         Else
                             row(2) = ""
@@ -142,7 +142,7 @@ Partial Public Class cadastroproduto
                     Else
                         row(1) = ""
                     End If
-                    If Not IsDBNull(formataCodigoBarras(var2.Rows(0)("codigo"))) Then
+                    If Not IsDBNull(var2.Rows(0)("codigo")) Then
                         row(2) = ""
                     Else
                         row(2) = ""
@@ -176,7 +176,7 @@ Partial Public Class cadastroproduto
                             row(2) = ""
                         End If
                     ElseIf RadioButton2.Checked = True Then
-                        If Not IsDBNull(formataCodigoBarras(var2.Rows(i)("codigo"))) Then
+                        If Not IsDBNull(var2.Rows(i)("codigo")) Then
                             row(2) = formataCodigoBarras(var2.Rows(i)("codigo"))
                         Else
                             row(2) = ""
@@ -329,7 +329,7 @@ Partial Public Class cadastroproduto
                             row(2) = ""
                         End If
                     ElseIf RadioButton2.Checked = True Then
-                        If Not IsDBNull(formataCodigoBarras(var2.Rows(0)("codigo"))) Then
+                        If Not IsDBNull(var2.Rows(0)("codigo")) Then
                             row(2) = formataCodigoBarras(var2.Rows(0)("codigo"))
                         Else
                             row(2) = ""
