@@ -213,6 +213,7 @@ Partial Public Class itensagendados
 
     Private Sub valor2_TextChanged(sender As Object, e As EventArgs) Handles valor2.TextChanged
 
+        Try
         ' Any check combination not matched below leaves valor4 unchanged.
         If ckbox1.Checked = True And ckbox2.Checked = True And ckbox3.Checked = False Then
             ' Setting valor2.Text inside its own TextChanged raises this handler again. The second
@@ -260,6 +261,8 @@ Partial Public Class itensagendados
             End If
             valor4.Text = CSng(valor1.Text) + CSng(valor2.Text) - CSng(lblgeral.Text)
         End If
+        Catch ex As InvalidCastException
+        End Try
     End Sub
 
 
