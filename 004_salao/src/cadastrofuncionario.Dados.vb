@@ -150,7 +150,7 @@ Partial Public Class cadastrofuncionario
             Catch
                 'pa dizer q n existe imagem na pasta imgclientes
                 Dim folder = "http://" & userftp & "/" & Me.pasta & "/imgclientes/erroimagem.jpg"
-                vaso.Load("http://" & userftp & "/" & Me.pasta & "/imgclientes/erroimagem.jpg")
+                vaso.LoadAsync("http://" & userftp & "/" & Me.pasta & "/imgclientes/erroimagem.jpg")
             Finally
 
             End Try

@@ -421,7 +421,7 @@ Partial Public Class cadastrofuncionario
 
             Catch
                 Dim caminho = "http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg"
-                vaso.Load("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
+                vaso.LoadAsync("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
             Finally
             End Try
 
