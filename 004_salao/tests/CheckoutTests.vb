@@ -572,6 +572,11 @@ Public Class CheckoutTests
         Dim linha = Find(Of DataGridView)(b, "grdbalanco").Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("Cliente").Value.ToString = "Cliente Balanco")
         Assert.Equal("DINHEIRO", linha.Cells("Tipo").Value)
         Assert.Equal(80D, CDec(linha.Cells("Valor").Value))
+        ' The printed summary holds the rows the search lists.
+        Find(Of RadioButton)(b, "geral").Checked = True
+        Find(Of Button)(b, "Button1").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Contains(LinhasDoRelatorio().Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("cliente").Value) = "Cliente Balanco")
     End Sub
 
     <Fact>
