@@ -378,6 +378,30 @@ Public Class FleetTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub Asset_SavedWithoutTag_GetsItsQrCode_WhenItsTagIsGivenLater()
+        TestDb.Prepare()
+        TestDb.Query("insert into clientes (nome) values ('Cliente Sem Tag')")
+        Dim idcli = TestDb.Query("select max(id) from clientes").Rows(0)(0).ToString
+        Dim f = Open("PCMToolStripMenuItem", "pcmbase")
+        Find(Of Control)(f, "txtidcadastro").Text = idcli
+        Find(Of Control)(f, "txtclicadastro").Text = "Cliente Sem Tag"
+        Find(Of Control)(f, "nomeativo").Text = "Split Sem Tag"
+        Find(Of ToolStripButton)(f, "ToolStripButton3").PerformClick()
+        Dialogs.Pump(100)
+        Dim id = TestDb.Query("select idativo from ativos where nome = 'Split Sem Tag'").Rows(0)(0)
+        Find(Of Control)(f, "idativo").Text = id.ToString
+        Find(Of Control)(f, "nomeativo").Text = "Split Sem Tag"
+        Find(Of Control)(f, "tagativo").Text = "TAG-DEPOIS"
+        Find(Of ToolStripButton)(f, "ToolStripButton3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Contains("ATIVO ALTERADO COM SUCESSO", Dialogs.Texts)
+        Dim qr = TestDb.Query("select qrcod from qrcod where idativo = @p0", id)
+        Assert.Equal(1, qr.Rows.Count)
+        Assert.True(CType(qr.Rows(0)(0), Byte()).Length > 0)
+        f.Close()
+    End Sub
+
     ''' <summary>Saves a weekly plan for weeks 3 and 4 of January 2026 through the PCM screen, as a user does.</summary>
     Private Shared Function NovoPlano(n As String) As Form
         TestDb.Query("insert into clientes (nome, endereco) values (@p0, @p1)", "Cliente " & n, "Rua " & n)
