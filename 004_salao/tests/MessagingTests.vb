@@ -216,6 +216,21 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
+    Public Sub PushMessage_KeepsAnAmpersandAndAPlusOfItsText()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias) values ('Profissional Mais', 'N')")
+        TestDb.Query("insert into deviceid (nome, deviceid) values ('Profissional Mais', 'aparelho-2')")
+        OpenFromMenu("GoogleCLoudMessageToolStripMenuItem1")
+        Dim tela = Opened("gcm")
+        Find(Of TextBox)(tela, "titulonotsim").Text = "Aviso"
+        Find(Of TextBox)(tela, "msgnotsimples").Text = "Corte & barba + 10%"
+        Find(Of Button)(tela, "Button1").PerformClick()
+        Dialogs.Pump(300)
+        Assert.Contains("MENSAGEM ENVIADA COM SUCESSO", Dialogs.Texts)
+        Assert.Contains("&mensagem=Corte %26 barba %2B 10%25&id=", File.ReadAllText(WebLog).Replace("%20", " "))
+    End Sub
+
+    <Fact>
     Public Sub LogOfMessagesToClients_ListsTheSendsOfTheChosenDays_ForAUserWithConsultas()
         TestDb.Prepare()
         TestDb.Query("insert into logeventoenvio (tp, vl, os, idagenda, barra, tempo, manipulador) values ('SMS', 'Lembrete de hoje', '501', 1, 'b1', curdate(), 'admin'), ('SMS', 'Lembrete antigo', '502', 2, 'b2', date_sub(curdate(), interval 40 day), 'admin')")
