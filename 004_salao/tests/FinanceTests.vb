@@ -251,6 +251,35 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Billing_GeneralSearch_ListsTheReceivedBatchOfAClient()
+        TestDb.Query("insert into operadora (nome) values ('OPERADORA REC FIN')")
+        Dim ag = Atendimento("PROFISSIONAL REC FIN", "OPERADORA REC FIN")
+        TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto) values (@p0, @p0, 40, 'OPERADORA REC FIN', 'R', @p1, 903, 'S', 0)", Date.Today, ag)
+        Inicia()
+        Dim f = Padrao(Of salao.faturados)()
+        f.Show()
+        Find(Of ComboBox)(f, "cboperadoras").Text = "OPERADORA REC FIN"
+        Find(Of RadioButton)(f, "r3").Checked = True
+        Dispara(f, "Button5_Click")
+        Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Billing_StatusSearch_ListsTheReceivedBatchOfACentre()
+        Dim ag = Atendimento("PROFISSIONAL STATUS FIN", "OPERADORA STATUS FIN")
+        TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto, centrodecusto) values (@p0, @p0, 60, 'OPERADORA STATUS FIN', 'S', @p1, 905, 'S', 0, 'RECEITA FIN')", Date.Today, ag)
+        TestDb.Query("insert into faturamentoos (idagenda, lote, idfaturamento) select @p0, '905', max(idfaturamento) from faturamento", ag)
+        Inicia()
+        Dim f = Padrao(Of salao.faturados)()
+        f.Show()
+        Find(Of ComboBox)(f, "cboperadoras").Text = "Todos"
+        Find(Of ComboBox)(f, "combocentro").Text = "RECEITA FIN"
+        Find(Of RadioButton)(f, "r3").Checked = True
+        Dispara(f, "Button10_Click")
+        Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
+        Assert.Equal("905", CStr(Find(Of DataGridView)(f, "gradeos").Rows(0).Cells("Lote").Value))
+    End Sub
+    <Fact>
     Public Sub CardReceivables_AreListedByDueDate()
         Inicia()
         TestDb.Query("insert into cartoespag (idagenda, nomecliente, idcliente, data, bandeira, valor, datacompra, numparcelas) values (0, 'CARTAO FIN', 0, @p0, 'VISA', 33, @p0, '1')", Date.Today)
@@ -417,5 +446,55 @@ Public Class FinanceTests
         Assert.Equal({100, 80, 80, 100}, grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells("%").Value)).ToArray())
         Find(Of Button)(f, "Button2").PerformClick()
         Assert.Equal(4, Relatorio())
+    End Sub
+
+    <Fact>
+    Public Sub Settings_AnFtpPasswordAfterTheDatabasePassword_LeavesTheConnectionWorking()
+        Inicia()
+        Dim ini = "C:\OS Admin\config.ini"
+        Dim original = File.ReadAllText(ini)
+        Try
+            File.WriteAllText(ini, original & "senhaftp=ftpfin" & vbLf)
+            Dim banco As New salao.Clsbanco
+            Assert.Equal("ftpfin", banco.senhaftp)
+            Assert.Equal(1, banco.Consulta("select 1").Rows.Count)
+        Finally
+            File.WriteAllText(ini, original)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TipWithdrawal_WithCents_IsStoredWithItsCents()
+        Inicia()
+        TestDb.Query("insert into profissional (nome, ferias) values ('PROF CAIXINHA FIN', 'N')")
+        TestDb.Query("insert into caixinha (acrescimo, desconto, nomeprofissional, data) values (20, 0, 'PROF CAIXINHA FIN', curdate())")
+        Dim c = Padrao(Of salao.formcaixinha)()
+        c.Show()
+        Find(Of ComboBox)(c, "cbopro2").Text = "PROF CAIXINHA FIN"
+        Find(Of TextBox)(c, "txtcaix").Text = "5,50"
+        Find(Of Button)(c, "Button3").PerformClick()
+        Assert.Equal(5.5D, CDec(TestDb.Query("select sum(desconto) from caixinha where nomeprofissional = 'PROF CAIXINHA FIN'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Bill_DueInFourDays_IsCountedAsLater_NotAsDueSoon()
+        Inicia()
+        Dim f = Padrao(Of salao.Contas)()
+        f.Show()
+        Mostra(Find(Of DateTimePicker)(f, "data"))
+        Find(Of DateTimePicker)(f, "data").Value = Date.Today.AddDays(4)
+        Find(Of TextBox)(f, "txtconta").Text = "AGUA FIN"
+        Find(Of TextBox)(f, "txtvalor").Text = "30,00"
+        Find(Of ComboBox)(f, "cbopag").Text = "DINHEIRO"
+        Find(Of ComboBox)(f, "cbcentrodecusto").Text = "CUSTO FIN"
+        Find(Of ComboBox)(f, "cbfornecedor").Text = "FORNECEDOR FIN"
+        Dispara(f, "Button3_Click")
+        Find(Of DateTimePicker)(f, "dataini").Value = Date.Today.AddDays(4)
+        Find(Of DateTimePicker)(f, "Datafim").Value = Date.Today.AddDays(4)
+        Dispara(f, "Button1_Click")
+        Dim acima = Find(Of Label)(f, "lbacima").Text, menor3 = Find(Of Label)(f, "lbmenor3").Text
+        TestDb.Query("delete from contaspag where nomeconta = 'AGUA FIN'")
+        Assert.Equal("1", acima)
+        Assert.Equal("0", menor3)
     End Sub
 End Class
