@@ -251,10 +251,13 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
-    Public Sub Billing_GeneralSearch_ListsTheReceivedBatchOfAClient()
+    Public Sub Billing_ReceivedBatches_AreListedByTheGeneralAndTheStatusSearch()
         TestDb.Query("insert into operadora (nome) values ('OPERADORA REC FIN')")
         Dim ag = Atendimento("PROFISSIONAL REC FIN", "OPERADORA REC FIN")
         TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto) values (@p0, @p0, 40, 'OPERADORA REC FIN', 'R', @p1, 903, 'S', 0)", Date.Today, ag)
+        Dim ag2 = Atendimento("PROFISSIONAL STATUS FIN", "OPERADORA STATUS FIN")
+        TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto, centrodecusto) values (@p0, @p0, 60, 'OPERADORA STATUS FIN', 'S', @p1, 905, 'S', 0, 'RECEITA FIN')", Date.Today, ag2)
+        TestDb.Query("insert into faturamentoos (idagenda, lote, idfaturamento) select @p0, '905', max(idfaturamento) from faturamento", ag2)
         Inicia()
         Dim f = Padrao(Of salao.faturados)()
         f.Show()
@@ -262,23 +265,15 @@ Public Class FinanceTests
         Find(Of RadioButton)(f, "r3").Checked = True
         Dispara(f, "Button5_Click")
         Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
-    End Sub
 
-    <Fact>
-    Public Sub Billing_StatusSearch_ListsTheReceivedBatchOfACentre()
-        Dim ag = Atendimento("PROFISSIONAL STATUS FIN", "OPERADORA STATUS FIN")
-        TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto, centrodecusto) values (@p0, @p0, 60, 'OPERADORA STATUS FIN', 'S', @p1, 905, 'S', 0, 'RECEITA FIN')", Date.Today, ag)
-        TestDb.Query("insert into faturamentoos (idagenda, lote, idfaturamento) select @p0, '905', max(idfaturamento) from faturamento", ag)
-        Inicia()
-        Dim f = Padrao(Of salao.faturados)()
-        f.Show()
+        ' The status search of a revenue centre.
         Find(Of ComboBox)(f, "cboperadoras").Text = "Todos"
         Find(Of ComboBox)(f, "combocentro").Text = "RECEITA FIN"
-        Find(Of RadioButton)(f, "r3").Checked = True
         Dispara(f, "Button10_Click")
         Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
         Assert.Equal("905", CStr(Find(Of DataGridView)(f, "gradeos").Rows(0).Cells("Lote").Value))
     End Sub
+
     <Fact>
     Public Sub CardReceivables_AreListedByDueDate()
         Inicia()

@@ -85,6 +85,19 @@ Public Class MessagingTests
         Find(Of Button)(chat, "BtnLogin").PerformClick()
         Dialogs.Pump(300)
         Assert.Equal("OnAuthError", Find(Of Label)(chat, "LblStatus").Text)
+
+        ' Logged in again, a message received is shown once.
+        Find(Of Button)(chat, "BtnLogout").PerformClick()
+        Find(Of TextBox)(chat, "txtPassword").Text = "c"
+        Find(Of Button)(chat, "BtnLogin").PerformClick()
+        Dialogs.Pump(300)
+        Assert.Equal("Logged In", Find(Of Label)(chat, "LblStatus").Text)
+        outro.Send(New agsXMPP.protocol.client.Message(New agsXMPP.Jid("caixa@chat.example"), agsXMPP.protocol.client.MessageType.chat, "Chegou o cliente"))
+        Dialogs.Pump(300)
+        Dim texto = Find(Of TextBox)(chat, "rctext").Text
+        Assert.Equal(texto.IndexOf("Chegou o cliente"), texto.LastIndexOf("Chegou o cliente"))
+        Assert.Contains("Chegou o cliente", texto)
+        Find(Of Button)(chat, "BtnLogout").PerformClick()
         outro.Close()
     End Sub
 
@@ -169,29 +182,6 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Chat_LoggedOutAndInAgain_ShowsAReceivedMessageOnce()
-        Dim outro As New agsXMPP.XmppClientConnection With {.Server = "chat.example", .Username = "recepcao", .Password = "r"}
-        OpenFromMenu("CONVERSASToolStripMenuItem")
-        outro.Open()
-        Dim chat = Opened("Form6")
-        Find(Of TextBox)(chat, "txtJid").Text = "caixa"
-        Find(Of TextBox)(chat, "txtPassword").Text = "c"
-        Find(Of Button)(chat, "BtnLogin").PerformClick()
-        Dialogs.Pump(300)
-        Find(Of Button)(chat, "BtnLogout").PerformClick()
-        Find(Of Button)(chat, "BtnLogin").PerformClick()
-        Dialogs.Pump(300)
-        Assert.Equal("Logged In", Find(Of Label)(chat, "LblStatus").Text)
-        outro.Send(New agsXMPP.protocol.client.Message(New agsXMPP.Jid("caixa@chat.example"), agsXMPP.protocol.client.MessageType.chat, "Chegou o cliente"))
-        Dialogs.Pump(300)
-        Dim texto = Find(Of TextBox)(chat, "rctext").Text
-        Assert.Equal(texto.IndexOf("Chegou o cliente"), texto.LastIndexOf("Chegou o cliente"))
-        Assert.Contains("Chegou o cliente", texto)
-        Find(Of Button)(chat, "BtnLogout").PerformClick()
-        outro.Close()
-    End Sub
-
-    <Fact>
     Public Sub PushMessage_GoesToTheBackEnd_ForTheChosenProfessional_AndNeedsATitle()
         TestDb.Prepare()
         TestDb.Query("insert into profissional (nome, ferias) values ('Profissional Push', 'N')")
@@ -213,20 +203,12 @@ Public Class MessagingTests
         Assert.Contains("MENSAGEM ENVIADA COM SUCESSO", Dialogs.Texts)
         Assert.Contains("POST" & vbTab & "/sistema/php/sendgcm.php" & vbTab & vbTab & "titulo=Aviso  equipe&mensagem=Reunião amanhã&id=-1&count=18&tipo=SimpleNotification&profissional=Profissional Push&color=#000000&icone=", Received())
         Assert.Equal("", Find(Of TextBox)(tela, "titulonotsim").Text)
-    End Sub
 
-    <Fact>
-    Public Sub PushMessage_KeepsAnAmpersandAndAPlusOfItsText()
-        TestDb.Prepare()
-        TestDb.Query("insert into profissional (nome, ferias) values ('Profissional Mais', 'N')")
-        TestDb.Query("insert into deviceid (nome, deviceid) values ('Profissional Mais', 'aparelho-2')")
-        OpenFromMenu("GoogleCLoudMessageToolStripMenuItem1")
-        Dim tela = Opened("gcm")
+        ' An & and a + of the text reach the back end as typed.
         Find(Of TextBox)(tela, "titulonotsim").Text = "Aviso"
         Find(Of TextBox)(tela, "msgnotsimples").Text = "Corte & barba + 10%"
         Find(Of Button)(tela, "Button1").PerformClick()
         Dialogs.Pump(300)
-        Assert.Contains("MENSAGEM ENVIADA COM SUCESSO", Dialogs.Texts)
         Assert.Contains("&mensagem=Corte %26 barba %2B 10%25&id=", File.ReadAllText(WebLog).Replace("%20", " "))
     End Sub
 

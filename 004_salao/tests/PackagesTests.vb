@@ -387,6 +387,7 @@ Public Class PackagesTests
 
     <Fact>
     Public Sub LoyaltyParameters_AreSaved_AndARangeEndingBeforeItStartsIsRefused()
+        TestDb.Query("delete from paramfidelis")
         Dim f = Open(Of salao.frmfidelis)()
         Find(Of TextBox)(f, "txtpontos").Text = "10"
         Find(Of TextBox)(f, "valor1").Text = "0"
@@ -405,32 +406,17 @@ Public Class PackagesTests
         Dim t = TestDb.Query("select valorpontos, valor1, valor2, valor3, valor4, valor5, valor6 from paramfidelis where valor4 = 15")
         Assert.Equal(1, t.Rows.Count)
         Assert.Equal({10, 0, 3, 10, 15, 20, 21}, t.Rows(0).ItemArray.Select(Function(v) CInt(v)).ToArray())
-        f.Close()
-    End Sub
 
-    <Fact>
-    Public Sub LoyaltyParameters_SavedTwiceOnAFreshTable_KeepOneRow_WithTheLastValues()
-        TestDb.Prepare()
-        TestDb.Query("delete from paramfidelis")
-        Dim f = Open(Of salao.frmfidelis)()
-        Find(Of TextBox)(f, "txtpontos").Text = "10"
-        Find(Of TextBox)(f, "valor1").Text = "0"
-        Find(Of TextBox)(f, "valor2").Text = "100"
-        Find(Of TextBox)(f, "valor3").Text = "200"
-        Find(Of TextBox)(f, "valor4").Text = "300"
-        Find(Of TextBox)(f, "valor5").Text = "400"
-        Find(Of Button)(f, "Button1").PerformClick()
-        Dialogs.Pump(200)
+        ' Saved again, the same row takes the new value.
         Find(Of TextBox)(f, "txtpontos").Text = "20"
         Find(Of Button)(f, "Button1").PerformClick()
         Dialogs.Pump(200)
-        Dim t = TestDb.Query("select valorpontos from paramfidelis")
-        Assert.Equal(1, t.Rows.Count)
-        Assert.Equal(20, CInt(t.Rows(0)(0)))
+        Assert.Equal({20}, TestDb.Query("select valorpontos from paramfidelis").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).ToArray())
         f.Close()
         ' The table is left as a fresh one, for the comandas of the other tests.
         TestDb.Query("delete from paramfidelis")
     End Sub
+
 End Class
 
 ''' <summary>
