@@ -184,8 +184,10 @@ Partial Public Class itensagendados
     End Function
 
     Public Sub Abrir()
-        ' A minimized window matches neither state, so it is neither restored nor brought to
-        ' front.
+        ' A minimized window is restored to normal and brought to front.
+        If Me.WindowState = FormWindowState.Minimized Then
+            Me.WindowState = FormWindowState.Normal
+        End If
         If Me.WindowState = FormWindowState.Maximized Then
             Me.WindowState = FormWindowState.Maximized
             Me.BringToFront()
@@ -343,7 +345,7 @@ Partial Public Class itensagendados
         ' numos, 8 produto, 9 barra, 10 orcamento, 11-13 operadora, latitude, longitude), so
         ' reordering the select list breaks every Item(n). The inner joins mean a booking without
         ' items, professional or product returns no row.
-        var = banco.Consulta("select agenda.idagenda,agenda.idcliente,profissional.nome,agenda.nome,itens_pedidos.finalizado,itens_pedidos.subtotal,produtos.codigo,ordemservico.numos,agenda.produto,(select ordemservico.barra where ordemservico.idagenda = '" & textosql(e) & "')as barra,agenda.orcamento,agenda.operadora,agenda.latitude,agenda.longitude,ordemservico.avarias,ordemservico.laudo,ordemservico.orcamento from agenda inner join itens_pedidos on itens_pedidos.idagenda=agenda.idagenda inner join profissional on profissional.idfuncionario=agenda.idfuncionario inner join produtos on produtos.idproduto=itens_pedidos.idproduto left join ordemservico on ordemservico.numos=agenda.os where agenda.idagenda =  '" & textosql(e) & "' and agenda.idagenda = itens_pedidos.idagenda and profissional.idfuncionario = agenda.idfuncionario and agenda.idagenda = ordemservico.idagenda group by agenda.idagenda")
+        var = banco.Consulta("select agenda.idagenda,agenda.idcliente,profissional.nome,agenda.nome,itens_pedidos.finalizado,itens_pedidos.subtotal,produtos.codigo,ordemservico.numos,agenda.produto,(select ordemservico.barra where ordemservico.idagenda = '" & textosql(e) & "')as barra,agenda.orcamento,agenda.operadora,agenda.latitude,agenda.longitude,ordemservico.avarias,ordemservico.laudo,ordemservico.orcamento from agenda inner join itens_pedidos on itens_pedidos.idagenda=agenda.idagenda inner join profissional on profissional.idfuncionario=agenda.idfuncionario inner join produtos on produtos.idproduto=itens_pedidos.idproduto left join ordemservico on ordemservico.numos=agenda.os and agenda.idagenda = ordemservico.idagenda where agenda.idagenda =  '" & textosql(e) & "' and agenda.idagenda = itens_pedidos.idagenda and profissional.idfuncionario = agenda.idfuncionario group by agenda.idagenda")
 
         If var.Rows.Count <> 0 Then
 
