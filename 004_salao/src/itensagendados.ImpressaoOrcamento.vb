@@ -116,8 +116,10 @@ Partial Public Class itensagendados
         Dim numa As String
         Dim um2 As String
         Dim nomecard As String
-        ' valor1fin and valor2fin are fields and change only when their box has text, so an empty
-        ' box leaves the amount from the last print in place.
+        ' valor1fin and valor2fin are fields and are cleared first, so an empty box prints no
+        ' amount.
+        valor1fin = ""
+        valor2fin = ""
         If valor1.Text <> "" Then
             valor1fin = Format(CDbl(valor1.Text), "0.00")
         End If
@@ -174,10 +176,10 @@ Partial Public Class itensagendados
 
                     vl2 = ""
 
-                    ' And binds tighter than Or in VB, so this reads forma1 <> "CHEQUE" Or (forma1
-                    ' <> "DINHEIRO" And num1.Visible = True). When it passes, the instalment count
+                    ' This passes only when forma1 is neither CHEQUE nor DINHEIRO and num1 is
+                    ' visible. When it passes, the instalment count
                     ' is appended, e.g. "CREDITO" with num1 at 3 becomes "CREDITO 3 X".
-                    If forma1 <> "CHEQUE" Or forma1 <> "DINHEIRO" And num1.Visible = True Then
+                    If forma1 <> "CHEQUE" And forma1 <> "DINHEIRO" And num1.Visible = True Then
 
 
                         num = num1.Text
@@ -196,7 +198,7 @@ Partial Public Class itensagendados
                         vl1 = valor1fin
                         vl2 = valor2fin
 
-                        If forma1 <> "CHEQUE" Or forma1 <> "DINHEIRO" And num1.Visible = True Then
+                        If forma1 <> "CHEQUE" And forma1 <> "DINHEIRO" And num1.Visible = True Then
 
 
                             num = num3.Text
@@ -205,7 +207,7 @@ Partial Public Class itensagendados
                             num = ""
                         End If
 
-                        If forma2 <> "CHEQUE" Or forma2 <> "DINHEIRO" And num2.Visible = True Then
+                        If forma2 <> "CHEQUE" And forma2 <> "DINHEIRO" And num2.Visible = True Then
 
 
                             numa = num2.Text
@@ -236,7 +238,7 @@ Partial Public Class itensagendados
                         vl1 = valor1fin
                         vl2 = valor2fin
 
-                        If forma1 <> "CARTAO" Or forma1 <> "DINHEIRO" And num1.Visible = True Then
+                        If forma1 <> "CARTAO" And forma1 <> "DINHEIRO" And num1.Visible = True Then
                             nomecard = num1.Text
                             forma1 = (forma1 + " ") + num1.Text + " X"
                         Else
