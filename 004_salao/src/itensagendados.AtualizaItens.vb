@@ -110,7 +110,7 @@ Partial Public Class itensagendados
                 ' of txtagendamento.
                 Dim data As DataTable = banco.Consulta("select min(id_sessao) " &
                   "from sessoes where sessao_realizada = 'False' and id_cliente= '" & MySqlHelper.EscapeString(Me.txtagendamento.Text) & "' and id_sessao_produto='" & idsessao & "'  and ordenada='true'")
-                If data.Rows.Count > 0 Then
+                If data.Rows.Count > 0 AndAlso Not IsDBNull(data(0)(0)) Then
 
                     idsecao = data(0)(0)
                     ' datasessao is written as an unquoted eight-digit yyyyMMdd number.
@@ -125,7 +125,7 @@ Partial Public Class itensagendados
                 Dim numerocartao As String = GetRandomPassword(10)
                 ' The gift card is linked to the highest item id, which is taken to be the row
                 ' inserted just above for this grid line.
-                Dim dta As DataTable = banco.Consulta("select max(iditens_pedidos) from itens_pedidos")
+                Dim dta As DataTable = banco.Consulta("select max(iditens_pedidos) from itens_pedidos where idagenda='" & idagenda & "' and idproduto='" & idsessao & "'")
                 If dta.Rows.Count > 0 Then
                     idsecao = dta(0)(0)
 
