@@ -127,7 +127,7 @@ Partial Public Class itensagendados
         ElseIf ckbox1.Checked = True And ckbox2.Checked = True And ckbox3.Checked = False Then
             ' The total is split evenly between the two methods, and lblgeral must hold a number
             ' or this throws. 85.00 gives 42.50 and 42.50, but an odd cent such as 85.01 cannot
-            ' split, so the two formatted shares end up a cent off the total.
+            ' split evenly, so the card share takes whatever the cash share leaves of the total.
             Dim vlcartao As Double = lblgeral.Text / 2
             lblexpress.Visible = True
             lblexpress.Text = "Cartão R$:"
@@ -144,7 +144,7 @@ Partial Public Class itensagendados
             nome2.Visible = True
             nome2.Text = "Cartão R$:"
             valor2.Visible = True
-            valor2.Text = Format(vlcartao, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             valor2.ReadOnly = False
             nome3.Visible = False
             valor3.Visible = False
@@ -290,7 +290,7 @@ Partial Public Class itensagendados
                     "os        , " & _
                     "nomemanipulador        , " & _
                     "idagendamento        " & _
-                    ") values        ('" + Format(Date.Now, "yyyy-MM-dd") + "','" + MySqlHelper.EscapeString(txtnome.Text) + "','" + MySqlHelper.EscapeString(txtos.Text) + "/" & MySqlHelper.EscapeString(txtbarra.Text) & "','" + Form1.nomemanipulador + "','" & idagendamento & "')"
+                    ") values        ('" + Format(Date.Now, "yyyy-MM-dd") + "','" + MySqlHelper.EscapeString(txtnome.Text) + "','" + MySqlHelper.EscapeString(txtos.Text) + "/" & MySqlHelper.EscapeString(txtbarra.Text) & "','" + MySqlHelper.EscapeString(Form1.nomemanipulador) + "','" & idagendamento & "')"
                 executarcomando(sqlstring)
             Catch
             End Try
@@ -309,7 +309,7 @@ Partial Public Class itensagendados
     End Sub
 
     Private Sub txtreceber_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtreceber.KeyPress
-        Replace(txtreceber.Text, ".", ",", , , CompareMethod.Binary)
+        If e.KeyChar = "."c Then e.KeyChar = ","c
     End Sub
 
     ''' <summary>
@@ -340,7 +340,7 @@ Partial Public Class itensagendados
                     txttroco.Text = Format(CDbl(txtreceber.Text - lblgeral.Text), "0.00")
                     txttroco.Text = txttroco.Text
 
-                    If txttroco.Text <= txtreceber.Text And ckgiftcard.Checked = True Then
+                    If CDbl(txttroco.Text) <= CDbl(txtreceber.Text) And ckgiftcard.Checked = True Then
                         ' Once the gift card path is taken, cash is cleared and the method choices
                         ' are locked so the split cannot change mid-payment.
                         ckbox1.Checked = False
@@ -498,7 +498,7 @@ Partial Public Class itensagendados
 
 
     Private Sub lbldesc_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbldesc.Validated
-        If lbldesc.Text <> "" Or lbldesc.Text <> Nothing Then
+        If (lbldesc.Text <> "" Or lbldesc.Text <> Nothing) And IsNumeric(lbldesc.Text) Then
             ' Normalises the discount to two decimals in the current culture, so 15 becomes 15.00
             ' or 15,00.
             lbldesc.Text = Format(CDbl(lbldesc.Text), "0.00")
