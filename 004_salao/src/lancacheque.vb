@@ -113,9 +113,17 @@ Public Class lancacheque
                     MessageBox.Show("A data esta em branco")
                     Exit Sub
                 End If
+                If Not IsDate(gradecheque.Item(2, i).Value) Then
+                    MessageBox.Show("A data é inválida")
+                    Exit Sub
+                End If
 
                 If gradecheque.Item(3, i).Value = "" Or gradecheque.Item(3, i).Value = " " Then
                     MessageBox.Show("O campo valor do cheque esta em branco")
+                    Exit Sub
+                End If
+                If Not IsNumeric(gradecheque.Item(3, i).Value) Then
+                    MessageBox.Show("O valor do cheque é inválido")
                     Exit Sub
                 End If
 
@@ -127,7 +135,7 @@ Public Class lancacheque
                 Dim numerocheque As String = gradecheque.Item(1, i).Value.ToString()
                 Dim data1 As Date = gradecheque.Item(2, i).Value
                 data1 = Format(data1, "yyyy/MM/dd")
-                Dim valor As Single = gradecheque.Item(3, i).Value
+                Dim valor As Decimal = gradecheque.Item(3, i).Value
 
                 ' A decimal comma becomes a point for SQL, so 12,5 is stored as 12.5.
                 sqlstring = "insert into cheques (idcaixa,   banco,  numerocheque,      data1, valor,       nomecliente ) values   ('" & caixa & "','" & sqltexto(banco) & "','" & sqltexto(numerocheque) & "','" & Format(data1, "yyyy/MM/dd") & "','" & Replace(valor, ",", ".") & "','" & sqltexto(txtnome.Text) & "')"
@@ -158,7 +166,7 @@ Public Class lancacheque
                 Exit Sub
             End If
 
-            If gradecheque.CurrentRow.Cells(0).Value.ToString = "" Then
+            If Convert.ToString(gradecheque.CurrentRow.Cells(0).Value) = "" Then
 
                 Exit Sub
             Else
@@ -202,8 +210,8 @@ Public Class lancacheque
                         ' Shows two decimals, so 12.5 displays as "12.50".
                         e.Value = Format(CSng(e.Value), "0.00")
                         e.FormattingApplied = True
-                    Catch ex As FormatException
-                        MsgBox(" Valor invalido.", e.Value.ToString)
+                    Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is InvalidCastException
+                        MsgBox(" Valor invalido.", MsgBoxStyle.OkOnly, e.Value.ToString)
                     End Try
                 End If
             End If
