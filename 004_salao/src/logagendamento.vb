@@ -110,7 +110,7 @@ Public Class logagendamento
             ' Index 7 in the active query, 8 in the cancelled one.
             idagendamento = grademovimento.CurrentRow.Cells(7).Value
         Else
-            idagendamento = grademovimento.CurrentRow.Cells(8).Value
+            idagendamento = grademovimento.CurrentRow.Cells("idagendamento").Value
         End If
 
         ordemservicoe.origem = "log"
