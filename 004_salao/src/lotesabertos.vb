@@ -170,7 +170,7 @@ Public Class lotesabertos
 
 
         ' One slot per column of the report table, in its column order. The array is reused across
-        ' rows, so a null OS or Profissional keeps the previous row's value.
+        ' rows, so every slot is set again for each row.
         Dim linha(10)
 
         Try
@@ -192,11 +192,15 @@ Public Class lotesabertos
                 If Not IsDBNull(varfatu.Rows(i)("OS")) Then
                     Dim OS = varfatu.Rows(i)("OS")
                     linha(2) = OS
+                Else
+                    linha(2) = ""
                 End If
 
                 If Not IsDBNull(varfatu.Rows(i)("Profissional")) Then
                     Dim profissional = varfatu.Rows(i)("Profissional")
                     linha(3) = profissional
+                Else
+                    linha(3) = ""
                 End If
 
                 If Not IsDBNull(varfatu.Rows(i)("Cliente")) Then
@@ -308,7 +312,7 @@ Public Class lotesabertos
 
         umavez = True
         Dim i As Integer = 0
-        If e.ColumnIndex < 0 Then Exit Sub
+        If e.ColumnIndex < 0 OrElse e.RowIndex < 0 Then Exit Sub
 
         If gradelote.Columns(e.ColumnIndex).HeaderText = "Visualizar" Then
             gradedetalhes.Columns.Clear()
@@ -380,11 +384,11 @@ Public Class lotesabertos
             array(var)
         ElseIf gradelote.Columns(e.ColumnIndex).HeaderText = "Selecionar" Then
 
-            ' The batch and colour handed to contas_receber always come from row 0, not from the
-            ' clicked row. The colour is the BackColor set while formatting, so it is empty if
-            ' that cell was never formatted.
-            contas_receber.lote = gradelote.Item(2, 0).Value
-            Dim cor As Color = gradelote.Item(2, 0).Style.BackColor
+            ' The batch and colour handed to contas_receber come from the clicked row. The colour
+            ' is the BackColor set while formatting, so it is empty if that cell was never
+            ' formatted.
+            contas_receber.lote = gradelote.Item(2, e.RowIndex).Value
+            Dim cor As Color = gradelote.Item(2, e.RowIndex).Style.BackColor
             contas_receber.corlote = cor
 
             contas_receber.insertloteexistente()
