@@ -52,6 +52,8 @@ Public Class mapaconfig
             ' keep in step with the sliders.
             sqlstring = "insert into maps (latitudeini,   longitudeini,      zoom, fator   ) values ('" & EscaparSql(latitudeini.Text) & "','" & EscaparSql(longitudeini.Text) & "','" & EscaparSql(zo.Text) & "','" & EscaparSql(valatu.Text) & "')"
             executarcomando(sqlstring)
+            Dim DtNovo As DataTable = New Clsbanco().Consulta("select * from maps")
+            If (DtNovo.Rows.Count() > 0) Then idmaps.Text = (DtNovo.Rows(0)("idmaps"))
         Else
             sqlstring = "update maps set latitudeini='" & EscaparSql(latitudeini.Text) & "',longitudeini='" & EscaparSql(longitudeini.Text) & "',zoom='" & EscaparSql(zo.Text) & "' ,fator='" & EscaparSql(valatu.Text) & "'   where idmaps='" & EscaparSql(idmaps.Text) & "'"
             executarcomando(sqlstring)
