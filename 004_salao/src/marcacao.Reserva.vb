@@ -145,7 +145,7 @@ Partial Public Class marcacao
                 ' Stock is returned while the item row is still in the grid. Deleting the agenda
                 ' entry and removing the row come after.
                 devolver_estoque()
-                If dgdgrade.Rows.Count > 1 Then
+                If dgdgrade.Rows.Count >= 1 Then
 
 
                     lblgeral.Text = Format(CSng(lblgeral.Text) - CSng(dgdgrade.CurrentRow.Cells(7).Value), "R$ 0.00")
