@@ -120,6 +120,7 @@ Partial Public Class marcacao
             ckvelox.Checked = False
             tokio.Checked = False
             ostextocima.Enabled = True
+            ckporto.Checked = False
             telecontrol.Checked = False
             tokio.Checked = False
             hydra.Checked = False
@@ -347,6 +348,7 @@ resto:
             brasil.Checked = False
             ckmondial.Checked = False
             ckkaf.Checked = False
+            hydra.Checked = False
             ckeuropeauto.Checked = False
             ckporto.Checked = False
             ckfacil.Checked = False
@@ -372,6 +374,7 @@ resto:
             brasil.Checked = False
             ckmondial.Checked = False
             ckuzze.Checked = False
+            atlas.Checked = False
             ckeuropeauto.Checked = False
             ckporto.Checked = False
             ckfacil.Checked = False
