@@ -43,8 +43,9 @@ Partial Public Class marcacao
 
     Private Sub carrega_operadora()
         cboperadoras.Items.Clear()
+        cboperadoraoutros.Items.Clear()
         var = Form1.operadoras
-        ' With no operators loaded, no placeholder is added and the lists stay as they are.
+        ' With no operators loaded, no placeholder is added and the lists stay empty.
         If var.Rows.Count <> 0 Then
             cboperadoras.Items.Add("Selecione")
             cboperadoraoutros.Items.Add("Selecione")
