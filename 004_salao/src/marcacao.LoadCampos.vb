@@ -76,7 +76,7 @@ Partial Public Class marcacao
             If horateste >= 21 Or horateste <= 8 Then
                 minuto.Text = "00"
             Else
-                If mini > 0 And mini < 5 Then
+                If mini >= 0 And mini < 5 Then
                     minuto.Text = "00"
                 Else
                     If mini > 4 And mini < 11 Then
@@ -158,11 +158,11 @@ Partial Public Class marcacao
     Private Sub hora_LostFocus(sender As Object, e As EventArgs) Handles hora.LostFocus
         ' Keeps the hour within 0 to 23. Then, if a service and a professional are already chosen,
         ' it re-runs the service check so the end-of-day limit uses the new hour.
-        If hora.Text > 23 Then
+        If Val(hora.Text) > 23 Then
             hora.Text = 23
         End If
 
-        If hora.Text < 0 Then
+        If hora.Text.Trim = "" OrElse hora.Text < 0 Then
             hora.Text = 0
         End If
         If txtdesc.Text <> "" And txtfuncionario.Text <> "" Then
@@ -173,11 +173,11 @@ Partial Public Class marcacao
     Private Sub minuto_LostFocus(sender As Object, e As EventArgs) Handles minuto.LostFocus
         ' Keeps the minutes within 0 to 59. It then re-runs the service check for the same reason
         ' as the hour box.
-        If minuto.Text > 59 Then
+        If Val(minuto.Text) > 59 Then
             minuto.Text = 59
         End If
 
-        If minuto.Text < 0 Then
+        If minuto.Text.Trim = "" OrElse minuto.Text < 0 Then
             minuto.Text = 0
         End If
         If txtdesc.Text <> "" And txtfuncionario.Text <> "" Then
@@ -266,10 +266,9 @@ Partial Public Class marcacao
                 txtfuncionario.Text = ""
                 lblfuncionario.Text = ""
             Else
-                ' When a service and a professional are already filled in, this returns before the
-                ' weekday check and before lblfuncionario is set. The day rule is applied only
-                ' while txtdesc is empty.
-                If txtdesc.Text.Trim <> "" And txtfuncionario.Text.Trim <> "" Then
+                ' When the professional box is blank, this returns before the weekday check and
+                ' before lblfuncionario is set.
+                If txtfuncionario.Text.Trim = "" Then
                     Exit Sub
                 Else
                     data1 = CDate(dataescolha.Text)
@@ -681,9 +680,10 @@ Partial Public Class marcacao
                 mostrar_dados4()
                 Exit Sub
             End If
-            ' result2 is a shared field, so its length here comes from whatever lookup last filled
-            ' it: the client query, the servicosuper query or an earlier service lookup. The
-            ' servicogeral search below runs only when that last result was empty.
+            ' result2 is a shared field that the client query, the servicosuper query or an
+            ' earlier service lookup may have filled, so it is emptied before the servicogeral
+            ' search below.
+            result2 = New DataRow() {}
             If result2.Length = 0 Then
 
                 result2 = Form1.servicogeral.Select("idproduto='" & txtdesc.Text & "'  ")
