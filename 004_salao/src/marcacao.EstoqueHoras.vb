@@ -197,7 +197,7 @@ Partial Public Class marcacao
             Exit Sub
         End If
 
-        If lblest.Text = "" Then
+        If lblest.Text <> "" Then
             estoque = Val(lblest.Text)
         End If
         If txtqtd.Text = "" Or lblpreco.Text = "" Then
