@@ -418,11 +418,12 @@ Partial Public Class marcacao
                     Dim tamanho As Integer = x2vindo.Length
 
                     If tamanho > 0 Then
-                        ' min(id_sessao) picks the oldest pending, unscheduled session for this
+                        ' Ordering by id_sessao picks the oldest pending, unscheduled session for this
                         ' client and product. The loop stops after the first match, so each booked
                         ' item uses up one session.
-                        sqlstring = "select min(id_sessao),id_agenda from sessoes where sessao_realizada = 'False' and id_sessao_produto = '" & idproduto & "' and id_cliente = '" & cliente & "' and ordenada='False' and id_agenda_sessao is   NULL "
+                        sqlstring = "select id_sessao,id_agenda from sessoes where sessao_realizada = 'False' and id_sessao_produto = '" & idproduto & "' and id_cliente = '" & cliente & "' and ordenada='False' and id_agenda_sessao is   NULL order by id_sessao limit 1"
                         var2 = banco.Consulta(sqlstring)
+                        If var2.Rows.Count = 0 Then Exit For
                         iditem = var2.Rows(0).Item(0).ToString()
 
                         agendanovo = var2.Rows(0).Item(1).ToString()
