@@ -6,82 +6,86 @@ Partial Public Class marcacao
     Inherits System.Windows.Forms.Form
 
     Public Sub gravar_ordemservico(agendamento, ordem, barra, operadora, data, descridp)
-        Dim conex As New MySqlConnection(banco.conexao)
-        Dim qrCode As CodeQrBarcodeDraw = BarcodeDrawFactory.CodeQr
-        Dim ultimo As Integer
-        Dim image As Image = qrCode.Draw(ultimo, 40)
-        Dim imglocal As String = "treta10.jpg"
-        Dim ms As New MemoryStream
-        image.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-        Dim Abytes As Byte() = ms.GetBuffer()
-        Dim bytLength As UInt32 = ms.Length
-        ms.Close()
+        Using conex As New MySqlConnection(banco.conexao)
+            Dim qrCode As CodeQrBarcodeDraw = BarcodeDrawFactory.CodeQr
+            Dim ultimo As Integer
+            Dim image As Image = qrCode.Draw(ultimo, 40)
+            Dim imglocal As String = "treta10.jpg"
+            Dim ms As New MemoryStream
+            image.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Dim Abytes As Byte() = ms.GetBuffer()
+            Dim bytLength As UInt32 = ms.Length
+            ms.Close()
 
-        Dim horasaida As String
-        ' comoutros and comdp select one of four INSERT texts. @horachegada is added only when
-        ' comoutros and @dp only when comdp, so each SQL column list must stay in step with the
-        ' parameter conditions further down.
-        Dim comoutros As Boolean = (ordemservicoe.origem = "marcacao_outros")
-        Dim comdp As Boolean = Not (descridp = "")
-        If comoutros Then
-            If Not comdp Then
-                horasaida = hora.Text & ":" & minuto.Text
-                sqlstring = "insert into ordemservico (idagenda,          horasaida,          horachegada,          numos,      data,       barra,       operadora               ) values (@idagenda, @horasaida, @horachegada, @numos, @data, @barra, @operadora)"
-            Else
-                ' With outros and a dp description, the departure time comes from the outros start
-                ' combos. In every other case it comes from hora and minuto.
-                horasaida = horainioutros.Text & ":" & minutoinioutros.Text
-                sqlstring = "insert into ordemservico (idagenda,          horasaida,          horachegada,          numos,      data,       barra,       operadora,               dp               ) values (@idagenda, @horasaida, @horachegada, @numos, @data, @barra, @operadora, @dp)"
-            End If
-        Else
-            horasaida = hora.Text & ":" & minuto.Text
-            If Not comdp Then
-                sqlstring = "insert into ordemservico (idagenda,          horasaida,          numos,      data,       barra,       operadora               ) values (@idagenda, @horasaida, @numos, @data, @barra, @operadora)"
-            Else
-                sqlstring = "insert into ordemservico (idagenda,          horasaida,          numos,      data,       barra,       operadora,               dp               ) values (@idagenda, @horasaida, @numos, @data, @barra, @operadora, @dp)"
-            End If
-        End If
-        Using cmdos As New MySqlCommand(sqlstring, conex)
-            cmdos.Parameters.AddWithValue("@idagenda", Convert.ToString(agendamento))
-            cmdos.Parameters.AddWithValue("@horasaida", horasaida)
+            Dim horasaida As String
+            ' comoutros and comdp select one of four INSERT texts. @horachegada is added only when
+            ' comoutros and @dp only when comdp, so each SQL column list must stay in step with the
+            ' parameter conditions further down.
+            Dim comoutros As Boolean = (ordemservicoe.origem = "marcacao_outros")
+            Dim comdp As Boolean = Not (descridp = "")
             If comoutros Then
-                ' The arrival time is the outros end time, joined as "HH:MM" the same way as
-                ' horasaida.
-                cmdos.Parameters.AddWithValue("@horachegada", horafimoutros.Text & ":" & minutofimoutros.Text)
+                If Not comdp Then
+                    horasaida = hora.Text & ":" & minuto.Text
+                    sqlstring = "insert into ordemservico (idagenda,          horasaida,          horachegada,          numos,      data,       barra,       operadora               ) values (@idagenda, @horasaida, @horachegada, @numos, @data, @barra, @operadora)"
+                Else
+                    ' With outros and a dp description, the departure time comes from the outros start
+                    ' combos. In every other case it comes from hora and minuto.
+                    horasaida = horainioutros.Text & ":" & minutoinioutros.Text
+                    sqlstring = "insert into ordemservico (idagenda,          horasaida,          horachegada,          numos,      data,       barra,       operadora,               dp               ) values (@idagenda, @horasaida, @horachegada, @numos, @data, @barra, @operadora, @dp)"
+                End If
+            Else
+                horasaida = hora.Text & ":" & minuto.Text
+                If Not comdp Then
+                    sqlstring = "insert into ordemservico (idagenda,          horasaida,          numos,      data,       barra,       operadora               ) values (@idagenda, @horasaida, @numos, @data, @barra, @operadora)"
+                Else
+                    sqlstring = "insert into ordemservico (idagenda,          horasaida,          numos,      data,       barra,       operadora,               dp               ) values (@idagenda, @horasaida, @numos, @data, @barra, @operadora, @dp)"
+                End If
             End If
-            cmdos.Parameters.AddWithValue("@numos", Convert.ToString(ordem))
-            ' The date is sent as text in yyyy-MM-dd, e.g. 5 March 2024 becomes "2024-03-05".
-            cmdos.Parameters.AddWithValue("@data", Format(data, "yyyy-MM-dd"))
-            cmdos.Parameters.AddWithValue("@barra", Convert.ToString(barra))
-            cmdos.Parameters.AddWithValue("@operadora", Convert.ToString(operadora))
-            If comdp Then
-                cmdos.Parameters.AddWithValue("@dp", Convert.ToString(descridp))
-            End If
-            conex.Open()
-            cmdos.ExecuteNonQuery()
-            conex.Close()
-        End Using
+            Using cmdos As New MySqlCommand(sqlstring, conex)
+                cmdos.Parameters.AddWithValue("@idagenda", Convert.ToString(agendamento))
+                cmdos.Parameters.AddWithValue("@horasaida", horasaida)
+                If comoutros Then
+                    ' The arrival time is the outros end time, joined as "HH:MM" the same way as
+                    ' horasaida.
+                    cmdos.Parameters.AddWithValue("@horachegada", horafimoutros.Text & ":" & minutofimoutros.Text)
+                End If
+                cmdos.Parameters.AddWithValue("@numos", Convert.ToString(ordem))
+                ' The date is sent as text in yyyy-MM-dd, e.g. 5 March 2024 becomes "2024-03-05".
+                cmdos.Parameters.AddWithValue("@data", Format(data, "yyyy-MM-dd"))
+                cmdos.Parameters.AddWithValue("@barra", Convert.ToString(barra))
+                cmdos.Parameters.AddWithValue("@operadora", Convert.ToString(operadora))
+                If comdp Then
+                    cmdos.Parameters.AddWithValue("@dp", Convert.ToString(descridp))
+                End If
+                conex.Open()
+                cmdos.ExecuteNonQuery()
+                conex.Close()
+            End Using
 
-        ' The row with the highest idordemservico is treated as the order just inserted, and the
-        ' QR image is stored on that row.
-        var2 = banco.Consulta("select max(idordemservico) from ordemservico")
-        If var2.Rows.Count = 0 Then
-
-        Else
-            ultimo = var2.Rows(0).Item(0)
-            Dim dba3 = New MySqlCommand("update ordemservico set qrcod=@img where idordemservico='" & ultimo & "'", conex)
-            ' MemoryStream.ToArray still returns the written bytes after Close. Unlike GetBuffer,
-            ' it holds only the bytes written, without spare capacity.
-            dba3.Parameters.AddWithValue("@img", ms.ToArray)
-            conex.Open()
-            Dim num As Integer = dba3.ExecuteNonQuery
-            If num = 1 Then
+            ' The row with the highest idordemservico is treated as the order just inserted, and the
+            ' QR image is stored on that row.
+            var2 = banco.Consulta("select max(idordemservico) from ordemservico")
+            If var2.Rows.Count = 0 Then
 
             Else
+                ultimo = var2.Rows(0).Item(0)
+                image = qrCode.Draw(ultimo, 40)
+                ms = New MemoryStream
+                image.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+                Dim dba3 = New MySqlCommand("update ordemservico set qrcod=@img where idordemservico='" & ultimo & "'", conex)
+                ' MemoryStream.ToArray still returns the written bytes after Close. Unlike GetBuffer,
+                ' it holds only the bytes written, without spare capacity.
+                dba3.Parameters.AddWithValue("@img", ms.ToArray)
+                conex.Open()
+                Dim num As Integer = dba3.ExecuteNonQuery
+                If num = 1 Then
 
+                Else
+
+                End If
+                conex.Close()
             End If
-            conex.Close()
-        End If
+        End Using
     End Sub
 
 
