@@ -10,8 +10,8 @@ Public Class marcacaoficha
     Private ficha As New ClsFichaEstetica
 
     ''' <summary>
-    ''' Any exception, including CInt on an empty hidden id box, falls into the single Catch and
-    ''' shows the connection message. Nothing after the failing step runs.
+    ''' A database exception shows the connection message; any other exception, including CInt
+    ''' on an empty hidden id box, shows its own message. Nothing after the failing step runs.
     ''' </summary>
     Public Sub btnfinaliza_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnfinaliza.Click
 
@@ -78,8 +78,10 @@ Public Class marcacaoficha
 
             End If
 
-        Catch
+        Catch ex As MySqlException
             MessageBox.Show("Houve um problema na conexão. Tente novamente.")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
