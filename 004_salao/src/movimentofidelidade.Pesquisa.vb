@@ -33,6 +33,12 @@ Partial Public Class movimentofidelidade
                         If IsDBNull(var.Rows(w).Item(6)) Then
                             var.Rows(w).Item(6) = "Dia da Noiva / Pct Serviços"
                         End If
+                        If IsDBNull(var.Rows(w).Item(13)) Then
+                            var.Rows(w).Item(13) = ""
+                        End If
+                        If IsDBNull(var.Rows(w).Item(14)) Then
+                            var.Rows(w).Item(14) = ""
+                        End If
                         If var.Rows(w).Item(12) = "True" Or var.Rows(w).Item(13) = "Fidelidade" Or var.Rows(w).Item(14) = "servdn" Then
                             var.Rows(w).Item(11) = 0
                             var.Rows(w).Item(9) = 0
@@ -125,6 +131,7 @@ Partial Public Class movimentofidelidade
                     array()
                 End If
             End If
+            janela.Visible = False
 
         Else
             Timer1.Start()
