@@ -58,7 +58,7 @@ Partial Public Class movimentofidelidade
                                 var_caixa = banco.Consulta("select * from caixa where relacao_agenda='" & relacao3 & "'")
                                 Dim vlr_agenda = var_caixa.Rows(0).Item(2)
                                 Dim vlr_caixa = var_caixa.Rows(0).Item(3)
-                                If vlr_caixa = 0 And vlr_agenda = 0 Then
+                                If vlr_agenda = 0 Then
                                     percentual = 0
                                 Else
                                     ' The discount share is item 3 of the caixa row over item 2,
@@ -99,8 +99,7 @@ Partial Public Class movimentofidelidade
                             var_caixa2 = banco.Consulta("select * from caixa where relacao_agenda='" & relacao3 & "'")
                             Dim vlr_agenda2 = var_caixa2.Rows(0).Item(2)
                             Dim vlr_caixa2 = var_caixa2.Rows(0).Item(3)
-                            ' If the division throws, the Catch leaves percentual with whatever
-                            ' the previous group set.
+                            ' If the division throws, the Catch sets percentual to zero.
                             Try
                                 If vlr_caixa2 = 0 And vlr_agenda2 = 0 Then
                                     percentual = 0
@@ -108,7 +107,7 @@ Partial Public Class movimentofidelidade
                                     percentual = (vlr_caixa2 / vlr_agenda2) * 100
                                 End If
                             Catch
-
+                                percentual = 0
                             End Try
 
 
@@ -206,7 +205,7 @@ Partial Public Class movimentofidelidade
                                 percentual2 = (vlr_caixa3 / vlr_agenda3) * 100
                             End If
                         Catch
-
+                            percentual2 = 0
                         End Try
 
                         For Each row4 As DataRow In var2.Select("relacao_caixa = '" & relacao3 & "'")
@@ -266,7 +265,7 @@ Partial Public Class movimentofidelidade
                 ' also had relation 0, or it is the first row, because relacao1 starts at 0. Their
                 ' discount is rescaled by desconto over Valor. Example: desconto 10, Valor 40 and
                 ' unit 50 give a ratio of 0.25, a new desconto of 12.50 and a Valor of 37.50.
-                If relacao3 = 0 Then
+                If relacao3 = 0 And Not teste Then
                     For Each row3 As DataRow In var2.Select("relacao_caixa = '" & relacao3 & "'")
 
                         ' total_desconto is overwritten here, not accumulated, since it only
@@ -289,6 +288,7 @@ Partial Public Class movimentofidelidade
 
 
                     Next
+                    teste = True
                 End If
             End If
 
@@ -431,13 +431,15 @@ Partial Public Class movimentofidelidade
 
 
     ''' <summary>
-    ''' Unchecking hides cbopro and picprofissional, not ComboBox1 or picaditivo.
+    ''' Unchecking hides ComboBox1 and picaditivo, along with cbopro and picprofissional.
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         If RadioButton1.Checked = True Then
             picaditivo.Visible = True
             ComboBox1.Visible = True
         Else
+            picaditivo.Visible = False
+            ComboBox1.Visible = False
             cbopro.Visible = False
             picprofissional.Visible = False
         End If
