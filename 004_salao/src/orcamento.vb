@@ -95,11 +95,15 @@ Public Class orcamento
                     var = banco.Consulta("select orcamento.idorcamento,orcamento.data,orcamento.idcliente,orcamento.nomecliente,orcamento.finalizado,orcamento.aprovado,orcamento.valor,orcamento.idprofissional,orcamento.nomepro,itens_orcamento.iditens_orcamento,itens_orcamento.idorcamento,itens_orcamento.nomeproduto,itens_orcamento.preco,itens_orcamento.quantidade,itens_orcamento.subtotal from itens_orcamento,orcamento where orcamento.data between '" & strdtini & "' and '" & strdtfim & "'  and orcamento.idorcamento=itens_orcamento.idorcamento and orcamento.aprovado= '" & status & "' and itens_orcamento.idproduto= '" & idpro & "'   order by orcamento.nomecliente ")
 
 
+                ElseIf cliente.Checked = True Then
+                    var = MySqlHelper.ExecuteDataset(banco.conexao, "select orcamento.idorcamento,orcamento.data,orcamento.idcliente,orcamento.nomecliente,orcamento.finalizado,orcamento.aprovado,orcamento.valor,orcamento.idprofissional,orcamento.nomepro,itens_orcamento.iditens_orcamento,itens_orcamento.idorcamento,itens_orcamento.nomeproduto,itens_orcamento.preco,itens_orcamento.quantidade,itens_orcamento.subtotal from itens_orcamento,orcamento where orcamento.data between @ini and @fim and orcamento.idorcamento=itens_orcamento.idorcamento and orcamento.aprovado=@status and orcamento.nomecliente like @cliente order by orcamento.nomecliente", New MySqlParameter("@ini", strdtini), New MySqlParameter("@fim", strdtfim), New MySqlParameter("@status", status), New MySqlParameter("@cliente", txtcli.Text & "%")).Tables(0)
+
                 End If
                 grademovimento.DataSource = var
 
             Catch ex As Exception
-                MessageBox.Show("Nada encontrado na faixa selecionada")
+                MessageBox.Show("Nada encontrado na faixa selecionada" & vbCrLf & ex.Message)
+                Exit Sub
             End Try
 
 
@@ -108,7 +112,7 @@ Public Class orcamento
             'si no hay fecha seleccionada
             MessageBox.Show("Você deve inserir as datas")
         End If
-        ' These steps run after the query in every case, so they read whatever var and the grid
+        ' These steps run after every query that completes, so they read whatever var and the grid
         ' hold at that point.
         esconder()
         mostrar_total(var)
@@ -208,6 +212,7 @@ Public Class orcamento
             var = banco.Consulta("select orcamento.idorcamento,orcamento.data,orcamento.idcliente,orcamento.nomecliente,orcamento.finalizado,orcamento.aprovado,orcamento.valor,orcamento.idprofissional,orcamento.nomepro,itens_orcamento.iditens_orcamento,itens_orcamento.idorcamento,itens_orcamento.nomeproduto,itens_orcamento.preco,itens_orcamento.quantidade,itens_orcamento.subtotal from itens_orcamento,orcamento where orcamento.data between '" & strdtini & "' and '" & strdtfim & "'  and orcamento.idorcamento=itens_orcamento.idorcamento and orcamento.aprovado= '" & status & "' and orcamento.nomecliente like '" & textosql(txtcli.Text) & "%'   order by orcamento.nomecliente ")
 
             grademovimento.DataSource = var
+            esconder()
             mostrar_total(var)
             mostranumero()
 
@@ -250,9 +255,9 @@ Public Class orcamento
                 row = var.Rows(n)
                 cboprod.Items.Add(row.Item("nome"))
             Next
-            cbopro.Enabled = True
+            cboprod.Enabled = True
             Try
-                cbopro.Text = cbopro.Items(0).ToString
+                cboprod.Text = cboprod.Items(0).ToString
             Catch
             End Try
         Else
@@ -415,7 +420,9 @@ Public Class orcamento
         ' The report takes rel as it is, empty until the first search.
         dtrel = rel
         crystalreport.SetDataSource(dtrel)
+        Dim anterior As ReportDocument = TryCast(frmimp.CrystalReportViewer1.ReportSource, ReportDocument)
         frmimp.CrystalReportViewer1.ReportSource = crystalreport
+        If anterior IsNot Nothing Then anterior.Dispose()
 
     End Sub
 End Class
