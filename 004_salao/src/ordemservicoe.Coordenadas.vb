@@ -23,15 +23,15 @@ Partial Public Class ordemservicoe
         U = txtuf.Text
 
         If Not E = String.Empty Then
-            en = E.Replace(" ", "+")
+            en = Uri.EscapeDataString(E)
             sbendereco.Append(en & ",+")
         End If
         If Not CID = String.Empty Then
-            E = CID.Replace(" ", "+")
+            E = Uri.EscapeDataString(CID)
             sbendereco.Append(E & ",+")
         End If
         If Not U = String.Empty Then
-            E = U.Replace(" ", "+")
+            E = Uri.EscapeDataString(U)
             sbendereco.Append(E & ",+")
         End If
         If Not lat = String.Empty Then
@@ -58,6 +58,7 @@ Partial Public Class ordemservicoe
         For Each node As XmlNode In nodes
             latitude = node.ChildNodes.Item(0).InnerText
             longitude = node.ChildNodes.Item(1).InnerText
+            Exit For
         Next
 
         If origem = "retgarantia" Then
@@ -66,7 +67,7 @@ Partial Public Class ordemservicoe
             sqlstring = "update agenda set latitude='" & latitude & "',longitude='" & longitude & "' where idagenda='" & idagenda.Text & "'"
         End If
 
-        executarcomando(sqlstring)
+        If Not latitude = "" Then executarcomando(sqlstring)
 
         If latitude = "" Then
             MessageBox.Show("Não foi possivel Geolocalizar. Verifique o endereço e tente novamente.")
