@@ -499,12 +499,12 @@ Partial Public Class ordemservicoe
     End Function
 
     ''' <summary>
-    ''' Returns "no" when any ordemservico row already has this numos, otherwise "ok".
+    ''' Returns "no" when another agenda's ordemservico row already has this numos, otherwise "ok".
     ''' </summary>
     Private Function checaos(numos, barra)
         Dim retorno As String
         Dim dt As DataTable
-        dt = banco.Consulta("select * from ordemservico where numos= '" & escapatextosql(numos) & "' ")
+        dt = banco.Consulta("select * from ordemservico where numos= '" & escapatextosql(numos) & "' and idagenda <> '" & escapatextosql(idagenda.Text) & "' ")
         If dt.Rows.Count > 0 Then
             retorno = "no"
         Else
