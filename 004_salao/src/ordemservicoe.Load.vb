@@ -43,15 +43,16 @@ Partial Public Class ordemservicoe
                 End If
             Next
 
-            Dim url As String = MapStr & origin_e & "&destinations=" & endereco & "&mode=CAR&language=PT&sensor=false&avoidTolls=TRUE&key=" & Form1.chavegooglemaps
+            Dim url As String = MapStr & origin_e & "&destinations=" & System.Uri.EscapeDataString(Convert.ToString(endereco)) & "&mode=CAR&language=PT&sensor=false&avoidTolls=TRUE&key=" & Form1.chavegooglemaps
 
-            Dim request As System.Net.WebClient = New System.Net.WebClient()  'iniciando uma webconexão
+            Using request As System.Net.WebClient = New System.Net.WebClient()  'iniciando uma webconexão
 
             request.Encoding = System.Text.Encoding.UTF8
 
             Dim result = request.DownloadString(url)
+            End Using
 
-            Dim reader As System.Xml.XmlTextReader = New System.Xml.XmlTextReader(url)
+            Using reader As System.Xml.XmlTextReader = New System.Xml.XmlTextReader(url)
             Dim ta As Integer = 0
             Dim table As DataTable = New DataTable()
             Dim stack As Stack = New Stack()
@@ -87,6 +88,7 @@ Partial Public Class ordemservicoe
             Dim tempor As String = tempo(0)
             Dim endereco_arrayr As String = endereco_array(0)
             kilometragem.Text = tempor
+            End Using
 
         Catch
         End Try
