@@ -649,8 +649,8 @@ Partial Class ordemservicoe
 
 
             ' The three spans chain logged entry, start, arrival and closing. For example, entry
-            ' 08:00 and start 08:15 give 00:15:00. Spans over a day show as d.hh:mm:ss. Column 81
-            ' is converted without a Try, so an empty or unreadable value there raises.
+            ' 08:00 and start 08:15 give 00:15:00. Spans over a day show as d.hh:mm:ss. An empty or
+            ' unreadable value in column 81 shows the entry span as "NI".
             If Not IsDBNull(ab.Rows(0)(75)) Then
 
                 Me.txtinicioatedimento.Text = ab.Rows(0)(75).ToString()
@@ -659,13 +659,18 @@ Partial Class ordemservicoe
 
                 ss = ab.Rows(0)(81).ToString()
 
-                Dim d1 As DateTime = Convert.ToDateTime(ss)
+                Try
 
-                Dim d2 As DateTime = Convert.ToDateTime(ab.Rows(0)(75))
+                    Dim d1 As DateTime = Convert.ToDateTime(ss)
 
-                Dim tempo As TimeSpan = d2.Subtract(d1)
+                    Dim d2 As DateTime = Convert.ToDateTime(ab.Rows(0)(75))
 
-                Me.tempoentrada.Text = tempo.ToString()
+                    Dim tempo As TimeSpan = d2.Subtract(d1)
+
+                    Me.tempoentrada.Text = tempo.ToString()
+                Catch ex As Exception
+                    Me.tempoentrada.Text = "NI"
+                End Try
 
             Else
                 Me.txtinicioatedimento.Text = "NI"
@@ -751,8 +756,8 @@ Partial Class ordemservicoe
 
             Dim imgprevia As String
 
-            If Not IsDBNull(ab.Rows(0)(88)) Then
-                imgprevia = ab.Rows(0)(88).ToString()
+            If Not IsDBNull(ab.Rows(0)(87)) Then
+                imgprevia = ab.Rows(0)(87).ToString()
             Else
                 imgprevia = ""
             End If
