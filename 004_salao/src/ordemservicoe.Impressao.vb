@@ -106,7 +106,12 @@ Partial Public Class ordemservicoe
         ' dt refers to rel itself, not a copy.
         dt = rel
         relss.SetDataSource(dt)
+        Dim anterior As ReportDocument = TryCast(frmimp.CrystalReportViewer1.ReportSource, ReportDocument)
         frmimp.CrystalReportViewer1.ReportSource = relss
+        If anterior IsNot Nothing AndAlso anterior IsNot relss Then
+            anterior.Dispose()
+        End If
+        crReportDocument.Dispose()
     End Sub
 
     Private Sub btnrecebido_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnrecebido.Click
@@ -311,7 +316,9 @@ Partial Public Class ordemservicoe
     End Sub
 
     Private Sub txtsenha_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtsenha.TextChanged
+        Dim selecao As Integer = txtsenha.SelectionStart
         txtsenha.Text = txtsenha.Text.ToUpper
+        txtsenha.SelectionStart = selecao
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox1.CheckedChanged
