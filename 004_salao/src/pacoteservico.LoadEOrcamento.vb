@@ -304,30 +304,30 @@ Partial Public Class pacoteservico
     Private Sub gridservicos_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gridservicos.CellEndEdit
 
 
-        If gridservicos.Item(2, gridservicos.CurrentRow.Index).Value = "" Or Not IsNumeric(gridservicos.Item(2, gridservicos.CurrentRow.Index).Value) Then
+        If Convert.ToString(gridservicos.Item(2, gridservicos.CurrentRow.Index).Value) = "" Or Not IsNumeric(gridservicos.Item(2, gridservicos.CurrentRow.Index).Value) Then
 
             Exit Sub
         End If
 
-        If gridservicos.Item(3, gridservicos.CurrentRow.Index).Value = "" Or Not IsNumeric(gridservicos.Item(3, gridservicos.CurrentRow.Index).Value) Then
+        If Convert.ToString(gridservicos.Item(3, gridservicos.CurrentRow.Index).Value) = "" Or Not IsNumeric(gridservicos.Item(3, gridservicos.CurrentRow.Index).Value) Then
 
             Exit Sub
         End If
 
 
-        If gridservicos.Item(4, gridservicos.CurrentRow.Index).Value = "" Or Not IsNumeric(gridservicos.Item(4, gridservicos.CurrentRow.Index).Value) Then
+        If Convert.ToString(gridservicos.Item(4, gridservicos.CurrentRow.Index).Value) = "" Or Not IsNumeric(gridservicos.Item(4, gridservicos.CurrentRow.Index).Value) Then
 
             Exit Sub
         End If
 
-        If gridservicos.Item(5, gridservicos.CurrentRow.Index).Value = "" Or Not IsNumeric(gridservicos.Item(5, gridservicos.CurrentRow.Index).Value) Then
+        If Convert.ToString(gridservicos.Item(5, gridservicos.CurrentRow.Index).Value) = "" Or Not IsNumeric(gridservicos.Item(5, gridservicos.CurrentRow.Index).Value) Then
 
             Exit Sub
         End If
 
         If gridservicos.Columns(e.ColumnIndex).Name = "sub" Then
 
-            gridservicos.Item(4, gridservicos.CurrentRow.Index).Value = (gridservicos.Item(3, gridservicos.CurrentRow.Index).Value - gridservicos.Item(5, gridservicos.CurrentRow.Index).Value) * gridservicos.Item(2, gridservicos.CurrentRow.Index).Value
+            gridservicos.Item(4, gridservicos.CurrentRow.Index).Value = gridservicos.Item(3, gridservicos.CurrentRow.Index).Value - gridservicos.Item(5, gridservicos.CurrentRow.Index).Value / gridservicos.Item(2, gridservicos.CurrentRow.Index).Value
         End If
         If gridservicos.Columns(e.ColumnIndex).Name = "desco" Then
 
@@ -362,7 +362,7 @@ Partial Public Class pacoteservico
             '' ATUALIZAR NO GRID PACOTES
             pacote.alteraprecopacoteDN()
 
-            var3 = banco.Consulta("select * from pacoteDN where  encerrado='false' order by nomecliente")
+            var3 = banco.Consulta("select * from pacoteDN where datapacoteDN BETWEEN   '" & ref2 & "' and '" & fin2 & "' and encerrado='false' and  finalizado='false' order by nomecliente")
             gridmarcados.Columns.Clear()
             gridmarcados.Columns.Add("idpacotedn", "idpacotedn")
             gridmarcados.Columns.Add("idcliente", "idcliente")
@@ -423,7 +423,7 @@ Partial Public Class pacoteservico
 
     Private Sub gridservicos_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles gridservicos.CellFormatting
         If gridservicos.Columns(e.ColumnIndex).Name = "preco" Or gridservicos.Columns(e.ColumnIndex).Name = "sub" Or gridservicos.Columns(e.ColumnIndex).Name = "desco" Then
-            If Not IsNumeric(e.Value) Or e.Value.ToString = "" Then
+            If Not IsNumeric(e.Value) OrElse e.Value.ToString = "" Then
                 gridservicos.CurrentRow.Cells(5).Value = compara
                 gridservicos.CurrentRow.Cells(4).Value = comparadesconto
                 gridservicos.CurrentRow.Cells(2).Value = comparaqtd
@@ -467,6 +467,7 @@ Partial Public Class pacoteservico
             btnCustomColumn = Image.FromFile("C:\BririTra\imagens\delete.png")
 
             e.Graphics.DrawImage(btnCustomColumn, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+            btnCustomColumn.Dispose()
             e.Handled = True
         End If
     End Sub
