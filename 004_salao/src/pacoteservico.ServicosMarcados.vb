@@ -65,9 +65,9 @@ Partial Public Class pacoteservico
     Public Sub soma()
 
         Dim i As Integer
-        Dim cont2 As Integer
+        Dim cont2 As Decimal
         For i = 0 To gridservicos.Rows.Count - 1
-            cont2 = cont2 + gridservicos(5, i).Value.ToString
+            cont2 = cont2 + CDec(gridservicos(5, i).Value.ToString)
 
         Next
         txttot.Text = Format(CDec(cont2), "R$ ##,##0.00")
@@ -86,8 +86,9 @@ Partial Public Class pacoteservico
                     Exit Sub
                 End If
             End If
-            Dim Edit As Image = Image.FromFile("C:\OS Admin\imagens\print.png")
-            e.Graphics.DrawImage(Edit, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+            Using Edit As Image = Image.FromFile("C:\OS Admin\imagens\print.png")
+                e.Graphics.DrawImage(Edit, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+            End Using
             e.Handled = True
         End If
 
@@ -100,8 +101,9 @@ Partial Public Class pacoteservico
                     Exit Sub
                 End If
             End If
-            Dim Edit As Image = Image.FromFile("C:\OS Admin\imagens\delete.png")
-            e.Graphics.DrawImage(Edit, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+            Using Edit As Image = Image.FromFile("C:\OS Admin\imagens\delete.png")
+                e.Graphics.DrawImage(Edit, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+            End Using
             e.Handled = True
         End If
 
@@ -124,12 +126,14 @@ Partial Public Class pacoteservico
             End If
 
             If gridmarcados(5, e.RowIndex).Value = True Then
-                Dim Edit As Image = Image.FromFile("C:\OS Admin\imagens\ok.png")
-                e.Graphics.DrawImage(Edit, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+                Using Edit As Image = Image.FromFile("C:\OS Admin\imagens\ok.png")
+                    e.Graphics.DrawImage(Edit, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+                End Using
                 e.Handled = True
             Else
-                Dim Edit As Image = Image.FromFile("C:\OS Admin\imagens\shopping.png")
-                e.Graphics.DrawImage(Edit, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+                Using Edit As Image = Image.FromFile("C:\OS Admin\imagens\shopping.png")
+                    e.Graphics.DrawImage(Edit, e.CellBounds.Left + 10, e.CellBounds.Top + 5, 10, 10)
+                End Using
                 e.Handled = True
 
 
@@ -248,6 +252,7 @@ Partial Public Class pacoteservico
                     rpcnooiva.SetDataSource(objreldirblog)
                     frmimp.CrystalReportViewer1.ReportSource = rpcnooiva
                 Catch ex As Exception
+                    MessageBox.Show("Erro ao gerar o relatório", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 
                 End Try
@@ -407,7 +412,7 @@ Partial Public Class pacoteservico
 
             pacote.insere_items_pacote()
 
-            gridservicos.Rows.Add(Temp, valor, precosegundo)
+            gridservicos.Rows.Add(Temp, valor, 1, precosegundo, 0, precosegundo)
             soma()
 
 
