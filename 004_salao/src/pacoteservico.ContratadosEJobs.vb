@@ -190,7 +190,7 @@ Partial Public Class pacoteservico
             For i = 0 To var3.Rows.Count - 1
 
                 ' Late binding turns the field 12 text into a number before subtracting field 14,
-                ' e.g. "10" minus 3 gives 7. A non-numeric value throws, and the empty Catch ends
+                ' e.g. "10" minus 3 gives 7. A non-numeric value throws, and the Catch ends
                 ' the load, leaving only the rows added so far.
                 obs = var3.Rows(i)(12).ToString() - var3.Rows(i)(14)
 
@@ -240,8 +240,8 @@ Partial Public Class pacoteservico
 
             End With
 
-        Catch
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -344,7 +344,7 @@ Partial Public Class pacoteservico
                 idprod = CInt(gradejobs.Rows(e.RowIndex).Cells(0).Value)
                 idservicopacoteDN = gradejobs.Rows(e.RowIndex).Cells(3).Value
 
-                grava(hora, minuto, idprod, idservicopacoteDN, empresa, operadora, gradejobs.Rows(e.RowIndex).Cells(2).Value, gradejobs.Rows(celulaclicada).Cells(7).Value)
+                grava(hora, minuto, idprod, idservicopacoteDN, empresa, operadora, gradejobs.Rows(e.RowIndex).Cells(2).Value, gradejobs.Rows(e.RowIndex).Cells(7).Value)
             End If
 
         End If
