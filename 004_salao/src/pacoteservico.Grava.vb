@@ -16,7 +16,7 @@ Partial Public Class pacoteservico
         Dim dia As Date = hora & ":" & minuto
         ' Normalises the time, e.g. hora "9" and minuto "5" give "09:05".
         Dim hora1 As String = Format(dia, "HH:mm")
-        hora1 = CDate(hora1)
+        hora1 = Format(CDate(hora1), "HH:mm")
 
         Dim verificador As Boolean = False
 
@@ -61,8 +61,10 @@ Partial Public Class pacoteservico
             Dim endereco = result2(0).Item(23).ToString
             Dim bairro = result2(0).Item(15).ToString
 
-            ' Writes the latitude and longitude fields. If nothing is found, they keep whatever
-            ' they held before this call.
+            ' Writes the latitude and longitude fields. If nothing is found, they keep the
+            ' empty value set here.
+            latitude = Nothing
+            longitude = Nothing
             buscacoordenadas(telefone, cpf, bairro, "")
 
             Dim latitude2 = latitude
@@ -80,10 +82,25 @@ Partial Public Class pacoteservico
             Dim lista = New ArrayList
             '###################################################################ARRAYLIST######################################################################
 
+            For i = 0 To gradejobs.Rows.Count - 1
+                idproduto = gradejobs.Rows(i).Cells(0).Value
+                drc2 = Form1.servicosuper.Select("idproduto='" & idproduto & "'")
+                If drc2.Length > 0 AndAlso drc2(0).Item(1).ToString <> "02" Then
+                    Dim dtverifica = MySqlHelper.ExecuteDataset(banco.conexao, "select qtdatu from produtos where idproduto=@id", New MySqlParameter("@id", idproduto)).Tables(0)
+                    If dtverifica.Rows.Count > 0 Then
+                        Dim qtdverifica As Integer = dtverifica.Rows(0).Item(0).ToString
+                        If qtdverifica >= 0 AndAlso gradejobs.Rows(i).Cells(6).Value > qtdverifica Then
+                            MessageBox.Show("Voce está selecionando mais unidades do que o estoque atual possui. Atualmente possuimos" & qtdverifica & " unidades no momento")
+                            Exit Sub
+                        End If
+                    End If
+                End If
+            Next
+
             Dim continuar As Boolean = False
 
-            ' Each decrement is written as soon as its row is checked. An Exit Sub on a later row
-            ' leaves the earlier rows already lowered, with no appointment created.
+            ' Each decrement is written as soon as its row is checked. The quantities of all rows
+            ' were already checked above, before any decrement.
             For i = 0 To gradejobs.Rows.Count - 1
                 'verifica se é pct ou so prodto para diminuirestoque
                 idproduto = gradejobs.Rows(i).Cells(0).Value
@@ -148,7 +165,7 @@ Partial Public Class pacoteservico
                 idproduto = gradejobs.Rows(i).Cells(0).Value
                 drc2 = Form1.servicosuper.Select("idproduto='" & idproduto & "'")
 
-                Dim tipo = drc2(0).Item(1).ToString
+                Dim tipo = If(drc2.Length = 0, "", drc2(0).Item(1).ToString)
 
                 ' Each service row creates its own agenda, log entry and service order, all
                 ' carrying the same order number.
@@ -157,9 +174,9 @@ Partial Public Class pacoteservico
                     sqlstring = "insert into agenda (idcliente,          idfuncionario,      nome,               hora,               data1,              sms_envio ,         os,          produto,          horaini,          operadora,          latitude,          longitude,          token,          prioridade          ) values ('" & textoSql(idcli) & "','" & num_pro & "','" & textoSql(nome) & "','" & hora1 & "','" & Format(MonthCalendar1.SelectionStart, "yyyy-MM-dd") & "','" & "True" & "','" & numosformatada & "','" & textoSql(gradejobs.Rows(i).Cells(10).Value) & "','" & "::00" & "','" & textoSql(operadora) & "','" & textoSql(latitude2) & "','" & textoSql(longitude2) & "','" & textoSql(deviceid) & "','" & "Normal" & "')"
                     banco.EXECUTAR_COMANDO(sqlstring)
 
-                    ' Takes the highest agenda id as the one just inserted. The log, order and
-                    ' item rows below depend on it.
-                    Dim dtmaxage = banco.Consulta("select max(idagenda) from agenda")
+                    ' Takes the highest agenda id of this order number as the one just inserted.
+                    ' The log, order and item rows below depend on it.
+                    Dim dtmaxage = banco.Consulta("select max(idagenda) from agenda where os='" & numosformatada & "'")
 
                     If dtmaxage.Rows.Count = 0 Then
                     Else
@@ -176,7 +193,7 @@ Partial Public Class pacoteservico
                     Dim idos As Integer
                     ' Takes the highest order id in the same way so the QR code is stored on this
                     ' order.
-                    Dim dtmaxos = banco.Consulta("select max(idordemservico) from ordemservico")
+                    Dim dtmaxos = banco.Consulta("select max(idordemservico) from ordemservico where numos='" & numosformatada & "'")
 
                     If dtmaxos.Rows.Count = 0 Then
                     Else
@@ -249,12 +266,16 @@ Partial Public Class pacoteservico
         command.Parameters.AddWithValue("@img", mstream.ToArray())
         command.Parameters.AddWithValue("@idordemservico", idordemservico)
 
-        connection.Open()
-        If command.ExecuteNonQuery() = 1 Then
-        Else
-        End If
-
-        connection.Close()
+        Try
+            connection.Open()
+            If command.ExecuteNonQuery() = 1 Then
+            Else
+            End If
+        Finally
+            connection.Close()
+            command.Dispose()
+            qrCodeImage.Dispose()
+        End Try
 
 
     End Sub
@@ -280,19 +301,19 @@ Partial Public Class pacoteservico
 
 
         If endereco <> String.Empty Then
-            endereco1 = endereco.Replace(" ", "+")
+            endereco1 = Uri.EscapeDataString(endereco).Replace("%20", "+")
             construter.Append(endereco1 & ",+")
         End If
         If cidade <> String.Empty Then
-            cidade1 = cidade.Replace(" ", "+")
+            cidade1 = Uri.EscapeDataString(cidade).Replace("%20", "+")
             construter.Append(cidade1 & ",+")
         End If
         If estado <> String.Empty Then
-            estado1 = estado.Replace(" ", "+")
+            estado1 = Uri.EscapeDataString(estado).Replace("%20", "+")
             construter.Append(estado1 & ",+")
         End If
         If cep <> String.Empty Then
-            cep1 = cep.ToString
+            cep1 = Uri.EscapeDataString(cep.ToString)
             construter.Append(cep1)
         End If
         Dim enderecoParaBusca As String = construter.ToString
