@@ -102,7 +102,7 @@ Partial Public Class pacoteservico
         Dim i, j, k, l As Integer
         ' Choose which list to uncheck: a row counts as coming from list 1 when list 1's selected
         ' item contains the row's description text. Otherwise list 2 is searched.
-        If CheckedListBox1.SelectedItem.ToString.Contains(dgdgrade.Item(1, dgdgrade.CurrentRow.Index).Value) = True Then
+        If CheckedListBox1.SelectedItem IsNot Nothing AndAlso CheckedListBox1.SelectedItem.ToString.Contains(dgdgrade.Item(1, dgdgrade.CurrentRow.Index).Value) = True Then
             existe = True
         Else
             existe = False
@@ -111,9 +111,9 @@ Partial Public Class pacoteservico
             For i = 0 To CheckedListBox1.CheckedItems.Count - 1
                 Temp = CheckedListBox1.CheckedItems(i)
                 If Temp = dgdgrade.Item(1, dgdgrade.CurrentRow.Index).Value.ToString Then
-                    ' FindString returns the first item that starts with this text, ignoring case,
-                    ' so the first such item is the one unchecked.
-                    j = CheckedListBox1.FindString(Temp)
+                    ' The index of this checked item is taken directly, so the matching item is
+                    ' the one unchecked.
+                    j = CheckedListBox1.CheckedIndices(i)
                     CheckedListBox1.SetItemCheckState(j, CheckState.Unchecked)
                     Exit For
                 End If
@@ -163,8 +163,8 @@ Partial Public Class pacoteservico
                         ' Marks the value as final, so the grid applies no further formatting to
                         ' the "R$" text.
                         e.FormattingApplied = True
-                    Catch ex As System.FormatException
-                        MsgBox("Valor invalido.", CInt(e.Value.ToString))
+                    Catch ex As Exception When TypeOf ex Is System.FormatException OrElse TypeOf ex Is System.InvalidCastException
+                        MsgBox("Valor invalido.")
                     End Try
 
                 End If
