@@ -28,11 +28,12 @@ Public Class painelalarme
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim dataalarme As Date = calenda.Value
         Dim datafinal As Object = Format(dataalarme, "yyyy-MM-dd")
-        Dim tempo As Date = Date.Now
+        Dim tempo As Date = dataalarme.Date.Add(Date.Now.TimeOfDay)
         ' cbminuto.Text must convert to a number. Hour and Minute are not zero-padded, so 14:58
         ' plus 5 stores "15:3". The date comes from calenda, so crossing midnight stores "0:3" on
-        ' the chosen date.
+        ' the day after the chosen date.
         tempo = tempo.AddMinutes(cbminuto.Text)
+        datafinal = Format(tempo, "yyyy-MM-dd")
         Dim hora As Object = tempo.Hour
         Dim minuto As Object = tempo.Minute
         If RadioButton1.Checked = True Then
