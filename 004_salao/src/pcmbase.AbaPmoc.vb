@@ -491,8 +491,8 @@ Partial Public Class pcmbase
                             desc5.Text = ""
                             id5.Text = ""
                         End If
+                        nu = 5
                     End If
-                    nu = 5
                     If c = 5 Then
                         idoc6 = dt.Rows(c)(0).ToString
                         dt11 = dt.Rows(c)(2).ToString
@@ -544,7 +544,7 @@ Partial Public Class pcmbase
                         If dt15 <> "" Then
                             data8.Text = dt15
                             desc8.Text = dt16
-                            id8.Text = ""
+                            id8.Text = idoc9
                         Else
                             data8.Text = ""
                             desc8.Text = ""
@@ -559,7 +559,7 @@ Partial Public Class pcmbase
                         If dt17 <> "" Then
                             data9.Text = dt17
                             desc9.Text = dt18
-                            id9.Text = ""
+                            id9.Text = idoc10
                         Else
                             data9.Text = ""
                             desc9.Text = ""
@@ -634,7 +634,7 @@ Partial Public Class pcmbase
                         If dt27 <> "" Then
                             data14.Text = dt27
                             desc14.Text = dt28
-                            id14.Text = ""
+                            id14.Text = idoc15
                         Else
                             data14.Text = ""
                             desc14.Text = ""
