@@ -57,7 +57,7 @@ Partial Public Class pcmbase
         Dim stream As New MemoryStream()
         Dim img As Image = PictureBox2.Image
         img.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
-        imagem = stream.GetBuffer()
+        imagem = stream.ToArray()
 
         ' The four values follow the column order of qrcodimprimi: id, pcm id, QR image bytes and
         ' tag text.
@@ -258,12 +258,16 @@ Partial Public Class pcmbase
         ' Mostrar qual o tipo de arquivo que deseja selecionar
         selecionar.Title = "Selecione um arquivo JPG para inserir no campo Foto"
         ' Titulo da janela que será criada
-        selecionar.ShowDialog()
+        If selecionar.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' An empty name or the default "OpenFileDialog1" means no file was picked, so nothing is
         ' loaded or saved.
         If selecionar.FileName = "" Or selecionar.FileName = "OpenFileDialog1" Then
         Else
-            PictureBox1.Image = Image.FromFile(selecionar.FileName)
+            Dim anterior As Image = PictureBox1.Image
+            Using origem As Image = Image.FromFile(selecionar.FileName)
+                PictureBox1.Image = New Bitmap(origem)
+            End Using
+            If anterior IsNot Nothing Then anterior.Dispose()
             Dim conn As New MySqlConnection(banco.conexao)
             Dim fileName As String
             Dim Length As UInteger
