@@ -48,7 +48,9 @@ Partial Public Class pcmbase
         ' before it count in the previous year's last week, which can be 53.
         Dim semana As Integer = CultureInfo.CurrentCulture.Calendar.GetWeekOfYear(calendapcm.Value, CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Monday)
         labelsemana.Text = semana
-        Dim dia As Object = GetWeekStartDate(semana, Date.Now.Year)
+        Dim ano As Integer = calendapcm.Value.Year
+        If semana >= 52 AndAlso calendapcm.Value.Month = 1 Then ano -= 1
+        Dim dia As Object = GetWeekStartDate(semana, ano)
 
         ' The start date plus 6 days gives the week's seventh day, shown in the Sunday label.
         Dim domingo As Object = dia.AddDays(6)
