@@ -6,6 +6,8 @@ Imports System.Globalization
 Partial Public Class pcmbase
     Inherits System.Windows.Forms.Form
 
+    Private idclicpm As Integer
+
     Private Sub Button1_Click(sender As Object, e As EventArgs)
         Dim sql, valor(4)
         ' If either field is completely empty, this returns without a message. The message below
@@ -200,6 +202,7 @@ Partial Public Class pcmbase
             If result = DialogResult.Yes Then
                 pcm.M_idativo = idativo.Text
                 pcm.excluir()
+                idativo.Text = ""
                 nomeativo.Text = ""
                 numeroativo.Text = ""
                 serieativo.Text = ""
@@ -290,7 +293,9 @@ Partial Public Class pcmbase
             ' start date's own week. With frequency 2 the step is 14 days, and 4 installments from
             ' week 10 mark weeks 10, 12, 14 and 16.
             gridcpm.Item(numeroSemana + 2, indiceDatas).Style.BackColor = cor
-            datainicial = Me.GetWeekStartDate(numeroSemana, Date.Now.Year)
+            Dim anoSemana As Integer = inicio.AddDays(-frequencia * 7).Year
+            If numeroSemana >= 52 AndAlso inicio.AddDays(-frequencia * 7).Month = 1 Then anoSemana -= 1
+            datainicial = Me.GetWeekStartDate(numeroSemana, anoSemana)
             DataFinal = datainicial.AddDays(6)
             gridcpm.Item(numeroSemana + 2, indiceDatas).ToolTipText = "Semana se inicia Seg: " & datainicial & " | " & "Finaliza Dom: " & DataFinal
 
@@ -327,20 +332,22 @@ Partial Public Class pcmbase
     End Sub
 
     Private Function GetWeekStartDate(ByVal weekNumber As Integer, ByVal year As Integer) As Date
-        Dim startDate As New Date(year, 1, 1)
+        Dim startDate As New Date(year, 1, 4)
 
-        ' This adds whole weeks to January 1, so week 1 starts from January 1 itself.
+        ' This adds whole weeks to January 4, which always lies in week 1.
         Dim firstWeekDate As Date = DateAdd(DateInterval.WeekOfYear, weekNumber - 1, startDate)
-        ' DayOfWeek counts Sunday as 0. This moves a Sunday forward one day and moves any other
-        ' day back to Monday. If January 1 is a Wednesday (3), the result is January 1 minus 2
+        ' DayOfWeek counts Sunday as 0. This moves any day back to the Monday of its week. If
+        ' January 4 is a Saturday (6), the result is January 4 minus 5
         ' days.
-        Return DateAdd(DateInterval.Day, -CInt(firstWeekDate.DayOfWeek) + 1, firstWeekDate)
+        Return DateAdd(DateInterval.Day, -((CInt(firstWeekDate.DayOfWeek) + 6) Mod 7), firstWeekDate)
     End Function
 
     Public Function carregaequipopcm(ByVal idcli As Integer)
         'carrega equipamentos
+        idclicpm = idcli
         cbequipocpm.Items.Clear()
         cblocal.Items.Clear()
+        cblocal2.Items.Clear()
         cbequipocpm.Enabled = False
         cblocal.Enabled = False
 
@@ -435,8 +442,9 @@ Partial Public Class pcmbase
                 Catch
 
                 End Try
-                ' With no logo, PictureBox1 keeps whatever image it showed before.
+                ' With no logo, PictureBox1 is cleared.
                 If logo Is Nothing Then
+                    PictureBox1.Image = Nothing
                 Else
                     ' The stream is left open because GDI+ needs it for as long as the bitmap is
                     ' in use.
@@ -452,9 +460,9 @@ Partial Public Class pcmbase
 
     End Sub
     Private Sub cbequipocpm_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbequipocpm.SelectedIndexChanged
-        ' The lookup uses the name alone across all clients, so with duplicate names the first row
-        ' wins. A name with no match leaves no row for Rows(0).
-        var = banco.Consulta("select idativo  from ativos where nome= '" & MySqlHelper.EscapeString(cbequipocpm.Text) & "'")
+        ' The lookup uses the name within the client whose equipment was loaded. A name with no
+        ' match leaves no row for Rows(0).
+        var = banco.Consulta("select idativo  from ativos where nome= '" & MySqlHelper.EscapeString(cbequipocpm.Text) & "' and idcliente='" & idclicpm & "'")
         txtidativo.Text = var.Rows(0).Item(0).ToString()
     End Sub
 
