@@ -3,8 +3,8 @@ Partial Public Class pcmbase
 
     Private Sub gridcpm_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridcpm.CellClick
         ' Only a click in column 55, the save column, builds and stores an entry. Clicks in other
-        ' columns skip straight to the row removal below.
-        If e.ColumnIndex = 55 Then
+        ' columns, and header clicks, do nothing here.
+        If e.ColumnIndex = 55 AndAlso e.RowIndex >= 0 Then
             Dim d As Object = Nothing
             Dim c As Color
             pcm.M_dep = cblocal.Text
@@ -250,10 +250,9 @@ Partial Public Class pcmbase
             ' Every field must be assigned before this call, because it is the point where the
             ' filled instance is stored.
             pcm.incluircpm()
+            ' The row is removed only after it has been stored.
+            gridcpm.Rows.RemoveAt(e.RowIndex)
         End If
-        ' This runs for a click in any cell, not only the save column. A header click gives
-        ' RowIndex -1, which makes RemoveAt throw ArgumentOutOfRangeException.
-        gridcpm.Rows.RemoveAt(e.RowIndex)
     End Sub
     Private Sub gridcpm_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridcpm.CellDoubleClick
         ' Only a double-click in column 1 removes the row through this handler.
