@@ -378,7 +378,7 @@ Partial Public Class pcmbase
                 validar58 = False
             End If
 
-            idcliente = var.rows(0)(61)
+            idcliente = var.rows(i)(61)
             ' Grid layout is seven fixed columns (0 to 6) followed by 52 week columns (7 to 58).
             ' The order of this array must match that column order.
             Dim tabela As String() = {validar1, validar2, validar3, validar4, validar5, idcliente, validar6, validar7, validar8, validar9, validar10, validar11, validar12, validar13, validar14, validar15, validar16, validar17, validar18, validar19, validar20, validar21, validar22, validar23, validar24, validar25, validar26, validar27, validar28, validar29, validar30, validar31, validar32, validar33, validar34, validar35, validar36, validar37, validar38, validar39, validar40, validar41, validar42, validar43, validar44, validar45, validar46, validar47, validar48, validar49, validar50, validar51, validar52, validar53, validar54, validar55, validar56, validar57, validar58}
