@@ -50,6 +50,7 @@ Partial Public Class pcmbase
         ' Color.Empty has the name "0", so cells whose back colour was never set are excluded from
         ' the detail branch below.
         Dim valcell As Object = dgdpcm.CurrentCell.Style.BackColor.Name
+        If coluna < 0 Then Exit Sub
         Dim valcolun As Object = dgdpcm.Columns(coluna).HeaderText
         Dim idativo = dgdpcm.CurrentRow.Cells(3).Value
         Dim tipo = dgdpcm.CurrentRow.Cells(4).Value
