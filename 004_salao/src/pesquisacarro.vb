@@ -23,6 +23,7 @@ Public Class pesquisacarro
 
     Private Sub gradecarro_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gradecarro.CellDoubleClick
         ' Cell 0 holds idveiculo only while it stays first in the select list.
+        If gradecarro.CurrentRow.IsNewRow Then Exit Sub
         Dim idVeiculo As Integer = gradecarro.CurrentRow.Cells(0).Value
         cadveiculos.origem = "cadveiculos"
         cadveiculos.variavel = idVeiculo
