@@ -44,12 +44,13 @@ Public Class pesquisafornecedores
     End Function
     Private Sub TxtCampo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtCampo.TextChanged
         Dim indice As DataGridTableStyle = New DataGridTableStyle
-        ' Empty text is not numeric, so like '%%' lists every supplier again. Replace runs over
-        ' the escaped text too, so typing "Silva, Ltda" searches for "Silva. Ltda".
-        If Not IsNumeric(TxtCampo.Text) Then
-            sql = "Select codigo,razaosocial,endereco,ddd1,telefone1 from fornecedores where razaosocial like '%" & Replace(MySqlHelper.EscapeString(TxtCampo.Text) & "%' order by codigo", ",", ".")
+        Dim codigoBusca As Long
+        ' Empty text is not numeric, so like '%%' lists every supplier again. The typed text is
+        ' escaped and searched as written, commas included.
+        If Not Long.TryParse(TxtCampo.Text, codigoBusca) Then
+            sql = "Select codigo,razaosocial,endereco,ddd1,telefone1 from fornecedores where razaosocial like '%" & MySqlHelper.EscapeString(TxtCampo.Text) & "%' order by codigo"
         Else
-            sql = "Select codigo,razaosocial, endereco ,ddd1,telefone1 from fornecedores where codigo =" & Replace(TxtCampo.Text, ",", ".")
+            sql = "Select codigo,razaosocial, endereco ,ddd1,telefone1 from fornecedores where codigo =" & codigoBusca.ToString(Globalization.CultureInfo.InvariantCulture)
 
         End If
         Dgdgrade.DataSource = Consulta(sql)
