@@ -16,6 +16,7 @@ Public Class pesquisarcondutor
     End Sub
 
     Private Sub gradecondutor_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gradecondutor.CellDoubleClick
+        If gradecondutor.CurrentRow.IsNewRow Then Exit Sub
         Dim idcondutor As Integer = gradecondutor.CurrentRow.Cells(0).Value
         Dim nomecondutor As String = gradecondutor.CurrentRow.Cells(1).Value
         Select Case origem
