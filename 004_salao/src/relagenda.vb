@@ -134,7 +134,7 @@ Public Class relagenda
             If finalizados.Checked = True Then
 
                 ' sim gives only 'S' items and nao only 'N' items. Any other state (ambos) gives
-                ' every item and leaves rela unchanged.
+                ' every item and sets rela to 1.
                 If sim.Checked = True Then
 
                     var = banco.Consulta("select agenda.idagenda,agenda.data1 as Data ,hora, agenda.nome, produtos.nome as Servico,profissional.nome as Profissional,itens_pedidos.subtotal as Total, itens_pedidos.finalizado,agenda.idfuncionario,agenda.relacao_caixa from itens_pedidos,produtos,agenda,profissional where itens_pedidos.idproduto = produtos.idproduto and itens_pedidos.idagenda = agenda.idagenda and agenda.idfuncionario = profissional.idfuncionario and agenda.idcliente and data1 BETWEEN  '" & h & "'  and '" & i & "' and itens_pedidos.finalizado = 'S'  order by agenda.data1 desc")
@@ -163,11 +163,16 @@ Public Class relagenda
                         var = banco.Consulta("select agenda.idagenda,agenda.data1 as Data ,hora, agenda.nome, produtos.nome as Servico,profissional.nome as Profissional,itens_pedidos.subtotal as Total, itens_pedidos.finalizado,agenda.idfuncionario,agenda.relacao_caixa from itens_pedidos,produtos,agenda,profissional where itens_pedidos.idproduto = produtos.idproduto and itens_pedidos.idagenda = agenda.idagenda and agenda.idfuncionario = profissional.idfuncionario and agenda.idcliente and data1 BETWEEN  '" & h & "'  and '" & i & "'  order by agenda.data1 desc")
 
                         Me.dgdagenda.DataSource = var
+                        rela = 1
+                        pendentes = False
                     End If
 
 
                 End If
 
+            End If
+            If Not var.Columns.Contains("idagenda") Then
+                Exit Sub
             End If
             If Not pendentes Then
                 esconder()
@@ -278,8 +283,8 @@ Public Class relagenda
             cbopro.Text = cbopro.Items.Item(0).ToString
         Else
             Try
-                cbopro.Text = cbopro.Items.Item(0).ToString
                 cbopro.Items.Add("Selecione")
+                cbopro.Text = cbopro.Items.Item(0).ToString
 
             Catch
 
