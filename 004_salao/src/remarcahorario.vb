@@ -113,10 +113,16 @@ Public Class remarcahorario
                                   " and agenda.idfuncionario = profissional.idfuncionario"
         dgdgrade2.DataSource = Consulta(sqlstring)
         objcon.Close()
+        If dgdgrade2.DataSource Is Nothing Then
+            Exit Sub
+        End If
 
         dgdgrade2.Columns(0).Visible = False
         dgdgrade2.Columns(4).Visible = False
         dgdgrade2.Columns(10).Visible = False
+        If CType(dgdgrade2.DataSource, DataTable).Rows.Count = 0 Then
+            Exit Sub
+        End If
         txttipo.Text = dgdgrade2.Item(6, 0).Value
         Dim texto
         texto = Convert.ToString(dgdgrade2.Item(3, 0).Value)
@@ -170,10 +176,16 @@ Public Class remarcahorario
                                   " and agenda.idfuncionario = profissional.idfuncionario"
         dgdgrade2.DataSource = Consulta(sqlstring)
         objcon.Close()
+        If dgdgrade2.DataSource Is Nothing Then
+            Exit Sub
+        End If
 
         dgdgrade2.Columns(0).Visible = False
         dgdgrade2.Columns(4).Visible = False
         dgdgrade2.Columns(10).Visible = False
+        If CType(dgdgrade2.DataSource, DataTable).Rows.Count = 0 Then
+            Exit Sub
+        End If
         txttipo.Text = dgdgrade2.Item(6, 0).Value
         Dim texto
         texto = Convert.ToString(dgdgrade2.Item(3, 0).Value)
