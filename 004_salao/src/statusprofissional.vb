@@ -16,7 +16,7 @@ Public Class statusprofissional
 
             ' ferias "N" means not on leave, so the row shows checked in the Ativo column. Any
             ' other value shows unchecked.
-            If dt.Rows(i).Item(1) = "N" Then
+            If dt.Rows(i).Item(1).ToString = "N" Then
                 dt.Rows(i).Item(1) = True
             Else
                 dt.Rows(i).Item(1) = False
