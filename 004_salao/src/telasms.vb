@@ -13,7 +13,8 @@ Public Class telasms
             sql = "select * from paramfidelis"
             var = banco.Consulta(sql)
             ' Only the first row is read, with the hour count in column 8; a value outside
-            ' numhora's 1 to 4 range throws, and the empty Catch leaves novo False.
+            ' numhora's 1 to 4 range throws, and the Catch then keeps the shown hour to save; with
+            ' no row id read, saving is blocked.
             If var.Rows.Count > 0 Then
 
                 idparam = var.Rows(0).Item(0)
@@ -25,7 +26,8 @@ Public Class telasms
             End If
 
         Catch
-
+            valor_hora = numhora.Value
+            Button1.Enabled = idparam <> 0
         End Try
 
     End Sub
