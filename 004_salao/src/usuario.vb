@@ -87,6 +87,15 @@ Public Class usuario
                         Exit Sub
                     End If
                 End If
+
+                Dim con As DataTable
+                con = MySqlHelper.ExecuteDataset(banco.conexao, "select * from usuario where usuario=@usuario and id <> @id", New MySqlParameter("@usuario", txtusuario.Text), New MySqlParameter("@id", tipo)).Tables(0)
+
+                If con.Rows.Count <> 0 Then
+                    MessageBox.Show("Já existe um USUÁRIO com nome identico cadastrado. Por favor selecione um nome diferente")
+                    Exit Sub
+                End If
+
                 acesso.M_usuario = txtusuario.Text
                 acesso.M_senha = senha.Text
                 acesso.M_agendamento = agendamento
@@ -107,6 +116,7 @@ Public Class usuario
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Tente Novamente", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         limparcombo()
         util.Limpar_tela(Me)
@@ -402,6 +412,9 @@ Public Class usuario
             If senharepete.Text = senha.Text Then
                 sim3.Visible = True
                 no3.Visible = False
+            Else
+                sim3.Visible = False
+                no3.Visible = True
             End If
         End If
 
