@@ -29,6 +29,8 @@ Partial Public Class itensagendados
             Dim nums As String
             Dim nums2 As String
             Dim nums3 As String
+            valor1fin = ""
+            valor2fin = ""
             If valor1.Text <> "" Then
 
                 valor1fin = Format(CDbl(valor1.Text), "0.00")
@@ -42,7 +44,7 @@ Partial Public Class itensagendados
             If ckbox1.Checked = True And ckbox2.Checked = True And ckbox3.Checked = False Then ' DINHEIRO + CARTAO
                 fopa = "DINHEIRO"
                 fopb = cartao2.Text
-                If fopb <> "CHEQUE" Or (fopb <> "DINHEIRO" And num2.Visible) Then
+                If fopb <> "CHEQUE" And (fopb <> "DINHEIRO" And num2.Visible) Then
                     nums = num2.Text
                     ' Appends the instalment count, e.g. card VISA with num2 at 3 becomes "VISA 3
                     ' X".
@@ -64,7 +66,7 @@ Partial Public Class itensagendados
                 valor1fin = Format(CDbl(lblgeral.Text), "0.00")
                 valor2fin = ""
 
-                If fopa <> "CHEQUE" Or (fopa <> "DINHEIRO" And num1.Visible) Then
+                If fopa <> "CHEQUE" And (fopa <> "DINHEIRO" And num1.Visible) Then
                     nums2 = num1.Text
                     fopa = fopa & " " & num1.Text & " X"
                 Else : nums2 = ""
@@ -74,7 +76,7 @@ Partial Public Class itensagendados
                     fopa = cartao1.Text
                     fopb = cartao2.Text
 
-                    If fopb <> "CHEQUE" Or (fopb <> "DINHEIRO" And num2.Visible) Then
+                    If fopb <> "CHEQUE" And (fopb <> "DINHEIRO" And num2.Visible) Then
                         nums = num2.Text
                         fopb = fopb & " " & num2.Text & " X"
                     Else : nums = ""
@@ -87,7 +89,7 @@ Partial Public Class itensagendados
             ElseIf ckbox2.Checked = True And ckbox3.Checked = True And ckbox1.Checked = False Then ' CARTAO + CHEQUE
                 fopa = cartao1.Text
                 fopb = "CHEQUE"
-                If fopa <> "CHEQUE" Or (fopa <> "DINHEIRO" And num1.Visible) Then
+                If fopa <> "CHEQUE" And (fopa <> "DINHEIRO" And num1.Visible) Then
                     nums3 = num1.Text
                     fopa = fopa & " " & num1.Text & " X"
                 Else : nums3 = ""
@@ -100,7 +102,7 @@ Partial Public Class itensagendados
                 valor1fin = txtreceber.Text
                 valor2fin = txtgranafalta.Text
 
-                If fopb <> "CHEQUE" Or (fopb <> "DINHEIRO" And num3.Visible) Then
+                If fopb <> "CHEQUE" And (fopb <> "DINHEIRO" And num3.Visible) Then
                     nums3 = num3.Text
                     fopb = fopb & " " & num3.Text & " X"
                 Else : nums3 = ""
