@@ -321,7 +321,7 @@ Partial Public Class itensagendados
 
                 nome2.Visible = True
                 valor2.Visible = True
-                valor2.Text = Format(soma1, "0.00")
+                valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
                 valor2.ReadOnly = False
                 nome3.Visible = False
                 valor3.Visible = False
@@ -383,7 +383,7 @@ Partial Public Class itensagendados
                 nome2.Visible = True
                 nome2.Text = "Cheque R$:"
                 valor2.Visible = True
-                valor2.Text = Format(soma2, "0.00")
+                valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
                 nome3.Visible = False
                 valor3.Visible = False
                 valor3.Text = ""
@@ -419,7 +419,7 @@ Partial Public Class itensagendados
                 nome2.Visible = True
                 nome2.Text = "Cartão R$:"
                 valor2.Visible = True
-                valor2.Text = Format(soma1, "0.00")
+                valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
                 valor2.ReadOnly = False
                 nome3.Visible = False
                 valor3.Visible = False

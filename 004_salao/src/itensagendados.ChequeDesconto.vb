@@ -173,7 +173,7 @@ Partial Public Class itensagendados
             nome2.Visible = True
             nome2.Text = "Cheque R$:"
             valor2.Visible = True
-            valor2.Text = Format(vlcheque, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             valor2.ReadOnly = False
             nome3.Visible = False
             valor3.Visible = False
@@ -207,7 +207,7 @@ Partial Public Class itensagendados
             nome2.Visible = True
             nome2.Text = "Cheque R$:"
             valor2.Visible = True
-            valor2.Text = Format(vlcartao, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             nome3.Visible = False
             valor3.Visible = False
             valor3.Text = ""

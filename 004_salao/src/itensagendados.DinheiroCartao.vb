@@ -156,13 +156,13 @@ Partial Public Class itensagendados
             nome1.Visible = True
             nome1.Text = "Dinheiro R$:"
             valor1.Visible = True
-            ' Both fields get the same rounded half. A total with an odd number of cents, such as
-            ' 100.01, therefore gives two amounts whose sum is one cent away from the total.
+            ' The first field gets the rounded half and the second what it leaves of the total, so
+            ' 100.01 gives 50.01 and 50.00.
             valor1.Text = Format(metade, "0.00")
             nome2.Visible = True
             nome2.Text = "Cartão R$:"
             valor2.Visible = True
-            valor2.Text = Format(metade, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             ' valor2 is made editable so the second amount can be moved away from the even half.
             ' Nothing in these handlers sets ReadOnly back to True.
             valor2.ReadOnly = False
@@ -199,7 +199,7 @@ Partial Public Class itensagendados
             nome2.Visible = True
             nome2.Text = "Cheque R$:"
             valor2.Visible = True
-            valor2.Text = Format(metade, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             nome3.Visible = False
             valor3.Visible = False
             nome4.Visible = True
@@ -227,7 +227,7 @@ Partial Public Class itensagendados
             nome2.Visible = True
             nome2.Text = "Cheque R$:"
             valor2.Visible = True
-            valor2.Text = Format(metade, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             valor2.ReadOnly = False
             nome3.Visible = False
             valor3.Visible = False
@@ -433,7 +433,7 @@ Partial Public Class itensagendados
             valor1.Text = Format(metade, "0.00")
             nome2.Visible = False
             valor2.Visible = False
-            valor2.Text = Format(metade, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             valor2.ReadOnly = False
             nome3.Visible = False
             valor3.Visible = False
@@ -479,7 +479,7 @@ Partial Public Class itensagendados
             nome2.Visible = True
             nome2.Text = "Cartão R$:"
             valor2.Visible = True
-            valor2.Text = Format(metade, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             valor2.ReadOnly = False
             nome3.Visible = False
             valor3.Visible = False
@@ -510,7 +510,7 @@ Partial Public Class itensagendados
             nome2.Visible = True
             nome2.Text = "Cheque R$:"
             valor2.Visible = True
-            valor2.Text = Format(metade, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             nome3.Visible = False
             valor3.Visible = False
             nome4.Visible = True
@@ -537,7 +537,7 @@ Partial Public Class itensagendados
             nome2.Visible = True
             nome2.Text = "Cheque R$:"
             valor2.Visible = True
-            valor2.Text = Format(metade, "0.00")
+            valor2.Text = Format(CDbl(lblgeral.Text) - CDbl(valor1.Text), "0.00")
             valor2.ReadOnly = False
             nome3.Visible = False
             valor3.Visible = False
