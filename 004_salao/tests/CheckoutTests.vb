@@ -839,4 +839,38 @@ Public Class CheckoutTests
         Find(Of ComboBox)(c, "cbopro2").Text = "Prof Caixa"
         Assert.Equal(Format(15D, "0.00"), Find(Of Label)(c, "Label3").Text)
     End Sub
+
+    <Fact>
+    Public Sub Comanda_SplitInCardAndCheque_OfAnOddCent_RecordsExactlyTheTotal()
+        TestDb.Prepare()
+        TestDb.Query("insert into formapag (nomeforma) select 'Visa Credito' from dual where not exists (select 1 from formapag where nomeforma = 'Visa Credito')")
+        Dim id = Agendamento("Cliente Centavo", "OS-C20")
+        TestDb.Query("update itens_pedidos set preco = 85.01, subtotal = 85.01 where idagenda = @p0", id)
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of CheckBox)(f, "ckbox1").Checked = False
+        Find(Of CheckBox)(f, "ckbox3").Checked = True
+        Find(Of CheckBox)(f, "ckbox2").Checked = True
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Equal(85.01D, CDec(TestDb.Query("select sum(valor) from caixa where idagendamento = @p0", id).Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub ClosedComanda_PaidInCashAndCard_ListsEachItemOnce()
+        Dim id = Agendamento("Cliente Duas Formas", "OS-C21")
+        TestDb.Query("update agenda set relacao_caixa = null where relacao_caixa not in (select relacao_agenda from caixa where relacao_agenda is not null)")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of CheckBox)(f, "ckbox2").Checked = True
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Dim c = Padrao(Of salao.itensagendados)()
+        c.Show()
+        c.levantaitens2(TestDb.Query("select relacao_caixa from agenda where idagenda = @p0", id).Rows(0)(0))
+        Assert.Equal(1, Find(Of DataGridView)(c, "dgdgrade2").Rows.Count)
+        Assert.Equal(Format(80, "0.00"), Find(Of TextBox)(c, "lblgeral").Text)
+    End Sub
 End Class
