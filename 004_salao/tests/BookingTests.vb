@@ -680,4 +680,42 @@ Public Class BookingTests
         Assert.Equal(232D, CDec(fat.Rows(0)("valor")))
         Assert.All(ids, Sub(id) Assert.Equal("True", TestDb.Query("select recebido from ordemservico where idagenda = @p0", id).Rows(0)(0)))
     End Sub
+
+    <Fact>
+    Public Sub Marcacao_Cancela_TheOnlyItem_TakesItsPriceOffTheTotal()
+        Login()
+        Dim ids = Cadastros("Cliente Cancela")
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "txtcliente").Text = ids(0).ToString
+        f.txtcliente_LostFocus1(Nothing, EventArgs.Empty)
+        Ctl(f, "dataescolha").Value = Date.Today.AddDays(1)
+        Ctl(f, "hora").Text = "14"
+        Ctl(f, "minuto").Text = "00"
+        Ctl(f, "txtfuncionario").Text = ids(1).ToString
+        Ctl(f, "lblfuncionario").Text = "Prof Cliente Cancela"
+        Ctl(f, "txtdesc").Text = ids(2).ToString
+        f.txtdesc_LostFocus(Nothing, EventArgs.Empty)
+        Ctl(f, "cbempresa").Text = "EMPRESA NOVA"
+        LostFocus(Ctl(f, "cbempresa"))
+        Ctl(f, "cboperadoras").Text = "OPER"
+        Click(Ctl(f, "btnok"))
+        Dim antes = CSng(Ctl(f, "lblgeral").Text)
+        ' Cancelling the booking's only item (Form2.cancela = 5) takes its 80.00 off the total.
+        f.idlog = 1
+        f.removedor = "admin"
+        f.Button4_Click_1(Nothing, EventArgs.Empty)
+        Assert.Equal(0, Ctl(f, "dgdgrade").Rows.Count)
+        Assert.Equal(antes - 80, CSng(Ctl(f, "lblgeral").Text))
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_HoraAndMinutoLeftEmpty_BecomeZero()
+        Login()
+        Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
+        Ctl(f, "hora").Text = ""
+        LostFocus(Ctl(f, "hora"))
+        Ctl(f, "minuto").Text = ""
+        LostFocus(Ctl(f, "minuto"))
+        Assert.Equal({"0", "0"}, {CStr(Ctl(f, "hora").Text), CStr(Ctl(f, "minuto").Text)})
+    End Sub
 End Class
