@@ -718,4 +718,18 @@ Public Class BookingTests
         LostFocus(Ctl(f, "minuto"))
         Assert.Equal({"0", "0"}, {CStr(Ctl(f, "hora").Text), CStr(Ctl(f, "minuto").Text)})
     End Sub
+
+    <Fact>
+    Public Sub Marcacao_GravarOrdemServico_StoresTheQrCodeOfTheNewOrder()
+        Login()
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "hora").Text = "10"
+        Ctl(f, "minuto").Text = "00"
+        f.gravar_ordemservico(0, "OS-QR1", "0", "OPER", Date.Today, "")
+        ' The QR printed with the OS holds the number of the order just written.
+        Dim os = TestDb.Query("select idordemservico, qrcod from ordemservico where numos='OS-QR1'").Rows(0)
+        Using imagem As New Bitmap(New MemoryStream(CType(os("qrcod"), Byte())))
+            Assert.Equal(os("idordemservico").ToString, New ZXing.BarcodeReader().Decode(imagem)?.Text)
+        End Using
+    End Sub
 End Class
