@@ -732,4 +732,43 @@ Public Class BookingTests
             Assert.Equal(os("idordemservico").ToString, New ZXing.BarcodeReader().Decode(imagem)?.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub OrdemServicoe_Gravar_NewBarcodeAndAddress_StoresTheBarcode_AndKeepsTheCoordinatesWhenNotLocated()
+        Login()
+        Dim id = OS("Cliente Barra", "OS-R7")
+        TestDb.Query("update agenda set latitude='-22.9', longitude='-43.2' where idagenda=@p0", id)
+        Dim ed = Editor("OS-R7")
+        Ctl(ed, "barra").Text = "777"
+        Ctl(ed, "txtendereco").Text = "RUA B 2"
+        Click(Ctl(ed, "btngrava"))
+        Assert.Equal("777", TestDb.Query("select barra from ordemservico where idagenda=@p0", id).Rows(0)(0))
+        ' The address is not geolocated here (no answer from the service): the stored coordinates stay.
+        Assert.Equal(New Object() {"-22.9", "-43.2"}, TestDb.Query("select latitude, longitude from agenda where idagenda=@p0", id).Rows(0).ItemArray)
+    End Sub
+
+    <Fact>
+    Public Sub OrdemServicoe_StartedOSWithoutLoggedEntryDate_LoadsWhole_AndShowsItsPreview()
+        Login()
+        Dim id = OS("Cliente Inicio", "OS-I1")
+        TestDb.Query("update agenda set inicioatendimento=concat(curdate(), ' 08:15') where idagenda=@p0", id)
+        TestDb.Query("update ordemservico set imagemprevia='previa.jpg' where idagenda=@p0", id)
+        Dim ed = Editor("OS-I1")
+        Assert.Equal("NI", Ctl(ed, "tempoentrada").Text)
+        Assert.True(CBool(Ctl(ed, "picprevia").Visible))
+    End Sub
+
+    <Fact>
+    Public Sub Orcamento_ClienteWithNothingTyped_ListsTheQuotesOfEveryClient()
+        Login()
+        TestDb.Query("insert into orcamento (nomecliente, data, finalizado, aprovado, valor, idprofissional, nomepro, idcliente) values ('Paciente Sem Nome Digitado', date_sub(curdate(), interval 10 day), 'N', 'N', 30, 0, 'Prof Q', 0)")
+        TestDb.Query("insert into itens_orcamento (nomeproduto, preco, quantidade, subtotal, idorcamento, idproduto) values ('Limpeza', 30, 1, 30, (select max(idorcamento) from orcamento), 0)")
+        Dim f = Abre(Of salao.orcamento)("ORÇAMENTOSCLÍNICOSToolStripMenuItem")
+        Ctl(f, "datainicial").Value = Date.Today.AddDays(-11)
+        Ctl(f, "datafinal").Value = Date.Today.AddDays(-9)
+        Ctl(f, "cliente").Checked = True
+        Click(Ctl(f, "Button1"))
+        Dim nomes = Find(Of DataGridView)(f, "grademovimento").Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)).ToList()
+        Assert.Equal({"Paciente Sem Nome Digitado"}, nomes)
+    End Sub
 End Class
