@@ -558,19 +558,19 @@ Partial Public Class cadastrofuncionario
         If endereco <> String.Empty Then
             ' Spaces become "+" for the query string, and each part ends with ",+". For example,
             ' city "X Y" becomes "X+Y,+".
-            ENDERECOOBTIDO = endereco.Replace(" ", "+")
+            ENDERECOOBTIDO = Uri.EscapeDataString(endereco).Replace("%20", "+")
             VARlocal.Append(ENDERECOOBTIDO + ",+")
         End If
 
         ' preenche variável com a parte da cidade se possuir
         If cidade <> String.Empty Then
-            CIDADEOBTIDO = cidade.Replace(" ", "+")
+            CIDADEOBTIDO = Uri.EscapeDataString(cidade).Replace("%20", "+")
             VARlocal.Append(CIDADEOBTIDO + ",+")
         End If
 
         ' preenche variável com a parte do estado se possuir
         If estado <> String.Empty Then
-            ESTADOOBTIDO = estado.Replace(" ", "+")
+            ESTADOOBTIDO = Uri.EscapeDataString(estado).Replace("%20", "+")
             VARlocal.Append(ESTADOOBTIDO + ",+")
         End If
 
@@ -606,11 +606,12 @@ Partial Public Class cadastrofuncionario
 
         For Each nodeResultado In nodeListResultados
             ' In the Geocoding XML, location holds lat first and lng second. When there are
-            ' several results, the last one ends up in the fields.
+            ' several results, the first one ends up in the fields.
             lat = nodeResultado.ChildNodes.Item(0).InnerText
             lng = nodeResultado.ChildNodes.Item(1).InnerText
             lati.Text = lat
             longi.Text = lng
+            Exit For
 
 
         Next
