@@ -126,7 +126,7 @@ Partial Public Class pacoteservico
             For k = 0 To CheckedListBox2.CheckedItems.Count - 1
                 Temp = CheckedListBox2.CheckedItems(k)
                 If Temp = dgdgrade.Item(1, dgdgrade.CurrentRow.Index).Value.ToString Then
-                    l = CheckedListBox2.FindString(Temp)
+                    l = CheckedListBox2.CheckedIndices(k)
                     CheckedListBox2.SetItemCheckState(l, CheckState.Unchecked)
                     Exit For
                 End If
