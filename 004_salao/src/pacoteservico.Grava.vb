@@ -20,13 +20,12 @@ Partial Public Class pacoteservico
 
         Dim verificador As Boolean = False
 
-        ' Every grid row must have a match in Form1.servicosuper, since drc2(0) is read here
-        ' without a length check.
+        ' A grid row with no match in Form1.servicosuper counts as no service.
         For i = 0 To gradejobs.Rows.Count - 1
 
             idproduto = gradejobs.Rows(i).Cells(0).Value
             drc2 = Form1.servicosuper.Select("idproduto='" & idproduto & "'")
-            Dim tipop = drc2(0).Item(1).ToString
+            Dim tipop = If(drc2.Length = 0, "", drc2(0).Item(1).ToString)
             If tipop = "02" Then
                 verificador = True
                 Exit For
