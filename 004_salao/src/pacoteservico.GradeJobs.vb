@@ -387,20 +387,23 @@ Partial Public Class pacoteservico
             End If
 
             If gradejobs.Item(5, e.RowIndex).Value = False And gradejobs.Item(4, e.RowIndex).Value = True Then
-                Dim img As Image = Image.FromFile("C:\BririTra\imagens\check.png")
-                ' Each icon is drawn at 10x10 pixels, 40 pixels in from the cell's left edge and 5
-                ' down from its top.
-                e.Graphics.DrawImage(img, e.CellBounds.Left + 40, e.CellBounds.Top + 5, 10, 10)
+                Using img As Image = Image.FromFile("C:\BririTra\imagens\check.png")
+                    ' Each icon is drawn at 10x10 pixels, 40 pixels in from the cell's left edge and 5
+                    ' down from its top.
+                    e.Graphics.DrawImage(img, e.CellBounds.Left + 40, e.CellBounds.Top + 5, 10, 10)
+                End Using
                 e.Handled = True
 
             ElseIf gradejobs.Item(5, e.RowIndex).Value = True And gradejobs.Item(4, e.RowIndex).Value = True Then
-                Dim img As Image = Image.FromFile("C:\BririTra\imagens\ok.png")
-                e.Graphics.DrawImage(img, e.CellBounds.Left + 40, e.CellBounds.Top + 5, 10, 10)
+                Using img As Image = Image.FromFile("C:\BririTra\imagens\ok.png")
+                    e.Graphics.DrawImage(img, e.CellBounds.Left + 40, e.CellBounds.Top + 5, 10, 10)
+                End Using
                 e.Handled = True
 
             Else
-                Dim img As Image = Image.FromFile("C:\BririTra\imagens\shopping.png")
-                e.Graphics.DrawImage(img, e.CellBounds.Left + 40, e.CellBounds.Top + 5, 10, 10)
+                Using img As Image = Image.FromFile("C:\BririTra\imagens\shopping.png")
+                    e.Graphics.DrawImage(img, e.CellBounds.Left + 40, e.CellBounds.Top + 5, 10, 10)
+                End Using
                 e.Handled = True
             End If
 
