@@ -417,6 +417,45 @@ Public Class PackagesTests
         TestDb.Query("delete from paramfidelis")
     End Sub
 
+    ''' <summary>The quote of a client opened for editing, and a way to edit a cell of its first service.</summary>
+    Private Shared Function OpenQuote(f As salao.pacoteservico, cliente As String) As Action(Of Integer, String)
+        Dim grade = Find(Of DataGridView)(f, "gridmarcados")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(3).Value.ToString = cliente)
+        grade.CurrentCell = linha.Cells(3)
+        Raise(grade, "CellDoubleClick", New DataGridViewCellEventArgs(3, linha.Index))
+        Dim servicos = Find(Of DataGridView)(f, "gridservicos")
+        Return Sub(coluna, valor)
+                   servicos.CurrentCell = servicos.Rows(0).Cells(coluna)
+                   Raise(servicos, "CellBeginEdit", New DataGridViewCellCancelEventArgs(coluna, 0))
+                   servicos.Rows(0).Cells(coluna).Value = valor
+                   Raise(servicos, "CellEndEdit", New DataGridViewCellEventArgs(coluna, 0))
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub QuoteService_EditedAgain_SavesTheDiscountOfEachUnit()
+        Dim f = SaveQuote("Noiva Pacotes Sete")
+        Dim edita = OpenQuote(f, "Noiva Pacotes Sete")
+        ' Quantity 2, a discount of 25 on each, then a subtotal of 240 for both: 30 off each 150.
+        edita(2, "2")
+        edita(4, "25")
+        edita(5, "240")
+        Dim id = TestDb.Query("select idpacotedn from pacotedn where nomecliente = 'Noiva Pacotes Sete'").Rows(0)(0)
+        Dim item = TestDb.Query("select qtd, desco, sub from servicospacotesdn where idpacotedn = @p0", id)
+        Assert.Equal({2D, 30D, 240D}, item.Rows(0).ItemArray.Select(Function(v) CDec(v)).ToArray())
+        Assert.Equal(240D, CDec(TestDb.Query("select preco from pacotedn where idpacotedn = @p0", id).Rows(0)(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub QuoteTotal_KeepsTheCentsOfItsServices()
+        Dim f = SaveQuote("Noiva Pacotes Oito", servico:="MAQUIAGEM CENTAVOS", preco:=45.5D)
+        OpenQuote(f, "Noiva Pacotes Oito")(2, "3")
+        Assert.Equal(Format(136.5D, "R$ ##,##0.00"), Find(Of Label)(f, "txttot").Text)
+        Assert.Equal(136.5D, CDec(TestDb.Query("select preco from pacotedn where nomecliente = 'Noiva Pacotes Oito'").Rows(0)(0)))
+        f.Close()
+    End Sub
+
 End Class
 
 ''' <summary>
