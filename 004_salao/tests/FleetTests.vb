@@ -529,4 +529,53 @@ Public Class FleetTests
         Assert.Equal(2, ReportRows())
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub Asset_EnteredAfterADelete_IsSavedAsANewAsset()
+        TestDb.Prepare()
+        TestDb.Query("insert into clientes (nome) values ('Cliente Troca')")
+        Dim idcli = TestDb.Query("select max(id) from clientes").Rows(0)(0).ToString
+        TestDb.Query("insert into ativos (nome, idcliente) values ('Split Velho', @p0)", idcli)
+        Dim f = Open("PCMToolStripMenuItem", "pcmbase")
+        Find(Of Control)(f, "txtidcadastro").Text = idcli
+        Find(Of Control)(f, "txtclicadastro").Text = "Cliente Troca"
+        Find(Of Control)(f, "idativo").Text = TestDb.Query("select idativo from ativos where nome = 'Split Velho'").Rows(0)(0).ToString
+        Find(Of Control)(f, "nomeativo").Text = "Split Velho"
+        Dialogs.AnswerYes(Sub() Find(Of ToolStripButton)(f, "ToolStripButton4").PerformClick())
+        Find(Of Control)(f, "nomeativo").Text = "Split Novo"
+        Find(Of ToolStripButton)(f, "ToolStripButton3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(1, CInt(TestDb.Query("select count(*) from ativos where nome = 'Split Novo'").Rows(0)(0)))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PlanConsult_ShowsEachPlansOwnClient()
+        TestDb.Prepare()
+        NovoPlano("Dono1")
+        Dim f = NovoPlano("Dono2")
+        Find(Of TabControl)(f, "TabControl1").SelectedTab = Find(Of TabPage)(f, "TabPage4")
+        Find(Of ComboBox)(f, "cbbusca").Text = "Split Dono"
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Dim consulta = Find(Of DataGridView)(f, "dgdpcm")
+        Assert.Equal(2, consulta.Rows.Count)
+        For Each r As DataGridViewRow In consulta.Rows
+            Dim n = r.Cells(2).Value.ToString.Replace("Split ", "")
+            Assert.Equal(TestDb.Query("select id from clientes where nome = @p0", "Cliente " & n).Rows(0)(0).ToString, r.Cells(5).Value.ToString)
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UnsavedPlanRow_StaysWhenAnotherCellIsClicked()
+        TestDb.Prepare()
+        Dim f = NovoPlano("Clique")
+        Find(Of Button)(f, "Button2").PerformClick()
+        Dim plano = Find(Of DataGridView)(f, "gridcpm")
+        Dim n = plano.Rows.Count
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(plano, {New DataGridViewCellEventArgs(1, n - 1)})
+        Assert.Equal(n, plano.Rows.Count)
+        f.Close()
+    End Sub
 End Class
