@@ -52,6 +52,8 @@ Public Class tela_ponto
                 campo = "horavolta"
             ElseIf col = 7 Then
                 campo = "horafim"
+            Else
+                Exit Sub
             End If
             sqlstring = "update horaponto set " & campo & " ='" & st.Replace("\", "\\").Replace("'", "''") & "' where idponto='" & idponto & "'"
             executarcomando(sqlstring)
