@@ -78,6 +78,7 @@ Public Class pesquisafornecedores
     End Sub
 
     Private Sub Dgdgrade_CellDoubleClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Dgdgrade.CellDoubleClick
+        If Dgdgrade.CurrentRow.IsNewRow Then Exit Sub
         If origem = "cadastrofornecedores" Then
             cadastrofornecedores.status = CInt(Dgdgrade.CurrentRow.Cells(0).Value())
             cadastrofornecedores.cadastrofornecedores_Load(sender, e)
