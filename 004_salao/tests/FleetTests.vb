@@ -576,6 +576,22 @@ Public Class FleetTests
         Dim n = plano.Rows.Count
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(plano, {New DataGridViewCellEventArgs(1, n - 1)})
         Assert.Equal(n, plano.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TimeClock_NameEditedInTheGrid_IsNotSaved()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias) values ('Prof Ponto Nome', 'N')")
+        TestDb.Query("insert into horaponto (idfuncionario, data, diasemana, horasini) select max(idfuncionario), curdate(), 'SEG', '08:00:00' from profissional")
+        Dim f = Open("PONTOELETRÔNICOToolStripMenuItem", "tela_ponto")
+        Dim grade = Find(Of DataGridView)(f, "gridponto")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) "Prof Ponto Nome".Equals(r.Cells(1).Value))
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(DataGridView).GetMethod("OnCellBeginEdit", flags).Invoke(grade, {New DataGridViewCellCancelEventArgs(1, linha.Index)})
+        linha.Cells(1).Value = "Outro Nome"
+        ' Only the four time columns are saved; the name gave an update without a column.
+        GetType(DataGridView).GetMethod("OnCellEndEdit", flags).Invoke(grade, {New DataGridViewCellEventArgs(1, linha.Index)})
+        Assert.Equal("08:00:00", TestDb.Query("select horasini from horaponto where idponto = @p0", linha.Cells(0).Value).Rows(0)(0).ToString)
         f.Close()
     End Sub
 End Class
