@@ -158,7 +158,7 @@ Partial Public Class movimentofidelidade
                                     percentual2 = (vlr_caixa / vlr_agenda) * 100
                                 End If
                             Catch
-
+                                percentual2 = 0
                             End Try
 
 
