@@ -456,6 +456,31 @@ Public Class PackagesTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub Movement_ClientSearch_OfAClientWithoutCity_SpreadsARelationZeroDiscountOnce()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias) values ('PRO SEM CIDADE', 'N')")
+        TestDb.Query("insert into clientes (nome) values ('Cliente Sem Cidade')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, sessao, ativo) values ('02', 'CORTE SEM CIDADE', 50, 'False', 'True'), ('02', 'ESCOVA SEM CIDADE', 50, 'False', 'True')")
+        TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, relacao_caixa, os, produto, operadora) " &
+                     "select (select max(id) from clientes where nome = 'Cliente Sem Cidade'), (select max(idfuncionario) from profissional where nome = 'PRO SEM CIDADE'), 'Cliente Sem Cidade', '10:00', curdate(), 0, '2', 'P', 'O'")
+        Dim ag = TestDb.Query("select max(idagenda) from agenda where nome = 'Cliente Sem Cidade'").Rows(0)(0)
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, subtotal, finalizado, dn) select @p0, idproduto, 50, 1, 50, 'S', '' from produtos where nome like '% SEM CIDADE'", ag)
+        TestDb.Query("insert into caixa (relacao_agenda, precototal, subtotal, desconto, tp, datacaixa) values (0, 90, 100, 10, 'DINHEIRO', curdate())")
+        TestDb.Query("insert into ordemservico (idagenda, barra) values (@p0, 'A')", ag)
+        Dim f = Open(Of salao.movimentofidelidade)()
+        Find(Of RadioButton)(f, "Cliente").Checked = True
+        Find(Of TextBox)(f, "txtcli").Text = "Cliente Sem Cidade"
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dialogs.Pump(200)
+        ' Each item keeps the discount once: 50 less 10, not rescaled again for the second row.
+        Dim linhas = Find(Of DataGridView)(f, "grademovimento").Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+        Assert.Equal(2, linhas.Count)
+        Assert.All(linhas, Sub(r) Assert.Equal(40D, CDec(r.Cells("Valor").Value)))
+        Assert.Equal(Format(80, "R$ 0.00"), Find(Of Label)(f, "total").Text)
+        f.Close()
+    End Sub
+
 End Class
 
 ''' <summary>
