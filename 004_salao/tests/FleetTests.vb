@@ -592,6 +592,19 @@ Public Class FleetTests
         ' Only the four time columns are saved; the name gave an update without a column.
         GetType(DataGridView).GetMethod("OnCellEndEdit", flags).Invoke(grade, {New DataGridViewCellEventArgs(1, linha.Index)})
         Assert.Equal("08:00:00", TestDb.Query("select horasini from horaponto where idponto = @p0", linha.Cells(0).Value).Rows(0)(0).ToString)
+    End Sub
+
+    <Fact>
+    Public Sub MapSettings_SavedTwiceFromAFreshTable_UpdateTheOneRow()
+        TestDb.Prepare()
+        TestDb.Query("delete from maps")
+        Dim f = Open("CONFIGURAÇÕESDEMAPAToolStripMenuItem", "mapaconfig")
+        Find(Of TextBox)(f, "latitudeini").Text = "-23.5"
+        Find(Of Button)(f, "Button1").PerformClick()
+        Find(Of TextBox)(f, "latitudeini").Text = "-22.9"
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal({"-22.9"}, TestDb.Query("select latitudeini from maps").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString).ToArray())
         f.Close()
     End Sub
 End Class
