@@ -873,4 +873,19 @@ Public Class CheckoutTests
         Assert.Equal(1, Find(Of DataGridView)(c, "dgdgrade2").Rows.Count)
         Assert.Equal(Format(80, "0.00"), Find(Of TextBox)(c, "lblgeral").Text)
     End Sub
+
+    <Fact>
+    Public Sub Cheque_OfSixFigures_IsSavedToTheCent()
+        Login()
+        TestDb.Query("delete from cheques where idcaixa = 987654")
+        Dim lanca = Padrao(Of salao.lancacheque)()
+        Find(Of TextBox)(lanca, "txtcaixa").Text = "987654"
+        Find(Of TextBox)(lanca, "txtnome").Text = "Cliente Cheque Alto"
+        lanca.Show()
+        Dialogs.Pump(200)
+        Find(Of DataGridView)(lanca, "gradecheque").Rows.Add("Itau", "000999", Format(Date.Today, "dd/MM/yyyy"), "123456,78")
+        Find(Of Button)(lanca, "btngrava").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Equal(123456.78D, CDec(TestDb.Query("select valor from cheques where idcaixa = 987654").Rows(0)(0)))
+    End Sub
 End Class
