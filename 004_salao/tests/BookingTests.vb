@@ -680,4 +680,95 @@ Public Class BookingTests
         Assert.Equal(232D, CDec(fat.Rows(0)("valor")))
         Assert.All(ids, Sub(id) Assert.Equal("True", TestDb.Query("select recebido from ordemservico where idagenda = @p0", id).Rows(0)(0)))
     End Sub
+
+    <Fact>
+    Public Sub Marcacao_Cancela_TheOnlyItem_TakesItsPriceOffTheTotal()
+        Login()
+        Dim ids = Cadastros("Cliente Cancela")
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "txtcliente").Text = ids(0).ToString
+        f.txtcliente_LostFocus1(Nothing, EventArgs.Empty)
+        Ctl(f, "dataescolha").Value = Date.Today.AddDays(1)
+        Ctl(f, "hora").Text = "14"
+        Ctl(f, "minuto").Text = "00"
+        Ctl(f, "txtfuncionario").Text = ids(1).ToString
+        Ctl(f, "lblfuncionario").Text = "Prof Cliente Cancela"
+        Ctl(f, "txtdesc").Text = ids(2).ToString
+        f.txtdesc_LostFocus(Nothing, EventArgs.Empty)
+        Ctl(f, "cbempresa").Text = "EMPRESA NOVA"
+        LostFocus(Ctl(f, "cbempresa"))
+        Ctl(f, "cboperadoras").Text = "OPER"
+        Click(Ctl(f, "btnok"))
+        Dim antes = CSng(Ctl(f, "lblgeral").Text)
+        ' Cancelling the booking's only item (Form2.cancela = 5) takes its 80.00 off the total.
+        f.idlog = 1
+        f.removedor = "admin"
+        f.Button4_Click_1(Nothing, EventArgs.Empty)
+        Assert.Equal(0, Ctl(f, "dgdgrade").Rows.Count)
+        Assert.Equal(antes - 80, CSng(Ctl(f, "lblgeral").Text))
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_HoraAndMinutoLeftEmpty_BecomeZero()
+        Login()
+        Dim f = Abre(Of salao.marcacao)("ToolStripMenuItem3")
+        Ctl(f, "hora").Text = ""
+        LostFocus(Ctl(f, "hora"))
+        Ctl(f, "minuto").Text = ""
+        LostFocus(Ctl(f, "minuto"))
+        Assert.Equal({"0", "0"}, {CStr(Ctl(f, "hora").Text), CStr(Ctl(f, "minuto").Text)})
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_GravarOrdemServico_StoresTheQrCodeOfTheNewOrder()
+        Login()
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "hora").Text = "10"
+        Ctl(f, "minuto").Text = "00"
+        f.gravar_ordemservico(0, "OS-QR1", "0", "OPER", Date.Today, "")
+        ' The QR printed with the OS holds the number of the order just written.
+        Dim os = TestDb.Query("select idordemservico, qrcod from ordemservico where numos='OS-QR1'").Rows(0)
+        Using imagem As New Bitmap(New MemoryStream(CType(os("qrcod"), Byte())))
+            Assert.Equal(os("idordemservico").ToString, New ZXing.BarcodeReader().Decode(imagem)?.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OrdemServicoe_Gravar_NewBarcodeAndAddress_StoresTheBarcode_AndKeepsTheCoordinatesWhenNotLocated()
+        Login()
+        Dim id = OS("Cliente Barra", "OS-R7")
+        TestDb.Query("update agenda set latitude='-22.9', longitude='-43.2' where idagenda=@p0", id)
+        Dim ed = Editor("OS-R7")
+        Ctl(ed, "barra").Text = "777"
+        Ctl(ed, "txtendereco").Text = "RUA B 2"
+        Click(Ctl(ed, "btngrava"))
+        Assert.Equal("777", TestDb.Query("select barra from ordemservico where idagenda=@p0", id).Rows(0)(0))
+        ' The address is not geolocated here (no answer from the service): the stored coordinates stay.
+        Assert.Equal(New Object() {"-22.9", "-43.2"}, TestDb.Query("select latitude, longitude from agenda where idagenda=@p0", id).Rows(0).ItemArray)
+    End Sub
+
+    <Fact>
+    Public Sub OrdemServicoe_StartedOSWithoutLoggedEntryDate_LoadsWhole_AndShowsItsPreview()
+        Login()
+        Dim id = OS("Cliente Inicio", "OS-I1")
+        TestDb.Query("update agenda set inicioatendimento=concat(curdate(), ' 08:15') where idagenda=@p0", id)
+        TestDb.Query("update ordemservico set imagemprevia='previa.jpg' where idagenda=@p0", id)
+        Dim ed = Editor("OS-I1")
+        Assert.Equal("NI", Ctl(ed, "tempoentrada").Text)
+        Assert.True(CBool(Ctl(ed, "picprevia").Visible))
+    End Sub
+
+    <Fact>
+    Public Sub Orcamento_ClienteWithNothingTyped_ListsTheQuotesOfEveryClient()
+        Login()
+        TestDb.Query("insert into orcamento (nomecliente, data, finalizado, aprovado, valor, idprofissional, nomepro, idcliente) values ('Paciente Sem Nome Digitado', date_sub(curdate(), interval 10 day), 'N', 'N', 30, 0, 'Prof Q', 0)")
+        TestDb.Query("insert into itens_orcamento (nomeproduto, preco, quantidade, subtotal, idorcamento, idproduto) values ('Limpeza', 30, 1, 30, (select max(idorcamento) from orcamento), 0)")
+        Dim f = Abre(Of salao.orcamento)("ORÇAMENTOSCLÍNICOSToolStripMenuItem")
+        Ctl(f, "datainicial").Value = Date.Today.AddDays(-11)
+        Ctl(f, "datafinal").Value = Date.Today.AddDays(-9)
+        Ctl(f, "cliente").Checked = True
+        Click(Ctl(f, "Button1"))
+        Dim nomes = Find(Of DataGridView)(f, "grademovimento").Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)).ToList()
+        Assert.Equal({"Paciente Sem Nome Digitado"}, nomes)
+    End Sub
 End Class
