@@ -90,6 +90,28 @@ Public Class individual
     Private Function mostraregistros(ByRef parametro, ByRef parametro2)
 
         sqlstring = " SELECT COUNT(*) FROM caixa,agenda,profissional where datacaixa BETWEEN " & parametro & " and " & parametro2 & " and caixa.idagendamento = agenda.idagenda and agenda.idfuncionario = profissional.idfuncionario and profissional.nome = @nome"
+        Return valorunico()
+    End Function
+
+    Private Function mostradescontos(ByRef parametro, ByRef parametro2)
+
+        ' When no rows match, SUM returns NULL, while COUNT still returns 0. The NULL result
+        ' is returned as 0.
+        sqlstring = " select sum(desconto) from caixa,agenda,profissional where datacaixa BETWEEN " & parametro & " and " & parametro2 & " and caixa.idagendamento = agenda.idagenda and agenda.idfuncionario = profissional.idfuncionario and profissional.nome = @nome"
+        Return valorunico()
+    End Function
+
+    Private Function mostravalortotal(ByRef parametro, ByRef parametro2)
+
+        sqlstring = " select sum(precototal) from caixa,agenda,profissional where datacaixa BETWEEN " & parametro & " and " & parametro2 & " and caixa.idagendamento = agenda.idagenda and agenda.idfuncionario = profissional.idfuncionario and profissional.nome = @nome"
+        Return valorunico()
+    End Function
+
+    ''' <summary>
+    ''' Runs sqlstring with @nome set to the chosen professional and returns its single value, 0
+    ''' for a NULL. The reader and the connection are closed whether or not it throws.
+    ''' </summary>
+    Private Function valorunico()
         Dim objconx As New MySqlConnection(conexao)
         Dim objcomando As New MySqlCommand(sqlstring, objconx)
         objcomando.Parameters.AddWithValue("@nome", If(selecionado, ""))
@@ -100,56 +122,6 @@ Public Class individual
 
             ' Read has to run to move onto the single result row before Item(0) is read. The empty
             ' block is only that step.
-            If objdr.Read() Then
-
-            End If
-
-            Return objdr.Item(0)
-        Finally
-            If objdr IsNot Nothing Then
-                objdr.Close()
-            End If
-            objconx.Close()
-        End Try
-    End Function
-
-    Private Function mostradescontos(ByRef parametro, ByRef parametro2)
-
-        ' When no rows match, SUM returns NULL, while COUNT still returns 0. The NULL result
-        ' is returned as 0.
-        sqlstring = " select sum(desconto) from caixa,agenda,profissional where datacaixa BETWEEN " & parametro & " and " & parametro2 & " and caixa.idagendamento = agenda.idagenda and agenda.idfuncionario = profissional.idfuncionario and profissional.nome = @nome"
-        Dim objconx As New MySqlConnection(conexao)
-        Dim objcomando As New MySqlCommand(sqlstring, objconx)
-        objcomando.Parameters.AddWithValue("@nome", If(selecionado, ""))
-        objconx.Open()
-
-        Try
-            objdr = objcomando.ExecuteReader()
-
-            If objdr.Read() Then
-
-            End If
-
-            Return If(IsDBNull(objdr.Item(0)), 0, objdr.Item(0))
-        Finally
-            If objdr IsNot Nothing Then
-                objdr.Close()
-            End If
-            objconx.Close()
-        End Try
-    End Function
-
-    Private Function mostravalortotal(ByRef parametro, ByRef parametro2)
-
-        sqlstring = " select sum(precototal) from caixa,agenda,profissional where datacaixa BETWEEN " & parametro & " and " & parametro2 & " and caixa.idagendamento = agenda.idagenda and agenda.idfuncionario = profissional.idfuncionario and profissional.nome = @nome"
-        Dim objconx As New MySqlConnection(conexao)
-        Dim objcomando As New MySqlCommand(sqlstring, objconx)
-        objcomando.Parameters.AddWithValue("@nome", If(selecionado, ""))
-        objconx.Open()
-
-        Try
-            objdr = objcomando.ExecuteReader()
-
             If objdr.Read() Then
 
             End If
