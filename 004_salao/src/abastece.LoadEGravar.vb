@@ -290,7 +290,7 @@ Partial Public Class abastece
         ' gast is written with InvariantCulture so the decimal separator is a point (1234.56, not
         ' 1234,56), which MySQL reads as a number. Dates use yyyy-MM-dd for the same reason.
         sqlstring = "insert into manutencao (entrada,   saida,  dias,      oficina, gasto,    veiculo,    manutencao,    memorando    ) " & _
-           "values ('" & CType(Format(dtentrada, "yyyy-MM-dd"), String) & "','" & CType(Format(dtsaida, "yyyy-MM-dd"), String) & "','" & escapa_sql(dias.Text) & "','" & _
+           "values ('" & Format(dtentrada, "yyyy-MM-dd") & "','" & Format(dtsaida, "yyyy-MM-dd") & "','" & escapa_sql(dias.Text) & "','" & _
            escapa_sql(cboficina.Text) & "','" & gast.ToString(CultureInfo.InvariantCulture) & "','" & _
            escapa_sql(veiculo.Text) & "','" & escapa_sql(manutencao.Text) & "','" & _
            escapa_sql(memorando.Text) & "')"
@@ -339,7 +339,7 @@ Partial Public Class abastece
         gast = Replace(gast, "R$ ", "")
 
         ' The WHERE on idmanutencao limits the update to the record currently shown.
-        sql = " update manutencao set  entrada = '" & CType(Format(dtentrada, "yyyy-MM-dd"), String) & "'  , saida = '" & CType(Format(dtsaida, "yyyy-MM-dd"), String) & "'  , dias           = '" & escapa_sql(dias.Text) & "'  , oficina           = '" & escapa_sql(cboficina.Text) & "'  , gasto              = '" & gast.ToString(CultureInfo.InvariantCulture) & "'  , veiculo              = '" &
+        sql = " update manutencao set  entrada = '" & Format(dtentrada, "yyyy-MM-dd") & "'  , saida = '" & Format(dtsaida, "yyyy-MM-dd") & "'  , dias           = '" & escapa_sql(dias.Text) & "'  , oficina           = '" & escapa_sql(cboficina.Text) & "'  , gasto              = '" & gast.ToString(CultureInfo.InvariantCulture) & "'  , veiculo              = '" &
          escapa_sql(veiculo.Text) & "'  , manutencao              = '" & escapa_sql(manutencao.Text) & "'  , memorando            = '" & escapa_sql(memorando.Text) & "'  where idmanutencao = '" & escapa_sql(idmanutencao.Text) & "'"
         banco.EXECUTAR_COMANDO(sql)
         MessageBox.Show("Manutenção atualizada com sucesso")
@@ -369,10 +369,10 @@ Partial Public Class abastece
         ' Columns and values are matched by position. Adding a column needs a value at the same
         ' place in both lists.
         sqlstring = "insert into multas (veiculo,   dia,  horario,      local, natureza,    infracao,    condutor,    vencimento,    pagamento,    gasto,    placa    ) " & _
-                    "values ('" & escapa_sql(cbveiculo2.Text) & "','" & CType(Format(dtentrada, "yyyy-MM-dd"), String) & "','" & _
+                    "values ('" & escapa_sql(cbveiculo2.Text) & "','" & Format(dtentrada, "yyyy-MM-dd") & "','" & _
                     escapa_sql(horario.Text) & "','" & escapa_sql(local.Text) & "','" & escapa_sql(natureza.Text) & "','" & _
                              escapa_sql(infracao.Text) & "','" & escapa_sql(cbcondutor.Text) & "','" & _
-                    CType(Format(dtvencimento, "yyyy-MM-dd"), String) & "','" & CType(Format(dtsaida, "yyyy-MM-dd"), String) & "','" & _
+                    Format(dtvencimento, "yyyy-MM-dd") & "','" & Format(dtsaida, "yyyy-MM-dd") & "','" & _
                         gast.ToString(CultureInfo.InvariantCulture) & "','" & escapa_sql(multaplaca.Text) & "')"
 
         executarcomando(sqlstring)
