@@ -84,12 +84,10 @@ Partial Public Class abastece
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim tab As New DataTable
         frmimp.Show()
         Dim rpt As New despcombustivel
-        tab = rel
         ' The report is bound to rel, not to the grid, so it prints whatever rel holds.
-        rpt.SetDataSource(tab)
+        rpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
 
@@ -286,11 +284,9 @@ Partial Public Class abastece
     End Function
 
     Private Sub impmulta_Click(sender As Object, e As EventArgs) Handles impmulta.Click
-        Dim tab As New DataTable
         frmimp.Show()
         Dim rpt As New despcmulta
-        tab = relmulta
-        rpt.SetDataSource(tab)
+        rpt.SetDataSource(relmulta)
         ' The report reads relmulta, which is only refilled when the search returns rows.
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
@@ -458,11 +454,9 @@ Partial Public Class abastece
     End Function
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim tab As New DataTable
         frmimp.Show()
         Dim rpt As New despmanu
-        tab = relmanutencao
-        rpt.SetDataSource(tab)
+        rpt.SetDataSource(relmanutencao)
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
 
