@@ -329,10 +329,7 @@ Partial Public Class abastece
                 newrow(0) = 0
             End If
             If Not (IsDBNull(tab.Rows(i)("data"))) Then
-                Dim aaa, pp
-                aaa = tab.Rows(i)("data")
-                pp = Convert.ToDateTime(aaa)
-                newrow(1) = pp
+                newrow(1) = Convert.ToDateTime(tab.Rows(i)("data"))
             Else
                 ' A null date becomes the text "19800101" rather than a Date.
                 newrow(1) = "19800101"

@@ -133,10 +133,7 @@ Partial Public Class abastece
                 rowArray(1) = ""
             End If
             If Not IsDBNull(tab.Rows.Item(i)("data")) Then
-                Dim datasaida = tab.Rows.Item(i)("data")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(2) = dataconvertida
+                rowArray(2) = Convert.ToDateTime(tab.Rows.Item(i)("data"))
             Else
                 rowArray(2) = "19800101"
             End If
@@ -175,20 +172,14 @@ Partial Public Class abastece
 
 
             If Not IsDBNull(tab.Rows.Item(i)("vcto")) Then
-                Dim datasaida = tab.Rows.Item(i)("vcto")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(8) = dataconvertida
+                rowArray(8) = Convert.ToDateTime(tab.Rows.Item(i)("vcto"))
             Else
                 rowArray(8) = "19800101"
             End If
 
 
             If Not IsDBNull(tab.Rows.Item(i)("pgto")) Then
-                Dim datasaida = tab.Rows.Item(i)("pgto")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(9) = dataconvertida
+                rowArray(9) = Convert.ToDateTime(tab.Rows.Item(i)("pgto"))
             Else
                 rowArray(9) = "19800101"
             End If
@@ -374,18 +365,12 @@ Partial Public Class abastece
 
 
             If Not IsDBNull(tab.Rows.Item(i)("entrada")) Then
-                Dim datasaida = tab.Rows.Item(i)("entrada")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(1) = dataconvertida
+                rowArray(1) = Convert.ToDateTime(tab.Rows.Item(i)("entrada"))
             Else
                 rowArray(1) = "19800101"
             End If
             If Not IsDBNull(tab.Rows.Item(i)("saida")) Then
-                Dim datasaida = tab.Rows.Item(i)("saida")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(2) = dataconvertida
+                rowArray(2) = Convert.ToDateTime(tab.Rows.Item(i)("saida"))
             Else
                 rowArray(2) = "19800101"
             End If
