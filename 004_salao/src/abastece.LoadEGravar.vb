@@ -39,21 +39,21 @@ Partial Public Class abastece
 
         End If
 
-        Dim customerImage As Object = New DataColumn
-        customerImage.dataType = System.Type.GetType("System.Byte[]")
-        customerImage.AllowDBNull = True
-        customerImage.ColumnName = "imagem"
+        Dim col As Object = New DataColumn
+        col.dataType = System.Type.GetType("System.Byte[]")
+        col.AllowDBNull = True
+        col.ColumnName = "imagem"
 
         ' The image column defaults to the first cell of Form1.tablogo, or to an empty byte array
         ' when that table has no rows. Adding the column fills existing rows with this default, so
         ' imagem is never null.
         If Form1.tablogo.Rows.Count > 0 Then
-            customerImage.DefaultValue = Form1.tablogo.Rows(0)(0)
+            col.DefaultValue = Form1.tablogo.Rows(0)(0)
         Else
-            customerImage.DefaultValue = New Byte() {}
+            col.DefaultValue = New Byte() {}
         End If
 
-        tab.Columns.Add(customerImage)
+        tab.Columns.Add(col)
 
         ' With no fuel records, the fields keep their designer values.
         If tab.Rows.Count > 0 Then
