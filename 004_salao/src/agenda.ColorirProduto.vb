@@ -33,13 +33,13 @@ Partial Public Class agenda
             WEB_REQUEST.Method = "POST" '   ' Set the Method property...
             ' The body is sent as UTF-8 bytes, so the length below counts bytes, not characters:
             ' "a=ç" is 3 characters but 4 bytes.
-            Dim accounr As Byte() = Encoding.UTF8.GetBytes(data)
+            Dim byteData As Byte() = Encoding.UTF8.GetBytes(data)
             WEB_REQUEST.ContentType = "application/x-www-form-urlencoded" '   ' Set ContentType property
             ' ContentLength must be set before GetRequestStream and must match the bytes written,
             ' or the request fails.
-            WEB_REQUEST.ContentLength = accounr.Length '   ' Set ContentLength property
+            WEB_REQUEST.ContentLength = byteData.Length '   ' Set ContentLength property
             STREAM_REQUEST = WEB_REQUEST.GetRequestStream() '   ' Obtain request stream
-            STREAM_REQUEST.Write(accounr, 0, accounr.Length) '   ' Send data to remote
+            STREAM_REQUEST.Write(byteData, 0, byteData.Length) '   ' Send data to remote
             ' The request stream is closed before GetResponse so the body is complete when the
             ' response is requested.
             STREAM_REQUEST.Close() '   ' Close the stream object
