@@ -268,11 +268,9 @@ Public Class avaliacao
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim tabela4 As New DataTable
         frmimp.Show()
         Dim report As New CrystalReport3
-        tabela4 = rel
-        report.SetDataSource(tabela4)
+        report.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = report
     End Sub
 End Class
