@@ -166,9 +166,8 @@ Public Class avaliacao
 
             varfinal.Columns.Add("%", GetType(Integer))
 
-            Dim myDV As DataTable = varfinal
             Dim linha = 1
-            For Each row As DataRow In myDV.Rows
+            For Each row As DataRow In varfinal.Rows
                 Dim qtda = row("Soma") 'Datarow From DataTable
                 If IsDBNull(qtda) = True Then
                     row("%") = DBNull.Value
