@@ -93,14 +93,14 @@ Public Class avaliacao
             varfinal.Rows.Clear()
 
             Dim Dr As DataRow
-            Dim Row
+            Dim idfuncionario
             For a As Integer = 0 To qtd - 1
 
-                Row = var0.Rows(a).Item(0)
+                idfuncionario = var0.Rows(a).Item(0)
 
                 Dr = var.NewRow
-                var = banco.Consulta("select idagenda,  sum(p1)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario='" & Row & "' )as Qtd,profissional.nome from agenda " &
-                                 "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.idfuncionario='" & Row & "' and idagenda <> '' ")
+                var = banco.Consulta("select idagenda,  sum(p1)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario='" & idfuncionario & "' )as Qtd,profissional.nome from agenda " &
+                                 "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.idfuncionario='" & idfuncionario & "' and idagenda <> '' ")
 
                 For Each Dr In var.Rows
                     Dr("idagenda") = var.Rows(0)(0)
@@ -109,8 +109,8 @@ Public Class avaliacao
                     varfinal.Merge(var)
                 Next
 
-                var2 = banco.Consulta("select idagenda, sum(p2)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario='" & Row & "' )as Qtd,profissional.nome from agenda " &
-                "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.idfuncionario='" & Row & "' and idagenda <> '' ")
+                var2 = banco.Consulta("select idagenda, sum(p2)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario='" & idfuncionario & "' )as Qtd,profissional.nome from agenda " &
+                "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.idfuncionario='" & idfuncionario & "' and idagenda <> '' ")
 
                 For Each Dr In var2.Rows
                     Dr("idagenda") = var2.Rows(0)(0)
@@ -119,8 +119,8 @@ Public Class avaliacao
                     varfinal.Merge(var2)
                 Next
 
-                var3 = banco.Consulta("select idagenda, sum(p3)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario='" & Row & "' )as Qtd,profissional.nome from agenda " &
-                "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.idfuncionario='" & Row & "' and idagenda <>'' ")
+                var3 = banco.Consulta("select idagenda, sum(p3)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario='" & idfuncionario & "' )as Qtd,profissional.nome from agenda " &
+                "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.idfuncionario='" & idfuncionario & "' and idagenda <>'' ")
 
                 For Each Dr In var3.Rows
                     Dr("idagenda") = var3.Rows(0)(0)
@@ -129,8 +129,8 @@ Public Class avaliacao
                     varfinal.Merge(var3)
                 Next
 
-                var4 = banco.Consulta("select idagenda, sum(p4)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario='" & Row & "' )as Qtd,profissional.nome from agenda " &
-                "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.idfuncionario='" & Row & "' and idagenda<> '' ")
+                var4 = banco.Consulta("select idagenda, sum(p4)as Soma,(SELECT COUNT(*) FROM agenda where data1 between '" & ref2 & "' and '" & fin2 & "' and idfuncionario='" & idfuncionario & "' )as Qtd,profissional.nome from agenda " &
+                "inner join profissional on profissional.idfuncionario=agenda.idfuncionario  where data1 between '" & ref2 & "' and '" & fin2 & "' and profissional.idfuncionario='" & idfuncionario & "' and idagenda<> '' ")
 
                 For Each Dr In var4.Rows
                     Dr("idagenda") = var4.Rows(0)(0)
