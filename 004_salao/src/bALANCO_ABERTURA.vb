@@ -429,7 +429,7 @@ Public Class bALANCO_ABERTURA
                         Else
                             ' Setting FormattingApplied stops the grid from formatting the value a
                             ' second time. Only the Troco column is shown as currency.
-                            e.Value = Format(CDec(e.Value), "R$ 0.00") '(modificação feita aqui)
+                            e.Value = Format(CDec(e.Value), "R$ 0.00")
                             e.FormattingApplied = True
                         End If
                     Catch formatEx As FormatException
