@@ -140,8 +140,8 @@ Public Class bALANCO_ABERTURA
         If var.Rows.Count = 0 Then
 
         Else
-            Dim [decimal] As Boolean = IsDBNull(var.Rows(0).Item(0))
-            If [decimal] = False Then
+            Dim nulo As Boolean = IsDBNull(var.Rows(0).Item(0))
+            If nulo = False Then
                 ' A DBNull opening float is shown as R$ 0.00 and counts as zero in the net total.
                 volume = CDec(var.Rows(0).Item(0))
             Else
