@@ -29,7 +29,6 @@ Public Class bALANCO_ABERTURA
     Dim volume As Decimal
 
     Dim rel As New DataSet2.DataTableDataTable
-    Dim dt As New DataTable
     Dim dataconsulta As Date
 
 
@@ -409,8 +408,7 @@ Public Class bALANCO_ABERTURA
 
         ' The report shows whatever rel held after the last double-click. If no day has been
         ' picked yet, rel is empty.
-        dt = rel
-        crRelat.SetDataSource(dt)
+        crRelat.SetDataSource(rel)
 
         frmimp.CrystalReportViewer1.ReportSource = crRelat
 
