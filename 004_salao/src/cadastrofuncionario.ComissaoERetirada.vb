@@ -378,10 +378,9 @@ Partial Public Class cadastrofuncionario
             ' no other insert lands in between.
             Dim id As Integer = Me.mostrar_ultimo_retiarada
 
-            Dim bb As Integer = id
             dgdgrade.Rows.RemoveAt(dgdgrade.Rows.Count - 1)
 
-            Me.dgdgrade.Rows.Add(dataescolha.Value.Date.ToShortDateString, txtdesc.Text, txtfuncionario.Text, lbldesc.Text, lblpreco.Text, txtqtd.Text, lblsub.Text, bb, identradaproduto.Text)
+            Me.dgdgrade.Rows.Add(dataescolha.Value.Date.ToShortDateString, txtdesc.Text, txtfuncionario.Text, lbldesc.Text, lblpreco.Text, txtqtd.Text, lblsub.Text, id, identradaproduto.Text)
 
             lbldesc.Text = ""
             lblpreco.Text = ""
