@@ -60,8 +60,7 @@ Partial Public Class cadastrofuncionario
         especialidades.Items.Clear()
         executadas.Items.Clear()
         ' Binding an empty table empties the grid without touching the old DataTable.
-        Dim td1 As New DataTable
-        Me.dgdgrade.DataSource = td1
+        Me.dgdgrade.DataSource = New DataTable
         txtfuncionario.Text = ""
         nomeprofissional.Text = ""
         txtformacao.Text = "Selecione a Categoria"
