@@ -358,7 +358,7 @@ Partial Public Class agenda
         Dim numerodalinha = nomes.SelectedValue.ToString
 
 
-        lblnome.Text = nomes.Text.ToString
+        lblnome.Text = nomes.Text
 
         ' This text is what Object.ToString gives for a type meusdados nested in agenda. It
         ' matches when SelectedValue is such an item rather than a plain value.
