@@ -109,7 +109,7 @@ Partial Public Class agenda
                     ' value with no dash has no element 1, so the index fails and the outer Catch
                     ' ends the whole pass.
                     partesHora = Split(horaAgenda, "-")
-                    horaAgenda = partesHora(1).ToString
+                    horaAgenda = partesHora(1)
 
                     horaAgenda = horaAgenda.Replace(" ", "")
                     hoje = Date.Today
@@ -522,7 +522,7 @@ Partial Public Class agenda
                     horaAgenda2 = gradealemao(5, linha2).Value.ToString
 
                     partesHora2 = Split(horaAgenda2, "-")
-                    horaAgenda2 = partesHora2(1).ToString
+                    horaAgenda2 = partesHora2(1)
 
                     horaAgenda2 = horaAgenda2.Replace(" ", "")
                     hoje2 = Date.Today
@@ -932,7 +932,7 @@ Partial Public Class agenda
                     horaAgenda3 = gradealemao(5, linha3).Value.ToString
 
                     partesHora3 = Split(horaAgenda3, "-")
-                    horaAgenda3 = partesHora3(1).ToString
+                    horaAgenda3 = partesHora3(1)
 
                     horaAgenda3 = horaAgenda3.Replace(" ", "")
                     hoje3 = Date.Today

@@ -33,7 +33,7 @@ Partial Public Class agenda
                     ' Keeps the text after the first "-", so "09:00 - 10:00" gives "10:00". A
                     ' value without "-" throws here, and the Catch for the row then skips the rest of it.
                     Dim horaseparada = Split(hora, "-")
-                    hora = horaseparada(1).ToString
+                    hora = horaseparada(1)
                     hora = hora.Replace(" ", "")
 
                     Dim datass As Date = Date.Today
@@ -236,7 +236,7 @@ Partial Public Class agenda
 
                     Dim hora As Object = gradeorcamento.Item(5, k).Value.ToString
                     Dim horaseparada = Split(hora, "-")
-                    hora = horaseparada(1).ToString
+                    hora = horaseparada(1)
                     hora = hora.Replace(" ", "")
 
                     Dim datass As Date = Date.Today
@@ -415,7 +415,7 @@ Partial Public Class agenda
                     ' the Catch for the row.
                     Dim hora As Object = gradeorcamento.Item(3, x).Value.ToString
                     Dim horaseparada = Split(hora, "-")
-                    hora = horaseparada(1).ToString
+                    hora = horaseparada(1)
                     hora = hora.Replace(" ", "")
 
                     Dim datass As Date = Date.Today
