@@ -279,8 +279,6 @@ Partial Public Class cadastroproduto
         End If
     End Sub
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
-        Dim dt1 As New DataTable
-
         ' Without a range search there is nothing to print.
         If gridcontas.Rows.Count = 0 Then
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -293,11 +291,9 @@ Partial Public Class cadastroproduto
         Dim rpt As New CrystalReport1
 
         ' The report is fed from rel3, the table array3() fills.
-        dt1 = rel3
-
         ' The viewer is shown before its source is set and picks the report up when it is
         ' assigned.
-        rpt.SetDataSource(dt1)
+        rpt.SetDataSource(rel3)
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
     ''' <summary>
@@ -436,8 +432,6 @@ Partial Public Class cadastroproduto
         End Try
     End Sub
     Private Sub gridcontas_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridcontas.CellDoubleClick
-        Dim dt1 As New DataTable
-
         If gridcontas.Rows.Count = 0 Then
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -447,9 +441,7 @@ Partial Public Class cadastroproduto
         Dim rpt As New CrystalReport1
 
         ' This prints rel, the table array() fills, while Button10 prints rel3.
-        dt1 = rel
-
-        rpt.SetDataSource(dt1)
+        rpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
 

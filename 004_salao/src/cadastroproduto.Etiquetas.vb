@@ -266,7 +266,6 @@ Partial Public Class cadastroproduto
         ' kassas makes sure the blank offset labels are added only once, before the first product,
         ' not before every product in the grid.
         kassas = True
-        Dim sd As New DataTable
         Dim total, cod
         Dim k As Integer = 0
         ' rel2 is cleared once here and then collects labels for every product in the grid, in
@@ -358,9 +357,8 @@ Partial Public Class cadastroproduto
             frmimp.Show()
 
             Dim report As New CrystalReport1
-            ' sd refers to the same table as rel2, so the report reads the labels built above.
-            sd = rel2
-            report.SetDataSource(sd)
+            ' The report reads the labels built above in rel2.
+            report.SetDataSource(rel2)
             frmimp.CrystalReportViewer1.ReportSource = report
         End If
 

@@ -342,18 +342,15 @@ Partial Public Class cadastroproduto
             Exit Sub
         End If
         frmimp.Show()
-        Dim dt As DataTable
         If GroupBox10.Text = "PRODUTOS EM FALTA" Then
             Dim rel As New relproduto
 
-            dt = relatorio
-            rel.SetDataSource(dt)
+            rel.SetDataSource(relatorio)
             frmimp.CrystalReportViewer1.ReportSource = rel
         Else
             Dim rel As New relestoque
 
-            dt = relatorioestoque
-            rel.SetDataSource(dt)
+            rel.SetDataSource(relatorioestoque)
             frmimp.CrystalReportViewer1.ReportSource = rel
         End If
     End Sub

@@ -166,23 +166,19 @@ Partial Public Class cadastroproduto
 
     Private Sub Button17_Click(sender As Object, e As EventArgs) Handles Button17.Click
         frmimp.Show()
-        Dim DsDataSet As New DataTable
         Dim rptDocument As New relatorio_entrada_estoque
 
         ' Both stock-entry reports bind to rel4, so they show whatever arrayprod last loaded.
-        DsDataSet = rel4
-        rptDocument.SetDataSource(DsDataSet)
+        rptDocument.SetDataSource(rel4)
         frmimp.CrystalReportViewer1.ReportSource = rptDocument
 
     End Sub
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         frmimp.Show()
-        Dim DsDataSet As New DataTable
         Dim rptDocument As New grafico_entrada_estoque
 
-        DsDataSet = rel4
-        rptDocument.SetDataSource(DsDataSet)
+        rptDocument.SetDataSource(rel4)
         frmimp.CrystalReportViewer1.ReportSource = rptDocument
     End Sub
 
