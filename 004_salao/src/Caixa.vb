@@ -331,7 +331,6 @@ Public Class Caixa
 
         Else : Exit Sub
         End If
-        Dim tabelarel As DataTable = New DataTable
         Dim hoje As Date = Date.Now.Date 'pega data atual
         ' Fidelidade rows are left out, so loyalty points never reach the closing report. This
         ' date uses yyyy/MM/dd and others use yyyyMMdd; MySQL reads both as the same date.
@@ -358,8 +357,7 @@ Public Class Caixa
         frmimp.Show()
 
         rel5 = New relfechamento
-        tabelarel = rel
-        rel5.SetDataSource(tabelarel)
+        rel5.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rel5
 
 
