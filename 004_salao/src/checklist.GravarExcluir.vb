@@ -114,17 +114,14 @@ Partial Public Class checklist
     End Sub
 
     ''' <summary>
-    ''' The report is bound to whatever rel holds when the button is clicked. The DataTable created
-    ''' on the next line is replaced by rel before it is used.
+    ''' The report is bound to whatever rel holds when the button is clicked.
     ''' </summary>
     Private Sub btnimprimir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnimprimir.Click
-        Dim dt As New DataTable()
         ' The viewer form is shown before the report is assigned, so its ReportSource is set while
         ' the form is already open.
         frmimp.Show()
         Dim rpt As New relchecklistveiculo
-        dt = rel
-        rpt.SetDataSource(dt)
+        rpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rpt
 
     End Sub

@@ -418,17 +418,14 @@ Partial Public Class checklist
     ''' SAVED AND RELOADED ARE NOT IN THE REPORT.
     ''' </summary>
     Private Sub ToolStripButton9_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton9.Click
-        Dim newdv As New DataTable
-
         ' THE VIEWER FORM APPEARS FIRST. IT SHOWS THE REPORT ONCE REPORTSOURCE IS ASSIGNED BELOW.
         frmimp.Show()
 
 
         Dim RPT As New relchecklistveiculo_entrada
-        newdv = rel2
         ' THE DATA SOURCE MUST BE SET BEFORE THE REPORT IS HANDED TO THE VIEWER, OR THE VIEWER
         ' RENDERS IT WITHOUT THESE ROWS.
-        RPT.SetDataSource(newdv)
+        RPT.SetDataSource(rel2)
         frmimp.CrystalReportViewer1.ReportSource = RPT
     End Sub
 
