@@ -39,17 +39,17 @@ Public Class cadoperadora
         Return texto.Replace("\", "\\").Replace("'", "''")
     End Function
     Sub Abrir()
-        If Me.WindowState = 2 Then
+        If Me.WindowState = System.Windows.Forms.FormWindowState.Maximized Then
             Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
             Me.BringToFront()
             Me.Activate()
         End If
-        If Me.WindowState = 0 Then
+        If Me.WindowState = System.Windows.Forms.FormWindowState.Normal Then
             Me.WindowState = System.Windows.Forms.FormWindowState.Normal
             Me.BringToFront()
             Me.Activate()
         End If
-        If Me.WindowState = 1 Then
+        If Me.WindowState = System.Windows.Forms.FormWindowState.Minimized Then
             Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
             Me.BringToFront()
             Me.Activate()
