@@ -35,11 +35,10 @@ Partial Public Class cadastroproduto
 
         frica = Form1.servicosuper.Select(" idproduto= '" & idp & "' AND codigo <> '02' ")
 
-        Dim xxx As Integer = frica.Length
         Dim data As Object
 
 
-        If xxx <> 0 Then
+        If frica.Length <> 0 Then
 
             txtidproduto.Text = frica(0)(0)
             txtnomprod.Text = frica(0)(2)

@@ -45,8 +45,7 @@ Partial Public Class cadastroproduto
             ' nothing matches, the fields keep their previous contents and only the stock figure
             ' below is refreshed.
             frica = Form1.servicosuper.Select(" idproduto= '" & status & "' AND codigo <> '02' ")
-            Dim i As Integer = frica.Length
-            If i = 0 Then
+            If frica.Length = 0 Then
                 GoTo sai2
 
             Else
@@ -275,8 +274,7 @@ sai2:
                 Exit Sub
             End If
             frica = Form1.produtosuper.Select(" idproduto= '" & rt & "' AND codigo <> '02' ")
-            Dim r As Integer = frica.Length
-            If r = 0 Then
+            If frica.Length = 0 Then
                 GoTo sai
             Else
 
