@@ -7,24 +7,22 @@ Partial Public Class cadastroproduto
     Inherits System.Windows.Forms.Form
 
     Private Sub atualizaqtd()
-        Dim x
         ' Sum over the shared stock table, skipping rows whose identradaproduto is '0'. With no
         ' matching rows Compute returns DBNull, which the next check turns into 0.
         Dim qtd As Object = Form1.magicestoque.Compute("Sum(Quantidade)", "identradaproduto <> '0'")
-        x = qtd
-        cloneqtd.Text = x.ToString
-        If IsDBNull(x) Then
+        cloneqtd.Text = qtd.ToString
+        If IsDBNull(qtd) Then
             TextBox9.Text = 0
         Else
             ' Box and unit show the total as a whole number. CInt rounds half to even, so 2.5
             ' becomes 2 and 3.5 becomes 4.
             If textapresentacao.Text = "Cx - caixa" Then
                 textapresentacao.Text = "Cx - caixa"
-                TextBox9.Text = CInt(x)
+                TextBox9.Text = CInt(qtd)
             End If
             If textapresentacao.Text = "Un - unidade" Then
                 textapresentacao.Text = "Un - unidade"
-                TextBox9.Text = CInt(x)
+                TextBox9.Text = CInt(qtd)
             End If
             If textapresentacao.Text = "Dz - dúzia" Then
                 textapresentacao.Text = "Dz - dúzia"
@@ -33,7 +31,7 @@ Partial Public Class cadastroproduto
             ' Kilograms keep the fraction because CDec does not round.
             If textapresentacao.Text = "kg - kilo" Then
                 textapresentacao.Text = "kg - kilo"
-                TextBox9.Text = CDec(x)
+                TextBox9.Text = CDec(qtd)
             End If
             ' For these units only the spinner's precision changes here; TextBox9 keeps its
             ' earlier value.
@@ -301,9 +299,7 @@ Partial Public Class cadastroproduto
     ''' example, "123" becomes "*123*".
     ''' </summary>
     Private Function formataCodigoBarras(ByVal codigo As String)
-        Dim cod As String = String.Empty
-        cod = String.Format("*{0}*", codigo)
-        Return cod
+        Return String.Format("*{0}*", codigo)
     End Function
     ''' <summary>
     ''' Fills rel from var2 for label printing. Each var2 row is repeated valor times.

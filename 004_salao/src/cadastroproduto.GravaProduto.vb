@@ -80,8 +80,7 @@ Partial Public Class cadastroproduto
                 ' Takes the highest id in produtos as the product that incluir just wrote, so this
                 ' query has to run right after incluir and before anything else adds a product.
                 var2 = banco.Consulta("select max(idproduto) from produtos")
-                Dim varsss As Object = var2.Rows(0).Item(0)
-                produto.M_idproduto = varsss
+                produto.M_idproduto = var2.Rows(0).Item(0)
                 produto.M_nomeproduto = txtnomprod.Text
                 produto.M_local = txtlocal.Text
                 produto.M_tipo = cbtipo.Text

@@ -417,9 +417,7 @@ Partial Public Class cadastroproduto
         Dim array(5)
 
         Dim dt As DataTable
-        Dim txarray = CType(dgdestoqueentrada.DataSource, DataTable)
-
-        dt = txarray
+        dt = CType(dgdestoqueentrada.DataSource, DataTable)
 
         ' Grid row i is read as table row i. Values come from the table, so sorting the grid does
         ' not reorder the report.
