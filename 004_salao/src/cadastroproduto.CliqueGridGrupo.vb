@@ -70,8 +70,8 @@ Partial Public Class cadastroproduto
 
 
 
-                Dim str3 As Object = frica(0)(25)
-                If str3 = True Then
+                Dim valorativo As Object = frica(0)(25)
+                If valorativo = True Then
                     ckativo.Checked = True
                 Else
                     ckativo.Checked = False
@@ -123,15 +123,15 @@ sai2:
             ' the toggle flips the stored value rather than the one shown in the grid. An id
             ' that is no longer in the table ends the click.
             If titulodatagrid.Text = "Nome Grupo" Then
-                Dim iii As Boolean
+                Dim ativogravado As Boolean
                 idgrupo = gridgrupo.CurrentRow.Cells(0).Value
                 ativogrupo = Convert.ToBoolean(gridgrupo.CurrentRow.Cells(3).Value)
 
                 var2.Clear()
                 var2 = banco.Consulta("select ativo from grupoestoque where idgrupo= '" & idgrupo & "'")
                 If var2.Rows.Count = 0 Then Exit Sub
-                iii = var2.Rows(0).Item(0)
-                If iii = True Then
+                ativogravado = var2.Rows(0).Item(0)
+                If ativogravado = True Then
                     ' M_alterarnomegrupoproduto receives the new state, which is the opposite of
                     ' the stored one.
                     produto.M_idgrupo = idgrupo
@@ -147,15 +147,15 @@ sai2:
                 Call carregagrupoprodutos()
 
             ElseIf titulodatagrid.Text = "Centro de Custo" Then
-                Dim iii As Boolean
+                Dim ativogravado As Boolean
                 idcentrocusto = gridgrupo.CurrentRow.Cells(0).Value
                 ativocentrodecusto = Convert.ToBoolean(gridgrupo.CurrentRow.Cells(3).Value)
 
                 var2.Clear()
                 var2 = banco.Consulta("select ativo from centrodecustoestoque where idcentrodecusto= '" & idcentrocusto & "'")
                 If var2.Rows.Count = 0 Then Exit Sub
-                iii = var2.Rows(0).Item(0)
-                If iii = True Then
+                ativogravado = var2.Rows(0).Item(0)
+                If ativogravado = True Then
                     produto.M_idcentrodecusto = idcentrocusto
                     ' The cost-centre flag is passed as the text "True" or "False", again the
                     ' inverse of the stored value.
@@ -173,15 +173,15 @@ sai2:
                 Call ALTERAÇÃODECENTRODECUSTOSEXCLUSÃODECENTRODECUSTOSToolStripMenuItem_Click(sender, e)
 
             Else
-                Dim iii As Boolean
+                Dim ativogravado As Boolean
                 idproduto = gridgrupo.CurrentRow.Cells(0).Value
                 ativoproduto = Convert.ToBoolean(gridgrupo.CurrentRow.Cells(3).Value)
 
                 var2.Clear()
                 var2 = banco.Consulta("select ativo from produtos where idproduto= '" & idproduto & "'")
                 If var2.Rows.Count = 0 Then Exit Sub
-                iii = var2.Rows(0).Item(0)
-                If iii = True Then
+                ativogravado = var2.Rows(0).Item(0)
+                If ativogravado = True Then
                     produto.M_idproduto = idproduto
                     produto.M_alterarnomeproduto = "False"
                 Else
@@ -267,13 +267,13 @@ sai2:
             lblestoque.Text = "Estoque Inicial"
             txtestinicial.ReadOnly = True
             Call carrega_combo()
-            Dim rt As Object = gridgrupo.CurrentRow.Cells(0).Value
-            Dim rtp As Object = gridgrupo.CurrentRow.Cells(1).Value
+            Dim idp As Object = gridgrupo.CurrentRow.Cells(0).Value
+            Dim nomep As Object = gridgrupo.CurrentRow.Cells(1).Value
             ' A row with no id, such as the grid's new-row line, stops here.
-            If rt = Nothing Then
+            If idp = Nothing Then
                 Exit Sub
             End If
-            frica = Form1.produtosuper.Select(" idproduto= '" & rt & "' AND codigo <> '02' ")
+            frica = Form1.produtosuper.Select(" idproduto= '" & idp & "' AND codigo <> '02' ")
             If frica.Length = 0 Then
                 GoTo sai
             Else
@@ -345,8 +345,8 @@ sai2:
                 Else
                     txtvalorcusto.Text = 0
                 End If
-                Dim str3 As Object = frica(0)(25)
-                If str3 = True Then
+                Dim valorativo As Object = frica(0)(25)
+                If valorativo = True Then
                     ckativo.Checked = True
                 Else
                     ckativo.Checked = False
@@ -356,7 +356,7 @@ sai2:
 sai:
 
             ' Same stock lookup as the column 1 path, keyed by the clicked row's id.
-            frica = Form1.servicogeral.Select(" idproduto= '" & rt & "' ")
+            frica = Form1.servicogeral.Select(" idproduto= '" & idp & "' ")
 
             If frica.Length = 0 Then
                 txtestinicial.Text = 0
@@ -378,18 +378,18 @@ sai:
 
         ElseIf e.ColumnIndex = 6 Or e.ColumnIndex = 32 Then
             ' Columns 6 and 32 delete a product, but only when its current quantity, qtdatu, is 0.
-            Dim pcsnome_produto As Integer = gridgrupo.CurrentRow.Cells(0).Value
-            Dim rtp As Object = gridgrupo.CurrentRow.Cells(1).Value
+            Dim idprodutoexcluir As Integer = gridgrupo.CurrentRow.Cells(0).Value
+            Dim nomep As Object = gridgrupo.CurrentRow.Cells(1).Value
 
             var2.Clear()
-            var2 = banco.Consulta("select qtdatu from produtos where idproduto = '" & pcsnome_produto & "'")
+            var2 = banco.Consulta("select qtdatu from produtos where idproduto = '" & idprodutoexcluir & "'")
             If var2.Rows.Count = 0 Then Exit Sub
             ' A product id that is no longer in produtos ends the click.
-            Dim apx As Integer = var2.Rows(0).Item(0)
+            Dim qtdatu As Integer = var2.Rows(0).Item(0)
 
-            If apx = 0 Then
+            If qtdatu = 0 Then
                 If MessageBox.Show("DESEJA MESMO REMOVER O PRODUTO? ATENÇÃO!!!", "", System.Windows.Forms.MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                    produto.M_idproduto = pcsnome_produto
+                    produto.M_idproduto = idprodutoexcluir
                     produto.excluirproduto()
                     Form1.atucadproduto()
                     ' Reloads the product list after deletion. A refusal reloads it too.
@@ -397,7 +397,7 @@ sai:
                 Else
                     Exit Sub
                 End If
-                produto.M_idproduto = pcsnome_produto
+                produto.M_idproduto = idprodutoexcluir
 
             Else
                 MessageBox.Show("Este Produto está sendo usado no Estoque. Para remover um produto ele não pode ter qunatidade no estoque. Para não ser mais utilizado clique em alterar para desativar este Produto e assim não ter novas entradas no estoque.", "", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Hand)
