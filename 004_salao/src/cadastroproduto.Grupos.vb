@@ -225,13 +225,13 @@ Partial Public Class cadastroproduto
                     ' Column 0 is the hidden id column. It is bound first because the extra
                     ' columns are added only after DataSource is set.
                     Dim id = gridgrupo.CurrentRow.Cells(0).Value.ToString ' coluna onde ta o ID é sempre igual a 0
-                    Dim brinde = gridgrupo.CurrentCell.Value.ToString.ToUpper
+                    Dim nomenovo = gridgrupo.CurrentCell.Value.ToString.ToUpper
 
-                    produto.M_nomenovo = brinde
+                    produto.M_nomenovo = nomenovo
                     produto.M_idcentrodecusto = id
                     produto.alterar_nomecusto()
 
-                    produto.M_nomenovo = brinde
+                    produto.M_nomenovo = nomenovo
                     ' The cost center is renamed by id first. Records still holding the old name,
                     ' captured in nocuste, are then moved to the new name.
                     produto.M_nome = nocuste
@@ -246,16 +246,16 @@ Partial Public Class cadastroproduto
 
 
                     Dim id = gridgrupo.CurrentRow.Cells(0).Value.ToString ' coluna onde ta o ID é sempre igual a 0
-                    Dim brinde = gridgrupo.CurrentCell.Value.ToString.ToUpper
+                    Dim nomenovo = gridgrupo.CurrentCell.Value.ToString.ToUpper
 
-                    produto.M_nomegrupo = brinde
+                    produto.M_nomegrupo = nomenovo
                     produto.M_idgrupo = id
                     produto.alterar_nomegrupo()
                     ' M_nomegrupo is reused. It carries the new name into alterar_nomegrupo, then
                     ' must be reset to the old name before atualiza_nome_grupo_produtoestoque.
                     ' Swapping these steps would pass the wrong name to each call.
                     produto.M_nomegrupo = nosele
-                    produto.M_nomenovo = brinde
+                    produto.M_nomenovo = nomenovo
                     produto.atualiza_nome_grupo_produtoestoque()
 
 

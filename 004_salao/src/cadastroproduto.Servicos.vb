@@ -589,7 +589,7 @@ Partial Public Class cadastroproduto
     ''' </summary>
     Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
         Dim pacotejasessao As DataTable = New DataTable
-        Dim sessao As String
+        Dim nomedigitado As String
 
         If novo = True Then
             pacotejasessao = banco.Consulta("select * from produtos where nome='" & MySqlHelper.EscapeString(Replace(txtnome.Text, "'", "")) & "' ")
@@ -600,10 +600,10 @@ Partial Public Class cadastroproduto
                 ' The suggested name is the typed name with "1" appended, for example "Corte"
                 ' becomes "Corte1".
                 MessageBox.Show("Já existe um PRODUTO/SERVIÇO com nome identico cadastrado. Por favor faça uma variação como no exemplo: " & txtnome.Text & "1")
-                sessao = txtnome.Text
+                nomedigitado = txtnome.Text
                 txtnome.Text = ""
                 txtnome.Focus()
-                txtnome.Text = sessao & "1"
+                txtnome.Text = nomedigitado & "1"
                 Exit Sub
 
             End If
