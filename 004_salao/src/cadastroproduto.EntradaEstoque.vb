@@ -494,33 +494,33 @@ Partial Public Class cadastroproduto
                 End If
             End If
         ElseIf e.ColumnIndex = 23 Or e.ColumnIndex = 7 Then
-            ' Cell 0 is the entry id and cell 1 is the product id, despite the variable name.
-            Dim idprodutee = dgdestoqueentrada.CurrentRow.Cells(0).Value.ToString()
-            Dim nomeproduto = dgdestoqueentrada.CurrentRow.Cells(1).Value.ToString()
+            ' Cell 0 is the entry id and cell 1 is the product id.
+            Dim identrada = dgdestoqueentrada.CurrentRow.Cells(0).Value.ToString()
+            Dim idprod = dgdestoqueentrada.CurrentRow.Cells(1).Value.ToString()
             Dim qtd = dgdestoqueentrada.CurrentRow.Cells(3).Value.ToString()
             var2.Clear()
-            var2 = banco.Consulta("select qtdcomprada from entradaprodutosestoque where identradaproduto = '" & MySqlHelper.EscapeString(idprodutee) & "' ")
+            var2 = banco.Consulta("select qtdcomprada from entradaprodutosestoque where identradaproduto = '" & MySqlHelper.EscapeString(identrada) & "' ")
             Dim estque = qtd - var2.Rows(0).Item(0)
             If estque < 0 Then
                 estque = 0
             End If
 
             If MessageBox.Show("Deseja mesmo remover esta Entrada de Produto?", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-                estoque_atual(nomeproduto)
+                estoque_atual(idprod)
                 ' Requires varcustos to hold at least one row. Column 3 of its first row is
                 ' subtracted from the stock just loaded.
-                Dim lol = varcustos.Rows(0).Item(3)
-                estque = estoque - lol
-                If lol < 0 Then
-                    lol = 0
+                Dim qtdremovida = varcustos.Rows(0).Item(3)
+                estque = estoque - qtdremovida
+                If qtdremovida < 0 Then
+                    qtdremovida = 0
                 End If
-                produto.M_identradaproduto = idprodutee
+                produto.M_identradaproduto = identrada
                 ' The entry is deleted and the list rebuilt before qtdatu is written, and Form1's
                 ' cache is reloaded last.
                 produto.excluirentrada()
                 Call ToolStripMenuItem3_Click(sender, e)
                 Dim sql1 As String = " update produtos set qtdatu    = '" & estque & "' " &
-                " where idproduto   = '" & MySqlHelper.EscapeString(nomeproduto) & "'"
+                " where idproduto   = '" & MySqlHelper.EscapeString(idprod) & "'"
                 banco.EXECUTAR_COMANDO(sql1)
                 Form1.carregavarprodutoestoque()
             Else
