@@ -23,7 +23,7 @@ Partial Public Class cadastroproduto
     Private rel2 As New codbarrasqtd.DataTableDataTable
     Private rel3 As New codbarrasrel3.DataTable1DataTable
     Private rel4 As New entradaestoque.DataTableDataTable
-    Private kassas As Boolean = True
+    Private primeiroproduto As Boolean = True
     Private table As New DataTable
 
     ''' <summary>

@@ -263,9 +263,9 @@ Partial Public Class cadastroproduto
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        ' kassas makes sure the blank offset labels are added only once, before the first product,
-        ' not before every product in the grid.
-        kassas = True
+        ' primeiroproduto makes sure the blank offset labels are added only once, before the first
+        ' product, not before every product in the grid.
+        primeiroproduto = True
         Dim total, cod
         Dim k As Integer = 0
         ' rel2 is cleared once here and then collects labels for every product in the grid, in
@@ -289,7 +289,7 @@ Partial Public Class cadastroproduto
                 Else
                     xnumero = 0
                 End If
-                If kassas = True Then
+                If primeiroproduto = True Then
                     If txtcoluna.Text <> "1" Or txtlinha.Text <> "1" Then
                         Dim verbol, cont As Integer
                         cont = 0
@@ -352,7 +352,7 @@ Partial Public Class cadastroproduto
                 Next
                 ' This is cleared after the first grid row even if that product produced no
                 ' labels, because its blanks were already added.
-                kassas = False
+                primeiroproduto = False
             Next
             frmimp.Show()
 
