@@ -33,116 +33,116 @@ Partial Public Class cadastroproduto
         Dim idp As Object = gridgrupo.CurrentRow.Cells(0).Value
         Dim nomep As Object = gridgrupo.CurrentRow.Cells(1).Value
 
-        frica = Form1.servicosuper.Select(" idproduto= '" & idp & "' AND codigo <> '02' ")
+        linhasproduto = Form1.servicosuper.Select(" idproduto= '" & idp & "' AND codigo <> '02' ")
 
         Dim data As Object
 
 
-        If frica.Length <> 0 Then
+        If linhasproduto.Length <> 0 Then
 
-            txtidproduto.Text = frica(0)(0)
-            txtnomprod.Text = frica(0)(2)
+            txtidproduto.Text = linhasproduto(0)(0)
+            txtnomprod.Text = linhasproduto(0)(2)
 
 
-            If Not IsDBNull(frica(0)(17)) Then
-                cbgrupo.Text = frica(0)(17)
+            If Not IsDBNull(linhasproduto(0)(17)) Then
+                cbgrupo.Text = linhasproduto(0)(17)
 
             Else
                 cbgrupo.Text = "Selecione"
             End If
 
-            If Not IsDBNull(frica(0)(18)) Then
-                cbtipo.Text = frica(0)(18)
+            If Not IsDBNull(linhasproduto(0)(18)) Then
+                cbtipo.Text = linhasproduto(0)(18)
 
             Else
                 cbtipo.Text = "Selecione"
             End If
 
-            If Not IsDBNull(frica(0)(19)) Then
-                txtlocal.Text = frica(0)(19)
+            If Not IsDBNull(linhasproduto(0)(19)) Then
+                txtlocal.Text = linhasproduto(0)(19)
 
             Else
                 txtlocal.Text = "Selecione"
             End If
 
 
-            If Not IsDBNull(frica(0)(1)) Then
-                txtcodigoprod.Text = frica(0)(1)
+            If Not IsDBNull(linhasproduto(0)(1)) Then
+                txtcodigoprod.Text = linhasproduto(0)(1)
 
             Else
                 txtcodigoprod.Text = "Selecione"
             End If
 
 
-            If Not IsDBNull(frica(0)(20)) Then
-                txtfabricante.Text = frica(0)(20)
+            If Not IsDBNull(linhasproduto(0)(20)) Then
+                txtfabricante.Text = linhasproduto(0)(20)
 
             Else
                 txtfabricante.Text = ""
 
             End If
 
-            If Not IsDBNull(frica(0)(7)) Then
-                txtestmin.Text = frica(0)(7)
+            If Not IsDBNull(linhasproduto(0)(7)) Then
+                txtestmin.Text = linhasproduto(0)(7)
 
             Else
                 txtestmin.Text = 0
 
             End If
-            If Not IsDBNull(frica(0)(21)) Then
-                txtestideal.Text = frica(0)(21)
+            If Not IsDBNull(linhasproduto(0)(21)) Then
+                txtestideal.Text = linhasproduto(0)(21)
 
             Else
                 txtestideal.Text = 0
 
             End If
 
-            If Not IsDBNull(frica(0)(4)) Then
-                txtestinicial.Text = frica(0)(4)
+            If Not IsDBNull(linhasproduto(0)(4)) Then
+                txtestinicial.Text = linhasproduto(0)(4)
 
             Else
                 txtestinicial.Text = 0
 
             End If
-            If Not IsDBNull(frica(0)(22)) Then
-                txtporcentagem.Text = frica(0)(22)
+            If Not IsDBNull(linhasproduto(0)(22)) Then
+                txtporcentagem.Text = linhasproduto(0)(22)
 
             Else
                 txtporcentagem.Text = 0
 
             End If
-            If Not IsDBNull(frica(0)(23)) Then
-                txtvalorvenda.Text = frica(0)(23)
+            If Not IsDBNull(linhasproduto(0)(23)) Then
+                txtvalorvenda.Text = linhasproduto(0)(23)
 
             Else
                 txtvalorvenda.Text = 0
 
             End If
-            If Not IsDBNull(frica(0)(24)) Then
-                txtncm.Text = frica(0)(24)
+            If Not IsDBNull(linhasproduto(0)(24)) Then
+                txtncm.Text = linhasproduto(0)(24)
 
             Else
                 txtncm.Text = ""
 
             End If
 
-            If Not IsDBNull(frica(0)(6)) Then
-                txtobs.Text = frica(0)(6)
+            If Not IsDBNull(linhasproduto(0)(6)) Then
+                txtobs.Text = linhasproduto(0)(6)
 
             Else
                 txtobs.Text = ""
 
             End If
 
-            If Not IsDBNull(frica(0)(5)) Then
-                txtvalorcusto.Text = frica(0)(5)
+            If Not IsDBNull(linhasproduto(0)(5)) Then
+                txtvalorcusto.Text = linhasproduto(0)(5)
 
             Else
                 txtvalorcusto.Text = 0
 
             End If
 
-            data = frica(0)(25)
+            data = linhasproduto(0)(25)
 
             If data = True Then
 
@@ -156,10 +156,10 @@ Partial Public Class cadastroproduto
 
         End If
 
-        frica = Form1.servicogeral.Select(" idproduto= '" & idp & "' ")
+        linhasproduto = Form1.servicogeral.Select(" idproduto= '" & idp & "' ")
 
 
-        If frica.Length = 0 Then
+        If linhasproduto.Length = 0 Then
 
 
             txtestinicial.Text = 0
@@ -168,7 +168,7 @@ Partial Public Class cadastroproduto
         Else
 
 
-            data = frica(0)(4)
+            data = linhasproduto(0)(4)
             If cbtipo.Text = "Cx" Then
 
 

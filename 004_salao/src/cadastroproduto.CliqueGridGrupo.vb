@@ -44,33 +44,33 @@ Partial Public Class cadastroproduto
             ' Looks up the product in Form1.servicosuper, skipping rows whose codigo is '02'. If
             ' nothing matches, the fields keep their previous contents and only the stock figure
             ' below is refreshed.
-            frica = Form1.servicosuper.Select(" idproduto= '" & status & "' AND codigo <> '02' ")
-            If frica.Length = 0 Then
+            linhasproduto = Form1.servicosuper.Select(" idproduto= '" & status & "' AND codigo <> '02' ")
+            If linhasproduto.Length = 0 Then
                 GoTo sai2
 
             Else
 
                 ' The columns are read by position, so reordering the source table's columns
                 ' silently moves values into the wrong boxes.
-                txtidproduto.Text = frica(0)(0).ToString
-                txtnomprod.Text = frica(0)(2).ToString
-                cbgrupo.Text = frica(0)(17).ToString
-                cbtipo.Text = frica(0)(18).ToString
-                txtlocal.Text = frica(0)(19).ToString
-                txtcodigoprod.Text = frica(0)(1).ToString
-                txtfabricante.Text = frica(0)(20).ToString
-                txtestmin.Text = frica(0)(7).ToString
-                txtestideal.Text = frica(0)(21).ToString
-                txtestinicial.Text = frica(0)(4).ToString
-                txtporcentagem.Text = frica(0)(22).ToString
-                txtvalorvenda.Text = frica(0)(23).ToString
-                txtncm.Text = frica(0)(24).ToString
-                txtobs.Text = frica(0)(6).ToString
-                txtvalorcusto.Text = frica(0)(5).ToString
+                txtidproduto.Text = linhasproduto(0)(0).ToString
+                txtnomprod.Text = linhasproduto(0)(2).ToString
+                cbgrupo.Text = linhasproduto(0)(17).ToString
+                cbtipo.Text = linhasproduto(0)(18).ToString
+                txtlocal.Text = linhasproduto(0)(19).ToString
+                txtcodigoprod.Text = linhasproduto(0)(1).ToString
+                txtfabricante.Text = linhasproduto(0)(20).ToString
+                txtestmin.Text = linhasproduto(0)(7).ToString
+                txtestideal.Text = linhasproduto(0)(21).ToString
+                txtestinicial.Text = linhasproduto(0)(4).ToString
+                txtporcentagem.Text = linhasproduto(0)(22).ToString
+                txtvalorvenda.Text = linhasproduto(0)(23).ToString
+                txtncm.Text = linhasproduto(0)(24).ToString
+                txtobs.Text = linhasproduto(0)(6).ToString
+                txtvalorcusto.Text = linhasproduto(0)(5).ToString
 
 
 
-                Dim valorativo As Object = frica(0)(25)
+                Dim valorativo As Object = linhasproduto(0)(25)
                 If valorativo = True Then
                     ckativo.Checked = True
                 Else
@@ -83,12 +83,12 @@ sai2:
 
             ' The stock shown comes from Form1.servicogeral, column 4, and not from the product
             ' row. With no matching row the box shows 0.
-            frica = Form1.servicogeral.Select(" idproduto= '" & status & "' ")
+            linhasproduto = Form1.servicogeral.Select(" idproduto= '" & status & "' ")
 
-            If frica.Length = 0 Then
+            If linhasproduto.Length = 0 Then
                 txtestinicial.Text = 0
             Else
-                Dim resultado As Object = frica(0)(4)
+                Dim resultado As Object = linhasproduto(0)(4)
                 ' The box unit is tested on cbtipo, and the other units on textapresentacao. Whole
                 ' units go through CInt, which rounds halves to even, so 2.5 shows as 2 and 3.5 as
                 ' 4. Decimal units keep 2.5. "Lt" is shown whole and "L" keeps decimals. When
@@ -273,79 +273,79 @@ sai2:
             If idp = Nothing Then
                 Exit Sub
             End If
-            frica = Form1.produtosuper.Select(" idproduto= '" & idp & "' AND codigo <> '02' ")
-            If frica.Length = 0 Then
+            linhasproduto = Form1.produtosuper.Select(" idproduto= '" & idp & "' AND codigo <> '02' ")
+            If linhasproduto.Length = 0 Then
                 GoTo sai
             Else
 
-                txtidproduto.Text = frica(0)(0).ToString
+                txtidproduto.Text = linhasproduto(0)(0).ToString
 
-                txtnomprod.Text = frica(0)(2).ToString
+                txtnomprod.Text = linhasproduto(0)(2).ToString
 
                 ' Missing values get defaults: "Selecione" for group, type, location and code, 0
                 ' for numeric fields, and blank for free text.
-                If Not IsDBNull(frica(0)(17)) Then
-                    cbgrupo.Text = frica(0)(17).ToString
+                If Not IsDBNull(linhasproduto(0)(17)) Then
+                    cbgrupo.Text = linhasproduto(0)(17).ToString
                 Else
                     cbgrupo.Text = "Selecione"
                 End If
-                If Not IsDBNull(frica(0)(18)) Then
-                    cbtipo.Text = frica(0)(18).ToString
+                If Not IsDBNull(linhasproduto(0)(18)) Then
+                    cbtipo.Text = linhasproduto(0)(18).ToString
                 Else
                     cbtipo.Text = "Selecione"
                 End If
-                If Not IsDBNull(frica(0)(19)) Then
-                    txtlocal.Text = frica(0)(19).ToString
+                If Not IsDBNull(linhasproduto(0)(19)) Then
+                    txtlocal.Text = linhasproduto(0)(19).ToString
                 Else
                     txtlocal.Text = "Selecione"
                 End If
-                If Not IsDBNull(frica(0)(1)) Then
-                    txtcodigoprod.Text = frica(0)(1).ToString
+                If Not IsDBNull(linhasproduto(0)(1)) Then
+                    txtcodigoprod.Text = linhasproduto(0)(1).ToString
                 Else
                     txtcodigoprod.Text = "Selecione"
                 End If
-                If Not IsDBNull(frica(0)(20)) Then
-                    txtfabricante.Text = frica(0)(20).ToString
+                If Not IsDBNull(linhasproduto(0)(20)) Then
+                    txtfabricante.Text = linhasproduto(0)(20).ToString
                 Else
                     txtfabricante.Text = ""
                 End If
-                If Not IsDBNull(frica(0)(7)) Then
-                    txtestmin.Text = frica(0)(7).ToString
+                If Not IsDBNull(linhasproduto(0)(7)) Then
+                    txtestmin.Text = linhasproduto(0)(7).ToString
                 Else
                     txtestmin.Text = 0
                 End If
-                If Not IsDBNull(frica(0)(21)) Then
-                    txtestideal.Text = frica(0)(21).ToString
+                If Not IsDBNull(linhasproduto(0)(21)) Then
+                    txtestideal.Text = linhasproduto(0)(21).ToString
                 Else
                     txtestideal.Text = 0
                 End If
-                If Not IsDBNull(frica(0)(22)) Then
-                    txtporcentagem.Text = frica(0)(22).ToString
+                If Not IsDBNull(linhasproduto(0)(22)) Then
+                    txtporcentagem.Text = linhasproduto(0)(22).ToString
                 Else
                     txtporcentagem.Text = 0
                 End If
 
-                If Not IsDBNull(frica(0)(23)) Then
-                    txtvalorvenda.Text = frica(0)(23).ToString
+                If Not IsDBNull(linhasproduto(0)(23)) Then
+                    txtvalorvenda.Text = linhasproduto(0)(23).ToString
                 Else
                     txtvalorvenda.Text = 0
                 End If
-                If Not IsDBNull(frica(0)(24)) Then
-                    txtncm.Text = frica(0)(24).ToString
+                If Not IsDBNull(linhasproduto(0)(24)) Then
+                    txtncm.Text = linhasproduto(0)(24).ToString
                 Else
                     txtncm.Text = ""
                 End If
-                If Not IsDBNull(frica(0)(6)) Then
-                    txtobs.Text = frica(0)(6).ToString
+                If Not IsDBNull(linhasproduto(0)(6)) Then
+                    txtobs.Text = linhasproduto(0)(6).ToString
                 Else
                     txtobs.Text = ""
                 End If
-                If Not IsDBNull(frica(0)(5)) Then
-                    txtvalorcusto.Text = frica(0)(5).ToString
+                If Not IsDBNull(linhasproduto(0)(5)) Then
+                    txtvalorcusto.Text = linhasproduto(0)(5).ToString
                 Else
                     txtvalorcusto.Text = 0
                 End If
-                Dim valorativo As Object = frica(0)(25)
+                Dim valorativo As Object = linhasproduto(0)(25)
                 If valorativo = True Then
                     ckativo.Checked = True
                 Else
@@ -356,12 +356,12 @@ sai2:
 sai:
 
             ' Same stock lookup as the column 1 path, keyed by the clicked row's id.
-            frica = Form1.servicogeral.Select(" idproduto= '" & idp & "' ")
+            linhasproduto = Form1.servicogeral.Select(" idproduto= '" & idp & "' ")
 
-            If frica.Length = 0 Then
+            If linhasproduto.Length = 0 Then
                 txtestinicial.Text = 0
             Else
-                Dim resultado As Object = frica(0)(4)
+                Dim resultado As Object = linhasproduto(0)(4)
                 If cbtipo.Text = "Cx" Then : txtestinicial.Text = CInt(resultado) : End If
                 If textapresentacao.Text = "Un" Then : txtestinicial.Text = CInt(resultado) : End If
                 If textapresentacao.Text = "Dz" Then : txtestinicial.Text = CDec(resultado) : End If

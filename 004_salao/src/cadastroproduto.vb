@@ -104,7 +104,7 @@ Partial Public Class cadastroproduto
     Dim sql As String
     Dim tabref As DataTable
     Dim unicoprodutos As DataTable
-    Dim frica() As DataRow
+    Dim linhasproduto() As DataRow
     ''' <summary>
     ''' Public fields can be read or written by any code that holds a reference to the form, at any
     ''' point after construction.
