@@ -167,14 +167,14 @@ Public Class cad_centro_de_custo
         ' The new state is the opposite of what the database holds, not of the grid cell. The id
         ' must still exist: an empty result makes Rows(0) throw.
         If e.ColumnIndex = 0 And Me.gridgrupo.Columns(e.ColumnIndex).HeaderText = "Ativo" Then
-            Dim iddaprofissa As Object = Me.gridgrupo.CurrentRow.Cells(2).Value
+            Dim idcentro As Object = Me.gridgrupo.CurrentRow.Cells(2).Value
             var2.Clear()
-            var2 = banco.Consulta("select ativo from centrodecustoestoque where idcentrodecusto= '" & textosql(iddaprofissa) & "'")
+            var2 = banco.Consulta("select ativo from centrodecustoestoque where idcentrodecusto= '" & textosql(idcentro) & "'")
             If var2.Rows(0).Item(0) Then
-                produto.M_idcentrodecusto = iddaprofissa
+                produto.M_idcentrodecusto = idcentro
                 produto.M_ativo = False
             Else
-                produto.M_idcentrodecusto = iddaprofissa
+                produto.M_idcentrodecusto = idcentro
                 produto.M_ativo = True
             End If
             produto.alterar_ativocentrocusto()
@@ -183,14 +183,14 @@ Public Class cad_centro_de_custo
         End If
         If e.ColumnIndex = 3 And Me.gridgrupo.Columns(e.ColumnIndex).HeaderText = "Ativo" Then
 
-            Dim iddaprofissa As Object = Me.gridgrupo.CurrentRow.Cells(0).Value
+            Dim idcentro As Object = Me.gridgrupo.CurrentRow.Cells(0).Value
             var2.Clear()
-            var2 = banco.Consulta("select ativo from centrodecustoestoque where idcentrodecusto= '" & textosql(iddaprofissa) & "'")
+            var2 = banco.Consulta("select ativo from centrodecustoestoque where idcentrodecusto= '" & textosql(idcentro) & "'")
             If var2.Rows(0).Item(0) Then
-                produto.M_idcentrodecusto = iddaprofissa
+                produto.M_idcentrodecusto = idcentro
                 produto.M_ativo = False
             Else
-                produto.M_idcentrodecusto = iddaprofissa
+                produto.M_idcentrodecusto = idcentro
                 produto.M_ativo = True
             End If
             produto.alterar_ativocentrocusto()
