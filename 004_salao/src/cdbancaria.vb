@@ -103,10 +103,8 @@ Public Class cdbancaria
             Var = banco.Consulta("select nome from bancaria where nome='" & MySqlHelper.EscapeString(Me.cbbanco.Text) & "'")
             Dim Registros As Integer = Var.Rows.Count
             If Registros = 0 Then
-                Dim sc As Object
                 ' New names are stored in upper case.
-                sc = "insert into bancaria (nome,agencia,conta,digi,chavepix) values ('" & MySqlHelper.EscapeString(cbbanco.Text.ToUpper) & "','" & MySqlHelper.EscapeString(Me.txtagencia.Text) & "','" & MySqlHelper.EscapeString(Me.txtconta.Text) & "','" & MySqlHelper.EscapeString(Me.txtdigito.Text) & "','" & MySqlHelper.EscapeString(Me.txtchave.Text) & "')"
-                banco.EXECUTAR_COMANDO(sc)
+                banco.EXECUTAR_COMANDO("insert into bancaria (nome,agencia,conta,digi,chavepix) values ('" & MySqlHelper.EscapeString(cbbanco.Text.ToUpper) & "','" & MySqlHelper.EscapeString(Me.txtagencia.Text) & "','" & MySqlHelper.EscapeString(Me.txtconta.Text) & "','" & MySqlHelper.EscapeString(Me.txtdigito.Text) & "','" & MySqlHelper.EscapeString(Me.txtchave.Text) & "')")
                 MessageBox.Show("INSTITUIÇÃO CADASTRADA COM SUCESSO", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.None)
                 ' The list is reloaded so the new name can be chosen.
                 carrega_combo()
