@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the despcmulta report, filled by abastece.4.vb (fines). Its one table takes, by
+''' Typed DataSet of the despcmulta report, filled by abastece.PesquisasETotais.vb (fines). Its one table takes, by
 ''' position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class datasetmultas
