@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout despmanu.rpt. abastece.4.vb hands it a table through
+''' Typed report class for the layout despmanu.rpt. abastece.PesquisasETotais.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class despmanu
