@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the despmanu report, filled by abastece.4.vb (maintenance). Its one table
+''' Typed DataSet of the despmanu report, filled by abastece.PesquisasETotais.vb (maintenance). Its one table
 ''' takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class despmanutencao
