@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the rpcnoiva report, filled by pacoteservico.3.vb (bride package). Its one
+''' Typed DataSet of the rpcnoiva report, filled by pacoteservico.ServicosMarcados.vb (bride package). Its one
 ''' table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class diadanoiva
