@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the rel_contas report, filled by Contas.3.vb (bills to pay). Its one table
+''' Typed DataSet of the rel_contas report, filled by Contas.Pesquisa.vb (bills to pay). Its one table
 ''' takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class dtcontas
