@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the contasreceber report, filled by contas_receber.5.vb (bills to receive). Its
+''' Typed DataSet of the contasreceber report, filled by CONTAS_RECEBER.LoteERelatorio.vb (bills to receive). Its
 ''' one table takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class dtcontasrec
