@@ -228,9 +228,7 @@ Public Class ClsPacoteServicos
         var2 = banco.Consulta("select max(idpacoteDN) from pacoteDN")
         If var2.Rows.Count = 0 Then
         Else
-            Dim val
-            val = var2.Rows(0).Item(0)
-            Return val
+            Return var2.Rows(0).Item(0)
         End If
     End Function
 
