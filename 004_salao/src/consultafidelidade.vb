@@ -125,9 +125,7 @@ Public Class consultafidelidade
 
     Sub carrega_combo()
         var.Clear()
-        Dim str1 As String = "select nome from profissional order by nome"
-
-        var = banco.Consulta(str1)
+        var = banco.Consulta("select nome from profissional order by nome")
 
         cbopro.Items.Add("SELECIONE")
         If var.Rows.Count <> 0 Then
@@ -153,9 +151,7 @@ Public Class consultafidelidade
         var.Clear()
 
         ' codigo is compared as text, so '010' passes, because it sorts before '02'.
-        Dim str1 As String = "select nome from produtos where codigo <='02' order by nome"
-
-        var = banco.Consulta(str1)
+        var = banco.Consulta("select nome from produtos where codigo <='02' order by nome")
 
         If var.Rows.Count <> 0 Then
             For i As Integer = 0 To var.Rows.Count - 1
