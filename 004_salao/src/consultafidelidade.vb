@@ -320,7 +320,6 @@ Public Class consultafidelidade
 
     Public Sub relatoriofidelidade_Click(sender As Object, e As EventArgs) Handles relatoriofidelidade.Click
 
-        Dim TabeladoRelatorio As New DataTable()
         ' Every report type binds the same rel buffer. Values of tiporel outside 1 to 5 open
         ' nothing.
         If tiporel = 1 Then
@@ -331,9 +330,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidadatal()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
         ElseIf tiporel = 2 Then
@@ -344,9 +341,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidaprofi()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
         ElseIf tiporel = 3 Then
@@ -357,9 +352,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidaservico()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
         ElseIf tiporel = 4 Then
@@ -370,9 +363,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidacliente()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
         ElseIf tiporel = 5 Then
@@ -383,9 +374,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidageral()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
 
