@@ -175,8 +175,8 @@ Public Class consultafidelidade
 
     Private Function Consulta(ByVal sqlX As String) As DataTable
 
-        Dim strCon = New MySql.Data.MySqlClient.MySqlConnection(conexao)
-        Dim objda As New MySqlDataAdapter(sqlX, strCon)
+        Dim objcon = New MySql.Data.MySqlClient.MySqlConnection(conexao)
+        Dim objda As New MySqlDataAdapter(sqlX, objcon)
         objds.Tables.Clear()
         objda.Fill(objds)
         objdt = objds.Tables(0)
