@@ -331,14 +331,12 @@ Partial Public Class consultaos
 
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim dt As New DataTable
         frmimp.Show()
 
         Dim a As New rel_os
         ' The report prints whatever array() last loaded into rel, not what the grid currently
         ' shows.
-        dt = rel
-        a.SetDataSource(dt)
+        a.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = a
     End Sub
 
