@@ -113,7 +113,6 @@ Partial Public Class consultaos
         ' them.
         rel.Clear()
         Dim idagendatualidadtemp As Integer
-        Dim dataos
         Dim arr(35)
         contidagenda = 0
         For K = contidagenda To var.Rows.Count - 1
@@ -245,9 +244,7 @@ Partial Public Class consultaos
             End If
 
             If Not IsDBNull(var.Rows(K).Item("data")) Then
-                dataos = var.Rows(K).Item("data")
-                Dim data1 As Object = Convert.ToDateTime(dataos)
-                arr(25) = data1
+                arr(25) = Convert.ToDateTime(var.Rows(K).Item("data"))
             Else
                 ' A missing date is shown as the current moment.
                 arr(25) = Date.Now
