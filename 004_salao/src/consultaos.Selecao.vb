@@ -27,13 +27,13 @@ Partial Public Class consultaos
                 Else
                     ' Columns 42 to 44 are read by position, so the grid's column order must keep
                     ' them in these slots.
-                    Dim actionRequired = gradeos.Rows(e.RowIndex).Cells(42).Value
+                    Dim finalizado = gradeos.Rows(e.RowIndex).Cells(42).Value
                     Dim fechadaop = gradeos.Rows(e.RowIndex).Cells(43).Value
                     Dim fechadafat = gradeos.Rows(e.RowIndex).Cells(44).Value
 
-                    ' "N" action with "N" billing cannot go to billing, so the tick is cleared and
-                    ' the row shows Red.
-                    If actionRequired = "N" And fechadafat = "N" Then
+                    ' An unfinished item ("N") with "N" billing cannot go to billing, so the tick is
+                    ' cleared and the row shows Red.
+                    If finalizado = "N" And fechadafat = "N" Then
 
                         'Imposs
                         gradeos.Rows(e.RowIndex).Cells("Checkbox").Style.BackColor = Color.Red
@@ -50,7 +50,7 @@ Partial Public Class consultaos
 
                     ' Only this combination keeps the tick and turns Green; any other checked row
                     ' is reset to SkyBlue and unticked.
-                    If actionRequired = "S" And fechadaop = "False" And fechadafat = "N" Then
+                    If finalizado = "S" And fechadaop = "False" And fechadafat = "N" Then
 
                         'Aguard Enc
                         gradeos.Rows(e.RowIndex).Cells("Checkbox").Style.BackColor = Color.Green
