@@ -6,7 +6,6 @@ Public Class ConsultaRetirada
     Dim var As New DataTable
     Dim idpro As Integer
     Dim rel As New dtretirada.retiradafuncionarioDataTable
-    Dim dt As New DataTable
 
     Private Sub ConsultaRetirada_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         carrega_combo()
@@ -135,8 +134,7 @@ Public Class ConsultaRetirada
         frmimp.Show()
         Dim cryRpt As New Rel_retirada
         ' The report prints rel, which array() fills, not the grid.
-        dt = rel
-        cryRpt.SetDataSource(dt)
+        cryRpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = cryRpt
     End Sub
 
