@@ -104,8 +104,8 @@ Public Class ConsultaRetirada
 
     End Sub
     Sub mostrar_total2()
-        Dim totalqtd As Decimal
-        Dim vunit As Decimal
+        Dim totalvalor As Decimal
+        Dim totalitem As Decimal
         Dim i As Integer
 
         ' A null total is written back into the grid as 0 so the sum can add it, e.g. 10.50 + null
@@ -116,10 +116,10 @@ Public Class ConsultaRetirada
             Else
                 grdcomi.Item(8, i).Value = 0
             End If
-            vunit = grdcomi.Item(8, i).Value
-            totalqtd = totalqtd + vunit
+            totalitem = grdcomi.Item(8, i).Value
+            totalvalor = totalvalor + totalitem
         Next
-        valor.Text = Format(totalqtd, "R$ 0.00")
+        valor.Text = Format(totalvalor, "R$ 0.00")
 
     End Sub
 
