@@ -201,8 +201,6 @@ Public Class Consulta_Cheque
 
     End Sub
     Private Sub Btnrel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnrel.Click
-        Dim dt As New DataTable
-
         ' The grid keeps a blank new-row line, so a count of 1 means no results.
         If gradecheque.Rows.Count = 1 Then
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -211,8 +209,7 @@ Public Class Consulta_Cheque
         frmimp.Show()
         Dim arel As New relcheqpre
       
-        dt = rel
-        arel.SetDataSource(dt)
+        arel.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = arel
         
     End Sub
