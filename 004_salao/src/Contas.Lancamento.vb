@@ -98,8 +98,8 @@ Partial Public Class Contas
                         var.Clear()
 
                         var = clsban.Consulta("select MAX(idfreq) from chavecontaspag")
-                        Dim frequencia As Integer
-                        frequencia = var.Rows(0).Item(0).ToString
+                        Dim Codigo As Integer
+                        Codigo = var.Rows(0).Item(0).ToString
                         ' A count of 0 or less runs the loop zero times. The key row is still
                         ' inserted and the success message still shows.
                         For n = 0 To meses - 1
@@ -121,7 +121,7 @@ Partial Public Class Contas
 
                             clscaixa.M_cartao = cbocartao.Text
 
-                            clscaixa.M_chaveprimaria = frequencia
+                            clscaixa.M_chaveprimaria = Codigo
                             clscaixa.M_centrodecusto = cbcentrodecusto.Text
                             clscaixa.M_fornecedor = cbfornecedor.Text
                             clscaixa.M_dtlancamento = Now
