@@ -16,14 +16,14 @@ Partial Public Class Contas
         mes_tot = Now.Month
         If mes_tot < 10 Then mes_tot = "0" & mes_tot
 
-        Dim ultimo2 As String
-        ultimo2 = "01/" & mes_tot & "/" & Now.Year
+        Dim primeirodia As String
+        primeirodia = "01/" & mes_tot & "/" & Now.Year
 
-        Dim ultimo3 As String
-        ultimo3 = DateTime.DaysInMonth(Now.Year, Now.Month) & "/" & mes_tot & "/" & Now.Year
+        Dim ultimodia As String
+        ultimodia = DateTime.DaysInMonth(Now.Year, Now.Month) & "/" & mes_tot & "/" & Now.Year
 
-        dataini.Value = (ultimo2)
-        Datafim.Value = (ultimo3)
+        dataini.Value = (primeirodia)
+        Datafim.Value = (ultimodia)
 
 
         Dim i As Integer
