@@ -282,8 +282,6 @@ Partial Public Class Contas
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim tablacontas As New DataTable
-
         ' rel is filled only by a search, so printing needs at least one searched row.
         If Me.gridcontas.Rows.Count = 0 Then
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -293,8 +291,7 @@ Partial Public Class Contas
         frmimp.Show()
         Dim rel As New rel_contas
         ' Me.rel is the form's table. The local rel declared just above is the report object.
-        tablacontas = CType(Me.rel, DataTable)
-        rel.SetDataSource(tablacontas)
+        rel.SetDataSource(Me.rel)
         frmimp.CrystalReportViewer1.ReportSource = rel
 
     End Sub
