@@ -188,8 +188,6 @@ Partial Public Class contas_receber
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
-        Dim banco As New DataTable
-
         If gridcontas.Rows.Count = 0 Then
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -201,8 +199,7 @@ Partial Public Class contas_receber
         Dim rpt As New contasreceber
 
         ' The report reads rel, so it shows what array() last loaded, not the grid as it stands.
-        banco = rel
-        rpt.SetDataSource(banco)
+        rpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rpt
 
 
