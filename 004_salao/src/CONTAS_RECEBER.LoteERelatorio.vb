@@ -30,13 +30,10 @@ Partial Public Class contas_receber
     Function segueojogo()
         For Each r As DataGridViewRow In gridcontas.SelectedRows
 
-            Dim teste2 As String
-            teste2 = r.Cells(22).Value.ToString
-
             ' Column 22 must hold four comma-separated numbers in A,R,G,B order, each 0 to 255, or
             ' FromArgb cannot build the colour. For example, "255,0,128,0" gives alpha 255 and
             ' green 128.
-            Dim myArray() = teste2.Split(",")
+            Dim myArray() = r.Cells(22).Value.ToString.Split(",")
 
 
             If myArray.Length >= 4 AndAlso r.Cells("dtlancamento").Style.BackColor = Color.FromArgb(myArray(0), myArray(1), myArray(2), myArray(3)) Then
