@@ -117,7 +117,7 @@ Partial Public Class contas_receber
     ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles gridcontas.CellBeginEdit
         ' The editing ComboBox does not know its row, so the row id from column 0 is kept here for
         ' editingComboBox_SelectedIndexChanged.
-        testeid = gridcontas.Rows.Item(e.RowIndex).Cells(0).Value
+        idcontaeditada = gridcontas.Rows.Item(e.RowIndex).Cells(0).Value
         teste = gridcontas.Rows.Item(e.RowIndex).Cells(25).Value
 
     End Sub
@@ -161,7 +161,7 @@ Partial Public Class contas_receber
         If selected_selectionindex <> -1 Then
             ' Saves on every selection change, not when the cell is left, against the row captured
             ' at CellBeginEdit.
-            sqlstring = "update contas_receber set destino='" & sqltexto(selected_selection.Text) & "' where idcontas='" & sqltexto(testeid) & "'"
+            sqlstring = "update contas_receber set destino='" & sqltexto(selected_selection.Text) & "' where idcontas='" & sqltexto(idcontaeditada) & "'"
             clsban.EXECUTAR_COMANDO(sqlstring)
             Call Button1_Click(sender, e)
 

@@ -158,7 +158,7 @@ Partial Public Class contas_receber
     Public lote As Integer
     ''' <summary>
     ''' Declared without an As clause, so this compiles only with Option Strict Off and is a
-    ''' late-bound Object, as are testeid and teste.
+    ''' late-bound Object, as are idcontaeditada and teste.
     ''' </summary>
     Public corlote
     ''' <summary>
@@ -166,7 +166,7 @@ Partial Public Class contas_receber
     ''' created moments apart can return the same sequence.
     ''' </summary>
     Private m_Rnd As New Random()
-    Dim testeid
+    Dim idcontaeditada
     Dim teste
     ''' <summary>
     ''' System.Timers.Timer raises Elapsed on a thread-pool thread, so a handler must marshal
