@@ -254,7 +254,7 @@ Partial Public Class contas_receber
                 idrecorrente = var.Rows(0).Item(0).ToString
                 clscaixa.M_idrecorrente = idrecorrente
 
-                ' Links the receivable (not a bill of contaspag) to its recurring record.
+                ' Links the receivable to its recurring record through its chave column.
                 Dim chavecmd As New MySqlCommand("update contas_receber set chave = @chave where idcontas = @id", New MySqlConnection(conexao))
                 chavecmd.Parameters.AddWithValue("@chave", idrecorrente)
                 chavecmd.Parameters.AddWithValue("@id", idcontas)
