@@ -46,7 +46,7 @@ Partial Public Class contas_receber
         lbvencido.Text = "0"
         For x = 0 To gridcontas.Rows.Count - 1
 
-            pag = CStr(gridcontas.Rows(x).Cells(19).Value.ToString) 'DATA NCIMENTO
+            pag = gridcontas.Rows(x).Cells(19).Value.ToString 'DATA NCIMENTO
             status = CBool(gridcontas.Rows(x).Cells(12).Value)
             If IsDBNull(gridcontas.Item(3, x).Value) Then gridcontas.Item(3, x).Value = 0
             ' DateDiff with "d" counts whole days, so it starts from Today, not Now: a row due
@@ -279,7 +279,7 @@ Partial Public Class contas_receber
             If gridcontas.Columns(e.ColumnIndex).Name = "dtrecebimento" Then
                 ' Days are counted as in mostrar_total, so each row's label and colour match the
                 ' bucket it is counted in.
-                Dim pag As Date = CStr(gridcontas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString)
+                Dim pag As Date = gridcontas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString
                 Dim status As Boolean
                 status = CBool(gridcontas.Rows(e.RowIndex).Cells(12).Value)
 
@@ -330,7 +330,7 @@ Partial Public Class contas_receber
                     gridcontas.Rows(e.RowIndex).Cells(14).Style.Font = New Font("Arial", 9, FontStyle.Bold)
                 ElseIf gridcontas.Rows(e.RowIndex).Cells(2).Value = "FATURADO" Then
                     Dim listarcomissao As Integer = 0
-                    Dim comissao As Date = CStr(gridcontas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString)
+                    Dim comissao As Date = gridcontas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString
                     Dim statuscaixa As Boolean = CBool(gridcontas.Rows(e.RowIndex).Cells(12).Value)
 
                     Dim diferenca As Integer = DateDiff("d", Today, comissao) 'DIFERENCA EM DIAS PARA O ANIVERSARIO
