@@ -330,10 +330,10 @@ Partial Public Class contas_receber
                     gridcontas.Rows(e.RowIndex).Cells(14).Style.Font = New Font("Arial", 9, FontStyle.Bold)
                 ElseIf gridcontas.Rows(e.RowIndex).Cells(2).Value = "FATURADO" Then
                     Dim listarcomissao As Integer = 0
-                    Dim comissao As Date = gridcontas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString
+                    Dim datalancamento As Date = gridcontas.Rows(e.RowIndex).Cells(e.ColumnIndex).Value.ToString
                     Dim statuscaixa As Boolean = CBool(gridcontas.Rows(e.RowIndex).Cells(12).Value)
 
-                    Dim diferenca As Integer = DateDiff("d", Today, comissao) 'DIFERENCA EM DIAS PARA O ANIVERSARIO
+                    Dim diferenca As Integer = DateDiff("d", Today, datalancamento) 'DIFERENCA EM DIAS PARA O ANIVERSARIO
 
                     ' An unreceived FATURADO row turns orange only when it is due today or
                     ' overdue. Rows due 1 or more days ahead keep their style.
