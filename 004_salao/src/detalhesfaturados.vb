@@ -180,15 +180,12 @@ Public Class detalhesfaturados
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
 
-        Dim r As New DataTable
-
         frmimp.Show()
 
         Dim rrr As New rel_det_faturados
 
-        r = rel
         ' Prints rel as built at load, so later edits to the grid do not reach the report.
-        rrr.SetDataSource(r)
+        rrr.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rrr
 
     End Sub
