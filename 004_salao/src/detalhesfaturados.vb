@@ -77,11 +77,8 @@ Public Class detalhesfaturados
         Dim r(10) 'parenteses tem que igual da dataset
         Dim i As Integer
         For i = 0 To var.Rows.Count - 1
-            Dim dt, a
             If Not IsDBNull(var.Rows(i).Item("Data")) Then
-                a = var.Rows(i).Item("Data")
-                dt = Convert.ToDateTime(a)
-                r(0) = dt
+                r(0) = Convert.ToDateTime(var.Rows(i).Item("Data"))
             Else
                 ' A missing date prints as the current time. Other missing text becomes "" and
                 ' other missing values become False.
