@@ -179,11 +179,11 @@ Public Class detalhesfaturados
 
         frmimp.Show()
 
-        Dim rrr As New rel_det_faturados
+        Dim relatorio As New rel_det_faturados
 
         ' Prints rel as built at load, so later edits to the grid do not reach the report.
-        rrr.SetDataSource(rel)
-        frmimp.CrystalReportViewer1.ReportSource = rrr
+        relatorio.SetDataSource(rel)
+        frmimp.CrystalReportViewer1.ReportSource = relatorio
 
     End Sub
 
