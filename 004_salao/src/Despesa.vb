@@ -298,11 +298,9 @@ Public Class Despesa
         Else
 
 
-            Dim uni As New DataTable
             frmimp.Show()
             Dim repo As New relDespesadiaria
-            uni = rel
-            repo.SetDataSource(uni)
+            repo.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = repo
         End If
 
