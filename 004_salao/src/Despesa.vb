@@ -41,8 +41,8 @@ Public Class Despesa
                     ' The highest iddespesa is taken as the row just inserted, so this query must
                     ' run after Incluir and before the cash-flow entry that points back to it.
                     var = clsban.Consulta("select MAX(iddespesa) from despesa")
-                    Dim idatendimento As Integer = var.Rows(0)(0).ToString
-                    clsdespesa.M_idorigem = idatendimento
+                    Dim iddespesa As Integer = var.Rows(0)(0).ToString
+                    clsdespesa.M_idorigem = iddespesa
                     clsdespesa.M_origem = "despesadiaria"
                     clsdespesa.incluifluxo()
 
