@@ -251,8 +251,7 @@ Public Class Despesa
         End If
 
         ' The amount is redisplayed with two decimals, so 12.5 becomes "12,50" under pt-BR.
-        Dim trim As String = (var.Rows(0)(3))
-        txtvalor.Text = trim
+        txtvalor.Text = var.Rows(0)(3)
         txtvalor.Text = Format(CType(txtvalor.Text, Single), "0.00")
     End Sub
     Public Sub funcao_cor()
