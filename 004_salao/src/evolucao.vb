@@ -346,8 +346,7 @@ Public Class evolucao
             ' Item(0) is the first selected row. In the week layout SubItems(1) is the
             ' professional name and SubItems(3) is the hidden idfuncionario written by the week
             ' loader.
-            Dim teste1 = lista1.SelectedItems.Item(0).SubItems(1).Text
-            nome1.Text = teste1
+            nome1.Text = lista1.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista1.SelectedItems.Item(0).SubItems(3).Text
             carregalista(extrairid)
         End If
@@ -360,8 +359,7 @@ Public Class evolucao
         ' This is the same guard as codec1. It blocks a second drill-down while lista2 holds
         ' booking rows whose column 3 is an idagenda.
         If codec2 = True Then
-            Dim teste1 = lista2.SelectedItems.Item(0).SubItems(1).Text
-            nome2.Text = teste1
+            nome2.Text = lista2.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista2.SelectedItems.Item(0).SubItems(3).Text
             carregalista2(extrairid)
         End If
@@ -370,8 +368,7 @@ Public Class evolucao
     Private Sub lista3_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista3.MouseDoubleClick
         ' This is the same guard as codec1, for lista3.
         If codec3 = True Then
-            Dim teste1 = lista3.SelectedItems.Item(0).SubItems(1).Text
-            nome3.Text = teste1
+            nome3.Text = lista3.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista3.SelectedItems.Item(0).SubItems(3).Text
             carregalista3(extrairid)
         End If
@@ -380,8 +377,7 @@ Public Class evolucao
     Private Sub lista4_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista4.MouseDoubleClick
         ' This is the same guard as codec1, for lista4.
         If codec4 = True Then
-            Dim teste1 = lista4.SelectedItems.Item(0).SubItems(1).Text
-            nome4.Text = teste1
+            nome4.Text = lista4.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista4.SelectedItems.Item(0).SubItems(3).Text
             carregalista4(extrairid)
         End If
@@ -390,8 +386,7 @@ Public Class evolucao
     Private Sub lista5_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista5.MouseDoubleClick
         ' This is the same guard as codec1, for lista5.
         If codec5 = True Then
-            Dim teste1 = lista5.SelectedItems.Item(0).SubItems(1).Text
-            nome5.Text = teste1
+            nome5.Text = lista5.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista5.SelectedItems.Item(0).SubItems(3).Text
             carregalista5(extrairid)
         End If
@@ -400,8 +395,7 @@ Public Class evolucao
     Private Sub lista6_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista6.MouseDoubleClick
         ' This is the same guard as codec1, for lista6.
         If codec6 = True Then
-            Dim teste1 = lista6.SelectedItems.Item(0).SubItems(1).Text
-            nome6.Text = teste1
+            nome6.Text = lista6.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista6.SelectedItems.Item(0).SubItems(3).Text
             carregalista6(extrairid)
         End If
@@ -410,8 +404,7 @@ Public Class evolucao
     Private Sub lista7_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista7.MouseDoubleClick
         ' This is the same guard as codec1, for lista7.
         If codec7 = True Then
-            Dim teste1 = lista7.SelectedItems.Item(0).SubItems(1).Text
-            nome7.Text = teste1
+            nome7.Text = lista7.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista7.SelectedItems.Item(0).SubItems(3).Text
             carregalista7(extrairid)
         End If
