@@ -133,11 +133,11 @@ Partial Public Class faturados
 
         For j As Integer = 0 To dt.Rows.Count - 1
 
-            sendtroopid = dt.Rows(j).Item("idfaturamento")
+            idfaturamento = dt.Rows(j).Item("idfaturamento")
             ' Setting faturec to 'S' takes the record out of the query above, so billing again
             ' does not reach orders already billed. Lot, invoice and client text are escaped, and
             ' the dates are written as yyyyMMdd.
-            sqlstring = " update faturamento set numlote   = '" & MySqlHelper.EscapeString(txtlote.Text) & "' " & " , numnf           = '" & MySqlHelper.EscapeString(txtnota.Text) & "' " & " , datafatu        = '" & Format(datain.Value, "yyyyMMdd") & "'" & " , dataprevi       = '" & Format(datafim.Value, "yyyyMMdd") & "'" & " , centrodecusto   = '" & MySqlHelper.EscapeString(ComboBox1.Text) & "' " & " , cliente         = '" & MySqlHelper.EscapeString(cbclientes.Text) & "' " & " , faturec         = 'S' " & " where idfaturamento = " & sendtroopid
+            sqlstring = " update faturamento set numlote   = '" & MySqlHelper.EscapeString(txtlote.Text) & "' " & " , numnf           = '" & MySqlHelper.EscapeString(txtnota.Text) & "' " & " , datafatu        = '" & Format(datain.Value, "yyyyMMdd") & "'" & " , dataprevi       = '" & Format(datafim.Value, "yyyyMMdd") & "'" & " , centrodecusto   = '" & MySqlHelper.EscapeString(ComboBox1.Text) & "' " & " , cliente         = '" & MySqlHelper.EscapeString(cbclientes.Text) & "' " & " , faturec         = 'S' " & " where idfaturamento = " & idfaturamento
             banco.EXECUTAR_COMANDO(sqlstring)
 
         Next

@@ -281,10 +281,10 @@ Partial Public Class faturados
                                              & " where  faturamento.faturec='N' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='N' and concat(ordemservico.numos,' / ',ordemservico.barra)= '" & MySqlHelper.EscapeString(Convert.ToString(os)) & "'")
 
                     For j As Integer = 0 To varver2.Rows.Count - 1
-                        sendtroopid = varver2.Rows(j).Item("idfaturamento")
+                        idfaturamento = varver2.Rows(j).Item("idfaturamento")
                         ' Here faturec moves from N to A. Remover da Análise moves it from A back
                         ' to N, and RECEBER moves it from S to R while setting recebido to 'S'.
-                        sqlstring = "update faturamento set faturec='A' where idfaturamento='" & sendtroopid & "'"
+                        sqlstring = "update faturamento set faturec='A' where idfaturamento='" & idfaturamento & "'"
                         banco.EXECUTAR_COMANDO(sqlstring)
 
                     Next
@@ -350,8 +350,8 @@ Partial Public Class faturados
                                            & " where  faturamento.faturec='A' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='N' and concat(ordemservico.numos,' / ',ordemservico.barra)= '" & MySqlHelper.EscapeString(Convert.ToString(os)) & "'")
 
                     For j As Integer = 0 To varver2.Rows.Count - 1
-                        sendtroopid = varver2.Rows(j).Item("idfaturamento")
-                        sqlstring = "update faturamento set faturec='N' where idfaturamento='" & sendtroopid & "'"
+                        idfaturamento = varver2.Rows(j).Item("idfaturamento")
+                        sqlstring = "update faturamento set faturec='N' where idfaturamento='" & idfaturamento & "'"
                         banco.EXECUTAR_COMANDO(sqlstring)
 
                     Next
@@ -368,7 +368,7 @@ Partial Public Class faturados
 
             For k As Integer = 0 To gradeos.Rows.Count - 1
 
-                sendtroopid = gradeos.Item(0, k).Value
+                idfaturamento = gradeos.Item(0, k).Value
                 ordemcheck = CBool(gradeos.Item(17, k).Value)
                 os = gradeos.Item(10, k).Value
 
@@ -382,12 +382,12 @@ Partial Public Class faturados
                                            & " where  faturamento.faturec='S' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='N' and concat(ordemservico.numos,' / ',ordemservico.barra)= '" & MySqlHelper.EscapeString(Convert.ToString(os)) & "'")
 
                     For j As Integer = 0 To varver2.Rows.Count - 1
-                        sendtroopid = varver2.Rows(j).Item("idfaturamento")
+                        idfaturamento = varver2.Rows(j).Item("idfaturamento")
                         ' After this update faturec is 'R' and recebido is 'S'. The row no longer
                         ' matches the r2 listing, which requires faturec='S' and recebido='N'.
                         sqlstring = " update faturamento set recebido   = 'S' " _
                                       & " , faturec         = 'R' " _
-                                      & " where idfaturamento = " & sendtroopid
+                                      & " where idfaturamento = " & idfaturamento
                         banco.EXECUTAR_COMANDO(sqlstring)
                     Next
 

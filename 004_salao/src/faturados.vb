@@ -81,7 +81,7 @@ Partial Public Class faturados
     Dim faturado = True
     Dim i = 0
 
-    Dim idfatu, sendtroopid As Object
+    Dim idfatu, idfaturamento As Object
     Dim data As String
     ''' <summary>
     ''' All four are Object and start as Nothing until assigned.
