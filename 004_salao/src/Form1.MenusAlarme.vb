@@ -486,7 +486,7 @@ Partial Public Class Form1
                         ' The appointment time is rebuilt on today's date from the "HH:mm" in
                         ' agenda.hora. For example, "09:15" gives today at 09:15:00.
                         Dim hora_agenda1 As DateTime = New DateTime(Year(DateTime.Now), Month(DateTime.Now), DateAndTime.Day(DateTime.Now), ah(0), ah(1), 0)
-                        Dim dif As Object = hora_agenda1 - CDate(agora)
+                        Dim dif As Object = hora_agenda1 - agora
                         Dim dif2 As Object = TimeSpan.FromHours(hora_envio)
                         If dif > dif2 Then Continue For
 
