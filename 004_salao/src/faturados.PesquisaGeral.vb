@@ -254,9 +254,6 @@ Partial Public Class faturados
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
-        Dim VariavelTabela As New DataTable
-
-
         ' The viewer form is shown before its report source is set; the report appears once the
         ' source is assigned below.
         frmimp.Show()
@@ -265,42 +262,30 @@ Partial Public Class faturados
         ' must hold rows of the same kind as that option.
         If r2.Checked = True Then
             Dim VariavelRelatorio As New rel_faturados
-            ' Carregar os dados para a nossa variavel relatório
-            VariavelTabela = rel
-
             ' Carregar a nossa ligação de dados
-            VariavelRelatorio.SetDataSource(VariavelTabela)
+            VariavelRelatorio.SetDataSource(rel)
 
             ' Passar a variavel relatório para o nosso Report do frmimp
             frmimp.CrystalReportViewer1.ReportSource = VariavelRelatorio
 
         ElseIf r3.Checked = True Then
             Dim VariavelRelatorio As New rel_recebidos
-            ' Carregar os dados para a nossa variavel relatório
-            VariavelTabela = rel
-
             ' Carregar a nossa ligação de dados
-            VariavelRelatorio.SetDataSource(VariavelTabela)
+            VariavelRelatorio.SetDataSource(rel)
 
             ' Passar a variavel relatório para o nosso Report do frmimp
             frmimp.CrystalReportViewer1.ReportSource = VariavelRelatorio
         ElseIf r1.Checked = True Then
             Dim VariavelRelatorio As New rel_previstos
-            ' Carregar os dados para a nossa variavel relatório
-            VariavelTabela = rel
-
             ' Carregar a nossa ligação de dados
-            VariavelRelatorio.SetDataSource(VariavelTabela)
+            VariavelRelatorio.SetDataSource(rel)
 
             ' Passar a variavel relatório para o nosso Report do frmimp
             frmimp.CrystalReportViewer1.ReportSource = VariavelRelatorio
         Else
             Dim VariavelRelatorio As New rel_analise
-            ' Carregar os dados para a nossa variavel relatório
-            VariavelTabela = rel
-
             ' Carregar a nossa ligação de dados
-            VariavelRelatorio.SetDataSource(VariavelTabela)
+            VariavelRelatorio.SetDataSource(rel)
 
             ' Passar a variavel relatório para o nosso Report do frmimp
             frmimp.CrystalReportViewer1.ReportSource = VariavelRelatorio
