@@ -76,9 +76,7 @@ Partial Public Class faturados
         Dim arrayfat(15) As Object
         Try
             Dim d As Object
-            Dim g As Object
             Dim bx As Object
-            Dim img As Object
             ' A null column is replaced by a fallback. Text slots get "N/A" or "", the two date
             ' slots get the current time, the value slot gets False and the discount slot gets 0.
             For j As Integer = 0 To varfatu.Rows.Count - 1
@@ -99,8 +97,7 @@ Partial Public Class faturados
                     If r1.Checked = True Then
                         arrayfat(2) = (d)
                     ElseIf r2.Checked = True Then
-                        g = Convert.ToDateTime(d)
-                        arrayfat(2) = (g)
+                        arrayfat(2) = Convert.ToDateTime(d)
                     Else
                         If r3.Checked = True Then
                             arrayfat(2) = (d)
@@ -119,8 +116,7 @@ Partial Public Class faturados
                         ' passes it unchanged.
                         arrayfat(3) = "▄"
                     ElseIf r2.Checked = True Then
-                        img = Convert.ToDateTime(bx)
-                        arrayfat(3) = (img)
+                        arrayfat(3) = Convert.ToDateTime(bx)
                     ElseIf r3.Checked = True Then
                         arrayfat(3) = (bx)
                     End If
