@@ -342,12 +342,10 @@ Public Class fluxo_de_caixa
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim reportDocument As ReportDocument = New ReportDocument()
-        Dim Tabela As DataTable = New DataTable()
         frmimp.Show()
         Dim frm As fluxo_caixa = New fluxo_caixa
-        Tabela = rel
         ' rel holds the rows of the last search, not dates picked since.
-        frm.SetDataSource(Tabela)
+        frm.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = frm
         If relatorioAnterior IsNot Nothing Then
             relatorioAnterior.Dispose()
