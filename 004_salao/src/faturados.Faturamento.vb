@@ -121,22 +121,22 @@ Partial Public Class faturados
         ' it, so at most one of them runs.
         If btacao.Text = "FATURAR" Then
 
-            Dim countanalise = 0
+            Dim countfaturar = 0
 
             For Each linha As DataGridViewRow In gradeos.Rows
                 ' Rows whose checkbox cell is painted gold are not counted, so only the other
                 ' checked rows make up the number in the question. A cell holding no value does
                 ' not compare equal to True.
                 If linha.Cells("Checkbox").Value = True And linha.Cells("Checkbox").Style.BackColor <> Color.Gold Then
-                    countanalise += 1
+                    countfaturar += 1
                 End If
 
             Next
 
-            If countanalise > 0 Then
+            If countfaturar > 0 Then
 
                 Panel8.Visible = True
-                Label30.Text = ("Você possui " & countanalise & " " & "OS selecionadas para serem enviadas para Faturamento. Deseja continuar?")
+                Label30.Text = ("Você possui " & countfaturar & " " & "OS selecionadas para serem enviadas para Faturamento. Deseja continuar?")
 
                 ' Copies the current client filter into the dialog's client combo.
                 cbclientes.Text = cboperadoras.Text
