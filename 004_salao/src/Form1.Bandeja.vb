@@ -392,9 +392,9 @@ End Sub
                 Atributominima = node.ChildNodes.Item(3).InnerText
                 valurl += "<br><font color='##000000'>Mínima:" & Atributominima & "</font>"
 
-                Dim manhattemp As Object
-                manhattemp = node.ChildNodes.Item(4).InnerText
-                valurl += "<br><font color='##000000'>Raios UV:" & manhattemp & "</font></h4>"
+                Dim raiosuv As Object
+                raiosuv = node.ChildNodes.Item(4).InnerText
+                valurl += "<br><font color='##000000'>Raios UV:" & raiosuv & "</font></h4>"
 
             Next
 
