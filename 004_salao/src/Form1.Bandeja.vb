@@ -380,8 +380,7 @@ End Sub
 
 
                 Dim NomeAtributotempmanha As Object
-                NomeAtributotempmanha = NomeAtributotempo
-                NomeAtributotempmanha = checatempo(NomeAtributotempmanha)
+                NomeAtributotempmanha = checatempo(NomeAtributotempo)
                 valurl += "<br><font color='##000000'>Tempo:" & NomeAtributotempmanha & "</font>"
 
                 Dim Atributomaxima As Object
