@@ -14,7 +14,7 @@ Partial Public Class Form1
             ' the strings 'True' and 'False'.
             If sms_envio = "False" Then Exit Function
             Dim grid2 As DataTable
-            Dim sql2, data2, hora2, telefone2, empresa2, profissio2, cep2, serviço2, contato2, dataagenda As String
+            Dim sql2, data2, hora2, endereco2, empresa2, profissio2, horaagenda, serviço2, os2, dataagenda As String
 
 
             ' The row must match the booking id, the hour, the client id and
@@ -54,13 +54,11 @@ Partial Public Class Form1
 
             empresa2 = NOMEDIVIDIDO2(0).ToString
 
-            ' These names do not follow the columns. telefone2 holds the address, contato2 the OS
-            ' number, cep2 the hour and dataagenda agenda.data1.
             serviço2 = grid2.Rows(0).Item(1).ToString
             profissio2 = grid2.Rows(0).Item(2).ToString
-            telefone2 = grid2.Rows(0).Item(3).ToString
-            contato2 = grid2.Rows(0).Item(4).ToString
-            cep2 = grid2.Rows(0).Item(5).ToString
+            endereco2 = grid2.Rows(0).Item(3).ToString
+            os2 = grid2.Rows(0).Item(4).ToString
+            horaagenda = grid2.Rows(0).Item(5).ToString
             dataagenda = grid2.Rows(0).Item(6).ToString
 
             ' The second word is read only when the name has at least two words.
@@ -75,9 +73,9 @@ Partial Public Class Form1
             If banco.pilates = False Then
                 ' This text is kept percent-encoded: %0A is a line break, %20 a space and %2A an
                 ' asterisk around the bold parts. enviasms receives it as it stands.
-                texto_email_cliente = "%F0%9F%A7%B0%20%0A" & "Atender OS:" & "%2A" & contato2 & "%2A%0A" & "Para: %2A" & nomeclientefinal & "%2A%0A" & "Serviço:" & serviço2 & "%0A" & "Em: " & data2 & "%0A" & "End.:" & telefone2 & ". " & dataagenda & " " & "às" & cep2 & "h" & "%0A" & "Empresa.:" & nomecliente
+                texto_email_cliente = "%F0%9F%A7%B0%20%0A" & "Atender OS:" & "%2A" & os2 & "%2A%0A" & "Para: %2A" & nomeclientefinal & "%2A%0A" & "Serviço:" & serviço2 & "%0A" & "Em: " & data2 & "%0A" & "End.:" & endereco2 & ". " & dataagenda & " " & "às" & horaagenda & "h" & "%0A" & "Empresa.:" & nomecliente
                 ' Plain-text copy of the same message, shown in smstext.
-                texto_email_finalsms = "Atender OS:" & contato2 & " Para: " & nomeclientefinal & " Serviço:" & serviço2 & " Em: " & data2 & " End.:" & telefone2 & ". " & dataagenda & " " & "às" & cep2 & "h"
+                texto_email_finalsms = "Atender OS:" & os2 & " Para: " & nomeclientefinal & " Serviço:" & serviço2 & " Em: " & data2 & " End.:" & endereco2 & ". " & dataagenda & " " & "às" & horaagenda & "h"
             Else
                 ' The pilates wording uses the first name, the start hour, OS_final and
                 ' telcliente.
