@@ -28,7 +28,7 @@ Partial Public Class Form1
             ' With no matching row nothing is sent and status_sms stays as it was.
             If grid2.Rows.Count = 0 Then Exit Function
 
-            Dim texto_email_cliente, texto_email_finalsms, sobrenome, servico_final, OS_final As String
+            Dim texto_email_cliente, texto_email_finalsms, primeironome, servico_final, OS_final As String
 
             ' A professional with no mobile number gets no message.
             If grid2.Rows(0).Item(0).ToString = "" Then Exit Function
@@ -46,7 +46,7 @@ Partial Public Class Form1
             ' Only the first word of the client's name is kept, for the greeting.
             Dim NOMEDIVIDIDO() As String = Split(nomeclientefinal, " ")
 
-            sobrenome = NOMEDIVIDIDO(0).ToString
+            primeironome = NOMEDIVIDIDO(0).ToString
 
             ' This splits nomecliente, not the parameter. Its first word becomes empresa2 and its
             ' second word, when present, becomes servico_final.
@@ -79,7 +79,7 @@ Partial Public Class Form1
             Else
                 ' The pilates wording uses the first name, the start hour, OS_final and
                 ' telcliente.
-                texto_email_cliente = sobrenome & " o agendamento para " & serviço2 & " em " & data2 & " inicia " & hora2 & "Att: " & OS_final & " " & telcliente & "."
+                texto_email_cliente = primeironome & " o agendamento para " & serviço2 & " em " & data2 & " inicia " & hora2 & "Att: " & OS_final & " " & telcliente & "."
             End If
 
             ' After stripping, a number made only of separators is empty, and nothing is sent.
