@@ -433,19 +433,17 @@ Partial Public Class Form1
         ' alarme is compared as a yyyyMMdd string, so 5 March 2024 matches '20240305'.
         var = banco.Consulta("select idordemservico,alarme,obsalarme,horalarme from ordemservico where alarme = '" & Format(agora, "yyyyMMdd") & "' and alarme <> 'Null' and ativo='True'")
         If var.Rows.Count <> 0 Then
-            ' The local names do not match their contents: year2 holds the day, day holds the hour
-            ' and hour holds the minute.
-            Dim year2 As Object = agora.Day
+            Dim dia As Object = agora.Day
             Dim mês As Object = agora.Month
             year = agora.Year
-            Dim day As Object = agora.Hour
-            Dim hour As Object = agora.Minute
+            Dim hora As Object = agora.Hour
+            Dim minuto As Object = agora.Minute
             'ORDEM DE SERVIÇO
             Dim vPartesHora As String() = Split(var.Rows(0).Item(3).ToString, ":")
             ' The DateTime constructor takes year, month, day, hour, minute and second in that
-            ' order, so year2 (the day) is the third argument. With horalarme "14:30", hora1 is
+            ' order, so dia is the third argument. With horalarme "14:30", hora1 is
             ' today at 14:30:00.
-            hora1 = New DateTime(year, mês, year2, vPartesHora(0), vPartesHora(1), 0)
+            hora1 = New DateTime(year, mês, dia, vPartesHora(0), vPartesHora(1), 0)
             ' The alarm fires once the current time reaches the stored time. At 14:29 nothing
             ' shows, and from 14:30 onward the panel opens.
             If DateTime.Compare(agora, hora1) >= 0 Then
