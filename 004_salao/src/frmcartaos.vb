@@ -118,16 +118,14 @@ Public Class frmcartaos
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim dt As New DataTable
 
         frmimp.Show()
 
         Dim report As New rtpcartoes
 
         ' The report shows whatever the last search put in rel, and is empty before any search.
-        dt = rel
 
-        report.SetDataSource(dt)
+        report.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = report
     End Sub
 End Class
