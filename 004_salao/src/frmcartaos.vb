@@ -96,7 +96,7 @@ Public Class frmcartaos
     End Sub
 
     Private Sub grdbalanco_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles grdbalanco.CellFormatting
-        Const dateformat As String = "R$ ##,##0.00"
+        Const formatomoeda As String = "R$ ##,##0.00"
         ' Matches by column name, so only the valor column is turned into currency text for
         ' display.
         If grdbalanco.Columns(e.ColumnIndex).Name = "valor" Then
@@ -106,7 +106,7 @@ Public Class frmcartaos
                         If IsDBNull(e.Value) Then
                             Return
                         Else
-                            e.Value = Format(CDec(e.Value), dateformat)
+                            e.Value = Format(CDec(e.Value), formatomoeda)
                             e.FormattingApplied = True
                         End If
                     Catch ex As FormatException
