@@ -39,10 +39,8 @@ Partial Public Class frmpacotes
     ''' </summary>
     Function vedia(ByVal dataprovisoria, ByVal idfuncionario)
         Dim dia As String
-        Dim data = dataprovisoria
         Dim dt As DataTable
-        Dim data2 = idfuncionario
-        dt = banco.Consulta("select *from profissional where idfuncionario= '" & MySqlHelper.EscapeString(Convert.ToString(data2)) & "'")
+        dt = banco.Consulta("select *from profissional where idfuncionario= '" & MySqlHelper.EscapeString(Convert.ToString(idfuncionario)) & "'")
         Dim s, t, qa, qi, se, d
         ' Columns 18 to 24 are per-weekday flags, where "S" blocks that day. Column 23 is Saturday
         ' and 24 is Sunday, which is why st and d are read out of order.
@@ -55,7 +53,7 @@ Partial Public Class frmpacotes
         Dim st = dt.Rows(0).Item(23)
         ' With Sunday as first day, Weekday gives 1 for Sunday through 7 for Saturday. For
         ' example, a Monday gives 2, which is checked against s.
-        dia = Weekday(data, FirstDayOfWeek.Sunday)
+        dia = Weekday(dataprovisoria, FirstDayOfWeek.Sunday)
 
         If s = "S" And dia = 2 Then
             MessageBox.Show("Esse profissional não aceita agendamentos na Segunda-Feira")
