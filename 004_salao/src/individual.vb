@@ -42,7 +42,7 @@ Public Class individual
     Private Sub cboSELECIONE_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSELECIONE.SelectedIndexChanged
         ' This runs only on a list selection. Typing a name into the box does not change the
         ' filter.
-        selecionado = cboSELECIONE.Text.ToString
+        selecionado = cboSELECIONE.Text
 
     End Sub
 
