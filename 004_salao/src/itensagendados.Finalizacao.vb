@@ -207,7 +207,7 @@ Partial Public Class itensagendados
             ' Both caixa rows from one finalisation carry the same relacaon, which groups them as
             ' one receipt. Amounts have their decimal comma turned into a dot before they go into
             ' SQL.
-            sqlstring = "insert caixa (idagendamento,            subtotal,      desconto,      precototal,    datacaixa,      tp,      cartao,      controle,      valor,      relacao_agenda,  sessao      ) values (     '" & idagendamento & "','" & MySqlHelper.EscapeString(Replace(subtotal, ",", ".")) & "','" & MySqlHelper.EscapeString(Replace(desconto, ",", ".")) & "','" & MySqlHelper.EscapeString(Replace(precototal, ",", ".")) & "','" & Format(CDate(datacaixa), "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(tp) & "','" & MySqlHelper.EscapeString(cartao) & "','" & MySqlHelper.EscapeString(CStr(controle)) & "','" & MySqlHelper.EscapeString(Replace(valor, ",", ".")) & "','" & relacaon & "','False')"
+            sqlstring = "insert caixa (idagendamento,            subtotal,      desconto,      precototal,    datacaixa,      tp,      cartao,      controle,      valor,      relacao_agenda,  sessao      ) values (     '" & idagendamento & "','" & MySqlHelper.EscapeString(Replace(subtotal, ",", ".")) & "','" & MySqlHelper.EscapeString(Replace(desconto, ",", ".")) & "','" & MySqlHelper.EscapeString(Replace(precototal, ",", ".")) & "','" & Format(datacaixa, "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(tp) & "','" & MySqlHelper.EscapeString(cartao) & "','" & MySqlHelper.EscapeString(controle) & "','" & MySqlHelper.EscapeString(Replace(valor, ",", ".")) & "','" & relacaon & "','False')"
             executarcomando(sqlstring)
         Next
         atualiza_agenda()

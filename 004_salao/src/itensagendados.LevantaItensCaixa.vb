@@ -161,17 +161,17 @@ Partial Public Class itensagendados
             For coluna = 0 To array1.Length - 2
                 If coluna = 0 Then
                     lblexpress.Visible = True
-                    lblexpress.Text = array1(coluna).ToString & " R$:"
+                    lblexpress.Text = array1(coluna) & " R$:"
                     valor2.Visible = True
-                    valor2.Text = array2(coluna).ToString
+                    valor2.Text = array2(coluna)
 
                 End If
 
                 If coluna = 1 Then
                     nome1.Visible = True
-                    nome1.Text = array1(coluna).ToString & " R$:"
+                    nome1.Text = array1(coluna) & " R$:"
                     valor1.Visible = True
-                    valor1.Text = array2(coluna).ToString
+                    valor1.Text = array2(coluna)
                 End If
 
 
