@@ -216,19 +216,19 @@ Partial Public Class itensagendados
         Dim sorteio(0) As Byte
 
         For i As Integer = 1 To length
-            Dim ujn As Integer
+            Dim caractere As Integer
             ' Rejection sampling keeps only the bytes for 0-9, A-Z and a-z, so all 62 characters
             ' are equally likely. About 256/62, or roughly 4 bytes, are drawn per character. A
             ' 10-character code has 62^10, about 8.4e17, possible values.
             Do
                 rnd.GetBytes(sorteio)
-                ujn = sorteio(0)
-                Select Case ujn
+                caractere = sorteio(0)
+                Select Case caractere
                     Case 48 To 57, 65 To 90, 97 To 122
                         Exit Do
                 End Select
             Loop
-            pass.Append(Convert.ToChar(ujn))
+            pass.Append(Convert.ToChar(caractere))
         Next
 
         Return pass.ToString()
