@@ -124,8 +124,7 @@ Public Class lotesabertos
                 Dim linhadatabela() As String = {CStr(row("idfaturamento")), CStr(row("cliente")), CStr(row("numlote")), row("Data_entrada").ToString(), row("Data_prevista").ToString(), CStr(row("Centro_Custo")), somatotal, NF, CStr(row("idagenda")), row("corlote").ToString()}
                 tabfat.Rows.Add(linhadatabela)
 
-                Dim lnumtabela As String = CStr(nlote)
-                listapesquisada.Add(lnumtabela)
+                listapesquisada.Add(nlote)
                 Dim corlote1 = nlote
             End If
         Next
