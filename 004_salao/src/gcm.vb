@@ -174,10 +174,8 @@ Public Class gcm
         ' Keeps the text before the first dot, so "bell.png" becomes "bell". Until a cell is
         ' clicked, icone is Nothing and is sent as empty.
         icone = gridicones.CurrentRow.Cells(1).Value
-        Dim icone2 As String
         Dim arr() As Object
-        icone2 = icone
-        arr = icone2.Split(".")
+        arr = icone.Split(".")
 
         icone = arr(0)
     End Sub
