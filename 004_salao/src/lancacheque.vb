@@ -52,12 +52,12 @@ Public Class lancacheque
 
             ' Column order Banco, number, date, value must stay fixed, because saving and
             ' formatting read cells by index 0 to 3.
-            Dim Cavalo As New DataGridViewComboBoxColumn
-            Cavalo.HeaderText = "Banco"
+            Dim vbanco As New DataGridViewComboBoxColumn
+            vbanco.HeaderText = "Banco"
 
-            Cavalo.DataSource = dataSource1
-            gradecheque.Columns.Add(Cavalo)
-            With Cavalo
+            vbanco.DataSource = dataSource1
+            gradecheque.Columns.Add(vbanco)
+            With vbanco
                 .Width = 206
             End With
 
