@@ -17,7 +17,7 @@ Partial Public Class marcacao
 
 
             horafinal = (CDate(cbduracao.Text))
-            variacao = CDate(horaescolhida)
+            variacao = horaescolhida
 
 
             If txtfuncionario.Text = "" Then
