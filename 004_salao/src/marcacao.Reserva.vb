@@ -309,8 +309,7 @@ Partial Public Class marcacao
             ' Any text containing a slash is replaced wholesale by the number from
             ' verifica_num_os, padded to 10 digits. For example, 42 becomes "0000000042".
             Dim num As Integer = verifica_num_os()
-            Dim vans As Object = num.ToString
-            txtnumos.Text = vans.PadLeft(10, "0")
+            txtnumos.Text = num.ToString.PadLeft(10, "0")
         End If
         ' For a warranty return with no order number, client selection is locked and the order
         ' field goes back to search mode.
