@@ -186,9 +186,9 @@ Partial Public Class marcacao
 
                     Else
 
-                        Dim qtmav As Decimal
-                        qtmav = CDec(codprod.Text)
-                        If Convert.ToDouble(qtmav) = "02" Then
+                        Dim codigo As Decimal
+                        codigo = CDec(codprod.Text)
+                        If Convert.ToDouble(codigo) = "02" Then
                             If lblfuncionario.Text = "Em Aberto" Then
 
 
@@ -308,7 +308,7 @@ Partial Public Class marcacao
                                 btnfinaliza.Enabled = True
                             End If
 
-                            If Convert.ToDouble(qtmav) = "02" Then
+                            If Convert.ToDouble(codigo) = "02" Then
                                 ordemservicoe.origem = "marcacao"
                                 ordemservicoe.Show()
                                 ordemservicoe.StartPosition = FormStartPosition.CenterScreen
