@@ -313,21 +313,21 @@ Partial Public Class marcacao
         For i = 0 To Me.dgdgrade.Rows.Count - 1
 
             Dim produto As Integer = dgdgrade(4, i).Value
-            Dim iofi As String = dgdgrade(6, i).Value
+            Dim tipo As String = dgdgrade(6, i).Value
             ' Single-to-string uses the current culture. Replace turns a comma decimal into a dot
             ' for the SQL text, so 12,5 is written as 12.5.
             Dim preco As Single = dgdgrade(7, i).Value
-            Dim tipo As Integer = dgdgrade(8, i).Value
+            Dim quantidade As Integer = dgdgrade(8, i).Value
             Dim subtotal As Single = dgdgrade(9, i).Value
-            Dim identradaproduto As Integer
+            Dim idagenda As Integer
             If retgarantia.Checked Then
-                identradaproduto = numeroagendamento
+                idagenda = numeroagendamento
             Else
-                identradaproduto = dgdgrade(10, i).Value
+                idagenda = dgdgrade(10, i).Value
             End If
 
 
-            Dim idagenda As Integer = dgdgrade(11, i).Value
+            Dim identradaproduto As Integer = dgdgrade(11, i).Value
 
             If vemdopacote = True Then
 
@@ -349,14 +349,12 @@ Partial Public Class marcacao
             ' This runs after the warranty check and overrides it. Grid column 10 is used only
             ' when retgarantia is unchecked and origem is neither "aqui" nor "importado".
             If origem = "aqui" Or origem = "importado" Then
-                identradaproduto = numeroagendamento
+                idagenda = numeroagendamento
             End If
-            ' Values are bound by position, not by name: identradaproduto fills the idagenda
-            ' column, column 6 fills tipo, column 8 fills quantidade and idagenda fills
-            ' identradaproduto. Any change to the column list needs the same change in the value
-            ' list.
+            ' Values are bound by position, so any change to the column list needs the same change
+            ' in the value list.
             sqlstring = "insert into itens_pedidos (idagenda,   idproduto,  preco,      quantidade, tipo,    subtotal,    identradaproduto,    idpacoteservico,    dn    ) values ('" &
-            identradaproduto & "','" & produto & "','" & Replace(preco, ",", ".") & "','" & tipo & "','" & MySqlHelper.EscapeString(Convert.ToString(iofi)) & "','" & Replace(subtotal, ",", ".") & "','" & idagenda & "','" & idpacoteservico & "','" & itemo & "')"
+            idagenda & "','" & produto & "','" & Replace(preco, ",", ".") & "','" & quantidade & "','" & MySqlHelper.EscapeString(Convert.ToString(tipo)) & "','" & Replace(subtotal, ",", ".") & "','" & identradaproduto & "','" & idpacoteservico & "','" & itemo & "')"
             executarcomando(sqlstring)
 
 
@@ -364,10 +362,10 @@ Partial Public Class marcacao
             ' updates are keyed by the value written into itens_pedidos.idagenda.
             If itemo = "pctdn" Then
 
-                sqlstring = "update servicospacotesDN set ordenada='True',id_agenda='" & identradaproduto & "' where idpacoteservico='" & idpacoteservico & "'"
+                sqlstring = "update servicospacotesDN set ordenada='True',id_agenda='" & idagenda & "' where idpacoteservico='" & idpacoteservico & "'"
                 executarcomando(sqlstring)
 
-                sqlstring = "update pacoteDN set encerrado='True' where idagenda='" & identradaproduto & "'"
+                sqlstring = "update pacoteDN set encerrado='True' where idagenda='" & idagenda & "'"
                 executarcomando(sqlstring)
 
             End If
