@@ -241,7 +241,7 @@ Partial Public Class marcacao
         ' written.
         For I = 0 To dividir
             variacaoatual = variacaoatual
-            sqlstring = "insert into horaagenda (idagenda,   idfuncionario,      hora, data1,   cliente   ) values ('" & numeroagenda & "','" & idfunc & "','" & MySqlHelper.EscapeString(Convert.ToString(variacaoatual)) & "','" & Format(inicio1, "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(Convert.ToString(cliente)) & "')"
+            sqlstring = "insert into horaagenda (idagenda,   idfuncionario,      hora, data1,   cliente   ) values ('" & numeroagenda & "','" & idfunc & "','" & MySqlHelper.EscapeString(variacaoatual) & "','" & Format(inicio1, "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(cliente) & "')"
 
             banco.EXECUTAR_COMANDO(sqlstring)
 
@@ -354,7 +354,7 @@ Partial Public Class marcacao
             ' Values are bound by position, so any change to the column list needs the same change
             ' in the value list.
             sqlstring = "insert into itens_pedidos (idagenda,   idproduto,  preco,      quantidade, tipo,    subtotal,    identradaproduto,    idpacoteservico,    dn    ) values ('" &
-            idagenda & "','" & produto & "','" & Replace(preco, ",", ".") & "','" & quantidade & "','" & MySqlHelper.EscapeString(Convert.ToString(tipo)) & "','" & Replace(subtotal, ",", ".") & "','" & identradaproduto & "','" & idpacoteservico & "','" & itemo & "')"
+            idagenda & "','" & produto & "','" & Replace(preco, ",", ".") & "','" & quantidade & "','" & MySqlHelper.EscapeString(tipo) & "','" & Replace(subtotal, ",", ".") & "','" & identradaproduto & "','" & idpacoteservico & "','" & itemo & "')"
             executarcomando(sqlstring)
 
 
