@@ -412,14 +412,10 @@ Public Class orcamento
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        Dim dtrel As New DataTable
-
-
         frmimp.Show()
         Dim crystalreport As New rptorcamento
         ' The report takes rel as it is, empty until the first search.
-        dtrel = rel
-        crystalreport.SetDataSource(dtrel)
+        crystalreport.SetDataSource(rel)
         Dim anterior As ReportDocument = TryCast(frmimp.CrystalReportViewer1.ReportSource, ReportDocument)
         frmimp.CrystalReportViewer1.ReportSource = crystalreport
         If anterior IsNot Nothing Then anterior.Dispose()
