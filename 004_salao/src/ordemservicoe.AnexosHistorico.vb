@@ -235,11 +235,9 @@ Partial Public Class ordemservicoe
 
     Private Sub picprevia_Click(sender As System.Object, e As System.EventArgs) Handles picprevia.Click
         Dim relatorio As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-        Dim x As New DataTable
         frmimp.Show()
         Dim a As New rel_previa
-        x = rel
-        a.SetDataSource(x)
+        a.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = a
     End Sub
 
@@ -295,11 +293,9 @@ Partial Public Class ordemservicoe
 
             Panel6.Visible = False
             Dim relatorio As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-            Dim x As New DataTable
             Dim a As New rel_osimprime
-            x = rel
-            x.Rows(0)("url") = "https://" & banco.servidor & "/sistema/fotolaudo/" & txtnumos.Text & "-" & barra.Text & ".html"
-            a.SetDataSource(x)
+            rel.Rows(0)("url") = "https://" & banco.servidor & "/sistema/fotolaudo/" & txtnumos.Text & "-" & barra.Text & ".html"
+            a.SetDataSource(rel)
             ExportToPDF(a, txtnumos.Text & "-" & barra.Text & ".pdf")
         Catch
         End Try

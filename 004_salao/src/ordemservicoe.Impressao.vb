@@ -100,12 +100,9 @@ Partial Public Class ordemservicoe
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         Dim crReportDocument As CrystalDecisions.CrystalReports.Engine.ReportDocument = New ReportDocument
-        Dim dt As DataTable = New DataTable
         frmimp.Show()
         Dim relss = New rel_osimprime
-        ' dt refers to rel itself, not a copy.
-        dt = rel
-        relss.SetDataSource(dt)
+        relss.SetDataSource(rel)
         Dim anterior As ReportDocument = TryCast(frmimp.CrystalReportViewer1.ReportSource, ReportDocument)
         frmimp.CrystalReportViewer1.ReportSource = relss
         If anterior IsNot Nothing AndAlso anterior IsNot relss Then

@@ -333,11 +333,9 @@ Partial Public Class ordemservicoe
         Else
             Panel6.Visible = False
             Dim rel2 As New ReportDocument
-            Dim ta As New DataTable
             Dim rel_osimprime1 As New rel_osimprime
 
-            ta = rel
-            rel_osimprime1.SetDataSource(ta)
+            rel_osimprime1.SetDataSource(rel)
             ' Example: order "123" and barra "A1" give the file name "123-A1.pdf".
             ExportToPDF(rel_osimprime1, txtnumos.Text & "-" & barra.Text & ".pdf")
         End If
