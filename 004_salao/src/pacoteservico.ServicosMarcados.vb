@@ -213,8 +213,6 @@ Partial Public Class pacoteservico
 
 
         If e.ColumnIndex = 8 Then
-            Dim objreldirblog As New DataTable
-
             If Not MessageBox.Show("Deseja imprimir relatório do Orçamento para " & gridmarcados.CurrentRow.Cells(3).Value.ToString.ToUpper & " ?", "Atenção", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
 
                 Try
@@ -248,8 +246,7 @@ Partial Public Class pacoteservico
                     frmimp.Show()
 
                     rpcnooiva = New rpcnoiva
-                    objreldirblog = rel
-                    rpcnooiva.SetDataSource(objreldirblog)
+                    rpcnooiva.SetDataSource(rel)
                     frmimp.CrystalReportViewer1.ReportSource = rpcnooiva
                 Catch ex As Exception
                     MessageBox.Show("Erro ao gerar o relatório", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
