@@ -102,11 +102,9 @@ Partial Public Class pcmbase
 
             Next
 
-            Dim tablerel As New DataTable
             frmimp.Show()
             Dim xs As New pcm_consult()
-            tablerel = pcmrel
-            xs.SetDataSource(tablerel)
+            xs.SetDataSource(pcmrel)
 
             frmimp.CrystalReportViewer1.ReportSource = xs
 

@@ -371,14 +371,11 @@ Partial Public Class pcmbase
             var.Columns.Add(dimagem)
             arraysetores(var)
 
-            Dim ts As New DataTable
             frmimp.Show()
 
             Dim dep As New ativosreldet
             ' The report binds to ativoimprimi, not to var.
-            ts = ativoimprimi
-
-            dep.SetDataSource(ts)
+            dep.SetDataSource(ativoimprimi)
             frmimp.CrystalReportViewer1.ReportSource = dep
 
 
@@ -400,13 +397,10 @@ Partial Public Class pcmbase
             var.Columns.Add(dimagem)
             arraysetores(var)
 
-            Dim ts As New DataTable
             frmimp.Show()
 
             Dim dep As New ativosrel
-            ts = ativoimprimi
-
-            dep.SetDataSource(ts)
+            dep.SetDataSource(ativoimprimi)
             frmimp.CrystalReportViewer1.ReportSource = dep
 
 
@@ -428,13 +422,10 @@ Partial Public Class pcmbase
             var.Columns.Add(dimagem)
             arraysetores(var)
 
-            Dim ts As New DataTable
             frmimp.Show()
 
             Dim dep As New ativosrel
-            ts = ativoimprimi
-
-            dep.SetDataSource(ts)
+            dep.SetDataSource(ativoimprimi)
             frmimp.CrystalReportViewer1.ReportSource = dep
 
         End If
