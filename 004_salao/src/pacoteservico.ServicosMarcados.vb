@@ -70,7 +70,7 @@ Partial Public Class pacoteservico
             cont2 = cont2 + CDec(gridservicos(5, i).Value.ToString)
 
         Next
-        txttot.Text = Format(CDec(cont2), "R$ ##,##0.00")
+        txttot.Text = Format(cont2, "R$ ##,##0.00")
 
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class pacoteservico
     Private Sub cboprod_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboprod.SelectedIndexChanged
 
         Temp = cboprod.SelectedValue.ToString
-        valor = cboprod.Text.ToString
+        valor = cboprod.Text
         Dim varbuscaproduto As DataRow()
         If Temp = "salao.pacoteservico+meusdados" Then
 
