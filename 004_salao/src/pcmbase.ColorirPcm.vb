@@ -394,11 +394,10 @@ Partial Public Class pcmbase
                     Dim nvs As Object = dgdpcm.Columns(columas + 4).HeaderText
                     Dim CurrentCulture = CultureInfo.CurrentCulture
                     Dim comoif = GetWeekStartDate(nvs, Date.Now.Year)
-                    Dim dataant = CDate(comoif)
                     ' FirstFourDayWeek with a Monday start is close to ISO 8601, but .NET can give
                     ' week 53 for late-December days that ISO counts as week 1. The start date is
                     ' then looked up again from this week number.
-                    Dim nmerosemana = CurrentCulture.Calendar.GetWeekOfYear(dataant, CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Monday)
+                    Dim nmerosemana = CurrentCulture.Calendar.GetWeekOfYear(comoif, CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Monday)
                     ' Only planned weeks get the category colour and become editable; unplanned
                     ' weeks stay read-only.
                     dgdpcm.Item(columas + 4, i).Style.BackColor = cor
