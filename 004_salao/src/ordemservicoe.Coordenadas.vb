@@ -35,7 +35,7 @@ Partial Public Class ordemservicoe
             sbendereco.Append(E & ",+")
         End If
         If Not lat = String.Empty Then
-            lng = lat.ToString
+            lng = lat
             sbendereco.Append(lng)
         End If
 
