@@ -249,7 +249,7 @@ Partial Public Class ordemservicoe
         ' fotos" gives "3". Split on an empty string still returns one element, so index 0 always
         ' exists.
         Dim resultado As String() = Split(pictotal.Text, " ")
-        foto.qt.Text = resultado(0).ToString
+        foto.qt.Text = resultado(0)
         foto.tabela = gridtabe
         foto.labelos.Text = txtnumos.Text
         foto.labelcliente.Text = txtcli.Text
