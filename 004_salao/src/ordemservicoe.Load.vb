@@ -85,9 +85,8 @@ Partial Public Class ordemservicoe
             Dim tempo As Array = stack.ToArray
 
             Dim endereco_array As Array = stackkm.ToArray
-            Dim tempor As String = tempo(0)
             Dim endereco_arrayr As String = endereco_array(0)
-            kilometragem.Text = tempor
+            kilometragem.Text = tempo(0)
             End Using
 
         Catch
