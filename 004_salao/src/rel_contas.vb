@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout rel_contas.rpt. Contas.3.vb hands it a table through
+''' Typed report class for the layout rel_contas.rpt. Contas.Pesquisa.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class rel_contas
