@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout rel_os.rpt. consultaos.5.vb hands it a table through
+''' Typed report class for the layout rel_os.rpt. consultaos.RelatorioEFiltros.vb hands it a table through
 ''' SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class rel_os
