@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed report class for the layout rel_agendafina_cli.rpt. movimentofidelidade.5.vb hands it a
+''' Typed report class for the layout rel_agendafina_cli.rpt. movimentofidelidade.CombosERelatorios.vb hands it a
 ''' table through SetDataSource and shows it in frmimp.
 ''' </summary>
 Public Class rel_agendafina_cli
