@@ -1,5 +1,5 @@
 ''' <summary>
-''' Typed DataSet of the despcombustivel report, filled by abastece.3.vb (fuel). Its one table
+''' Typed DataSet of the despcombustivel report, filled by abastece.Menu.vb (fuel). Its one table
 ''' takes, by position, the array the caller passes to Rows.Add.
 ''' </summary>
 Public Class relcombustivel3
