@@ -317,17 +317,14 @@ Public Class Rel_Clientes
     ''' other value, including 0 before the first query, it prints var as it is.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim tdg As New DataTable
         frmimp.Show()
         If rela = 1 Then
             Dim rpt As New Rel_cligeral
-            tdg = rel
-            rpt.SetDataSource(tdg)
+            rpt.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = rpt
         Else
             Dim rpt As New Rel_Cliservi
-            tdg = var
-            rpt.SetDataSource(tdg)
+            rpt.SetDataSource(var)
             frmimp.CrystalReportViewer1.ReportSource = rpt
 
         End If
