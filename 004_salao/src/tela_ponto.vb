@@ -602,13 +602,10 @@ Public Class tela_ponto
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim dt As New DataTable
-
         frmimp.Show()
         Dim c2 As New ponto
 
-        dt = rel
-        c2.SetDataSource(dt)
+        c2.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = c2
 
     End Sub
