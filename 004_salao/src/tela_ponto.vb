@@ -38,11 +38,10 @@ Public Class tela_ponto
         Dim lin As Integer = e.RowIndex
         Dim st As String = gridponto(col, lin).Value.ToString
 
-        Dim num, esp As Object
+        Dim num As Object
         Dim campo As Object
 
-        esp = st
-        num = IsNumeric(esp)
+        num = IsNumeric(st)
         If num = False Then
             If col = 4 Then
                 campo = "horasini"
