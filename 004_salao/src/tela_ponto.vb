@@ -398,9 +398,8 @@ Public Class tela_ponto
         As DateTime
 
         Dim DateTimeInterval As DateTime = New DateTime(1970, 1, 1, 0, 0, 0)
-        Dim DateTimeResult As DateTime = DateTimeInterval
 
-        Return DateTimeResult.AddSeconds(_UnixTimeStamp)
+        Return DateTimeInterval.AddSeconds(_UnixTimeStamp)
     End Function
     Sub carrega_combo_profi()
         Dim sql As String = "select nome from profissional where ferias='N' order by nome"
