@@ -303,7 +303,7 @@ Public Class remarcahorario
         Dim data2 As Date
         Dim hora2 As String
         Dim idpro As Integer
-        Dim itens_pedidos As String
+        Dim variacaoatual As String
         Dim i As Integer
         Dim cliente As String
         Dim valor1 As String
@@ -318,7 +318,7 @@ Public Class remarcahorario
         Dim quantidade As Integer
         quantidade = dividehoras(CDate(horafinal))
 
-        itens_pedidos = variacao
+        variacaoatual = variacao
         For i = 0 To quantidade
 
             ultimalinha = dgdgrade2.Rows.Count - 2
@@ -331,20 +331,20 @@ Public Class remarcahorario
             End If
 
             data2 = CDate(dataescolha.Value.Date.ToShortDateString)
-            hora2 = itens_pedidos
+            hora2 = variacaoatual
             idpro = numeroagenda
             cliente = txtnome.Text
             sqlstring = "insert into horaagenda (idagenda,   idfuncionario,      hora, data1,   cliente   ) values " & _
-            "('" & idpro & "','" & idprofissional & "','" & MySqlHelper.EscapeString(itens_pedidos) & "','" & Format(CDate(data2), "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(cliente) & "')"
+            "('" & idpro & "','" & idprofissional & "','" & MySqlHelper.EscapeString(variacaoatual) & "','" & Format(CDate(data2), "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(cliente) & "')"
             executarcomando(sqlstring)
 
 
             If i = quantidade - 1 Then
 
-                itens_pedidos = SOMAHORAS(itens_pedidos, "00:09:00")
+                variacaoatual = SOMAHORAS(variacaoatual, "00:09:00")
 
             Else
-                itens_pedidos = SOMAHORAS(itens_pedidos, "00:10:00")
+                variacaoatual = SOMAHORAS(variacaoatual, "00:10:00")
 
             End If
 
