@@ -335,7 +335,7 @@ Public Class remarcahorario
             idpro = numeroagenda
             cliente = txtnome.Text
             sqlstring = "insert into horaagenda (idagenda,   idfuncionario,      hora, data1,   cliente   ) values " & _
-            "('" & idpro & "','" & idprofissional & "','" & MySqlHelper.EscapeString(variacaoatual) & "','" & Format(CDate(data2), "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(cliente) & "')"
+            "('" & idpro & "','" & idprofissional & "','" & MySqlHelper.EscapeString(variacaoatual) & "','" & Format(data2, "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(cliente) & "')"
             executarcomando(sqlstring)
 
 
