@@ -302,7 +302,6 @@ Public Class remarcahorario
 
         Dim data2 As Date
         Dim hora2 As String
-        Dim idpro As Integer
         Dim variacaoatual As String
         Dim i As Integer
         Dim cliente As String
@@ -332,10 +331,9 @@ Public Class remarcahorario
 
             data2 = CDate(dataescolha.Value.Date.ToShortDateString)
             hora2 = variacaoatual
-            idpro = numeroagenda
             cliente = txtnome.Text
             sqlstring = "insert into horaagenda (idagenda,   idfuncionario,      hora, data1,   cliente   ) values " & _
-            "('" & idpro & "','" & idprofissional & "','" & MySqlHelper.EscapeString(variacaoatual) & "','" & Format(data2, "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(cliente) & "')"
+            "('" & numeroagenda & "','" & idprofissional & "','" & MySqlHelper.EscapeString(variacaoatual) & "','" & Format(data2, "yyyy-MM-dd") & "','" & MySqlHelper.EscapeString(cliente) & "')"
             executarcomando(sqlstring)
 
 
