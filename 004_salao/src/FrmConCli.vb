@@ -80,11 +80,11 @@ Public Class FrmConCli
                 tnome.CellTemplate = New DataGridViewTextBoxCell()
                 DgdGrade.Columns.Add(tnome)
 
-                Dim test As Object = New DataGridViewTextBoxColumn()
-                test.Name = "telefone"
-                test.HeaderText = "Telefone"
-                test.CellTemplate = New DataGridViewTextBoxCell()
-                DgdGrade.Columns.Add(test)
+                Dim ttelefone As Object = New DataGridViewTextBoxColumn()
+                ttelefone.Name = "telefone"
+                ttelefone.HeaderText = "Telefone"
+                ttelefone.CellTemplate = New DataGridViewTextBoxCell()
+                DgdGrade.Columns.Add(ttelefone)
 
                 Dim tobservacoes As Object = New DataGridViewTextBoxColumn()
                 tobservacoes.Name = "observacoes"
