@@ -199,10 +199,9 @@ Public Class FrmConCli
             End If
 
         ElseIf origem = "qrcod" Then
-            Dim servidor1 As Object = banco.servidor
             ' The QR text is the server name, a dash and the customer number. For example, server
             ' "srv1" and customer 42 give "srv1-42".
-            qrcod.txtQRCode.Text = servidor1 & "-" & DgdGrade.CurrentRow.Cells(0).Value.ToString
+            qrcod.txtQRCode.Text = banco.servidor & "-" & DgdGrade.CurrentRow.Cells(0).Value.ToString
             qrcod.nomecliente = DgdGrade.CurrentRow.Cells(1).Value.ToString
 
             Me.Close()
