@@ -439,8 +439,7 @@ Partial Public Class frmpacotes
         ElseIf diasemana = 1 Then
             diaescrito = "domingo"
         End If
-        ' arr2 is declared without a size, so it must already hold at least three slots. arr3
-        ' likewise needs four for reconsulta.
+        ' The three slots of arr2 fill lista11's columns Dia, Data and Hora.
         arr2(0) = diaescrito
         arr2(1) = hoje
         arr2(2) = hora.Text + ":" + minuto.Text
