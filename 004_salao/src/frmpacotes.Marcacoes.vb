@@ -533,11 +533,11 @@ Partial Public Class frmpacotes
         Panel2.Visible = False
     End Sub
 
-    Sub alterarcancelamento(wdf)
+    Sub alterarcancelamento(idagendamento)
         sql = " update logevento" &
         " set canceladopor        = '" & removedor & "' " &
         " , cancelado            = '" & True & "' " &
-        " where idagendamento   = '" & wdf & "'"
+        " where idagendamento   = '" & idagendamento & "'"
         banco.EXECUTAR_COMANDO(sql)
     End Sub
 
