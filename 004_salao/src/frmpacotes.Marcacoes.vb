@@ -574,7 +574,6 @@ Partial Public Class frmpacotes
             dv = datavariavel2222
             valortemp = Format(dv, "HH:mm")
             valortemp = CDate(valortemp)
-            Dim cont = precograva
             Call gravar_agendamento(datavariavel2222, valorteste)
             numeroagendamento = mostrar_ultimo_agendamento()
             numerolog = mostrar_ultimo_idlog()
@@ -582,7 +581,7 @@ Partial Public Class frmpacotes
             Me.marcacao.M_id = numeroagendamento
             Me.marcacao.M_idlog = numerolog
             Me.marcacao.alterar()
-            Call gravar_itens(numeroagendamento, cont)
+            Call gravar_itens(numeroagendamento, precograva)
             Call gravar_horaagenda(numeroagendamento, valorteste)
         Next
         lista11.Clear()
