@@ -562,19 +562,19 @@ Partial Public Class frmpacotes
     End Sub
 
     Private Sub tempodegravar()
-        Dim valorteste As Object
+        Dim datamarcada As Object
         Dim dv As Date
         Dim valortemp As String
-        Dim datavariavel2222 As Object
+        Dim horamarcada As Object
         'verifica nova agenda , cadastra error
         'nova e mostra o ultimo idagendamento
         For i = 0 To listafinal.Items.Count - 1
-            valorteste = listafinal.Items(i).SubItems(1).Text
-            datavariavel2222 = listafinal.Items(i).SubItems(2).Text
-            dv = datavariavel2222
+            datamarcada = listafinal.Items(i).SubItems(1).Text
+            horamarcada = listafinal.Items(i).SubItems(2).Text
+            dv = horamarcada
             valortemp = Format(dv, "HH:mm")
             valortemp = CDate(valortemp)
-            Call gravar_agendamento(datavariavel2222, valorteste)
+            Call gravar_agendamento(horamarcada, datamarcada)
             numeroagendamento = mostrar_ultimo_agendamento()
             numerolog = mostrar_ultimo_idlog()
 
@@ -582,7 +582,7 @@ Partial Public Class frmpacotes
             Me.marcacao.M_idlog = numerolog
             Me.marcacao.alterar()
             Call gravar_itens(numeroagendamento, precograva)
-            Call gravar_horaagenda(numeroagendamento, valorteste)
+            Call gravar_horaagenda(numeroagendamento, datamarcada)
         Next
         lista11.Clear()
         lista1.Clear()
