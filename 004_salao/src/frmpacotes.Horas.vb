@@ -12,7 +12,6 @@ Partial Public Class frmpacotes
     Private Sub gravar_horaagenda(numeroagenda As Integer, dataret As Date)
 
         Dim cliente As String
-        Dim data As Date
         Dim recebevariacao1 As String
         Dim recebevariacao2 As String
         Dim finaltotal As String
@@ -26,13 +25,12 @@ Partial Public Class frmpacotes
         For i As Integer = 0 To ty
             Dim ultimoitem As Integer = listafinal.Items.Count - 1
             Dim id As Integer = CInt(idprof.Text)
-            data = dataret
             recebevariacao1 = recebevariacao1
             numeroagenda = numeroagenda
             cliente = txtcli.Text
 
             sqlstring = ("insert into horaagenda (idagenda,   idfuncionario,      hora, data1,   cliente   ) values ('" _
-                   & numeroagenda & "','" & id & "','" & recebevariacao1 & "','" & Format(data, "yyyy-MM-dd") & "','" & cliente.Replace("'", "''") & "')")
+                   & numeroagenda & "','" & id & "','" & recebevariacao1 & "','" & Format(dataret, "yyyy-MM-dd") & "','" & cliente.Replace("'", "''") & "')")
             executarcomando(sqlstring)
 
             If i = ty - 1 Then
