@@ -81,8 +81,7 @@ Partial Public Class frmpacotes
         hrtotal = SOMAHORAS(variacao, horafinal)
         dtinicio = SOMAHORAS(variacao, horafinal)
         'faço as verificaçoes
-        Dim botao As Boolean = hrtotal.Contains("2/1/0001")
-        If botao = True Then
+        If hrtotal.Contains("2/1/0001") Then
             MessageBox.Show("Esse horário ultrapassa a agenda do dia de hoje. Agende um horário para o dia de amanha.")
             hrcerta = 0
             Return 0
