@@ -396,7 +396,7 @@ Partial Public Class frmpacotes
         For i = 0 To dinamica.Length - 1
             arr(0) = retnomedia(dinamica(i))
 
-            Dim tr As String = arr(0).ToString
+            Dim tr As String = arr(0)
             If tr <> "NENHUM" And tr <> Nothing Then
                 itm = New ListViewItem(arr)
 
