@@ -13,13 +13,13 @@ Public Class evolucao
     Dim diasemana As Integer
     Dim diaescrito As String
     Dim datainvertida3
-    Dim codec1 As Boolean = True
-    Dim codec2 As Boolean = True
-    Dim codec3 As Boolean = True
-    Dim codec4 As Boolean = True
-    Dim codec5 As Boolean = True
-    Dim codec6 As Boolean = True
-    Dim codec7 As Boolean = True
+    Dim podedetalhar1 As Boolean = True
+    Dim podedetalhar2 As Boolean = True
+    Dim podedetalhar3 As Boolean = True
+    Dim podedetalhar4 As Boolean = True
+    Dim podedetalhar5 As Boolean = True
+    Dim podedetalhar6 As Boolean = True
+    Dim podedetalhar7 As Boolean = True
     ''' <summary>
     ''' Field initializers run in declaration order, so this reads hoje before Load moves it.
     ''' </summary>
@@ -337,12 +337,12 @@ Public Class evolucao
         Next
     End Sub
     Private Sub lista1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista1.MouseDoubleClick
-        ' codec1 guards the drill-down. After carregalista runs, column 1 holds the duration and
+        ' podedetalhar1 guards the drill-down. After carregalista runs, column 1 holds the duration and
         ' column 3 holds the booking id (agenda.idagenda), not the professional id, so a second
         ' double-click would pass the wrong value. Only lbl1_Click and Button2_Click (and so the
         ' timer) set it back to True, when the list again holds one row per booking with
         ' idfuncionario in column 3.
-        If codec1 = True Then
+        If podedetalhar1 = True Then
             ' Item(0) is the first selected row. In the week layout SubItems(1) is the
             ' professional name and SubItems(3) is the hidden idfuncionario written by the week
             ' loader.
@@ -353,62 +353,62 @@ Public Class evolucao
         ' Set to False after every double-click, even when the guard was already False. The list
         ' stays in single-professional mode until the day label is clicked or the week is
         ' reloaded.
-        codec1 = False
+        podedetalhar1 = False
     End Sub
     Private Sub lista2_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista2.MouseDoubleClick
-        ' This is the same guard as codec1. It blocks a second drill-down while lista2 holds
+        ' This is the same guard as podedetalhar1. It blocks a second drill-down while lista2 holds
         ' booking rows whose column 3 is an idagenda.
-        If codec2 = True Then
+        If podedetalhar2 = True Then
             nome2.Text = lista2.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista2.SelectedItems.Item(0).SubItems(3).Text
             carregalista2(extrairid)
         End If
-        codec2 = False
+        podedetalhar2 = False
     End Sub
     Private Sub lista3_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista3.MouseDoubleClick
-        ' This is the same guard as codec1, for lista3.
-        If codec3 = True Then
+        ' This is the same guard as podedetalhar1, for lista3.
+        If podedetalhar3 = True Then
             nome3.Text = lista3.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista3.SelectedItems.Item(0).SubItems(3).Text
             carregalista3(extrairid)
         End If
-        codec3 = False
+        podedetalhar3 = False
     End Sub
     Private Sub lista4_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista4.MouseDoubleClick
-        ' This is the same guard as codec1, for lista4.
-        If codec4 = True Then
+        ' This is the same guard as podedetalhar1, for lista4.
+        If podedetalhar4 = True Then
             nome4.Text = lista4.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista4.SelectedItems.Item(0).SubItems(3).Text
             carregalista4(extrairid)
         End If
-        codec4 = False
+        podedetalhar4 = False
     End Sub
     Private Sub lista5_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista5.MouseDoubleClick
-        ' This is the same guard as codec1, for lista5.
-        If codec5 = True Then
+        ' This is the same guard as podedetalhar1, for lista5.
+        If podedetalhar5 = True Then
             nome5.Text = lista5.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista5.SelectedItems.Item(0).SubItems(3).Text
             carregalista5(extrairid)
         End If
-        codec5 = False
+        podedetalhar5 = False
     End Sub
     Private Sub lista6_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista6.MouseDoubleClick
-        ' This is the same guard as codec1, for lista6.
-        If codec6 = True Then
+        ' This is the same guard as podedetalhar1, for lista6.
+        If podedetalhar6 = True Then
             nome6.Text = lista6.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista6.SelectedItems.Item(0).SubItems(3).Text
             carregalista6(extrairid)
         End If
-        codec6 = False
+        podedetalhar6 = False
     End Sub
     Private Sub lista7_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lista7.MouseDoubleClick
-        ' This is the same guard as codec1, for lista7.
-        If codec7 = True Then
+        ' This is the same guard as podedetalhar1, for lista7.
+        If podedetalhar7 = True Then
             nome7.Text = lista7.SelectedItems.Item(0).SubItems(1).Text
             Dim extrairid = lista7.SelectedItems.Item(0).SubItems(3).Text
             carregalista7(extrairid)
         End If
-        codec7 = False
+        podedetalhar7 = False
     End Sub
     ''' <summary>
     ''' Replaces column 1 with the open bookings of one professional on the column's date. resultado
@@ -435,7 +435,7 @@ Public Class evolucao
         lista1.FullRowSelect = True
         ' The column order differs from the week view. Duração is visible in column 1, while Pro
         ' (idfuncionario) and Id (idagenda) are hidden in columns 2 and 3. The double-click
-        ' handler would read these the other way round, which is why codec1 blocks it.
+        ' handler would read these the other way round, which is why podedetalhar1 blocks it.
         lista1.Columns.Add("Hora", 70)
         lista1.Columns.Add("Duração", 70)
         lista1.Columns.Add("Pro")
@@ -717,7 +717,7 @@ Public Class evolucao
             lista1.GridLines = True
             lista1.FullRowSelect = True
             ' The column order matches the week view, so SubItems(1) and SubItems(3) again hold
-            ' the name and idfuncionario, and the drill-down works once codec1 is reset below.
+            ' the name and idfuncionario, and the drill-down works once podedetalhar1 is reset below.
             lista1.Columns.Add("Hora", 60)
             lista1.Columns.Add("Profissional", 100)
             lista1.Columns.Add("Dur")
@@ -739,7 +739,7 @@ Public Class evolucao
         End If
         ' Resetting the guard here is what lets the next double-click load a single professional
         ' again.
-        codec1 = True
+        podedetalhar1 = True
         nome1.Text = ""
     End Sub
 
@@ -775,7 +775,7 @@ Public Class evolucao
                 lista2.Items.Add(itm)
             Next
         End If
-        codec2 = True
+        podedetalhar2 = True
         nome2.Text = ""
     End Sub
 
@@ -811,7 +811,7 @@ Public Class evolucao
                 lista3.Items.Add(itm)
             Next
         End If
-        codec3 = True
+        podedetalhar3 = True
         nome3.Text = ""
     End Sub
 
@@ -847,7 +847,7 @@ Public Class evolucao
                 lista4.Items.Add(itm)
             Next
         End If
-        codec4 = True
+        podedetalhar4 = True
         nome4.Text = ""
     End Sub
 
@@ -883,7 +883,7 @@ Public Class evolucao
                 lista5.Items.Add(itm)
             Next
         End If
-        codec5 = True
+        podedetalhar5 = True
         nome5.Text = ""
     End Sub
 
@@ -919,7 +919,7 @@ Public Class evolucao
                 lista6.Items.Add(itm)
             Next
         End If
-        codec6 = True
+        podedetalhar6 = True
         nome6.Text = ""
     End Sub
 
@@ -955,7 +955,7 @@ Public Class evolucao
                 lista7.Items.Add(itm)
             Next
         End If
-        codec7 = True
+        podedetalhar7 = True
         nome7.Text = ""
     End Sub
 
@@ -1014,13 +1014,13 @@ Public Class evolucao
     ''' load.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        codec1 = True
-        codec2 = True
-        codec3 = True
-        codec4 = True
-        codec5 = True
-        codec6 = True
-        codec7 = True
+        podedetalhar1 = True
+        podedetalhar2 = True
+        podedetalhar3 = True
+        podedetalhar4 = True
+        podedetalhar5 = True
+        podedetalhar6 = True
+        podedetalhar7 = True
         nome1.Text = ""
         nome2.Text = ""
         nome3.Text = ""
