@@ -30,13 +30,10 @@ Partial Public Class contas_receber
     Function segueojogo()
         For Each r As DataGridViewRow In gridcontas.SelectedRows
 
-            Dim teste2 As String
-            teste2 = r.Cells(22).Value.ToString
-
             ' Column 22 must hold four comma-separated numbers in A,R,G,B order, each 0 to 255, or
             ' FromArgb cannot build the colour. For example, "255,0,128,0" gives alpha 255 and
             ' green 128.
-            Dim myArray() = teste2.Split(",")
+            Dim myArray() = r.Cells(22).Value.ToString.Split(",")
 
 
             If myArray.Length >= 4 AndAlso r.Cells("dtlancamento").Style.BackColor = Color.FromArgb(myArray(0), myArray(1), myArray(2), myArray(3)) Then
@@ -120,7 +117,7 @@ Partial Public Class contas_receber
     ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles gridcontas.CellBeginEdit
         ' The editing ComboBox does not know its row, so the row id from column 0 is kept here for
         ' editingComboBox_SelectedIndexChanged.
-        testeid = gridcontas.Rows.Item(e.RowIndex).Cells(0).Value
+        idcontaeditada = gridcontas.Rows.Item(e.RowIndex).Cells(0).Value
         teste = gridcontas.Rows.Item(e.RowIndex).Cells(25).Value
 
     End Sub
@@ -164,7 +161,7 @@ Partial Public Class contas_receber
         If selected_selectionindex <> -1 Then
             ' Saves on every selection change, not when the cell is left, against the row captured
             ' at CellBeginEdit.
-            sqlstring = "update contas_receber set destino='" & sqltexto(selected_selection.Text) & "' where idcontas='" & sqltexto(testeid) & "'"
+            sqlstring = "update contas_receber set destino='" & sqltexto(selected_selection.Text) & "' where idcontas='" & sqltexto(idcontaeditada) & "'"
             clsban.EXECUTAR_COMANDO(sqlstring)
             Call Button1_Click(sender, e)
 
@@ -188,8 +185,6 @@ Partial Public Class contas_receber
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
-        Dim banco As New DataTable
-
         If gridcontas.Rows.Count = 0 Then
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -201,8 +196,7 @@ Partial Public Class contas_receber
         Dim rpt As New contasreceber
 
         ' The report reads rel, so it shows what array() last loaded, not the grid as it stands.
-        banco = rel
-        rpt.SetDataSource(banco)
+        rpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rpt
 
 

@@ -6,7 +6,6 @@ Public Class ConsultaRetirada
     Dim var As New DataTable
     Dim idpro As Integer
     Dim rel As New dtretirada.retiradafuncionarioDataTable
-    Dim dt As New DataTable
 
     Private Sub ConsultaRetirada_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         carrega_combo()
@@ -105,8 +104,8 @@ Public Class ConsultaRetirada
 
     End Sub
     Sub mostrar_total2()
-        Dim totalqtd As Decimal
-        Dim vunit As Decimal
+        Dim totalvalor As Decimal
+        Dim totalitem As Decimal
         Dim i As Integer
 
         ' A null total is written back into the grid as 0 so the sum can add it, e.g. 10.50 + null
@@ -117,10 +116,10 @@ Public Class ConsultaRetirada
             Else
                 grdcomi.Item(8, i).Value = 0
             End If
-            vunit = grdcomi.Item(8, i).Value
-            totalqtd = totalqtd + vunit
+            totalitem = grdcomi.Item(8, i).Value
+            totalvalor = totalvalor + totalitem
         Next
-        valor.Text = Format(totalqtd, "R$ 0.00")
+        valor.Text = Format(totalvalor, "R$ 0.00")
 
     End Sub
 
@@ -135,8 +134,7 @@ Public Class ConsultaRetirada
         frmimp.Show()
         Dim cryRpt As New Rel_retirada
         ' The report prints rel, which array() fills, not the grid.
-        dt = rel
-        cryRpt.SetDataSource(dt)
+        cryRpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = cryRpt
     End Sub
 

@@ -41,8 +41,8 @@ Public Class Despesa
                     ' The highest iddespesa is taken as the row just inserted, so this query must
                     ' run after Incluir and before the cash-flow entry that points back to it.
                     var = clsban.Consulta("select MAX(iddespesa) from despesa")
-                    Dim idatendimento As Integer = var.Rows(0)(0).ToString
-                    clsdespesa.M_idorigem = idatendimento
+                    Dim iddespesa As Integer = var.Rows(0)(0).ToString
+                    clsdespesa.M_idorigem = iddespesa
                     clsdespesa.M_origem = "despesadiaria"
                     clsdespesa.incluifluxo()
 
@@ -251,8 +251,7 @@ Public Class Despesa
         End If
 
         ' The amount is redisplayed with two decimals, so 12.5 becomes "12,50" under pt-BR.
-        Dim trim As String = (var.Rows(0)(3))
-        txtvalor.Text = trim
+        txtvalor.Text = var.Rows(0)(3)
         txtvalor.Text = Format(CType(txtvalor.Text, Single), "0.00")
     End Sub
     Public Sub funcao_cor()
@@ -298,11 +297,9 @@ Public Class Despesa
         Else
 
 
-            Dim uni As New DataTable
             frmimp.Show()
             Dim repo As New relDespesadiaria
-            uni = rel
-            repo.SetDataSource(uni)
+            repo.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = repo
         End If
 

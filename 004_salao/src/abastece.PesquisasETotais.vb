@@ -84,12 +84,10 @@ Partial Public Class abastece
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim tab As New DataTable
         frmimp.Show()
         Dim rpt As New despcombustivel
-        tab = rel
         ' The report is bound to rel, not to the grid, so it prints whatever rel holds.
-        rpt.SetDataSource(tab)
+        rpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
 
@@ -135,10 +133,7 @@ Partial Public Class abastece
                 rowArray(1) = ""
             End If
             If Not IsDBNull(tab.Rows.Item(i)("data")) Then
-                Dim datasaida = tab.Rows.Item(i)("data")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(2) = dataconvertida
+                rowArray(2) = Convert.ToDateTime(tab.Rows.Item(i)("data"))
             Else
                 rowArray(2) = "19800101"
             End If
@@ -177,20 +172,14 @@ Partial Public Class abastece
 
 
             If Not IsDBNull(tab.Rows.Item(i)("vcto")) Then
-                Dim datasaida = tab.Rows.Item(i)("vcto")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(8) = dataconvertida
+                rowArray(8) = Convert.ToDateTime(tab.Rows.Item(i)("vcto"))
             Else
                 rowArray(8) = "19800101"
             End If
 
 
             If Not IsDBNull(tab.Rows.Item(i)("pgto")) Then
-                Dim datasaida = tab.Rows.Item(i)("pgto")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(9) = dataconvertida
+                rowArray(9) = Convert.ToDateTime(tab.Rows.Item(i)("pgto"))
             Else
                 rowArray(9) = "19800101"
             End If
@@ -286,11 +275,9 @@ Partial Public Class abastece
     End Function
 
     Private Sub impmulta_Click(sender As Object, e As EventArgs) Handles impmulta.Click
-        Dim tab As New DataTable
         frmimp.Show()
         Dim rpt As New despcmulta
-        tab = relmulta
-        rpt.SetDataSource(tab)
+        rpt.SetDataSource(relmulta)
         ' The report reads relmulta, which is only refilled when the search returns rows.
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
@@ -378,18 +365,12 @@ Partial Public Class abastece
 
 
             If Not IsDBNull(tab.Rows.Item(i)("entrada")) Then
-                Dim datasaida = tab.Rows.Item(i)("entrada")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(1) = dataconvertida
+                rowArray(1) = Convert.ToDateTime(tab.Rows.Item(i)("entrada"))
             Else
                 rowArray(1) = "19800101"
             End If
             If Not IsDBNull(tab.Rows.Item(i)("saida")) Then
-                Dim datasaida = tab.Rows.Item(i)("saida")
-                Dim dataconvertida = Convert.ToDateTime(datasaida)
-
-                rowArray(2) = dataconvertida
+                rowArray(2) = Convert.ToDateTime(tab.Rows.Item(i)("saida"))
             Else
                 rowArray(2) = "19800101"
             End If
@@ -458,11 +439,9 @@ Partial Public Class abastece
     End Function
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim tab As New DataTable
         frmimp.Show()
         Dim rpt As New despmanu
-        tab = relmanutencao
-        rpt.SetDataSource(tab)
+        rpt.SetDataSource(relmanutencao)
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
 

@@ -29,7 +29,6 @@ Public Class bALANCO_ABERTURA
     Dim volume As Decimal
 
     Dim rel As New DataSet2.DataTableDataTable
-    Dim dt As New DataTable
     Dim dataconsulta As Date
 
 
@@ -140,8 +139,8 @@ Public Class bALANCO_ABERTURA
         If var.Rows.Count = 0 Then
 
         Else
-            Dim [decimal] As Boolean = IsDBNull(var.Rows(0).Item(0))
-            If [decimal] = False Then
+            Dim nulo As Boolean = IsDBNull(var.Rows(0).Item(0))
+            If nulo = False Then
                 ' A DBNull opening float is shown as R$ 0.00 and counts as zero in the net total.
                 volume = CDec(var.Rows(0).Item(0))
             Else
@@ -409,8 +408,7 @@ Public Class bALANCO_ABERTURA
 
         ' The report shows whatever rel held after the last double-click. If no day has been
         ' picked yet, rel is empty.
-        dt = rel
-        crRelat.SetDataSource(dt)
+        crRelat.SetDataSource(rel)
 
         frmimp.CrystalReportViewer1.ReportSource = crRelat
 
@@ -429,7 +427,7 @@ Public Class bALANCO_ABERTURA
                         Else
                             ' Setting FormattingApplied stops the grid from formatting the value a
                             ' second time. Only the Troco column is shown as currency.
-                            e.Value = Format(CDec(e.Value), "R$ 0.00") '(modificação feita aqui)
+                            e.Value = Format(CDec(e.Value), "R$ 0.00")
                             e.FormattingApplied = True
                         End If
                     Catch formatEx As FormatException

@@ -7,24 +7,22 @@ Partial Public Class cadastroproduto
     Inherits System.Windows.Forms.Form
 
     Private Sub atualizaqtd()
-        Dim x
         ' Sum over the shared stock table, skipping rows whose identradaproduto is '0'. With no
         ' matching rows Compute returns DBNull, which the next check turns into 0.
         Dim qtd As Object = Form1.magicestoque.Compute("Sum(Quantidade)", "identradaproduto <> '0'")
-        x = qtd
-        cloneqtd.Text = x.ToString
-        If IsDBNull(x) Then
+        cloneqtd.Text = qtd.ToString
+        If IsDBNull(qtd) Then
             TextBox9.Text = 0
         Else
             ' Box and unit show the total as a whole number. CInt rounds half to even, so 2.5
             ' becomes 2 and 3.5 becomes 4.
             If textapresentacao.Text = "Cx - caixa" Then
                 textapresentacao.Text = "Cx - caixa"
-                TextBox9.Text = CInt(x)
+                TextBox9.Text = CInt(qtd)
             End If
             If textapresentacao.Text = "Un - unidade" Then
                 textapresentacao.Text = "Un - unidade"
-                TextBox9.Text = CInt(x)
+                TextBox9.Text = CInt(qtd)
             End If
             If textapresentacao.Text = "Dz - dúzia" Then
                 textapresentacao.Text = "Dz - dúzia"
@@ -33,7 +31,7 @@ Partial Public Class cadastroproduto
             ' Kilograms keep the fraction because CDec does not round.
             If textapresentacao.Text = "kg - kilo" Then
                 textapresentacao.Text = "kg - kilo"
-                TextBox9.Text = CDec(x)
+                TextBox9.Text = CDec(qtd)
             End If
             ' For these units only the spinner's precision changes here; TextBox9 keeps its
             ' earlier value.
@@ -279,8 +277,6 @@ Partial Public Class cadastroproduto
         End If
     End Sub
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
-        Dim dt1 As New DataTable
-
         ' Without a range search there is nothing to print.
         If gridcontas.Rows.Count = 0 Then
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -293,11 +289,9 @@ Partial Public Class cadastroproduto
         Dim rpt As New CrystalReport1
 
         ' The report is fed from rel3, the table array3() fills.
-        dt1 = rel3
-
         ' The viewer is shown before its source is set and picks the report up when it is
         ' assigned.
-        rpt.SetDataSource(dt1)
+        rpt.SetDataSource(rel3)
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
     ''' <summary>
@@ -305,9 +299,7 @@ Partial Public Class cadastroproduto
     ''' example, "123" becomes "*123*".
     ''' </summary>
     Private Function formataCodigoBarras(ByVal codigo As String)
-        Dim cod As String = String.Empty
-        cod = String.Format("*{0}*", codigo)
-        Return cod
+        Return String.Format("*{0}*", codigo)
     End Function
     ''' <summary>
     ''' Fills rel from var2 for label printing. Each var2 row is repeated valor times.
@@ -436,8 +428,6 @@ Partial Public Class cadastroproduto
         End Try
     End Sub
     Private Sub gridcontas_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles gridcontas.CellDoubleClick
-        Dim dt1 As New DataTable
-
         If gridcontas.Rows.Count = 0 Then
             MessageBox.Show("Você deve realizar a Pesquisa", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -447,9 +437,7 @@ Partial Public Class cadastroproduto
         Dim rpt As New CrystalReport1
 
         ' This prints rel, the table array() fills, while Button10 prints rel3.
-        dt1 = rel
-
-        rpt.SetDataSource(dt1)
+        rpt.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
 

@@ -125,9 +125,7 @@ Public Class consultafidelidade
 
     Sub carrega_combo()
         var.Clear()
-        Dim str1 As String = "select nome from profissional order by nome"
-
-        var = banco.Consulta(str1)
+        var = banco.Consulta("select nome from profissional order by nome")
 
         cbopro.Items.Add("SELECIONE")
         If var.Rows.Count <> 0 Then
@@ -153,9 +151,7 @@ Public Class consultafidelidade
         var.Clear()
 
         ' codigo is compared as text, so '010' passes, because it sorts before '02'.
-        Dim str1 As String = "select nome from produtos where codigo <='02' order by nome"
-
-        var = banco.Consulta(str1)
+        var = banco.Consulta("select nome from produtos where codigo <='02' order by nome")
 
         If var.Rows.Count <> 0 Then
             For i As Integer = 0 To var.Rows.Count - 1
@@ -179,8 +175,8 @@ Public Class consultafidelidade
 
     Private Function Consulta(ByVal sqlX As String) As DataTable
 
-        Dim strCon = New MySql.Data.MySqlClient.MySqlConnection(conexao)
-        Dim objda As New MySqlDataAdapter(sqlX, strCon)
+        Dim objcon = New MySql.Data.MySqlClient.MySqlConnection(conexao)
+        Dim objda As New MySqlDataAdapter(sqlX, objcon)
         objds.Tables.Clear()
         objda.Fill(objds)
         objdt = objds.Tables(0)
@@ -324,7 +320,6 @@ Public Class consultafidelidade
 
     Public Sub relatoriofidelidade_Click(sender As Object, e As EventArgs) Handles relatoriofidelidade.Click
 
-        Dim TabeladoRelatorio As New DataTable()
         ' Every report type binds the same rel buffer. Values of tiporel outside 1 to 5 open
         ' nothing.
         If tiporel = 1 Then
@@ -335,9 +330,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidadatal()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
         ElseIf tiporel = 2 Then
@@ -348,9 +341,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidaprofi()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
         ElseIf tiporel = 3 Then
@@ -361,9 +352,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidaservico()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
         ElseIf tiporel = 4 Then
@@ -374,9 +363,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidacliente()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
         ElseIf tiporel = 5 Then
@@ -387,9 +374,7 @@ Public Class consultafidelidade
 
             Dim relatorio As New relfidelidageral()
 
-            TabeladoRelatorio = rel
-
-            relatorio.SetDataSource(TabeladoRelatorio)
+            relatorio.SetDataSource(rel)
             frmimp.CrystalReportViewer1.ReportSource = relatorio
 
 

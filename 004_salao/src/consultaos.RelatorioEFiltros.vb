@@ -113,7 +113,6 @@ Partial Public Class consultaos
         ' them.
         rel.Clear()
         Dim idagendatualidadtemp As Integer
-        Dim dataos
         Dim arr(35)
         contidagenda = 0
         For K = contidagenda To var.Rows.Count - 1
@@ -245,9 +244,7 @@ Partial Public Class consultaos
             End If
 
             If Not IsDBNull(var.Rows(K).Item("data")) Then
-                dataos = var.Rows(K).Item("data")
-                Dim data1 As Object = Convert.ToDateTime(dataos)
-                arr(25) = data1
+                arr(25) = Convert.ToDateTime(var.Rows(K).Item("data"))
             Else
                 ' A missing date is shown as the current moment.
                 arr(25) = Date.Now
@@ -331,14 +328,12 @@ Partial Public Class consultaos
 
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim dt As New DataTable
         frmimp.Show()
 
         Dim a As New rel_os
         ' The report prints whatever array() last loaded into rel, not what the grid currently
         ' shows.
-        dt = rel
-        a.SetDataSource(dt)
+        a.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = a
     End Sub
 

@@ -77,11 +77,8 @@ Public Class detalhesfaturados
         Dim r(10) 'parenteses tem que igual da dataset
         Dim i As Integer
         For i = 0 To var.Rows.Count - 1
-            Dim dt, a
             If Not IsDBNull(var.Rows(i).Item("Data")) Then
-                a = var.Rows(i).Item("Data")
-                dt = Convert.ToDateTime(a)
-                r(0) = dt
+                r(0) = Convert.ToDateTime(var.Rows(i).Item("Data"))
             Else
                 ' A missing date prints as the current time. Other missing text becomes "" and
                 ' other missing values become False.
@@ -180,16 +177,13 @@ Public Class detalhesfaturados
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
 
 
-        Dim r As New DataTable
-
         frmimp.Show()
 
-        Dim rrr As New rel_det_faturados
+        Dim relatorio As New rel_det_faturados
 
-        r = rel
         ' Prints rel as built at load, so later edits to the grid do not reach the report.
-        rrr.SetDataSource(r)
-        frmimp.CrystalReportViewer1.ReportSource = rrr
+        relatorio.SetDataSource(rel)
+        frmimp.CrystalReportViewer1.ReportSource = relatorio
 
     End Sub
 

@@ -100,12 +100,9 @@ Partial Public Class ordemservicoe
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         Dim crReportDocument As CrystalDecisions.CrystalReports.Engine.ReportDocument = New ReportDocument
-        Dim dt As DataTable = New DataTable
         frmimp.Show()
         Dim relss = New rel_osimprime
-        ' dt refers to rel itself, not a copy.
-        dt = rel
-        relss.SetDataSource(dt)
+        relss.SetDataSource(rel)
         Dim anterior As ReportDocument = TryCast(frmimp.CrystalReportViewer1.ReportSource, ReportDocument)
         frmimp.CrystalReportViewer1.ReportSource = relss
         If anterior IsNot Nothing AndAlso anterior IsNot relss Then
@@ -252,7 +249,7 @@ Partial Public Class ordemservicoe
         ' fotos" gives "3". Split on an empty string still returns one element, so index 0 always
         ' exists.
         Dim resultado As String() = Split(pictotal.Text, " ")
-        foto.qt.Text = resultado(0).ToString
+        foto.qt.Text = resultado(0)
         foto.tabela = gridtabe
         foto.labelos.Text = txtnumos.Text
         foto.labelcliente.Text = txtcli.Text

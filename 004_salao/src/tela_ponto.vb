@@ -38,11 +38,10 @@ Public Class tela_ponto
         Dim lin As Integer = e.RowIndex
         Dim st As String = gridponto(col, lin).Value.ToString
 
-        Dim num, esp As Object
+        Dim num As Object
         Dim campo As Object
 
-        esp = st
-        num = IsNumeric(esp)
+        num = IsNumeric(st)
         If num = False Then
             If col = 4 Then
                 campo = "horasini"
@@ -399,9 +398,8 @@ Public Class tela_ponto
         As DateTime
 
         Dim DateTimeInterval As DateTime = New DateTime(1970, 1, 1, 0, 0, 0)
-        Dim DateTimeResult As DateTime = DateTimeInterval
 
-        Return DateTimeResult.AddSeconds(_UnixTimeStamp)
+        Return DateTimeInterval.AddSeconds(_UnixTimeStamp)
     End Function
     Sub carrega_combo_profi()
         Dim sql As String = "select nome from profissional where ferias='N' order by nome"
@@ -602,13 +600,10 @@ Public Class tela_ponto
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim dt As New DataTable
-
         frmimp.Show()
         Dim c2 As New ponto
 
-        dt = rel
-        c2.SetDataSource(dt)
+        c2.SetDataSource(rel)
         frmimp.CrystalReportViewer1.ReportSource = c2
 
     End Sub
