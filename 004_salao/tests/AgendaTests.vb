@@ -123,17 +123,24 @@ Public Class AgendaTests
         Dim main = Login()
         Agendamento("Cli Dia")
         Agendamento("Cli Amanha", 1)
+        ' A booking whose item has no finalization (NULL) is listed as well.
+        TestDb.Query("update itens_pedidos set finalizado=null where idagenda=@p0", Agendamento("Cli Sem Finalizado"))
         Recarrega(main)
         Dim f = AbreAgenda()
         Dim g = Find(Of DataGridView)(f, "gradealemao")
         Dim i = Linha(g, "Cli Dia")
         Assert.True(i >= 0)
         Assert.Equal("Prof Cli Dia", g(6, i).Value.ToString)
+        Assert.True(Linha(g, "Cli Sem Finalizado") >= 0)
         Assert.Equal(-1, Linha(g, "Cli Amanha"))
         Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(1)
         Dialogs.Pump(300)
         Assert.Equal(-1, Linha(g, "Cli Dia"))
+        Assert.Equal(-1, Linha(g, "Cli Sem Finalizado"))
         Assert.True(Linha(g, "Cli Amanha") >= 0)
+        Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today
+        Dialogs.Pump(300)
+        Assert.True(Linha(g, "Cli Sem Finalizado") >= 0)
     End Sub
 
     <Fact>
