@@ -192,6 +192,20 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub Orcamentos_BuscaPorNumero_AchaOOrcamentoDoDiaSemFinalizado()
+        Dim main = Login()
+        Dim id = Agendamento("Cli Orc Numero")
+        TestDb.Query("update agenda set orcamento='S' where idagenda=@p0", id)
+        TestDb.Query("update itens_pedidos set finalizado=null where idagenda=@p0", id)
+        Recarrega(main)
+        Dim f = AbreAgenda()
+        Click(Find(Of Button)(f, "brorcamento"))
+        Find(Of TextBox)(f, "campobusca").Text = TestDb.Query("select os from agenda where idagenda=@p0", id).Rows(0)(0).ToString
+        Click(Find(Of Button)(f, "botaobuscaw"))
+        Assert.True(Linha(Find(Of DataGridView)(f, "gradeorcamento"), "Cli Orc Numero") >= 0)
+    End Sub
+
+    <Fact>
     Public Sub Historico_GravaANotaOuPedeOTexto()
         Dim main = Login()
         Dim id = Agendamento("Cli Nota")
