@@ -161,6 +161,13 @@ Public Class AgendaTests
         Dialogs.Pump(300)
         Assert.True(Linha(g, "Cli Ana") >= 0)
         Assert.Equal(-1, Linha(g, "Cli Bia"))
+        ' A name picked while the category box is back on Todos lists the day with its icon columns.
+        Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "Todos"
+        Dialogs.Pump(300)
+        nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Bia")
+        Dialogs.Pump(300)
+        Assert.Equal("CHAT", g.Columns(45).Name)
+        Assert.True(Linha(g, "Cli Bia") >= 0)
     End Sub
 
     <Fact>
