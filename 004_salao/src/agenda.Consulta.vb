@@ -52,8 +52,8 @@ Partial Public Class agenda
         Dim Consulta1 As DataTable = banco.Consulta("Select agenda.idagenda,agenda.idfuncionario,agenda.data1,itens_pedidos.idproduto,itens_pedidos.finalizado,agenda.hora as Hora,profissional.nome as Profissional, agenda.nome as Cliente, produtos.nome as Servico from profissional,agenda,itens_pedidos, produtos where agenda.data1 = " & Format(verificadata.Value, "yyyyMMdd") & " and itens_pedidos.finalizado= 'N' and agenda.idagenda=itens_pedidos.idagenda and itens_pedidos.idproduto = produtos.idproduto and agenda.idfuncionario=profissional.idfuncionario  group by agenda.hora asc")
         Dim consultahora As DataTable
         Dim idagenda As Integer
-        ' Rows(0) throws when the day has no open orders, so at least one row is required.
-        idagenda = CInt(Consulta1.Rows(0).Item(0).ToString)
+        ' A day with no open orders adds no rows.
+        If Consulta1.Rows.Count > 0 Then idagenda = CInt(Consulta1.Rows(0).Item(0).ToString)
 
         For x As Integer = 0 To Consulta1.Rows.Count - 1
             idagenda = CInt(Consulta1.Rows(x).Item(0).ToString)

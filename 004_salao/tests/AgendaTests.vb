@@ -213,6 +213,16 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub GradeDeHorarios_DiaSemItensAbertos()
+        Login()
+        Dim f = AbreAgenda()
+        Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(400)
+        Dialogs.Pump(300)
+        f.gradehorarios()
+        Assert.Equal(0, Find(Of DataGridView)(f, "gradealemao").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub Historico_GravaANotaOuPedeOTexto()
         Dim main = Login()
         Dim id = Agendamento("Cli Nota")
