@@ -18,7 +18,7 @@ Partial Public Class agenda
                 ' ToShortTimeString drops the seconds, so a row due this minute is not yet "past".
                 ' This method has no Try, so a cell CDate cannot parse raises an exception to the
                 ' caller.
-                If CDate(gradealemao.Item(5, x).Value.ToString) < (CDate(DateTime.Now.ToShortTimeString)) Then
+                If CDate(gradeorcamento.Item(5, x).Value.ToString) < (CDate(DateTime.Now.ToShortTimeString)) Then
                     gradeorcamento.Item(7, x).Style.BackColor = Color.AliceBlue
                     gradeorcamento.Item(6, x).Style.BackColor = Color.AliceBlue
                     gradeorcamento.Item(5, x).Style.BackColor = Color.AliceBlue
@@ -69,7 +69,7 @@ Partial Public Class agenda
             For x As Integer = 0 To gradeorcamento.Rows.Count - 1
                 gradeorcamento.Rows(x).Height = 25
                 gradeorcamento.Columns(4).Width = 65
-                If CDate(gradealemao.Item(5, x).Value.ToString) < (CDate(DateTime.Now.ToShortTimeString)) Then
+                If CDate(gradeorcamento.Item(5, x).Value.ToString) < (CDate(DateTime.Now.ToShortTimeString)) Then
                     gradeorcamento.Item(5, x).Style.BackColor = Color.AliceBlue
                     gradeorcamento.Item(7, x).Style.BackColor = Color.AliceBlue
                     gradeorcamento.Item(8, x).Style.BackColor = Color.AliceBlue
