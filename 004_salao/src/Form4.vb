@@ -822,8 +822,9 @@ Public Class Form4
 
                 ' Slots are read by fixed cell index, starting at 2 for 6:00, in the order
                 ' AddRange built. These indexes must follow any change to that order, including
-                ' the repeated hora74 and hora8 columns. A DBNull cell gives an empty string from
-                ' ToString.
+                ' the repeated hora74 and hora8 columns: the repeats at 13 and 16 are bound to the
+                ' same fields as 12 and 15 and are skipped, so 7:50 is 14, 8:10 is 17 and 23:00 is
+                ' 106. A DBNull cell gives an empty string from ToString.
                 Dim hora6ty = gradegeral.Rows(i).Cells(2).Value.ToString
                 ' Converting an empty string to Boolean throws InvalidCastException. So it is
                 ' replaced with "False", the text of CType(False, String), and a slot with no
@@ -905,42 +906,42 @@ Public Class Form4
                 classehorapro.M_hora74 = CType(hora74ty, Boolean)
 
 
-                Dim hora74 = gradegeral.Rows(i).Cells(13).Value.ToString
+                Dim hora74 = gradegeral.Rows(i).Cells(14).Value.ToString
                 If hora74 = "" Then
                     hora74 = CType(False, String)
 
                 End If
                 classehorapro.M_hora75 = CType(hora74, Boolean)
 
-                Dim hora8ty = gradegeral.Rows(i).Cells(14).Value.ToString
+                Dim hora8ty = gradegeral.Rows(i).Cells(15).Value.ToString
                 If hora8ty = "" Then
                     hora8ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora8 = CType(hora8ty, Boolean)
 
-                Dim hora81ty = gradegeral.Rows(i).Cells(15).Value.ToString
+                Dim hora81ty = gradegeral.Rows(i).Cells(17).Value.ToString
                 If hora81ty = "" Then
                     hora81ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora81 = CType(hora81ty, Boolean)
 
-                Dim hora82ty = gradegeral.Rows(i).Cells(16).Value.ToString
+                Dim hora82ty = gradegeral.Rows(i).Cells(18).Value.ToString
                 If hora82ty = "" Then
                     hora82ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora82 = CType(hora82ty, Boolean)
 
-                Dim hora83ty = gradegeral.Rows(i).Cells(17).Value.ToString
+                Dim hora83ty = gradegeral.Rows(i).Cells(19).Value.ToString
                 If hora83ty = "" Then
                     hora83ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora83 = CType(hora83ty, Boolean)
 
-                Dim hora84ty = gradegeral.Rows(i).Cells(18).Value.ToString
+                Dim hora84ty = gradegeral.Rows(i).Cells(20).Value.ToString
                 If hora84ty = "" Then
                     hora84ty = CType(False, String)
 
@@ -948,49 +949,49 @@ Public Class Form4
                 classehorapro.M_hora84 = CType(hora84ty, Boolean)
 
 
-                Dim hora85ty = gradegeral.Rows(i).Cells(19).Value.ToString
+                Dim hora85ty = gradegeral.Rows(i).Cells(21).Value.ToString
                 If hora85ty = "" Then
                     hora85ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora85 = CType(hora85ty, Boolean)
 
-                Dim hora9ty = gradegeral.Rows(i).Cells(20).Value.ToString
+                Dim hora9ty = gradegeral.Rows(i).Cells(22).Value.ToString
                 If hora9ty = "" Then
                     hora9ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora9 = CType(hora9ty, Boolean)
 
-                Dim hora91ty = gradegeral.Rows(i).Cells(21).Value.ToString
+                Dim hora91ty = gradegeral.Rows(i).Cells(23).Value.ToString
                 If hora91ty = "" Then
                     hora91ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora91 = CType(hora91ty, Boolean)
 
-                Dim hora92ty = gradegeral.Rows(i).Cells(22).Value.ToString
+                Dim hora92ty = gradegeral.Rows(i).Cells(24).Value.ToString
                 If hora92ty = "" Then
                     hora92ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora92 = CType(hora92ty, Boolean)
 
-                Dim hora93ty = gradegeral.Rows(i).Cells(23).Value.ToString
+                Dim hora93ty = gradegeral.Rows(i).Cells(25).Value.ToString
                 If hora93ty = "" Then
                     hora93ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora93 = CType(hora93ty, Boolean)
 
-                Dim hora94ty = gradegeral.Rows(i).Cells(24).Value.ToString
+                Dim hora94ty = gradegeral.Rows(i).Cells(26).Value.ToString
                 If hora94ty = "" Then
                     hora94ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora94 = CType(hora94ty, Boolean)
 
-                Dim hora95ty = gradegeral.Rows(i).Cells(25).Value.ToString
+                Dim hora95ty = gradegeral.Rows(i).Cells(27).Value.ToString
                 If hora95ty = "" Then
                     hora95ty = CType(False, String)
 
@@ -998,7 +999,7 @@ Public Class Form4
                 classehorapro.M_hora95 = CType(hora95ty, Boolean)
 
 
-                Dim hora10ty = gradegeral.Rows(i).Cells(26).Value.ToString
+                Dim hora10ty = gradegeral.Rows(i).Cells(28).Value.ToString
                 If hora10ty = "" Then
                     hora10ty = CType(False, String)
 
@@ -1006,7 +1007,7 @@ Public Class Form4
                 classehorapro.M_hora10 = CType(hora10ty, Boolean)
 
 
-                Dim hora101ty = gradegeral.Rows(i).Cells(27).Value.ToString
+                Dim hora101ty = gradegeral.Rows(i).Cells(29).Value.ToString
                 If hora101ty = "" Then
                     hora101ty = CType(False, String)
 
@@ -1014,7 +1015,7 @@ Public Class Form4
                 classehorapro.M_hora101 = CType(hora101ty, Boolean)
 
 
-                Dim hora102ty = gradegeral.Rows(i).Cells(28).Value.ToString
+                Dim hora102ty = gradegeral.Rows(i).Cells(30).Value.ToString
                 If hora102ty = "" Then
                     hora102ty = CType(False, String)
 
@@ -1022,7 +1023,7 @@ Public Class Form4
                 classehorapro.M_hora102 = CType(hora102ty, Boolean)
 
 
-                Dim hora103ty = gradegeral.Rows(i).Cells(29).Value.ToString
+                Dim hora103ty = gradegeral.Rows(i).Cells(31).Value.ToString
                 If hora103ty = "" Then
                     hora103ty = CType(False, String)
 
@@ -1030,7 +1031,7 @@ Public Class Form4
                 classehorapro.M_hora103 = CType(hora103ty, Boolean)
 
 
-                Dim hora104ty = gradegeral.Rows(i).Cells(30).Value.ToString
+                Dim hora104ty = gradegeral.Rows(i).Cells(32).Value.ToString
                 If hora104ty = "" Then
                     hora104ty = CType(False, String)
 
@@ -1038,28 +1039,28 @@ Public Class Form4
                 classehorapro.M_hora104 = CType(hora104ty, Boolean)
 
 
-                Dim hora105ty = gradegeral.Rows(i).Cells(31).Value.ToString
+                Dim hora105ty = gradegeral.Rows(i).Cells(33).Value.ToString
                 If hora105ty = "" Then
                     hora105ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora105 = CType(hora105ty, Boolean)
 
-                Dim hora11ty = gradegeral.Rows(i).Cells(32).Value.ToString
+                Dim hora11ty = gradegeral.Rows(i).Cells(34).Value.ToString
                 If hora11ty = "" Then
                     hora11ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora11 = CType(hora11ty, Boolean)
 
-                Dim hora111ty = gradegeral.Rows(i).Cells(33).Value.ToString
+                Dim hora111ty = gradegeral.Rows(i).Cells(35).Value.ToString
                 If hora111ty = "" Then
                     hora111ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora111 = CType(hora111ty, Boolean)
 
-                Dim hora112ty = gradegeral.Rows(i).Cells(34).Value.ToString
+                Dim hora112ty = gradegeral.Rows(i).Cells(36).Value.ToString
                 If hora112ty = "" Then
                     hora112ty = CType(False, String)
 
@@ -1067,7 +1068,7 @@ Public Class Form4
                 classehorapro.M_hora112 = CType(hora112ty, Boolean)
 
 
-                Dim hora113ty = gradegeral.Rows(i).Cells(35).Value.ToString
+                Dim hora113ty = gradegeral.Rows(i).Cells(37).Value.ToString
                 If hora113ty = "" Then
                     hora113ty = CType(False, String)
 
@@ -1075,7 +1076,7 @@ Public Class Form4
                 classehorapro.M_hora113 = CType(hora113ty, Boolean)
 
 
-                Dim hora114ty = gradegeral.Rows(i).Cells(36).Value.ToString
+                Dim hora114ty = gradegeral.Rows(i).Cells(38).Value.ToString
                 If hora114ty = "" Then
                     hora114ty = CType(False, String)
 
@@ -1083,28 +1084,28 @@ Public Class Form4
                 classehorapro.M_hora114 = CType(hora114ty, Boolean)
 
 
-                Dim hora115ty = gradegeral.Rows(i).Cells(37).Value.ToString
+                Dim hora115ty = gradegeral.Rows(i).Cells(39).Value.ToString
                 If hora115ty = "" Then
                     hora115ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora115 = CType(hora115ty, Boolean)
 
-                Dim hora12ty = gradegeral.Rows(i).Cells(38).Value.ToString
+                Dim hora12ty = gradegeral.Rows(i).Cells(40).Value.ToString
                 If hora12ty = "" Then
                     hora12ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora12 = CType(hora12ty, Boolean)
 
-                Dim hora121ty = gradegeral.Rows(i).Cells(39).Value.ToString
+                Dim hora121ty = gradegeral.Rows(i).Cells(41).Value.ToString
                 If hora121ty = "" Then
                     hora121ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora121 = CType(hora121ty, Boolean)
 
-                Dim hora122ty = gradegeral.Rows(i).Cells(40).Value.ToString
+                Dim hora122ty = gradegeral.Rows(i).Cells(42).Value.ToString
                 If hora122ty = "" Then
                     hora122ty = CType(False, String)
 
@@ -1112,7 +1113,7 @@ Public Class Form4
                 classehorapro.M_hora122 = CType(hora122ty, Boolean)
 
 
-                Dim hora123ty = gradegeral.Rows(i).Cells(41).Value.ToString
+                Dim hora123ty = gradegeral.Rows(i).Cells(43).Value.ToString
                 If hora123ty = "" Then
                     hora123ty = CType(False, String)
 
@@ -1120,7 +1121,7 @@ Public Class Form4
                 classehorapro.M_hora123 = CType(hora123ty, Boolean)
 
 
-                Dim hora124ty = gradegeral.Rows(i).Cells(42).Value.ToString
+                Dim hora124ty = gradegeral.Rows(i).Cells(44).Value.ToString
                 If hora124ty = "" Then
                     hora124ty = CType(False, String)
 
@@ -1128,91 +1129,91 @@ Public Class Form4
                 classehorapro.M_hora124 = CType(hora124ty, Boolean)
 
 
-                Dim hora125ty = gradegeral.Rows(i).Cells(43).Value.ToString
+                Dim hora125ty = gradegeral.Rows(i).Cells(45).Value.ToString
                 If hora125ty = "" Then
                     hora125ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora125 = CType(hora125ty, Boolean)
 
-                Dim hora13ty = gradegeral.Rows(i).Cells(44).Value.ToString
+                Dim hora13ty = gradegeral.Rows(i).Cells(46).Value.ToString
                 If hora13ty = "" Then
                     hora13ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora13 = CType(hora13ty, Boolean)
 
-                Dim hora131ty = gradegeral.Rows(i).Cells(45).Value.ToString
+                Dim hora131ty = gradegeral.Rows(i).Cells(47).Value.ToString
                 If hora131ty = "" Then
                     hora131ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora131 = CType(hora131ty, Boolean)
 
-                Dim hora132ty = gradegeral.Rows(i).Cells(46).Value.ToString
+                Dim hora132ty = gradegeral.Rows(i).Cells(48).Value.ToString
                 If hora132ty = "" Then
                     hora132ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora132 = CType(hora132ty, Boolean)
 
-                Dim hora133ty = gradegeral.Rows(i).Cells(47).Value.ToString
+                Dim hora133ty = gradegeral.Rows(i).Cells(49).Value.ToString
                 If hora133ty = "" Then
                     hora133ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora133 = CType(hora133ty, Boolean)
 
-                Dim hora134ty = gradegeral.Rows(i).Cells(48).Value.ToString
+                Dim hora134ty = gradegeral.Rows(i).Cells(50).Value.ToString
                 If hora134ty = "" Then
                     hora134ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora134 = CType(hora134ty, Boolean)
 
-                Dim hora135ty = gradegeral.Rows(i).Cells(49).Value.ToString
+                Dim hora135ty = gradegeral.Rows(i).Cells(51).Value.ToString
                 If hora135ty = "" Then
                     hora135ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora135 = CType(hora135ty, Boolean)
 
-                Dim hora14ty = gradegeral.Rows(i).Cells(50).Value.ToString
+                Dim hora14ty = gradegeral.Rows(i).Cells(52).Value.ToString
                 If hora14ty = "" Then
                     hora14ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora14 = CType(hora14ty, Boolean)
 
-                Dim hora141ty = gradegeral.Rows(i).Cells(51).Value.ToString
+                Dim hora141ty = gradegeral.Rows(i).Cells(53).Value.ToString
                 If hora141ty = "" Then
                     hora141ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora141 = CType(hora141ty, Boolean)
 
-                Dim hora142ty = gradegeral.Rows(i).Cells(52).Value.ToString
+                Dim hora142ty = gradegeral.Rows(i).Cells(54).Value.ToString
                 If hora142ty = "" Then
                     hora142ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora142 = CType(hora142ty, Boolean)
 
-                Dim hora143ty = gradegeral.Rows(i).Cells(53).Value.ToString
+                Dim hora143ty = gradegeral.Rows(i).Cells(55).Value.ToString
                 If hora143ty = "" Then
                     hora143ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora143 = CType(hora143ty, Boolean)
 
-                Dim hora144ty = gradegeral.Rows(i).Cells(54).Value.ToString
+                Dim hora144ty = gradegeral.Rows(i).Cells(56).Value.ToString
                 If hora144ty = "" Then
                     hora144ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora144 = CType(hora144ty, Boolean)
 
-                Dim hora145ty = gradegeral.Rows(i).Cells(55).Value.ToString
+                Dim hora145ty = gradegeral.Rows(i).Cells(57).Value.ToString
                 If hora145ty = "" Then
                     hora145ty = CType(False, String)
 
@@ -1220,56 +1221,56 @@ Public Class Form4
                 classehorapro.M_hora145 = CType(hora145ty, Boolean)
 
 
-                Dim hora15ty = gradegeral.Rows(i).Cells(56).Value.ToString
+                Dim hora15ty = gradegeral.Rows(i).Cells(58).Value.ToString
                 If hora15ty = "" Then
                     hora15ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora15 = CType(hora15ty, Boolean)
 
-                Dim hora151ty = gradegeral.Rows(i).Cells(57).Value.ToString
+                Dim hora151ty = gradegeral.Rows(i).Cells(59).Value.ToString
                 If hora151ty = "" Then
                     hora151ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora151 = CType(hora151ty, Boolean)
 
-                Dim hora152ty = gradegeral.Rows(i).Cells(58).Value.ToString
+                Dim hora152ty = gradegeral.Rows(i).Cells(60).Value.ToString
                 If hora152ty = "" Then
                     hora152ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora152 = CType(hora152ty, Boolean)
 
-                Dim hora153ty = gradegeral.Rows(i).Cells(59).Value.ToString
+                Dim hora153ty = gradegeral.Rows(i).Cells(61).Value.ToString
                 If hora153ty = "" Then
                     hora153ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora153 = CType(hora153ty, Boolean)
 
-                Dim hora154ty = gradegeral.Rows(i).Cells(60).Value.ToString
+                Dim hora154ty = gradegeral.Rows(i).Cells(62).Value.ToString
                 If hora154ty = "" Then
                     hora154ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora154 = CType(hora154ty, Boolean)
 
-                Dim hora155ty = gradegeral.Rows(i).Cells(61).Value.ToString
+                Dim hora155ty = gradegeral.Rows(i).Cells(63).Value.ToString
                 If hora155ty = "" Then
                     hora155ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora155 = CType(hora155ty, Boolean)
 
-                Dim hora16ty = gradegeral.Rows(i).Cells(62).Value.ToString
+                Dim hora16ty = gradegeral.Rows(i).Cells(64).Value.ToString
                 If hora16ty = "" Then
                     hora16ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora16 = CType(hora16ty, Boolean)
 
-                Dim hora161ty = gradegeral.Rows(i).Cells(63).Value.ToString
+                Dim hora161ty = gradegeral.Rows(i).Cells(65).Value.ToString
                 If hora161ty = "" Then
                     hora161ty = CType(False, String)
 
@@ -1277,28 +1278,28 @@ Public Class Form4
                 classehorapro.M_hora161 = CType(hora161ty, Boolean)
 
 
-                Dim hora162ty = gradegeral.Rows(i).Cells(64).Value.ToString
+                Dim hora162ty = gradegeral.Rows(i).Cells(66).Value.ToString
                 If hora162ty = "" Then
                     hora162ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora162 = CType(hora162ty, Boolean)
 
-                Dim hora163ty = gradegeral.Rows(i).Cells(65).Value.ToString
+                Dim hora163ty = gradegeral.Rows(i).Cells(67).Value.ToString
                 If hora163ty = "" Then
                     hora163ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora163 = CType(hora163ty, Boolean)
 
-                Dim hora164ty = gradegeral.Rows(i).Cells(66).Value.ToString
+                Dim hora164ty = gradegeral.Rows(i).Cells(68).Value.ToString
                 If hora164ty = "" Then
                     hora164ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora164 = CType(hora164ty, Boolean)
 
-                Dim hora165ty = gradegeral.Rows(i).Cells(67).Value.ToString
+                Dim hora165ty = gradegeral.Rows(i).Cells(69).Value.ToString
                 If hora165ty = "" Then
                     hora165ty = CType(False, String)
 
@@ -1306,7 +1307,7 @@ Public Class Form4
                 classehorapro.M_hora165 = CType(hora165ty, Boolean)
 
 
-                Dim hora17ty = gradegeral.Rows(i).Cells(68).Value.ToString
+                Dim hora17ty = gradegeral.Rows(i).Cells(70).Value.ToString
                 If hora17ty = "" Then
                     hora17ty = CType(False, String)
 
@@ -1314,7 +1315,7 @@ Public Class Form4
                 classehorapro.M_hora17 = CType(hora17ty, Boolean)
 
 
-                Dim hora171ty = gradegeral.Rows(i).Cells(69).Value.ToString
+                Dim hora171ty = gradegeral.Rows(i).Cells(71).Value.ToString
                 If hora171ty = "" Then
                     hora171ty = CType(False, String)
 
@@ -1322,42 +1323,42 @@ Public Class Form4
                 classehorapro.M_hora171 = CType(hora171ty, Boolean)
 
 
-                Dim hora172ty = gradegeral.Rows(i).Cells(70).Value.ToString
+                Dim hora172ty = gradegeral.Rows(i).Cells(72).Value.ToString
                 If hora172ty = "" Then
                     hora172ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora172 = CType(hora172ty, Boolean)
 
-                Dim hora173ty = gradegeral.Rows(i).Cells(71).Value.ToString
+                Dim hora173ty = gradegeral.Rows(i).Cells(73).Value.ToString
                 If hora173ty = "" Then
                     hora173ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora173 = CType(hora173ty, Boolean)
 
-                Dim hora174ty = gradegeral.Rows(i).Cells(72).Value.ToString
+                Dim hora174ty = gradegeral.Rows(i).Cells(74).Value.ToString
                 If hora174ty = "" Then
                     hora174ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora174 = CType(hora174ty, Boolean)
 
-                Dim hora175ty = gradegeral.Rows(i).Cells(73).Value.ToString
+                Dim hora175ty = gradegeral.Rows(i).Cells(75).Value.ToString
                 If hora175ty = "" Then
                     hora175ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora175 = CType(hora175ty, Boolean)
 
-                Dim hora18ty = gradegeral.Rows(i).Cells(74).Value.ToString
+                Dim hora18ty = gradegeral.Rows(i).Cells(76).Value.ToString
                 If hora18ty = "" Then
                     hora18ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora18 = CType(hora18ty, Boolean)
 
-                Dim hora181ty = gradegeral.Rows(i).Cells(75).Value.ToString
+                Dim hora181ty = gradegeral.Rows(i).Cells(77).Value.ToString
                 If hora181ty = "" Then
                     hora181ty = CType(False, String)
 
@@ -1365,14 +1366,14 @@ Public Class Form4
                 classehorapro.M_hora181 = CType(hora181ty, Boolean)
 
 
-                Dim hora182ty = gradegeral.Rows(i).Cells(76).Value.ToString
+                Dim hora182ty = gradegeral.Rows(i).Cells(78).Value.ToString
                 If hora182ty = "" Then
                     hora182ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora182 = CType(hora182ty, Boolean)
 
-                Dim hora183ty = gradegeral.Rows(i).Cells(77).Value.ToString
+                Dim hora183ty = gradegeral.Rows(i).Cells(79).Value.ToString
                 If hora183ty = "" Then
                     hora183ty = CType(False, String)
 
@@ -1380,7 +1381,7 @@ Public Class Form4
                 classehorapro.M_hora183 = CType(hora183ty, Boolean)
 
 
-                Dim hora184ty = gradegeral.Rows(i).Cells(78).Value.ToString
+                Dim hora184ty = gradegeral.Rows(i).Cells(80).Value.ToString
                 If hora184ty = "" Then
                     hora184ty = CType(False, String)
 
@@ -1388,35 +1389,35 @@ Public Class Form4
                 classehorapro.M_hora184 = CType(hora184ty, Boolean)
 
 
-                Dim hora185ty = gradegeral.Rows(i).Cells(79).Value.ToString
+                Dim hora185ty = gradegeral.Rows(i).Cells(81).Value.ToString
                 If hora185ty = "" Then
                     hora185ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora185 = CType(hora185ty, Boolean)
 
-                Dim hora19ty = gradegeral.Rows(i).Cells(80).Value.ToString
+                Dim hora19ty = gradegeral.Rows(i).Cells(82).Value.ToString
                 If hora19ty = "" Then
                     hora19ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora19 = CType(hora19ty, Boolean)
 
-                Dim hora191ty = gradegeral.Rows(i).Cells(81).Value.ToString
+                Dim hora191ty = gradegeral.Rows(i).Cells(83).Value.ToString
                 If hora191ty = "" Then
                     hora191ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora191 = CType(hora191ty, Boolean)
 
-                Dim hora192ty = gradegeral.Rows(i).Cells(82).Value.ToString
+                Dim hora192ty = gradegeral.Rows(i).Cells(84).Value.ToString
                 If hora192ty = "" Then
                     hora192ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora192 = CType(hora192ty, Boolean)
 
-                Dim hora193ty = gradegeral.Rows(i).Cells(83).Value.ToString
+                Dim hora193ty = gradegeral.Rows(i).Cells(85).Value.ToString
                 If hora193ty = "" Then
                     hora193ty = CType(False, String)
 
@@ -1424,7 +1425,7 @@ Public Class Form4
                 classehorapro.M_hora193 = CType(hora193ty, Boolean)
 
 
-                Dim hora194ty = gradegeral.Rows(i).Cells(84).Value.ToString
+                Dim hora194ty = gradegeral.Rows(i).Cells(86).Value.ToString
                 If hora194ty = "" Then
                     hora194ty = CType(False, String)
 
@@ -1432,7 +1433,7 @@ Public Class Form4
                 classehorapro.M_hora194 = CType(hora194ty, Boolean)
 
 
-                Dim hora195ty = gradegeral.Rows(i).Cells(85).Value.ToString
+                Dim hora195ty = gradegeral.Rows(i).Cells(87).Value.ToString
                 If hora195ty = "" Then
                     hora195ty = CType(False, String)
 
@@ -1440,7 +1441,7 @@ Public Class Form4
                 classehorapro.M_hora195 = CType(hora195ty, Boolean)
 
 
-                Dim hora20ty = gradegeral.Rows(i).Cells(86).Value.ToString
+                Dim hora20ty = gradegeral.Rows(i).Cells(88).Value.ToString
                 If hora20ty = "" Then
                     hora20ty = CType(False, String)
 
@@ -1448,7 +1449,7 @@ Public Class Form4
                 classehorapro.M_hora20 = CType(hora20ty, Boolean)
 
 
-                Dim hora201ty = gradegeral.Rows(i).Cells(87).Value.ToString
+                Dim hora201ty = gradegeral.Rows(i).Cells(89).Value.ToString
                 If hora201ty = "" Then
                     hora201ty = CType(False, String)
 
@@ -1456,7 +1457,7 @@ Public Class Form4
                 classehorapro.M_hora201 = CType(hora201ty, Boolean)
 
 
-                Dim hora202ty = gradegeral.Rows(i).Cells(88).Value.ToString
+                Dim hora202ty = gradegeral.Rows(i).Cells(90).Value.ToString
                 If hora202ty = "" Then
                     hora202ty = CType(False, String)
 
@@ -1464,7 +1465,7 @@ Public Class Form4
                 classehorapro.M_hora202 = CType(hora202ty, Boolean)
 
 
-                Dim hora203ty = gradegeral.Rows(i).Cells(89).Value.ToString
+                Dim hora203ty = gradegeral.Rows(i).Cells(91).Value.ToString
                 If hora203ty = "" Then
                     hora203ty = CType(False, String)
 
@@ -1472,7 +1473,7 @@ Public Class Form4
                 classehorapro.M_hora203 = CType(hora203ty, Boolean)
 
 
-                Dim hora204ty = gradegeral.Rows(i).Cells(90).Value.ToString
+                Dim hora204ty = gradegeral.Rows(i).Cells(92).Value.ToString
                 If hora204ty = "" Then
                     hora204ty = CType(False, String)
 
@@ -1480,28 +1481,28 @@ Public Class Form4
                 classehorapro.M_hora204 = CType(hora204ty, Boolean)
 
 
-                Dim hora205ty = gradegeral.Rows(i).Cells(91).Value.ToString
+                Dim hora205ty = gradegeral.Rows(i).Cells(93).Value.ToString
                 If hora205ty = "" Then
                     hora205ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora205 = CType(hora205ty, Boolean)
 
-                Dim hora21ty = gradegeral.Rows(i).Cells(92).Value.ToString
+                Dim hora21ty = gradegeral.Rows(i).Cells(94).Value.ToString
                 If hora21ty = "" Then
                     hora21ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora21 = CType(hora21ty, Boolean)
 
-                Dim hora211ty = gradegeral.Rows(i).Cells(93).Value.ToString
+                Dim hora211ty = gradegeral.Rows(i).Cells(95).Value.ToString
                 If hora211ty = "" Then
                     hora211ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora211 = CType(hora211ty, Boolean)
 
-                Dim hora212ty = gradegeral.Rows(i).Cells(94).Value.ToString
+                Dim hora212ty = gradegeral.Rows(i).Cells(96).Value.ToString
                 If hora212ty = "" Then
                     hora212ty = CType(False, String)
 
@@ -1509,7 +1510,7 @@ Public Class Form4
                 classehorapro.M_hora212 = CType(hora212ty, Boolean)
 
 
-                Dim hora213ty = gradegeral.Rows(i).Cells(95).Value.ToString
+                Dim hora213ty = gradegeral.Rows(i).Cells(97).Value.ToString
                 If hora213ty = "" Then
                     hora213ty = CType(False, String)
 
@@ -1517,7 +1518,7 @@ Public Class Form4
                 classehorapro.M_hora213 = CType(hora213ty, Boolean)
 
 
-                Dim hora214ty = gradegeral.Rows(i).Cells(96).Value.ToString
+                Dim hora214ty = gradegeral.Rows(i).Cells(98).Value.ToString
                 If hora214ty = "" Then
                     hora214ty = CType(False, String)
 
@@ -1525,56 +1526,56 @@ Public Class Form4
                 classehorapro.M_hora214 = CType(hora214ty, Boolean)
 
 
-                Dim hora215ty = gradegeral.Rows(i).Cells(97).Value.ToString
+                Dim hora215ty = gradegeral.Rows(i).Cells(99).Value.ToString
                 If hora215ty = "" Then
                     hora215ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora215 = CType(hora215ty, Boolean)
 
-                Dim hora22ty = gradegeral.Rows(i).Cells(98).Value.ToString
+                Dim hora22ty = gradegeral.Rows(i).Cells(100).Value.ToString
                 If hora22ty = "" Then
                     hora22ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora22 = CType(hora22ty, Boolean)
 
-                Dim hora221ty = gradegeral.Rows(i).Cells(99).Value.ToString
+                Dim hora221ty = gradegeral.Rows(i).Cells(101).Value.ToString
                 If hora221ty = "" Then
                     hora221ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora221 = CType(hora221ty, Boolean)
 
-                Dim hora222ty = gradegeral.Rows(i).Cells(100).Value.ToString
+                Dim hora222ty = gradegeral.Rows(i).Cells(102).Value.ToString
                 If hora222ty = "" Then
                     hora222ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora222 = CType(hora222ty, Boolean)
 
-                Dim hora223ty = gradegeral.Rows(i).Cells(101).Value.ToString
+                Dim hora223ty = gradegeral.Rows(i).Cells(103).Value.ToString
                 If hora223ty = "" Then
                     hora223ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora223 = CType(hora223ty, Boolean)
 
-                Dim hora224ty = gradegeral.Rows(i).Cells(102).Value.ToString
+                Dim hora224ty = gradegeral.Rows(i).Cells(104).Value.ToString
                 If hora224ty = "" Then
                     hora224ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora224 = CType(hora224ty, Boolean)
 
-                Dim hora225ty = gradegeral.Rows(i).Cells(103).Value.ToString
+                Dim hora225ty = gradegeral.Rows(i).Cells(105).Value.ToString
                 If hora225ty = "" Then
                     hora225ty = CType(False, String)
 
                 End If
                 classehorapro.M_hora225 = CType(hora225ty, Boolean)
 
-                Dim hora23ty = gradegeral.Rows(i).Cells(104).Value.ToString
+                Dim hora23ty = gradegeral.Rows(i).Cells(106).Value.ToString
                 If hora23ty = "" Then
                     hora23ty = CType(False, String)
 
