@@ -141,6 +141,11 @@ Public Class AgendaTests
         Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today
         Dialogs.Pump(300)
         Assert.True(Linha(g, "Cli Sem Finalizado") >= 0)
+        ' A search by name lists the booking with the day's columns, its ids hidden as on the day's agenda.
+        Find(Of TextBox)(f, "campobuscanome").Text = "Cli Dia"
+        Click(Find(Of Button)(f, "botaobuscanome"))
+        Assert.True(Linha(g, "Cli Dia") >= 0)
+        Assert.False(g.Columns(0).Visible)
     End Sub
 
     <Fact>
@@ -347,10 +352,13 @@ Public Class AgendaTests
     Public Sub AgendaSemanal_ListaOsAgendamentosDosSeteDias()
         Dim main = Login()
         Agendamento("Cli Semana", 2)
+        ' A booking whose item has no finalization (NULL) is listed as well.
+        TestDb.Query("update itens_pedidos set finalizado=null where idagenda=@p0", Agendamento("Cli Semana Nulo", 2))
         Recarrega(main)
         Dim f = Abre(Of salao.evolucao)("AGENDASEMANALToolStripMenuItem")
         Dim lista = Find(Of ListView)(f, "lista3")
         Assert.Contains(lista.Items.Cast(Of ListViewItem), Function(x) x.SubItems(1).Text = "Prof Cli Semana")
+        Assert.Contains(lista.Items.Cast(Of ListViewItem), Function(x) x.SubItems(1).Text = "Prof Cli Semana Nulo")
         Assert.DoesNotContain(Find(Of ListView)(f, "lista1").Items.Cast(Of ListViewItem), Function(x) x.SubItems(1).Text = "Prof Cli Semana")
     End Sub
 
