@@ -61,13 +61,15 @@ Partial Public Class ordemservicoe
             Exit For
         Next
 
+        Dim idcoordenadas As String
         If origem = "retgarantia" Then
-            sqlstring = "update agenda set latitude='" & latitude & "',longitude='" & longitude & "' where idagenda='" & idretgarantia.Text & "'"
+            idcoordenadas = idretgarantia.Text
         Else
-            sqlstring = "update agenda set latitude='" & latitude & "',longitude='" & longitude & "' where idagenda='" & idagenda.Text & "'"
+            idcoordenadas = idagenda.Text
         End If
+        sqlstring = "update agenda set latitude=@latitude,longitude=@longitude where idagenda=@idagenda"
 
-        If Not latitude = "" Then executarcomando(sqlstring)
+        If Not latitude = "" Then MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(banco.conexao, sqlstring, New MySql.Data.MySqlClient.MySqlParameter("@latitude", latitude), New MySql.Data.MySqlClient.MySqlParameter("@longitude", longitude), New MySql.Data.MySqlClient.MySqlParameter("@idagenda", idcoordenadas))
 
         If latitude = "" Then
             MessageBox.Show("Não foi possivel Geolocalizar. Verifique o endereço e tente novamente.")
