@@ -27,8 +27,8 @@ Partial Public Class ordemservicoe
     End Sub
     Private Sub gravaanexo(nomearquivo)
         Dim instrucao As String
-        instrucao = "update ordemservico set anexo='" & nomearquivo & "'  where idordemservico='" & idordemservico.Text & "'"
-        banco.EXECUTAR_COMANDO(instrucao)
+        instrucao = "update ordemservico set anexo=@anexo  where idordemservico=@idordemservico"
+        MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(banco.conexao, instrucao, New MySql.Data.MySqlClient.MySqlParameter("@anexo", nomearquivo), New MySql.Data.MySqlClient.MySqlParameter("@idordemservico", idordemservico.Text))
     End Sub
 
     Private Sub lstArquivos_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lstArquivos.DragEnter

@@ -633,6 +633,9 @@ Public Class BookingTests
         Click(Ctl(ed, "Button13"))
         Assert.Equal("", TestDb.Query("select anexo from ordemservico where numos='OS-A1'").Rows(0)(0))
         Assert.Equal("Anexar Arquivo", Ctl(ed, "Button12").Text)
+        ' After a file is sent (to an FTP server that is not here) its name is stored, apostrophe and all.
+        GetType(salao.ordemservicoe).GetMethod("gravaanexo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {"laudo d'agua.pdf"})
+        Assert.Equal("laudo d'agua.pdf", TestDb.Query("select anexo from ordemservico where numos='OS-A1'").Rows(0)(0))
     End Sub
 
     <Fact>
