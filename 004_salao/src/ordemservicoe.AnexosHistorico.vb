@@ -66,8 +66,9 @@ Partial Public Class ordemservicoe
             TextBox2.Focus()
         Else
             Dim instrucao As String
-            instrucao = "insert into historico( data            , obs           , numos           , barra           , idagenda           , usuario           ) values          ('" & Format(now1, "yyyy-MM-dd HH:mm:ss") & "' ,'" & TextBox2.Text & "','" & txtnumos.Text & "','" & barra.Text & "','" & idagenda.Text & "','" & Form1.nomemanipulador & "')"
-            banco.EXECUTAR_COMANDO(instrucao)
+            instrucao = "insert into historico( data            , obs           , numos           , barra           , idagenda           , usuario           ) values          (@data ,@obs,@numos,@barra,@idagenda,@usuario)"
+            MySql.Data.MySqlClient.MySqlHelper.ExecuteNonQuery(banco.conexao, instrucao, New MySql.Data.MySqlClient.MySqlParameter("@data", Format(now1, "yyyy-MM-dd HH:mm:ss")), New MySql.Data.MySqlClient.MySqlParameter("@obs", TextBox2.Text), New MySql.Data.MySqlClient.MySqlParameter("@numos", txtnumos.Text),
+                New MySql.Data.MySqlClient.MySqlParameter("@barra", barra.Text), New MySql.Data.MySqlClient.MySqlParameter("@idagenda", idagenda.Text), New MySql.Data.MySqlClient.MySqlParameter("@usuario", Form1.nomemanipulador))
             carregaobs()
             TextBox2.Text = ""
 
@@ -82,7 +83,7 @@ Partial Public Class ordemservicoe
     End Sub
     Private Function carregaobs()
         dthistorico.Rows.Clear()
-        Dim dt2 As DataTable = banco.Consulta("select observacao from ordemservico where numos='" & txtnumos.Text & "' and barra='" & barra.Text & "'")
+        Dim dt2 As DataTable = MySql.Data.MySqlClient.MySqlHelper.ExecuteDataset(banco.conexao, "select observacao from ordemservico where numos=@numos and barra=@barra", New MySql.Data.MySqlClient.MySqlParameter("@numos", txtnumos.Text), New MySql.Data.MySqlClient.MySqlParameter("@barra", barra.Text)).Tables(0)
         If IsDBNull(dt2.Rows(0).Item(0)) = False Then
             obsgeral.Visible = True
             Button14.Visible = False
@@ -100,7 +101,7 @@ Partial Public Class ordemservicoe
             Button9.Visible = False
             TextBox2.Visible = True
             dthistorico.Visible = True
-            Dim dt As DataTable = banco.Consulta("select data,obs, usuario,corpersonalizada,idhistorico from historico where numos='" & txtnumos.Text & "' and barra='" & barra.Text & "' order by idhistorico desc")
+            Dim dt As DataTable = MySql.Data.MySqlClient.MySqlHelper.ExecuteDataset(banco.conexao, "select data,obs, usuario,corpersonalizada,idhistorico from historico where numos=@numos and barra=@barra order by idhistorico desc", New MySql.Data.MySqlClient.MySqlParameter("@numos", txtnumos.Text), New MySql.Data.MySqlClient.MySqlParameter("@barra", barra.Text)).Tables(0)
 
             If dt.Rows.Count > 0 Then
 

@@ -540,6 +540,18 @@ Public Class BookingTests
     End Sub
 
     <Fact>
+    Public Sub OrdemServicoe_Historico_OfAnOSNumberWithAnApostrophe_StoresAndListsAnEntryWithOne()
+        Login()
+        OS("Cliente Historico Dois", "OS-G'2")
+        Dim ed = Editor("OS-G'2")
+        Click(Ctl(ed, "Button7"))
+        Ctl(ed, "TextBox2").Text = "LIGOU PARA D'ÁVILA"
+        Click(Ctl(ed, "Button14"))
+        Assert.Equal(1, TestDb.Query("select * from historico where numos=@p0 and obs=@p1", "OS-G'2", "LIGOU PARA D'ÁVILA").Rows.Count)
+        Assert.Equal("LIGOU PARA D'ÁVILA", Find(Of DataGridView)(ed, "dthistorico").Rows(0).Cells(1).Value)
+    End Sub
+
+    <Fact>
     Public Sub OrdemServicoe_Fotos_ShowsTheOrdersPhotosWithTheirTexts()
         Login()
         OS("Cliente Fotos", "OS-P1")
