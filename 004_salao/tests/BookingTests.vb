@@ -181,6 +181,8 @@ Public Class BookingTests
         Assert.Contains(Dialogs.Texts, Function(t) t.Contains("COMPLEMENTO DE OS"))
         Ctl(f, "barra").Text = "1"
         Click(Ctl(f, "btnok"))
+        ' The grid's row of the complement holds the appointment just stored.
+        Assert.Equal(CInt(TestDb.Query("select max(idagenda) from agenda where os='OS-C1'").Rows(0)(0)), CInt(Ctl(f, "dgdgrade").Rows(0).Cells(10).Value))
         ' The complement's editor comes up with defeito and peças empty; Gravar saves it so.
         Dim ed = Opened(Of salao.ordemservicoe)()
         Click(Ctl(ed, "btngrava"))
