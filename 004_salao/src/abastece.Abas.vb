@@ -50,7 +50,8 @@ Partial Public Class abastece
                 infracao.Text = tab.Rows(0).Item(6).ToString
                 cbcondutor.Text = tab.Rows(0).Item(7).ToString
                 multavencimento.Value = tab.Rows(0).Item(8).ToString
-                datapagamento.Value = tab.Rows(0).Item(9).ToString
+                ' A fine not paid yet has no payment date; the picker then keeps the date it shows.
+                If Not IsDBNull(tab.Rows(0).Item(9)) Then datapagamento.Value = tab.Rows(0).Item(9).ToString
                 multagasto.Text = tab.Rows(0).Item(10).ToString
                 multaplaca.Text = tab.Rows(0).Item(11).ToString
             End If

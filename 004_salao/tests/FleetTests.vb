@@ -195,6 +195,16 @@ Public Class FleetTests
     End Sub
 
     <Fact>
+    Public Sub Fleet_FinesTab_ShowsAFineNotPaidYet()
+        Frota()
+        TestDb.Query("insert into multas (veiculo, dia, horario, local, natureza, infracao, condutor, vencimento, pagamento, gasto, placa) values ('Carro Frota', curdate(), '10:00', 'Rua Sem Pagamento', 'GRAVE', 'Velocidade', 'Condutor Frota', curdate(), null, 195, 'AAA1234')")
+        Dim f = Open("Button9", "abastece")
+        Find(Of TabControl)(f, "TabControl1").SelectedIndex = 2
+        Assert.Equal("Rua Sem Pagamento", Find(Of TextBox)(f, "local").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Vehicle_AndDriver_AreSaved_AndTheVehicleIsFoundBySearch()
         Dim f = Open("VEÌCULOSDEFROTAToolStripMenuItem", "cadveiculos")
         Find(Of ToolStripMenuItem)(f, "NovoToolStripMenuItem").PerformClick()
