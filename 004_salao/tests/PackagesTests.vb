@@ -202,6 +202,17 @@ Public Class PackagesTests
         Dim relatorio = imp.Controls.Find("CrystalReportViewer1", True)(0).Controls.OfType(Of DataGridView)().First()
         Assert.Contains(relatorio.Rows.Cast(Of DataGridViewRow)(), Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) "Cliente Movimento".Equals(c.Value)))
         imp.Close()
+
+        ' The combined filter with professional, operator and service, a combination that has no
+        ' query of its own, searches without an error.
+        Dialogs.Errors.Clear()
+        Find(Of Button)(f, "Button5").PerformClick()
+        For Each caixa In {"cpro", "copera", "ccidade"}
+            Find(Of CheckBox)(f, caixa).Checked = True
+        Next
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dialogs.Pump(500)
+        Assert.Empty(Dialogs.Errors)
         f.Close()
     End Sub
 
