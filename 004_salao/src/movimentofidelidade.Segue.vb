@@ -99,8 +99,8 @@ Partial Public Class movimentofidelidade
                     ElseIf rbtipoentrada.Checked = True Then
                         ' Each of the four entry types collapses to one row per appointment
                         ' through GROUP BY agenda.idagenda, so an appointment with several items
-                        ' shows the values of only one of them. Any other text runs no query, and
-                        ' tabela keeps what the previous call left in it.
+                        ' shows the values of only one of them. Any other text, a blank one too,
+                        ' runs no query and leaves the grid cleared.
                         If cbtipoentrada.Text = "SESSÃO" Then
                             ' SESSÃO compares produtos.sessao with the text 'True', the same text
                             ' the fix-up and colouring loops test for.
@@ -111,6 +111,8 @@ Partial Public Class movimentofidelidade
                             tabela = banco.Consulta("select distinct agenda.idagenda, agenda.data1 as Data_Agenda,agenda.hora as Hora, agenda.nome as Cliente,agenda.idfuncionario,profissional.nome as Profissional, produtos.nome as Servico, caixa.precototal,  agenda.relacao_caixa,  produtos.sessao,caixa.tp,itens_pedidos.dn,concat(agenda.os,'/',ordemservico.barra) as OS,clientes.cidade as Cidade,agenda.produto as Prod,agenda.operadora as Operadora,  itens_pedidos.subtotal as Valor_Unitario, caixa.desconto as Desconto,  itens_pedidos.subtotal as Valor  from itens_pedidos inner join produtos on itens_pedidos.idproduto = produtos.idproduto inner join agenda on itens_pedidos.idagenda = agenda.idagenda  inner join profissional  on agenda.idfuncionario = profissional.idfuncionario inner join caixa on caixa.relacao_agenda = agenda.relacao_caixa inner join ordemservico on ordemservico.idagenda=agenda.idagenda inner join clientes on clientes.id=agenda.idcliente where  itens_pedidos.finalizado = 'S' and profissional.ferias='N'  and caixa.tp='GIFT CARD' and data1 BETWEEN  '" & dtinicial & "' and '" & dtfinal & "' group by agenda.idagenda")
                         ElseIf cbtipoentrada.Text = "CORTESIA" Then
                             tabela = banco.Consulta("select distinct agenda.idagenda, agenda.data1 as Data_Agenda,agenda.hora as Hora, agenda.nome as Cliente,agenda.idfuncionario,profissional.nome as Profissional, produtos.nome as Servico, caixa.precototal,  agenda.relacao_caixa,  produtos.sessao,caixa.tp,itens_pedidos.dn,concat(agenda.os,'/',ordemservico.barra) as OS,clientes.cidade as Cidade,agenda.produto as Prod,agenda.operadora as Operadora,  itens_pedidos.subtotal as Valor_Unitario, caixa.desconto as Desconto,  itens_pedidos.subtotal as Valor  from itens_pedidos inner join produtos on itens_pedidos.idproduto = produtos.idproduto inner join agenda on itens_pedidos.idagenda = agenda.idagenda  inner join profissional  on agenda.idfuncionario = profissional.idfuncionario inner join caixa on caixa.relacao_agenda = agenda.relacao_caixa inner join ordemservico on ordemservico.idagenda=agenda.idagenda inner join clientes on clientes.id=agenda.idcliente where itens_pedidos.finalizado = 'S' and profissional.ferias='N'  and caixa.tp='CORTESIA' and data1 BETWEEN  '" & dtinicial & "' and '" & dtfinal & "' group by agenda.idagenda")
+                        Else
+                            Exit Function
                         End If
                     ElseIf rbcidade.Checked = True Then
                         ' This is the general service list restricted to clientes.cidade equal to

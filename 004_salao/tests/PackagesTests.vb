@@ -203,6 +203,13 @@ Public Class PackagesTests
         Assert.Contains(relatorio.Rows.Cast(Of DataGridViewRow)(), Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) "Cliente Movimento".Equals(c.Value)))
         imp.Close()
 
+        ' The entry-type filter searched before a type is chosen runs no query, without an error.
+        Dialogs.Errors.Clear()
+        Find(Of RadioButton)(f, "rbtipoentrada").Checked = True
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dialogs.Pump(500)
+        Assert.Empty(Dialogs.Errors)
+
         ' The combined filter with professional, operator and service, a combination that has no
         ' query of its own, searches without an error.
         Dialogs.Errors.Clear()
