@@ -84,7 +84,7 @@ Partial Public Class ordemservicoe
     Private Function carregaobs()
         dthistorico.Rows.Clear()
         Dim dt2 As DataTable = MySql.Data.MySqlClient.MySqlHelper.ExecuteDataset(banco.conexao, "select observacao from ordemservico where numos=@numos and barra=@barra", New MySql.Data.MySqlClient.MySqlParameter("@numos", txtnumos.Text), New MySql.Data.MySqlClient.MySqlParameter("@barra", barra.Text)).Tables(0)
-        If IsDBNull(dt2.Rows(0).Item(0)) = False Then
+        If dt2.Rows.Count > 0 AndAlso IsDBNull(dt2.Rows(0).Item(0)) = False Then
             obsgeral.Visible = True
             Button14.Visible = False
             Button15.Visible = False
