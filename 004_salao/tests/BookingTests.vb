@@ -539,6 +539,11 @@ Public Class BookingTests
         Click(Ctl(ed, "Button14"))
         Assert.Contains("Preencha a informação", Dialogs.Texts)
         Assert.Equal(1, TestDb.Query("select * from historico where numos='OS-G1'").Rows.Count)
+
+        ' An order number typed over and not saved yet opens an empty history.
+        Ctl(ed, "txtnumos").Text = "OS-G9"
+        Click(Ctl(ed, "Button7"))
+        Assert.Equal(0, g.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
     End Sub
 
     <Fact>
