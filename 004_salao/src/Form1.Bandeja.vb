@@ -84,7 +84,7 @@ Partial Public Class Form1
     Private Sub SUPORTEREMOTOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SUPORTEREMOTOToolStripMenuItem.Click
         If System.IO.File.Exists("C:/OS Admin/TeamViewer_dalmetix.exe") = False Then
             MessageBox.Show("O OS Admin fará o Download do assistente para Suporte Remoto. Você deve fazer o Download. Ao terminar o Download o sistema executará o assistente.")
-            My.Computer.Network.DownloadFile("http://www.fornecedor.example/suporte/TeamViewer_setup.exe", "C:/OS Admin/TeamViewer_dalmetix.exe", "", "", True, 500, True)
+            My.Computer.Network.DownloadFile("https://www.fornecedor.example/suporte/TeamViewer_setup.exe", "C:/OS Admin/TeamViewer_dalmetix.exe", "", "", True, 500, True)
             If System.IO.File.Exists("C:/OS Admin/TeamViewer_dalmetix.exe") = False Then
 
             Else
