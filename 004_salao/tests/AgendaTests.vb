@@ -123,17 +123,29 @@ Public Class AgendaTests
         Dim main = Login()
         Agendamento("Cli Dia")
         Agendamento("Cli Amanha", 1)
+        ' A booking whose item has no finalization (NULL) is listed as well.
+        TestDb.Query("update itens_pedidos set finalizado=null where idagenda=@p0", Agendamento("Cli Sem Finalizado"))
         Recarrega(main)
         Dim f = AbreAgenda()
         Dim g = Find(Of DataGridView)(f, "gradealemao")
         Dim i = Linha(g, "Cli Dia")
         Assert.True(i >= 0)
         Assert.Equal("Prof Cli Dia", g(6, i).Value.ToString)
+        Assert.True(Linha(g, "Cli Sem Finalizado") >= 0)
         Assert.Equal(-1, Linha(g, "Cli Amanha"))
         Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(1)
         Dialogs.Pump(300)
         Assert.Equal(-1, Linha(g, "Cli Dia"))
+        Assert.Equal(-1, Linha(g, "Cli Sem Finalizado"))
         Assert.True(Linha(g, "Cli Amanha") >= 0)
+        Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today
+        Dialogs.Pump(300)
+        Assert.True(Linha(g, "Cli Sem Finalizado") >= 0)
+        ' A search by name lists the booking with the day's columns, its ids hidden as on the day's agenda.
+        Find(Of TextBox)(f, "campobuscanome").Text = "Cli Dia"
+        Click(Find(Of Button)(f, "botaobuscanome"))
+        Assert.True(Linha(g, "Cli Dia") >= 0)
+        Assert.False(g.Columns(0).Visible)
     End Sub
 
     <Fact>
@@ -154,6 +166,13 @@ Public Class AgendaTests
         Dialogs.Pump(300)
         Assert.True(Linha(g, "Cli Ana") >= 0)
         Assert.Equal(-1, Linha(g, "Cli Bia"))
+        ' A name picked while the category box is back on Todos lists the day with its icon columns.
+        Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "Todos"
+        Dialogs.Pump(300)
+        nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Bia")
+        Dialogs.Pump(300)
+        Assert.Equal("CHAT", g.Columns(45).Name)
+        Assert.True(Linha(g, "Cli Bia") >= 0)
     End Sub
 
     <Fact>
@@ -182,6 +201,30 @@ Public Class AgendaTests
         Click(Find(Of Button)(f, "btagenda"))
         Assert.True(Find(Of DataGridView)(f, "gradealemao").Visible)
         Assert.False(g.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub Orcamentos_BuscaPorNumero_AchaOOrcamentoDoDiaSemFinalizado()
+        Dim main = Login()
+        Dim id = Agendamento("Cli Orc Numero")
+        TestDb.Query("update agenda set orcamento='S' where idagenda=@p0", id)
+        TestDb.Query("update itens_pedidos set finalizado=null where idagenda=@p0", id)
+        Recarrega(main)
+        Dim f = AbreAgenda()
+        Click(Find(Of Button)(f, "brorcamento"))
+        Find(Of TextBox)(f, "campobusca").Text = TestDb.Query("select os from agenda where idagenda=@p0", id).Rows(0)(0).ToString
+        Click(Find(Of Button)(f, "botaobuscaw"))
+        Assert.True(Linha(Find(Of DataGridView)(f, "gradeorcamento"), "Cli Orc Numero") >= 0)
+    End Sub
+
+    <Fact>
+    Public Sub GradeDeHorarios_DiaSemItensAbertos()
+        Login()
+        Dim f = AbreAgenda()
+        Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(400)
+        Dialogs.Pump(300)
+        f.gradehorarios()
+        Assert.Equal(0, Find(Of DataGridView)(f, "gradealemao").Rows.Count)
     End Sub
 
     <Fact>
@@ -309,10 +352,13 @@ Public Class AgendaTests
     Public Sub AgendaSemanal_ListaOsAgendamentosDosSeteDias()
         Dim main = Login()
         Agendamento("Cli Semana", 2)
+        ' A booking whose item has no finalization (NULL) is listed as well.
+        TestDb.Query("update itens_pedidos set finalizado=null where idagenda=@p0", Agendamento("Cli Semana Nulo", 2))
         Recarrega(main)
         Dim f = Abre(Of salao.evolucao)("AGENDASEMANALToolStripMenuItem")
         Dim lista = Find(Of ListView)(f, "lista3")
         Assert.Contains(lista.Items.Cast(Of ListViewItem), Function(x) x.SubItems(1).Text = "Prof Cli Semana")
+        Assert.Contains(lista.Items.Cast(Of ListViewItem), Function(x) x.SubItems(1).Text = "Prof Cli Semana Nulo")
         Assert.DoesNotContain(Find(Of ListView)(f, "lista1").Items.Cast(Of ListViewItem), Function(x) x.SubItems(1).Text = "Prof Cli Semana")
     End Sub
 

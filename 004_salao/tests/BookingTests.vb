@@ -181,6 +181,8 @@ Public Class BookingTests
         Assert.Contains(Dialogs.Texts, Function(t) t.Contains("COMPLEMENTO DE OS"))
         Ctl(f, "barra").Text = "1"
         Click(Ctl(f, "btnok"))
+        ' The grid's row of the complement holds the appointment just stored.
+        Assert.Equal(CInt(TestDb.Query("select max(idagenda) from agenda where os='OS-C1'").Rows(0)(0)), CInt(Ctl(f, "dgdgrade").Rows(0).Cells(10).Value))
         ' The complement's editor comes up with defeito and peças empty; Gravar saves it so.
         Dim ed = Opened(Of salao.ordemservicoe)()
         Click(Ctl(ed, "btngrava"))
@@ -537,6 +539,23 @@ Public Class BookingTests
         Click(Ctl(ed, "Button14"))
         Assert.Contains("Preencha a informação", Dialogs.Texts)
         Assert.Equal(1, TestDb.Query("select * from historico where numos='OS-G1'").Rows.Count)
+
+        ' An order number typed over and not saved yet opens an empty history.
+        Ctl(ed, "txtnumos").Text = "OS-G9"
+        Click(Ctl(ed, "Button7"))
+        Assert.Equal(0, g.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+    End Sub
+
+    <Fact>
+    Public Sub OrdemServicoe_Historico_OfAnOSNumberWithAnApostrophe_StoresAndListsAnEntryWithOne()
+        Login()
+        OS("Cliente Historico Dois", "OS-G'2")
+        Dim ed = Editor("OS-G'2")
+        Click(Ctl(ed, "Button7"))
+        Ctl(ed, "TextBox2").Text = "LIGOU PARA D'ÁVILA"
+        Click(Ctl(ed, "Button14"))
+        Assert.Equal(1, TestDb.Query("select * from historico where numos=@p0 and obs=@p1", "OS-G'2", "LIGOU PARA D'ÁVILA").Rows.Count)
+        Assert.Equal("LIGOU PARA D'ÁVILA", Find(Of DataGridView)(ed, "dthistorico").Rows(0).Cells(1).Value)
     End Sub
 
     <Fact>
@@ -633,6 +652,9 @@ Public Class BookingTests
         Click(Ctl(ed, "Button13"))
         Assert.Equal("", TestDb.Query("select anexo from ordemservico where numos='OS-A1'").Rows(0)(0))
         Assert.Equal("Anexar Arquivo", Ctl(ed, "Button12").Text)
+        ' After a file is sent (to an FTP server that is not here) its name is stored, apostrophe and all.
+        GetType(salao.ordemservicoe).GetMethod("gravaanexo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ed, {"laudo d'agua.pdf"})
+        Assert.Equal("laudo d'agua.pdf", TestDb.Query("select anexo from ordemservico where numos='OS-A1'").Rows(0)(0))
     End Sub
 
     <Fact>
