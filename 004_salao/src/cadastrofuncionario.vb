@@ -466,8 +466,8 @@ Partial Public Class cadastrofuncionario
             tipo.Text = "Selecione"
         End If
 
-        If linhas(0)(144) = "" Then
-            cboperadoraoutros.Text = linhas(0)(142).ToString
+        If linhas(0)(144).ToString <> "" Then
+            cboperadoraoutros.Text = linhas(0)(144).ToString
         Else
             cboperadoraoutros.Text = "Selecione"
         End If
