@@ -96,9 +96,7 @@ Public Class centrodereceita
         ' Errors here are swallowed, so a failed read only leaves the previous nocuste in place.
         Try
             If gridgrupo.Columns(e.ColumnIndex).Name = "nomecentro" Then
-                If gridgrupo.Columns(e.ColumnIndex).Name = "Ativo" Then
-                    nocuste = gridgrupo.CurrentRow.Cells(1).Value.ToString
-                End If
+                nocuste = gridgrupo.CurrentCell.Value.ToString
             ElseIf e.ColumnIndex = 3 Then
                 nocuste = gridgrupo.CurrentCell.Value.ToString
             End If

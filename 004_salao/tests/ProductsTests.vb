@@ -448,6 +448,34 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
+    Public Sub RevenueCentre_LeftUnchangedInItsList_SavesNothing()
+        TestDb.Prepare()
+        TestDb.Query("insert into centrodereceita (nomecentro, ativo) values ('RECEITA RENOMEIA', 'True')")
+        Dim id = TestDb.Query("select max(idcentrodereceita) from centrodereceita").Rows(0)(0)
+        TestDb.Query("insert ignore into centrodecustoestoque (idcentrodecusto, nomecentro, ativo) values (@p0, 'CUSTO MESMO ID', 'True')", id)
+        LoadMain()
+        Dim c = Open(DefaultForm(Of salao.centrodereceita)())
+        ' Another centre is registered, so the list is built anew with the name at index 1.
+        Find(Of TextBox)(c, "txtcentrodereceita").Text = "RECEITA RENOMEIA OUTRA"
+        Click(c, "btngravacentrodecusto")
+        Dim grade = Find(Of DataGridView)(c, "gridgrupo")
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim edita = Sub(nome As String)
+                        Dim celula = grade.Rows.Cast(Of DataGridViewRow).First(Function(r) "RECEITA RENOMEIA".Equals(r.Cells("nomecentro").Value)).Cells("nomecentro")
+                        grade.CurrentCell = celula
+                        GetType(DataGridView).GetMethod("OnCellBeginEdit", flags).Invoke(grade, {New DataGridViewCellCancelEventArgs(celula.ColumnIndex, celula.RowIndex)})
+                        celula.Value = nome
+                        GetType(DataGridView).GetMethod("OnCellEndEdit", flags).Invoke(grade, {New DataGridViewCellEventArgs(celula.ColumnIndex, celula.RowIndex)})
+                    End Sub
+        Assert.Equal(1, grade.Columns("nomecentro").Index)
+        ' Left as it was, the name saves nothing.
+        edita("RECEITA RENOMEIA")
+        Assert.DoesNotContain("CENTRO DE RECEITA ALTERADO COM SUCESSO", Dialogs.Texts)
+        Assert.Equal("CUSTO MESMO ID", TestDb.Query("select nomecentro from centrodecustoestoque where idcentrodecusto = @p0", id).Rows(0)(0))
+        c.Close()
+    End Sub
+
+    <Fact>
     Public Sub CostCentre_IsToggledAndDeletedFromItsList_InEitherColumnOrder()
         TestDb.Prepare()
         For Each nome In {"CUSTO FICA", "CUSTO SAI 1", "CUSTO SAI 2"}
