@@ -132,7 +132,7 @@ Public Class centrodereceita
                     novovalor = gridgrupo.CurrentRow.Cells(1).Value.ToString.ToUpper
                     produto.M_nomenovo = novovalor
                     produto.M_idcentrodecusto = iddog
-                    produto.alterar_nomecusto()
+                    produto.alterar_nomereceita()
                     produto.M_nomenovo = novovalor
                     produto.M_nome = nocuste
                     produto.alterar_nomereceita()

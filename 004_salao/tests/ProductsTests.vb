@@ -448,7 +448,7 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
-    Public Sub RevenueCentre_LeftUnchangedInItsList_SavesNothing()
+    Public Sub RevenueCentre_IsRenamedInItsList_OnlyWhenChanged_AndTheCostCentreOfTheSameIdStays()
         TestDb.Prepare()
         TestDb.Query("insert into centrodereceita (nomecentro, ativo) values ('RECEITA RENOMEIA', 'True')")
         Dim id = TestDb.Query("select max(idcentrodereceita) from centrodereceita").Rows(0)(0)
@@ -471,6 +471,8 @@ Public Class ProductsTests
         ' Left as it was, the name saves nothing.
         edita("RECEITA RENOMEIA")
         Assert.DoesNotContain("CENTRO DE RECEITA ALTERADO COM SUCESSO", Dialogs.Texts)
+        edita("RECEITA RENOMEADA")
+        Assert.Equal(1, Count("select count(*) from centrodereceita where idcentrodereceita = @p0 and nomecentro = 'RECEITA RENOMEADA'", id))
         Assert.Equal("CUSTO MESMO ID", TestDb.Query("select nomecentro from centrodecustoestoque where idcentrodecusto = @p0", id).Rows(0)(0))
         c.Close()
     End Sub
