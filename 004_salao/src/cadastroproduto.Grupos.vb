@@ -200,7 +200,7 @@ Partial Public Class cadastroproduto
 
                 nocuste = gridgrupo.CurrentCell.Value.ToString
             End If
-        Else
+        ElseIf titulodatagrid.Text = "Nome Grupo" Then
             If e.ColumnIndex = 1 Then
 
                 nosele = gridgrupo.CurrentCell.Value.ToString
@@ -211,9 +211,9 @@ Partial Public Class cadastroproduto
     End Sub
 
     ''' <summary>
-    ''' Column 1 holds the name. The edit is saved only when the text differs from what
-    ''' CellBeginEdit captured, so leaving a cell unchanged sends nothing. The new name is stored
-    ''' upper-cased.
+    ''' Column 1 holds the name of a cost centre or group; a product's name edited in the list is
+    ''' not saved here. The edit is saved only when the text differs from what CellBeginEdit
+    ''' captured, so leaving a cell unchanged sends nothing. The new name is stored upper-cased.
     ''' </summary>
     Private Sub gridgrupo_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles gridgrupo.CellEndEdit
 
@@ -240,7 +240,7 @@ Partial Public Class cadastroproduto
 
                 End If
             End If
-        Else
+        ElseIf titulodatagrid.Text = "Nome Grupo" Then
             If e.ColumnIndex = 1 Then
                 If nosele <> gridgrupo.CurrentCell.Value.ToString Then
 

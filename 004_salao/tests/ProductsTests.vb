@@ -190,6 +190,29 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
+    Public Sub Product_SearchedInTheList_ShowsItsName_AndANameTypedOverRenamesNoGroup()
+        TestDb.Prepare()
+        TestDb.Query("insert into produtos (codigo, nome, nomedogrupo, qtdatu, ativo) values ('01', 'GEL BUSCADO', 'GRUPO DO GEL', 0, 'True')")
+        Dim id = TestDb.Query("select idproduto from produtos where nome = 'GEL BUSCADO'").Rows(0)(0)
+        ' A group whose id is the product's.
+        TestDb.Query("replace into grupoestoque (idgrupo, nomegrupo) values (@p0, 'GRUPO DO GEL')", id)
+        LoadMain()
+        Dim f = Open(DefaultForm(Of salao.cadastroproduto)())
+        Find(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+        Click(f, "ALTERAÇÃODEPRODUTOSToolStripMenuItem")
+        Find(Of TextBox)(f, "TextBox1").Text = "GEL BUSC"
+        Dim grade = Find(Of DataGridView)(f, "gridgrupo")
+        Assert.Equal("GEL BUSCADO", grade.Rows(0).Cells(1).FormattedValue)
+        grade.CurrentCell = grade.Rows(0).Cells(1)
+        grade.BeginEdit(False)
+        grade.EditingControl.Text = "GEL NOVO"
+        grade.EndEdit()
+        Assert.Equal("GRUPO DO GEL", TestDb.Query("select nomegrupo from grupoestoque where idgrupo = @p0", id).Rows(0)(0))
+        Assert.Equal("GRUPO DO GEL", TestDb.Query("select nomedogrupo from produtos where idproduto = @p0", id).Rows(0)(0))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub StockEntry_RaisesTheStock_RecordsThePayable_AndRepricesTheProduct()
         TestDb.Prepare()
         TestDb.Query("insert into fornecedores (pessoa, razaosocial, nomefantasia) values ('Juridica', 'FORNECEDOR ESTOQUE LTDA', 'FORNECEDOR ESTOQUE')")
