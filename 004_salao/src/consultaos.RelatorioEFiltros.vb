@@ -80,10 +80,11 @@ Partial Public Class consultaos
                         End If
 
                         ' The order number is stored as "number/suffix". A suffix of 0 is hidden,
-                        ' so "123 / 0" shows as "123" and "123/2" stays "123/2".
+                        ' so "123 / 0" shows as "123" and "123/2" stays "123/2"; a number typed over
+                        ' without a suffix shows as it is.
                         temp = Split(e.Value, "/")
                         num = temp(0).ToString.Trim
-                        num1 = temp(1).ToString.Trim
+                        num1 = If(temp.Length > 1, temp(1).ToString.Trim, "0")
                         If num1 = "0" Then
                             e.Value = num
                         Else

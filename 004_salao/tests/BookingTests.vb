@@ -318,6 +318,22 @@ Public Class BookingTests
     End Sub
 
     <Fact>
+    Public Sub Consultaos_OSNumberTypedOverWithoutSuffix_IsShownAsTyped()
+        Login()
+        OS("Cliente Barra", "OS-S1")
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Ctl(f, "TextBox1").Text = "OS-S1"
+        Click(Ctl(f, "Button3"))
+        Dim grade As DataGridView = Ctl(f, "gradeos")
+        Assert.Equal("OS-S1", grade.Rows(0).Cells(27).FormattedValue)
+        grade.CurrentCell = grade.Rows(0).Cells(27)
+        grade.BeginEdit(False)
+        grade.EditingControl.Text = "OS-S2"
+        grade.EndEdit()
+        Assert.Equal("OS-S2", grade.Rows(0).Cells(27).FormattedValue)
+    End Sub
+
+    <Fact>
     Public Sub Consultaos_DoubleClick_OpensTheOSEditor_WhichPrintsTheOS()
         Login()
         OS("Cliente Editor", "OS-E1")
