@@ -77,25 +77,25 @@ Partial Public Class faturados
 
 
             ' Received rows come through faturamentoos and must match the cost centre picked in
-            ' combocentro. The date column is labelled Data_Faturamento here.
+            ' combocentro.
             If cboperadoras.Text = "Todos" Then
-                varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Faturamento, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita ,valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote, faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo,faturamento.obs,faturamento.idcontas,faturamento.corlote from faturamento inner join faturamentoos on faturamento.idfaturamento=faturamentoos.idfaturamento inner join agenda on agenda.idagenda=faturamentoos.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
+                varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Previsto, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita ,valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote, faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo,faturamento.obs,faturamento.idcontas,faturamento.corlote from faturamento inner join faturamentoos on faturamento.idfaturamento=faturamentoos.idfaturamento inner join agenda on agenda.idagenda=faturamentoos.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
                                        & " where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.centrodecusto='" & escaparsql(combocentro.Text) & "' and itens_pedidos.finalizado='S'  and ordemservico.recebido='True' and  faturamento.recebido='S' and faturamento.faturec='S' group by agenda.os")
             Else
-                varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Faturamento, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita , valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote,faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo,faturamento.obs,faturamento.idcontas,faturamento.corlote from faturamento inner join faturamentoos on faturamento.idfaturamento=faturamentoos.idfaturamento inner join agenda on agenda.idagenda=faturamentoos.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
+                varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Previsto, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita , valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote,faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo,faturamento.obs,faturamento.idcontas,faturamento.corlote from faturamento inner join faturamentoos on faturamento.idfaturamento=faturamentoos.idfaturamento inner join agenda on agenda.idagenda=faturamentoos.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
                                        & " where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "'  and faturamento.centrodecusto='" & escaparsql(combocentro.Text) & "' and faturamento.cliente='" & escaparsql(cboperadoras.Text) & "' and faturamento.faturec='S' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='S' group by agenda.os")
             End If
             var = varfatu
             recebidos(var)
         Else
 
-            ' Any other status is the review queue, faturec 'A'. Motivo and obs are aliased so
-            ' their headers read Motivo and Observacao.
+            ' Any other status is the review queue, faturec 'A'. Motivo and obs are aliased as
+            ' Motivo and Obs, the names array() reads.
             If cboperadoras.Text = "Todos" Then
-                varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Previsto, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita ,valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote, faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo as Motivo,faturamento.obs as Observacao,faturamento.idcontas,faturamento.corlote from faturamento inner join agenda on agenda.idagenda=faturamento.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
+                varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Previsto, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita ,valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote, faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo as Motivo,faturamento.obs as Obs,faturamento.idcontas,faturamento.corlote from faturamento inner join agenda on agenda.idagenda=faturamento.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
                                    & " where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "' and faturamento.centrodecusto is Null and itens_pedidos.finalizado='S'  and ordemservico.recebido='True' and  faturamento.recebido='N' and faturamento.faturec='A' group by agenda.os")
             Else
-                varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Previsto, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita , valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote,faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo as Motivo,faturamento.obs as Observacao,faturamento.idcontas,faturamento.corlote from faturamento inner join agenda on agenda.idagenda=faturamento.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
+                varfatu = banco.Consulta("select faturamento.idfaturamento,numlote as Lote, numnf as NF, datafatu as Data_Previsto, dataprevi as Data_Pagamento, centrodecusto as Centro_Receita , valor as Valor,faturamento.desconto as Desconto_Ajuste_Lote,faturamento.recebido as Faturado, faturamento.cliente as Cliente, concat(ordemservico.numos,' / ',ordemservico.barra) as OS,faturamento.motivo as Motivo,faturamento.obs as Obs,faturamento.idcontas,faturamento.corlote from faturamento inner join agenda on agenda.idagenda=faturamento.idagenda inner join itens_pedidos on agenda.idagenda=itens_pedidos.idagenda inner join clientes on clientes.id=agenda.idcliente inner join ordemservico on ordemservico.idagenda=agenda.idagenda" _
                                    & " where datafatu BETWEEN   '" & ref2 & "' and '" & fin2 & "'  and faturamento.centrodecusto is Null and faturamento.cliente='" & escaparsql(cboperadoras.Text) & "' and faturamento.faturec='A' and itens_pedidos.finalizado='S' and ordemservico.recebido='True' and  faturamento.recebido='N' group by agenda.os")
             End If
             var = varfatu
@@ -152,7 +152,7 @@ Partial Public Class faturados
 
         ' Indices follow the select order: 0 idfaturamento, 1 Lote, 2 NF, 3 Data_Previsto, 4
         ' Data_Pagamento, 5 Centro_Receita, 6 Valor, 7 Desconto, 8 Faturado, 9 Cliente, 10 OS, 11
-        ' Motivo, 12 Observacao, 13 idcontas, 14 corlote, 15 imagem. Reordering the select shifts
+        ' Motivo, 12 Obs, 13 idcontas, 14 corlote, 15 imagem. Reordering the select shifts
         ' every index below.
         gradeos.Columns(0).Visible = False
         gradeos.Columns(1).Visible = False
@@ -169,7 +169,7 @@ Partial Public Class faturados
         gradeos.Columns(13).Visible = False
         gradeos.Columns(14).Visible = True
         gradeos.Columns(14).Width = 60
-        ' Cells 1 to 9 are locked per row. Motivo, Observacao, corlote and the checkbox stay
+        ' Cells 1 to 9 are locked per row. Motivo, Obs, corlote and the checkbox stay
         ' editable.
         For index As Integer = 0 To gradeos.Rows.Count - 1
             gradeos.Rows(index).Cells(1).ReadOnly = True

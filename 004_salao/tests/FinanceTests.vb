@@ -233,6 +233,7 @@ Public Class FinanceTests
         Dim ag = Atendimento("PROFISSIONAL FAT FIN", "OPERADORA FIN")
         TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto, centrodecusto, corlote) values (@p0, @p0, 50, 'OPERADORA FIN', 'S', @p1, 901, 'N', 0, 'RECEITA FIN', '255,1,2,3')", Date.Today, ag)
         TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto) values (@p0, @p0, 30, 'OPERADORA FIN', 'N', @p1, 902, 'N', 0)", Date.Today, ag)
+        TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, recebido, desconto) values (@p0, @p0, 20, 'OPERADORA FIN', 'A', @p1, 'N', 0)", Date.Today, ag)
         Inicia()
         Dim f = Padrao(Of salao.faturados)()
         f.Show()
@@ -248,6 +249,13 @@ Public Class FinanceTests
         Dispara(f, "Button10_Click")
         Assert.Empty(Dialogs.Texts)
         Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
+
+        ' The status search of the review queue prints its row.
+        Find(Of RadioButton)(f, "r1").Checked = False
+        Find(Of RadioButton)(f, "r4").Checked = True
+        Dispara(f, "Button10_Click")
+        Dispara(f, "Button6_Click")
+        Assert.Equal(1, Relatorio())
     End Sub
 
     <Fact>
@@ -265,13 +273,19 @@ Public Class FinanceTests
         Find(Of RadioButton)(f, "r3").Checked = True
         Dispara(f, "Button5_Click")
         Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
+        ' The search by payment date prints its row.
+        Dispara(f, "Button2_Click")
+        Dispara(f, "Button6_Click")
+        Assert.Equal(1, Relatorio())
 
-        ' The status search of a revenue centre.
+        ' The status search of a revenue centre, and its report.
         Find(Of ComboBox)(f, "cboperadoras").Text = "Todos"
         Find(Of ComboBox)(f, "combocentro").Text = "RECEITA FIN"
         Dispara(f, "Button10_Click")
         Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
         Assert.Equal("905", CStr(Find(Of DataGridView)(f, "gradeos").Rows(0).Cells("Lote").Value))
+        Dispara(f, "Button6_Click")
+        Assert.Equal(1, Relatorio())
     End Sub
 
     <Fact>
