@@ -259,6 +259,27 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Billing_ABatchRenamedInTheGrid_RenamesOnlyTheRowsOfThatBatch()
+        TestDb.Query("insert into operadora (nome) values ('OPERADORA LOTES FIN')")
+        For Each lote In {"907", "908"}
+            Dim ag = Atendimento("PROFISSIONAL LOTE " & lote & " FIN", "OPERADORA LOTES FIN")
+            TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto, centrodecusto) values (@p0, @p0, 50, 'OPERADORA LOTES FIN', 'S', @p1, @p2, 'N', 0, 'RECEITA FIN')", Date.Today, ag, lote)
+        Next
+        Inicia()
+        Dim f = Padrao(Of salao.faturados)()
+        f.Show()
+        Find(Of ComboBox)(f, "cboperadoras").Text = "OPERADORA LOTES FIN"
+        Find(Of RadioButton)(f, "r2").Checked = True
+        Dispara(f, "Button1_Click")
+        Dim grade = Find(Of DataGridView)(f, "gradeos")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("Lote").Value) = "907").Index
+        Dispara(f, "gradeos_CellBeginEdit", New DataGridViewCellCancelEventArgs(1, linha))
+        grade.Rows(linha).Cells("Lote").Value = "909"
+        Dispara(f, "gradeos_CellEndEdit", New DataGridViewCellEventArgs(1, linha))
+        Assert.Equal({"908", "909"}, grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Lote").Value)).OrderBy(Function(x) x))
+    End Sub
+
+    <Fact>
     Public Sub Billing_ReceivedBatches_AreListedByTheGeneralAndTheStatusSearch()
         TestDb.Query("insert into operadora (nome) values ('OPERADORA REC FIN')")
         Dim ag = Atendimento("PROFISSIONAL REC FIN", "OPERADORA REC FIN")
