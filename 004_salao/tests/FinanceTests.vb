@@ -390,6 +390,11 @@ Public Class FinanceTests
         Find(Of RadioButton)(f, "r3").Checked = True
         Dispara(f, "Button1_Click")
         Assert.Equal(1, grade.Rows.Count)
+        ' So does the search by payment date of its revenue centre, for every client.
+        Find(Of ComboBox)(f, "cboperadoras").Text = "Todos"
+        Find(Of ComboBox)(f, "combocentro").Text = "RECEITA FIN"
+        Dispara(f, "Button11_Click")
+        Assert.Contains(grade.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("Lote").Value) = "904")
         Find(Of TextBox)(f, "nunlote").Text = "904"
         Dispara(f, "Button4_Click")
         Assert.Equal(1, grade.Rows.Count)
