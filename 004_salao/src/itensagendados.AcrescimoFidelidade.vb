@@ -6,7 +6,7 @@ Partial Public Class itensagendados
 
 
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
-        Dim gerar1 As Decimal
+        Dim gerar1, sobra As Decimal
         If RadioButton1.Checked = True Then
             Dim totalcliente As Decimal = 0
 
@@ -32,10 +32,12 @@ Partial Public Class itensagendados
 
             Next
             ' Each named professional and each nonzero cell 3 is one head. With a tip of 100 and
-            ' three heads every share is 33.33. If no row counts a head, totalcliente is 0 and the
-            ' Decimal division throws.
+            ' three heads every share is 33.33, and the cent left over (sobra) goes to the first
+            ' row's professional, 33.34, so that the shares add up to the tip. If no row counts a
+            ' head, totalcliente is 0 and the Decimal division throws.
             gerar1 = CDec(txtrettroco.Text) / totalcliente
             gerar1 = Math.Round(gerar1, 2)
+            sobra = CDec(txtrettroco.Text) - gerar1 * totalcliente
 
         End If
         ' This part also runs when the button is being unchecked. gerar1 is then still 0, so every
@@ -49,6 +51,7 @@ Partial Public Class itensagendados
                 dr.Item("valorajudante") = (gerar1)
             End If
         Next
+        If sobra <> 0 Then dtv.Rows(0).Item("valorprofissional") = gerar1 + sobra
         gradefuncionario.DataSource = dtv
         gradefuncionario.ReadOnly = True
         panelprofissional.Visible = True

@@ -841,6 +841,26 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub ChangeLeftAsTip_SplitEvenlyInThree_AddsUpToTheTip_AndIsSaved()
+        Dim id = Agendamento("Cliente Caixinha Tres", "OS-C45")
+        ' Three services in the comanda: three shares of the tip.
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn from itens_pedidos where idagenda = @p0 union all select idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn from itens_pedidos where idagenda = @p0", id)
+        TestDb.Query("delete from caixinha")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(340, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Find(Of RadioButton)(f, "rbcaixinha1").Checked = True
+        ' 100.00 evenly: 33.34 + 33.33 + 33.33.
+        Find(Of Button)(f, "btngravaprofi").PerformClick()
+        Dialogs.Pump(100)
+        Assert.DoesNotContain("O VALOR INSERIDO É MENOR QUE O VALOR DA CAIXINHA. CONFIRA OS VALORES", Dialogs.Texts)
+        Assert.Equal(100D, CDec(TestDb.Query("select sum(acrescimo) from caixinha where nomeprofissional = 'Prof Caixa'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub Comanda_SplitInCardAndCheque_OfAnOddCent_RecordsExactlyTheTotal()
         TestDb.Prepare()
         TestDb.Query("insert into formapag (nomeforma) select 'Visa Credito' from dual where not exists (select 1 from formapag where nomeforma = 'Visa Credito')")
