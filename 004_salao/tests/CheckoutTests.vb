@@ -309,6 +309,26 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
+    Public Sub Comanda_FinishingOnlyTheChosenItem_ShowsAndChargesItAlone_AndLeavesTheServiceOpen()
+        Dim id = Agendamento("Cliente Um Item", "OS-C47")
+        TestDb.Query("insert into produtos (codigo, nome, preco, qtdatu, sessao, gift, aditivos, pacote) values ('01', 'Escova Caixa', 20, 5, 'False', 'False', 'False', 'False')")
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 20, 1, 'P', 20, 'N', 0, 0, 'N' from produtos", id)
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Dim g = Find(Of DataGridView)(f, "dgdgrade2")
+        EscolheLinha(g, g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(5).Value.ToString = "Escova Caixa").Index)
+        Find(Of RadioButton)(f, "RadioButton7").Checked = True
+        Assert.Equal("Escova Caixa", g.Rows.Cast(Of DataGridViewRow).Single().Cells(5).Value.ToString)
+        Assert.Equal(Format(20, "0.00"), Find(Of Control)(f, "lblgeral").Text)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(20, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Equal(20D, CDec(TestDb.Query("select sum(valor) from caixa where idagendamento = @p0", id).Rows(0)(0)))
+        Assert.Equal(1L, CLng(TestDb.Query("select count(*) from itens_pedidos where idagenda = @p0 and finalizado = 'N' and preco = 80", id).Rows(0)(0)))
+    End Sub
+
+    <Fact>
     Public Sub Comanda_Faturado_LeavesTheReceivableOfTheOS_ForItsOperator()
         Dim id = Agendamento("Cliente Faturado", "OS-C10")
         TestDb.Query("insert into operadora (nome, centrodereceita) values ('CONVENIO C9', 'RECEITA C9')")
