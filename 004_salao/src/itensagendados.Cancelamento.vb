@@ -264,7 +264,7 @@ Partial Public Class itensagendados
                         If var.Rows.Count > 0 Then
 
 
-                            idc = var.Rows(i).Item(0)
+                            idc = idp
                             sqlstring = "select  * from produtos where idproduto='" & idc & "' and sessao = 'True'"
                             var = banco.Consulta(sqlstring)
                             If var.Rows.Count > 0 Then

@@ -192,15 +192,21 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
-    Public Sub Comanda_CancelarOS_DeletesTheAppointment_AndFreesItsHours()
+    Public Sub Comanda_CancelarOS_DeletesTheAppointment_AndFreesItsHours_AndItsPackageSession()
         Dim id = Agendamento("Cliente Cancelado", "OS-C9")
         Horas(id)
+        ' A package's session booked beside the service, as frmpacotes books it.
+        TestDb.Query("insert into produtos (codigo, nome, preco, sessao, gift, aditivos, pacote) values ('02', 'Sessao Cancelada', 0, 'True', 'False', 'False', 'False')")
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 0, 1, 'M', 0, 'N', 0, 0, 'N' from produtos", id)
+        TestDb.Query("insert into sessoes (id_sessao_produto, id_cliente, sessao_realizada, id_agenda, ordenada, id_agenda_sessao) select max(idproduto), 0, 'False', 0, 'True', @p0 from produtos", id)
         Login()
         Find(Of Button)(Comanda(id), "Button1").PerformClick()
         Dialogs.Pump(100)
         Dialogs.AnswerYes(Sub() Autoriza())
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from agenda where idagenda = @p0", id).Rows(0)(0)))
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", id).Rows(0)(0)))
+        ' The session is free to be booked again.
+        Assert.Equal("False", TestDb.Query("select ordenada from sessoes where id_sessao_produto = (select max(idproduto) from produtos where nome = 'Sessao Cancelada') and id_agenda_sessao is null").Rows(0)(0))
     End Sub
 
     <Fact>
