@@ -238,7 +238,7 @@ Partial Public Class itensagendados
                         soma = x + b
 
                         marcacao.M_identradaproduto = np
-
+                        marcacao.M_idproduto = idp
                         marcacao.M_qtd = soma
                         marcacao.baixarestoque()
 

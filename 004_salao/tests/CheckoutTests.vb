@@ -192,9 +192,12 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
-    Public Sub Comanda_CancelarOS_DeletesTheAppointment_AndFreesItsHours_AndItsPackageSession()
+    Public Sub Comanda_CancelarOS_DeletesTheAppointment_FreesItsHoursAndPackageSession_AndGivesItsProductsStockBack()
         Dim id = Agendamento("Cliente Cancelado", "OS-C9")
         Horas(id)
+        ' A product sold in the comanda: 2 of 5 in stock.
+        TestDb.Query("insert into produtos (codigo, nome, preco, qtdatu, sessao, gift, aditivos, pacote) values ('', 'Creme Cancelado', 20, 5, 'False', 'False', 'False', 'False')")
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 20, 2, 'P', 40, 'N', 0, 0, 'N' from produtos", id)
         ' A package's session booked beside the service, as frmpacotes books it.
         TestDb.Query("insert into produtos (codigo, nome, preco, sessao, gift, aditivos, pacote) values ('02', 'Sessao Cancelada', 0, 'True', 'False', 'False', 'False')")
         TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 0, 1, 'M', 0, 'N', 0, 0, 'N' from produtos", id)
@@ -207,6 +210,8 @@ Public Class CheckoutTests
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", id).Rows(0)(0)))
         ' The session is free to be booked again.
         Assert.Equal("False", TestDb.Query("select ordenada from sessoes where id_sessao_produto = (select max(idproduto) from produtos where nome = 'Sessao Cancelada') and id_agenda_sessao is null").Rows(0)(0))
+        ' The product's 2 are back in stock.
+        Assert.Equal(7D, CDec(TestDb.Query("select qtdatu from produtos where nome = 'Creme Cancelado'").Rows(0)(0)))
     End Sub
 
     <Fact>
