@@ -75,9 +75,9 @@ Partial Public Class itensagendados
                                 'APLICA DESCONTO DINAMICO
                                 Dim totalbruto = tabelacaixa.Rows(0).Item(2)
                                 Dim totalliquido = tabelacaixa.Rows(0).Item(3)
-                                ' cent is the net-to-gross ratio in percent. With bruto 200 and
-                                ' liquido 150, cent is 75, so an 80 item gets Desconto 60 and
-                                ' subtotal 20.
+                                ' Item 3 is caixa's desconto, so cent is the discount as a percent
+                                ' of the gross. With subtotal 200 and desconto 50, cent is 25, so
+                                ' an 80 item gets Desconto 20 and subtotal 60.
                                 Dim cent = ((totalliquido / totalbruto)) * 100
 
                                 For Each rew1 As DataRow In var.Select("relacao_caixa = '" & relacao_caixa & "'")
