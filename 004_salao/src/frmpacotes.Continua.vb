@@ -63,10 +63,10 @@ Partial Public Class frmpacotes
                 Next
                 If resto <> 0 Then
                     Dim v As Integer = resto
-                    ' Each pass of j looks only at the current hoje, because the inner loop tests
-                    ' the same date every time. A match books that day and a miss books nothing.
-                    ' Either way hoje then moves one day on. The loop makes v + 1 passes.
-                    For j = 0 To v
+                    ' Each pass of j books one session: the inner loop walks hoje forward to the
+                    ' next chosen day, at most seven days, and books it. hoje then moves one day
+                    ' past it. The loop makes v passes, one per remaining session.
+                    For j = 1 To v
                         For h = 1 To 7
                             If (Weekday(hoje)) = dia1 Then
                                 diasemana = Weekday(hoje)
@@ -77,6 +77,7 @@ Partial Public Class frmpacotes
                                     Exit For
                                 End If
                             End If
+                            hoje = hoje.AddDays(1)
                         Next
                         hoje = hoje.AddDays(1)
                     Next
@@ -109,7 +110,7 @@ Partial Public Class frmpacotes
                 Next
                 If resto <> 0 Then
                     Dim v As Integer = resto
-                    For j = 0 To v
+                    For j = 1 To v
                         For h = 1 To 7
                             If (Weekday(hoje)) = dia1 Or (Weekday(hoje)) = dia2 Then
                                 diasemana = Weekday(hoje)
@@ -120,6 +121,7 @@ Partial Public Class frmpacotes
                                     Exit For
                                 End If
                             End If
+                            hoje = hoje.AddDays(1)
                         Next
                         hoje = hoje.AddDays(1)
                     Next
@@ -150,13 +152,14 @@ Partial Public Class frmpacotes
                 Next
                 If resto <> 0 Then
                     Dim v As Integer = resto
-                    For j = 0 To v
+                    For j = 1 To v
                         For h = 1 To 7
                             If (Weekday(hoje)) = dia1 Or (Weekday(hoje)) = dia2 Or (Weekday(hoje)) = dia3 Then
                                 diasemana = Weekday(hoje)
                                 print_porra()
                                 Exit For
                             End If
+                            hoje = hoje.AddDays(1)
                         Next
                         hoje = hoje.AddDays(1)
                     Next
@@ -187,13 +190,14 @@ Partial Public Class frmpacotes
                 Next
                 If resto <> 0 Then
                     Dim v As Integer = resto
-                    For j = 0 To v
+                    For j = 1 To v
                         For h = 1 To 7
                             If (Weekday(hoje)) = dia1 Or (Weekday(hoje)) = dia2 Or (Weekday(hoje)) = dia3 Or (Weekday(hoje)) = dia4 Then
                                 diasemana = Weekday(hoje)
                                 print_porra()
                                 Exit For
                             End If
+                            hoje = hoje.AddDays(1)
                         Next
                         hoje = hoje.AddDays(1)
                     Next
@@ -224,13 +228,14 @@ Partial Public Class frmpacotes
                 Next
                 If resto <> 0 Then
                     Dim v As Integer = resto
-                    For j = 0 To v
+                    For j = 1 To v
                         For h = 1 To 7
                             If (Weekday(hoje)) = dia1 Or (Weekday(hoje)) = dia2 Or (Weekday(hoje)) = dia3 Or (Weekday(hoje)) = dia4 Or (Weekday(hoje)) = dia5 Then
                                 diasemana = Weekday(hoje)
                                 print_porra()
                                 Exit For
                             End If
+                            hoje = hoje.AddDays(1)
                         Next
                         hoje = hoje.AddDays(1)
                     Next
@@ -262,13 +267,14 @@ Partial Public Class frmpacotes
                 Next
                 If resto <> 0 Then
                     Dim v As Integer = resto
-                    For j = 0 To v
+                    For j = 1 To v
                         For h = 1 To 7
                             If (Weekday(hoje)) = dia1 Or (Weekday(hoje)) = dia2 Or (Weekday(hoje)) = dia3 Or (Weekday(hoje)) = dia4 Or (Weekday(hoje)) = dia5 Or (Weekday(hoje)) = dia6 Then
                                 diasemana = Weekday(hoje)
                                 print_porra()
                                 Exit For
                             End If
+                            hoje = hoje.AddDays(1)
                         Next
                         hoje = hoje.AddDays(1)
                     Next
@@ -302,7 +308,7 @@ Partial Public Class frmpacotes
                 If resto <> 0 Then
 
                     Dim v As Integer = resto
-                    For j = 0 To v
+                    For j = 1 To v
 
                         For h = 1 To 7
                             If (Weekday(hoje)) = dia1 Or (Weekday(hoje)) = dia2 Or (Weekday(hoje)) = dia3 Or (Weekday(hoje)) = dia4 Or (Weekday(hoje)) = dia5 Or (Weekday(hoje)) = dia6 Or (Weekday(hoje)) = dia7 Then
@@ -310,6 +316,7 @@ Partial Public Class frmpacotes
                                 print_porra()
                                 Exit For
                             End If
+                            hoje = hoje.AddDays(1)
                         Next
                         hoje = hoje.AddDays(1)
                     Next

@@ -313,6 +313,37 @@ Public Class PackagesTests
     End Sub
 
     <Fact>
+    Public Sub PackageSessions_BeyondTheFullWeeks_AreScheduledOneEach_OnTheNextChosenDays()
+        TestDb.Prepare()
+        TestDb.Query("insert into profissional (nome, ferias, numerodefinido, segunda, terca, quarta, quinta, sexta, sabado, domingo) values ('PRO RESTO', 'N', '1', 'N', 'N', 'N', 'N', 'N', 'N', 'N')")
+        TestDb.Query("insert into clientes (nome) values ('Cliente Resto')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, pacote, sessao, ativo) values ('02', 'PACOTE RESTO', 300, 'True', 'False', 'True')")
+        TestDb.Query("insert into produtos (codigo, nome, preco, pacote, sessao, ativo, duracao) values ('02', 'SESSAO RESTO', 0, 'False', 'True', 'True', '00:30')")
+        TestDb.Query("insert into agenda (idcliente, nome, data1) select max(id), 'Cliente Resto', curdate() from clientes where nome = 'Cliente Resto'")
+        Dim venda As Integer = TestDb.Query("select max(idagenda) from agenda where nome = 'Cliente Resto'").Rows(0)(0)
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, subtotal, finalizado) select @p0, idproduto, 300, 1, 300, 'S' from produtos where nome = 'PACOTE RESTO'", venda)
+        ' Three sessions to book, twice a week on two days in a row: one full week and one session more.
+        TestDb.Query("insert into sessoes (id_sessao_produto, id_cliente, sessao_realizada, id_agenda) select p.idproduto, a.idcliente, 'False', a.idagenda from produtos p, agenda a, (select 1 union all select 2 union all select 3) n where p.nome = 'SESSAO RESTO' and a.idagenda = @p0", venda)
+        Dim f = Open(Of salao.frmpacotes)()
+        Dim pacotes = Find(Of DataGridView)(f, "gradepacote")
+        pacotes.CurrentCell = pacotes.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(0).Value.ToString = "Cliente Resto").Cells(0)
+        Raise(pacotes, "DoubleClick", EventArgs.Empty)
+        Raise(Find(Of DataGridView)(f, "gradesessoes"), "DoubleClick", EventArgs.Empty)
+        Find(Of ComboBox)(f, "cbopro").SelectedItem = "PRO RESTO"
+        Find(Of NumericUpDown)(f, "vzssemana").Value = 2
+        Dim dia = Date.Today.AddDays(7)
+        Find(Of DateTimePicker)(f, "dataescolha").Value = dia
+        Find(Of CheckBox)(f, {"dom", "seg", "ter", "qua", "qui", "sex", "sab"}(Weekday(dia.AddDays(1)) - 1)).Checked = True
+        Find(Of ComboBox)(f, "hora").Text = "10"
+        Find(Of ComboBox)(f, "minuto").Text = "00"
+        Find(Of Button)(f, "btnPrint").PerformClick()
+        Dialogs.Pump(1500)
+        Dim datas = Find(Of ListView)(f, "listafinal").Items.Cast(Of ListViewItem)().Select(Function(x) CDate(x.SubItems(1).Text)).ToArray()
+        Assert.Equal({dia, dia.AddDays(1), dia.AddDays(7)}, datas)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub LoyaltyRedemptions_OfThePeriod_AreListed()
         TestDb.Prepare()
         TestDb.Query("insert into profissional (nome, ferias) values ('PRO FIDELIDADE', 'N')")
