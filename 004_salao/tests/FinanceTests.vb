@@ -183,6 +183,19 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Receivables_ARowWithoutAValue_CountsAsZeroInTheTotals()
+        Inicia()
+        TestDb.Query("insert into contas_receber (nomeconta, pagamento, valor, data, dtlancamento, dtrecebimento, centrodecusto) values ('RECEITA SEM VALOR FIN', 'DINHEIRO', null, @p0, @p0, @p0, 'RECEITA FIN'), ('RECEITA COM VALOR FIN', 'DINHEIRO', 30, @p0, @p0, @p0, 'RECEITA FIN')", Date.Today)
+        Dim f = Padrao(Of salao.contas_receber)()
+        f.Show()
+        Dispara(f, "Button1_Click")
+        Dim grade = Find(Of DataGridView)(f, "gridcontas")
+        Dim abertas = grade.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not CBool(r.Cells(12).Value))
+        Assert.Contains(abertas, Function(r) CStr(r.Cells(1).Value) = "RECEITA SEM VALOR FIN" AndAlso CDec(r.Cells(3).Value) = 0)
+        Assert.Equal(Format(abertas.Sum(Function(r) CDec(r.Cells(3).Value)), "R$ 0.00"), Find(Of Label)(f, "total").Text)
+    End Sub
+
+    <Fact>
     Public Sub CashFlow_OpensOnTheCurrentMonth_WithItsCreditsAndDebits()
         Inicia()
         TestDb.Query("insert into fluxo_caixa (data, descri, debito, credito, origem) values (@p0, 'FLUXO FIN', 0, 75.25, 'teste')", Date.Today)
