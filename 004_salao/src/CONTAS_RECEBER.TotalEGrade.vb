@@ -201,11 +201,11 @@ Partial Public Class contas_receber
             var.Clear()
             var = clsban.Consulta("select * from recorrentereceita where idcontas= '" & remove & "'")
             If var.Rows.Count <> 0 Then
-                ' Yes deletes this entry by chave and every recurring record with the same
+                ' Yes deletes this entry by idcontas and every recurring record with the same
                 ' idcontas. No, and the case with no recurring record, delete the contas_receber
                 ' rows matching idcontas.
                 If MessageBox.Show("Existe uma Despesa Recorrente agregada a esta Despesa. Você deseja remover a Despesa Recorrente agregada junto ou somente esta Despesa? Se for Junto despesa e despesa recorrente clique sim e so for somente esta despesa clique não", "AVISO", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                    sqlstring = "delete from contas_receber where chave=" & remove
+                    sqlstring = "delete from contas_receber where idcontas=" & remove
                     clsban.EXECUTAR_COMANDO(sqlstring)
                     sqlstring = "delete from recorrentereceita where idcontas=" & remove
                     clsban.EXECUTAR_COMANDO(sqlstring)

@@ -180,6 +180,18 @@ Public Class FinanceTests
         Dim id = TestDb.Query("select idcontas from contas_receber where nomeconta = 'MENSALIDADE FIN'").Rows(0)(0)
         Assert.Equal("30", TestDb.Query("select dias from recorrentereceita where idcontas = @p0", id).Rows(0)(0).ToString())
         Assert.Equal(contas, TestDb.Query("select count(*) from contaspag").Rows(0)(0))
+
+        ' Removed together with its recurrence (Yes): that receivable goes, and one of an
+        ' instalment series whose key happens to be the same number stays.
+        TestDb.Query("insert into contas_receber (nomeconta, pagamento, valor, data, dtlancamento, dtrecebimento, centrodecusto, chave, idagenda) values ('PARCELA CHAVE FIN', 'DINHEIRO', 10, curdate(), curdate(), curdate(), 'RECEITA FIN', @p0, 0)", id)
+        Dispara(f, "Button1_Click")
+        Dim grade = Find(Of DataGridView)(f, "gridcontas")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "MENSALIDADE FIN").Index
+        grade.CurrentCell = grade.Rows(linha).Cells(1)
+        Dialogs.AnswerYes(Sub() Dispara(f, "gridcontas_CellDoubleClick", New DataGridViewCellEventArgs(1, linha)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from contas_receber where idcontas = @p0", id).Rows(0)(0)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from recorrentereceita where idcontas = @p0", id).Rows(0)(0)))
+        Assert.Equal(1L, CLng(TestDb.Query("select count(*) from contas_receber where nomeconta = 'PARCELA CHAVE FIN'").Rows(0)(0)))
     End Sub
 
     <Fact>
