@@ -198,6 +198,9 @@ Partial Public Class contas_receber
                 Exit Sub
             End If
             remove = gridcontas.CurrentRow.Cells(0).Value
+            ' var is the grid's table. The edit the double-click opened on the cell is cancelled
+            ' before it is cleared: Mono's grid, left editing a row that is gone, throws on the reload.
+            gridcontas.CancelEdit()
             var.Clear()
             var = clsban.Consulta("select * from recorrentereceita where idcontas= '" & remove & "'")
             If var.Rows.Count <> 0 Then

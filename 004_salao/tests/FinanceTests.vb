@@ -187,8 +187,10 @@ Public Class FinanceTests
         Dispara(f, "Button1_Click")
         Dim grade = Find(Of DataGridView)(f, "gridcontas")
         Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "MENSALIDADE FIN").Index
-        grade.CurrentCell = grade.Rows(linha).Cells(1)
-        Dialogs.AnswerYes(Sub() Dispara(f, "gridcontas_CellDoubleClick", New DataGridViewCellEventArgs(1, linha)))
+        ' The user's double-click on the row's value, which Mono's grid opens for editing.
+        grade.CurrentCell = grade.Rows(linha).Cells(3)
+        grade.BeginEdit(True)
+        Dialogs.AnswerYes(Sub() Dispara(f, "gridcontas_CellDoubleClick", New DataGridViewCellEventArgs(3, linha)))
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from contas_receber where idcontas = @p0", id).Rows(0)(0)))
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from recorrentereceita where idcontas = @p0", id).Rows(0)(0)))
         Assert.Equal(1L, CLng(TestDb.Query("select count(*) from contas_receber where nomeconta = 'PARCELA CHAVE FIN'").Rows(0)(0)))
