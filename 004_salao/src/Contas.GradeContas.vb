@@ -290,6 +290,9 @@ Partial Public Class Contas
                 Exit Sub
             End If
 
+            ' var is the grid's table. The edit the double-click opened on the cell is cancelled
+            ' before it is cleared: Mono's grid, left editing a row that is gone, throws on the reload.
+            gridcontas.CancelEdit()
             var.Clear()
             var = clsban.Consulta("select * from recorrente where idcontas= '" & idcontps & "'")
             ' When a recurring expense points at this bill, the user chooses whether it is deleted

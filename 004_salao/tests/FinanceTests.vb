@@ -103,7 +103,7 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
-    Public Sub Bill_IsAdded_ListedByDueDate_AndPaidIntoTheCashFlow()
+    Public Sub Bill_IsAdded_ListedByDueDate_PaidIntoTheCashFlow_AndDeleted()
         Inicia()
         Dim f = Padrao(Of salao.Contas)()
         f.Show()
@@ -124,6 +124,12 @@ Public Class FinanceTests
         Dispara(f, "gridcontas_CellContentClick", New DataGridViewCellEventArgs(14, linha))
         Assert.Equal("True", TestDb.Query("select pago from contaspag where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0))
         Assert.Equal(120.5D, CDec(TestDb.Query("select debito from fluxo_caixa where origem = 'contasapagar' and id = @p0", conta.Rows(0)("idcontas")).Rows(0)(0)))
+
+        ' Deleted by the user's double-click on its name, which Mono's grid opens for editing.
+        grade.CurrentCell = grade.Rows(linha).Cells(1)
+        grade.BeginEdit(True)
+        Dialogs.AnswerYes(Sub() Dispara(f, "gridcontas_CellDoubleClick1", New DataGridViewCellEventArgs(1, linha)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from contaspag where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0)))
     End Sub
 
     <Fact>
