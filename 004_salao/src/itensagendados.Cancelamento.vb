@@ -238,7 +238,7 @@ Partial Public Class itensagendados
                         soma = x + b
 
                         marcacao.M_identradaproduto = np
-
+                        marcacao.M_idproduto = idp
                         marcacao.M_qtd = soma
                         marcacao.baixarestoque()
 
@@ -264,7 +264,7 @@ Partial Public Class itensagendados
                         If var.Rows.Count > 0 Then
 
 
-                            idc = var.Rows(i).Item(0)
+                            idc = idp
                             sqlstring = "select  * from produtos where idproduto='" & idc & "' and sessao = 'True'"
                             var = banco.Consulta(sqlstring)
                             If var.Rows.Count > 0 Then

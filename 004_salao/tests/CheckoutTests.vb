@@ -192,15 +192,26 @@ Public Class CheckoutTests
     End Sub
 
     <Fact>
-    Public Sub Comanda_CancelarOS_DeletesTheAppointment_AndFreesItsHours()
+    Public Sub Comanda_CancelarOS_DeletesTheAppointment_FreesItsHoursAndPackageSession_AndGivesItsProductsStockBack()
         Dim id = Agendamento("Cliente Cancelado", "OS-C9")
         Horas(id)
+        ' A product sold in the comanda: 2 of 5 in stock.
+        TestDb.Query("insert into produtos (codigo, nome, preco, qtdatu, sessao, gift, aditivos, pacote) values ('', 'Creme Cancelado', 20, 5, 'False', 'False', 'False', 'False')")
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 20, 2, 'P', 40, 'N', 0, 0, 'N' from produtos", id)
+        ' A package's session booked beside the service, as frmpacotes books it.
+        TestDb.Query("insert into produtos (codigo, nome, preco, sessao, gift, aditivos, pacote) values ('02', 'Sessao Cancelada', 0, 'True', 'False', 'False', 'False')")
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 0, 1, 'M', 0, 'N', 0, 0, 'N' from produtos", id)
+        TestDb.Query("insert into sessoes (id_sessao_produto, id_cliente, sessao_realizada, id_agenda, ordenada, id_agenda_sessao) select max(idproduto), 0, 'False', 0, 'True', @p0 from produtos", id)
         Login()
         Find(Of Button)(Comanda(id), "Button1").PerformClick()
         Dialogs.Pump(100)
         Dialogs.AnswerYes(Sub() Autoriza())
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from agenda where idagenda = @p0", id).Rows(0)(0)))
         Assert.Equal(0L, CLng(TestDb.Query("select count(*) from horaagenda where idagenda = @p0", id).Rows(0)(0)))
+        ' The session is free to be booked again.
+        Assert.Equal("False", TestDb.Query("select ordenada from sessoes where id_sessao_produto = (select max(idproduto) from produtos where nome = 'Sessao Cancelada') and id_agenda_sessao is null").Rows(0)(0))
+        ' The product's 2 are back in stock.
+        Assert.Equal(7D, CDec(TestDb.Query("select qtdatu from produtos where nome = 'Creme Cancelado'").Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -306,6 +317,26 @@ Public Class CheckoutTests
         ' The comanda shows the two services and totals them.
         Assert.Equal({id, outro}, g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CInt(r.Cells(0).Value)).OrderBy(Function(x) x))
         Assert.Equal(Format(160, "0.00"), Find(Of Control)(f, "lblgeral").Text)
+    End Sub
+
+    <Fact>
+    Public Sub Comanda_FinishingOnlyTheChosenItem_ShowsAndChargesItAlone_AndLeavesTheServiceOpen()
+        Dim id = Agendamento("Cliente Um Item", "OS-C47")
+        TestDb.Query("insert into produtos (codigo, nome, preco, qtdatu, sessao, gift, aditivos, pacote) values ('01', 'Escova Caixa', 20, 5, 'False', 'False', 'False', 'False')")
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select @p0, max(idproduto), 20, 1, 'P', 20, 'N', 0, 0, 'N' from produtos", id)
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Dim g = Find(Of DataGridView)(f, "dgdgrade2")
+        EscolheLinha(g, g.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(5).Value.ToString = "Escova Caixa").Index)
+        Find(Of RadioButton)(f, "RadioButton7").Checked = True
+        Assert.Equal("Escova Caixa", g.Rows.Cast(Of DataGridViewRow).Single().Cells(5).Value.ToString)
+        Assert.Equal(Format(20, "0.00"), Find(Of Control)(f, "lblgeral").Text)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(20, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Equal(20D, CDec(TestDb.Query("select sum(valor) from caixa where idagendamento = @p0", id).Rows(0)(0)))
+        Assert.Equal(1L, CLng(TestDb.Query("select count(*) from itens_pedidos where idagenda = @p0 and finalizado = 'N' and preco = 80", id).Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -838,6 +869,26 @@ Public Class CheckoutTests
         Assert.Equal(5D, CDec(TestDb.Query("select sum(desconto) from caixinha where nomeprofissional = 'Prof Caixa'").Rows(0)(0)))
         Find(Of ComboBox)(c, "cbopro2").Text = "Prof Caixa"
         Assert.Equal(Format(15D, "0.00"), Find(Of Label)(c, "Label3").Text)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeLeftAsTip_SplitEvenlyInThree_AddsUpToTheTip_AndIsSaved()
+        Dim id = Agendamento("Cliente Caixinha Tres", "OS-C45")
+        ' Three services in the comanda: three shares of the tip.
+        TestDb.Query("insert into itens_pedidos (idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn) select idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn from itens_pedidos where idagenda = @p0 union all select idagenda, idproduto, preco, quantidade, tipo, subtotal, finalizado, identradaproduto, idpacoteservico, dn from itens_pedidos where idagenda = @p0", id)
+        TestDb.Query("delete from caixinha")
+        Login()
+        AbreCaixa(1)
+        Dim f = Comanda(id)
+        Find(Of TextBox)(f, "txtreceber").Text = Format(340, "0.00")
+        Find(Of Button)(f, "btnfinaliza").PerformClick()
+        Dialogs.Pump(200)
+        Find(Of RadioButton)(f, "rbcaixinha1").Checked = True
+        ' 100.00 evenly: 33.34 + 33.33 + 33.33.
+        Find(Of Button)(f, "btngravaprofi").PerformClick()
+        Dialogs.Pump(100)
+        Assert.DoesNotContain("O VALOR INSERIDO É MENOR QUE O VALOR DA CAIXINHA. CONFIRA OS VALORES", Dialogs.Texts)
+        Assert.Equal(100D, CDec(TestDb.Query("select sum(acrescimo) from caixinha where nomeprofissional = 'Prof Caixa'").Rows(0)(0)))
     End Sub
 
     <Fact>

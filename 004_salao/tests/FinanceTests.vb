@@ -103,7 +103,7 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
-    Public Sub Bill_IsAdded_ListedByDueDate_AndPaidIntoTheCashFlow()
+    Public Sub Bill_IsAdded_ListedByDueDate_PaidIntoTheCashFlow_AndDeleted()
         Inicia()
         Dim f = Padrao(Of salao.Contas)()
         f.Show()
@@ -124,6 +124,12 @@ Public Class FinanceTests
         Dispara(f, "gridcontas_CellContentClick", New DataGridViewCellEventArgs(14, linha))
         Assert.Equal("True", TestDb.Query("select pago from contaspag where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0))
         Assert.Equal(120.5D, CDec(TestDb.Query("select debito from fluxo_caixa where origem = 'contasapagar' and id = @p0", conta.Rows(0)("idcontas")).Rows(0)(0)))
+
+        ' Deleted by the user's double-click on its name, which Mono's grid opens for editing.
+        grade.CurrentCell = grade.Rows(linha).Cells(1)
+        grade.BeginEdit(True)
+        Dialogs.AnswerYes(Sub() Dispara(f, "gridcontas_CellDoubleClick1", New DataGridViewCellEventArgs(1, linha)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from contaspag where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -180,6 +186,33 @@ Public Class FinanceTests
         Dim id = TestDb.Query("select idcontas from contas_receber where nomeconta = 'MENSALIDADE FIN'").Rows(0)(0)
         Assert.Equal("30", TestDb.Query("select dias from recorrentereceita where idcontas = @p0", id).Rows(0)(0).ToString())
         Assert.Equal(contas, TestDb.Query("select count(*) from contaspag").Rows(0)(0))
+
+        ' Removed together with its recurrence (Yes): that receivable goes, and one of an
+        ' instalment series whose key happens to be the same number stays.
+        TestDb.Query("insert into contas_receber (nomeconta, pagamento, valor, data, dtlancamento, dtrecebimento, centrodecusto, chave, idagenda) values ('PARCELA CHAVE FIN', 'DINHEIRO', 10, curdate(), curdate(), curdate(), 'RECEITA FIN', @p0, 0)", id)
+        Dispara(f, "Button1_Click")
+        Dim grade = Find(Of DataGridView)(f, "gridcontas")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "MENSALIDADE FIN").Index
+        ' The user's double-click on the row's value, which Mono's grid opens for editing.
+        grade.CurrentCell = grade.Rows(linha).Cells(3)
+        grade.BeginEdit(True)
+        Dialogs.AnswerYes(Sub() Dispara(f, "gridcontas_CellDoubleClick", New DataGridViewCellEventArgs(3, linha)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from contas_receber where idcontas = @p0", id).Rows(0)(0)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from recorrentereceita where idcontas = @p0", id).Rows(0)(0)))
+        Assert.Equal(1L, CLng(TestDb.Query("select count(*) from contas_receber where nomeconta = 'PARCELA CHAVE FIN'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub Receivables_ARowWithoutAValue_CountsAsZeroInTheTotals()
+        Inicia()
+        TestDb.Query("insert into contas_receber (nomeconta, pagamento, valor, data, dtlancamento, dtrecebimento, centrodecusto) values ('RECEITA SEM VALOR FIN', 'DINHEIRO', null, @p0, @p0, @p0, 'RECEITA FIN'), ('RECEITA COM VALOR FIN', 'DINHEIRO', 30, @p0, @p0, @p0, 'RECEITA FIN')", Date.Today)
+        Dim f = Padrao(Of salao.contas_receber)()
+        f.Show()
+        Dispara(f, "Button1_Click")
+        Dim grade = Find(Of DataGridView)(f, "gridcontas")
+        Dim abertas = grade.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not CBool(r.Cells(12).Value))
+        Assert.Contains(abertas, Function(r) CStr(r.Cells(1).Value) = "RECEITA SEM VALOR FIN" AndAlso CDec(r.Cells(3).Value) = 0)
+        Assert.Equal(Format(abertas.Sum(Function(r) CDec(r.Cells(3).Value)), "R$ 0.00"), Find(Of Label)(f, "total").Text)
     End Sub
 
     <Fact>
@@ -233,6 +266,7 @@ Public Class FinanceTests
         Dim ag = Atendimento("PROFISSIONAL FAT FIN", "OPERADORA FIN")
         TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto, centrodecusto, corlote) values (@p0, @p0, 50, 'OPERADORA FIN', 'S', @p1, 901, 'N', 0, 'RECEITA FIN', '255,1,2,3')", Date.Today, ag)
         TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto) values (@p0, @p0, 30, 'OPERADORA FIN', 'N', @p1, 902, 'N', 0)", Date.Today, ag)
+        TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, recebido, desconto) values (@p0, @p0, 20, 'OPERADORA FIN', 'A', @p1, 'N', 0)", Date.Today, ag)
         Inicia()
         Dim f = Padrao(Of salao.faturados)()
         f.Show()
@@ -248,6 +282,34 @@ Public Class FinanceTests
         Dispara(f, "Button10_Click")
         Assert.Empty(Dialogs.Texts)
         Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
+
+        ' The status search of the review queue prints its row.
+        Find(Of RadioButton)(f, "r1").Checked = False
+        Find(Of RadioButton)(f, "r4").Checked = True
+        Dispara(f, "Button10_Click")
+        Dispara(f, "Button6_Click")
+        Assert.Equal(1, Relatorio())
+    End Sub
+
+    <Fact>
+    Public Sub Billing_ABatchRenamedInTheGrid_RenamesOnlyTheRowsOfThatBatch()
+        TestDb.Query("insert into operadora (nome) values ('OPERADORA LOTES FIN')")
+        For Each lote In {"907", "908"}
+            Dim ag = Atendimento("PROFISSIONAL LOTE " & lote & " FIN", "OPERADORA LOTES FIN")
+            TestDb.Query("insert into faturamento (datafatu, dataprevi, valor, cliente, faturec, idagenda, numlote, recebido, desconto, centrodecusto) values (@p0, @p0, 50, 'OPERADORA LOTES FIN', 'S', @p1, @p2, 'N', 0, 'RECEITA FIN')", Date.Today, ag, lote)
+        Next
+        Inicia()
+        Dim f = Padrao(Of salao.faturados)()
+        f.Show()
+        Find(Of ComboBox)(f, "cboperadoras").Text = "OPERADORA LOTES FIN"
+        Find(Of RadioButton)(f, "r2").Checked = True
+        Dispara(f, "Button1_Click")
+        Dim grade = Find(Of DataGridView)(f, "gradeos")
+        Dim linha = grade.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("Lote").Value) = "907").Index
+        Dispara(f, "gradeos_CellBeginEdit", New DataGridViewCellCancelEventArgs(1, linha))
+        grade.Rows(linha).Cells("Lote").Value = "909"
+        Dispara(f, "gradeos_CellEndEdit", New DataGridViewCellEventArgs(1, linha))
+        Assert.Equal({"908", "909"}, grade.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Lote").Value)).OrderBy(Function(x) x))
     End Sub
 
     <Fact>
@@ -265,13 +327,19 @@ Public Class FinanceTests
         Find(Of RadioButton)(f, "r3").Checked = True
         Dispara(f, "Button5_Click")
         Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
+        ' The search by payment date prints its row.
+        Dispara(f, "Button2_Click")
+        Dispara(f, "Button6_Click")
+        Assert.Equal(1, Relatorio())
 
-        ' The status search of a revenue centre.
+        ' The status search of a revenue centre, and its report.
         Find(Of ComboBox)(f, "cboperadoras").Text = "Todos"
         Find(Of ComboBox)(f, "combocentro").Text = "RECEITA FIN"
         Dispara(f, "Button10_Click")
         Assert.Equal(1, Find(Of DataGridView)(f, "gradeos").Rows.Count)
         Assert.Equal("905", CStr(Find(Of DataGridView)(f, "gradeos").Rows(0).Cells("Lote").Value))
+        Dispara(f, "Button6_Click")
+        Assert.Equal(1, Relatorio())
     End Sub
 
     <Fact>
@@ -355,6 +423,11 @@ Public Class FinanceTests
         Find(Of RadioButton)(f, "r3").Checked = True
         Dispara(f, "Button1_Click")
         Assert.Equal(1, grade.Rows.Count)
+        ' So does the search by payment date of its revenue centre, for every client.
+        Find(Of ComboBox)(f, "cboperadoras").Text = "Todos"
+        Find(Of ComboBox)(f, "combocentro").Text = "RECEITA FIN"
+        Dispara(f, "Button11_Click")
+        Assert.Contains(grade.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells("Lote").Value) = "904")
         Find(Of TextBox)(f, "nunlote").Text = "904"
         Dispara(f, "Button4_Click")
         Assert.Equal(1, grade.Rows.Count)

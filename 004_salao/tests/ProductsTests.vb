@@ -190,6 +190,29 @@ Public Class ProductsTests
     End Sub
 
     <Fact>
+    Public Sub Product_SearchedInTheList_ShowsItsName_AndANameTypedOverRenamesNoGroup()
+        TestDb.Prepare()
+        TestDb.Query("insert into produtos (codigo, nome, nomedogrupo, qtdatu, ativo) values ('01', 'GEL BUSCADO', 'GRUPO DO GEL', 0, 'True')")
+        Dim id = TestDb.Query("select idproduto from produtos where nome = 'GEL BUSCADO'").Rows(0)(0)
+        ' A group whose id is the product's.
+        TestDb.Query("replace into grupoestoque (idgrupo, nomegrupo) values (@p0, 'GRUPO DO GEL')", id)
+        LoadMain()
+        Dim f = Open(DefaultForm(Of salao.cadastroproduto)())
+        Find(Of TabControl)(f, "TabControl1").SelectedIndex = 1
+        Click(f, "ALTERAÇÃODEPRODUTOSToolStripMenuItem")
+        Find(Of TextBox)(f, "TextBox1").Text = "GEL BUSC"
+        Dim grade = Find(Of DataGridView)(f, "gridgrupo")
+        Assert.Equal("GEL BUSCADO", grade.Rows(0).Cells(1).FormattedValue)
+        grade.CurrentCell = grade.Rows(0).Cells(1)
+        grade.BeginEdit(False)
+        grade.EditingControl.Text = "GEL NOVO"
+        grade.EndEdit()
+        Assert.Equal("GRUPO DO GEL", TestDb.Query("select nomegrupo from grupoestoque where idgrupo = @p0", id).Rows(0)(0))
+        Assert.Equal("GRUPO DO GEL", TestDb.Query("select nomedogrupo from produtos where idproduto = @p0", id).Rows(0)(0))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub StockEntry_RaisesTheStock_RecordsThePayable_AndRepricesTheProduct()
         TestDb.Prepare()
         TestDb.Query("insert into fornecedores (pessoa, razaosocial, nomefantasia) values ('Juridica', 'FORNECEDOR ESTOQUE LTDA', 'FORNECEDOR ESTOQUE')")
@@ -444,6 +467,36 @@ Public Class ProductsTests
         Assert.Equal(0, Count("select count(*) from centrodereceita where nomecentro = 'RECEITA EXCLUIR'"))
         Assert.Equal(1, Count("select count(*) from centrodecustoestoque where idcentrodecusto = @p0", id))
         Assert.DoesNotContain("RECEITA EXCLUIR", grade.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells("nomecentro").Value)))
+        c.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RevenueCentre_IsRenamedInItsList_OnlyWhenChanged_AndTheCostCentreOfTheSameIdStays()
+        TestDb.Prepare()
+        TestDb.Query("insert into centrodereceita (nomecentro, ativo) values ('RECEITA RENOMEIA', 'True')")
+        Dim id = TestDb.Query("select max(idcentrodereceita) from centrodereceita").Rows(0)(0)
+        TestDb.Query("insert ignore into centrodecustoestoque (idcentrodecusto, nomecentro, ativo) values (@p0, 'CUSTO MESMO ID', 'True')", id)
+        LoadMain()
+        Dim c = Open(DefaultForm(Of salao.centrodereceita)())
+        ' Another centre is registered, so the list is built anew with the name at index 1.
+        Find(Of TextBox)(c, "txtcentrodereceita").Text = "RECEITA RENOMEIA OUTRA"
+        Click(c, "btngravacentrodecusto")
+        Dim grade = Find(Of DataGridView)(c, "gridgrupo")
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim edita = Sub(nome As String)
+                        Dim celula = grade.Rows.Cast(Of DataGridViewRow).First(Function(r) "RECEITA RENOMEIA".Equals(r.Cells("nomecentro").Value)).Cells("nomecentro")
+                        grade.CurrentCell = celula
+                        GetType(DataGridView).GetMethod("OnCellBeginEdit", flags).Invoke(grade, {New DataGridViewCellCancelEventArgs(celula.ColumnIndex, celula.RowIndex)})
+                        celula.Value = nome
+                        GetType(DataGridView).GetMethod("OnCellEndEdit", flags).Invoke(grade, {New DataGridViewCellEventArgs(celula.ColumnIndex, celula.RowIndex)})
+                    End Sub
+        Assert.Equal(1, grade.Columns("nomecentro").Index)
+        ' Left as it was, the name saves nothing.
+        edita("RECEITA RENOMEIA")
+        Assert.DoesNotContain("CENTRO DE RECEITA ALTERADO COM SUCESSO", Dialogs.Texts)
+        edita("RECEITA RENOMEADA")
+        Assert.Equal(1, Count("select count(*) from centrodereceita where idcentrodereceita = @p0 and nomecentro = 'RECEITA RENOMEADA'", id))
+        Assert.Equal("CUSTO MESMO ID", TestDb.Query("select nomecentro from centrodecustoestoque where idcentrodecusto = @p0", id).Rows(0)(0))
         c.Close()
     End Sub
 
