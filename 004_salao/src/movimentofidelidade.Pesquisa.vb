@@ -27,21 +27,21 @@ Partial Public Class movimentofidelidade
 
 
                     For w = 0 To var.Rows.Count - 1
-                        If IsDBNull(var.Rows(w).Item(12)) Then
-                            var.Rows(w).Item(12) = "False"
+                        If IsDBNull(var.Rows(w).Item(9)) Then
+                            var.Rows(w).Item(9) = "False"
                         End If
                         If IsDBNull(var.Rows(w).Item(6)) Then
                             var.Rows(w).Item(6) = "Dia da Noiva / Pct Serviços"
                         End If
-                        If IsDBNull(var.Rows(w).Item(13)) Then
-                            var.Rows(w).Item(13) = ""
+                        If IsDBNull(var.Rows(w).Item(10)) Then
+                            var.Rows(w).Item(10) = ""
                         End If
-                        If IsDBNull(var.Rows(w).Item(14)) Then
-                            var.Rows(w).Item(14) = ""
+                        If IsDBNull(var.Rows(w).Item(11)) Then
+                            var.Rows(w).Item(11) = ""
                         End If
-                        If var.Rows(w).Item(12) = "True" Or var.Rows(w).Item(13) = "Fidelidade" Or var.Rows(w).Item(14) = "servdn" Then
-                            var.Rows(w).Item(11) = 0
-                            var.Rows(w).Item(9) = 0
+                        If var.Rows(w).Item(9) = "True" Or var.Rows(w).Item(10) = "Fidelidade" Or var.Rows(w).Item(11) = "servdn" Then
+                            var.Rows(w).Item(18) = 0
+                            var.Rows(w).Item(16) = 0
                         End If
 
                     Next
@@ -49,7 +49,7 @@ Partial Public Class movimentofidelidade
                     grademovimento.DataSource = var
 
                     For w = 0 To var.Rows.Count - 1
-                        If var.Rows(w).Item(12) = "True" Or var.Rows(w).Item(13) = "Fidelidade" Or var.Rows(w).Item(13) = "GIFT CARD" Or var.Rows(w).Item(13) = "CORTESIA" Or var.Rows(w).Item(14) = "servdn" Then
+                        If var.Rows(w).Item(9) = "True" Or var.Rows(w).Item(10) = "Fidelidade" Or var.Rows(w).Item(10) = "GIFT CARD" Or var.Rows(w).Item(10) = "CORTESIA" Or var.Rows(w).Item(11) = "servdn" Then
                             grademovimento.Item(9, w).Style.BackColor = Color.Yellow
                             grademovimento.Item(10, w).Style.BackColor = Color.Yellow
                             grademovimento.Item(11, w).Style.BackColor = Color.Yellow
@@ -57,7 +57,7 @@ Partial Public Class movimentofidelidade
                             grademovimento.Item(16, w).Style.BackColor = Color.Yellow
                             grademovimento.Item(17, w).Style.BackColor = Color.Yellow
                             grademovimento.Item(18, w).Style.BackColor = Color.Yellow
-                            If var.Rows(w).Item(13) = "Fidelidade" Then
+                            If var.Rows(w).Item(10) = "Fidelidade" Then
 
                                 grademovimento.Item(9, w).Style.BackColor = Color.GreenYellow
                                 grademovimento.Item(10, w).Style.BackColor = Color.GreenYellow
@@ -68,7 +68,7 @@ Partial Public Class movimentofidelidade
                                 grademovimento.Item(17, w).Style.BackColor = Color.GreenYellow
                                 grademovimento.Item(18, w).Style.BackColor = Color.GreenYellow
                             End If
-                            If var.Rows(w).Item(13) = "GIFT CARD" Then
+                            If var.Rows(w).Item(10) = "GIFT CARD" Then
 
                                 grademovimento.Item(9, w).Style.BackColor = Color.Orange
                                 grademovimento.Item(10, w).Style.BackColor = Color.Orange
@@ -79,7 +79,7 @@ Partial Public Class movimentofidelidade
                                 grademovimento.Item(17, w).Style.BackColor = Color.Orange
                                 grademovimento.Item(18, w).Style.BackColor = Color.Orange
                             End If
-                            If var.Rows(w).Item(13) = "CORTESIA" Then
+                            If var.Rows(w).Item(10) = "CORTESIA" Then
 
                                 grademovimento.Item(9, w).Style.BackColor = Color.Aqua
                                 grademovimento.Item(10, w).Style.BackColor = Color.Aqua
@@ -93,7 +93,7 @@ Partial Public Class movimentofidelidade
 
                             End If
 
-                            If var.Rows(w).Item(14) = "servdn" Then
+                            If var.Rows(w).Item(11) = "servdn" Then
 
 
                                 grademovimento.Item(9, w).Style.BackColor = Color.Beige

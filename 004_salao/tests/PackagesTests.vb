@@ -220,6 +220,15 @@ Public Class PackagesTests
         Find(Of Button)(f, "Button1").PerformClick()
         Dialogs.Pump(500)
         Assert.Empty(Dialogs.Errors)
+
+        ' Searched by client, an item paid with loyalty points adds nothing to the revenue.
+        TestDb.Query("update caixa set tp = 'Fidelidade' where relacao_agenda = 9901")
+        Find(Of RadioButton)(f, "Cliente").Checked = True
+        Find(Of TextBox)(f, "txtcli").Text = "Cliente Movimento"
+        Find(Of Button)(f, "Button1").PerformClick()
+        Dialogs.Pump(200)
+        Assert.Equal(0D, CDec(grade.Rows(0).Cells("Valor").Value))
+        Assert.Equal(Format(0, "R$ 0.00"), Find(Of Label)(f, "total").Text)
         f.Close()
     End Sub
 
