@@ -6,9 +6,8 @@ Partial Public Class marcacao
 
     ''' <summary>
     ''' Finds the first free ten-minute slot after variacao for the employee in txtfuncionario on
-    ''' weekday diadasemana. It returns "23:00:00" both when the starting slot is unbooked and when
-    ''' the loop ends without a result. It returns "24:00:00" when 23:00 is reached and still
-    ''' booked.
+    ''' weekday diadasemana. It returns "23:00:00" when the starting slot is unbooked, and "24:00:00"
+    ''' when 23:00 is reached and still booked or the loop ends without a free slot.
     ''' </summary>
     Public Function VerificaHoraDisponivel(ByVal variacao As String) As String
         'examina as marcações ja existentes para o dia 
@@ -190,7 +189,7 @@ Partial Public Class marcacao
                 End If
             Next
         End If
-        VerificaHoraDisponivel = "23:00:00"
+        VerificaHoraDisponivel = "24:00:00"
     End Function
 
 End Class

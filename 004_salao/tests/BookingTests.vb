@@ -758,6 +758,20 @@ Public Class BookingTests
     End Sub
 
     <Fact>
+    Public Sub Marcacao_VerificaHoraDisponivel_EveryStepBooked_AnswersNoHourFree()
+        Login()
+        Dim ids = Cadastros("Cliente Lotado")
+        ' Monday 08:00 to 11:50 booked: the 22 steps from 08:10 find no free slot and never reach 23:00.
+        Dim cols = From h In {8, 9, 10, 11} From m In {"", "1", "2", "3", "4", "5"} Select "hora" & h & m & "='True'"
+        TestDb.Query("insert into segunda set idfuncionario=@p0, " & String.Join(",", cols), ids(1))
+        Opened(Of salao.Form1)().carregasegundafeira()
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "txtfuncionario").Text = ids(1).ToString
+        GetType(salao.marcacao).GetField("diadasemana", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, 2)
+        Assert.Equal("24:00:00", f.VerificaHoraDisponivel("08:00"))
+    End Sub
+
+    <Fact>
     Public Sub Marcacao_GravarOrdemServico_StoresTheQrCodeOfTheNewOrder()
         Login()
         Dim f = Abre(Of salao.marcacao)("Button5")
