@@ -444,9 +444,11 @@ Partial Class marcacao
                 Else
                     variacao = CDate("20:59:00")
                 End If
+            Else
+                variacao = CDate("21:29:00")
             End If
         End If
-        If CDate(variacao) >= CDate("21:00:00") And CDate(variacao) <= CDate("21:39:00") Then
+        If CDate(variacao) >= CDate("21:00:00") And CDate(variacao) <= CDate("21:29:00") Then
             dt3 = banco.Consulta("Select hora from agenda where hora between '" & CDate("21:00:00") & "'and '" & CDate("21:29:00") & "' and data1 = '" & Format(d, "yyyyMMdd") & "'and idfuncionario = '" & idfunc & "'")
 
             If dt3.Rows.Count = 0 Then
@@ -456,9 +458,9 @@ Partial Class marcacao
                                          "Horário sugerido mais próximo as 21:00")
                     hrcerta = 0
                     Return hrcerta
-                Else
-                    variacao = CDate("21:59:00")
                 End If
+            Else
+                variacao = CDate("21:59:00")
             End If
         End If
         ' This is the last window. When it is booked, its empty Else means no further time is

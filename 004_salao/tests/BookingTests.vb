@@ -772,6 +772,27 @@ Public Class BookingTests
     End Sub
 
     <Fact>
+    Public Sub Marcacao_ConsultaHoras_BookedWindows_SuggestTheNextFree_AndAFreeAskIsTakenAsAsked()
+        Login()
+        Dim ids = Cadastros("Cliente Noite")
+        For Each h In {"20:30", "21:00"}
+            TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1) values (@p0, @p1, 'Cliente Noite', @p2, curdate())", ids(0), ids(1), h)
+        Next
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "dataescolha").Value = Date.Today
+        Ctl(f, "txtfuncionario").Text = ids(1).ToString
+        f.consultahoras("20:40:00")
+        Dialogs.Pump(200)
+        Assert.Contains(Dialogs.Texts, Function(t) t.EndsWith("próximo as 21:30"))
+        Dialogs.Texts.Clear()
+        f.consultahoras("21:35:00")
+        TestDb.Query("delete from agenda where idfuncionario=@p0 and hora='21:00'", ids(1))
+        f.consultahoras("21:10:00")
+        Dialogs.Pump(200)
+        Assert.Empty(Dialogs.Texts)
+    End Sub
+
+    <Fact>
     Public Sub Marcacao_GravarOrdemServico_StoresTheQrCodeOfTheNewOrder()
         Login()
         Dim f = Abre(Of salao.marcacao)("Button5")
