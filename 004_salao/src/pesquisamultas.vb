@@ -10,12 +10,14 @@ Public Class pesquisamultas
         ' idmulta is selected first so it lands in column 0, the column that is hidden and read on
         ' double-click. The other columns get display names.
         Dim tab As DataTable = banco.Consulta("select idmulta, veiculo as Veiculo, dia as Data,horario as Horario,local as Local,natureza as Natureza,infracao as Infracao,condutor as Condutor,vencimento as Vencimento,pagamento as Pagamento,gasto as Gasto,placa as Placa  from multas where dia  BETWEEN  '" & comecando & "' and '" & terminando & "'")
-        ' With no rows the grid keeps showing the previous search.
+        ' With no rows the grid is emptied, so no earlier search stays on show.
         If tab.Rows.Count > 0 Then
             grade.DataSource = tab
             If grade.Rows.Count > 0 Then
                 esconde()
             End If
+        Else
+            grade.DataSource = Nothing
         End If
     End Sub
     Public Function esconde()

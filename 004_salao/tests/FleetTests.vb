@@ -137,6 +137,14 @@ Public Class FleetTests
         Find(Of DateTimePicker)(busca, "dataini").Value = Date.Today.AddDays(-5)
         Find(Of Button)(busca, "Button1").PerformClick()
         Dim grade = Find(Of DataGridView)(busca, "grade")
+        ' A later search of days without fines lists none.
+        Find(Of DateTimePicker)(busca, "dataini").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(busca, "datafim").Value = Date.Today.AddDays(-6)
+        Find(Of Button)(busca, "Button1").PerformClick()
+        Assert.Equal(0, grade.Rows.Count)
+        Find(Of DateTimePicker)(busca, "dataini").Value = Date.Today.AddDays(-5)
+        Find(Of DateTimePicker)(busca, "datafim").Value = Date.Today
+        Find(Of Button)(busca, "Button1").PerformClick()
         grade.CurrentCell = grade.Rows(0).Cells(1)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, 0)})
         Dialogs.Pump(100)
