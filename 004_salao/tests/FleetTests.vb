@@ -517,9 +517,15 @@ Public Class FleetTests
 
     <Fact>
     Public Sub Plan_IsPrinted_WithItsClientPlaceAndCompany()
+        TestDb.Prepare()
+        NovoPlano("Outro")
+        TestDb.Query("update trimestralpmoc set c1 = 'true'")
         Dim f = PlanoAberto("Impresso")
         Find(Of Button)(f, "btimprimir").PerformClick()
         Dialogs.Pump(100)
+        ' Its quarterly checks are its own, not another plan's.
+        Dim imp = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmimp")
+        Assert.Equal("False", AllControls(imp).OfType(Of DataGridView)().First().Rows(0).Cells("t1").Value.ToString)
         Assert.True(ReportRows() >= 1)
         f.Close()
     End Sub
