@@ -13,7 +13,7 @@ Partial Public Class pcmbase
 
         Else
             Dim IDV = dgdpcm.Rows(e.RowIndex).Cells(0).Value
-            Dim escolhido As Boolean = dgdpcm.CurrentCell.Value
+            Dim escolhido As Boolean = dgdpcm.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
             Dim semana = e.ColumnIndex
             alteracpm(semana, escolhido, IDV)
         End If

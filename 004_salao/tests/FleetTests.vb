@@ -588,6 +588,11 @@ Public Class FleetTests
             Dim n = r.Cells(2).Value.ToString.Replace("Split ", "")
             Assert.Equal(TestDb.Query("select id from clientes where nome = @p0", "Cliente " & n).Rows(0)(0).ToString, r.Cells(5).Value.ToString)
         Next
+        ' A week ticked on one plan and committed once the focus is on the other's row is kept
+        ' for the plan ticked.
+        consulta.CurrentCell = consulta.Rows(1).Cells(9)
+        consulta.Rows(0).Cells(9).Value = True
+        Assert.Equal("true", TestDb.Query("select c3 from cpmexecutados where idativo = @p0", consulta.Rows(0).Cells(0).Value).Rows(0)(0).ToString)
         f.Close()
     End Sub
 
