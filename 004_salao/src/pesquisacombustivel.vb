@@ -14,11 +14,13 @@ Public Class pesquisacombustivel
         ' BETWEEN includes both days, and a start date after the end date returns no rows.
         Dim tab = banco.Consulta("select idabastecimento,data as Data,posto as Posto,tpcomb as Combustivel,preco as Preco,hodometro as Hodometro,gasto as Gasto,litros as Lt,veiculo as Veiculo from abastecimento where data " & _
         " BETWEEN  '" & dati & "' and '" & datf & "'")
-        ' With no matches, the grid keeps showing the previous result.
+        ' With no matches the grid is emptied, so no earlier result stays on show.
         If tab.Rows.Count > 0 Then
 
             grade.DataSource = tab
         Call esconde()
+        Else
+            grade.DataSource = Nothing
         End If
 
     End Sub

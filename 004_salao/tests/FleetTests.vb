@@ -112,6 +112,15 @@ Public Class FleetTests
         Assert.Equal({"Posto Frota", "ETANOL", "Carro Frota"}, {ultimo(0).ToString, ultimo(1).ToString, ultimo(2).ToString})
         Assert.Equal(10D, CDec(ultimo(3)))
         Assert.Equal(15655.5D, CDec(ultimo(4)))
+        ' The fuel search lists today's fill-ups; a later search of days without any lists none.
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem2").PerformClick()
+        Dim comb = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "pesquisacombustivel")
+        Assert.Equal(2, Find(Of DataGridView)(comb, "grade").Rows.Count)
+        Find(Of DateTimePicker)(comb, "dataini").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(comb, "datafim").Value = Date.Today.AddDays(-6)
+        Find(Of Button)(comb, "Button1").PerformClick()
+        Assert.Equal(0, Find(Of DataGridView)(comb, "grade").Rows.Count)
+        comb.Close()
 
         tabs.SelectedIndex = 2
         Find(Of ComboBox)(f, "cbveiculo2").Text = "Carro Frota"
