@@ -10,12 +10,14 @@ Public Class pesquisamanutencao
         ' BETWEEN includes both end days. Column 0 must hold the record id, because the
         ' double-click reads it.
         Dim tab As DataTable = banco.Consulta("select * from manutencao where entrada  BETWEEN  '" & comecando & "' and '" & terminando & "'")
-        ' With no rows the grid keeps showing the previous search.
+        ' With no rows the grid is emptied, so no earlier search stays on show.
         If tab.Rows.Count > 0 Then
             grade.DataSource = tab
             If grade.Rows.Count > 0 Then
                 esconde()
             End If
+        Else
+            grade.DataSource = Nothing
         End If
     End Sub
     Private Function esconde()

@@ -179,6 +179,17 @@ Public Class FleetTests
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
         Dialogs.Pump(100)
         Assert.Equal("Freios", TestDb.Query("select manutencao from manutencao where veiculo = 'Carro Frota'").Rows(0)(0).ToString)
+        ' The maintenance search finds it by its day; a later search of days without any lists none.
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem2").PerformClick()
+        Dim manut = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "pesquisamanutencao")
+        Find(Of DateTimePicker)(manut, "dataini").Value = Date.Today.AddDays(-7)
+        Find(Of Button)(manut, "Button1").PerformClick()
+        Assert.Equal(1, Find(Of DataGridView)(manut, "grade").Rows.Count)
+        Find(Of DateTimePicker)(manut, "dataini").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(manut, "datafim").Value = Date.Today.AddDays(-8)
+        Find(Of Button)(manut, "Button1").PerformClick()
+        Assert.Equal(0, Find(Of DataGridView)(manut, "grade").Rows.Count)
+        manut.Close()
 
         tabs.SelectedIndex = 1
         Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
