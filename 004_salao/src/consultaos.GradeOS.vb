@@ -173,7 +173,8 @@ Partial Public Class consultaos
             ' division by zero, jumps to the empty Catch. That row then adds nothing to desct or
             ' total, but the labels below are still refreshed.
             Try
-                idagenorde = gradeos.Item(45, i).Value
+                ' An order not yet closed has no caixa group (null) and counts as group 0.
+                idagenorde = If(IsDBNull(gradeos.Item(45, i).Value), 0, gradeos.Item(45, i).Value)
                 ios = gradeos.Item(53, i).Value
 
                 If (idagen <> idagenorde) Then ' se a proxima row for diferente do  ultimo idagenda

@@ -292,6 +292,10 @@ Public Class BookingTests
         ' The one service of 80.00, with no discount.
         Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "vis11").Text)
         Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "txtvalor").Text)
+        ' Booked and not yet closed, the order has no caixa group (marcacao leaves it null): it counts all the same.
+        TestDb.Query("update agenda set relacao_caixa=null where idagenda=@p0", id)
+        Click(Ctl(f, "Button3"))
+        Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "vis11").Text)
         Ctl(f, "TextBox1").Text = "NAO EXISTE"
         Click(Ctl(f, "Button3"))
         Assert.Equal(0, Ctl(f, "gradeos").Rows.Count)
