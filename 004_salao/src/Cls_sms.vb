@@ -12,20 +12,20 @@ Public Class Cls_sms
     Dim idparametro As Integer
     Dim res As String
 
-    Public Property M_telefone() As Integer
+    Public Property M_telefone() As String
         Get
             Return telefone
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             telefone = Value
         End Set
     End Property
 
-    Public Property M_mensagem() As Integer
+    Public Property M_mensagem() As String
         Get
             Return mensagem
         End Get
-        Set(ByVal Value As Integer)
+        Set(ByVal Value As String)
             mensagem = Value
         End Set
     End Property

@@ -124,6 +124,10 @@ Public Class MessagingTests
         Assert.Equal(1, TestDb.Query("select valor_horas from paramfidelis where valor_horas = 2").Rows.Count)
         Assert.Equal(1, TestDb.Query("select * from paramfidelis").Rows.Count)
         Assert.Equal(2, f1.hora_envio)
+        ' The SMS class keeps its message and phone as typed.
+        Dim sms As New salao.Cls_sms With {.M_mensagem = "Lembrete do horário", .M_telefone = "(21) 98765-4321"}
+        Assert.Equal("Lembrete do horário", sms.M_mensagem)
+        Assert.Equal("(21) 98765-4321", sms.M_telefone)
     End Sub
 
     <Fact>
