@@ -171,15 +171,15 @@ Partial Public Class itensagendados
             ",'" & sqltexto(stringtratada) & "'" &
             ",'" & sqltexto(nomeprof) & "'" &
             ",'" & sqltexto(dgdgrade2.Rows(i).Cells(8).Value) & "'" &
-            ",'" & valorunitario & "'" &
-            ",'" & valortotal & "'" &
-            ",'" & sqltexto(lblsub.Text) & "'" &
-            ",'" & sqltexto(lbldesc.Text) & "'" &
-            ",'" & sqltexto(lblgeral.Text) & "'" &
+            ",'" & Replace(valorunitario, ",", ".") & "'" &
+            ",'" & Replace(valortotal, ",", ".") & "'" &
+            ",'" & sqltexto(Replace(lblsub.Text, ",", ".")) & "'" &
+            ",'" & sqltexto(Replace(lbldesc.Text, ",", ".")) & "'" &
+            ",'" & sqltexto(Replace(lblgeral.Text, ",", ".")) & "'" &
             ",'" & sqltexto(forma1) & "'" &
-            ",'" & sqltexto(vl1) & "'" &
+            ",'" & sqltexto(Replace(vl1, ",", ".")) & "'" &
             ",'" & sqltexto(forma2) & "'" &
-            ",'" & sqltexto(vl2) & "'" &
+            ",'" & sqltexto(Replace(vl2, ",", ".")) & "'" &
             ")"
                 banco.EXECUTAR_COMANDO(sqlstring)
 

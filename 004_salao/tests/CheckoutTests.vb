@@ -903,9 +903,13 @@ Public Class CheckoutTests
         Find(Of CheckBox)(f, "ckbox1").Checked = False
         Find(Of CheckBox)(f, "ckbox3").Checked = True
         Find(Of CheckBox)(f, "ckbox2").Checked = True
+        ' Printed, so its items are kept for the receipt's 2nd copy (itens_cnf), to the cent.
+        Find(Of CheckBox)(f, "CheckBox1").Checked = True
         Find(Of Button)(f, "btnfinaliza").PerformClick()
         Dialogs.Pump(200)
         Assert.Equal(85.01D, CDec(TestDb.Query("select sum(valor) from caixa where idagendamento = @p0", id).Rows(0)(0)))
+        Dim cnf = TestDb.Query("select vt, total from itens_cnf where descricao = 'Corte Caixa' order by iditens_cnf desc limit 1")
+        Assert.Equal({85.01D, 85.01D}, {CDec(cnf.Rows(0)(0)), CDec(cnf.Rows(0)(1))})
     End Sub
 
     <Fact>
