@@ -112,6 +112,11 @@ Partial Class ordemservicoe
             ' id, photos and barra stay at 32 to 44 as in the full query. Column 45 is the client
             ' name, 46 the product and 49 the complement.
             ab = banco.Consulta("select ordemservico.idordemservico,ordemservico.idagenda,ordemservico.horachegada,ordemservico.horasaida,ordemservico.mg,ordemservico.pe,ordemservico.ce,ordemservico.vtr,ordemservico.dp,ordemservico.avarias,ordemservico.dex,ordemservico.pcuti,ordemservico.revele,ordemservico.revhid,ordemservico.lubfec,ordemservico.instom,ordemservico.limpca,ordemservico.limpgo,ordemservico.cac,ordemservico.trocvd,ordemservico.fixob,ordemservico.troclamp,ordemservico.remove,ordemservico.numos,ordemservico.recebido,ordemservico.data,ordemservico.usuario, ordemservico.idordemservico, ordemservico.idordemservico,ordemservico.idordemservico,ordemservico.idordemservico,ordemservico.idordemservico,clientes.endereco,clientes.bairro,clientes.cidade,clientes.estado,clientes.id,ordemservico.idordemservico,ordemservico.fotoinicial,ordemservico.fotofinal,ordemservico.barra,(Select count(idordemservico) from ordemservico where numos=''),ordemservico.senha,outros,ordemservico.assinatura ,clientes.nome,ordemservico.produto, ordemservico.equipamento, ordemservico.marcamodelo,clientes.complemento from ordemservico,clientes where ordemservico.idagenda='" & EscapaSql(idagenda.Text) & "' and clientes.id=(select ordemservico.idcliente)")
+            ' Columns 50 to 92 of the full query have no counterpart here: empty ones stand in for
+            ' them, so the reads below find them null.
+            For c As Integer = ab.Columns.Count To 92
+                ab.Columns.Add()
+            Next
             var = ab
 
         Else
@@ -307,7 +312,7 @@ Partial Class ordemservicoe
             End If
 
             If Not IsDBNull(ab.Rows(0)(27)) Then
-                Me.txtproduto.Text = ab.Rows(0)(27).trim
+                Me.txtproduto.Text = ab.Rows(0)(27).ToString().Trim
             Else
                 Me.txtproduto.Text = ""
             End If
@@ -481,7 +486,7 @@ Partial Class ordemservicoe
 
             If origem = "log" Then
 
-                Me.txtproduto.Text = ab.Rows(0)(46).trim
+                Me.txtproduto.Text = ab.Rows(0)(46).ToString().Trim
 
             End If
 
@@ -510,8 +515,8 @@ Partial Class ordemservicoe
                 alarmeativo = ab.Rows(0)(47).ToString()
                 horalarme = ab.Rows(0)(48).ToString()
 
-                txtequipamento.Text = ab.Rows(0)(49).ToString()
-                txtmarcamodelo.Text = ab.Rows(0)(50).ToString()
+                txtequipamento.Text = ab.Rows(0)(If(tipoos = "logOs", 47, 49)).ToString()
+                txtmarcamodelo.Text = ab.Rows(0)(If(tipoos = "logOs", 48, 50)).ToString()
                 ra = ab.Rows(0)(52).ToString()
                 txtoperadora.Text = ab.Rows(0)(53).ToString()
                 kilometragem.Text = ab.Rows(0)(54).ToString()
@@ -822,7 +827,8 @@ Partial Class ordemservicoe
                 ckimg.Enabled = False
             End If
 
-            array()
+            ' The log query lacks the named columns that array reads for the report.
+            If tipoos <> "logOs" Then array()
 
 
         End If

@@ -355,6 +355,24 @@ Public Class BookingTests
     End Sub
 
     <Fact>
+    Public Sub Consultaos_Canceladas_DoubleClick_ShowsTheCancelledOSInTheEditor()
+        Login()
+        Dim id = OS("Cliente Cancelada", "OS-K1")
+        ' Cancelled in the comanda: the appointment goes, its OS keeps the client and the log says cancelled.
+        TestDb.Query("update ordemservico set idcliente=(select idcliente from agenda where idagenda=@p0), produto='EMPRESA X', equipamento='TV', marcamodelo='LG' where idagenda=@p0", id)
+        TestDb.Query("delete from agenda where idagenda=@p0", id)
+        TestDb.Query("update logevento set cancelado='True' where idagendamento=@p0", id)
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Ctl(f, "rbcanceladas").Checked = True
+        Ctl(f, "TextBox1").Text = "OS-K1"
+        Click(Ctl(f, "Button3"))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(27, 0)})
+        Dialogs.Pump(300)
+        Dim ed = Opened(Of salao.ordemservicoe)()
+        Assert.Equal({"CLIENTE CANCELADA", "EMPRESA X", "TV", "LG", "0 / 20"}, {"txtcli", "txtproduto", "txtequipamento", "txtmarcamodelo", "pictotal"}.Select(Function(n) CStr(Ctl(ed, n).Text)))
+    End Sub
+
+    <Fact>
     Public Sub Consultaos_Data1_OpensTheEvolutionSheets_WhereANewSheetIsStored()
         Login()
         OS("Cliente Ficha", "OS-H1")
