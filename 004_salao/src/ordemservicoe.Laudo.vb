@@ -156,9 +156,8 @@ Partial Public Class ordemservicoe
 
                     ft = tabela.Rows(0).Item(29)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft
-                    ' Grid row indexes 0 to 9 assume every earlier photo column was non-null.
-                    ' After a null column, later photos land on other rows, and the empty Catch
-                    ' swallows the index error.
+                    ' Each later photo sizes and fills the row it has just added, the grid's last,
+                    ' so a null photo column before it leaves no gap.
                     gridbonecos.Rows(0).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
@@ -178,10 +177,10 @@ Partial Public Class ordemservicoe
 
                     ft2 = tabela.Rows(0).Item(30)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft2
-                    gridbonecos.Rows(1).Height = 100
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
-                    gridbonecos.Rows(1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
 
                 Catch
                 End Try
@@ -196,10 +195,10 @@ Partial Public Class ordemservicoe
 
                     ft3 = tabela.Rows(0).Item(35)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft3
-                    gridbonecos.Rows(2).Height = 100
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
-                    gridbonecos.Rows(2).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
                 Catch
                 End Try
             End If
@@ -213,10 +212,10 @@ Partial Public Class ordemservicoe
 
                     ft4 = tabela.Rows(0).Item(36)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft4
-                    gridbonecos.Rows(3).Height = 100
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
-                    gridbonecos.Rows(3).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
                 Catch
                 End Try
             End If
@@ -230,10 +229,10 @@ Partial Public Class ordemservicoe
 
                     ft5 = tabela.Rows(0).Item(37)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft5
-                    gridbonecos.Rows(4).Height = 100
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
-                    gridbonecos.Rows(4).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
                 Catch
 
                 End Try
@@ -247,10 +246,10 @@ Partial Public Class ordemservicoe
 
                     ft6 = tabela.Rows(0).Item(55)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft6
-                    gridbonecos.Rows(5).Height = 100
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
-                    gridbonecos.Rows(5).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
                 Catch
                 End Try
             End If
@@ -264,11 +263,11 @@ Partial Public Class ordemservicoe
                 ' row escapes the handler.
                 ft7 = tabela.Rows(0).Item(57)
                 getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft7
-                gridbonecos.Rows(6).Height = 100
+                gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                 gridbonecos.Columns(2).Width = 238
 
                 Try
-                    gridbonecos.Rows(6).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
                 Catch
 
                 End Try
@@ -282,10 +281,10 @@ Partial Public Class ordemservicoe
 
                     ft8 = tabela.Rows(0).Item(59)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft8
-                    gridbonecos.Rows(7).Height = 100
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
-                    gridbonecos.Rows(7).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
                 Catch
                 End Try
             End If
@@ -298,10 +297,10 @@ Partial Public Class ordemservicoe
 
                     ft9 = tabela.Rows(0).Item(61)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft9
-                    gridbonecos.Rows(8).Height = 100
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
-                    gridbonecos.Rows(8).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
                 Catch
                 End Try
             End If
@@ -314,10 +313,10 @@ Partial Public Class ordemservicoe
 
                     ft10 = tabela.Rows(0).Item(63)
                     getimg = "http://" & banco.servidor & "/sistema/fotos/" & ft10
-                    gridbonecos.Rows(9).Height = 100
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Height = 100
                     gridbonecos.Columns(2).Width = 238
 
-                    gridbonecos.Rows(9).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
+                    gridbonecos.Rows(gridbonecos.RowCount - 1).Cells(2).Value = New Bitmap(New MemoryStream(client.DownloadData(getimg)))
                 Catch
                 End Try
             End If

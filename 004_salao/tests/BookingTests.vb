@@ -613,6 +613,18 @@ Public Class BookingTests
     End Sub
 
     <Fact>
+    Public Sub OrdemServicoe_LaudoPhotos_SizesEachPhotosRow_PastAnEmptyPhotoColumn()
+        Login()
+        OS("Cliente Laudo", "OS-N1")
+        TestDb.Query("update ordemservico set fotoinicial='p1.jpg', foto3='p3.jpg', foto7='p7.jpg' where numos='OS-N1'")
+        Dim ed = Editor("OS-N1")
+        Ctl(ed, "ckimg").Checked = True
+        Click(Ctl(ed, "Button11"))
+        Assert.Equal({"p1.jpg", "p3.jpg", "p7.jpg"}, Find(Of DataGridView)(ed, "gridbonecos").Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+        Assert.All(Find(Of DataGridView)(ed, "gridbonecos").Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(100, r.Height))
+    End Sub
+
+    <Fact>
     Public Sub OrdemServicoe_Pdf_ExportsTheOSToAFileNamedByNumberAndBarcode()
         Login()
         OS("Cliente Pdf", "OS-D1")
