@@ -272,8 +272,8 @@ Public Class Clscaixa
         clsbanco.EXECUTAR_COMANDO(sql)
     End Sub
     Sub atualizastatusrecorrente()
-        ' The Boolean is concatenated as the text "True" or "False".
-        sql = " update recorrente set ativo        = '" & M_ativo & "'  where idrecorrente   = " & M_idrecorrente & ""
+        ' The Boolean is written unquoted, True or False, as incluirecorrente writes it.
+        sql = " update recorrente set ativo        = " & M_ativo & "  where idrecorrente   = " & M_idrecorrente & ""
         clsbanco.EXECUTAR_COMANDO(sql)
     End Sub
 

@@ -368,6 +368,15 @@ Public Class FinanceTests
         Assert.Equal("30", TestDb.Query("select dias from recorrente where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0).ToString())
         Assert.Equal(conta.Rows(0)("chave").ToString(), TestDb.Query("select idrecorrente from recorrente where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0).ToString())
 
+        ' Its status, clicked off and on again in the recurring grid, is active once more.
+        Dim fd = Find(Of DataGridView)(f, "fdfd")
+        For vez = 1 To 2
+            Dim r = fd.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells(0).Value.ToString() = conta.Rows(0)("chave").ToString()).Index
+            fd.CurrentCell = fd.Rows(r).Cells(6)
+            Dispara(f, "fdfd_CellClick", New DataGridViewCellEventArgs(6, r))
+        Next
+        Assert.True(CBool(TestDb.Query("select ativo from recorrente where idrecorrente = @p0", conta.Rows(0)("chave")).Rows(0)(0)))
+
         ' The report holds the bills the search lists.
         Mostra(Find(Of Button)(f, "Button1"))
         Find(Of Button)(f, "Button1").PerformClick()
