@@ -408,6 +408,9 @@ Partial Public Class Contas
             End If
             clscaixa.M_idrecorrente = indice
             clscaixa.atualizastatusrecorrente()
+            ' The clicked cell is let go before the reload clears fdfd's columns: Mono's grid,
+            ' clearing them, leaves that cell after its row is gone and throws.
+            fdfd.CurrentCell = Nothing
             Contas_Load(sender, e)
             controle = True
         End If

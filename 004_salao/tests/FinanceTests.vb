@@ -368,12 +368,15 @@ Public Class FinanceTests
         Assert.Equal("30", TestDb.Query("select dias from recorrente where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0).ToString())
         Assert.Equal(conta.Rows(0)("chave").ToString(), TestDb.Query("select idrecorrente from recorrente where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0).ToString())
 
-        ' Its status, clicked off and on again in the recurring grid, is active once more.
+        ' Its status box, clicked off and on again in the recurring grid, leaves it active.
         Dim fd = Find(Of DataGridView)(f, "fdfd")
         For vez = 1 To 2
-            Dim r = fd.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells(0).Value.ToString() = conta.Rows(0)("chave").ToString()).Index
-            fd.CurrentCell = fd.Rows(r).Cells(6)
-            Dispara(f, "fdfd_CellClick", New DataGridViewCellEventArgs(6, r))
+            Dim r = fd.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells("idrecorrente").Value.ToString() = conta.Rows(0)("chave").ToString()).Index
+            Mostra(fd)
+            Dim rc = fd.GetCellDisplayRectangle(fd.Columns("Alterar").Index, r, False)
+            For Each ev In {"OnMouseDown", "OnMouseUp"}
+                GetType(DataGridView).GetMethod(ev, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fd, {New MouseEventArgs(MouseButtons.Left, 1, rc.X + 5, rc.Y + 5, 0)})
+            Next
         Next
         Assert.True(CBool(TestDb.Query("select ativo from recorrente where idrecorrente = @p0", conta.Rows(0)("chave")).Rows(0)(0)))
 
