@@ -377,6 +377,8 @@ Partial Public Class Contas
                         clsban.EXECUTAR_COMANDO(sqlstring)
                     End If
                 End If
+                ' Let go of the cell, as in fdfd_CellClick, before the reload clears the columns.
+                fdfd.CurrentCell = Nothing
                 Contas_Load(sender, e)
             End If
         End If

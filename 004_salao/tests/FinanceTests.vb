@@ -387,6 +387,13 @@ Public Class FinanceTests
         Assert.True(n > 0)
         Find(Of Button)(f, "Button2").PerformClick()
         Assert.Equal(n, Relatorio())
+
+        ' Deleted with its bill by a double-click on its name, which Mono's grid opens for editing.
+        Dim rn = fd.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells("idrecorrente").Value.ToString() = conta.Rows(0)("chave").ToString()).Index
+        fd.CurrentCell = fd.Rows(rn).Cells("nome")
+        fd.BeginEdit(True)
+        Dialogs.AnswerYes(Sub() Dispara(f, "fdfd_CellDoubleClick", New DataGridViewCellEventArgs(fd.Columns("nome").Index, rn)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from recorrente where idrecorrente = @p0", conta.Rows(0)("chave")).Rows(0)(0)))
     End Sub
 
     <Fact>
