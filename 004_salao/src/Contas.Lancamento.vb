@@ -377,6 +377,8 @@ Partial Public Class Contas
                         clsban.EXECUTAR_COMANDO(sqlstring)
                     End If
                 End If
+                ' Let go of the cell, as in fdfd_CellClick, before the reload clears the columns.
+                fdfd.CurrentCell = Nothing
                 Contas_Load(sender, e)
             End If
         End If
@@ -408,6 +410,9 @@ Partial Public Class Contas
             End If
             clscaixa.M_idrecorrente = indice
             clscaixa.atualizastatusrecorrente()
+            ' The clicked cell is let go before the reload clears fdfd's columns: Mono's grid,
+            ' clearing them, leaves that cell after its row is gone and throws.
+            fdfd.CurrentCell = Nothing
             Contas_Load(sender, e)
             controle = True
         End If

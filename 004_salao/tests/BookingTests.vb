@@ -292,6 +292,10 @@ Public Class BookingTests
         ' The one service of 80.00, with no discount.
         Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "vis11").Text)
         Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "txtvalor").Text)
+        ' Booked and not yet closed, the order has no caixa group (marcacao leaves it null): it counts all the same.
+        TestDb.Query("update agenda set relacao_caixa=null where idagenda=@p0", id)
+        Click(Ctl(f, "Button3"))
+        Assert.Equal(Format(80D, "R$ 0.00"), Ctl(f, "vis11").Text)
         Ctl(f, "TextBox1").Text = "NAO EXISTE"
         Click(Ctl(f, "Button3"))
         Assert.Equal(0, Ctl(f, "gradeos").Rows.Count)
@@ -348,6 +352,24 @@ Public Class BookingTests
         Assert.Equal("EMPRESA X", Ctl(editor, "txtproduto").Text)
         Click(Ctl(editor, "Button1"))
         Assert.NotNull(Opened(Of salao.frmimp)())
+    End Sub
+
+    <Fact>
+    Public Sub Consultaos_Canceladas_DoubleClick_ShowsTheCancelledOSInTheEditor()
+        Login()
+        Dim id = OS("Cliente Cancelada", "OS-K1")
+        ' Cancelled in the comanda: the appointment goes, its OS keeps the client and the log says cancelled.
+        TestDb.Query("update ordemservico set idcliente=(select idcliente from agenda where idagenda=@p0), produto='EMPRESA X', equipamento='TV', marcamodelo='LG' where idagenda=@p0", id)
+        TestDb.Query("delete from agenda where idagenda=@p0", id)
+        TestDb.Query("update logevento set cancelado='True' where idagendamento=@p0", id)
+        Dim f = Abre(Of salao.consultaos)("Button10")
+        Ctl(f, "rbcanceladas").Checked = True
+        Ctl(f, "TextBox1").Text = "OS-K1"
+        Click(Ctl(f, "Button3"))
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(27, 0)})
+        Dialogs.Pump(300)
+        Dim ed = Opened(Of salao.ordemservicoe)()
+        Assert.Equal({"CLIENTE CANCELADA", "EMPRESA X", "TV", "LG", "0 / 20"}, {"txtcli", "txtproduto", "txtequipamento", "txtmarcamodelo", "pictotal"}.Select(Function(n) CStr(Ctl(ed, n).Text)))
     End Sub
 
     <Fact>
@@ -591,6 +613,18 @@ Public Class BookingTests
     End Sub
 
     <Fact>
+    Public Sub OrdemServicoe_LaudoPhotos_SizesEachPhotosRow_PastAnEmptyPhotoColumn()
+        Login()
+        OS("Cliente Laudo", "OS-N1")
+        TestDb.Query("update ordemservico set fotoinicial='p1.jpg', foto3='p3.jpg', foto7='p7.jpg' where numos='OS-N1'")
+        Dim ed = Editor("OS-N1")
+        Ctl(ed, "ckimg").Checked = True
+        Click(Ctl(ed, "Button11"))
+        Assert.Equal({"p1.jpg", "p3.jpg", "p7.jpg"}, Find(Of DataGridView)(ed, "gridbonecos").Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(1).Value)))
+        Assert.All(Find(Of DataGridView)(ed, "gridbonecos").Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(100, r.Height))
+    End Sub
+
+    <Fact>
     Public Sub OrdemServicoe_Pdf_ExportsTheOSToAFileNamedByNumberAndBarcode()
         Login()
         OS("Cliente Pdf", "OS-D1")
@@ -755,6 +789,41 @@ Public Class BookingTests
         Ctl(f, "minuto").Text = ""
         LostFocus(Ctl(f, "minuto"))
         Assert.Equal({"0", "0"}, {CStr(Ctl(f, "hora").Text), CStr(Ctl(f, "minuto").Text)})
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_VerificaHoraDisponivel_EveryStepBooked_AnswersNoHourFree()
+        Login()
+        Dim ids = Cadastros("Cliente Lotado")
+        ' Monday 08:00 to 11:50 booked: the 22 steps from 08:10 find no free slot and never reach 23:00.
+        Dim cols = From h In {8, 9, 10, 11} From m In {"", "1", "2", "3", "4", "5"} Select "hora" & h & m & "='True'"
+        TestDb.Query("insert into segunda set idfuncionario=@p0, " & String.Join(",", cols), ids(1))
+        Opened(Of salao.Form1)().carregasegundafeira()
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "txtfuncionario").Text = ids(1).ToString
+        GetType(salao.marcacao).GetField("diadasemana", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, 2)
+        Assert.Equal("24:00:00", f.VerificaHoraDisponivel("08:00"))
+    End Sub
+
+    <Fact>
+    Public Sub Marcacao_ConsultaHoras_BookedWindows_SuggestTheNextFree_AndAFreeAskIsTakenAsAsked()
+        Login()
+        Dim ids = Cadastros("Cliente Noite")
+        For Each h In {"20:30", "21:00"}
+            TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1) values (@p0, @p1, 'Cliente Noite', @p2, curdate())", ids(0), ids(1), h)
+        Next
+        Dim f = Abre(Of salao.marcacao)("Button5")
+        Ctl(f, "dataescolha").Value = Date.Today
+        Ctl(f, "txtfuncionario").Text = ids(1).ToString
+        f.consultahoras("20:40:00")
+        Dialogs.Pump(200)
+        Assert.Contains(Dialogs.Texts, Function(t) t.EndsWith("próximo as 21:30"))
+        Dialogs.Texts.Clear()
+        f.consultahoras("21:35:00")
+        TestDb.Query("delete from agenda where idfuncionario=@p0 and hora='21:00'", ids(1))
+        f.consultahoras("21:10:00")
+        Dialogs.Pump(200)
+        Assert.Empty(Dialogs.Texts)
     End Sub
 
     <Fact>

@@ -368,6 +368,18 @@ Public Class FinanceTests
         Assert.Equal("30", TestDb.Query("select dias from recorrente where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0).ToString())
         Assert.Equal(conta.Rows(0)("chave").ToString(), TestDb.Query("select idrecorrente from recorrente where idcontas = @p0", conta.Rows(0)("idcontas")).Rows(0)(0).ToString())
 
+        ' Its status box, clicked off and on again in the recurring grid, leaves it active.
+        Dim fd = Find(Of DataGridView)(f, "fdfd")
+        For vez = 1 To 2
+            Dim r = fd.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells("idrecorrente").Value.ToString() = conta.Rows(0)("chave").ToString()).Index
+            Mostra(fd)
+            Dim rc = fd.GetCellDisplayRectangle(fd.Columns("Alterar").Index, r, False)
+            For Each ev In {"OnMouseDown", "OnMouseUp"}
+                GetType(DataGridView).GetMethod(ev, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(fd, {New MouseEventArgs(MouseButtons.Left, 1, rc.X + 5, rc.Y + 5, 0)})
+            Next
+        Next
+        Assert.True(CBool(TestDb.Query("select ativo from recorrente where idrecorrente = @p0", conta.Rows(0)("chave")).Rows(0)(0)))
+
         ' The report holds the bills the search lists.
         Mostra(Find(Of Button)(f, "Button1"))
         Find(Of Button)(f, "Button1").PerformClick()
@@ -375,6 +387,13 @@ Public Class FinanceTests
         Assert.True(n > 0)
         Find(Of Button)(f, "Button2").PerformClick()
         Assert.Equal(n, Relatorio())
+
+        ' Deleted with its bill by a double-click on its name, which Mono's grid opens for editing.
+        Dim rn = fd.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells("idrecorrente").Value.ToString() = conta.Rows(0)("chave").ToString()).Index
+        fd.CurrentCell = fd.Rows(rn).Cells("nome")
+        fd.BeginEdit(True)
+        Dialogs.AnswerYes(Sub() Dispara(f, "fdfd_CellDoubleClick", New DataGridViewCellEventArgs(fd.Columns("nome").Index, rn)))
+        Assert.Equal(0L, CLng(TestDb.Query("select count(*) from recorrente where idrecorrente = @p0", conta.Rows(0)("chave")).Rows(0)(0)))
     End Sub
 
     <Fact>

@@ -112,6 +112,15 @@ Public Class FleetTests
         Assert.Equal({"Posto Frota", "ETANOL", "Carro Frota"}, {ultimo(0).ToString, ultimo(1).ToString, ultimo(2).ToString})
         Assert.Equal(10D, CDec(ultimo(3)))
         Assert.Equal(15655.5D, CDec(ultimo(4)))
+        ' The fuel search lists today's fill-ups; a later search of days without any lists none.
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem2").PerformClick()
+        Dim comb = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "pesquisacombustivel")
+        Assert.Equal(2, Find(Of DataGridView)(comb, "grade").Rows.Count)
+        Find(Of DateTimePicker)(comb, "dataini").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(comb, "datafim").Value = Date.Today.AddDays(-6)
+        Find(Of Button)(comb, "Button1").PerformClick()
+        Assert.Equal(0, Find(Of DataGridView)(comb, "grade").Rows.Count)
+        comb.Close()
 
         tabs.SelectedIndex = 2
         Find(Of ComboBox)(f, "cbveiculo2").Text = "Carro Frota"
@@ -137,6 +146,14 @@ Public Class FleetTests
         Find(Of DateTimePicker)(busca, "dataini").Value = Date.Today.AddDays(-5)
         Find(Of Button)(busca, "Button1").PerformClick()
         Dim grade = Find(Of DataGridView)(busca, "grade")
+        ' A later search of days without fines lists none.
+        Find(Of DateTimePicker)(busca, "dataini").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(busca, "datafim").Value = Date.Today.AddDays(-6)
+        Find(Of Button)(busca, "Button1").PerformClick()
+        Assert.Equal(0, grade.Rows.Count)
+        Find(Of DateTimePicker)(busca, "dataini").Value = Date.Today.AddDays(-5)
+        Find(Of DateTimePicker)(busca, "datafim").Value = Date.Today
+        Find(Of Button)(busca, "Button1").PerformClick()
         grade.CurrentCell = grade.Rows(0).Cells(1)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grade, {New DataGridViewCellEventArgs(1, 0)})
         Dialogs.Pump(100)
@@ -162,6 +179,17 @@ Public Class FleetTests
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
         Dialogs.Pump(100)
         Assert.Equal("Freios", TestDb.Query("select manutencao from manutencao where veiculo = 'Carro Frota'").Rows(0)(0).ToString)
+        ' The maintenance search finds it by its day; a later search of days without any lists none.
+        Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem2").PerformClick()
+        Dim manut = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "pesquisamanutencao")
+        Find(Of DateTimePicker)(manut, "dataini").Value = Date.Today.AddDays(-7)
+        Find(Of Button)(manut, "Button1").PerformClick()
+        Assert.Equal(1, Find(Of DataGridView)(manut, "grade").Rows.Count)
+        Find(Of DateTimePicker)(manut, "dataini").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(manut, "datafim").Value = Date.Today.AddDays(-8)
+        Find(Of Button)(manut, "Button1").PerformClick()
+        Assert.Equal(0, Find(Of DataGridView)(manut, "grade").Rows.Count)
+        manut.Close()
 
         tabs.SelectedIndex = 1
         Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
@@ -509,9 +537,15 @@ Public Class FleetTests
 
     <Fact>
     Public Sub Plan_IsPrinted_WithItsClientPlaceAndCompany()
+        TestDb.Prepare()
+        NovoPlano("Outro")
+        TestDb.Query("update trimestralpmoc set c1 = 'true'")
         Dim f = PlanoAberto("Impresso")
         Find(Of Button)(f, "btimprimir").PerformClick()
         Dialogs.Pump(100)
+        ' Its quarterly checks are its own, not another plan's.
+        Dim imp = Application.OpenForms.Cast(Of Form)().First(Function(x) x.Name = "frmimp")
+        Assert.Equal("False", AllControls(imp).OfType(Of DataGridView)().First().Rows(0).Cells("t1").Value.ToString)
         Assert.True(ReportRows() >= 1)
         f.Close()
     End Sub
@@ -574,6 +608,11 @@ Public Class FleetTests
             Dim n = r.Cells(2).Value.ToString.Replace("Split ", "")
             Assert.Equal(TestDb.Query("select id from clientes where nome = @p0", "Cliente " & n).Rows(0)(0).ToString, r.Cells(5).Value.ToString)
         Next
+        ' A week ticked on one plan and committed once the focus is on the other's row is kept
+        ' for the plan ticked.
+        consulta.CurrentCell = consulta.Rows(1).Cells(9)
+        consulta.Rows(0).Cells(9).Value = True
+        Assert.Equal("true", TestDb.Query("select c3 from cpmexecutados where idativo = @p0", consulta.Rows(0).Cells(0).Value).Rows(0)(0).ToString)
         f.Close()
     End Sub
 
