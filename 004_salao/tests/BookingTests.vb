@@ -362,13 +362,7 @@ Public Class BookingTests
         TestDb.Query("update ordemservico set idcliente=(select idcliente from agenda where idagenda=@p0), produto='EMPRESA X', equipamento='TV', marcamodelo='LG' where idagenda=@p0", id)
         TestDb.Query("delete from agenda where idagenda=@p0", id)
         TestDb.Query("update logevento set cancelado='True' where idagendamento=@p0", id)
-        Dim f = Abre(Of salao.consultaos)("Button10")
-        Ctl(f, "rbcanceladas").Checked = True
-        Ctl(f, "TextBox1").Text = "OS-K1"
-        Click(Ctl(f, "Button3"))
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(27, 0)})
-        Dialogs.Pump(300)
-        Dim ed = Opened(Of salao.ordemservicoe)()
+        Dim ed = Editor("OS-K1", "rbcanceladas")
         Assert.Equal({"CLIENTE CANCELADA", "EMPRESA X", "TV", "LG", "0 / 20"}, {"txtcli", "txtproduto", "txtequipamento", "txtmarcamodelo", "pictotal"}.Select(Function(n) CStr(Ctl(ed, n).Text)))
     End Sub
 
@@ -551,8 +545,9 @@ Public Class BookingTests
     End Sub
 
     ''' <summary>Finds an OS through consultaos and opens it in the editor with a double-click, as the user does.</summary>
-    Private Shared Function Editor(numos As String) As salao.ordemservicoe
+    Private Shared Function Editor(numos As String, Optional filtro As String = Nothing) As salao.ordemservicoe
         Dim f = Abre(Of salao.consultaos)("Button10")
+        If filtro IsNot Nothing Then Ctl(f, filtro).Checked = True
         Ctl(f, "TextBox1").Text = numos
         Click(Ctl(f, "Button3"))
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl(f, "gradeos"), {New DataGridViewCellEventArgs(27, 0)})
