@@ -79,7 +79,8 @@ Partial Public Class abastece
                 ' With select *, these indexes depend on the column order of the manutencao table.
                 idmanutencao.Text = tab.Rows(0).Item(0).ToString
                 entrada.Value = tab.Rows(0).Item(1).ToString
-                saida.Value = tab.Rows(0).Item(2).ToString
+                ' A vehicle still in the shop has no exit date; the picker then keeps the date it shows.
+                If Not IsDBNull(tab.Rows(0).Item(2)) Then saida.Value = tab.Rows(0).Item(2).ToString
                 dias.Text = tab.Rows(0).Item(3).ToString
                 cboficina.Text = tab.Rows(0).Item(4).ToString
                 txtgasto.Text = tab.Rows(0).Item(5).ToString

@@ -233,6 +233,18 @@ Public Class FleetTests
     End Sub
 
     <Fact>
+    Public Sub Fleet_MaintenanceTab_ShowsAVehicleStillInTheShop()
+        Frota()
+        TestDb.Query("insert into manutencao (entrada, saida, dias, oficina, gasto, veiculo, manutencao, memorando) values (curdate(), null, '', 'Posto Frota', 300, 'Carro Frota', 'Ainda na oficina', '')")
+        Dim f = Open("Button9", "abastece")
+        Dim tabs = Find(Of TabControl)(f, "TabControl1")
+        tabs.SelectedIndex = 2
+        tabs.SelectedIndex = 0
+        Assert.Equal("Ainda na oficina", Find(Of TextBox)(f, "manutencao").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Vehicle_AndDriver_AreSaved_AndTheVehicleIsFoundBySearch()
         Dim f = Open("VEÌCULOSDEFROTAToolStripMenuItem", "cadveiculos")
         Find(Of ToolStripMenuItem)(f, "NovoToolStripMenuItem").PerformClick()
