@@ -247,10 +247,10 @@ Partial Public Class abastece
         ' The grid must be bound before corrigemulta runs, because it hides columns by index.
         grademulta.DataSource = (tab)
         colunasimagem(grademulta)
-        ' With no rows, relmulta and labelmulta keep the previous search's values.
+        ' relmulta and labelmulta are refilled even when the search finds no rows.
+        array2()
+        somamulta()
         If tab.Rows.Count > 0 Then
-            array2()
-            somamulta()
             corrigemulta()
         End If
     End Sub
@@ -278,7 +278,7 @@ Partial Public Class abastece
         frmimp.Show()
         Dim rpt As New despcmulta
         rpt.SetDataSource(relmulta)
-        ' The report reads relmulta, which is only refilled when the search returns rows.
+        ' The report reads relmulta, which each search refills.
         frmimp.CrystalReportViewer1.ReportSource = rpt
     End Sub
 

@@ -209,6 +209,14 @@ Public Class FleetTests
             Assert.Equal(12, Find(Of DataGridView)(f, "grademulta").Columns("imagem").Index)
             Assert.False(Find(Of DataGridView)(f, "grademulta").Columns("imagem").Visible)
         Next
+        ' A later search of days without fines totals none and prints none.
+        Find(Of DateTimePicker)(f, "dataini2").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(f, "datafin2").Value = Date.Today.AddDays(-20)
+        Find(Of Button)(f, "pesmulta").PerformClick()
+        Assert.Equal("R$ " & FormatNumber(0, 2), Find(Of Label)(f, "labelmulta").Text)
+        Find(Of Button)(f, "impmulta").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(0, ReportRows())
         tabs.SelectedIndex = 0
         Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
         Find(Of DateTimePicker)(f, "DateTimePicker2").Value = Date.Today.AddDays(-8)
