@@ -243,7 +243,7 @@ Public Class FleetTests
     <Fact>
     Public Sub Fleet_MaintenanceTab_ShowsAVehicleStillInTheShop()
         Frota()
-        TestDb.Query("insert into manutencao (entrada, saida, dias, oficina, gasto, veiculo, manutencao, memorando) values (curdate(), null, '', 'Posto Frota', 300, 'Carro Frota', 'Ainda na oficina', '')")
+        TestDb.Query("insert into manutencao (entrada, saida, dias, oficina, gasto, veiculo, manutencao, memorando) values ('2020-01-06', null, '', 'Posto Frota', 300, 'Carro Oficina', 'Ainda na oficina', '')")
         Dim f = Open("Button9", "abastece")
         Dim tabs = Find(Of TabControl)(f, "TabControl1")
         tabs.SelectedIndex = 2
