@@ -306,10 +306,10 @@ Partial Public Class abastece
         tab.Columns.Add(imgc)
         gradecombustivel.DataSource = tab
 
-        ' array(), soma() and corrige() run only when the query found rows.
+        ' array() and soma() run on every search; corrige() only when the query found rows.
+        array()
+        soma()
         If tab.Rows.Count > 0 Then
-            array()
-            soma()
             corrige()
         End If
     End Sub

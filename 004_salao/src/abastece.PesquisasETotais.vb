@@ -334,9 +334,9 @@ Partial Public Class abastece
 
         grademanutencao.DataSource = (tab)
         colunasimagem(grademanutencao)
+        arraymanutencao()
+        somamanutencao()
         If tab.Rows.Count > 0 Then
-            arraymanutencao()
-            somamanutencao()
             corrigemanutencao()
         End If
 

@@ -197,6 +197,14 @@ Public Class FleetTests
         Find(Of Button)(f, "Button3").PerformClick()
         Dialogs.Pump(100)
         Assert.True(ReportRows() >= 1)
+        ' A later search of days without fill-ups totals none and prints none.
+        Find(Of DateTimePicker)(f, "dataini").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(f, "datafim").Value = Date.Today.AddDays(-20)
+        Find(Of Button)(f, "Button1").PerformClick()
+        Assert.Equal("R$ " & FormatNumber(0, 2), Find(Of Label)(f, "txtvalor").Text)
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(0, ReportRows())
 
         ' The fines and maintenance searches list them by their own panel's dates, the logo
         ' column hidden, each search as the first.
@@ -227,6 +235,14 @@ Public Class FleetTests
             Assert.Equal(9, Find(Of DataGridView)(f, "grademanutencao").Columns("imagem").Index)
             Assert.False(Find(Of DataGridView)(f, "grademanutencao").Columns("imagem").Visible)
         Next
+        ' So does one of days without maintenance.
+        Find(Of DateTimePicker)(f, "DateTimePicker2").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(f, "DateTimePicker1").Value = Date.Today.AddDays(-20)
+        Find(Of Button)(f, "Button7").PerformClick()
+        Assert.Equal("R$ " & FormatNumber(0, 2), Find(Of Label)(f, "labelmanutencao").Text)
+        Find(Of Button)(f, "Button4").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(0, ReportRows())
         f.Close()
     End Sub
 
