@@ -11,6 +11,9 @@ Partial Public Class abastece
         Dim ven As Date = multavencimento.Value.ToShortDateString
         Dim venc As Date = datamulta.Value.ToShortDateString
         Dim pag As Date = datapagamento.Value.ToShortDateString
+        ' A blank amount is stored as 0, as insere_multa does.
+        Dim gast As Decimal
+        If multagasto.Text <> "" Then gast = CDec(multagasto.Text)
 
 
         ' dia takes its date from datamulta and vencimento from multavencimento; the row is chosen
@@ -24,7 +27,9 @@ Partial Public Class abastece
                 & " infracao              = '" & textoSql(Me.infracao.Text) & "'  ," _
                 & " condutor              = '" & textoSql(Me.cbcondutor.Text) & "'  ," _
                 & " vencimento            = '" & Format(ven, "yyyy-MM-dd") & "'  ," _
-                & " pagamento              = '" & Format(pag, "yyyy-MM-dd") & "'  where idmulta = '" & textoSql(Me.TextBox7.Text) & "'"
+                & " pagamento              = '" & Format(pag, "yyyy-MM-dd") & "'  ," _
+                & " gasto              = '" & Replace(gast, ",", ".") & "'  ," _
+                & " placa              = '" & textoSql(Me.multaplaca.Text) & "'  where idmulta = '" & textoSql(Me.TextBox7.Text) & "'"
 
 
         banco.EXECUTAR_COMANDO(sql)

@@ -159,13 +159,15 @@ Public Class FleetTests
         Dialogs.Pump(100)
         Assert.Equal(idmulta.Rows(0)(0).ToString, Find(Of TextBox)(f, "TextBox7").Text)
         Assert.Equal("Avenida", Find(Of TextBox)(f, "local").Text)
-        ' Saving the opened fine updates it, its two dates as they were.
+        ' Saving the opened fine updates it, its amount too, its two dates as they were.
         Find(Of TextBox)(f, "local").Text = "Avenida B"
+        Find(Of TextBox)(f, "multagasto").Text = "250,50"
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
         Dialogs.Pump(100)
         Assert.Contains("Multa atualizada com sucesso", Dialogs.Texts)
-        Dim multa = TestDb.Query("select local, dia, vencimento from multas where veiculo = 'Carro Frota'")
+        Dim multa = TestDb.Query("select local, dia, vencimento, gasto from multas where veiculo = 'Carro Frota'")
         Assert.Equal("Avenida B", multa.Rows(0)(0).ToString)
+        Assert.Equal(250.5D, CDec(multa.Rows(0)(3)))
         Assert.Equal(Date.Today.AddDays(-5), CDate(multa.Rows(0)(1)))
         Assert.Equal(Date.Today.AddDays(10), CDate(multa.Rows(0)(2)))
 
@@ -213,7 +215,7 @@ Public Class FleetTests
         Find(Of DateTimePicker)(f, "dataini2").Value = Date.Today.AddDays(-5)
         For i = 1 To 2
             Find(Of Button)(f, "pesmulta").PerformClick()
-            Assert.Equal("R$ " & FormatNumber(195, 2), Find(Of Label)(f, "labelmulta").Text)
+            Assert.Equal("R$ " & FormatNumber(250.5, 2), Find(Of Label)(f, "labelmulta").Text)
             Assert.Equal(12, Find(Of DataGridView)(f, "grademulta").Columns("imagem").Index)
             Assert.False(Find(Of DataGridView)(f, "grademulta").Columns("imagem").Visible)
         Next
