@@ -502,6 +502,11 @@ Partial Public Class cadastrofuncionario
         'EMPREGANDO BOOLEANO PARA CONTROLAR ESTA SITUACAO
         'que sai do listbox 
         'colocar daqui nela mesma para tratar esse efeito em cascada 
+        ' If nothing is selected, the method returns here, before anything is moved or locked.
+        Dim w = especialidades.SelectedIndex
+        If w < 0 Then
+            Exit Sub
+        End If
         executadas.Items.Add(especialidades.Text)
         ' Sorting after the add can reorder the items, so positions in executadas are not stable.
         executadas.Sorted = True
@@ -521,12 +526,6 @@ Partial Public Class cadastrofuncionario
             especialidades.Enabled = False
             comissao.Enabled = True
             btngrava.Enabled = True
-        End If
-        ' If nothing is selected, the method returns here. The item has already been added to
-        ' executadas and the price is not looked up.
-        Dim w = especialidades.SelectedIndex
-        If w < 0 Then
-            Exit Sub
         End If
         ' The available item is removed by its index, which was read before any other change to
         ' this list.
@@ -569,12 +568,12 @@ Partial Public Class cadastrofuncionario
                 Exit Sub
             End If
         End If
-        especialidades.Items.Add(executadas.Text)
-        especialidades.Sorted = True
         Dim x = executadas.SelectedIndex
         If x < 0 Then
             Exit Sub
         End If
+        especialidades.Items.Add(executadas.Text)
+        especialidades.Sorted = True
         'pego o id q vou a tabela especialidades e vou retirar esta pessoa dla
         Dim mytable As DataTable
         mytable = New DataTable
