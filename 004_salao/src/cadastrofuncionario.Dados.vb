@@ -169,17 +169,23 @@ Partial Public Class cadastrofuncionario
             End Try
         End If
         ' When an avatar name is stored, gravaavatar is disabled. With or without one, the single
-        ' image is shown and the grid is hidden.
+        ' image is shown and the grid is hidden. A host that does not answer leaves the image as it was.
         avatar = var.Rows(0)(141).ToString
         If avatar <> "" Then
             boneco.Visible = True
             gridbonecos.Visible = False
-            boneco.Image = New Bitmap(New MemoryStream(New System.Net.WebClient().DownloadData("http://" & userftp & "/sistema/icones/" & avatar)))
+            Try
+                boneco.Image = New Bitmap(New MemoryStream(New System.Net.WebClient().DownloadData("http://" & userftp & "/sistema/icones/" & avatar)))
+            Catch
+            End Try
             gravaavatar.Enabled = False
         Else
             boneco.Visible = True
             gridbonecos.Visible = False
-            boneco.Image = New Bitmap(New MemoryStream(New System.Net.WebClient().DownloadData("http://" & userftp & "/sistema/icones/semimagem.png")))
+            Try
+                boneco.Image = New Bitmap(New MemoryStream(New System.Net.WebClient().DownloadData("http://" & userftp & "/sistema/icones/semimagem.png")))
+            Catch
+            End Try
 
         End If
         util.Mudanca(Me)

@@ -427,8 +427,11 @@ Partial Public Class cadastrofuncionario
 
         Else
 
-            vaso.Load("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
-            vaso.Load("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
+            Try
+                vaso.Load("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
+                vaso.Load("http://" & userftp & "/" & pasta & "/imgclientes/erroimagem.jpg")
+            Catch
+            End Try
             nomefoto = ""
         End If
 
@@ -440,21 +443,28 @@ Partial Public Class cadastrofuncionario
         End If
 
         ' A stored avatar is downloaded and gravaavatar is disabled. With no avatar, the generic
-        ' image is shown. In both cases the grid of free avatars stays hidden.
+        ' image is shown. In both cases the grid of free avatars stays hidden. A host that does
+        ' not answer leaves the image as it was.
         avatar = linhas(0)(141).ToString
         If avatar <> "" Then
             boneco.Visible = True
             gridbonecos.Visible = False
             Dim wc = New WebClient()
-            Dim Im = wc.DownloadData("http://" & userftp & "/sistema/icones/" & avatar)
-            Dim Stm = New MemoryStream(Im)
-            boneco.Image = New Bitmap(Stm)
+            Try
+                Dim Im = wc.DownloadData("http://" & userftp & "/sistema/icones/" & avatar)
+                Dim Stm = New MemoryStream(Im)
+                boneco.Image = New Bitmap(Stm)
+            Catch
+            End Try
             gravaavatar.Enabled = False
         Else
             Dim wc = New WebClient()
-            Dim Im = wc.DownloadData("http://" & userftp & "/sistema/icones/semimagem.png")
-            Dim Stm = New MemoryStream(Im)
-            boneco.Image = New Bitmap(Stm)
+            Try
+                Dim Im = wc.DownloadData("http://" & userftp & "/sistema/icones/semimagem.png")
+                Dim Stm = New MemoryStream(Im)
+                boneco.Image = New Bitmap(Stm)
+            Catch
+            End Try
             boneco.Visible = True
             gridbonecos.Visible = False
         End If
