@@ -489,8 +489,8 @@ Partial Public Class Form1
                         If dif > dif2 Then Continue For
 
                         ' A reminder is handed to finaliza_sms only when the profissional ativo
-                        ' column also reads False.
-                        If var.Rows(vinda).Item(6).ToString = True And var.Rows(vinda).Item(7).ToString = False And var.Rows(vinda).Item(8).ToString = False Then
+                        ' column reads True.
+                        If var.Rows(vinda).Item(6).ToString = True And var.Rows(vinda).Item(7).ToString = False And var.Rows(vinda).Item(8).ToString = True Then
                             finaliza_sms(var.Rows(vinda).Item(0).ToString, var.Rows(vinda).Item(1).ToString, var.Rows(vinda).Item(2).ToString, var.Rows(vinda).Item(3).ToString, agendahora, var.Rows(vinda).Item(5).ToString, var.Rows(vinda).Item(6).ToString, var.Rows(vinda).Item(7).ToString)
                         Else
                             ' In every other case the row is marked as sent, so later passes skip

@@ -135,9 +135,9 @@ Public Class MessagingTests
         TestDb.Prepare()
         TestDb.Query("insert into clientes (nome, endereco) values ('Cliente Lembrete', 'Rua das Flores 10')")
         TestDb.Query("insert into produtos (codigo, nome, ativo) values ('SMS1', 'Corte Lembrete', 'True')")
-        ' OS-SMS-3 is due at 23:59, beyond the lead time.
-        For Each p In {New String() {"Profissional Celular", "(21) 98765-4321", "OS-SMS-1", "00:00"}, New String() {"Profissional Sem Celular", "", "OS-SMS-2", "00:00"}, New String() {"Profissional Celular", "(21) 98765-4321", "OS-SMS-3", "23:59"}}
-            TestDb.Query("insert into profissional (nome, cel, ativo, ferias) values (@p0, @p1, 'False', 'N')", p(0), p(1))
+        ' OS-SMS-3 is due at 23:59, beyond the lead time; OS-SMS-4's professional is inactive.
+        For Each p In {New String() {"Profissional Celular", "(21) 98765-4321", "OS-SMS-1", "00:00", "True"}, New String() {"Profissional Sem Celular", "", "OS-SMS-2", "00:00", "True"}, New String() {"Profissional Celular", "(21) 98765-4321", "OS-SMS-3", "23:59", "True"}, New String() {"Profissional Inativo", "(21) 98765-4322", "OS-SMS-4", "00:00", "False"}}
+            TestDb.Query("insert into profissional (nome, cel, ativo, ferias) values (@p0, @p1, @p2, 'N')", p(0), p(1), p(4))
             TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, sms_envio, status_sms) select (select max(id) from clientes where nome = 'Cliente Lembrete'), (select max(idfuncionario) from profissional where nome = @p0), 'Cliente Lembrete', @p2, curdate(), @p1, 'True', 'False'", p(0), p(2), p(3))
             TestDb.Query("insert into itens_pedidos (idagenda, idproduto) select (select max(idagenda) from agenda where os = @p0), (select max(idproduto) from produtos where nome = 'Corte Lembrete')", p(2))
         Next
@@ -153,6 +153,7 @@ Public Class MessagingTests
         Assert.Contains("Serviço:Corte Lembrete", enviado)
         Assert.DoesNotContain("OS-SMS-2", enviado)
         Assert.DoesNotContain("OS-SMS-3", enviado)
+        Assert.DoesNotContain("OS-SMS-4", enviado)
         Assert.Equal("False", TestDb.Query("select status_sms from agenda where os = 'OS-SMS-3'").Rows(0)(0))
         Assert.Equal("True", TestDb.Query("select status_sms from agenda where os = 'OS-SMS-1'").Rows(0)(0))
         Assert.Equal("False", TestDb.Query("select status_sms from agenda where os = 'OS-SMS-2'").Rows(0)(0))
@@ -165,9 +166,9 @@ Public Class MessagingTests
         TestDb.Prepare()
         TestDb.Query("insert into clientes (nome, endereco) values ('Cliente Sem Status', 'Rua 2')")
         TestDb.Query("insert into produtos (codigo, nome, ativo) values ('SMS2', 'Corte Sem Status', 'True')")
-        ' The first appointment's professional has no ativo value; the second one's is 'False'.
+        ' The first appointment's professional has no ativo value; the second one's is 'True'.
         TestDb.Query("insert into profissional (nome, cel, ferias) values ('Profissional Sem Status', '(21) 98765-0001', 'N')")
-        TestDb.Query("insert into profissional (nome, cel, ativo, ferias) values ('Profissional Com Status', '(21) 98765-0002', 'False', 'N')")
+        TestDb.Query("insert into profissional (nome, cel, ativo, ferias) values ('Profissional Com Status', '(21) 98765-0002', 'True', 'N')")
         For Each p In {New String() {"Profissional Sem Status", "OS-NULO-1"}, New String() {"Profissional Com Status", "OS-NULO-2"}}
             TestDb.Query("insert into agenda (idcliente, idfuncionario, nome, hora, data1, os, sms_envio, status_sms) select (select max(id) from clientes where nome = 'Cliente Sem Status'), (select max(idfuncionario) from profissional where nome = @p0), 'Cliente Sem Status', '00:00', curdate(), @p1, 'True', 'False'", p(0), p(1))
             TestDb.Query("insert into itens_pedidos (idagenda, idproduto) select (select max(idagenda) from agenda where os = @p0), (select max(idproduto) from produtos where nome = 'Corte Sem Status')", p(1))
