@@ -12,9 +12,9 @@ Public Class detalhesfaturados
     Dim rel As New detalhes_fatu.DataTableDataTable
     Private Sub detalhesfaturados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Backslashes and single quotes are doubled because the id goes into a quoted literal
-        ' twice in the query.
+        ' in the query.
         Dim idfat As String = Convert.ToString(idfaturamento).Replace("\", "\\").Replace("'", "''")
-        sql = "select ordemservico.idordemservico,ordemservico.idagenda, agenda.data1 as Data, agenda.produto as Produto, concat(ordemservico.numos,'/',ordemservico.barra) as OS,profissional.nome as Profissional,agenda.nome as Cliente,produtos.nome as Servico,caixa.valor as Valor,faturamento.numnf,faturamento.numlote,(select distinct caixa.desconto / caixa.subtotal * 100 from ordemservico inner join agenda on ordemservico.idagenda=agenda.idagenda inner join clientes on agenda.idcliente=clientes.id inner join profissional on agenda.idfuncionario=profissional.idfuncionario inner join itens_pedidos on itens_pedidos.idagenda = agenda.idagenda inner join produtos on itens_pedidos.idproduto=produtos.idproduto inner join faturamentoos on faturamentoos.idagenda=agenda.idagenda inner join faturamento on faturamento.idfaturamento=faturamentoos.idfaturamento inner join caixa on caixa.relacao_agenda=agenda.relacao_caixa where faturamento.idfaturamento='" & idfat & "')as ps,itens_pedidos.subtotal as vlt,caixa.desconto ,faturamentoos.idosfaturamento from ordemservico inner join agenda on ordemservico.idagenda=agenda.idagenda inner join clientes on agenda.idcliente=clientes.id inner join profissional on agenda.idfuncionario=profissional.idfuncionario inner join itens_pedidos on itens_pedidos.idagenda = agenda.idagenda inner join produtos on itens_pedidos.idproduto=produtos.idproduto inner join faturamentoos on faturamentoos.idagenda=agenda.idagenda inner join faturamento on faturamento.idfaturamento=faturamentoos.idfaturamento inner join caixa on caixa.relacao_agenda=agenda.relacao_caixa where faturamento.idfaturamento='" & idfat & "'"
+        sql = "select ordemservico.idordemservico,ordemservico.idagenda, agenda.data1 as Data, agenda.produto as Produto, concat(ordemservico.numos,'/',ordemservico.barra) as OS,profissional.nome as Profissional,agenda.nome as Cliente,produtos.nome as Servico,caixa.valor as Valor,faturamento.numnf,faturamento.numlote,(caixa.desconto / caixa.subtotal * 100)as ps,itens_pedidos.subtotal as vlt,caixa.desconto ,faturamentoos.idosfaturamento from ordemservico inner join agenda on ordemservico.idagenda=agenda.idagenda inner join clientes on agenda.idcliente=clientes.id inner join profissional on agenda.idfuncionario=profissional.idfuncionario inner join itens_pedidos on itens_pedidos.idagenda = agenda.idagenda inner join produtos on itens_pedidos.idproduto=produtos.idproduto inner join faturamentoos on faturamentoos.idagenda=agenda.idagenda inner join faturamento on faturamento.idfaturamento=faturamentoos.idfaturamento inner join caixa on caixa.relacao_agenda=agenda.relacao_caixa where faturamento.idfaturamento='" & idfat & "'"
         'exibe grade com os valores na gradeos
         var = banco.Consulta(sql)
 
@@ -25,8 +25,8 @@ Public Class detalhesfaturados
                 ' Rows whose Valor is 0 keep it unchanged.
                 If row("Valor") Then
                     ' Valor becomes vlt less ps percent: vlt 100 with ps 10 gives (100*10/100 -
-                    ' 100)*-1 = 90. ps is desconto / subtotal * 100 from caixa, taken over the
-                    ' whole batch.
+                    ' 100)*-1 = 90. ps is desconto / subtotal * 100 of the order's own caixa row,
+                    ' as every caixa row of a receipt carries its whole subtotal and discount.
                     row("Valor") = ((row("vlt") * row("ps")) / 100 - row("vlt")) * -1
                 End If 'Fecha condiçao
             Next

@@ -343,6 +343,23 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub BillingDetails_EachOrderLosesItsOwnReceiptsDiscount()
+        Inicia()
+        TestDb.Query("insert into faturamento (numlote, recebido) values ('906', 'N')")
+        Dim fat = TestDb.Query("select max(idfaturamento) from faturamento").Rows(0)(0)
+        ' Two 50.00 orders, from receipts with 10 % and 20 % off.
+        For Each desconto In {5, 10}
+            Dim ag = Atendimento("PROFISSIONAL DESC " & desconto & " FIN", "")
+            TestDb.Query("update caixa set desconto = @p0 where relacao_agenda = @p1", desconto, ag)
+            TestDb.Query("insert into faturamentoos (idagenda, lote, idfaturamento) values (@p0, '906', @p1)", ag, fat)
+        Next
+        Dim d As New salao.detalhesfaturados With {.idfaturamento = fat}
+        d.Show()
+        Assert.Equal({40D, 45D}, Find(Of DataGridView)(d, "gradeos").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CDec(r.Cells("Valor").Value)).OrderBy(Function(v) v))
+        Assert.Equal(Format(85, "R$ 0.00"), Find(Of Label)(d, "txtvalor").Text)
+    End Sub
+
+    <Fact>
     Public Sub CardReceivables_AreListedByDueDate()
         Inicia()
         TestDb.Query("insert into cartoespag (idagenda, nomecliente, idcliente, data, bandeira, valor, datacompra, numparcelas) values (0, 'CARTAO FIN', 0, @p0, 'VISA', 33, @p0, '1')", Date.Today)
