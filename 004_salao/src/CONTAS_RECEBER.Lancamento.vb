@@ -488,9 +488,11 @@ Partial Public Class contas_receber
                     dateentradaz = Format(dateentrada, "yyyyMMdd")
 
                     Dim dateprevi As Date
-                    Dim dateprevieiz
-                    dateprevi = Row.Cells("dtrecebimento").Value.ToString
-                    dateprevieiz = Format(dateprevi, "yyyyMMdd")
+                    Dim dateprevieiz = ""
+                    If Not IsDBNull(Row.Cells("dtrecebimento").Value) Then
+                        dateprevi = Row.Cells("dtrecebimento").Value.ToString
+                        dateprevieiz = Format(dateprevi, "yyyyMMdd")
+                    End If
 
                     Dim pagamento As String
                     pagamento = Row.Cells("pagamento").Value.ToString

@@ -48,7 +48,7 @@ Partial Public Class contas_receber
 
         For Each r As DataGridViewRow In gridcontas.SelectedRows
             Dim data
-            Dim data1
+            Dim data1 = ""
             Dim dia As Date = r.Cells("dtlancamento").Value.ToString()
 
             ' The cell text must parse as a Date. It is then written as eight digits, year then
@@ -91,7 +91,7 @@ Partial Public Class contas_receber
 
         For Each r As DataGridViewRow In gridcontas.SelectedRows
             Dim data
-            Dim data1
+            Dim data1 = ""
             Dim dia As Date = r.Cells("dtlancamento").Value.ToString()
 
             data = Format(dia, "yyyyMMdd")

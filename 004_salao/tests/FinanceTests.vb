@@ -487,6 +487,40 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Receivables_WithTheReceiptDateEmptied_GoToANewAndAnExistingBatch_WithoutAnotherRowsDate()
+        Inicia()
+        Dim ag = Atendimento("PROFISSIONAL REC DATA FIN", "")
+        For Each nome In {"REC DATA 1 FIN", "REC DATA 2 FIN", "REC DATA 3 FIN", "REC DATA 4 FIN"}
+            TestDb.Query("insert into contas_receber (nomeconta, pagamento, valor, data, dtlancamento, dtrecebimento, centrodecusto, idagenda) values (@p0, 'DINHEIRO', 10, @p1, @p1, @p1, 'RECEITA FIN', @p2)", nome, Date.Today, ag)
+        Next
+        Dim f = Abre("CONTASARECEBERToolStripMenuItem", "contas_receber")
+        Dim grade = Find(Of DataGridView)(f, "gridcontas")
+        ' Selects the two rows, the one with its receipt date emptied in the grid first, so it is written last.
+        Dim seleciona = Sub(comData As String, semData As String)
+                            Dispara(f, "Button1_Click")
+                            grade.ClearSelection()
+                            For Each nome In {semData, comData}
+                                Dim r = grade.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(1).Value) = nome)
+                                If nome = semData Then r.Cells("dtrecebimento").Value = DBNull.Value
+                                r.Selected = True
+                            Next
+                        End Sub
+        Dim semOutraData = Function(nome As String) TestDb.Query("select f.dataprevi from faturamento f join contas_receber c on c.idcontas = f.idcontas where c.nomeconta = @p0 and c.lote = f.numlote and f.dataprevi <> @p1", nome, Date.Today).Rows.Count = 1
+        seleciona("REC DATA 1 FIN", "REC DATA 2 FIN")
+        Dialogs.AnswerYes(Sub() Dispara(f, "Button2_Click"))
+        Assert.True(semOutraData("REC DATA 2 FIN"))
+        Dim lote = TestDb.Query("select lote from contas_receber where nomeconta = 'REC DATA 1 FIN'").Rows(0)(0).ToString()
+
+        seleciona("REC DATA 3 FIN", "REC DATA 4 FIN")
+        Dialogs.AnswerYes(Sub() Dispara(f, "Button8_Click"))
+        Dim l = Padrao(Of salao.lotesabertos)()
+        Find(Of Button)(l, "Button1").PerformClick()
+        Dim lotes = Find(Of DataGridView)(l, "gradelote")
+        Dispara(l, "gradelote_CellClick", New DataGridViewCellEventArgs(lotes.Columns("Checkbox").Index, lotes.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = lote).Index))
+        Assert.True(semOutraData("REC DATA 4 FIN"))
+    End Sub
+
+    <Fact>
     Public Sub WithdrawalsReport_OfAProfessional_ListsAndTotalsThePeriod_AndPrints()
         Inicia()
         TestDb.Query("insert into profissional (nome, ferias) values ('PROFISSIONAL RET FIN', 'N')")
