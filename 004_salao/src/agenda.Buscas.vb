@@ -28,6 +28,9 @@ Partial Public Class agenda
 
         Dim tabela = Consulta(sqlstring)
 
+        ' The selector column that a search by name adds is unbound, so a new source would keep it
+        ' before the query's columns.
+        If gradeorcamento.Columns.Contains("cmb") Then gradeorcamento.Columns.Remove("cmb")
         gradeorcamento.DataSource = tabela
 
         ' Hidden by position: 0 idagenda, 1 idfuncionario, 2 data1, 3 idproduto, 4 finalizado, 9
@@ -68,6 +71,7 @@ Partial Public Class agenda
         Catch
         End Try
 
+        If gradeorcamento.Columns.Contains("cmb") Then gradeorcamento.Columns.Remove("cmb")
         gradeorcamento.DataSource = tabela
         If tabela.Columns.Count = 0 Then Exit Sub
         gradeorcamento.Columns(0).Visible = False
@@ -176,6 +180,7 @@ Partial Public Class agenda
 
             Dim tabela = Consulta(sqlstring)
 
+            If gradeorcamento.Columns.Contains("cmb") Then gradeorcamento.Columns.Remove("cmb")
             gradeorcamento.DataSource = tabela
 
             gradeorcamento.Columns(0).Visible = False

@@ -218,6 +218,28 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub Orcamentos_BuscaPorNomeRepetida_MantemUmSeletorEAsColunas()
+        Dim main = Login()
+        Dim id = Agendamento("Cli Orc Nome")
+        TestDb.Query("update agenda set orcamento='S' where idagenda=@p0", id)
+        Recarrega(main)
+        Dim f = AbreAgenda()
+        Click(Find(Of Button)(f, "brorcamento"))
+        Dim g = Find(Of DataGridView)(f, "gradeorcamento")
+        For Each vez In {1, 2}
+            Find(Of TextBox)(f, "campobuscanome").Text = "Cli Orc Nome"
+            Click(Find(Of Button)(f, "botaobuscanome"))
+            Assert.Equal(1, g.Columns.Cast(Of DataGridViewColumn).Count(Function(c) c.Name = "cmb"))
+            Assert.True(Linha(g, "Cli Orc Nome") >= 0)
+        Next
+        ' A search by number after it lists the quote in the same columns.
+        Find(Of TextBox)(f, "campobusca").Text = TestDb.Query("select os from agenda where idagenda=@p0", id).Rows(0)(0).ToString
+        Click(Find(Of Button)(f, "botaobuscaw"))
+        Assert.True(Linha(g, "Cli Orc Nome") >= 0)
+        Assert.False(g.Columns(0).Visible)
+    End Sub
+
+    <Fact>
     Public Sub GradeDeHorarios_DiaSemItensAbertos()
         Login()
         Dim f = AbreAgenda()
