@@ -438,7 +438,7 @@ Partial Public Class agenda
 
                 ' By SELECT order, index 40 is profissional.ativo. The comparison with "True" goes
                 ' through late-bound conversion.
-                If gradealemao(40, 0).Value = "True" Then
+                If gradealemao(40, linha).Value = "True" Then
                     Image2.Value = My.Resources.notalk2_fw
                 Else
                     Image2.Value = My.Resources.notalk3_fw
@@ -450,7 +450,7 @@ Partial Public Class agenda
                 ' By SELECT order, 29 is agenda.latitude, 37 is agenda.status_sms and 38 is
                 ' vistobase.
                 Dim dadobanco = gradealemao(29, linha).Value
-                Dim vistoapp = gradealemao(37, 0).Value
+                Dim vistoapp = gradealemao(37, linha).Value
                 Dim vistochat = gradealemao(38, 0).Value
 
 

@@ -119,7 +119,7 @@ Partial Public Class agenda
             cell2.Value = Image.FromFile("c:\OS Admin\imagens\delete.png")
 
             ' Column 40 is profissional.ativo. It picks which of the two no-app icons is used.
-            If gradealemao.Item(40, 0).Value = "True" Then
+            If gradealemao.Item(40, a).Value = "True" Then
                 cell3.Value = My.Resources.notalk2_fw
             Else
                 cell3.Value = My.Resources.notalk3_fw
@@ -133,7 +133,7 @@ Partial Public Class agenda
             bairro = gradealemao.Item(29, a).Value
             ' Column 37 is agenda.status_sms, and column 38 is vistobase. The vistobase subquery
             ' reads the newest minichat row in the whole table, not one tied to this booking.
-            app = gradealemao.Item(37, 0).Value
+            app = gradealemao.Item(37, a).Value
             chat = gradealemao.Item(38, 0).Value
 
             If IsDBNull(bairro) Then

@@ -239,6 +239,49 @@ Public Class AgendaTests
         Assert.False(g.Columns(0).Visible)
     End Sub
 
+    ''' <summary>The program's images, each tagged with its resource name, so that a test can tell which icon a cell shows.</summary>
+    Private Class Marcadas
+        Inherits Global.System.Resources.ResourceManager
+        Public Sub New()
+            MyBase.New("salao.Resources", GetType(salao.agenda).Assembly)
+        End Sub
+        Public Overrides Function GetObject(name As String, culture As Globalization.CultureInfo) As Object
+            Dim o = MyBase.GetObject(name, culture)
+            If TypeOf o Is Image Then CType(o, Image).Tag = name
+            Return o
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub DiaDaAgenda_IconeDeCadaLinhaSegueOSeuProfissional()
+        Dim main = Login()
+        Agendamento("Cli Icone Ativo", hora:="07:00")
+        Agendamento("Cli Icone Inativo", hora:="07:05")
+        TestDb.Query("update profissional set ativo='False' where nome='Prof Cli Icone Inativo'")
+        TestDb.Query("update agenda set status_sms='True' where idagenda=@p0", Agendamento("Cli Icone App", hora:="07:10"))
+        Recarrega(main)
+        Dim campo = GetType(salao.agenda).Assembly.GetType("salao.My.Resources.Resources").GetField("resourceMan", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        campo.SetValue(Nothing, New Marcadas())
+        Try
+            Dim f = AbreAgenda()
+            Dim g = Find(Of DataGridView)(f, "gradealemao")
+            Dim icones = Function() {"Cli Icone Ativo", "Cli Icone Inativo", "Cli Icone App"}.Select(Function(c) CStr(CType(g(44, Linha(g, c)).Value, Image).Tag))
+            ' A name picked under Todos, and then another date and back: each row's APP icon follows its own professional and SMS status.
+            Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "AGENDA"
+            Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "Todos"
+            Dim nomes = Find(Of ComboBox)(f, "nomes")
+            nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Icone Ativo")
+            Dialogs.Pump(300)
+            Assert.Equal({"notalk2.fw", "notalk3.fw", "yesfcm"}, icones())
+            Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(1)
+            Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today
+            Dialogs.Pump(300)
+            Assert.Equal({"notalk2.fw", "notalk3.fw", "yesfcm"}, icones())
+        Finally
+            campo.SetValue(Nothing, Nothing)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub GradeDeHorarios_DiaSemItensAbertos()
         Login()
