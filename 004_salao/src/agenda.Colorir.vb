@@ -612,7 +612,7 @@ Partial Public Class agenda
                                     ' Speech starts only for rows whose column 10 is "02". The
                                     ' voice flag below is still written for every late row that
                                     ' read "False".
-                                    If Not IsDBNull(gradealemao(10, linha2).Value) And gradealemao(10, linha2).Value = "02" Then
+                                    If Not IsDBNull(gradealemao(10, linha2).Value) AndAlso gradealemao(10, linha2).Value = "02" Then
 
 
                                         Try
@@ -988,7 +988,7 @@ Partial Public Class agenda
                                 gradealemao(21, linha3).Style.ForeColor = Color.White
 
                                 If vozAvisada = "False" Then
-                                    If Not IsDBNull(gradealemao(10, linha3).Value) And gradealemao(10, linha3).Value = "02" Then
+                                    If Not IsDBNull(gradealemao(10, linha3).Value) AndAlso gradealemao(10, linha3).Value = "02" Then
 
 
                                         Try

@@ -469,7 +469,7 @@ Partial Public Class agenda
                                     ''''''''''''''''''''''
                                     '' FEZ AGENDAMENTO PELO VOZ AVISAR SE JA NAO AVISOU
                                     '''''''''''''''''''''''
-                                    If Not IsDBNull(gradeorcamento.Item(10, x).Value) And gradeorcamento.Item(10, x).Value = "02" Then
+                                    If Not IsDBNull(gradeorcamento.Item(10, x).Value) AndAlso gradeorcamento.Item(10, x).Value = "02" Then
                                         Try
 
                                             If avisovoz = True Then

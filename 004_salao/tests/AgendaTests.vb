@@ -283,6 +283,43 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub DiaDaAgenda_AvisaPorVozOAtrasoNoProfissionalDaCategoria()
+        Dim main = Login()
+        ' Two late bookings of the day: the first without a service (its code is null), then one of code 02.
+        Dim sem = Agendamento("Cli Sem Item Voz", categoria:="CAT VOZ", hora:="00:01")
+        TestDb.Query("delete from itens_pedidos where idagenda=@p0", sem)
+        Dim id = Agendamento("Cli Voz", categoria:="CAT VOZ", hora:="00:02")
+        TestDb.Query("update atualiza set fala='S' where id=1")
+        Recarrega(main)
+        Dim voz = Function(i As Integer) TestDb.Query("select voice from agenda where idagenda=@p0", i).Rows(0)(0).ToString
+        Dim falas As New IO.StringWriter()
+        Dim ouvinte As New TextWriterTraceListener(falas)
+        Try
+            Dim f = AbreAgenda()
+            Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "CAT VOZ"
+            Dialogs.Pump(300)
+            ' Not announced yet and not at the place, as the booking and OS screens write them.
+            TestDb.Query("update agenda set voice='False', nolocal='False' where idagenda in (@p0, @p1)", sem, id)
+            Trace.Listeners.Add(ouvinte)
+            Dim nomes = Find(Of ComboBox)(f, "nomes")
+            nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Voz")
+            Dialogs.Pump(300)
+            ' The booking without a service is marked announced, without a word.
+            Assert.Equal("True", voz(sem))
+            ' Its null custom colour still ends the pass at its row, so it goes before the next pass.
+            TestDb.Query("delete from agenda where idagenda=@p0", sem)
+            Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(1)
+            Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today
+            Dialogs.Pump(1000)
+        Finally
+            Trace.Listeners.Remove(ouvinte)
+            TestDb.Query("update atualiza set fala='N' where id=1")
+        End Try
+        Assert.Contains("cliente Cli Voz ", falas.ToString)
+        Assert.Equal("True", voz(id))
+    End Sub
+
+    <Fact>
     Public Sub GradeDeHorarios_DiaSemItensAbertos()
         Login()
         Dim f = AbreAgenda()
