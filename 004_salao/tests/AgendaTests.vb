@@ -283,6 +283,26 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub DiaDaAgenda_PintaCadaAtrasoComoAMarcacaoOGrava()
+        Dim main = Login()
+        ' Two late bookings with the columns that the booking screens leave unwritten.
+        Agendamento("Cli Atraso Um", hora:="00:01")
+        Agendamento("Cli Atraso Dois", hora:="00:02")
+        Recarrega(main)
+        Dim f = AbreAgenda()
+        Dim g = Find(Of DataGridView)(f, "gradealemao")
+        ' All professionals: each late row of a new client is Khaki.
+        Assert.All({"Cli Atraso Um", "Cli Atraso Dois"}, Sub(c) Assert.Equal(Color.Khaki, g(7, Linha(g, c)).Style.BackColor))
+        ' One professional under Todos: a booking with nothing started has its professional LimeGreen.
+        Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "AGENDA"
+        Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "Todos"
+        Dim nomes = Find(Of ComboBox)(f, "nomes")
+        nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Atraso Dois")
+        Dialogs.Pump(300)
+        Assert.All({"Cli Atraso Um", "Cli Atraso Dois"}, Sub(c) Assert.Equal(Color.LimeGreen, g(6, Linha(g, c)).Style.BackColor))
+    End Sub
+
+    <Fact>
     Public Sub DiaDaAgenda_AvisaPorVozOAtrasoNoProfissionalDaCategoria()
         Dim main = Login()
         ' Two late bookings of the day: the first without a service (its code is null), then one of code 02.
@@ -298,19 +318,12 @@ Public Class AgendaTests
             Dim f = AbreAgenda()
             Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "CAT VOZ"
             Dialogs.Pump(300)
-            ' Not announced yet and not at the place, as the booking and OS screens write them.
-            TestDb.Query("update agenda set voice='False', nolocal='False' where idagenda in (@p0, @p1)", sem, id)
             Trace.Listeners.Add(ouvinte)
             Dim nomes = Find(Of ComboBox)(f, "nomes")
             nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Voz")
-            Dialogs.Pump(300)
+            Dialogs.Pump(1000)
             ' The booking without a service is marked announced, without a word.
             Assert.Equal("True", voz(sem))
-            ' Its null custom colour still ends the pass at its row, so it goes before the next pass.
-            TestDb.Query("delete from agenda where idagenda=@p0", sem)
-            Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(1)
-            Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today
-            Dialogs.Pump(1000)
         Finally
             Trace.Listeners.Remove(ouvinte)
             TestDb.Query("update atualiza set fala='N' where id=1")
