@@ -218,6 +218,121 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub Orcamentos_BuscaPorNomeRepetida_MantemUmSeletorEAsColunas()
+        Dim main = Login()
+        Dim id = Agendamento("Cli Orc Nome")
+        TestDb.Query("update agenda set orcamento='S' where idagenda=@p0", id)
+        Recarrega(main)
+        Dim f = AbreAgenda()
+        Click(Find(Of Button)(f, "brorcamento"))
+        Dim g = Find(Of DataGridView)(f, "gradeorcamento")
+        For Each vez In {1, 2}
+            Find(Of TextBox)(f, "campobuscanome").Text = "Cli Orc Nome"
+            Click(Find(Of Button)(f, "botaobuscanome"))
+            Assert.Equal(1, g.Columns.Cast(Of DataGridViewColumn).Count(Function(c) c.Name = "cmb"))
+            Assert.True(Linha(g, "Cli Orc Nome") >= 0)
+        Next
+        ' A search by number after it lists the quote in the same columns.
+        Find(Of TextBox)(f, "campobusca").Text = TestDb.Query("select os from agenda where idagenda=@p0", id).Rows(0)(0).ToString
+        Click(Find(Of Button)(f, "botaobuscaw"))
+        Assert.True(Linha(g, "Cli Orc Nome") >= 0)
+        Assert.False(g.Columns(0).Visible)
+    End Sub
+
+    ''' <summary>The program's images, each tagged with its resource name, so that a test can tell which icon a cell shows.</summary>
+    Private Class Marcadas
+        Inherits Global.System.Resources.ResourceManager
+        Public Sub New()
+            MyBase.New("salao.Resources", GetType(salao.agenda).Assembly)
+        End Sub
+        Public Overrides Function GetObject(name As String, culture As Globalization.CultureInfo) As Object
+            Dim o = MyBase.GetObject(name, culture)
+            If TypeOf o Is Image Then CType(o, Image).Tag = name
+            Return o
+        End Function
+    End Class
+
+    <Fact>
+    Public Sub DiaDaAgenda_IconeDeCadaLinhaSegueOSeuProfissional()
+        Dim main = Login()
+        Agendamento("Cli Icone Ativo", hora:="07:00")
+        Agendamento("Cli Icone Inativo", hora:="07:05")
+        TestDb.Query("update profissional set ativo='False' where nome='Prof Cli Icone Inativo'")
+        TestDb.Query("update agenda set status_sms='True' where idagenda=@p0", Agendamento("Cli Icone App", hora:="07:10"))
+        Recarrega(main)
+        Dim campo = GetType(salao.agenda).Assembly.GetType("salao.My.Resources.Resources").GetField("resourceMan", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        campo.SetValue(Nothing, New Marcadas())
+        Try
+            Dim f = AbreAgenda()
+            Dim g = Find(Of DataGridView)(f, "gradealemao")
+            Dim icones = Function() {"Cli Icone Ativo", "Cli Icone Inativo", "Cli Icone App"}.Select(Function(c) CStr(CType(g(44, Linha(g, c)).Value, Image).Tag))
+            ' A name picked under Todos, and then another date and back: each row's APP icon follows its own professional and SMS status.
+            Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "AGENDA"
+            Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "Todos"
+            Dim nomes = Find(Of ComboBox)(f, "nomes")
+            nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Icone Ativo")
+            Dialogs.Pump(300)
+            Assert.Equal({"notalk2.fw", "notalk3.fw", "yesfcm"}, icones())
+            Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today.AddDays(1)
+            Find(Of DateTimePicker)(f, "verificadata").Value = Date.Today
+            Dialogs.Pump(300)
+            Assert.Equal({"notalk2.fw", "notalk3.fw", "yesfcm"}, icones())
+        Finally
+            campo.SetValue(Nothing, Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DiaDaAgenda_PintaCadaAtrasoComoAMarcacaoOGrava()
+        Dim main = Login()
+        ' Two late bookings with the columns that the booking screens leave unwritten.
+        Agendamento("Cli Atraso Um", hora:="00:01")
+        Agendamento("Cli Atraso Dois", hora:="00:02")
+        Recarrega(main)
+        Dim f = AbreAgenda()
+        Dim g = Find(Of DataGridView)(f, "gradealemao")
+        ' All professionals: each late row of a new client is Khaki.
+        Assert.All({"Cli Atraso Um", "Cli Atraso Dois"}, Sub(c) Assert.Equal(Color.Khaki, g(7, Linha(g, c)).Style.BackColor))
+        ' One professional under Todos: a booking with nothing started has its professional LimeGreen.
+        Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "AGENDA"
+        Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "Todos"
+        Dim nomes = Find(Of ComboBox)(f, "nomes")
+        nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Atraso Dois")
+        Dialogs.Pump(300)
+        Assert.All({"Cli Atraso Um", "Cli Atraso Dois"}, Sub(c) Assert.Equal(Color.LimeGreen, g(6, Linha(g, c)).Style.BackColor))
+    End Sub
+
+    <Fact>
+    Public Sub DiaDaAgenda_AvisaPorVozOAtrasoNoProfissionalDaCategoria()
+        Dim main = Login()
+        ' Two late bookings of the day: the first without a service (its code is null), then one of code 02.
+        Dim sem = Agendamento("Cli Sem Item Voz", categoria:="CAT VOZ", hora:="00:01")
+        TestDb.Query("delete from itens_pedidos where idagenda=@p0", sem)
+        Dim id = Agendamento("Cli Voz", categoria:="CAT VOZ", hora:="00:02")
+        TestDb.Query("update atualiza set fala='S' where id=1")
+        Recarrega(main)
+        Dim voz = Function(i As Integer) TestDb.Query("select voice from agenda where idagenda=@p0", i).Rows(0)(0).ToString
+        Dim falas As New IO.StringWriter()
+        Dim ouvinte As New TextWriterTraceListener(falas)
+        Try
+            Dim f = AbreAgenda()
+            Find(Of ComboBox)(f, "txtcategoria").SelectedItem = "CAT VOZ"
+            Dialogs.Pump(300)
+            Trace.Listeners.Add(ouvinte)
+            Dim nomes = Find(Of ComboBox)(f, "nomes")
+            nomes.SelectedIndex = nomes.FindStringExact("Prof Cli Voz")
+            Dialogs.Pump(1000)
+            ' The booking without a service is marked announced, without a word.
+            Assert.Equal("True", voz(sem))
+        Finally
+            Trace.Listeners.Remove(ouvinte)
+            TestDb.Query("update atualiza set fala='N' where id=1")
+        End Try
+        Assert.Contains("cliente Cli Voz ", falas.ToString)
+        Assert.Equal("True", voz(id))
+    End Sub
+
+    <Fact>
     Public Sub GradeDeHorarios_DiaSemItensAbertos()
         Login()
         Dim f = AbreAgenda()

@@ -159,13 +159,15 @@ Public Class FleetTests
         Dialogs.Pump(100)
         Assert.Equal(idmulta.Rows(0)(0).ToString, Find(Of TextBox)(f, "TextBox7").Text)
         Assert.Equal("Avenida", Find(Of TextBox)(f, "local").Text)
-        ' Saving the opened fine updates it, its two dates as they were.
+        ' Saving the opened fine updates it, its amount too, its two dates as they were.
         Find(Of TextBox)(f, "local").Text = "Avenida B"
+        Find(Of TextBox)(f, "multagasto").Text = "250,50"
         Find(Of ToolStripMenuItem)(f, "ToolStripMenuItem3").PerformClick()
         Dialogs.Pump(100)
         Assert.Contains("Multa atualizada com sucesso", Dialogs.Texts)
-        Dim multa = TestDb.Query("select local, dia, vencimento from multas where veiculo = 'Carro Frota'")
+        Dim multa = TestDb.Query("select local, dia, vencimento, gasto from multas where veiculo = 'Carro Frota'")
         Assert.Equal("Avenida B", multa.Rows(0)(0).ToString)
+        Assert.Equal(250.5D, CDec(multa.Rows(0)(3)))
         Assert.Equal(Date.Today.AddDays(-5), CDate(multa.Rows(0)(1)))
         Assert.Equal(Date.Today.AddDays(10), CDate(multa.Rows(0)(2)))
 
@@ -197,6 +199,14 @@ Public Class FleetTests
         Find(Of Button)(f, "Button3").PerformClick()
         Dialogs.Pump(100)
         Assert.True(ReportRows() >= 1)
+        ' A later search of days without fill-ups totals none and prints none.
+        Find(Of DateTimePicker)(f, "dataini").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(f, "datafim").Value = Date.Today.AddDays(-20)
+        Find(Of Button)(f, "Button1").PerformClick()
+        Assert.Equal("R$ " & FormatNumber(0, 2), Find(Of Label)(f, "txtvalor").Text)
+        Find(Of Button)(f, "Button3").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(0, ReportRows())
 
         ' The fines and maintenance searches list them by their own panel's dates, the logo
         ' column hidden, each search as the first.
@@ -205,10 +215,18 @@ Public Class FleetTests
         Find(Of DateTimePicker)(f, "dataini2").Value = Date.Today.AddDays(-5)
         For i = 1 To 2
             Find(Of Button)(f, "pesmulta").PerformClick()
-            Assert.Equal("R$ " & FormatNumber(195, 2), Find(Of Label)(f, "labelmulta").Text)
+            Assert.Equal("R$ " & FormatNumber(250.5, 2), Find(Of Label)(f, "labelmulta").Text)
             Assert.Equal(12, Find(Of DataGridView)(f, "grademulta").Columns("imagem").Index)
             Assert.False(Find(Of DataGridView)(f, "grademulta").Columns("imagem").Visible)
         Next
+        ' A later search of days without fines totals none and prints none.
+        Find(Of DateTimePicker)(f, "dataini2").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(f, "datafin2").Value = Date.Today.AddDays(-20)
+        Find(Of Button)(f, "pesmulta").PerformClick()
+        Assert.Equal("R$ " & FormatNumber(0, 2), Find(Of Label)(f, "labelmulta").Text)
+        Find(Of Button)(f, "impmulta").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(0, ReportRows())
         tabs.SelectedIndex = 0
         Find(Of ToolStripMenuItem)(f, "RELATÓRIOSToolStripMenuItem").PerformClick()
         Find(Of DateTimePicker)(f, "DateTimePicker2").Value = Date.Today.AddDays(-8)
@@ -219,6 +237,14 @@ Public Class FleetTests
             Assert.Equal(9, Find(Of DataGridView)(f, "grademanutencao").Columns("imagem").Index)
             Assert.False(Find(Of DataGridView)(f, "grademanutencao").Columns("imagem").Visible)
         Next
+        ' So does one of days without maintenance.
+        Find(Of DateTimePicker)(f, "DateTimePicker2").Value = Date.Today.AddDays(-30)
+        Find(Of DateTimePicker)(f, "DateTimePicker1").Value = Date.Today.AddDays(-20)
+        Find(Of Button)(f, "Button7").PerformClick()
+        Assert.Equal("R$ " & FormatNumber(0, 2), Find(Of Label)(f, "labelmanutencao").Text)
+        Find(Of Button)(f, "Button4").PerformClick()
+        Dialogs.Pump(100)
+        Assert.Equal(0, ReportRows())
         f.Close()
     End Sub
 
@@ -229,6 +255,18 @@ Public Class FleetTests
         Dim f = Open("Button9", "abastece")
         Find(Of TabControl)(f, "TabControl1").SelectedIndex = 2
         Assert.Equal("Rua Sem Pagamento", Find(Of TextBox)(f, "local").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Fleet_MaintenanceTab_ShowsAVehicleStillInTheShop()
+        Frota()
+        TestDb.Query("insert into manutencao (entrada, saida, dias, oficina, gasto, veiculo, manutencao, memorando) values ('2020-01-06', null, '', 'Posto Frota', 300, 'Carro Oficina', 'Ainda na oficina', '')")
+        Dim f = Open("Button9", "abastece")
+        Dim tabs = Find(Of TabControl)(f, "TabControl1")
+        tabs.SelectedIndex = 2
+        tabs.SelectedIndex = 0
+        Assert.Equal("Ainda na oficina", Find(Of TextBox)(f, "manutencao").Text)
         f.Close()
     End Sub
 
